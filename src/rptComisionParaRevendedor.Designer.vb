@@ -1,0 +1,81 @@
+Imports Telerik.Reporting
+Imports Telerik.Reporting.Drawing
+
+Partial Public Class rptComisionParaRevendedor
+    Inherits Telerik.Reporting.Report
+
+    Friend WithEvents pageHeaderSection1 As PageHeaderSection
+    Friend WithEvents detail As DetailSection
+    Friend WithEvents pageFooterSection1 As PageFooterSection
+    Friend WithEvents tbxRangoFecha As TextBox
+    Friend WithEvents picLogoEmpresa As PictureBox
+    Friend WithEvents tbxFechaImpresion As TextBox
+    Friend WithEvents txtReporte As TextBox
+    Friend WithEvents tbxUsuarioImpresion As TextBox
+    Friend WithEvents TextBox4 As TextBox
+    Friend WithEvents Crosstab1 As Crosstab
+    Friend WithEvents TextBox2 As TextBox
+    Friend WithEvents TextBox15 As TextBox
+    Friend WithEvents TextBox18 As TextBox
+    Friend WithEvents TextBox23 As TextBox
+    Friend WithEvents toggleVUsuarioId As TextBox
+    Friend WithEvents TextBox12 As TextBox
+    Friend WithEvents TextBox13 As TextBox
+    Friend WithEvents TextBox14 As TextBox
+    Friend WithEvents TextBox20 As TextBox
+    Friend WithEvents toggleVEntidadId As TextBox
+    Friend WithEvents TextBox16 As TextBox
+    Friend WithEvents TextBox17 As TextBox
+    Friend WithEvents TextBox21 As TextBox
+    Friend WithEvents toggleVFacturaId As TextBox
+    Friend WithEvents TextBox22 As TextBox
+    Friend WithEvents TextBox24 As TextBox
+    Friend WithEvents TextBox10 As TextBox
+    Friend WithEvents TextBox25 As TextBox
+    Friend WithEvents TextBox41 As TextBox
+    Friend WithEvents TextBox31 As TextBox
+    Friend WithEvents TextBox42 As TextBox
+    Friend WithEvents TextBox32 As TextBox
+    Friend WithEvents TextBox38 As TextBox
+    Friend WithEvents TextBox33 As TextBox
+    Friend WithEvents TextBox34 As TextBox
+    Friend WithEvents TextBox52 As TextBox
+    Friend WithEvents TextBox46 As TextBox
+    Friend WithEvents TextBox47 As TextBox
+    Friend WithEvents TextBox49 As TextBox
+    Friend WithEvents TextBox50 As TextBox
+    Friend WithEvents TextBox55 As TextBox
+    Friend WithEvents TextBox30 As TextBox
+    Friend WithEvents TextBox1 As TextBox
+    Friend WithEvents TextBox59 As TextBox
+    Friend WithEvents TextBox35 As TextBox
+    Friend WithEvents TextBox3 As TextBox
+    Friend WithEvents TextBox60 As TextBox
+    Friend WithEvents TextBox36 As TextBox
+    Friend WithEvents TextBox7 As TextBox
+    Friend WithEvents TextBox61 As TextBox
+    Friend WithEvents TextBox37 As TextBox
+    Friend WithEvents TextBox9 As TextBox
+    Friend WithEvents TextBox62 As TextBox
+    Friend WithEvents TextBox40 As TextBox
+    Friend WithEvents TextBox11 As TextBox
+    Friend WithEvents TextBox64 As TextBox
+    Friend WithEvents TextBox65 As TextBox
+    Friend WithEvents TextBox66 As TextBox
+    Friend WithEvents TextBox67 As TextBox
+    Friend WithEvents TextBox68 As TextBox
+    Friend WithEvents TextBox82 As TextBox
+    Friend WithEvents TextBox95 As TextBox
+    Friend WithEvents TextBox70 As TextBox
+    Friend WithEvents TextBox71 As TextBox
+    Friend WithEvents TextBox72 As TextBox
+    Friend WithEvents TextBox73 As TextBox
+    Friend WithEvents TextBox74 As TextBox
+    Friend WithEvents TextBox75 As TextBox
+    Friend WithEvents TextBox76 As TextBox
+    Friend WithEvents TextBox77 As TextBox
+    Friend WithEvents TextBox78 As TextBox
+    Friend WithEvents TextBox79 As TextBox
+    Friend WithEvents TextBox80 As TextBox
+    Friend WithEvents TextBox83 As TextBox
+End Class

@@ -1,0 +1,83 @@
+Imports Telerik.Reporting
+Imports Telerik.Reporting.Drawing
+Imports modFunciones
+Partial Class rptEstadoResultados
+    Inherits Telerik.Reporting.Report
+
+    Friend WithEvents pageHeaderSection1 As Telerik.Reporting.PageHeaderSection
+    Friend WithEvents detail As Telerik.Reporting.DetailSection
+    Friend WithEvents txtFechas As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox1 As Telerik.Reporting.TextBox
+    Friend WithEvents picLogoEmpresa As Telerik.Reporting.PictureBox
+    Friend WithEvents txtImpresion As Telerik.Reporting.TextBox
+    Friend WithEvents ctbER As Telerik.Reporting.Crosstab
+    Friend WithEvents TextBox51 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox60 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox64 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox53 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox59 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox65 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox52 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox48 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox55 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox58 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox54 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox56 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox61 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox67 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox70 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox72 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox73 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox76 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox77 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox82 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox83 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox85 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox86 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox93 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox94 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox99 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox100 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox87 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox88 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox95 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox97 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox101 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox102 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox57 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox74 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox71 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox81 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox92 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox84 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox96 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox79 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox78 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox98 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox91 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox105 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox106 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox103 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox3 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox4 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox5 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox6 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox7 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox8 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox9 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox10 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox11 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox12 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox13 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox14 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox15 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox16 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox19 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox20 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox21 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox22 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox23 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox25 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox26 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox28 As Telerik.Reporting.TextBox
+End Class

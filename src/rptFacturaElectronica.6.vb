@@ -1,0 +1,6 @@
+Option Explicit On
+
+Partial Public Class rptFacturaElectronica
+    Inherits Telerik.Reporting.Report
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class rptHojaComprobantes
+    Inherits Telerik.Reporting.Report
+
+End Class

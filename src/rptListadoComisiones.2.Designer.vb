@@ -1,0 +1,4 @@
+Partial Class rptListadoComisiones
+    Inherits Telerik.Reporting.Report
+
+End Class

@@ -1,0 +1,3 @@
+Partial Class rptMovimientosCtaCte
+    Inherits Telerik.Reporting.Report
+End Class

@@ -1,0 +1,3 @@
+Partial Class rptOrdenEntrega
+    Inherits Telerik.Reporting.Report
+End Class

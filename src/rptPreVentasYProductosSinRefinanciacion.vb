@@ -1,0 +1,73 @@
+Imports modEntities
+Imports modFunciones
+Partial Public Class rptPreVentasYProductosSinRefinanciacion
+    Inherits Telerik.Reporting.Report
+    ''' <summary>
+    ''' Every control field is declared WithEvents, so handlers bound through Handles clauses move
+    ''' with the field: assigning a different control detaches them from the old one and attaches
+    ''' them to the new one. Changing a field to a plain declaration breaks any Handles clause that
+    ''' names it.
+    ''' </summary>
+    Friend WithEvents DetailSection1 As Telerik.Reporting.DetailSection
+    Friend WithEvents PageFooterSection1 As Telerik.Reporting.PageFooterSection
+    Friend WithEvents txtReporte As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox4 As Telerik.Reporting.TextBox
+    Friend WithEvents ReportHeaderSection1 As Telerik.Reporting.ReportHeaderSection
+    Friend WithEvents txtFecha As Telerik.Reporting.TextBox
+    Friend WithEvents ObjectDataSource1 As Telerik.Reporting.ObjectDataSource
+    Friend WithEvents picLogoEmpresa As Telerik.Reporting.PictureBox
+    Friend WithEvents Crosstab1 As Telerik.Reporting.Crosstab
+    Friend WithEvents TextBox6 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox15 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox24 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox27 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox29 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox14 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox25 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox21 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox8 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox28 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox3 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox9 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox5 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox7 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox10 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox11 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox1 As Telerik.Reporting.TextBox
+    Friend WithEvents Crosstab2 As Telerik.Reporting.Crosstab
+    Friend WithEvents TextBox18 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox23 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox30 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox31 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox19 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox22 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox17 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox20 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox26 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox32 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox13 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox16 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox12 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox33 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox2 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox53 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox51 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox52 As Telerik.Reporting.TextBox
+    Friend WithEvents CrosstabProductos As Telerik.Reporting.Crosstab
+    Friend WithEvents TextBox49 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox55 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox50 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox34 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox54 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox48 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox56 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox59 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox35 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox57 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox60 As Telerik.Reporting.TextBox
+    ''' <summary>
+    ''' This is a separate field from txtFecha and the two names differ by one letter, so edits must
+    ''' use the intended one.
+    ''' </summary>
+    Friend WithEvents txtFechas As Telerik.Reporting.TextBox
+End Class

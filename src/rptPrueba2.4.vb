@@ -1,0 +1,6 @@
+Option Compare Text
+
+Partial Public Class rptPrueba2
+    Inherits Telerik.Reporting.Report
+
+End Class

@@ -1,0 +1,4 @@
+Partial Class rptReciboDetallado
+    Inherits Telerik.Reporting.Report
+
+End Class
