@@ -1,0 +1,171 @@
+Imports System.Reflection
+Imports MySql.Data.MySqlClient
+
+Namespace Global.modEntities
+
+    ''' <summary>
+    ''' One result row copied into an entity object.
+    ''' </summary>
+    Public Interface IEntidad
+        Sub CargarFila(ByRef Fila As DataRow, ByRef O As Object)
+    End Interface
+
+    ''' <summary>
+    ''' The base of the entity classes (one class per table): a row's columns go to the properties
+    ''' of the same name through <see cref="Mapeo"/>.
+    ''' </summary>
+    Public MustInherit Class EntidadBase
+        Implements IEntidad
+
+        Private Sub CargarFilaEntidad(ByRef Fila As DataRow, ByRef O As Object) Implements IEntidad.CargarFila
+            Mapeo.Cargar(Fila, O)
+        End Sub
+
+    End Class
+
+    ''' <summary>
+    ''' The shared row-to-object mapper and query helpers of the entity classes. Values are always
+    ''' passed as parameters: the n-th value binds to @p{n} in the SQL text. A value that is a list
+    ''' (not a String) expands @p{n} to one parameter per item, for IN (...); an empty list gives NULL.
+    ''' </summary>
+    Public Module Mapeo
+
+        Private ReadOnly _Miembros As New Dictionary(Of Type, Dictionary(Of String, MemberInfo))
+
+        ''' <summary>Runs a SELECT and returns its rows.</summary>
+        Public Function Tabla(ByVal Conn As MySqlConnection, ByVal Sql As String, ByVal ParamArray Valores() As Object) As DataTable
+            Using Comm = Comando(Conn, Sql, Valores)
+                Dim Dt As New DataTable
+                Using Adap As New MySqlDataAdapter(Comm)
+                    Adap.Fill(Dt)
+                End Using
+                Return Dt
+            End Using
+        End Function
+
+        ''' <summary>Runs a SELECT and maps each row to a new T.</summary>
+        Public Function Consultar(Of T As New)(ByVal Conn As MySqlConnection, ByVal Sql As String, ByVal ParamArray Valores() As Object) As List(Of T)
+            Return Lista(Of T)(Tabla(Conn, Sql, Valores))
+        End Function
+
+        ''' <summary>Runs a SELECT and maps its first row, or returns Nothing when there is none.</summary>
+        Public Function ConsultarUno(Of T As New)(ByVal Conn As MySqlConnection, ByVal Sql As String, ByVal ParamArray Valores() As Object) As T
+            Return Consultar(Of T)(Conn, Sql, Valores).FirstOrDefault()
+        End Function
+
+        ''' <summary>Runs a SELECT and returns the first column of its first row (Nothing when none or NULL).</summary>
+        Public Function Escalar(ByVal Conn As MySqlConnection, ByVal Sql As String, ByVal ParamArray Valores() As Object) As Object
+            Using Comm = Comando(Conn, Sql, Valores)
+                Dim r = Comm.ExecuteScalar()
+                Return If(r Is DBNull.Value, Nothing, r)
+            End Using
+        End Function
+
+        ''' <summary>Runs an INSERT, UPDATE or DELETE; returns the new id of an INSERT, else the rows touched.</summary>
+        Public Function Ejecutar(ByVal Conn As MySqlConnection, ByVal Sql As String, ByVal ParamArray Valores() As Object) As Long
+            Using Comm = Comando(Conn, Sql, Valores)
+                Dim n = Comm.ExecuteNonQuery()
+                Return If(Comm.LastInsertedId > 0, Comm.LastInsertedId, n)
+            End Using
+        End Function
+
+        ''' <summary>The row of a table whose key column equals Id, or Nothing.</summary>
+        Public Function PorId(Of T As New)(ByVal Conn As MySqlConnection, ByVal NombreTabla As String, ByVal Id As Integer, Optional ByVal Clave As String = "id") As T
+            Return ConsultarUno(Of T)(Conn, "SELECT * FROM " & NombreTabla & " WHERE " & Clave & " = @p0", Id)
+        End Function
+
+        ''' <summary>Maps every row of a table to a new T.</summary>
+        Public Function Lista(Of T As New)(ByVal Dt As DataTable) As List(Of T)
+            Dim Resultado As New List(Of T)
+            For Each Fila As DataRow In Dt.Rows
+                Dim O As New T
+                Cargar(Fila, O)
+                Resultado.Add(O)
+            Next
+            Return Resultado
+        End Function
+
+        ''' <summary>
+        ''' Copies each column of the row to the writable property or field of the same name
+        ''' (case-insensitive) of O, converted to its type. NULL and unknown columns leave O as it was.
+        ''' </summary>
+        Public Sub Cargar(ByVal Fila As DataRow, ByVal O As Object)
+            Dim Miembros = MiembrosDe(O.GetType())
+            For Each Col As DataColumn In Fila.Table.Columns
+                Dim Miembro As MemberInfo = Nothing
+                If Fila(Col) Is DBNull.Value OrElse Not Miembros.TryGetValue(Col.ColumnName, Miembro) Then Continue For
+                If TypeOf Miembro Is PropertyInfo Then
+                    Dim P = DirectCast(Miembro, PropertyInfo)
+                    P.SetValue(O, Convertir(Fila(Col), P.PropertyType), Nothing)
+                Else
+                    Dim F = DirectCast(Miembro, FieldInfo)
+                    F.SetValue(O, Convertir(Fila(Col), F.FieldType))
+                End If
+            Next
+        End Sub
+
+        Private Function MiembrosDe(ByVal Tipo As Type) As Dictionary(Of String, MemberInfo)
+            SyncLock _Miembros
+                Dim M As Dictionary(Of String, MemberInfo) = Nothing
+                If _Miembros.TryGetValue(Tipo, M) Then Return M
+                M = New Dictionary(Of String, MemberInfo)(StringComparer.OrdinalIgnoreCase)
+                For Each P In Tipo.GetProperties(BindingFlags.Public Or BindingFlags.Instance)
+                    If P.CanWrite AndAlso P.GetIndexParameters().Length = 0 AndAlso EsSimple(P.PropertyType) AndAlso Not M.ContainsKey(P.Name) Then M(P.Name) = P
+                Next
+                For Each F In Tipo.GetFields(BindingFlags.Public Or BindingFlags.Instance)
+                    If Not F.IsInitOnly AndAlso EsSimple(F.FieldType) AndAlso Not M.ContainsKey(F.Name) Then M(F.Name) = F
+                Next
+                _Miembros(Tipo) = M
+                Return M
+            End SyncLock
+        End Function
+
+        Private Function EsSimple(ByVal Tipo As Type) As Boolean
+            Tipo = If(Nullable.GetUnderlyingType(Tipo), Tipo)
+            Return Tipo.IsPrimitive OrElse Tipo.IsEnum OrElse Tipo Is GetType(String) OrElse Tipo Is GetType(Decimal) OrElse
+                Tipo Is GetType(Date) OrElse Tipo Is GetType(TimeSpan) OrElse Tipo Is GetType(Byte()) OrElse Tipo Is GetType(Object)
+        End Function
+
+        ''' <summary>A database value converted to the type of the member that receives it.</summary>
+        Public Function Convertir(ByVal Valor As Object, ByVal Tipo As Type) As Object
+            Tipo = If(Nullable.GetUnderlyingType(Tipo), Tipo)
+            If Valor Is Nothing OrElse Tipo.IsInstanceOfType(Valor) Then Return Valor
+            If Tipo Is GetType(String) Then Return Convert.ToString(Valor)
+            If Tipo Is GetType(Boolean) Then
+                If TypeOf Valor Is String Then Return Valor.ToString() = "1" OrElse Valor.ToString().Equals("true", StringComparison.OrdinalIgnoreCase)
+                Return Convert.ToDecimal(Valor) <> 0
+            End If
+            If Tipo.IsEnum Then Return [Enum].ToObject(Tipo, Convert.ToInt64(Valor))
+            If Tipo Is GetType(Date) AndAlso TypeOf Valor Is MySql.Data.Types.MySqlDateTime Then Return DirectCast(Valor, MySql.Data.Types.MySqlDateTime).GetDateTime()
+            If Tipo Is GetType(TimeSpan) Then Return TimeSpan.Parse(Valor.ToString())
+            Return Convert.ChangeType(Valor, Tipo, Globalization.CultureInfo.InvariantCulture)
+        End Function
+
+        ''' <summary>A command on Conn with Valores bound to @p0, @p1, ...</summary>
+        Public Function Comando(ByVal Conn As MySqlConnection, ByVal Sql As String, ByVal Valores() As Object) As MySqlCommand
+            Dim Comm As New MySqlCommand With {.Connection = Conn}
+            If Valores IsNot Nothing Then
+                ' From the last index down, so that @p1 is not replaced inside @p10.
+                For i = Valores.Length - 1 To 0 Step -1
+                    Dim Nombre = "@p" & i
+                    Dim Valor = Valores(i)
+                    If TypeOf Valor Is IEnumerable AndAlso Not TypeOf Valor Is String AndAlso Not TypeOf Valor Is Byte() Then
+                        Dim Nombres As New List(Of String)
+                        For Each Item In DirectCast(Valor, IEnumerable)
+                            Dim N = Nombre & "_" & Nombres.Count
+                            Comm.Parameters.AddWithValue(N, Item)
+                            Nombres.Add(N)
+                        Next
+                        Sql = Text.RegularExpressions.Regex.Replace(Sql, Nombre & "\b", If(Nombres.Count = 0, "NULL", String.Join(",", Nombres)))
+                    Else
+                        Comm.Parameters.AddWithValue(Nombre, If(Valor, DBNull.Value))
+                    End If
+                Next
+            End If
+            Comm.CommandText = Sql
+            Return Comm
+        End Function
+
+    End Module
+
+End Namespace

@@ -1,0 +1,9 @@
+Namespace Global.modEntities
+
+    ''' <summary>A row of the table caja_operacion.</summary>
+    Public Class caja_operacion
+        Inherits EntidadBase
+
+    End Class
+
+End Namespace
