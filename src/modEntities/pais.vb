@@ -1,8 +1,11 @@
 Namespace Global.modEntities
 
-    ''' <summary>A row of the table pais.</summary>
+    ''' <summary>A row of the table pais: a country.</summary>
     Public Class pais
         Inherits EntidadBase
+
+        Public Property id As Integer
+        Public Property nombre As String = ""
 
     End Class
 
