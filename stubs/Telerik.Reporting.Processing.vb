@@ -1,0 +1,241 @@
+' Stands in for Telerik Reporting (Telerik.Reporting.Processing): processes a report and renders it as a plain
+' text listing. Processing raises NeedDataSource where a handler exists and no data source is set, then
+' ItemDataBinding and ItemDataBound on the report and on each data item, with the processing objects below as
+' senders. The listing holds each text item's value in section order and the rows of every data source.
+' No layout, no expression language, no PDF: every format gets the same text.
+Imports System.Reflection
+Imports System.Text
+
+Namespace Telerik.Reporting.Processing
+
+    ''' <summary>A report item while it is processed: its definition and the report it belongs to.</summary>
+    Public Class ReportItemBase
+        Public ReadOnly Property ItemDefinition As Telerik.Reporting.ReportItemBase
+        Public ReadOnly Property Report As Report
+
+        Friend Sub New(definicion As Telerik.Reporting.ReportItemBase, report As Report)
+            ItemDefinition = definicion
+            Me.Report = If(report, TryCast(Me, Report))
+        End Sub
+
+        Public ReadOnly Property Name As String
+            Get
+                Return ItemDefinition.Name
+            End Get
+        End Property
+    End Class
+
+    ''' <summary>A data item while it is processed; a handler may give it its data source.</summary>
+    Public Class DataItem
+        Inherits ReportItemBase
+
+        Public Property DataSource As Object
+
+        Friend Sub New(definicion As Telerik.Reporting.ReportItemBase, report As Report)
+            MyBase.New(definicion, report)
+        End Sub
+    End Class
+
+    Public Class Table
+        Inherits DataItem
+
+        Friend Sub New(definicion As Telerik.Reporting.ReportItemBase, report As Report)
+            MyBase.New(definicion, report)
+        End Sub
+    End Class
+
+    ''' <summary>A parameter's current value as handlers read it.</summary>
+    Public Class Parameter
+        Public Property Name As String
+        Public Property Value As Object
+    End Class
+
+    ''' <summary>A report while it is processed, with its parameters' current values.</summary>
+    Public Class Report
+        Inherits DataItem
+
+        Public ReadOnly Property Parameters As New Dictionary(Of String, Parameter)(StringComparer.OrdinalIgnoreCase)
+
+        Friend Sub New(definicion As Telerik.Reporting.Report)
+            MyBase.New(definicion, Nothing)
+            For Each p In definicion.ReportParameters
+                Dim v = p.Value
+                If p.MultiValue AndAlso v IsNot Nothing Then
+                    If TypeOf v Is IEnumerable AndAlso TypeOf v IsNot String Then
+                        v = CType(v, IEnumerable).Cast(Of Object)().ToArray()
+                    Else
+                        v = New Object() {v}
+                    End If
+                End If
+                Parameters(p.Name) = New Parameter With {.Name = p.Name, .Value = v}
+            Next
+        End Sub
+    End Class
+
+    ''' <summary>The rendered document.</summary>
+    Public Class RenderingResult
+        Public Property DocumentBytes As Byte()
+        Public Property Extension As String
+        Public Property MimeType As String = "text/plain"
+        Public Property DocumentName As String
+        Public Property Errors As Exception() = New Exception() {}
+
+        Public ReadOnly Property HasErrors As Boolean
+            Get
+                Return Errors.Length > 0
+            End Get
+        End Property
+    End Class
+
+    ''' <summary>Processes reports and renders their listing.</summary>
+    Public Class ReportProcessor
+
+        ''' <summary>The listing of the source's document as UTF-8 bytes, with the format's extension.</summary>
+        Public Function RenderReport(format As String, reportSource As Telerik.Reporting.ReportSource, deviceInfo As Hashtable) As RenderingResult
+            Dim r As New RenderingResult With {.Extension = If(String.IsNullOrEmpty(format), "txt", format.ToLowerInvariant())}
+            Try
+                Dim doc = reportSource.Documento
+                r.DocumentName = doc.DocumentName
+                r.DocumentBytes = Encoding.UTF8.GetBytes(Listar(doc))
+            Catch ex As Exception
+                r.Errors = New Exception() {ex}
+                r.DocumentBytes = New Byte() {}
+            End Try
+            Return r
+        End Function
+
+        ''' <summary>Processes a report or a report book and returns its listing.</summary>
+        Public Shared Function Listar(doc As Telerik.Reporting.IReportDocument) As String
+            Dim sb As New StringBuilder
+            Dim libro = TryCast(doc, Telerik.Reporting.ReportBook)
+            If libro IsNot Nothing Then
+                For Each rpt In libro.Reports
+                    ProcesarReporte(rpt, sb, "")
+                Next
+            ElseIf doc IsNot Nothing Then
+                ProcesarReporte(DirectCast(doc, Telerik.Reporting.Report), sb, "")
+            End If
+            Return sb.ToString()
+        End Function
+
+        Private Shared Sub ProcesarReporte(def As Telerik.Reporting.Report, sb As StringBuilder, sangria As String)
+            Dim pr As New Report(def)
+            If def.DataSource Is Nothing AndAlso def.TieneNeedDataSource Then def.OnNeedDataSource(pr)
+            def.OnItemDataBinding(pr)
+            sb.AppendLine(sangria & "[" & def.Name & "]")
+            Dim secciones = def.Items.OfType(Of Telerik.Reporting.SectionBase)().ToList()
+            Dim orden = {GetType(Telerik.Reporting.PageHeaderSection), GetType(Telerik.Reporting.ReportHeaderSection),
+                         GetType(Telerik.Reporting.GroupHeaderSection), GetType(Telerik.Reporting.DetailSection),
+                         GetType(Telerik.Reporting.GroupFooterSection), GetType(Telerik.Reporting.ReportFooterSection),
+                         GetType(Telerik.Reporting.PageFooterSection)}
+            For Each t In orden
+                For Each s In secciones.Where(Function(x) x.GetType() Is t)
+                    If Not s.Visible Then Continue For
+                    If t Is GetType(Telerik.Reporting.DetailSection) Then
+                        ListarFilas(If(pr.DataSource, def.DataSource), sb, sangria & "  ")
+                    End If
+                    ListarItems(s, pr, sb, sangria & "  ")
+                Next
+            Next
+            def.OnItemDataBound(pr)
+        End Sub
+
+        Private Shared Sub ListarItems(contenedor As Telerik.Reporting.ReportItemBase, pr As Report, sb As StringBuilder, sangria As String)
+            For Each item In contenedor.Items
+                If Not item.Visible OrElse Not item.Style.Visible Then Continue For
+                If TypeOf item Is Telerik.Reporting.TextItemBase Then
+                    sb.AppendLine(sangria & item.Name & ": " & DirectCast(item, Telerik.Reporting.TextItemBase).Value)
+                ElseIf TypeOf item Is Telerik.Reporting.DataItem Then
+                    ProcesarDataItem(DirectCast(item, Telerik.Reporting.DataItem), pr, sb, sangria)
+                ElseIf TypeOf item Is Telerik.Reporting.SubReport Then
+                    Dim fuente = DirectCast(item, Telerik.Reporting.SubReport).ReportSource
+                    Dim sub_ = If(fuente Is Nothing, Nothing, TryCast(fuente.Documento, Telerik.Reporting.Report))
+                    If sub_ IsNot Nothing Then ProcesarReporte(sub_, sb, sangria)
+                Else
+                    ListarItems(item, pr, sb, sangria)
+                End If
+            Next
+        End Sub
+
+        Private Shared Sub ProcesarDataItem(def As Telerik.Reporting.DataItem, pr As Report, sb As StringBuilder, sangria As String)
+            Dim proc As DataItem = If(TypeOf def Is Telerik.Reporting.Table, New Table(def, pr), New DataItem(def, pr))
+            If def.DataSource Is Nothing AndAlso def.TieneNeedDataSource Then def.OnNeedDataSource(proc)
+            def.OnItemDataBinding(proc)
+            sb.AppendLine(sangria & "[" & def.Name & "]")
+            ListarFilas(If(proc.DataSource, def.DataSource), sb, sangria & "  ")
+            Dim grafico = TryCast(def, Telerik.Reporting.Chart)
+            If grafico IsNot Nothing Then
+                For Each serie In grafico.Series
+                    sb.AppendLine(sangria & "  " & serie.Name & ": " &
+                                  String.Join(" | ", serie.Items.Select(Function(i) i.Name & "=" & i.YValue.ToString(Globalization.CultureInfo.InvariantCulture))))
+                Next
+            End If
+            def.OnItemDataBound(proc)
+        End Sub
+
+        ''' <summary>One line of column names, then one line a row.</summary>
+        Private Shared Sub ListarFilas(fuente As Object, sb As StringBuilder, sangria As String)
+            Dim ods = TryCast(fuente, Telerik.Reporting.ObjectDataSource)
+            If ods IsNot Nothing Then fuente = LeerObjectDataSource(ods)
+            If TypeOf fuente Is DataSet AndAlso DirectCast(fuente, DataSet).Tables.Count > 0 Then fuente = DirectCast(fuente, DataSet).Tables(0)
+            If TypeOf fuente Is DataTable Then fuente = DirectCast(fuente, DataTable).DefaultView
+            If fuente Is Nothing Then Return
+            Dim filas As IEnumerable = If(TypeOf fuente Is IEnumerable AndAlso TypeOf fuente IsNot String, DirectCast(fuente, IEnumerable), New Object() {fuente})
+            Dim columnas As List(Of String) = Nothing
+            For Each fila In filas
+                Dim celdas = Valores(fila)
+                If columnas Is Nothing Then
+                    columnas = celdas.Keys.ToList()
+                    sb.AppendLine(sangria & String.Join(" | ", columnas))
+                End If
+                sb.AppendLine(sangria & String.Join(" | ", celdas.Values))
+            Next
+        End Sub
+
+        Private Shared Function LeerObjectDataSource(ods As Telerik.Reporting.ObjectDataSource) As Object
+            If String.IsNullOrEmpty(ods.DataMember) OrElse ods.DataSource Is Nothing Then Return ods.DataSource
+            Dim t = If(TypeOf ods.DataSource Is Type, DirectCast(ods.DataSource, Type), ods.DataSource.GetType())
+            Dim destino = If(TypeOf ods.DataSource Is Type, Nothing, ods.DataSource)
+            Dim prop = t.GetProperty(ods.DataMember)
+            If prop IsNot Nothing Then Return prop.GetValue(destino)
+            Dim metodo = t.GetMethods().FirstOrDefault(Function(m) m.Name = ods.DataMember AndAlso m.GetParameters().Length = ods.Parameters.Count)
+            If metodo Is Nothing Then Return Nothing
+            Return metodo.Invoke(destino, metodo.GetParameters().Select(Function(p) ods.Parameters.FirstOrDefault(Function(x) x.Name = p.Name)?.Value).ToArray())
+        End Function
+
+        Private Shared Function EsSimple(t As Type) As Boolean
+            t = If(Nullable.GetUnderlyingType(t), t)
+            Return t.IsPrimitive OrElse t.IsEnum OrElse t Is GetType(String) OrElse t Is GetType(Decimal) OrElse t Is GetType(Date) OrElse t Is GetType(TimeSpan) OrElse t Is GetType(Guid)
+        End Function
+
+        Private Shared Function Texto(v As Object) As String
+            If v Is Nothing OrElse TypeOf v Is DBNull Then Return ""
+            Return Convert.ToString(v, Globalization.CultureInfo.InvariantCulture)
+        End Function
+
+        ''' <summary>The row's values by column: a DataRow's columns or an object's public simple properties.</summary>
+        Private Shared Function Valores(fila As Object) As Dictionary(Of String, String)
+            Dim d As New Dictionary(Of String, String)
+            If TypeOf fila Is DataRowView Then fila = DirectCast(fila, DataRowView).Row
+            If TypeOf fila Is DataRow Then
+                Dim dr = DirectCast(fila, DataRow)
+                For Each c As DataColumn In dr.Table.Columns
+                    d(c.ColumnName) = Texto(dr(c))
+                Next
+            ElseIf fila Is Nothing OrElse EsSimple(fila.GetType()) Then
+                d("Value") = Texto(fila)
+            Else
+                For Each p In fila.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
+                    If p.GetIndexParameters().Length > 0 OrElse Not p.CanRead OrElse Not EsSimple(p.PropertyType) Then Continue For
+                    Try
+                        d(p.Name) = Texto(p.GetValue(fila))
+                    Catch ex As Exception
+                        d(p.Name) = ""
+                    End Try
+                Next
+            End If
+            Return d
+        End Function
+    End Class
+
+End Namespace
