@@ -636,5 +636,5 @@ Partial Public Class FrmReportes
         End If
     End Sub
 
-    Private WithEvents btnBuscaProveedor As Button, cbxEmitido As ComboBox
+    Private WithEvents btnBuscaProveedor As Button
 End Class

@@ -13,7 +13,6 @@ Imports Telerik.WinControls.UI
 Partial Public Class FrmReportes
     Inherits Form
 
-    Protected _cantFechas, _cantFechahora As Integer
     Protected WithEvents ReportViewer1 As Telerik.ReportViewer.WinForms.ReportViewer
     Protected WithEvents SplitContainer1 As SplitContainer
     Protected Friend WithEvents spcIzq As SplitContainer
@@ -46,6 +45,8 @@ Partial Public Class FrmReportes
         ' Mostrar/ocultar seccion de autorizacion
         MostrarSeccionAutorizacion()
 
+        ' Setup phase of the report named by NombreFuncion: its filters.
+        SeleccionarFuncion(Me)
     End Sub
 
     ''' <summary>
@@ -201,6 +202,13 @@ Partial Public Class FrmReportes
 
         End If
 
+    End Sub
+
+    ''' <summary>
+    ''' Report phase: the report method runs again and loads its report on the filters.
+    ''' </summary>
+    Private Sub btnAceptar_Click(sender As Object, e As EventArgs) Handles btnAceptar.Click
+        SeleccionarFuncion(Me)
     End Sub
 
     Private Sub btnCancelar_Click(sender As Object, e As EventArgs) Handles btnCancelar.Click

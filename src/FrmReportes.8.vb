@@ -8,7 +8,6 @@ Imports Telerik.ReportViewer.WinForms
 Partial Public Class FrmReportes
     Inherits System.Windows.Forms.Form
 
-    Protected Y As Object
 
     Private Sub AcomodarFiltrosClientesBelvitix()
         If lstFiltrosBelvitix Is Nothing Then Exit Sub
