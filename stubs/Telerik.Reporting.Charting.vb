@@ -159,6 +159,8 @@ Namespace Telerik.Reporting.Charting.Styles
         Public Property Width As Single
         Public Property RotationAngle As Single
         Public Property Figure As String = ""
+        Public Property Exploded As Boolean
+        Public Property Distance As Integer
         Public Property LegendDisplayMode As ChartSeriesLegendDisplayMode
         Public ReadOnly Property FillStyle As New FillStyle
         Public ReadOnly Property TextProperties As New TextProperties

@@ -181,6 +181,7 @@ Namespace Telerik.Reporting.Drawing
         Dashed
         Dotted
         [Double]
+        DoubleLine
         Groove
         Ridge
         Inset
@@ -330,6 +331,7 @@ Namespace Telerik.Reporting.Drawing
 
     ''' <summary>A style applied where its filters hold.</summary>
     Public Class FormattingRule
+        Public Property StopIfTrue As Boolean
         Public ReadOnly Property Filters As New FilterCollection
         Public ReadOnly Property Style As New Style
     End Class

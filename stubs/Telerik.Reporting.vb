@@ -173,6 +173,18 @@ Namespace Telerik.Reporting
                 Size = New SizeU(Size.Width, value)
             End Set
         End Property
+
+        Public ReadOnly Property Right As Unit
+            Get
+                Return Left + Width
+            End Get
+        End Property
+
+        Public ReadOnly Property Bottom As Unit
+            Get
+                Return Top + Height
+            End Get
+        End Property
     End Class
 
     ''' <summary>An item that shows a text value.</summary>
@@ -212,6 +224,8 @@ Namespace Telerik.Reporting
 
     Public Class Panel
         Inherits ReportItem
+
+        Public Property CanShrink As Boolean
     End Class
 
     Public Class Shape
@@ -254,7 +268,7 @@ Namespace Telerik.Reporting
 
         Public Property DataSource As Object
         Public ReadOnly Property Filters As New FilterCollection
-        Public ReadOnly Property Sortings As New List(Of Sorting)
+        Public ReadOnly Property Sortings As New SortingCollection
 
         Public Event NeedDataSource As EventHandler
 
@@ -282,10 +296,6 @@ Namespace Telerik.Reporting
     End Class
 
     Public Class Crosstab
-        Inherits Table
-    End Class
-
-    Public Class List
         Inherits Table
     End Class
 
@@ -344,7 +354,7 @@ Namespace Telerik.Reporting
         Public Property GroupKeepTogether As GroupKeepTogether
         Public ReadOnly Property ChildGroups As New TableGroupCollection
         Public ReadOnly Property Groupings As New List(Of Grouping)
-        Public ReadOnly Property Sortings As New List(Of Sorting)
+        Public ReadOnly Property Sortings As New SortingCollection
         Public ReadOnly Property Filters As New FilterCollection
     End Class
 
@@ -363,8 +373,9 @@ Namespace Telerik.Reporting
         Public Property Name As String = ""
         Public Property GroupHeader As GroupHeaderSection
         Public Property GroupFooter As GroupFooterSection
+        Public Property GroupKeepTogether As GroupKeepTogether
         Public ReadOnly Property Groupings As New List(Of Grouping)
-        Public ReadOnly Property Sortings As New List(Of Sorting)
+        Public ReadOnly Property Sortings As New SortingCollection
         Public ReadOnly Property Filters As New FilterCollection
     End Class
 
@@ -397,6 +408,18 @@ Namespace Telerik.Reporting
         End Sub
     End Class
 
+    Public Class SortingCollection
+        Inherits List(Of Sorting)
+
+        Public Overloads Sub Add(item As Sorting)
+            MyBase.Add(item)
+        End Sub
+
+        Public Overloads Sub Add(expression As String, direction As SortDirection)
+            MyBase.Add(New Sorting(expression, direction))
+        End Sub
+    End Class
+
     Public Enum FilterOperator
         Equal
         NotEqual
@@ -416,6 +439,18 @@ Namespace Telerik.Reporting
         Public Property Expression As String
         Public Property [Operator] As FilterOperator
         Public Property Value As String
+
+        Public ReadOnly Property Left As String
+            Get
+                Return Expression
+            End Get
+        End Property
+
+        Public ReadOnly Property Right As String
+            Get
+                Return Value
+            End Get
+        End Property
 
         Public Sub New()
         End Sub
@@ -454,6 +489,15 @@ Namespace Telerik.Reporting
 
         Public ReadOnly Property Targets As New List(Of IActionTarget)
         Public Property DisplayExpandedMark As Boolean = True
+        Public Property InitialToggleState As Boolean
+
+        Public Sub New()
+        End Sub
+
+        Public Sub New(target As IActionTarget, initialToggleState As Boolean)
+            Targets.Add(target)
+            Me.InitialToggleState = initialToggleState
+        End Sub
     End Class
 
     Public Enum PageBreak
@@ -507,10 +551,14 @@ Namespace Telerik.Reporting
 
     Public Class GroupFooterSection
         Inherits SectionBase
+
+        Public Property PrintOnEveryPage As Boolean
     End Class
 
     Public Enum PageNumberingStyle
         [Continue]
+        Continuous
+        ContinuousNumbering
         ResetNumbering
         ResetNumberingAndCount
     End Enum
@@ -540,7 +588,7 @@ Namespace Telerik.Reporting
         Public ReadOnly Property ReportParameters As New ReportParameterCollection
         Public ReadOnly Property Groups As New List(Of Group)
         Public ReadOnly Property Filters As New FilterCollection
-        Public ReadOnly Property Sortings As New List(Of Sorting)
+        Public ReadOnly Property Sortings As New SortingCollection
         Public ReadOnly Property StyleSheet As New List(Of StyleRule)
 
         Public Event NeedDataSource As EventHandler
@@ -599,7 +647,7 @@ Namespace Telerik.Reporting
         Public Property DataSource As Object
         Public Property ValueMember As String
         Public Property DisplayMember As String
-        Public ReadOnly Property Sortings As New List(Of Sorting)
+        Public ReadOnly Property Sortings As New SortingCollection
         Public ReadOnly Property Filters As New FilterCollection
     End Class
 
