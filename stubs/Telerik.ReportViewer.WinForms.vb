@@ -1,7 +1,8 @@
 ' Stands in for the Telerik Reporting WinForms viewer (Telerik.ReportViewer.WinForms): a control that
-' processes the report it holds through the Telerik Reporting stand-in and shows its plain text listing in a
-' read-only text box. Its Print and Export buttons raise the Print and Export events, which a handler may
-' cancel; otherwise Export writes the rendered file where the user picks and Print prints the listing.
+' processes the report it holds through the Telerik Reporting stand-in and shows its plain text listing
+' (or the error that stopped the processing) in a read-only text box. Its Print and Export buttons raise
+' the Print and Export events, which a handler may cancel; otherwise Export writes the rendered file where
+' the user picks and Print prints the listing.
 Imports System.ComponentModel
 Imports System.Drawing.Printing
 Imports Telerik.Reporting
@@ -99,6 +100,8 @@ Namespace Telerik.ReportViewer.WinForms
             ProcessingState = ProcessingState.Processing
             Try
                 txtListado.Text = If(Report Is Nothing, "", ReportProcessor.Listar(Report).Replace(vbLf, vbCrLf).Replace(vbCr & vbCrLf, vbCrLf))
+            Catch ex As Exception
+                txtListado.Text = "Error al procesar el reporte: " & ex.ToString()
             Finally
                 ProcessingState = ProcessingState.Ready
             End Try

@@ -131,10 +131,13 @@ Namespace Telerik.Reporting.Processing
             For Each t In orden
                 For Each s In secciones.Where(Function(x) x.GetType() Is t)
                     If Not s.Visible Then Continue For
+                    Dim ps As New ReportItemBase(s, pr)
+                    s.OnItemDataBinding(ps)
                     If t Is GetType(Telerik.Reporting.DetailSection) Then
                         ListarFilas(If(pr.DataSource, def.DataSource), sb, sangria & "  ")
                     End If
                     ListarItems(s, pr, sb, sangria & "  ")
+                    s.OnItemDataBound(ps)
                 Next
             Next
             def.OnItemDataBound(pr)
