@@ -238,8 +238,16 @@ Namespace Global.modFunciones
             cbx.DropDownWidth = ancho
         End Sub
 
-        Public Sub cbxAjustaAnchoLista(cbx As ComboBox)
-            cbxAjustaAncho(cbx)
+        ''' <summary>Lets the list scroll sideways up to its longest item.</summary>
+        Public Sub cbxAjustaAnchoLista(lista As ListBox)
+            Dim ancho = 0
+            Using g = lista.CreateGraphics
+                For Each item In lista.Items
+                    ancho = Math.Max(ancho, CInt(g.MeasureString(lista.GetItemText(item), lista.Font).Width))
+                Next
+            End Using
+            lista.HorizontalScrollbar = True
+            lista.HorizontalExtent = ancho
         End Sub
 
         ''' <summary>
