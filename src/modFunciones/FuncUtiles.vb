@@ -168,8 +168,8 @@ Namespace Global.modFunciones
             Dim valor = Math.Round(Math.Abs(importe), 2)
             Dim entero = Decimal.Truncate(valor)
             Dim centavos = CInt((valor - entero) * 100)
-            Dim texto = EnteroALetras(entero) & If(entero = 1, " peso", " pesos")
-            If centavos > 0 Then texto &= " con " & EnteroALetras(centavos) & If(centavos = 1, " centavo", " centavos")
+            Dim texto = Apocope(EnteroALetras(entero)) & If(entero = 1, " peso", " pesos")
+            If centavos > 0 Then texto &= " con " & Apocope(EnteroALetras(centavos)) & If(centavos = 1, " centavo", " centavos")
             Return texto
         End Function
 
@@ -191,10 +191,17 @@ Namespace Global.modFunciones
             End If
             If n < 1000000 Then
                 Dim miles = Decimal.Truncate(n / 1000), r = n Mod 1000
-                Return If(miles = 1, "mil", EnteroALetras(miles) & " mil") & If(r > 0, " " & EnteroALetras(r), "")
+                Return If(miles = 1, "mil", Apocope(EnteroALetras(miles)) & " mil") & If(r > 0, " " & EnteroALetras(r), "")
             End If
             Dim millones = Decimal.Truncate(n / 1000000), resto = n Mod 1000000
-            Return If(millones = 1, "un millón", EnteroALetras(millones) & " millones") & If(resto > 0, " " & EnteroALetras(resto), "")
+            Return If(millones = 1, "un millón", Apocope(EnteroALetras(millones)) & " millones") & If(resto > 0, " " & EnteroALetras(resto), "")
+        End Function
+
+        ''' <summary>"uno" shortened before a noun: "veintiún mil", "un peso".</summary>
+        Private Function Apocope(texto As String) As String
+            If texto.EndsWith("veintiuno") Then Return texto.Substring(0, texto.Length - 9) & "veintiún"
+            If texto.EndsWith("uno") Then Return texto.Substring(0, texto.Length - 3) & "un"
+            Return texto
         End Function
 
         ''' <summary>A small form holding the given progress bar and label, not shown yet.</summary>
