@@ -94,3 +94,50 @@ CREATE TABLE hoja_ruta_comprobante (
   estado VARCHAR(30) NOT NULL DEFAULT '',
   KEY (factura_id)
 );
+
+CREATE TABLE presupuesto (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nro_presupuesto VARCHAR(30) NOT NULL DEFAULT '',
+  entidad_id INT NOT NULL DEFAULT 0,
+  cliente_sucursal_id INT NOT NULL DEFAULT 0,
+  usuario_id INT NOT NULL DEFAULT 0,
+  sucursal_id INT NOT NULL DEFAULT 0,
+  forma_pago_id INT NOT NULL DEFAULT 0,
+  lista_precio_id INT NOT NULL DEFAULT 0,
+  vehiculo_id INT NOT NULL DEFAULT 0,
+  equipo_id INT NOT NULL DEFAULT 0,
+  fechahora DATETIME NOT NULL,
+  vencimiento VARCHAR(50) NOT NULL DEFAULT '',
+  observaciones TEXT NULL
+);
+
+CREATE TABLE presupuesto_linea (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  presupuesto_id INT NOT NULL,
+  producto_id INT NOT NULL DEFAULT 0,
+  codigo VARCHAR(50) NOT NULL DEFAULT '',
+  descripcion VARCHAR(255) NOT NULL DEFAULT '',
+  detalle TEXT NULL,
+  cantidad DECIMAL(18,4) NOT NULL DEFAULT 0,
+  precio DECIMAL(18,4) NOT NULL DEFAULT 0,
+  descuento DECIMAL(8,2) NOT NULL DEFAULT 0,
+  iva DECIMAL(8,2) NOT NULL DEFAULT 0,
+  cant_bultos DECIMAL(18,4) NOT NULL DEFAULT 0,
+  magnitud VARCHAR(30) NOT NULL DEFAULT '',
+  KEY (presupuesto_id)
+);
+
+CREATE TABLE pto_vta (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  sucursal_id INT NOT NULL DEFAULT 0,
+  nro INT NOT NULL DEFAULT 0,
+  descripcion VARCHAR(100) NOT NULL DEFAULT '',
+  factura_electronica_tipo_id INT NOT NULL DEFAULT 0
+);
+
+CREATE TABLE lista_precio (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nombre VARCHAR(100) NOT NULL DEFAULT '',
+  descripcion VARCHAR(255) NOT NULL DEFAULT '',
+  lista_precio_depende_id INT NOT NULL DEFAULT 0
+);

@@ -1,8 +1,134 @@
+Imports MySql.Data.MySqlClient
+
 Namespace Global.modEntities
 
-    ''' <summary>A row of the table presupuesto.</summary>
+    ''' <summary>A quote to a client (table presupuesto), with its lines; totals include IVA unless named Neto.</summary>
     Public Class presupuesto
         Inherits EntidadBase
+
+        Public Property id As Integer
+        Public Property nro_presupuesto As String = ""
+        Public Property entidad_id As Integer
+        Public Property cliente_sucursal_id As Integer
+        Public Property usuario_id As Integer
+        Public Property sucursal_id As Integer
+        Public Property forma_pago_id As Integer
+        Public Property lista_precio_id As Integer
+        Public Property vehiculo_id As Integer
+        Public Property equipo_id As Integer
+        Public Property fechahora As Date
+        Public Property vencimiento As String = ""
+        Public Property observaciones As String = ""
+
+        Private _lst As List(Of presupuesto_linea)
+        Public Property lstPresupuestoLinea As List(Of presupuesto_linea)
+            Get
+                If _lst Is Nothing Then _lst = presupuesto_linea.FillListByPresupuestoIds(New List(Of Integer) From {id}, ClsVariablesSesion.Instancia.getConn)
+                Return _lst
+            End Get
+            Set(value As List(Of presupuesto_linea))
+                _lst = value
+            End Set
+        End Property
+
+        Private _Cliente As cliente
+        Public Property Cliente As cliente
+            Get
+                If _Cliente Is Nothing AndAlso entidad_id > 0 Then _Cliente = ConsultarUno(Of cliente)(ClsVariablesSesion.Instancia.getConn, "SELECT e.*, c.* FROM cliente c JOIN entidad e ON e.id = c.entidad_id WHERE c.entidad_id = @p0", entidad_id)
+                Return _Cliente
+            End Get
+            Set(value As cliente)
+                _Cliente = value
+            End Set
+        End Property
+
+        Private _ClienteSucursal As cliente_sucursal
+        Public ReadOnly Property ClienteSucursal As cliente_sucursal
+            Get
+                Return Relacion(_ClienteSucursal, "cliente_sucursal", cliente_sucursal_id)
+            End Get
+        End Property
+
+        Private _Sucursal As sucursal
+        Public ReadOnly Property Sucursal As sucursal
+            Get
+                Return Relacion(_Sucursal, "sucursal", sucursal_id)
+            End Get
+        End Property
+
+        Private _Usuario As usuario
+        Public ReadOnly Property Usuario As usuario
+            Get
+                Return Relacion(_Usuario, "usuario", usuario_id)
+            End Get
+        End Property
+
+        Private _Forma_pago As forma_pago
+        Public ReadOnly Property Forma_pago As forma_pago
+            Get
+                Return Relacion(_Forma_pago, "forma_pago", forma_pago_id)
+            End Get
+        End Property
+
+        Private _Vehiculo As vehiculo
+        Public ReadOnly Property Vehiculo As vehiculo
+            Get
+                Return Relacion(_Vehiculo, "vehiculo", vehiculo_id)
+            End Get
+        End Property
+
+        Private _ListaPrecio As lista_precio
+        Public ReadOnly Property vListaPrecio As lista_precio
+            Get
+                Return Relacion(_ListaPrecio, "lista_precio", lista_precio_id)
+            End Get
+        End Property
+
+        Public ReadOnly Property vFormaPago As String
+            Get
+                Return CStr(If(Escalar(ClsVariablesSesion.Instancia.getConn, "SELECT nombre FROM forma_pago WHERE id = @p0", forma_pago_id), ""))
+            End Get
+        End Property
+
+        Public ReadOnly Property vClienteSucursal As String
+            Get
+                Return CStr(If(Escalar(ClsVariablesSesion.Instancia.getConn, "SELECT nombre FROM cliente_sucursal WHERE id = @p0", cliente_sucursal_id), ""))
+            End Get
+        End Property
+
+        Public ReadOnly Property vVencimientoAdic As String
+            Get
+                Return If(vencimiento, "")
+            End Get
+        End Property
+
+        Public ReadOnly Property vPrecioTotal As Decimal
+            Get
+                Return lstPresupuestoLinea.Sum(Function(x) x.vTotalLinea)
+            End Get
+        End Property
+
+        Public ReadOnly Property vTotalNeto As Decimal
+            Get
+                Return lstPresupuestoLinea.Sum(Function(x) x.vTotalLineaSinIva)
+            End Get
+        End Property
+
+        Public ReadOnly Property vTotalIva As Decimal
+            Get
+                Return vPrecioTotal - vTotalNeto
+            End Get
+        End Property
+
+        ''' <summary>The lines with a quantity, in their order.</summary>
+        Public Function GetSourceLineas(ByVal Moneda As Object) As List(Of presupuesto_linea)
+            Return lstPresupuestoLinea.FindAll(Function(x) x.cantidad <> 0)
+        End Function
+
+        ''' <summary>The footer legend of the quotes printed by the named report: the parameter LEYENDA_PIE_PRESUPUESTO_{report}.</summary>
+        Public Shared Function vLeyendaPiePresupuestos(ByVal NombreReporte As String) As String
+            Return CStr(If(Escalar(ClsVariablesSesion.Instancia.getConn, "SELECT valor FROM parametro WHERE nombre = @p0", "LEYENDA_PIE_PRESUPUESTO_" & NombreReporte), ""))
+        End Function
 
     End Class
 
