@@ -21,6 +21,33 @@ Namespace Global.modEntities
             Mapeo.Cargar(Fila, O)
         End Sub
 
+        ''' <summary>Every column of the row it was loaded from, by name (case-insensitive).</summary>
+        Friend Valores As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
+
+        ''' <summary>The value of a column of the loaded row that has no property of its own (a joined column), or Nothing.</summary>
+        Public Function getAdicional(ByVal Nombre As String) As Object
+            Dim V As Object = Nothing
+            Return If(Valores.TryGetValue(Nombre, V), V, Nothing)
+        End Function
+
+        ''' <summary>The names of the loaded row's columns.</summary>
+        Public ReadOnly Property vLstNombresAdicionales As List(Of String)
+            Get
+                Return Valores.Keys.ToList()
+            End Get
+        End Property
+
+        ''' <summary>Maps the rows of Dt to new T added to Lista.</summary>
+        Protected Shared Sub CargarLista(Of T As New)(ByVal Dt As DataTable, ByVal Lista As List(Of T))
+            Lista.AddRange(Mapeo.Lista(Of T)(Dt))
+        End Sub
+
+        ''' <summary>The row of NombreTabla with key Id, loaded once into Cache on the session's connection; Nothing when Id is 0 or missing.</summary>
+        Protected Shared Function Relacion(Of T As New)(ByRef Cache As T, ByVal NombreTabla As String, ByVal Id As Integer) As T
+            If Cache Is Nothing AndAlso Id > 0 Then Cache = PorId(Of T)(ClsVariablesSesion.Instancia.getConn, NombreTabla, Id)
+            Return Cache
+        End Function
+
     End Class
 
     ''' <summary>
@@ -91,7 +118,9 @@ Namespace Global.modEntities
         ''' </summary>
         Public Sub Cargar(ByVal Fila As DataRow, ByVal O As Object)
             Dim Miembros = MiembrosDe(O.GetType())
+            Dim Entidad = TryCast(O, EntidadBase)
             For Each Col As DataColumn In Fila.Table.Columns
+                If Entidad IsNot Nothing Then Entidad.Valores(Col.ColumnName) = If(Fila(Col) Is DBNull.Value, Nothing, Fila(Col))
                 Dim Miembro As MemberInfo = Nothing
                 If Fila(Col) Is DBNull.Value OrElse Not Miembros.TryGetValue(Col.ColumnName, Miembro) Then Continue For
                 If TypeOf Miembro Is PropertyInfo Then
