@@ -197,4 +197,30 @@ Namespace Global.modEntities
 
     End Module
 
+    ''' <summary>
+    ''' A SELECT whose WHERE is built from optional filters: P adds a value and returns its @p name,
+    ''' Donde adds a condition; Texto joins them with AND after the base SQL.
+    ''' </summary>
+    Public Class Filtro
+        Public ReadOnly Condiciones As New List(Of String)
+        Public ReadOnly Valores As New List(Of Object)
+
+        Public Function P(ByVal Valor As Object) As String
+            Valores.Add(Valor)
+            Return "@p" & (Valores.Count - 1)
+        End Function
+
+        Public Sub Donde(ByVal Condicion As String)
+            Condiciones.Add(Condicion)
+        End Sub
+
+        Public Function Texto(ByVal Sql As String, Optional ByVal Resto As String = "") As String
+            Return Sql & If(Condiciones.Count > 0, " WHERE " & String.Join(" AND ", Condiciones), "") & " " & Resto
+        End Function
+
+        Public Function Consultar(Of T As New)(ByVal Sql As String, Optional ByVal Resto As String = "", Optional ByVal Conn As MySqlConnection = Nothing) As List(Of T)
+            Return Mapeo.Consultar(Of T)(If(Conn, ClsVariablesSesion.Instancia.getConn), Texto(Sql, Resto), Valores.ToArray())
+        End Function
+    End Class
+
 End Namespace
