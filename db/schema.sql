@@ -1,3 +1,397 @@
 -- The MariaDB schema of the database erp: the tables and columns that the given SQL of src/ and the
 -- entity classes of src/modEntities read or write, and the rows the start needs.
 SET NAMES utf8mb4;
+
+-- contab: accounting, cash and payments (issue 19).
+CREATE TABLE cuenta (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  madre_id INT NOT NULL DEFAULT 0,
+  descripcion VARCHAR(200) NOT NULL DEFAULT '',
+  moneda_id INT NOT NULL DEFAULT 1,
+  tipo INT NOT NULL DEFAULT 0,
+  imputable TINYINT(1) NOT NULL DEFAULT 1
+);
+CREATE TABLE moneda (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  nombre VARCHAR(60) NOT NULL DEFAULT '',
+  simbolo VARCHAR(10) NOT NULL DEFAULT '$',
+  cotizacion DECIMAL(18,6) NOT NULL DEFAULT 1,
+  moneda_base_id INT NOT NULL DEFAULT 0,
+  moneda_depende_id INT NOT NULL DEFAULT 0,
+  orden INT NOT NULL DEFAULT 0
+);
+CREATE TABLE moneda_historico (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  moneda_id INT NOT NULL,
+  cotizacion DECIMAL(18,6) NOT NULL DEFAULT 1,
+  usuario_id INT NOT NULL DEFAULT 0,
+  fechahora DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP
+);
+CREATE TABLE proceso_cat (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  descripcion VARCHAR(100) NOT NULL DEFAULT ''
+);
+CREATE TABLE proceso (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  proceso_id INT NOT NULL DEFAULT 0,
+  proceso_cat_id INT NOT NULL DEFAULT 0,
+  sucursal_id INT NOT NULL DEFAULT 0,
+  usuario_id INT NOT NULL DEFAULT 0,
+  caja_operacion_id INT NOT NULL DEFAULT 0,
+  fechahora DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP,
+  fecha_operacion DATETIME NULL,
+  comprobante VARCHAR(60) NOT NULL DEFAULT '',
+  observacion VARCHAR(500) NOT NULL DEFAULT ''
+);
+CREATE TABLE libro_diario (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  proceso_id INT NOT NULL,
+  cuenta_id INT NOT NULL,
+  entidad_id INT NOT NULL DEFAULT 0,
+  sucursal_id INT NOT NULL DEFAULT 0,
+  moneda_id INT NOT NULL DEFAULT 1,
+  debe DECIMAL(18,4) NOT NULL DEFAULT 0,
+  haber DECIMAL(18,4) NOT NULL DEFAULT 0,
+  vencimiento DATETIME NULL,
+  comprobante VARCHAR(60) NOT NULL DEFAULT '',
+  cuota INT NOT NULL DEFAULT 1,
+  cuotas INT NOT NULL DEFAULT 1,
+  conciliado TINYINT(1) NOT NULL DEFAULT 1,
+  reg_real TINYINT(1) NOT NULL DEFAULT 1,
+  referencia VARCHAR(100) NOT NULL DEFAULT '',
+  adicionales TEXT NULL,
+  KEY (proceso_id), KEY (cuenta_id), KEY (entidad_id)
+);
+CREATE TABLE banco_conciliacion (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  libro_diario_id INT NOT NULL,
+  banco_conciliado DATETIME NULL
+);
+CREATE TABLE libro_iva (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  periodo DATE NULL,
+  tipo VARCHAR(20) NOT NULL DEFAULT '',
+  sucursal_id INT NOT NULL DEFAULT 0
+);
+CREATE TABLE libro_iva_linea (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  libro_iva_id INT NOT NULL,
+  libro_diario_id INT NOT NULL
+);
+CREATE TABLE forma_pago (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  nombre VARCHAR(100) NOT NULL DEFAULT '',
+  tipo VARCHAR(30) NOT NULL DEFAULT '',
+  aplicable VARCHAR(100) NOT NULL DEFAULT '',
+  cuenta_id INT NOT NULL DEFAULT 0,
+  moneda_id INT NOT NULL DEFAULT 1,
+  orden INT NOT NULL DEFAULT 0,
+  comprobante_caja_adic TINYINT(1) NOT NULL DEFAULT 0
+);
+CREATE TABLE forma_pago_sucursal (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  forma_pago_id INT NOT NULL,
+  sucursal_id INT NOT NULL
+);
+CREATE TABLE impuesto (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  nombre VARCHAR(100) NOT NULL DEFAULT '',
+  tipo VARCHAR(20) NOT NULL DEFAULT '',
+  valor DECIMAL(10,4) NOT NULL DEFAULT 0,
+  cuenta_id INT NOT NULL DEFAULT 0,
+  orden INT NOT NULL DEFAULT 0
+);
+CREATE TABLE retencion (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  nombre VARCHAR(100) NOT NULL DEFAULT '',
+  cuenta_id INT NOT NULL DEFAULT 0,
+  empresa_id INT NULL,
+  alicuota DECIMAL(10,4) NOT NULL DEFAULT 0,
+  minimo_no_imponible DECIMAL(18,2) NOT NULL DEFAULT 0
+);
+CREATE TABLE centro_costo (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  descripcion VARCHAR(100) NOT NULL DEFAULT '',
+  entidad_id INT NOT NULL DEFAULT 0
+);
+CREATE TABLE gasto_tipo (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  descripcion VARCHAR(100) NOT NULL DEFAULT '',
+  pertenece VARCHAR(60) NOT NULL DEFAULT '',
+  cuenta_id INT NOT NULL DEFAULT 0
+);
+CREATE TABLE gasto (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  proceso_id INT NOT NULL DEFAULT 0,
+  proveedor_id INT NOT NULL DEFAULT 0,
+  sucursal_id INT NOT NULL DEFAULT 0,
+  tarjeta_percepcion_id INT NOT NULL DEFAULT 0,
+  fecha DATETIME NULL,
+  tipo VARCHAR(10) NOT NULL DEFAULT '',
+  comprobante VARCHAR(60) NOT NULL DEFAULT '',
+  descripcion VARCHAR(500) NOT NULL DEFAULT '',
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0
+);
+CREATE TABLE gasto_linea (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  gasto_id INT NOT NULL,
+  gasto_tipo_id INT NOT NULL DEFAULT 0,
+  centro_costo_id INT NOT NULL DEFAULT 0,
+  descripcion VARCHAR(200) NOT NULL DEFAULT '',
+  cantidad DECIMAL(18,4) NOT NULL DEFAULT 1,
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0,
+  iva DECIMAL(10,4) NOT NULL DEFAULT 0
+);
+CREATE TABLE caja (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  nombre VARCHAR(100) NOT NULL DEFAULT '',
+  sucursal_id INT NOT NULL DEFAULT 0,
+  rubro_padre_id INT NOT NULL DEFAULT 0,
+  fecha_baja DATETIME NULL
+);
+CREATE TABLE caja_operacion (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  caja_id INT NOT NULL,
+  nro_caja_operacion INT NOT NULL DEFAULT 0,
+  usuario_id INT NOT NULL DEFAULT 0,
+  usuario_cierre_id INT NOT NULL DEFAULT 0,
+  apertura DATETIME NULL,
+  cierre DATETIME NULL
+);
+CREATE TABLE caja_forma_pago (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  caja_operacion_id INT NOT NULL,
+  forma_pago_id INT NOT NULL,
+  transferencia_linea_id INT NOT NULL DEFAULT 0,
+  tipo VARCHAR(20) NOT NULL DEFAULT '',
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0,
+  denominaciones TEXT NULL
+);
+CREATE TABLE billete (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  moneda_id INT NOT NULL DEFAULT 1,
+  denominacion DECIMAL(18,2) NOT NULL DEFAULT 0,
+  nro_serie VARCHAR(60) NOT NULL DEFAULT ''
+);
+CREATE TABLE billete_movimiento (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  billete_id INT NOT NULL,
+  proceso_id INT NOT NULL DEFAULT 0,
+  tipo VARCHAR(20) NOT NULL DEFAULT ''
+);
+CREATE TABLE cheque (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  nro_cheque VARCHAR(30) NOT NULL DEFAULT '',
+  banco VARCHAR(100) NOT NULL DEFAULT '',
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0,
+  fecha_cobro DATETIME NULL,
+  entidad_id INT NOT NULL DEFAULT 0
+);
+CREATE TABLE cheque_movimiento (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  cheque_id INT NOT NULL,
+  libro_diario_id INT NOT NULL DEFAULT 0,
+  pago_id INT NOT NULL DEFAULT 0,
+  pago_prov_id INT NOT NULL DEFAULT 0
+);
+CREATE TABLE banco_sucursal_cuenta (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  descripcion VARCHAR(100) NOT NULL DEFAULT '',
+  nro_cuenta VARCHAR(60) NOT NULL DEFAULT '',
+  cuenta_id INT NOT NULL DEFAULT 0
+);
+CREATE TABLE banco_gasto (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  proceso_id INT NOT NULL DEFAULT 0,
+  banco_sucursal_cuenta_id INT NOT NULL DEFAULT 0,
+  fecha DATETIME NULL
+);
+CREATE TABLE banco_gasto_linea (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  banco_gasto_id INT NOT NULL,
+  proceso_id INT NOT NULL DEFAULT 0,
+  gasto_tipo_id INT NOT NULL DEFAULT 0,
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0
+);
+CREATE TABLE tarjeta (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  nombre VARCHAR(100) NOT NULL DEFAULT '',
+  cuenta_id INT NOT NULL DEFAULT 0
+);
+CREATE TABLE tarjeta_cobro (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  tarjeta_id INT NOT NULL,
+  nombre VARCHAR(100) NOT NULL DEFAULT ''
+);
+CREATE TABLE tarjeta_cuenta (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  tarjeta_id INT NOT NULL DEFAULT 0,
+  tarjeta_cobro_id INT NOT NULL DEFAULT 0,
+  plan_cuotas INT NOT NULL DEFAULT 1,
+  coeficiente DECIMAL(10,6) NOT NULL DEFAULT 1
+);
+CREATE TABLE tarjeta_percepcion (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  descripcion VARCHAR(100) NOT NULL DEFAULT '',
+  tipo VARCHAR(30) NOT NULL DEFAULT '',
+  cuenta_id INT NOT NULL DEFAULT 0
+);
+CREATE TABLE tarjeta_liquidacion (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  tarjeta_id INT NOT NULL DEFAULT 0,
+  proceso_id INT NOT NULL DEFAULT 0,
+  nro_liquidacion VARCHAR(30) NOT NULL DEFAULT '',
+  nro_establecimiento VARCHAR(30) NOT NULL DEFAULT '',
+  fecha DATETIME NULL,
+  fechapago DATETIME NULL
+);
+CREATE TABLE tarjeta_liquidacion_linea (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  tarjeta_liquidacion_id INT NOT NULL,
+  pago_tarjeta_id INT NOT NULL DEFAULT 0,
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0
+);
+CREATE TABLE operacion_moneda (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  nro_operacion INT NOT NULL DEFAULT 0,
+  proceso_id INT NOT NULL DEFAULT 0,
+  proceso_anulado_id INT NOT NULL DEFAULT 0,
+  entidad_id INT NOT NULL DEFAULT 0,
+  moneda_id INT NOT NULL DEFAULT 1,
+  fecha DATETIME NULL
+);
+CREATE TABLE cred_deb (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  factura_id INT NOT NULL DEFAULT 0,
+  factura_linea_id INT NOT NULL DEFAULT 0,
+  cred_deb_linea_id INT NOT NULL DEFAULT 0,
+  origen VARCHAR(30) NOT NULL DEFAULT ''
+);
+CREATE TABLE recibo (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  nro_recibo INT NOT NULL DEFAULT 0,
+  tipo VARCHAR(10) NOT NULL DEFAULT '',
+  proceso_id INT NOT NULL DEFAULT 0,
+  anulado INT NOT NULL DEFAULT 0,
+  cliente_id INT NOT NULL DEFAULT 0,
+  sucursal_id INT NOT NULL DEFAULT 0,
+  pto_vta_id INT NOT NULL DEFAULT 0,
+  usuario_id INT NOT NULL DEFAULT 0,
+  fechahora DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP,
+  observaciones VARCHAR(500) NOT NULL DEFAULT '',
+  conciliado TINYINT(1) NOT NULL DEFAULT 1,
+  entregado TINYINT(1) NOT NULL DEFAULT 0
+);
+CREATE TABLE recibo_linea (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  recibo_id INT NOT NULL,
+  factura_id INT NOT NULL DEFAULT 0,
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0
+);
+CREATE TABLE pago (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  proceso_id INT NOT NULL DEFAULT 0,
+  factura_id INT NOT NULL DEFAULT 0,
+  recibo_id INT NOT NULL DEFAULT 0,
+  forma_pago_id INT NOT NULL DEFAULT 0,
+  moneda_id INT NOT NULL DEFAULT 1,
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0,
+  recargo DECIMAL(18,4) NOT NULL DEFAULT 0,
+  vuelto DECIMAL(18,4) NOT NULL DEFAULT 0
+);
+CREATE TABLE pago_ctacte (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  pago_id INT NOT NULL,
+  cuotas INT NOT NULL DEFAULT 1,
+  primer_vencimiento DATETIME NULL,
+  importe_cuota DECIMAL(18,4) NOT NULL DEFAULT 0
+);
+CREATE TABLE pago_tarjeta (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  pago_id INT NOT NULL,
+  pago_tarjeta_id INT NOT NULL DEFAULT 0,
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0,
+  cupon VARCHAR(30) NOT NULL DEFAULT '',
+  lote VARCHAR(30) NOT NULL DEFAULT '',
+  cuotas INT NOT NULL DEFAULT 1,
+  conciliado TINYINT(1) NOT NULL DEFAULT 0
+);
+CREATE TABLE pago_retencion (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  pago_id INT NOT NULL,
+  retencion_id INT NOT NULL DEFAULT 0,
+  nro_retencion VARCHAR(30) NOT NULL DEFAULT '',
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0
+);
+CREATE TABLE orden_pago (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  nro_orden INT NOT NULL DEFAULT 0,
+  proceso_id INT NOT NULL DEFAULT 0,
+  proceso_anula_id INT NOT NULL DEFAULT 0,
+  anulado INT NOT NULL DEFAULT 0,
+  entidad_id INT NOT NULL DEFAULT 0,
+  sucursal_id INT NOT NULL DEFAULT 0,
+  fechahora DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP,
+  total_orden DECIMAL(18,4) NOT NULL DEFAULT 0,
+  estado VARCHAR(20) NOT NULL DEFAULT '',
+  pago_prov_saldo_id INT NOT NULL DEFAULT 0,
+  observaciones VARCHAR(500) NOT NULL DEFAULT ''
+);
+CREATE TABLE orden_pago_linea (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  orden_pago_id INT NOT NULL,
+  factura_id INT NOT NULL DEFAULT 0,
+  gasto_id INT NOT NULL DEFAULT 0,
+  descripcion VARCHAR(200) NOT NULL DEFAULT '',
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0
+);
+CREATE TABLE orden_pago_retencion (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  orden_pago_id INT NOT NULL,
+  pago_prov_id INT NOT NULL DEFAULT 0,
+  proceso_id INT NOT NULL DEFAULT 0,
+  retencion_id INT NOT NULL DEFAULT 0,
+  importe_retenido DECIMAL(18,4) NOT NULL DEFAULT 0
+);
+CREATE TABLE pago_prov (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  orden_pago_id INT NOT NULL DEFAULT 0,
+  proceso_id INT NOT NULL DEFAULT 0,
+  libro_diario_id INT NOT NULL DEFAULT 0,
+  forma_pago_id INT NOT NULL DEFAULT 0,
+  fecha DATETIME NULL,
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0
+);
+CREATE TABLE pago_prov_proceso (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  pago_prov_id INT NOT NULL DEFAULT 0,
+  orden_pago_id INT NOT NULL DEFAULT 0,
+  proc_id INT NOT NULL DEFAULT 0,
+  moneda_id INT NOT NULL DEFAULT 1,
+  apagar_moneda_id INT NOT NULL DEFAULT 1,
+  apagar DECIMAL(18,4) NOT NULL DEFAULT 0,
+  monto_pagado DECIMAL(18,4) NOT NULL DEFAULT 0
+);
+CREATE TABLE ayuda_economica (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  nro_ayuda_economica INT NOT NULL DEFAULT 0,
+  proceso_id INT NOT NULL DEFAULT 0,
+  proceso_anula_id INT NOT NULL DEFAULT 0,
+  cliente_id INT NOT NULL DEFAULT 0,
+  entidad_id INT NOT NULL DEFAULT 0,
+  sucursal_id INT NOT NULL DEFAULT 0,
+  usuario_id INT NOT NULL DEFAULT 0,
+  presupuesto_id INT NOT NULL DEFAULT 0,
+  fecha DATETIME NULL,
+  neto DECIMAL(18,4) NOT NULL DEFAULT 0,
+  tasa_interes DECIMAL(10,4) NOT NULL DEFAULT 0,
+  cuotas INT NOT NULL DEFAULT 1,
+  gastos DECIMAL(18,4) NOT NULL DEFAULT 0,
+  forma_pago_id INT NOT NULL DEFAULT 0
+);
+CREATE TABLE relacion (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  entidad_id_Origen INT NOT NULL,
+  entidad_id_Destino INT NOT NULL,
+  relacion VARCHAR(30) NOT NULL DEFAULT ''
+);
