@@ -1,8 +1,100 @@
+Imports MySql.Data.MySqlClient
+
 Namespace Global.modEntities
 
-    ''' <summary>A row of the table cuenta.</summary>
+    ''' <summary>An account of the chart of accounts; madre_id is its parent account (0 for a root).</summary>
     Public Class cuenta
         Inherits EntidadBase
+
+        Public Property id As Integer
+        Public Property madre_id As Integer
+        Public Property descripcion As String = ""
+        Public Property moneda_id As Integer = 1
+        Public Property tipo As Integer
+        Public Property imputable As Boolean = True
+        Public Property EstadoFila As String = ""
+        Public Property DescripcionModif As String = ""
+
+        Private _Moneda As moneda
+        Public Property Moneda As moneda
+            Get
+                If _Moneda Is Nothing Then _Moneda = If(PorId(Of moneda)(ClsVariablesSesion.Instancia.getConn, "moneda", moneda_id), New moneda)
+                Return _Moneda
+            End Get
+            Set(value As moneda)
+                _Moneda = value
+            End Set
+        End Property
+
+        Public ReadOnly Property v_IdDescripcion As String
+            Get
+                Return id & " - " & descripcion
+            End Get
+        End Property
+
+        ''' <summary>The direct child accounts.</summary>
+        Public ReadOnly Property vLstHijos As List(Of cuenta)
+            Get
+                Return Consultar(Of cuenta)(ClsVariablesSesion.Instancia.getConn, "SELECT * FROM cuenta WHERE madre_id=@p0 AND id<>@p0", id)
+            End Get
+        End Property
+
+        ''' <summary>The root of this account's tree.</summary>
+        Public Function getRoot() As cuenta
+            Dim Actual = Me
+            Dim Vistos As New HashSet(Of Integer)
+            While Actual.madre_id > 0 AndAlso Actual.madre_id <> Actual.id AndAlso Vistos.Add(Actual.id)
+                Dim Madre = PorId(Of cuenta)(ClsVariablesSesion.Instancia.getConn, "cuenta", Actual.madre_id)
+                If Madre Is Nothing Then Exit While
+                Actual = Madre
+            End While
+            Return Actual
+        End Function
+
+        Public Function esTipo(ByVal Tipo As Integer) As Boolean
+            Return getRoot().tipo = Tipo
+        End Function
+
+        ''' <summary>Every descendant of Madre (children, their children, ...), Madre left out.</summary>
+        Public Shared Function getHijosRecursive(ByVal Madre As cuenta) As List(Of cuenta)
+            Dim Resultado As New List(Of cuenta)
+            If Madre Is Nothing Then Return Resultado
+            Dim Pendientes As New List(Of Integer) From {Madre.id}
+            Dim Vistos As New HashSet(Of Integer) From {Madre.id}
+            While Pendientes.Count > 0
+                Dim Hijos = Consultar(Of cuenta)(ClsVariablesSesion.Instancia.getConn, "SELECT * FROM cuenta WHERE madre_id IN (@p0)", Pendientes).FindAll(Function(c) Vistos.Add(c.id))
+                Resultado.AddRange(Hijos)
+                Pendientes = Hijos.Select(Function(c) c.id).ToList
+            End While
+            Return Resultado
+        End Function
+
+        ''' <summary>One account per product category name (only descripcion is set).</summary>
+        Public Shared Function FillListFromRubro(ByVal Conn As MySqlConnection) As List(Of cuenta)
+            Return Consultar(Of cuenta)(Conn, "SELECT DISTINCT descripcion FROM rubro")
+        End Function
+
+        ''' <summary>One account per work price name (only descripcion is set).</summary>
+        Public Shared Function FillListFromTrabajoPrecio(ByVal Conn As MySqlConnection) As List(Of cuenta)
+            Return Consultar(Of cuenta)(Conn, "SELECT DISTINCT descripcion FROM trabajo_precio")
+        End Function
+
+        Public Function Insert(ByVal Conn As MySqlConnection, Optional ByVal Trn As MySqlTransaction = Nothing) As Integer
+            If id > 0 Then
+                Ejecutar(Conn, "INSERT INTO cuenta (id, madre_id, descripcion, moneda_id, tipo, imputable) VALUES (@p0, @p1, @p2, @p3, @p4, @p5)", id, madre_id, descripcion, moneda_id, tipo, imputable)
+            Else
+                id = CInt(Ejecutar(Conn, "INSERT INTO cuenta (madre_id, descripcion, moneda_id, tipo, imputable) VALUES (@p0, @p1, @p2, @p3, @p4)", madre_id, descripcion, moneda_id, tipo, imputable))
+            End If
+            Return id
+        End Function
+
+        Public Sub Update(ByVal Conn As MySqlConnection, Optional ByVal Trn As MySqlTransaction = Nothing)
+            Ejecutar(Conn, "UPDATE cuenta SET madre_id=@p0, descripcion=@p1, moneda_id=@p2, tipo=@p3, imputable=@p4 WHERE id=@p5", madre_id, descripcion, moneda_id, tipo, imputable, id)
+        End Sub
+
+        Public Sub Delete(ByVal Conn As MySqlConnection, Optional ByVal Trn As MySqlTransaction = Nothing)
+            Ejecutar(Conn, "DELETE FROM cuenta WHERE id=@p0", id)
+        End Sub
 
     End Class
 
