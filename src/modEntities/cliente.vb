@@ -93,7 +93,7 @@ Namespace Global.modEntities
 
         Public Property lst_Relacion As List(Of relacion)
             Get
-                If _lst_Relacion Is Nothing Then _lst_Relacion = relacion.FillListByEntidadIds(New List(Of Integer) From {entidad_id}, ClsVariablesSesion.Instancia.getConn)
+                If _lst_Relacion Is Nothing Then _lst_Relacion = modEntities.relacion.FillListByEntidadIds(New List(Of Integer) From {entidad_id}, ClsVariablesSesion.Instancia.getConn)
                 Return _lst_Relacion
             End Get
             Set(value As List(Of relacion))
