@@ -30,6 +30,11 @@ Namespace Global.modEntities
             Return If(Valores.TryGetValue(Nombre, V), V, Nothing)
         End Function
 
+        ''' <summary>Whether the loaded row's column Nombre holds Valor, compared as text.</summary>
+        Public Function hasAdicional(ByVal Nombre As String, ByVal Valor As String) As Boolean
+            Return String.Equals(Convert.ToString(getAdicional(Nombre), Globalization.CultureInfo.InvariantCulture), Valor)
+        End Function
+
         ''' <summary>The names of the loaded row's columns.</summary>
         Public ReadOnly Property vLstNombresAdicionales As List(Of String)
             Get
