@@ -54,19 +54,15 @@ CREATE TABLE telefono (
   horario_manana VARCHAR(50) NOT NULL DEFAULT '',
   horario_tarde VARCHAR(50) NOT NULL DEFAULT '',
   predeterminado TINYINT(1) NOT NULL DEFAULT 0,
+  observaciones VARCHAR(200) NOT NULL DEFAULT '',
   KEY (entidad_id)
 );
 CREATE TABLE mail (
   id INT AUTO_INCREMENT PRIMARY KEY,
   entidad_id INT NOT NULL,
   email VARCHAR(150) NOT NULL DEFAULT '',
+  contacto VARCHAR(150) NOT NULL DEFAULT '',
   KEY (entidad_id)
-);
-CREATE TABLE relacion (
-  id INT AUTO_INCREMENT PRIMARY KEY,
-  entidad_id_Origen INT NOT NULL,
-  entidad_id_Destino INT NOT NULL,
-  relacion VARCHAR(50) NOT NULL DEFAULT ''
 );
 CREATE TABLE cliente (
   entidad_id INT PRIMARY KEY,
@@ -89,6 +85,7 @@ CREATE TABLE cliente (
   trabajo_sector VARCHAR(100) NOT NULL DEFAULT '',
   trabajo_oficina VARCHAR(100) NOT NULL DEFAULT '',
   trabajo_localidad_id INT NOT NULL DEFAULT 0,
+  cliente_titulo VARCHAR(100) NOT NULL DEFAULT '',
   fecha_ingreso_laboral DATE NULL
 );
 CREATE TABLE dato_crediticio (
@@ -162,6 +159,7 @@ CREATE TABLE proveedor_proveedor_categoria (
   id INT AUTO_INCREMENT PRIMARY KEY,
   proveedor_id INT NOT NULL,
   proveedor_categoria_id INT NOT NULL,
+  principal TINYINT(1) NOT NULL DEFAULT 0,
   KEY (proveedor_id)
 );
 CREATE TABLE proveedor_retencion (
@@ -219,6 +217,8 @@ CREATE TABLE usuario_autorizado (
   autorizacion_id INT NOT NULL,
   usuario_id INT NOT NULL,
   KEY ix_usuario_autorizado (autorizacion_id, usuario_id)
+);
+
 -- ventas: sales and invoicing
 CREATE TABLE factura (
   id INT AUTO_INCREMENT PRIMARY KEY,
@@ -357,6 +357,8 @@ CREATE TABLE lista_precio (
   nombre VARCHAR(100) NOT NULL DEFAULT '',
   descripcion VARCHAR(255) NOT NULL DEFAULT '',
   lista_precio_depende_id INT NOT NULL DEFAULT 0
+);
+
 -- contab: accounting, cash and payments (issue 19).
 CREATE TABLE cuenta (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
@@ -627,7 +629,7 @@ CREATE TABLE recibo (
   nro_recibo INT NOT NULL DEFAULT 0,
   tipo VARCHAR(10) NOT NULL DEFAULT '',
   proceso_id INT NOT NULL DEFAULT 0,
-  anulado INT NOT NULL DEFAULT 0,
+  anulado INT NULL,
   cliente_id INT NOT NULL DEFAULT 0,
   sucursal_id INT NOT NULL DEFAULT 0,
   pto_vta_id INT NOT NULL DEFAULT 0,
@@ -750,3 +752,82 @@ CREATE TABLE relacion (
   entidad_id_Destino INT NOT NULL,
   relacion VARCHAR(30) NOT NULL DEFAULT ''
 );
+-- stock: products, stock units, deposits, movements (issue 18)
+CREATE TABLE IF NOT EXISTS producto (
+  id INT AUTO_INCREMENT PRIMARY KEY, cod_bar VARCHAR(60) NOT NULL DEFAULT '', descripcion VARCHAR(200) NOT NULL DEFAULT '',
+  marca VARCHAR(100) NOT NULL DEFAULT '', marca_id INT NOT NULL DEFAULT 0, rubro_id INT NOT NULL DEFAULT 0, proveedor_id INT NOT NULL DEFAULT 0,
+  padre_producto_id INT NOT NULL DEFAULT 0, baja TINYINT(1) NOT NULL DEFAULT 0, es_producto_stk TINYINT(1) NOT NULL DEFAULT 0,
+  control_lote TINYINT(1) NOT NULL DEFAULT 0, stock_minimo DECIMAL(14,2) NOT NULL DEFAULT 0, stock_maximo DECIMAL(14,2) NOT NULL DEFAULT 0
+);
+CREATE TABLE IF NOT EXISTS producto_stk (
+  id INT AUTO_INCREMENT PRIMARY KEY, producto_id INT NOT NULL DEFAULT 0, proveedor_id INT NOT NULL DEFAULT 0, cod_bar VARCHAR(60) NOT NULL DEFAULT '',
+  cantidad DECIMAL(14,3) NOT NULL DEFAULT 0, vendido TINYINT(1) NOT NULL DEFAULT 0, lote VARCHAR(60) NOT NULL DEFAULT '',
+  producto_unidad_t VARCHAR(30) NOT NULL DEFAULT '', detalle_id INT NOT NULL DEFAULT 0, utilidad DECIMAL(14,2) NOT NULL DEFAULT 0,
+  porcentaje DECIMAL(14,2) NOT NULL DEFAULT 0, fechahora DATETIME NULL
+);
+CREATE TABLE IF NOT EXISTS tipo_producto_calculo (id INT AUTO_INCREMENT PRIMARY KEY, tipo VARCHAR(60) NOT NULL DEFAULT '', define_precio TINYINT(1) NOT NULL DEFAULT 0);
+CREATE TABLE IF NOT EXISTS producto_calculo (
+  id INT AUTO_INCREMENT PRIMARY KEY, producto_id INT NOT NULL DEFAULT 0, tipo_producto_calculo_id INT NOT NULL DEFAULT 0, importe DECIMAL(14,4) NOT NULL DEFAULT 0,
+  proveedor_id INT NOT NULL DEFAULT 0, empresa_id INT NOT NULL DEFAULT 0, moneda_id INT NOT NULL DEFAULT 0, lista_precio_id INT NOT NULL DEFAULT 0,
+  cliente_categoria_id INT NOT NULL DEFAULT 0, cod_bar_proveedor VARCHAR(60) NOT NULL DEFAULT '', fecha DATETIME NULL
+);
+CREATE TABLE IF NOT EXISTS foto (id INT AUTO_INCREMENT PRIMARY KEY, producto_id INT NOT NULL DEFAULT 0, nombre VARCHAR(200) NOT NULL DEFAULT '', fechahora DATETIME NULL);
+CREATE TABLE IF NOT EXISTS receta (id INT AUTO_INCREMENT PRIMARY KEY, producto_id INT NOT NULL DEFAULT 0);
+CREATE TABLE IF NOT EXISTS receta_producto (id INT AUTO_INCREMENT PRIMARY KEY, receta_id INT NOT NULL DEFAULT 0, producto_id INT NOT NULL DEFAULT 0, cantidad DECIMAL(14,3) NOT NULL DEFAULT 0);
+CREATE TABLE IF NOT EXISTS lista_producto (id INT AUTO_INCREMENT PRIMARY KEY, producto_id INT NOT NULL DEFAULT 0);
+CREATE TABLE IF NOT EXISTS marca (id INT AUTO_INCREMENT PRIMARY KEY, descripcion VARCHAR(100) NOT NULL DEFAULT '');
+CREATE TABLE IF NOT EXISTS rubro (
+  id INT AUTO_INCREMENT PRIMARY KEY, descripcion VARCHAR(100) NOT NULL DEFAULT '', rubro_padre_id INT NOT NULL DEFAULT 0, orden INT NOT NULL DEFAULT 0,
+  cuenta_id INT NOT NULL DEFAULT 0, sucursal_id INT NOT NULL DEFAULT 0, baja TINYINT(1) NOT NULL DEFAULT 0
+);
+CREATE TABLE IF NOT EXISTS deposito (
+  id INT AUTO_INCREMENT PRIMARY KEY, nombre VARCHAR(100) NOT NULL DEFAULT '', descripcion VARCHAR(200) NOT NULL DEFAULT '', nro_deposito INT NOT NULL DEFAULT 0,
+  sector_id INT NOT NULL DEFAULT 0, tipo VARCHAR(30) NOT NULL DEFAULT ''
+);
+CREATE TABLE IF NOT EXISTS movimiento_estado (id INT AUTO_INCREMENT PRIMARY KEY, nombre VARCHAR(60) NOT NULL DEFAULT '', efecto VARCHAR(20) NOT NULL DEFAULT 'NEUTRO');
+CREATE TABLE IF NOT EXISTS movimiento (
+  id INT AUTO_INCREMENT PRIMARY KEY, fechahora DATETIME NOT NULL, estado VARCHAR(30) NOT NULL DEFAULT '', producto_stk_id INT NOT NULL DEFAULT 0,
+  deposito_id INT NOT NULL DEFAULT 0, usuario_id INT NOT NULL DEFAULT 0, factura_id INT NOT NULL DEFAULT 0, orden_linea_id INT NOT NULL DEFAULT 0,
+  remito_id INT NOT NULL DEFAULT 0, prefactura_id INT NOT NULL DEFAULT 0, orden_produccion_id INT NOT NULL DEFAULT 0, movimiento_estado_id INT NOT NULL DEFAULT 0,
+  propio TINYINT(1) NOT NULL DEFAULT 1, cantidad DECIMAL(14,3) NOT NULL DEFAULT 1, vendido TINYINT(1) NOT NULL DEFAULT 0, KEY (producto_stk_id, fechahora)
+);
+CREATE TABLE IF NOT EXISTS producto_sucursal (id INT AUTO_INCREMENT PRIMARY KEY, producto_id INT NOT NULL DEFAULT 0, sucursal_id INT NOT NULL DEFAULT 0, stock_minimo DECIMAL(14,2) NOT NULL DEFAULT 0, stock_maximo DECIMAL(14,2) NOT NULL DEFAULT 0);
+CREATE TABLE IF NOT EXISTS producto_cantidad (id INT AUTO_INCREMENT PRIMARY KEY, producto_id INT NOT NULL DEFAULT 0, deposito_id INT NOT NULL DEFAULT 0, cantidad DECIMAL(14,3) NOT NULL DEFAULT 0);
+CREATE TABLE IF NOT EXISTS material (id INT AUTO_INCREMENT PRIMARY KEY, descripcion VARCHAR(200) NOT NULL DEFAULT '', costo DECIMAL(14,4) NOT NULL DEFAULT 0, moneda_id INT NOT NULL DEFAULT 0);
+CREATE TABLE IF NOT EXISTS costo_material (id INT AUTO_INCREMENT PRIMARY KEY, producto_stk_id INT NOT NULL DEFAULT 0, material_id INT NOT NULL DEFAULT 0, cantidad DECIMAL(14,3) NOT NULL DEFAULT 0);
+CREATE TABLE IF NOT EXISTS grupo_dep (id INT AUTO_INCREMENT PRIMARY KEY, descripcion VARCHAR(100) NOT NULL DEFAULT '', sucursal_id INT NOT NULL DEFAULT 0);
+CREATE TABLE IF NOT EXISTS grupo_dep_deposito (id INT AUTO_INCREMENT PRIMARY KEY, grupo_dep_id INT NOT NULL DEFAULT 0, deposito_id INT NOT NULL DEFAULT 0, orden INT NOT NULL DEFAULT 0);
+
+CREATE TABLE pedido (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nro VARCHAR(30) NOT NULL DEFAULT '',
+  cliente_sucursal_id INT NOT NULL DEFAULT 0,
+  sucursal_id INT NOT NULL DEFAULT 0,
+  usuario_id INT NOT NULL DEFAULT 0,
+  fechahora DATETIME NOT NULL,
+  observaciones TEXT NULL
+);
+
+CREATE TABLE pedido_linea (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  pedido_id INT NOT NULL,
+  factura_linea_id INT NOT NULL DEFAULT 0,
+  producto_stk_id INT NOT NULL DEFAULT 0,
+  cantidad DECIMAL(18,4) NOT NULL DEFAULT 0,
+  precio DECIMAL(18,4) NOT NULL DEFAULT 0,
+  bonificacion DECIMAL(18,4) NOT NULL DEFAULT 0,
+  KEY (pedido_id), KEY (factura_linea_id)
+);
+
+CREATE TABLE hoja_ruta (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nro VARCHAR(30) NOT NULL DEFAULT '',
+  chofer_id INT NOT NULL DEFAULT 0,
+  vehiculo_id INT NOT NULL DEFAULT 0,
+  fecha_despachada DATETIME NULL,
+  descarga_validada TINYINT(1) NOT NULL DEFAULT 0,
+  liquidada TINYINT(1) NOT NULL DEFAULT 0
+);
+-- An amount of a currency in pesos, as the ledger queries sum amounts of several currencies.
+CREATE FUNCTION spCotizar(p_moneda_id INT, p_importe DECIMAL(18,4)) RETURNS DECIMAL(18,4) READS SQL DATA
+  RETURN p_importe * COALESCE((SELECT cotizacion FROM moneda WHERE id = p_moneda_id), 1);

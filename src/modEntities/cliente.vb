@@ -12,7 +12,7 @@ Namespace Global.modEntities
         ''' <summary>The columns of a client's row; c is cliente, e is entidad.</summary>
         Public Const CAMPOS As String = "e.*, c.entidad_id, c.legajo, c.fecha_alta, c.cupo, c.exdomicilio, c.domicilio_laboral, c.fecha_actualizacion, " &
             "c.fecha_casamiento, c.valora, c.personalidad, c.sucursal_id, c.profesion_id, c.ocupacion_id, c.estado_id, c.usuario_id, c.lista_precio_id, " &
-            "c.comision, c.trabajo_sector, c.trabajo_oficina, c.trabajo_localidad_id, c.fecha_ingreso_laboral"
+            "c.comision, c.cliente_titulo, c.trabajo_sector, c.trabajo_oficina, c.trabajo_localidad_id, c.fecha_ingreso_laboral"
 
         Public Property entidad_id As Integer
         Public Property legajo As String = ""

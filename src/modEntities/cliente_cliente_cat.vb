@@ -10,6 +10,19 @@ Namespace Global.modEntities
         Public Property entidad_id As Integer
         Public Property cliente_categoria_id As Integer
 
+        Public ReadOnly Property cliente_id As Integer
+            Get
+                Return entidad_id
+            End Get
+        End Property
+
+        ''' <summary>The name of the category.</summary>
+        Public ReadOnly Property desc_cat As String
+            Get
+                Return Cliente_categoria.categoria
+            End Get
+        End Property
+
         Public Property Cliente_categoria As cliente_categoria
             Get
                 If _Cliente_categoria Is Nothing Then _Cliente_categoria = If(PorId(Of cliente_categoria)(ClsVariablesSesion.Instancia.getConn, "cliente_categoria", cliente_categoria_id), New cliente_categoria)

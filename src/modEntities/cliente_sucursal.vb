@@ -62,6 +62,13 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        ''' <summary>The client's file number (legajo).</summary>
+        Public ReadOnly Property vClienteCodigo As String
+            Get
+                Return Cliente.legajo
+            End Get
+        End Property
+
         Public ReadOnly Property vZonaNombre As String
             Get
                 Return Zona.nombre

@@ -33,6 +33,12 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        Public ReadOnly Property v_fullName As String
+            Get
+                Return ApeyNom
+            End Get
+        End Property
+
         Public ReadOnly Property AyN As String
             Get
                 Return ApeyNom

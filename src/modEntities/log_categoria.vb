@@ -40,6 +40,13 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        ''' <summary>"orden - descripcion", marked when dropped.</summary>
+        Public ReadOnly Property vOrdenDescripcionBaja As String
+            Get
+                Return orden & " - " & descripcion & If(baja, " (BAJA)", "")
+            End Get
+        End Property
+
         Public ReadOnly Property vDescripcionMostrarBaja As String
             Get
                 Return vDescripcionMostrar & If(baja, " (BAJA)", "")

@@ -9,6 +9,7 @@ Namespace Global.modEntities
         Public Property id As Integer
         Public Property entidad_id As Integer
         Public Property email As String = ""
+        Public Property contacto As String = ""
 
         Public ReadOnly Property v_email As String
             Get

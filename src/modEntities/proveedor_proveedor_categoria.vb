@@ -10,6 +10,19 @@ Namespace Global.modEntities
         Public Property proveedor_id As Integer
         Public Property proveedor_categoria_id As Integer
 
+        Public Property principal As Boolean
+
+        Public Property Proveedor As proveedor
+            Get
+                If _Proveedor Is Nothing Then _Proveedor = If(PorId(Of proveedor)(ClsVariablesSesion.Instancia.getConn, "proveedor", proveedor_id), New proveedor)
+                Return _Proveedor
+            End Get
+            Set(value As proveedor)
+                _Proveedor = value
+            End Set
+        End Property
+        Private _Proveedor As proveedor
+
         Public Property Proveedor_categoria As proveedor_categoria
             Get
                 If _Proveedor_categoria Is Nothing Then _Proveedor_categoria = If(PorId(Of proveedor_categoria)(ClsVariablesSesion.Instancia.getConn, "proveedor_categoria", proveedor_categoria_id), New proveedor_categoria)

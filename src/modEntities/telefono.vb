@@ -14,6 +14,7 @@ Namespace Global.modEntities
         Public Property horario_manana As String = ""
         Public Property horario_tarde As String = ""
         Public Property predeterminado As Boolean
+        Public Property observaciones As String = ""
 
         ''' <summary>"cod_area-numero", or the number alone when the area code is empty or 0.</summary>
         Public ReadOnly Property v_telefono As String

@@ -45,6 +45,12 @@ Namespace Global.modEntities
         End Property
         Private _lstClienteSucursal As List(Of cliente_sucursal)
 
+        Public ReadOnly Property zona As String
+            Get
+                Return nombre
+            End Get
+        End Property
+
         ''' <summary>"codigo - nombre".</summary>
         Public ReadOnly Property v_CodNombre As String
             Get
