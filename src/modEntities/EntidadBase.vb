@@ -21,6 +21,24 @@ Namespace Global.modEntities
             Mapeo.Cargar(Fila, O)
         End Sub
 
+        ''' <summary>Copies the row's columns to the same-named members of O.</summary>
+        Public Shared Sub CargarFila(ByVal Fila As DataRow, ByVal O As Object)
+            Mapeo.Cargar(Fila, O)
+        End Sub
+
+        ''' <summary>Adds one new T per row of Dt to Lista.</summary>
+        Public Shared Sub CargarLista(Of T As New)(ByVal Dt As DataTable, ByVal Lista As List(Of T))
+            Lista.AddRange(Mapeo.Lista(Of T)(Dt))
+        End Sub
+
+        ''' <summary>The value under Clave of the JSON object in the entity's adicional column, or "".</summary>
+        Public Function getAdicional(ByVal Clave As String) As String
+            Dim Json = TryCast(CallByName(Me, "adicional", CallType.Get), String)
+            If String.IsNullOrWhiteSpace(Json) Then Return ""
+            Dim Valor = Newtonsoft.Json.Linq.JObject.Parse(Json)(Clave)
+            Return If(Valor Is Nothing, "", Valor.ToString())
+        End Function
+
     End Class
 
     ''' <summary>
@@ -72,6 +90,21 @@ Namespace Global.modEntities
         ''' <summary>The row of a table whose key column equals Id, or Nothing.</summary>
         Public Function PorId(Of T As New)(ByVal Conn As MySqlConnection, ByVal NombreTabla As String, ByVal Id As Integer, Optional ByVal Clave As String = "id") As T
             Return ConsultarUno(Of T)(Conn, "SELECT * FROM " & NombreTabla & " WHERE " & Clave & " = @p0", Id)
+        End Function
+
+        ''' <summary>
+        ''' A navigation property's value: the row of NombreTabla whose id is Id, read once on the session's
+        ''' connection into Campo; a new T when Id is 0 or the row is missing.
+        ''' </summary>
+        Public Function Referencia(Of T As New)(ByRef Campo As T, ByVal NombreTabla As String, ByVal Id As Integer) As T
+            If Campo Is Nothing Then Campo = If(If(Id > 0, PorId(Of T)(ClsVariablesSesion.Instancia.getConn, NombreTabla, Id), Nothing), New T)
+            Return Campo
+        End Function
+
+        ''' <summary>A child list's value: the rows of NombreTabla whose Columna equals Id, read once into Campo.</summary>
+        Public Function Hijos(Of T As New)(ByRef Campo As List(Of T), ByVal NombreTabla As String, ByVal Columna As String, ByVal Id As Integer) As List(Of T)
+            If Campo Is Nothing Then Campo = Consultar(Of T)(ClsVariablesSesion.Instancia.getConn, "SELECT * FROM " & NombreTabla & " WHERE " & Columna & " = @p0 ORDER BY id", Id)
+            Return Campo
         End Function
 
         ''' <summary>Maps every row of a table to a new T.</summary>
