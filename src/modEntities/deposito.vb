@@ -1,8 +1,31 @@
 Namespace Global.modEntities
 
-    ''' <summary>A row of the table deposito.</summary>
+    ''' <summary>A stock deposit (table deposito), in a sector of a branch.</summary>
     Public Class deposito
         Inherits EntidadBase
+
+        Public Property id As Integer
+        Public Property nombre As String = ""
+        Public Property descripcion As String = ""
+        Public Property nro_deposito As Integer
+        Public Property sector_id As Integer
+        Public Property tipo As String = ""
+
+        Private _Sector As sector
+        Public Property Sector As sector
+            Get
+                Return Referencia(_Sector, "sector", sector_id)
+            End Get
+            Set(value As sector)
+                _Sector = value
+            End Set
+        End Property
+
+        Public ReadOnly Property v_NombreDesc As String
+            Get
+                Return If(descripcion = "", nombre, nombre & " - " & descripcion)
+            End Get
+        End Property
 
     End Class
 

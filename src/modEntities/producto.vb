@@ -1,8 +1,282 @@
+Imports MySql.Data.MySqlClient
+
 Namespace Global.modEntities
 
-    ''' <summary>A row of the table producto.</summary>
+    ''' <summary>A product of the catalogue (table producto): its codes, rubro, brand and price calculations.</summary>
     Public Class producto
         Inherits EntidadBase
+
+        Public Const CAMPOS As String = "p.id, p.cod_bar, p.descripcion, p.marca_id, p.rubro_id, p.proveedor_id, p.padre_producto_id, p.baja, p.es_producto_stk, p.control_lote, p.stock_minimo, p.stock_maximo"
+
+        Public Property id As Integer
+        Public Property cod_bar As String = ""
+        Public Property descripcion As String = ""
+        Public Property marca_id As Integer
+        Public Property rubro_id As Integer
+        Public Property proveedor_id As Integer
+        Public Property padre_producto_id As Integer
+        Public Property baja As Boolean
+        Public Property es_producto_stk As Boolean
+        Public Property control_lote As Boolean
+        Public Property stock_minimo As Decimal
+        Public Property stock_maximo As Decimal
+        Public Property listaPrecioId As Integer
+
+        Private _MarKa As marca
+        Public Property MarKa As marca
+            Get
+                Return Referencia(_MarKa, "marca", marca_id)
+            End Get
+            Set(value As marca)
+                _MarKa = value
+            End Set
+        End Property
+
+        Private _Rubro As rubro
+        Public Property Rubro As rubro
+            Get
+                Return Referencia(_Rubro, "rubro", rubro_id)
+            End Get
+            Set(value As rubro)
+                _Rubro = value
+            End Set
+        End Property
+
+        Private _Proveedor As proveedor
+        Public Property Proveedor As proveedor
+            Get
+                Return Referencia(_Proveedor, "proveedor", proveedor_id)
+            End Get
+            Set(value As proveedor)
+                _Proveedor = value
+            End Set
+        End Property
+
+        Private _PadreProducto As producto
+        Public Property PadreProducto As producto
+            Get
+                Return Referencia(_PadreProducto, "producto", padre_producto_id)
+            End Get
+            Set(value As producto)
+                _PadreProducto = value
+            End Set
+        End Property
+
+        Private _Receta As receta
+        ''' <summary>The product's recipe, Nothing when it has none.</summary>
+        Public Property Receta As receta
+            Get
+                If _Receta Is Nothing AndAlso id > 0 Then _Receta = ConsultarUno(Of receta)(ClsVariablesSesion.Instancia.getConn, "SELECT * FROM receta WHERE producto_id = @p0", id)
+                Return _Receta
+            End Get
+            Set(value As receta)
+                _Receta = value
+            End Set
+        End Property
+
+        Private _lstProductoCalculo As List(Of producto_calculo)
+        Public Property lstProductoCalculo As List(Of producto_calculo)
+            Get
+                Return Hijos(_lstProductoCalculo, "producto_calculo", "producto_id", ProductoId)
+            End Get
+            Set(value As List(Of producto_calculo))
+                _lstProductoCalculo = value
+            End Set
+        End Property
+
+        Private _lst_PropiedadProducto As List(Of propiedad_producto)
+        Public Property lst_PropiedadProducto As List(Of propiedad_producto)
+            Get
+                Return Hijos(_lst_PropiedadProducto, "propiedad_producto", "producto_id", ProductoId)
+            End Get
+            Set(value As List(Of propiedad_producto))
+                _lst_PropiedadProducto = value
+            End Set
+        End Property
+
+        Private _lst_Foto As List(Of foto)
+        Public Property lst_Foto As List(Of foto)
+            Get
+                Return Hijos(_lst_Foto, "foto", "producto_id", ProductoId)
+            End Get
+            Set(value As List(Of foto))
+                _lst_Foto = value
+            End Set
+        End Property
+
+        Private _lstProductoSucursal As List(Of producto_sucursal)
+        Public Property lstProductoSucursal As List(Of producto_sucursal)
+            Get
+                Return Hijos(_lstProductoSucursal, "producto_sucursal", "producto_id", ProductoId)
+            End Get
+            Set(value As List(Of producto_sucursal))
+                _lstProductoSucursal = value
+            End Set
+        End Property
+
+        Private _lst_Producto_cantidad As List(Of producto_cantidad)
+        Public Property lst_Producto_cantidad As List(Of producto_cantidad)
+            Get
+                Return Hijos(_lst_Producto_cantidad, "producto_cantidad", "producto_id", ProductoId)
+            End Get
+            Set(value As List(Of producto_cantidad))
+                _lst_Producto_cantidad = value
+            End Set
+        End Property
+
+        Private _lst_Promocion_linea As List(Of promocion_linea)
+        Public Property lst_Promocion_linea As List(Of promocion_linea)
+            Get
+                Return Hijos(_lst_Promocion_linea, "promocion_linea", "producto_id", ProductoId)
+            End Get
+            Set(value As List(Of promocion_linea))
+                _lst_Promocion_linea = value
+            End Set
+        End Property
+
+        ''' <summary>The id of the catalogue product: id here, producto_id in a stock unit.</summary>
+        Protected Overridable ReadOnly Property ProductoId As Integer
+            Get
+                Return id
+            End Get
+        End Property
+
+        Public ReadOnly Property v_Marca As String
+            Get
+                Return MarKa.descripcion
+            End Get
+        End Property
+
+        Public ReadOnly Property vCodDesc As String
+            Get
+                Return cod_bar & " - " & descripcion
+            End Get
+        End Property
+
+        Public ReadOnly Property vLstFotos As List(Of foto)
+            Get
+                Return lst_Foto
+            End Get
+        End Property
+
+        Public ReadOnly Property vNombreProveedorCatalogo As String
+            Get
+                Return CObj(Proveedor).ApeyNom
+            End Get
+        End Property
+
+        ''' <summary>The suppliers' bar codes of the product's calculations, joined by " / ".</summary>
+        Public ReadOnly Property vCodBarProveedores As String
+            Get
+                Return String.Join(" / ", lstProductoCalculo.Where(Function(c) Not String.IsNullOrWhiteSpace(c.cod_bar_proveedor)).Select(Function(c) c.cod_bar_proveedor).Distinct())
+            End Get
+        End Property
+
+        ''' <summary>Units in stock: the quantities of every deposit.</summary>
+        Public ReadOnly Property vCantidadStock As Decimal
+            Get
+                Return lst_Producto_cantidad.Sum(Function(c) c.cantidad)
+            End Get
+        End Property
+
+        Public ReadOnly Property vCostoBruto As Decimal
+            Get
+                Return Importe(lstProductoCalculo, "COSTO BRUTO")
+            End Get
+        End Property
+
+        Public ReadOnly Property vPrecioVta As Decimal
+            Get
+                Return ObtenerPrecioVta(lstProductoCalculo, False, 0, listaPrecioId)
+            End Get
+        End Property
+
+        Public Function get_vStockminimo(ByVal sucursal_id As Integer) As Decimal
+            Dim ps = lstProductoSucursal.Find(Function(x) x.sucursal_id = sucursal_id)
+            Return If(ps Is Nothing, stock_minimo, ps.stock_minimo)
+        End Function
+
+        Public Function get_vStockmaximo(ByVal sucursal_id As Integer) As Decimal
+            Dim ps = lstProductoSucursal.Find(Function(x) x.sucursal_id = sucursal_id)
+            Return If(ps Is Nothing, stock_maximo, ps.stock_maximo)
+        End Function
+
+        ''' <summary>The sum of the calculations of one type (COSTO BRUTO, IVA, OTRO, UTILIDAD, ...).</summary>
+        Public Shared Function Importe(ByVal lstCalculo As List(Of producto_calculo), ByVal Tipo As String) As Decimal
+            Return lstCalculo.Where(Function(c) String.Equals(c.Tipo_producto_calculo.tipo, Tipo, StringComparison.OrdinalIgnoreCase)).Sum(Function(c) c.importe)
+        End Function
+
+        ''' <summary>
+        ''' The sale price from the calculations: (costo bruto * (1 + iva / 100) + otro) * (1 + utilidad / 100),
+        ''' rounded to 2 places. With Mayorista the UTILIDAD MAYORISTA rows stand for the margin, with
+        ''' ListaPrecioId &gt; 0 only the calculations of that price list count when it has any.
+        ''' </summary>
+        Public Function ObtenerPrecioVta(ByVal lstCalculo As List(Of producto_calculo), ByVal Mayorista As Boolean, ByVal CategoriaClienteId As Integer, ByVal ListaPrecioId As Integer) As Decimal
+            If lstCalculo Is Nothing Then Return 0
+            If ListaPrecioId > 0 AndAlso lstCalculo.Exists(Function(c) c.lista_precio_id = ListaPrecioId) Then lstCalculo = lstCalculo.FindAll(Function(c) c.lista_precio_id = ListaPrecioId OrElse c.lista_precio_id = 0)
+            If CategoriaClienteId > 0 AndAlso lstCalculo.Exists(Function(c) c.cliente_categoria_id = CategoriaClienteId) Then lstCalculo = lstCalculo.FindAll(Function(c) c.cliente_categoria_id = CategoriaClienteId OrElse c.cliente_categoria_id = 0)
+            Dim Utilidad = Importe(lstCalculo, "UTILIDAD")
+            If Mayorista AndAlso lstCalculo.Exists(Function(c) c.Tipo_producto_calculo.tipo = "UTILIDAD MAYORISTA") Then Utilidad = Importe(lstCalculo, "UTILIDAD MAYORISTA")
+            Return Math.Round((Importe(lstCalculo, "COSTO BRUTO") * (1 + Importe(lstCalculo, "IVA") / 100) + Importe(lstCalculo, "OTRO")) * (1 + Utilidad / 100), 2)
+        End Function
+
+        Public Function ObtenerPrecioMayorista(ByVal lstCalculo As List(Of producto_calculo), ByVal ConIva As Boolean, ByVal ListaPrecioId As Integer) As Decimal
+            Return ObtenerPrecioVta(lstCalculo, True, 0, ListaPrecioId)
+        End Function
+
+        Public Function ObtenerPrecioVtaCliente(ByVal lstCalculo As List(Of producto_calculo), ByVal Cliente As cliente) As Decimal
+            Return ObtenerPrecioVta(lstCalculo, False, 0, If(Cliente Is Nothing, 0, CInt(CObj(Cliente).lista_precio_id)))
+        End Function
+
+        Public Function ObtenerPrecioVtaByCategoriaCliente(ByVal Categoria As cliente_categoria) As Decimal
+            Return ObtenerPrecioVta(lstProductoCalculo, False, If(Categoria Is Nothing, 0, CInt(CObj(Categoria).id)), 0)
+        End Function
+
+        Public Shared Function FillListByIds(ByVal Ids As List(Of Integer), ByRef _Conexion As MySqlConnection, Optional ByVal Trans As MySqlTransaction = Nothing) As List(Of producto)
+            Return Consultar(Of producto)(_Conexion, "SELECT * FROM producto WHERE id IN (@p0)", Ids)
+        End Function
+
+        ''' <summary>The products whose SQL condition Filtro holds (alias i), ordered by Orden when given.</summary>
+        Public Shared Function FillList(ByRef _Conexion As MySqlConnection, ByVal Filtro As String, ByVal Orden As String) As List(Of producto)
+            Return Consultar(Of producto)(_Conexion, "SELECT i.* FROM producto i WHERE " & If(Filtro = "", "1", Filtro) & If(Orden = "", "", " ORDER BY " & Orden))
+        End Function
+
+        ''' <summary>Products of the given rubros (none: all) among the given ids (none: all), active unless baja.</summary>
+        Public Shared Function FillListByFilter(ByRef _Conexion As MySqlConnection, ByVal lstRubroIds As List(Of Integer), ByVal lstProductoIds As List(Of Integer), ByVal cod_bar As String, ByVal descripcion As String, ByVal marca As String,
+                                                ByVal lstMarcaIds As List(Of Integer), ByVal proveedor_id As Integer, ByVal baja As Integer, ByVal soloStk As Boolean, ByVal orden As String, ByVal conFoto As Boolean, ByVal lstSucursalIds As List(Of Integer), ByVal padre_producto_id As Integer) As List(Of producto)
+            Dim Sql = "SELECT p.* FROM producto p WHERE p.baja = @p0"
+            If lstRubroIds IsNot Nothing AndAlso lstRubroIds.Any Then Sql &= " AND p.rubro_id IN (@p1)"
+            If lstProductoIds IsNot Nothing AndAlso lstProductoIds.Any Then Sql &= " AND p.id IN (@p2)"
+            If cod_bar <> "" Then Sql &= " AND p.cod_bar = @p3"
+            If descripcion <> "" Then Sql &= " AND p.descripcion LIKE CONCAT('%', @p4, '%')"
+            If lstMarcaIds IsNot Nothing AndAlso lstMarcaIds.Any Then Sql &= " AND p.marca_id IN (@p5)"
+            If proveedor_id > 0 Then Sql &= " AND p.proveedor_id = @p6"
+            If soloStk Then Sql &= " AND p.es_producto_stk"
+            If padre_producto_id > 0 Then Sql &= " AND p.padre_producto_id = @p7"
+            Return Consultar(Of producto)(_Conexion, Sql & " ORDER BY p.descripcion", If(baja <> 0, 1, 0), lstRubroIds, lstProductoIds, cod_bar, descripcion, lstMarcaIds, proveedor_id, padre_producto_id)
+        End Function
+
+        ''' <summary>
+        ''' Products by code, description, brand, supplier, rubro ids ("3,7"; "" all) and baja (0 active,
+        ''' else dropped); the other arguments are the screens' further options, passed neutral by every caller.
+        ''' </summary>
+        Public Shared Function FillListByFilter(ByRef _Conexion As MySqlConnection, Optional ByVal cod_bar As String = "", Optional ByVal descripcion As String = "", Optional ByVal marca As String = "", Optional ByVal proveedor_id As Integer = 0,
+                                                Optional ByVal cod_bar_proveedor As String = "", Optional ByVal lstMarcaIds As List(Of Integer) = Nothing, Optional ByVal rubroIds As String = "", Optional ByVal baja As Integer = 0,
+                                                Optional ByVal padre_producto_id As Integer = 0, Optional ByVal soloStk As Boolean = False, Optional ByVal sucursal_id As Integer = 0, Optional ByVal conFoto As Boolean = False, Optional ByVal sinFoto As Boolean = False,
+                                                Optional ByVal lstProductoIds As List(Of Integer) = Nothing, Optional ByVal fechaAltaDesde As Date = Nothing, Optional ByVal modificados As Boolean = False, Optional ByVal lstRubroIds As List(Of Integer) = Nothing,
+                                                Optional ByVal fechaModifDesde As Date = Nothing, Optional ByVal orden As String = "", Optional ByVal limite As Integer = 0, Optional ByVal texto As String = "", Optional ByVal conStock As Boolean = False,
+                                                Optional ByVal lstDepositoIds As List(Of Integer) = Nothing, Optional ByVal lstProveedorIds As List(Of Integer) = Nothing, Optional ByVal lista_precio_id As Integer = 0) As List(Of producto)
+            Dim Rubros = If(String.IsNullOrWhiteSpace(rubroIds), New List(Of Integer), rubroIds.Split(","c).Where(Function(r) r.Trim <> "").Select(Function(r) CInt(r)).ToList)
+            If lstRubroIds IsNot Nothing Then Rubros.AddRange(lstRubroIds)
+            Return FillListByFilter(_Conexion, Rubros, lstProductoIds, cod_bar, descripcion, marca, lstMarcaIds, proveedor_id, baja, soloStk, orden, conFoto, Nothing, padre_producto_id)
+        End Function
+
+        ''' <summary>Products with stock (units unsold in stock or quantities above 0) whose calculations are in one of the currencies.</summary>
+        Public Shared Function FillListConStock(ByRef _Conexion As MySqlConnection, ByVal lstMonedaIds As List(Of Integer), ByVal TipoCalculo As String, ByVal Filtro As String) As List(Of producto)
+            Return Consultar(Of producto)(_Conexion, "SELECT DISTINCT p.* FROM producto p JOIN producto_calculo pc ON pc.producto_id = p.id
+ WHERE pc.moneda_id IN (@p0) AND NOT p.baja AND (EXISTS (SELECT 1 FROM producto_cantidad c WHERE c.producto_id = p.id AND c.cantidad > 0)
+ OR EXISTS (SELECT 1 FROM producto_stk ps WHERE ps.producto_id = p.id AND NOT ps.vendido))", lstMonedaIds)
+        End Function
 
     End Class
 

@@ -1,8 +1,68 @@
 Namespace Global.modEntities
 
-    ''' <summary>A row of the table rubro.</summary>
+    ''' <summary>A product category (table rubro), in a tree through rubro_padre_id (0: root).</summary>
     Public Class rubro
         Inherits EntidadBase
+
+        Public Property id As Integer
+        Public Property descripcion As String = ""
+        Public Property rubro_padre_id As Integer
+        Public Property orden As Integer
+        Public Property cuenta_id As Integer
+        Public Property sucursal_id As Integer
+        Public Property baja As Boolean
+        Public Property DescripcionModif As String = ""
+
+        Private _Rubro_padre As rubro
+        Public Property Rubro_padre As rubro
+            Get
+                Return Referencia(_Rubro_padre, "rubro", rubro_padre_id)
+            End Get
+            Set(value As rubro)
+                _Rubro_padre = value
+            End Set
+        End Property
+
+        Private _Cuenta As cuenta
+        Public Property Cuenta As cuenta
+            Get
+                Return Referencia(_Cuenta, "cuenta", cuenta_id)
+            End Get
+            Set(value As cuenta)
+                _Cuenta = value
+            End Set
+        End Property
+
+        Public ReadOnly Property vDadaDeBaja As Boolean
+            Get
+                Return baja
+            End Get
+        End Property
+
+        ''' <summary>The order key of the rubro within the tree: the parents' orders first, as "0001.0003".</summary>
+        Public ReadOnly Property vOrden As String
+            Get
+                Dim Propio = orden.ToString("0000")
+                Return If(rubro_padre_id = 0, Propio, Rubro_padre.vOrden & "." & Propio)
+            End Get
+        End Property
+
+        ''' <summary>The path from the root, as "Hogar - Cocina".</summary>
+        Public ReadOnly Property v_NombreRubrosPadres As String
+            Get
+                Return If(rubro_padre_id = 0, descripcion, Rubro_padre.v_NombreRubrosPadres & " - " & descripcion)
+            End Get
+        End Property
+
+        Private _v_lst_Hijos As List(Of rubro)
+        Public Property v_lst_Hijos As List(Of rubro)
+            Get
+                Return Hijos(_v_lst_Hijos, "rubro", "rubro_padre_id", id)
+            End Get
+            Set(value As List(Of rubro))
+                _v_lst_Hijos = value
+            End Set
+        End Property
 
     End Class
 
