@@ -24,10 +24,17 @@ Namespace Global.modEntities
         ''' <summary>Every column of the row it was loaded from, by name (case-insensitive).</summary>
         Friend Valores As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
 
-        ''' <summary>The value of a column of the loaded row that has no property of its own (a joined column), or Nothing.</summary>
+        ''' <summary>
+        ''' A column of the loaded row that has no property of its own (a joined column), else the value
+        ''' under that key of the JSON object in the row's adicional column, else Nothing.
+        ''' </summary>
         Public Function getAdicional(ByVal Nombre As String) As Object
             Dim V As Object = Nothing
-            Return If(Valores.TryGetValue(Nombre, V), V, Nothing)
+            If Valores.TryGetValue(Nombre, V) Then Return V
+            Dim Json As Object = Nothing
+            If Not Valores.TryGetValue("adicional", Json) OrElse String.IsNullOrWhiteSpace(TryCast(Json, String)) Then Return Nothing
+            Dim Valor = Newtonsoft.Json.Linq.JObject.Parse(CStr(Json))(Nombre)
+            Return If(Valor Is Nothing, Nothing, Valor.ToString())
         End Function
 
         ''' <summary>The names of the loaded row's columns.</summary>
@@ -37,8 +44,13 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        ''' <summary>Copies the row's columns to the same-named members of O.</summary>
+        Public Shared Sub CargarFila(ByVal Fila As DataRow, ByVal O As Object)
+            Mapeo.Cargar(Fila, O)
+        End Sub
+
         ''' <summary>Maps the rows of Dt to new T added to Lista.</summary>
-        Protected Shared Sub CargarLista(Of T As New)(ByVal Dt As DataTable, ByVal Lista As List(Of T))
+        Public Shared Sub CargarLista(Of T As New)(ByVal Dt As DataTable, ByVal Lista As List(Of T))
             Lista.AddRange(Mapeo.Lista(Of T)(Dt))
         End Sub
 
@@ -99,6 +111,21 @@ Namespace Global.modEntities
         ''' <summary>The row of a table whose key column equals Id, or Nothing.</summary>
         Public Function PorId(Of T As New)(ByVal Conn As MySqlConnection, ByVal NombreTabla As String, ByVal Id As Integer, Optional ByVal Clave As String = "id") As T
             Return ConsultarUno(Of T)(Conn, "SELECT * FROM " & NombreTabla & " WHERE " & Clave & " = @p0", Id)
+        End Function
+
+        ''' <summary>
+        ''' A navigation property's value: the row of NombreTabla whose id is Id, read once on the session's
+        ''' connection into Campo; a new T when Id is 0 or the row is missing.
+        ''' </summary>
+        Public Function Referencia(Of T As New)(ByRef Campo As T, ByVal NombreTabla As String, ByVal Id As Integer) As T
+            If Campo Is Nothing Then Campo = If(If(Id > 0, PorId(Of T)(ClsVariablesSesion.Instancia.getConn, NombreTabla, Id), Nothing), New T)
+            Return Campo
+        End Function
+
+        ''' <summary>A child list's value: the rows of NombreTabla whose Columna equals Id, read once into Campo.</summary>
+        Public Function Hijos(Of T As New)(ByRef Campo As List(Of T), ByVal NombreTabla As String, ByVal Columna As String, ByVal Id As Integer) As List(Of T)
+            If Campo Is Nothing Then Campo = Consultar(Of T)(ClsVariablesSesion.Instancia.getConn, "SELECT * FROM " & NombreTabla & " WHERE " & Columna & " = @p0 ORDER BY id", Id)
+            Return Campo
         End Function
 
         ''' <summary>Maps every row of a table to a new T.</summary>
