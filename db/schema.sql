@@ -141,3 +141,34 @@ CREATE TABLE lista_precio (
   descripcion VARCHAR(255) NOT NULL DEFAULT '',
   lista_precio_depende_id INT NOT NULL DEFAULT 0
 );
+
+CREATE TABLE pedido (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nro VARCHAR(30) NOT NULL DEFAULT '',
+  cliente_sucursal_id INT NOT NULL DEFAULT 0,
+  sucursal_id INT NOT NULL DEFAULT 0,
+  usuario_id INT NOT NULL DEFAULT 0,
+  fechahora DATETIME NOT NULL,
+  observaciones TEXT NULL
+);
+
+CREATE TABLE pedido_linea (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  pedido_id INT NOT NULL,
+  factura_linea_id INT NOT NULL DEFAULT 0,
+  producto_stk_id INT NOT NULL DEFAULT 0,
+  cantidad DECIMAL(18,4) NOT NULL DEFAULT 0,
+  precio DECIMAL(18,4) NOT NULL DEFAULT 0,
+  bonificacion DECIMAL(18,4) NOT NULL DEFAULT 0,
+  KEY (pedido_id), KEY (factura_linea_id)
+);
+
+CREATE TABLE hoja_ruta (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nro VARCHAR(30) NOT NULL DEFAULT '',
+  chofer_id INT NOT NULL DEFAULT 0,
+  vehiculo_id INT NOT NULL DEFAULT 0,
+  fecha_despachada DATETIME NULL,
+  descarga_validada TINYINT(1) NOT NULL DEFAULT 0,
+  liquidada TINYINT(1) NOT NULL DEFAULT 0
+);
