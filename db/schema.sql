@@ -15,6 +15,8 @@ CREATE TABLE usuario_autorizado (
   autorizacion_id INT NOT NULL,
   usuario_id INT NOT NULL,
   KEY ix_usuario_autorizado (autorizacion_id, usuario_id)
+);
+
 -- ventas: sales and invoicing
 CREATE TABLE factura (
   id INT AUTO_INCREMENT PRIMARY KEY,
@@ -153,6 +155,8 @@ CREATE TABLE lista_precio (
   nombre VARCHAR(100) NOT NULL DEFAULT '',
   descripcion VARCHAR(255) NOT NULL DEFAULT '',
   lista_precio_depende_id INT NOT NULL DEFAULT 0
+);
+
 -- contab: accounting, cash and payments (issue 19).
 CREATE TABLE cuenta (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
