@@ -15,6 +15,8 @@ CREATE TABLE usuario_autorizado (
   autorizacion_id INT NOT NULL,
   usuario_id INT NOT NULL,
   KEY ix_usuario_autorizado (autorizacion_id, usuario_id)
+);
+
 -- ventas: sales and invoicing
 CREATE TABLE factura (
   id INT AUTO_INCREMENT PRIMARY KEY,
@@ -153,6 +155,8 @@ CREATE TABLE lista_precio (
   nombre VARCHAR(100) NOT NULL DEFAULT '',
   descripcion VARCHAR(255) NOT NULL DEFAULT '',
   lista_precio_depende_id INT NOT NULL DEFAULT 0
+);
+
 -- contab: accounting, cash and payments (issue 19).
 CREATE TABLE cuenta (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
@@ -591,3 +595,34 @@ CREATE TABLE IF NOT EXISTS material (id INT AUTO_INCREMENT PRIMARY KEY, descripc
 CREATE TABLE IF NOT EXISTS costo_material (id INT AUTO_INCREMENT PRIMARY KEY, producto_stk_id INT NOT NULL DEFAULT 0, material_id INT NOT NULL DEFAULT 0, cantidad DECIMAL(14,3) NOT NULL DEFAULT 0);
 CREATE TABLE IF NOT EXISTS grupo_dep (id INT AUTO_INCREMENT PRIMARY KEY, descripcion VARCHAR(100) NOT NULL DEFAULT '', sucursal_id INT NOT NULL DEFAULT 0);
 CREATE TABLE IF NOT EXISTS grupo_dep_deposito (id INT AUTO_INCREMENT PRIMARY KEY, grupo_dep_id INT NOT NULL DEFAULT 0, deposito_id INT NOT NULL DEFAULT 0, orden INT NOT NULL DEFAULT 0);
+
+CREATE TABLE pedido (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nro VARCHAR(30) NOT NULL DEFAULT '',
+  cliente_sucursal_id INT NOT NULL DEFAULT 0,
+  sucursal_id INT NOT NULL DEFAULT 0,
+  usuario_id INT NOT NULL DEFAULT 0,
+  fechahora DATETIME NOT NULL,
+  observaciones TEXT NULL
+);
+
+CREATE TABLE pedido_linea (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  pedido_id INT NOT NULL,
+  factura_linea_id INT NOT NULL DEFAULT 0,
+  producto_stk_id INT NOT NULL DEFAULT 0,
+  cantidad DECIMAL(18,4) NOT NULL DEFAULT 0,
+  precio DECIMAL(18,4) NOT NULL DEFAULT 0,
+  bonificacion DECIMAL(18,4) NOT NULL DEFAULT 0,
+  KEY (pedido_id), KEY (factura_linea_id)
+);
+
+CREATE TABLE hoja_ruta (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nro VARCHAR(30) NOT NULL DEFAULT '',
+  chofer_id INT NOT NULL DEFAULT 0,
+  vehiculo_id INT NOT NULL DEFAULT 0,
+  fecha_despachada DATETIME NULL,
+  descarga_validada TINYINT(1) NOT NULL DEFAULT 0,
+  liquidada TINYINT(1) NOT NULL DEFAULT 0
+);
