@@ -272,7 +272,7 @@ CREATE TABLE recibo (
   nro_recibo INT NOT NULL DEFAULT 0,
   tipo VARCHAR(10) NOT NULL DEFAULT '',
   proceso_id INT NOT NULL DEFAULT 0,
-  anulado INT NOT NULL DEFAULT 0,
+  anulado INT NULL,
   cliente_id INT NOT NULL DEFAULT 0,
   sucursal_id INT NOT NULL DEFAULT 0,
   pto_vta_id INT NOT NULL DEFAULT 0,
@@ -395,3 +395,6 @@ CREATE TABLE relacion (
   entidad_id_Destino INT NOT NULL,
   relacion VARCHAR(30) NOT NULL DEFAULT ''
 );
+-- An amount of a currency in pesos, as the ledger queries sum amounts of several currencies.
+CREATE FUNCTION spCotizar(p_moneda_id INT, p_importe DECIMAL(18,4)) RETURNS DECIMAL(18,4) READS SQL DATA
+  RETURN p_importe * COALESCE((SELECT cotizacion FROM moneda WHERE id = p_moneda_id), 1);
