@@ -427,7 +427,7 @@ CREATE TABLE recibo (
   nro_recibo INT NOT NULL DEFAULT 0,
   tipo VARCHAR(10) NOT NULL DEFAULT '',
   proceso_id INT NOT NULL DEFAULT 0,
-  anulado INT NOT NULL DEFAULT 0,
+  anulado INT NULL,
   cliente_id INT NOT NULL DEFAULT 0,
   sucursal_id INT NOT NULL DEFAULT 0,
   pto_vta_id INT NOT NULL DEFAULT 0,
@@ -626,3 +626,6 @@ CREATE TABLE hoja_ruta (
   descarga_validada TINYINT(1) NOT NULL DEFAULT 0,
   liquidada TINYINT(1) NOT NULL DEFAULT 0
 );
+-- An amount of a currency in pesos, as the ledger queries sum amounts of several currencies.
+CREATE FUNCTION spCotizar(p_moneda_id INT, p_importe DECIMAL(18,4)) RETURNS DECIMAL(18,4) READS SQL DATA
+  RETURN p_importe * COALESCE((SELECT cotizacion FROM moneda WHERE id = p_moneda_id), 1);
