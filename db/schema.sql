@@ -62,12 +62,6 @@ CREATE TABLE mail (
   email VARCHAR(150) NOT NULL DEFAULT '',
   KEY (entidad_id)
 );
-CREATE TABLE relacion (
-  id INT AUTO_INCREMENT PRIMARY KEY,
-  entidad_id_Origen INT NOT NULL,
-  entidad_id_Destino INT NOT NULL,
-  relacion VARCHAR(50) NOT NULL DEFAULT ''
-);
 CREATE TABLE cliente (
   entidad_id INT PRIMARY KEY,
   legajo VARCHAR(30) NOT NULL DEFAULT '',
