@@ -245,6 +245,8 @@ CREATE TABLE factura (
   id_web VARCHAR(50) NOT NULL DEFAULT '',
   json TEXT NULL,
   entrega_local TINYINT(1) NOT NULL DEFAULT 0,
+  condicion_iva_id INT NOT NULL DEFAULT 0,
+  tipo_comprobante_id INT NOT NULL DEFAULT 0,
   KEY (proceso_id), KEY (anulado), KEY (fecha), KEY (entidad_id)
 );
 
@@ -274,6 +276,8 @@ CREATE TABLE factura_linea (
   costo DECIMAL(18,4) NOT NULL DEFAULT 0,
   vencimiento DATE NULL,
   cambio TINYINT(1) NOT NULL DEFAULT 0,
+  cant_bultos DECIMAL(18,4) NOT NULL DEFAULT 0,
+  adicional TEXT NULL,
   KEY (factura_id)
 );
 
@@ -349,7 +353,8 @@ CREATE TABLE pto_vta (
   sucursal_id INT NOT NULL DEFAULT 0,
   nro INT NOT NULL DEFAULT 0,
   descripcion VARCHAR(100) NOT NULL DEFAULT '',
-  factura_electronica_tipo_id INT NOT NULL DEFAULT 0
+  factura_electronica_tipo_id INT NOT NULL DEFAULT 0,
+  producto_comision_id INT NOT NULL DEFAULT 0
 );
 
 CREATE TABLE lista_precio (
@@ -357,6 +362,88 @@ CREATE TABLE lista_precio (
   nombre VARCHAR(100) NOT NULL DEFAULT '',
   descripcion VARCHAR(255) NOT NULL DEFAULT '',
   lista_precio_depende_id INT NOT NULL DEFAULT 0
+);
+
+CREATE TABLE tipo_comprobante (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  descripcion VARCHAR(60) NOT NULL DEFAULT '',
+  letra VARCHAR(5) NOT NULL DEFAULT ''
+);
+
+CREATE TABLE condicion_iva (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  descripcion VARCHAR(100) NOT NULL DEFAULT '',
+  afip_id INT NOT NULL DEFAULT 0
+);
+
+CREATE TABLE afip_tablas (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  codigo VARCHAR(20) NOT NULL DEFAULT '',
+  descripcion VARCHAR(255) NOT NULL DEFAULT '',
+  adicional TEXT NULL
+);
+
+CREATE TABLE servicio (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  descripcion VARCHAR(255) NOT NULL DEFAULT '',
+  tipo VARCHAR(255) NOT NULL DEFAULT '',
+  cuenta_id INT NOT NULL DEFAULT 0,
+  cuenta_items_id INT NOT NULL DEFAULT 0
+);
+
+CREATE TABLE factura_servicio (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  factura_id INT NOT NULL DEFAULT 0,
+  servicio_id INT NOT NULL DEFAULT 0,
+  condicion_iva_id INT NOT NULL DEFAULT 0,
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0,
+  KEY (factura_id)
+);
+
+CREATE TABLE comision (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  descripcion VARCHAR(100) NOT NULL DEFAULT '',
+  porcentaje DECIMAL(8,2) NOT NULL DEFAULT 0,
+  fijo DECIMAL(18,4) NOT NULL DEFAULT 0
+);
+
+CREATE TABLE comision_rubro (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  comision_id INT NOT NULL DEFAULT 0,
+  rubro_id INT NOT NULL DEFAULT 0,
+  KEY (comision_id)
+);
+
+CREATE TABLE comision_servicio (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  comision_id INT NOT NULL DEFAULT 0,
+  servicio_id INT NOT NULL DEFAULT 0,
+  KEY (comision_id)
+);
+
+CREATE TABLE comision_lista_precio (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  comision_id INT NOT NULL DEFAULT 0,
+  lista_precio_id INT NOT NULL DEFAULT 0,
+  KEY (comision_id)
+);
+
+CREATE TABLE usuario_comision (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  usuario_id INT NOT NULL DEFAULT 0,
+  comision_id INT NOT NULL DEFAULT 0,
+  KEY (usuario_id)
+);
+
+CREATE TABLE comision_devengada (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  comision_id INT NOT NULL DEFAULT 0,
+  factura_id INT NOT NULL DEFAULT 0,
+  usuario_id INT NOT NULL DEFAULT 0,
+  proceso_id INT NOT NULL DEFAULT 0,
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0,
+  total_calculo DECIMAL(18,4) NOT NULL DEFAULT 0,
+  KEY (factura_id)
 );
 
 -- contab: accounting, cash and payments (issue 19).

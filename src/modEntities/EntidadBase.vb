@@ -118,6 +118,11 @@ Namespace Global.modEntities
             Return ConsultarUno(Of T)(Conn, "SELECT * FROM " & NombreTabla & " WHERE " & Clave & " = @p0", Id)
         End Function
 
+        ''' <summary>Every row of a table, by id, on the session's connection.</summary>
+        Public Function Todos(Of T As New)(ByVal NombreTabla As String) As List(Of T)
+            Return Consultar(Of T)(ClsVariablesSesion.Instancia.getConn, "SELECT * FROM " & NombreTabla & " ORDER BY id")
+        End Function
+
         ''' <summary>
         ''' A navigation property's value: the row of NombreTabla whose id is Id, read once on the session's
         ''' connection into Campo; a new T when Id is 0 or the row is missing.

@@ -1,8 +1,13 @@
 Namespace Global.modEntities
 
-    ''' <summary>A row of the table afip_tablas.</summary>
+    ''' <summary>A code of the AFIP tables (table afip_tablas); the adicional JSON names its TABLA.</summary>
     Public Class afip_tablas
         Inherits EntidadBase
+
+        Public Property id As Integer
+        Public Property codigo As String = ""
+        Public Property descripcion As String = ""
+        Public Property adicional As String = ""
 
     End Class
 

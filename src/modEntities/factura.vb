@@ -200,6 +200,175 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        Public Property condicion_iva_id As Integer
+        Public Property tipo_comprobante_id As Integer
+
+        ''' <summary>The process that made the invoice (proceso_id).</summary>
+        Public ReadOnly Property proceso_facturacion As Integer
+            Get
+                Return proceso_id
+            End Get
+        End Property
+
+        Public ReadOnly Property punto_venta_id As Integer
+            Get
+                Return pto_vta_id
+            End Get
+        End Property
+
+        Private _punto_venta As punto_venta
+        ''' <summary>Its point of sale (pto_vta_id); as text, its number.</summary>
+        Public ReadOnly Property punto_venta As punto_venta
+            Get
+                Return Referencia(_punto_venta, "pto_vta", pto_vta_id)
+            End Get
+        End Property
+
+        Private _tipo_comprobante As tipo_comprobante
+        Public ReadOnly Property tipo_comprobante As tipo_comprobante
+            Get
+                Return Referencia(_tipo_comprobante, "tipo_comprobante", tipo_comprobante_id)
+            End Get
+        End Property
+
+        Private _v_condicion_iva As condicion_iva
+        Public ReadOnly Property v_condicion_iva As condicion_iva
+            Get
+                Return Referencia(_v_condicion_iva, "condicion_iva", condicion_iva_id)
+            End Get
+        End Property
+
+        ''' <summary>The seller: the user who made it.</summary>
+        Public ReadOnly Property v_Vendedor As usuario
+            Get
+                Return Usuario
+            End Get
+        End Property
+
+        Public ReadOnly Property lstFacturaLinea As List(Of factura_linea)
+            Get
+                Return lst_FacturaLinea
+            End Get
+        End Property
+
+        Private _lstLibroDiario As List(Of libro_diario)
+        ''' <summary>The journal entries of its process.</summary>
+        Public ReadOnly Property lstLibroDiario As List(Of libro_diario)
+            Get
+                If _lstLibroDiario Is Nothing Then _lstLibroDiario = libro_diario.FillListByProcesoIds(New List(Of Integer) From {proceso_id}, ClsVariablesSesion.Instancia.getConn)
+                Return _lstLibroDiario
+            End Get
+        End Property
+
+        ''' <summary>The date its commission counts from: its own date.</summary>
+        Public ReadOnly Property fecha_comision As Date
+            Get
+                Return fecha
+            End Get
+        End Property
+
+        Private _v_ViaPago As forma_pago
+        ''' <summary>The payment method of its first payment.</summary>
+        Public ReadOnly Property v_ViaPago As forma_pago
+            Get
+                If _v_ViaPago Is Nothing Then _v_ViaPago = If(ConsultarUno(Of forma_pago)(ClsVariablesSesion.Instancia.getConn, "SELECT fp.* FROM pago p JOIN forma_pago fp ON fp.id = p.forma_pago_id WHERE p.factura_id = @p0 ORDER BY p.id LIMIT 1", id), New forma_pago)
+                Return _v_ViaPago
+            End Get
+        End Property
+
+        Public ReadOnly Property letra As String
+            Get
+                Return tipo
+            End Get
+        End Property
+
+        ''' <summary>The document's number: nro_factura after its point of sale ("0001-00000012" gives "00000012").</summary>
+        Public ReadOnly Property nro_cbte As String
+            Get
+                Return nro_factura.Substring(nro_factura.LastIndexOf("-"c) + 1)
+            End Get
+        End Property
+
+        Public ReadOnly Property numero As String
+            Get
+                Return nro_cbte
+            End Get
+        End Property
+
+        Private _NotaCredito As factura
+        ''' <summary>The credit note that cancels it (notacredito_id); Nothing when none.</summary>
+        Private ReadOnly Property NotaCredito As factura
+            Get
+                Return Relacion(_NotaCredito, "factura", notacredito_id)
+            End Get
+        End Property
+
+        ''' <summary>The point of sale of its credit note, "" when none.</summary>
+        Public ReadOnly Property lst_punto_venta As String
+            Get
+                Return If(NotaCredito Is Nothing, "", NotaCredito.punto_venta.v_punto_venta)
+            End Get
+        End Property
+
+        ''' <summary>The number of its credit note, "" when none.</summary>
+        Public ReadOnly Property lst_nro_cbte As String
+            Get
+                Return If(NotaCredito Is Nothing, "", NotaCredito.nro_cbte)
+            End Get
+        End Property
+
+        Public ReadOnly Property fecha_factura As Date
+            Get
+                Return fecha
+            End Get
+        End Property
+
+        ''' <summary>The delivery state of its route sheet entries (else its credit note's): the first that is not NO ENTREGADO, else the first; "" when none.</summary>
+        Public ReadOnly Property estadoDesde_Hasta As String
+            Get
+                Dim Lst = If(lstHojaRutaComprobante.Any, lstHojaRutaComprobante, lstHojaRutaComprobanteNC)
+                Dim H = If(Lst.Find(Function(x) x.estado <> "NO ENTREGADO"), Lst.FirstOrDefault())
+                Return If(H Is Nothing, "", H.estado)
+            End Get
+        End Property
+
+        ''' <summary>BAJA when its client's entity is dropped, else ACTIVO.</summary>
+        Public ReadOnly Property estado_cliente As String
+            Get
+                Return If(Entidad IsNot Nothing AndAlso Entidad.baja, "BAJA", "ACTIVO")
+            End Get
+        End Property
+
+        Public ReadOnly Property RazonSocial As String
+            Get
+                Return If(Entidad Is Nothing, "", Entidad.ApeyNom)
+            End Get
+        End Property
+
+        Public ReadOnly Property NomYAp As String
+            Get
+                Return If(Entidad Is Nothing, "", Entidad.AyN)
+            End Get
+        End Property
+
+        Public ReadOnly Property total As Decimal
+            Get
+                Return v_TotalFactura
+            End Get
+        End Property
+
+        ''' <summary>The numbers of the receipts that pay it, comma-separated.</summary>
+        Public ReadOnly Property recibos As String
+            Get
+                Return If(Escalar(ClsVariablesSesion.Instancia.getConn, "SELECT GROUP_CONCAT(nro_recibo ORDER BY id SEPARATOR ', ') FROM recibo WHERE id IN (SELECT recibo_id FROM recibo_linea WHERE factura_id = @p0)", id), "").ToString()
+            End Get
+        End Property
+
+        ''' <summary>The invoices that Condicion accepts.</summary>
+        Public Shared Function GetWhere(ByVal Condicion As Func(Of factura, Boolean)) As List(Of factura)
+            Return Todos(Of factura)("factura").Where(Condicion).ToList()
+        End Function
+
         Public Function Clone() As factura
             Return DirectCast(MemberwiseClone(), factura)
         End Function

@@ -10,7 +10,7 @@ Namespace Global.modEntities
     Public Class factura_linea
         Inherits EntidadBase
 
-        Public Const CAMPOS As String = "fl.id, fl.factura_id, fl.producto_stk_id, fl.producto_id, fl.servicio_id, fl.gasto_tipo_id, fl.trabajo_precio_id, fl.promocion_linea_id, fl.orden_id, fl.contrato_id, fl.deposito_id, fl.sucursal_id, fl.entidad_id, fl.moneda_id, fl.descripcion, fl.cod_bar, fl.cantidad, fl.precio, fl.bonificacion, fl.iva, fl.suntuario, fl.interes, fl.costo, fl.vencimiento, fl.cambio"
+        Public Const CAMPOS As String = "fl.id, fl.factura_id, fl.producto_stk_id, fl.producto_id, fl.servicio_id, fl.gasto_tipo_id, fl.trabajo_precio_id, fl.promocion_linea_id, fl.orden_id, fl.contrato_id, fl.deposito_id, fl.sucursal_id, fl.entidad_id, fl.moneda_id, fl.descripcion, fl.cod_bar, fl.cantidad, fl.precio, fl.bonificacion, fl.iva, fl.suntuario, fl.interes, fl.costo, fl.vencimiento, fl.cambio, fl.cant_bultos, fl.adicional"
 
         Public Const vNombreAdicPromocionFactura As String = "promocion_factura_"
 
@@ -284,6 +284,127 @@ Namespace Global.modEntities
                     Promo += CDec(If(getAdicional(Nombre), 0D))
                 Next
                 Return v_Subtotal - Promo
+            End Get
+        End Property
+
+        Public Property cant_bultos As Decimal
+        ''' <summary>The line's additional data, a JSON object (tipo_iva, orden, ...).</summary>
+        Public Property adicional As String = ""
+
+        Public ReadOnly Property total As Decimal
+            Get
+                Return v_Subtotal
+            End Get
+        End Property
+
+        ''' <summary>The subtotal without IVA and suntuario.</summary>
+        Public ReadOnly Property vSubtotalSinIva As Decimal
+            Get
+                Return v_Subtotal / FactorImpuestos
+            End Get
+        End Property
+
+        ''' <summary>The taxable base of the IVA book: the subtotal without taxes.</summary>
+        Public ReadOnly Property v_SubtotalBruto As Decimal
+            Get
+                Return vSubtotalSinIva
+            End Get
+        End Property
+
+        ''' <summary>The IVA in the interest.</summary>
+        Public ReadOnly Property vMontoIvaInteresPeso As Decimal
+            Get
+                Return interes / FactorImpuestos * iva / 100
+            End Get
+        End Property
+
+        Public ReadOnly Property TotIvaBonif As Decimal
+            Get
+                Return v_iva_bonificacion
+            End Get
+        End Property
+
+        Public ReadOnly Property TotIvaInteres As Decimal
+            Get
+                Return vMontoIvaInteresPeso
+            End Get
+        End Property
+
+        ''' <summary>The line's IVA: of the gross amount, less the discount's, plus the interest's.</summary>
+        Public ReadOnly Property TotIvaPeso As Decimal
+            Get
+                Return v_montoIvaPeso - v_iva_bonificacion + vMontoIvaInteresPeso
+            End Get
+        End Property
+
+        ''' <summary>G (taxed), E (exempt) or N (not taxed): the adicional tipo_iva, else G with IVA and E without.</summary>
+        Public ReadOnly Property vTipoIvaAdic As String
+            Get
+                Dim V = getAdicional("tipo_iva")
+                Return If(V Is Nothing, If(iva > 0, "G", "E"), V.ToString())
+            End Get
+        End Property
+
+        ''' <summary>The place of the line on the printed document (adicional orden; 0 when unset).</summary>
+        Public ReadOnly Property vOrdenAdic As Integer
+            Get
+                Dim V = getAdicional("orden")
+                Return If(V Is Nothing, 0, CInt(V))
+            End Get
+        End Property
+
+        Public ReadOnly Property vDescripcionConfigurada As String
+            Get
+                Return descripcion
+            End Get
+        End Property
+
+        Public ReadOnly Property vGastoTipo As String
+            Get
+                Return If(Escalar(ClsVariablesSesion.Instancia.getConn, "SELECT descripcion FROM gasto_tipo WHERE id = @p0", gasto_tipo_id), "").ToString()
+            End Get
+        End Property
+
+        Public ReadOnly Property vServicio As String
+            Get
+                Return If(Servicio Is Nothing, "", Servicio.descripcion)
+            End Get
+        End Property
+
+        ''' <summary>The expense type's description, else the service's.</summary>
+        Public ReadOnly Property vGastoOServicio As String
+            Get
+                Return If(gasto_tipo_id > 0, vGastoTipo, vServicio)
+            End Get
+        End Property
+
+        ''' <summary>The name of the line's entity (its cost centre).</summary>
+        Public ReadOnly Property vEntidad As String
+            Get
+                Return If(Entidad Is Nothing, "", Entidad.ApeyNom)
+            End Get
+        End Property
+
+        Private _CredDeb As cred_deb
+        ''' <summary>The credit or debit link whose note line is this one (cred_deb_linea_id).</summary>
+        Public ReadOnly Property CredDeb As cred_deb
+            Get
+                If _CredDeb Is Nothing Then _CredDeb = If(ConsultarUno(Of cred_deb)(ClsVariablesSesion.Instancia.getConn, "SELECT * FROM cred_deb WHERE cred_deb_linea_id = @p0 ORDER BY id", id), New cred_deb)
+                Return _CredDeb
+            End Get
+        End Property
+
+        ''' <summary>The quantity not yet received or delivered on remito lines.</summary>
+        Public ReadOnly Property v_CantidadPendienteRemitoLinea As Decimal
+            Get
+                Return cantidad - CDec(If(Escalar(ClsVariablesSesion.Instancia.getConn, "SELECT SUM(cantidad) FROM remito_linea WHERE factura_linea_id = @p0", id), 0D))
+            End Get
+        End Property
+
+        ''' <summary>The subtotal of the pending quantity.</summary>
+        Public ReadOnly Property v_SubtotalParcial As Decimal
+            Get
+                Return Math.Round(v_CantidadPendienteRemitoLinea * v_PrecioBonificado, 2)
             End Get
         End Property
 

@@ -45,6 +45,13 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        ''' <summary>Its title on the listings: its name.</summary>
+        Public ReadOnly Property v_titulo As String
+            Get
+                Return nombre
+            End Get
+        End Property
+
         Public Function Clone() As forma_pago
             Return DirectCast(MemberwiseClone(), forma_pago)
         End Function
