@@ -42,7 +42,7 @@ Namespace Global.modEntities
         Public Property lst_FacturaLinea As List(Of factura_linea)
             Get
                 If _lst_FacturaLinea Is Nothing Then
-                    _lst_FacturaLinea = factura_linea.FillListByFacturaIDS(New List(Of Integer) From {id}, ClsVariablesSesion.Instancia.getConn)
+                    _lst_FacturaLinea = modEntities.factura_linea.FillListByFacturaIDS(New List(Of Integer) From {id}, ClsVariablesSesion.Instancia.getConn)
                     _lst_FacturaLinea.ForEach(Sub(x) x.Factura = Me)
                 End If
                 Return _lst_FacturaLinea
@@ -367,6 +367,90 @@ Namespace Global.modEntities
         ''' <summary>The invoices that Condicion accepts.</summary>
         Public Shared Function GetWhere(ByVal Condicion As Func(Of factura, Boolean)) As List(Of factura)
             Return Todos(Of factura)("factura").Where(Condicion).ToList()
+        End Function
+
+        Public Property proveedor_id As Integer
+
+        Public ReadOnly Property factura_linea As List(Of factura_linea)
+            Get
+                Return lst_FacturaLinea
+            End Get
+        End Property
+
+        Public ReadOnly Property Cliente_Sucursal As cliente_sucursal
+            Get
+                Return ClienteSucursal
+            End Get
+        End Property
+
+        ''' <summary>The kind and letter of the document (FC A).</summary>
+        Public ReadOnly Property v_Prefijo As String
+            Get
+                Return vAbreviacionTipoFac & " " & tipo
+            End Get
+        End Property
+
+        ''' <summary>Its name on the listings (FC A 0001-00000012).</summary>
+        Public ReadOnly Property nombre As String
+            Get
+                Return v_PrefijoTipoNro
+            End Get
+        End Property
+
+        Public ReadOnly Property emision As Date
+            Get
+                Return fecha
+            End Get
+        End Property
+
+        ''' <summary>The journal entries of its process that belong to its entity.</summary>
+        Public ReadOnly Property v_LstLibroDiarioComprobanteEntidad As List(Of libro_diario)
+            Get
+                Return lstLibroDiario.FindAll(Function(x) x.entidad_id = entidad_id)
+            End Get
+        End Property
+
+        Private _ProveedorOrdenBeneficio As proveedor
+        ''' <summary>The supplier that gives the benefit of a benefit order (proveedor_id), with its entidad's columns.</summary>
+        Public ReadOnly Property ProveedorOrdenBeneficio As proveedor
+            Get
+                If _ProveedorOrdenBeneficio Is Nothing Then _ProveedorOrdenBeneficio = If(ConsultarUno(Of proveedor)(ClsVariablesSesion.Instancia.getConn, "SELECT e.*, p.* FROM proveedor p JOIN entidad e ON e.id = p.entidad_id WHERE p.id = @p0", proveedor_id), New proveedor)
+                Return _ProveedorOrdenBeneficio
+            End Get
+        End Property
+
+        Private _nplstGarantesContratoCtaCte As List(Of entidad)
+        ''' <summary>The guarantors of its client: the entities related to it as GARANTE.</summary>
+        Public Property nplstGarantesContratoCtaCte As List(Of entidad)
+            Get
+                If _nplstGarantesContratoCtaCte Is Nothing Then _nplstGarantesContratoCtaCte = Garantes(entidad_id)
+                Return _nplstGarantesContratoCtaCte
+            End Get
+            Set(value As List(Of entidad))
+                _nplstGarantesContratoCtaCte = value
+            End Set
+        End Property
+
+        ''' <summary>
+        ''' The printable lines: in vOrdenAdic order, the lines of the same product, service, expense type,
+        ''' description, code, price and IVA merged, with their quantities, discounts, interest, subtotals
+        ''' and packages summed.
+        ''' </summary>
+        ''' <summary>The entities related to the client as its GARANTE.</summary>
+        Friend Shared Function Garantes(ByVal entidad_id As Integer) As List(Of entidad)
+            Return Consultar(Of entidad)(ClsVariablesSesion.Instancia.getConn, "SELECT e.* FROM relacion r JOIN entidad e ON e.id = r.entidad_id_Destino WHERE r.entidad_id_Origen = @p0 AND r.relacion = 'GARANTE' ORDER BY r.id", entidad_id)
+        End Function
+
+        Public Function getSourceLineas() As IList
+            Return (From x In lst_FacturaLinea.OrderBy(Function(l) l.vOrdenAdic)
+                    Group By x.producto_stk_id, x.producto_id, x.servicio_id, x.gasto_tipo_id, x.descripcion, x.cod_bar, x.precio, x.iva Into Group
+                    Let cantidad = Group.Sum(Function(l) l.cantidad), bonificacion = Group.Sum(Function(l) l.bonificacion)
+                    Select New With {.factura_linea_id = Group.First.id, .factura_id = id, producto_stk_id, producto_id, servicio_id, gasto_tipo_id,
+                                     descripcion, .vDescLinea = descripcion, cod_bar, precio, iva, cantidad, .cant = cantidad.ToString("G29"), bonificacion,
+                                     .interes = Group.Sum(Function(l) l.interes), .v_Subtotal = Group.Sum(Function(l) l.v_Subtotal),
+                                     .vCantBultos = Group.Sum(Function(l) l.cant_bultos),
+                                     .vAdicPorcPromocion = If(cantidad * precio = 0, 0D, Math.Round(bonificacion * 100 / (cantidad * precio), 2)),
+                                     Group.First.vUnidad, Group.First.vGastoTipo}).ToList()
         End Function
 
         Public Function Clone() As factura
@@ -797,7 +881,7 @@ Namespace Global.modEntities
 
         ''' <summary>Links the invoices with their lines (loaded when lstLineas is Nothing and cargarLineas) and returns the invoices.</summary>
         Public Shared Function CargarRelaciones(ByVal lstFacturas As List(Of factura), Optional ByRef lstLineas As List(Of factura_linea) = Nothing, Optional ByVal cargarLineas As Boolean = True) As List(Of factura)
-            If lstLineas Is Nothing AndAlso cargarLineas Then lstLineas = factura_linea.FillListByFacturaIDS(lstFacturas.Select(Function(f) f.id).Distinct.ToList, ClsVariablesSesion.Instancia.getConn)
+            If lstLineas Is Nothing AndAlso cargarLineas Then lstLineas = modEntities.factura_linea.FillListByFacturaIDS(lstFacturas.Select(Function(f) f.id).Distinct.ToList, ClsVariablesSesion.Instancia.getConn)
             If lstLineas IsNot Nothing Then
                 For Each f In lstFacturas
                     Dim fc = f

@@ -291,6 +291,13 @@ Namespace Global.modEntities
         ''' <summary>The line's additional data, a JSON object (tipo_iva, orden, ...).</summary>
         Public Property adicional As String = ""
 
+        ''' <summary>The unit the line was sold in (adicional unidad); "" when unset.</summary>
+        Public ReadOnly Property vUnidad As String
+            Get
+                Return If(getAdicional("unidad"), "").ToString()
+            End Get
+        End Property
+
         Public ReadOnly Property total As Decimal
             Get
                 Return v_Subtotal
