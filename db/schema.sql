@@ -446,6 +446,51 @@ CREATE TABLE comision_devengada (
   KEY (factura_id)
 );
 
+CREATE TABLE prefactura (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nro_prefactura VARCHAR(30) NOT NULL DEFAULT '',
+  tipo_factura VARCHAR(30) NOT NULL DEFAULT '',
+  entidad_id INT NOT NULL DEFAULT 0,
+  usuario_id INT NOT NULL DEFAULT 0,
+  sucursal_id INT NOT NULL DEFAULT 0,
+  pto_vta_id INT NOT NULL DEFAULT 0,
+  cliente_sucursal_id INT NOT NULL DEFAULT 0,
+  lista_precio_id INT NOT NULL DEFAULT 0,
+  comunicacion_linea_id INT NOT NULL DEFAULT 0,
+  anulado INT NOT NULL DEFAULT 0,
+  conciliado TINYINT(1) NOT NULL DEFAULT 0,
+  `real` TINYINT(1) NOT NULL DEFAULT 1,
+  fecha DATETIME NOT NULL,
+  KEY (fecha)
+);
+
+CREATE TABLE prefactura_linea (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  prefactura_id INT NOT NULL,
+  producto_id INT NOT NULL DEFAULT 0,
+  producto_stk_id INT NOT NULL DEFAULT 0,
+  servicio_id INT NOT NULL DEFAULT 0,
+  deposito_id INT NOT NULL DEFAULT 0,
+  descripcion VARCHAR(255) NOT NULL DEFAULT '',
+  cod_bar VARCHAR(50) NOT NULL DEFAULT '',
+  cantidad DECIMAL(18,4) NOT NULL DEFAULT 0,
+  precio DECIMAL(18,4) NOT NULL DEFAULT 0,
+  bonificacion DECIMAL(18,4) NOT NULL DEFAULT 0,
+  iva DECIMAL(8,2) NOT NULL DEFAULT 0,
+  KEY (prefactura_id)
+);
+
+CREATE TABLE prefactura_pago (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  prefactura_id INT NOT NULL,
+  forma_pago_id INT NOT NULL DEFAULT 0,
+  moneda_id INT NOT NULL DEFAULT 1,
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0,
+  recargo DECIMAL(18,4) NOT NULL DEFAULT 0,
+  cuotas INT NOT NULL DEFAULT 0,
+  KEY (prefactura_id)
+);
+
 -- contab: accounting, cash and payments (issue 19).
 CREATE TABLE cuenta (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
