@@ -491,6 +491,79 @@ CREATE TABLE prefactura_pago (
   KEY (prefactura_id)
 );
 
+CREATE TABLE regla_aplica (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nombre VARCHAR(100) NOT NULL DEFAULT '',
+  descripcion VARCHAR(255) NOT NULL DEFAULT '',
+  baja TINYINT(1) NOT NULL DEFAULT 0
+);
+
+CREATE TABLE regla (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  regla_aplica_id INT NOT NULL DEFAULT 0,
+  nombre VARCHAR(100) NOT NULL DEFAULT '',
+  color VARCHAR(30) NOT NULL DEFAULT ''
+);
+
+CREATE TABLE regla_campo (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  regla_aplica_id INT NOT NULL DEFAULT 0,
+  nombre VARCHAR(100) NOT NULL DEFAULT '',
+  tipo VARCHAR(20) NOT NULL DEFAULT '',
+  descripcion VARCHAR(255) NOT NULL DEFAULT ''
+);
+
+CREATE TABLE regla_condicion (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  regla_id INT NOT NULL DEFAULT 0,
+  regla_campo_id INT NOT NULL DEFAULT 0,
+  operador VARCHAR(20) NOT NULL DEFAULT '',
+  valor VARCHAR(255) NOT NULL DEFAULT ''
+);
+
+CREATE TABLE formulario_configuracion (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nombre_form VARCHAR(100) NOT NULL DEFAULT '',
+  configuracion TEXT NULL
+);
+
+CREATE TABLE promocion (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  empresa_id INT NOT NULL DEFAULT 0,
+  descripcion VARCHAR(255) NOT NULL DEFAULT '',
+  aplicable VARCHAR(60) NOT NULL DEFAULT '',
+  bonificacion TINYINT(1) NOT NULL DEFAULT 1,
+  cuenta_id INT NOT NULL DEFAULT 0,
+  cuenta_recargo_id INT NOT NULL DEFAULT 0,
+  fecha_inicio DATE NULL,
+  fecha_fin DATE NULL
+);
+
+CREATE TABLE promocion_linea (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  promocion_id INT NOT NULL DEFAULT 0,
+  producto_id INT NOT NULL DEFAULT 0,
+  descripcion VARCHAR(255) NOT NULL DEFAULT '',
+  tipo VARCHAR(20) NOT NULL DEFAULT '',
+  descuento DECIMAL(18,4) NOT NULL DEFAULT 0,
+  KEY (producto_id)
+);
+
+CREATE TABLE salutacion (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  descripcion VARCHAR(100) NOT NULL DEFAULT '',
+  tipo VARCHAR(30) NOT NULL DEFAULT '',
+  texto TEXT NULL
+);
+
+CREATE TABLE salutacion_linea (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  salutacion_id INT NOT NULL DEFAULT 0,
+  cliente_id INT NOT NULL DEFAULT 0,
+  numero INT NOT NULL DEFAULT 0,
+  fecha_salutacion DATE NULL
+);
+
 -- contab: accounting, cash and payments (issue 19).
 CREATE TABLE cuenta (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,

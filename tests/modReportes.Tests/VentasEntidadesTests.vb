@@ -57,4 +57,36 @@ Public Class VentasEntidadesTests
         Limpiar()
     End Sub
 
+    ' A pre-invoice counts from the first day's start to the last day's end; the branch, the voided
+    ' ones and the conciliated filter narrow it.
+    <Fact>
+    Public Sub PrefacturaFillListByParametersFiltraFechasSucursalAnuladasYConciliado()
+        Mapeo.Ejecutar(Conn, "DELETE FROM prefactura WHERE entidad_id = @p0", Entidad)
+        Dim Nueva = Function(fecha As Date, sucursal As Integer, anulado As Integer, conciliado As Boolean) CInt(Mapeo.Ejecutar(Conn,
+            "INSERT INTO prefactura (entidad_id, sucursal_id, fecha, anulado, conciliado, nro_prefactura) VALUES (@p0, @p1, @p2, @p3, @p4, '0001-00000001')", Entidad, sucursal, fecha, anulado, conciliado))
+        Dim Primera = Nueva(#2024-03-01 00:00:00#, 7, 0, False)
+        Dim Ultima = Nueva(#2024-03-31 23:30:00#, 7, 0, True)
+        Nueva(#2024-04-01 00:00:00#, 7, 0, True)
+        Nueva(#2024-03-15 10:00:00#, 8, 0, True)
+        Nueva(#2024-03-16 10:00:00#, 7, 55, True)
+
+        Dim Todas = prefactura.FillListByParameters(Conn, #2024-03-01#, #2024-03-31#, 7).FindAll(Function(p) p.entidad_id = Entidad)
+        Assert.Equal({Primera, Ultima}, Todas.Select(Function(p) p.id).ToArray())
+
+        Dim Conciliadas = prefactura.FillListByParameters(#2024-03-01#, #2024-03-31#, "", False, Entidad, 7, 0, True, Nothing, 0, 0, 0, Conn)
+        Assert.Equal({Ultima}, Conciliadas.Select(Function(p) p.id).ToArray())
+        Mapeo.Ejecutar(Conn, "DELETE FROM prefactura WHERE entidad_id = @p0", Entidad)
+    End Sub
+
+    ' A report shows the properties its configuration names under a key, else its own default.
+    <Fact>
+    Public Sub FormularioConfiguracionMuestraLasPropiedadesConfiguradas()
+        Dim Conf As New formulario_configuracion With {.configuracion = "{""Ver Proveedor"": ""razon_social, fnombre""}"}
+        Dim p As New proveedor With {.razon_social = "ACME SA", .fnombre = "Acme"}
+        Assert.Equal("ACME SA Acme", Conf.GetString(p, "Ver Proveedor", "x"))
+        Assert.Equal("razon_social", Conf.GetPrimerPropiedad("Ver Proveedor", "v_ProveedorAyN"))
+        Assert.Equal("x", Conf.GetString(Nothing, "Ver Proveedor", "x"))
+        Assert.Equal("v_ProveedorAyN", New formulario_configuracion().GetPrimerPropiedad("Ver Proveedor", "v_ProveedorAyN"))
+    End Sub
+
 End Class
