@@ -1,8 +1,75 @@
+Imports MySql.Data.MySqlClient
+
 Namespace Global.modEntities
 
-    ''' <summary>A row of the table usuario.</summary>
+    ''' <summary>
+    ''' A row of the table usuario: a person of the table entidad (same id) who logs in to the ERP.
+    ''' </summary>
     Public Class usuario
-        Inherits EntidadBase
+        Inherits entidad
+
+        Friend Const CONSULTA As String = "SELECT e.*, u.* FROM usuario u LEFT JOIN entidad e ON e.id = u.entidad_id"
+
+        Public Property entidad_id As Integer
+        Public Shadows Property usuario As String
+        Public Property activo As Boolean
+        Public Property superusuario As Boolean
+        Public Property acceso As Integer
+
+        Public Shared Function GetById(ByVal id As Integer) As usuario
+            Return Mapeo.ConsultarUno(Of usuario)(ClsVariablesSesion.Instancia.getConn, CONSULTA & " WHERE u.id = @p0", id)
+        End Function
+
+        Public Shared Function GetAll() As List(Of usuario)
+            Return Mapeo.Consultar(Of usuario)(ClsVariablesSesion.Instancia.getConn, CONSULTA & " ORDER BY u.id")
+        End Function
+
+        Public Shared Function FillListByUsuarioIds(ByVal Ids As List(Of Integer), ByVal Conn As MySqlConnection) As List(Of usuario)
+            Return Mapeo.Consultar(Of usuario)(Conn, CONSULTA & " WHERE u.id IN (@p0)", Ids)
+        End Function
+
+        Private _vRoles As String
+
+        ''' <summary>The names of the user's roles, separated by commas.</summary>
+        Public ReadOnly Property vRoles As String
+            Get
+                If _vRoles Is Nothing Then
+                    _vRoles = If(Mapeo.Escalar(ClsVariablesSesion.Instancia.getConn,
+                        "SELECT GROUP_CONCAT(r.nombre) FROM usuario_rol ur JOIN rol r ON r.id = ur.rol_id WHERE ur.usuario_id = @p0", id), "").ToString
+                End If
+                Return _vRoles
+            End Get
+        End Property
+
+        Private _lst_UsuarioRol As List(Of usuario_rol)
+
+        Public ReadOnly Property lst_UsuarioRol As List(Of usuario_rol)
+            Get
+                If _lst_UsuarioRol Is Nothing Then
+                    _lst_UsuarioRol = Mapeo.Consultar(Of usuario_rol)(ClsVariablesSesion.Instancia.getConn, "SELECT * FROM usuario_rol WHERE usuario_id = @p0", id)
+                End If
+                Return _lst_UsuarioRol
+            End Get
+        End Property
+
+        Private _usr_grupo_xusuario As List(Of usr_grupo_xusuario)
+
+        ''' <summary>The permission groups of the user.</summary>
+        Public ReadOnly Property usr_grupo_xusuario As List(Of usr_grupo_xusuario)
+            Get
+                If _usr_grupo_xusuario Is Nothing Then
+                    _usr_grupo_xusuario = Mapeo.Consultar(Of usr_grupo_xusuario)(ClsVariablesSesion.Instancia.getConn, "SELECT * FROM usr_grupo_xusuario WHERE usuario_id = @p0", id)
+                End If
+                Return _usr_grupo_xusuario
+            End Get
+        End Property
+
+        ''' <summary>The client categories the user works with: all of them.</summary>
+        Public ReadOnly Property vLstClienteCategoria As List(Of cliente_categoria)
+            Get
+                Return ClsEnumerados.Instancia.lstClienteCategoria
+            End Get
+        End Property
 
     End Class
 
