@@ -833,3 +833,96 @@ CREATE TABLE hoja_ruta (
 -- An amount of a currency in pesos, as the ledger queries sum amounts of several currencies.
 CREATE FUNCTION spCotizar(p_moneda_id INT, p_importe DECIMAL(18,4)) RETURNS DECIMAL(18,4) READS SQL DATA
   RETURN p_importe * COALESCE((SELECT cotizacion FROM moneda WHERE id = p_moneda_id), 1);
+
+-- session: the session's user, branch and company, the users' roles and permission groups, and the
+-- settings (parametro); with the rows the start needs: company 1, branch 1, user 1 (App.config).
+CREATE TABLE empresa (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  razonsocial VARCHAR(200) NOT NULL DEFAULT '',
+  marca VARCHAR(100) NOT NULL DEFAULT '',
+  cuit VARCHAR(20) NOT NULL DEFAULT '',
+  ingreso_bruto VARCHAR(30) NOT NULL DEFAULT '',
+  condicion_iva VARCHAR(50) NOT NULL DEFAULT '',
+  inicio_actividades DATE NULL,
+  adicional TEXT NULL
+);
+CREATE TABLE sucursal (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  empresa_id INT NOT NULL DEFAULT 0,
+  entidad_id INT NOT NULL DEFAULT 0,
+  localidad_id INT NOT NULL DEFAULT 0,
+  nombre VARCHAR(100) NOT NULL DEFAULT '',
+  descripcion VARCHAR(200) NOT NULL DEFAULT '',
+  nro INT NOT NULL DEFAULT 0,
+  direccion VARCHAR(200) NOT NULL DEFAULT '',
+  telefono VARCHAR(50) NOT NULL DEFAULT '',
+  celular VARCHAR(50) NOT NULL DEFAULT '',
+  activa TINYINT(1) NOT NULL DEFAULT 1,
+  conciliada TINYINT(1) NOT NULL DEFAULT 1,
+  pic_header_reporte MEDIUMBLOB NULL,
+  pic_header_report_full MEDIUMBLOB NULL,
+  pic_icon MEDIUMBLOB NULL,
+  adicional TEXT NULL
+);
+-- A user is a row of entidad: usuario.id is that row's id, and entidad_id holds it too.
+CREATE TABLE usuario (
+  id INT PRIMARY KEY,
+  entidad_id INT NOT NULL,
+  usuario VARCHAR(50) NOT NULL DEFAULT '',
+  activo TINYINT(1) NOT NULL DEFAULT 1,
+  superusuario TINYINT(1) NOT NULL DEFAULT 0,
+  acceso INT NOT NULL DEFAULT 0,
+  adicional TEXT NULL,
+  KEY ix_usuario_entidad (entidad_id)
+);
+CREATE TABLE usuario_sucursal (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  usuario_id INT NOT NULL,
+  sucursal_id INT NOT NULL,
+  KEY ix_usuario_sucursal (sucursal_id, usuario_id)
+);
+CREATE TABLE rol (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nombre VARCHAR(100) NOT NULL DEFAULT ''
+);
+CREATE TABLE usuario_rol (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  usuario_id INT NOT NULL,
+  rol_id INT NOT NULL,
+  KEY ix_usuario_rol (usuario_id)
+);
+CREATE TABLE usr_grupo (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nombre VARCHAR(100) NOT NULL DEFAULT ''
+);
+CREATE TABLE usr_grupo_xusuario (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  usuario_id INT NOT NULL,
+  usr_grupo_id INT NOT NULL,
+  KEY ix_usr_grupo_xusuario (usuario_id)
+);
+CREATE TABLE usr_permiso (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  valor VARCHAR(200) NOT NULL DEFAULT ''
+);
+CREATE TABLE usr_permiso_xgrupo (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  usr_grupo_id INT NOT NULL,
+  usr_permiso_id INT NOT NULL,
+  KEY ix_usr_permiso_xgrupo (usr_grupo_id)
+);
+-- One named setting for every branch (sucursal_id 0) or for one branch.
+CREATE TABLE parametro (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nombre VARCHAR(100) NOT NULL,
+  valor TEXT NULL,
+  descripcion TEXT NULL,
+  acceso INT NOT NULL DEFAULT 0,
+  categoria VARCHAR(100) NOT NULL DEFAULT '',
+  sucursal_id INT NOT NULL DEFAULT 0,
+  UNIQUE KEY ux_parametro (nombre, sucursal_id)
+);
+INSERT INTO empresa (id, razonsocial, marca) VALUES (1, 'EMPRESA', 'EMPRESA');
+INSERT INTO sucursal (id, empresa_id, nombre, nro) VALUES (1, 1, 'CASA CENTRAL', 1);
+INSERT INTO usuario (id, entidad_id, usuario, superusuario) VALUES (1, 1, 'admin', 1);
+INSERT INTO usuario_sucursal (usuario_id, sucursal_id) VALUES (1, 1);

@@ -173,7 +173,7 @@ Namespace Global.modEntities
 
         Public ReadOnly Property lstListaPrecioActivas As List(Of lista_precio)
             Get
-                Return Lista(Of lista_precio)("lstListaPrecioActivas", "SELECT * FROM lista_precio WHERE activa ORDER BY id")
+                Return Lista(Of lista_precio)("lstListaPrecioActivas", "SELECT * FROM lista_precio WHERE NOT baja ORDER BY id")
             End Get
         End Property
 
@@ -275,7 +275,7 @@ Namespace Global.modEntities
 
         Public ReadOnly Property lst_PropiedadActivas As List(Of propiedad)
             Get
-                Return Lista(Of propiedad)("lst_PropiedadActivas", "SELECT * FROM propiedad WHERE activa ORDER BY id")
+                Return Lista(Of propiedad)("lst_PropiedadActivas", "SELECT * FROM propiedad WHERE NOT baja ORDER BY id")
             End Get
         End Property
 

@@ -3,10 +3,39 @@ Imports MySql.Data.MySqlClient
 Namespace Global.modEntities
 
     ''' <summary>
-    ''' The base of the report helper classes (Cls*): the session's connection and dates, and the
-    ''' shared helpers they use.
+    ''' The base of the report helper classes (Cls*): the session's connection, transaction and
+    ''' dates, and a query helper.
     ''' </summary>
     Public Class ClsMain
+
+        Public Shared ReadOnly Property getConn As MySqlConnection
+            Get
+                Return ClsVariablesSesion.Instancia.getConn
+            End Get
+        End Property
+
+        Public Shared ReadOnly Property gettrn As MySqlTransaction
+            Get
+                Return ClsVariablesSesion.Instancia.gettrn
+            End Get
+        End Property
+
+        Public Shared ReadOnly Property FechaHora As Date
+            Get
+                Return ClsVariablesSesion.Instancia.FechaHora
+            End Get
+        End Property
+
+        Public Shared ReadOnly Property FechaHoy As Date
+            Get
+                Return ClsVariablesSesion.Instancia.FechaHoy
+            End Get
+        End Property
+
+        ''' <summary>The rows of a SELECT on the session's connection, each mapped to a new T.</summary>
+        Public Shared Function getList(Of T As New)(ByVal Sql As String) As List(Of T)
+            Return Mapeo.Consultar(Of T)(getConn, Sql)
+        End Function
 
     End Class
 
