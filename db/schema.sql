@@ -54,19 +54,15 @@ CREATE TABLE telefono (
   horario_manana VARCHAR(50) NOT NULL DEFAULT '',
   horario_tarde VARCHAR(50) NOT NULL DEFAULT '',
   predeterminado TINYINT(1) NOT NULL DEFAULT 0,
+  observaciones VARCHAR(200) NOT NULL DEFAULT '',
   KEY (entidad_id)
 );
 CREATE TABLE mail (
   id INT AUTO_INCREMENT PRIMARY KEY,
   entidad_id INT NOT NULL,
   email VARCHAR(150) NOT NULL DEFAULT '',
+  contacto VARCHAR(150) NOT NULL DEFAULT '',
   KEY (entidad_id)
-);
-CREATE TABLE relacion (
-  id INT AUTO_INCREMENT PRIMARY KEY,
-  entidad_id_Origen INT NOT NULL,
-  entidad_id_Destino INT NOT NULL,
-  relacion VARCHAR(50) NOT NULL DEFAULT ''
 );
 CREATE TABLE cliente (
   entidad_id INT PRIMARY KEY,
@@ -89,6 +85,7 @@ CREATE TABLE cliente (
   trabajo_sector VARCHAR(100) NOT NULL DEFAULT '',
   trabajo_oficina VARCHAR(100) NOT NULL DEFAULT '',
   trabajo_localidad_id INT NOT NULL DEFAULT 0,
+  cliente_titulo VARCHAR(100) NOT NULL DEFAULT '',
   fecha_ingreso_laboral DATE NULL
 );
 CREATE TABLE dato_crediticio (
@@ -162,6 +159,7 @@ CREATE TABLE proveedor_proveedor_categoria (
   id INT AUTO_INCREMENT PRIMARY KEY,
   proveedor_id INT NOT NULL,
   proveedor_categoria_id INT NOT NULL,
+  principal TINYINT(1) NOT NULL DEFAULT 0,
   KEY (proveedor_id)
 );
 CREATE TABLE proveedor_retencion (
