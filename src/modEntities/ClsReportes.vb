@@ -1,10 +1,11 @@
 Imports modReportes
+Imports Telerik.WinControls.UI
 
 Namespace Global.modEntities
 
     ''' <summary>
-    ''' Adds the filter controls of a report to the filter panel of FrmReportes, each at the form's
-    ''' X/Y, and reads them back by name.
+    ''' Adds the filter controls of a report to the filter panel of FrmReportes, each under its label
+    ''' at the form's X/Y (moving Y down past it), and reads them back by name.
     ''' </summary>
     Public Class ClsReportes
 
@@ -16,6 +17,180 @@ Namespace Global.modEntities
         Public Sub New(ByVal Form As FrmReportes)
             _Form = Form
         End Sub
+
+        ''' <summary>Adds the label Lba at X/Y and the control below it; Y ends below the control.</summary>
+        Private Shared Function Agregar(Of T As Control)(ByRef X As Integer, ByRef Y As Integer, ByVal Panel As Control, ByVal Lba As String, ByVal Nro As Integer, ByVal Ctl As T) As T
+            If Lba <> "" Then
+                Panel.Controls.Add(New Label With {.Name = "Titulo" & Nro, .Text = Lba, .AutoSize = True, .Location = New Point(X, Y)})
+                Y += 20
+            End If
+            Ctl.Location = New Point(X, Y)
+            If Ctl.Width < 155 Then Ctl.Width = 155
+            Panel.Controls.Add(Ctl)
+            Y += Ctl.Height + 10
+            Return Ctl
+        End Function
+
+        Private Shared Function Picker(ByVal Nombre As String, ByVal Formato As String, ByVal Fecha As Date) As DateTimePicker
+            Return New DateTimePicker With {.Name = Nombre, .Format = DateTimePickerFormat.Custom, .CustomFormat = Formato,
+                                            .Value = If(Fecha = Date.MinValue, ClsVariablesSesion.Instancia.FechaHoy, Fecha)}
+        End Function
+
+        Public Sub AgrFecha(ByRef X As Integer, ByRef Y As Integer, ByVal Panel As Control, ByVal Nro As Integer, ByVal Lba As String, Optional ByVal fechaDefecto As Date = Nothing)
+            Agregar(X, Y, Panel, Lba, Nro, Picker("Fecha" & Nro, "dd/MM/yyyy", fechaDefecto))
+        End Sub
+
+        Public Sub AgrFechahora(ByRef X As Integer, ByRef Y As Integer, ByVal Panel As Control, ByVal Nro As Integer, ByVal Lba As String, Optional ByVal fechaDefecto As Date = Nothing)
+            Agregar(X, Y, Panel, Lba, Nro, Picker("Fecha" & Nro, "dd/MM/yyyy HH:mm", If(fechaDefecto = Date.MinValue, ClsVariablesSesion.Instancia.FechaHora, fechaDefecto)))
+        End Sub
+
+        Public Sub AgrFechaMes(ByRef X As Integer, ByRef Y As Integer, ByVal Panel As Control, ByVal Nro As Integer, ByVal Lba As String, Optional ByVal fechaDefecto As Date = Nothing)
+            Agregar(X, Y, Panel, Lba, Nro, Picker("Fecha" & Nro, "MM/yyyy", fechaDefecto))
+        End Sub
+
+        ''' <summary>A year picker, named "AgrFechaAnio" as CargarFecha1Fecha2 reads it.</summary>
+        Public Sub AgrFechaAnio(ByRef X As Integer, ByRef Y As Integer, ByVal Panel As Control, ByVal Nro As Integer, ByVal Lba As String, ByVal fechaDefecto As Date)
+            Dim P = Picker("AgrFechaAnio", "yyyy", fechaDefecto)
+            P.ShowUpDown = True
+            Agregar(X, Y, Panel, Lba, Nro, P)
+        End Sub
+
+        ''' <summary>A text box named txtNUMERO{Nro} for a number, else txtTEXTO{Nro}.</summary>
+        Public Function AgregarTexto(ByRef X As Integer, ByRef Y As Integer, ByVal Panel As Control, ByVal Nro As Integer, ByVal textoLabel As String,
+                                     ByVal esNumero As Boolean, Optional ByVal valorDefecto As String = "") As TextBox
+            Dim Txt As New TextBox With {.Name = If(esNumero, "txtNUMERO", "txtTEXTO") & Nro, .Text = valorDefecto}
+            If esNumero Then Txt.TextAlign = HorizontalAlignment.Right
+            Return Agregar(X, Y, Panel, textoLabel, Nro, Txt)
+        End Function
+
+        ''' <summary>A checked list named Nombre{Nro} of the items of Lista, all checked when Marcados.</summary>
+        Public Function AgregarCheckedListBox(ByRef X As Integer, ByRef Y As Integer, ByVal Panel As Control, ByVal Nro As Integer, ByVal Nombre As String, ByVal Lba As String,
+                                              ByVal DisplayMember As String, ByVal ValueMember As String, ByVal Lista As IEnumerable, ByVal Marcados As Boolean) As CheckedListBox
+            Dim Clb As New CheckedListBox With {.Name = Nombre & Nro, .CheckOnClick = True, .DisplayMember = DisplayMember, .ValueMember = ValueMember, .Height = 100}
+            For Each Item In Lista
+                Clb.Items.Add(Item, Marcados)
+            Next
+            Return Agregar(X, Y, Panel, Lba, Nro, Clb)
+        End Function
+
+        ''' <summary>The checked list clbClienteCat{Nro} of the client categories the user works with.</summary>
+        Public Function ListaCategoriasCliente(ByRef X As Integer, ByRef Y As Integer, ByVal Panel As Control, ByVal Nro As Integer, Optional ByVal Lba As String = "Categorías de Cliente:",
+                                               Optional ByVal Marcadas As Boolean = False, Optional ByVal DelUsuario As Boolean = False) As CheckedListBox
+            Dim Lista = If(DelUsuario, ClsVariablesSesion.Instancia.Usuario.vLstClienteCategoria, ClsEnumerados.Instancia.lstClienteCategoria)
+            Return AgregarCheckedListBox(X, Y, Panel, Nro, "clbClienteCat", Lba, "categoria", "id", Lista, Marcadas)
+        End Function
+
+        Private Shared Function Provincias(ByVal Todas As Boolean) As List(Of provincia)
+            Dim Lista = Mapeo.Consultar(Of provincia)(ClsVariablesSesion.Instancia.getConn, "SELECT * FROM provincia ORDER BY nombre")
+            If Todas Then Lista.Insert(0, New provincia With {.nombre = "(TODAS)"})
+            Return Lista
+        End Function
+
+        ''' <summary>The drop-down cbxProvincia{Nro} of the provinces, with provinciaId chosen.</summary>
+        Public Function ComboProvincia(ByRef X As Integer, ByRef Y As Integer, ByVal Panel As Control, ByVal Nro As Integer, ByVal Lba As String, ByVal provinciaId As Integer,
+                                       Optional ByVal IncluirTodas As Boolean = False) As RadDropDownList
+            Dim Cbx As New RadDropDownList With {.Name = "cbxProvincia" & Nro, .DisplayMember = "nombre", .ValueMember = "id"}
+            Cbx.DataSource = Provincias(IncluirTodas)
+            Cbx.SelectedValue = provinciaId
+            Return Agregar(X, Y, Panel, Lba, Nro, Cbx)
+        End Function
+
+        ''' <summary>The checked drop-down cbxProvincia{Nro} of the provinces, with provinciaId (or all, when Todas) checked.</summary>
+        Public Function CheckComboProvincia(ByRef X As Integer, ByRef Y As Integer, ByVal Panel As Control, ByVal Nro As Integer, ByVal Lba As String, ByVal provinciaId As Integer,
+                                            ByVal MostrarTodas As Boolean, ByVal Todas As Boolean) As RadCheckedDropDownList
+            Dim Cbx As New RadCheckedDropDownList With {.Name = "cbxProvincia" & Nro, .DisplayMember = "nombre", .ValueMember = "id", .Height = 100}
+            Cbx.DataSource = Provincias(False)
+            Cbx.ShowCheckAllItems = MostrarTodas
+            For Each Item In Cbx.Items.OfType(Of RadCheckedListDataItem)()
+                If Item IsNot Cbx.CheckedDropDownListElement.CheckAllItem Then Item.Checked = Todas OrElse CInt(Item.Value) = provinciaId
+            Next
+            Return Agregar(X, Y, Panel, Lba, Nro, Cbx)
+        End Function
+
+        ''' <summary>The values of the checked items, separated by commas.</summary>
+        Public Function ObtenerSeleccionadosComoTexto(ByVal Cbx As RadCheckedDropDownList) As String
+            Return String.Join(",", Cbx.CheckedItems.Select(Function(i) Convert.ToString(i.Value)))
+        End Function
+
+        ''' <summary>The combo cbxSucursal{Nro} of the company's branches, with sucursalId (0: the session's, or "(TODAS)") chosen.</summary>
+        Public Function ComboSucursal(ByRef X As Integer, ByRef Y As Integer, ByVal Panel As Control, ByVal Nro As Integer, ByVal Lba As String, ByVal sucursalId As Integer,
+                                      ByVal IncluirTodas As Boolean) As ComboBox
+            Dim Cbx As New ComboBox With {.Name = "cbxSucursal" & Nro, .DropDownStyle = ComboBoxStyle.DropDownList}
+            Agregar(X, Y, Panel, Lba, Nro, Cbx)
+            sucursal.SetComboBox(Cbx, False, IncluirTodas, True)
+            Cbx.SelectedValue = If(sucursalId = 0 AndAlso Not IncluirTodas, ClsVariablesSesion.Instancia.Sucursal.id, sucursalId)
+            Return Cbx
+        End Function
+
+        ''' <summary>The combo cbxLogico{Nro} of SI (True) and NO (False), and TextoAmbos (Nothing) when ConAmbos; its SelectedValue is a Boolean?.</summary>
+        Public Function ComboLogico(ByRef X As Integer, ByRef Y As Integer, ByVal Panel As Control, ByVal Nro As Integer, ByVal Lba As String, ByVal ConAmbos As Boolean,
+                                    ByVal Visible As Boolean, ByVal TextoAmbos As String, ByVal AmbosPorDefecto As Boolean) As ComboBox
+            Dim Opciones As New List(Of KeyValuePair(Of String, Boolean?)) From {New KeyValuePair(Of String, Boolean?)("SI", True), New KeyValuePair(Of String, Boolean?)("NO", False)}
+            If ConAmbos Then Opciones.Add(New KeyValuePair(Of String, Boolean?)(TextoAmbos, Nothing))
+            Dim Cbx As New ComboBox With {.Name = "cbxLogico" & Nro, .DropDownStyle = ComboBoxStyle.DropDownList, .DisplayMember = "Key", .ValueMember = "Value"}
+            Agregar(X, Y, Panel, Lba, Nro, Cbx)
+            Cbx.DataSource = Opciones
+            Cbx.SelectedIndex = If(ConAmbos AndAlso AmbosPorDefecto, Opciones.Count - 1, 0)
+            Cbx.Visible = Visible
+            Return Cbx
+        End Function
+
+        ''' <summary>The combo cbxCadena{Nro} of the texts of Lista, with valorDefecto chosen.</summary>
+        Public Function ComboCadena(ByRef X As Integer, ByRef Y As Integer, ByVal Panel As Control, ByVal Nro As Integer, ByVal Lba As String, ByVal Lista As List(Of modFunciones.FuncUtiles.datoCadena),
+                                    ByVal valorDefecto As String, ByVal Visible As Boolean, Optional ByVal ConTodos As Boolean = False) As ComboBox
+            Dim Cbx As New ComboBox With {.Name = "cbxCadena" & Nro, .DropDownStyle = ComboBoxStyle.DropDownList, .DisplayMember = "valor", .ValueMember = "id"}
+            Agregar(X, Y, Panel, Lba, Nro, Cbx)
+            Cbx.DataSource = Lista
+            Cbx.SelectedValue = valorDefecto
+            Cbx.Visible = Visible
+            Return Cbx
+        End Function
+
+        ''' <summary>The users of the company or of the session's branch, active only unless usuarioId > 0, with an empty one first when asked.</summary>
+        Private Shared Function Usuarios(ByVal TodaLaEmpresa As Boolean, ByVal IncluyeNinguno As Boolean, ByVal usuarioId As Integer) As List(Of usuario)
+            Dim Lista = If(TodaLaEmpresa, ClsEnumerados.Instancia.lst_Usuario,
+                           ClsVariablesSesion.Instancia.Sucursal.lst_UsuarioSucursal.Select(Function(us) us.Usuario).ToList)
+            Lista = Lista.Where(Function(u) If(usuarioId > 0, u.id >= usuarioId, u.activo)).OrderBy(Function(u) u.ApeyNom).ToList
+            If IncluyeNinguno Then Lista.Insert(0, New usuario)
+            Return Lista
+        End Function
+
+        ''' <summary>The drop-down cbxRadUsuarios{Nro} of the users, by ApeyNom and id.</summary>
+        Public Function ComboboxUsuarioTelerik(ByRef X As Integer, ByRef Y As Integer, ByVal Panel As Control, ByVal Nro As Integer, ByVal Lba As String,
+                                               ByVal TodaLaEmpresa As Boolean, ByVal IncluyeNinguno As Boolean, ByVal usuarioId As Integer) As RadDropDownList
+            Dim Cbx As New RadDropDownList With {.Name = "cbxRadUsuarios" & Nro, .DisplayMember = "ApeyNom", .ValueMember = "id"}
+            Cbx.DataSource = Usuarios(TodaLaEmpresa, IncluyeNinguno, usuarioId)
+            Return Agregar(X, Y, Panel, Lba, Nro, Cbx)
+        End Function
+
+        ''' <summary>The label and combo of the active users of the session's branch, created once into the form's own fields.</summary>
+        Public Sub ComboboxUsuarios(ByRef X As Integer, ByRef Y As Integer, ByVal Panel As Control, ByRef cbxUsuarios As ComboBox, ByRef lblUsuarios As Label)
+            If cbxUsuarios IsNot Nothing Then Return
+            cbxUsuarios = UsuariosEn(X, Y, Panel, "cbxUsuarios", "Usuario:", Usuarios(False, False, 0), lblUsuarios)
+        End Sub
+
+        ''' <summary>The label and combo of the active sellers, created once into the form's own fields, with "(TODOS)" first when asked.</summary>
+        Public Function ComboboxVendedores(ByRef X As Integer, ByRef Y As Integer, ByVal Panel As Control, ByVal cbxUsuarios As ComboBox, ByRef lblVendedor As Label, ByVal IncluirTodos As Boolean) As ComboBox
+            If cbxUsuarios IsNot Nothing Then Return cbxUsuarios
+            Dim Lista = ClsEnumerados.Instancia.lstVendedor.OrderBy(Function(u) u.ApeyNom).ToList
+            If IncluirTodos Then Lista.Insert(0, New usuario With {.apellido = "(TODOS)"})
+            Return UsuariosEn(X, Y, Panel, "cbxVendedores", "Vendedor:", Lista, lblVendedor)
+        End Function
+
+        Private Shared Function UsuariosEn(ByRef X As Integer, ByRef Y As Integer, ByVal Panel As Control, ByVal Nombre As String, ByVal Lba As String, ByVal Lista As List(Of usuario), ByRef Lbl As Label) As ComboBox
+            Lbl = New Label With {.Text = Lba, .AutoSize = True, .Location = New Point(X, Y)}
+            Panel.Controls.Add(Lbl)
+            Y += 20
+            Dim Cbx As New ComboBox With {.Name = Nombre, .DropDownStyle = ComboBoxStyle.DropDownList, .DisplayMember = "ApeyNom", .ValueMember = "id"}
+            Agregar(X, Y, Panel, "", 0, Cbx)
+            Cbx.DataSource = Lista
+            Return Cbx
+        End Function
+
+        ''' <summary>The control of the panel with that name (ignoring case) and of that type, or Nothing.</summary>
+        Public Function getControl(ByVal Panel As Control, ByVal Nombre As String, ByVal Tipo As Type) As Object
+            Return Panel.Controls.Cast(Of Control).FirstOrDefault(Function(c) String.Equals(c.Name, Nombre, StringComparison.OrdinalIgnoreCase) AndAlso Tipo.IsInstanceOfType(c))
+        End Function
 
     End Class
 
