@@ -333,6 +333,27 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        Public Property lst_autorizacion As List(Of autorizacion)
+            Get
+                Return Lista(Of autorizacion)("lst_autorizacion", "SELECT * FROM autorizacion ORDER BY id")
+            End Get
+            Set(value As List(Of autorizacion))
+                Guardar("lst_autorizacion", value)
+            End Set
+        End Property
+
+        Public ReadOnly Property lstCaracteristica As List(Of caracteristica)
+            Get
+                Return Lista(Of caracteristica)("lstCaracteristica", "SELECT * FROM caracteristica ORDER BY id")
+            End Get
+        End Property
+
+        Public ReadOnly Property lstTipoProductoCalculo As List(Of tipo_producto_calculo)
+            Get
+                Return Lista(Of tipo_producto_calculo)("lstTipoProductoCalculo", "SELECT * FROM tipo_producto_calculo ORDER BY id")
+            End Get
+        End Property
+
     End Class
 
 End Namespace
