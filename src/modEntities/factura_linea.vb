@@ -378,6 +378,12 @@ Namespace Global.modEntities
             Return Consultar(Of factura_linea)(Conn, Sql & " ORDER BY f.fecha, fl.id", Valores.ToArray())
         End Function
 
+        ''' <summary>The service lines (servicio_id) of the sales in force (VENTA, NOTA DE CREDITO, NOTA DE DEBITO not voided), by date.</summary>
+        Public Shared Function FillListServiciosVendidos(ByVal Conn As MySqlConnection) As List(Of factura_linea)
+            Return Consultar(Of factura_linea)(Conn, "SELECT fl.*, f.proceso_id, f.fecha FROM factura_linea fl JOIN factura f ON f.id = fl.factura_id WHERE fl.servicio_id > 0 AND f.anulado = 0" &
+                " AND f.tipo_factura IN ('VENTA','NOTA DE CREDITO','NOTA DE DEBITO') ORDER BY f.fecha, fl.id")
+        End Function
+
         ''' <summary>
         ''' The expense lines (gasto_tipo_id) of the purchases of a branch (0: all) between the dates, with
         ''' conciliados "SI", "NO" or "AMBOS" and real (Nothing: both).
