@@ -67,4 +67,23 @@ Partial Class rptVentasProductosFabricados
     Public Sub New()
         InitializeComponent()
     End Sub
+
+    Private Sub InitializeComponent()
+        Me.ReportHeaderSection1 = New Telerik.Reporting.ReportHeaderSection With {.Name = "ReportHeaderSection1"}
+        Me.DetailSection1 = New Telerik.Reporting.DetailSection With {.Name = "DetailSection1"}
+        Me.PageFooterSection1 = New Telerik.Reporting.PageFooterSection With {.Name = "PageFooterSection1"}
+        Me.picLogoEmpresa = New Telerik.Reporting.PictureBox With {.Name = "picLogoEmpresa"}
+        Me.txtReporte = New Telerik.Reporting.TextBox With {.Name = "txtReporte", .Value = "Ventas de Productos Fabricados"}
+        Me.txtFechas = New Telerik.Reporting.TextBox With {.Name = "txtFechas"}
+        Me.txtImpresion = New Telerik.Reporting.TextBox With {.Name = "txtImpresion"}
+        Me.ctbPrueba = New Telerik.Reporting.Crosstab With {.Name = "ctbPrueba"}
+        Me.ReportHeaderSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.picLogoEmpresa, Me.txtReporte, Me.txtFechas})
+        Me.DetailSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.ctbPrueba})
+        Me.PageFooterSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtImpresion})
+        For Each nombre In {"parImporte", "parRubro", "parMarca", "parVendedor"}
+            Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = nombre, .MultiValue = True, .Visible = True})
+        Next
+        Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.ReportHeaderSection1, Me.DetailSection1, Me.PageFooterSection1})
+        Me.Name = "rptVentasProductosFabricados"
+    End Sub
 End Class
