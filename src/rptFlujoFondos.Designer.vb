@@ -68,4 +68,21 @@ Partial Class rptFlujoFondos
     Friend WithEvents TextBox62 As Telerik.Reporting.TextBox
     Friend WithEvents TextBox63 As Telerik.Reporting.TextBox
     Friend WithEvents TextBox64 As Telerik.Reporting.TextBox
+    Private Sub InitializeComponent()
+        Me.pageHeaderSection1 = New Telerik.Reporting.PageHeaderSection With {.Name = "pageHeaderSection1"}
+        Me.detail = New Telerik.Reporting.DetailSection With {.Name = "detail"}
+        Me.pageFooterSection1 = New Telerik.Reporting.PageFooterSection With {.Name = "pageFooterSection1"}
+        Me.picLogoEmpresa = New Telerik.Reporting.PictureBox With {.Name = "picLogoEmpresa"}
+        Me.TextBox1 = New Telerik.Reporting.TextBox With {.Name = "TextBox1", .Value = "Flujo de Fondos"}
+        Me.txtFechas = New Telerik.Reporting.TextBox With {.Name = "txtFechas"}
+        Me.txtImpresion = New Telerik.Reporting.TextBox With {.Name = "txtImpresion"}
+        Me.ctbFlujoFondo = New Telerik.Reporting.Crosstab With {.Name = "ctbFlujoFondo"}
+        Me.ctbFlujoFondoSaldo = New Telerik.Reporting.Crosstab With {.Name = "ctbFlujoFondoSaldo"}
+        Me.pageHeaderSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.picLogoEmpresa, Me.TextBox1, Me.txtFechas})
+        Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.ctbFlujoFondo, Me.ctbFlujoFondoSaldo})
+        Me.pageFooterSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtImpresion})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "conTotal", .Text = "Con saldo", .Type = Telerik.Reporting.ReportParameterType.Boolean, .Visible = True})
+        Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1})
+        Me.Name = "rptFlujoFondos"
+    End Sub
 End Class

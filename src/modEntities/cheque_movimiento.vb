@@ -1,9 +1,21 @@
+Imports MySql.Data.MySqlClient
+
 Namespace Global.modEntities
 
-    ''' <summary>A row of the table cheque_movimiento.</summary>
+    ''' <summary>A movement of a cheque (table cheque_movimiento) in a journal line or payment.</summary>
     Public Class cheque_movimiento
         Inherits EntidadBase
 
+        Public Property id As Integer
+        Public Property cheque_id As Integer
+        Public Property libro_diario_id As Integer
+        Public Property pago_id As Integer
+        Public Property pago_prov_id As Integer
+        Public Property Cheque As cheque
+
+        Public Shared Function FillListByLibroDiarioIds(ByVal Ids As List(Of Integer), ByVal Conn As MySqlConnection) As List(Of cheque_movimiento)
+            Return Consultar(Of cheque_movimiento)(Conn, "SELECT * FROM cheque_movimiento WHERE libro_diario_id IN (@p0) ORDER BY id", Ids)
+        End Function
     End Class
 
 End Namespace
