@@ -101,7 +101,8 @@ CREATE TABLE cliente_categoria (
   padre_id INT NOT NULL DEFAULT 0,
   mayorista TINYINT(1) NOT NULL DEFAULT 0,
   moneda_impresion VARCHAR(20) NOT NULL DEFAULT '',
-  importe_cuota DECIMAL(15,2) NOT NULL DEFAULT 0
+  importe_cuota DECIMAL(15,2) NOT NULL DEFAULT 0,
+  obligatorio_como_unida TINYINT(1) NOT NULL DEFAULT 0
 );
 CREATE TABLE cliente_cliente_cat (
   id INT AUTO_INCREMENT PRIMARY KEY,
@@ -115,7 +116,8 @@ CREATE TABLE zona (
   nombre VARCHAR(100) NOT NULL DEFAULT '',
   descripcion VARCHAR(200) NOT NULL DEFAULT '',
   usuario_id INT NOT NULL DEFAULT 0,
-  usuario_chofer_id INT NOT NULL DEFAULT 0
+  usuario_chofer_id INT NOT NULL DEFAULT 0,
+  baja TINYINT(1) NOT NULL DEFAULT 0
 );
 CREATE TABLE cliente_sucursal (
   id INT AUTO_INCREMENT PRIMARY KEY,
@@ -349,7 +351,8 @@ CREATE TABLE pto_vta (
   sucursal_id INT NOT NULL DEFAULT 0,
   nro INT NOT NULL DEFAULT 0,
   descripcion VARCHAR(100) NOT NULL DEFAULT '',
-  factura_electronica_tipo_id INT NOT NULL DEFAULT 0
+  factura_electronica_tipo_id INT NOT NULL DEFAULT 0,
+  conciliado TINYINT(1) NOT NULL DEFAULT 0
 );
 
 CREATE TABLE lista_precio (
@@ -775,7 +778,7 @@ CREATE TABLE IF NOT EXISTS foto (id INT AUTO_INCREMENT PRIMARY KEY, producto_id 
 CREATE TABLE IF NOT EXISTS receta (id INT AUTO_INCREMENT PRIMARY KEY, producto_id INT NOT NULL DEFAULT 0);
 CREATE TABLE IF NOT EXISTS receta_producto (id INT AUTO_INCREMENT PRIMARY KEY, receta_id INT NOT NULL DEFAULT 0, producto_id INT NOT NULL DEFAULT 0, cantidad DECIMAL(14,3) NOT NULL DEFAULT 0);
 CREATE TABLE IF NOT EXISTS lista_producto (id INT AUTO_INCREMENT PRIMARY KEY, producto_id INT NOT NULL DEFAULT 0);
-CREATE TABLE IF NOT EXISTS marca (id INT AUTO_INCREMENT PRIMARY KEY, descripcion VARCHAR(100) NOT NULL DEFAULT '');
+CREATE TABLE IF NOT EXISTS marca (id INT AUTO_INCREMENT PRIMARY KEY, descripcion VARCHAR(100) NOT NULL DEFAULT '', pertenece VARCHAR(100) NOT NULL DEFAULT '');
 CREATE TABLE IF NOT EXISTS rubro (
   id INT AUTO_INCREMENT PRIMARY KEY, descripcion VARCHAR(100) NOT NULL DEFAULT '', rubro_padre_id INT NOT NULL DEFAULT 0, orden INT NOT NULL DEFAULT 0,
   cuenta_id INT NOT NULL DEFAULT 0, sucursal_id INT NOT NULL DEFAULT 0, baja TINYINT(1) NOT NULL DEFAULT 0
@@ -831,3 +834,4 @@ CREATE TABLE hoja_ruta (
 -- An amount of a currency in pesos, as the ledger queries sum amounts of several currencies.
 CREATE FUNCTION spCotizar(p_moneda_id INT, p_importe DECIMAL(18,4)) RETURNS DECIMAL(18,4) READS SQL DATA
   RETURN p_importe * COALESCE((SELECT cotizacion FROM moneda WHERE id = p_moneda_id), 1);
+CREATE TABLE IF NOT EXISTS rol_restriccion (id INT AUTO_INCREMENT PRIMARY KEY, rol_id INT NOT NULL DEFAULT 0, dias_consulta INT NOT NULL DEFAULT 0);

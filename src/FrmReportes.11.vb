@@ -423,37 +423,13 @@ Partial Public Class FrmReportes
         ReportViewer1.RefreshReport()
     End Sub
 
-    Private Property lstLogCategorias As List(Of log_categoria)
-
-    Private Sub CheckLogCategoria_Changed(sender As Object, e As EventArgs) Handles chkLogCategoria.CheckedChanged
-        If chkLogCategoria.Checked Then
-            Dim dlg As New DlgArbolSeleccion(ClsVariablesSesion.Instancia, tvLogCategoria)
-            dlg.Text = "Seleccione uno o más categorías, o cancele para listar todas"
-            If (dlg.ShowDialog() = DialogResult.OK) Then
-                tvLogCategoria = dlg.Tag
-                lstLogCategorias = dlg.clsArbol.getLogCategoriasSeleccionadas(tvLogCategoria)
-            Else
-                tvLogCategoria = Nothing
-                ' The list is Nothing until a dialog has first been accepted, so it is cleared
-                ' only when it exists.
-                If lstLogCategorias IsNot Nothing Then
-                    lstLogCategorias.Clear()
-                End If
-            End If
-            ' The checkbox works as a button: it opens the dialog and then clears itself. Setting
-            ' Checked to False raises CheckedChanged again, but the Checked test above makes that
-            ' second pass do nothing.
-            chkLogCategoria.Checked = False
-        End If
-    End Sub
-
     Public Sub ReporteMonitoreoOperaciones()
         If inicializar Then
             AgrFecha(1, "Desde:")
             AgrFecha(2, "Hasta:")
             ComboTipoFecha()
             RadCheckUsuariosTelerik(False, True)
-            CheckLogCategoria()
+            CheckLogCategoria(True)
             inicializar = False
             Exit Sub
         End If

@@ -636,5 +636,4 @@ Partial Public Class FrmReportes
         End If
     End Sub
 
-    Private WithEvents btnBuscaProveedor As Button
 End Class

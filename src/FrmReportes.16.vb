@@ -275,7 +275,7 @@ Partial Public Class FrmReportes
         Public ReadOnly lbl As Label
         Public ReadOnly lklTodos As LinkLabel
         Public ReadOnly lklNinguno As LinkLabel
-        Public ReadOnly txtBuscar As TextBox
+        Public ReadOnly txtBuscar As System.Windows.Forms.TextBox
         Public ReadOnly clb As CheckedListBox
 
         <DllImport("user32.dll", CharSet:=CharSet.Unicode)>
@@ -320,7 +320,7 @@ Partial Public Class FrmReportes
                 .AutoSize = True
             }
 
-            txtBuscar = New TextBox() With {
+            txtBuscar = New System.Windows.Forms.TextBox() With {
                 .Name = "txtBuscar" & nombre
             }
 

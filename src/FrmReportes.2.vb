@@ -29,13 +29,14 @@ Partial Public Class FrmReportes
     Protected WithEvents cbxFactNoPagas As ComboBox
     Protected WithEvents cbxReal As ComboBox
 
-    Protected WithEvents chk As CheckBox
-    Protected WithEvents chkUsuarios As CheckBox
-    Protected WithEvents chkProveedor As CheckBox
-    Protected WithEvents chkCliente As CheckBox
-    Protected WithEvents chkLogCategoria As CheckBox
+    Protected WithEvents chk As System.Windows.Forms.CheckBox
+    Protected WithEvents chkUsuarios As System.Windows.Forms.CheckBox
+    Protected WithEvents chkProveedor As System.Windows.Forms.CheckBox
+    Protected WithEvents chkCliente As System.Windows.Forms.CheckBox
+    Protected WithEvents chkLogCategoria As System.Windows.Forms.CheckBox
     Private WithEvents btnSeleccionarCuentas As Button
     Private WithEvents btnBuscarCliente As Button
+    Private WithEvents btnBuscaProveedor As Button
 
     Private Sub FrmReportes_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         AplicarEstilo(Me, ClsVariablesSesion.Instancia)
@@ -395,7 +396,7 @@ Partial Public Class FrmReportes
     ''' button stay hidden until the checkbox is checked.
     ''' </summary>
     Public Sub Proveedor(Lba As String)
-        chkProveedor = New CheckBox
+        chkProveedor = New System.Windows.Forms.CheckBox
         With chkProveedor
             .Location = New Point(X, Y)
             .Size = New Size(100, 20)
@@ -445,7 +446,7 @@ Partial Public Class FrmReportes
 
         ' The checkbox object is always created even when it is not shown, so the handlers that
         ' read chkCliente still find an instance.
-        chkCliente = New CheckBox
+        chkCliente = New System.Windows.Forms.CheckBox
         If mostrarChk Then
             With chkCliente
                 .Location = New Point(X, Y)

@@ -185,7 +185,7 @@ Partial Class FrmReportes
                 .TabIndex = 10
                 .DisplayMember = DisplayMember
                 .ValueMember = "id"
-                .DataSource = proveedor.FillListConRestricciones(Cls.getConn)
+                .DataSource = modEntities.proveedor.FillListConRestricciones(Cls.getConn)
                 .AutoCompleteMode = AutoCompleteMode.Suggest
                 ' The custom suggest helper must be set before SuggestMode, because the mode is
                 ' set on the helper that is current at that point.

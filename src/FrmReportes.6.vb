@@ -242,7 +242,7 @@ Partial Public Class FrmReportes
     Public Sub CheckConSaldoArrastre(ByVal checkeado As Boolean)
 
         If Me.chk Is Nothing Then
-            Me.chk = New CheckBox
+            Me.chk = New System.Windows.Forms.CheckBox
             Y += Me.chk.Margin.Top
             Me.chk.Location = New Point(X, Y)
             Me.spcIzq.Panel1.Controls.Add(Me.chk)
@@ -303,14 +303,14 @@ Partial Public Class FrmReportes
             If lstCuentasSeleccionadas IsNot Nothing AndAlso lstCuentasSeleccionadas.Count > 0 Then
                 ' Shows the chosen account ids, for example accounts 3 and 17 appear as "3, 17".
                 lblSeleccionarCuentas.Text = String.Join(", ", lstCuentasSeleccionadas.Select(Function(c) c.id))
-                lblSeleccionarCuentas.ForeColor = Drawing.Color.Black
+                lblSeleccionarCuentas.ForeColor = System.Drawing.Color.Black
                 errorProviderCuentas.SetError(btnSeleccionarCuentas, "")
             Else
                 ' An empty selection is stored as Nothing, so only Nothing means "no accounts
                 ' chosen".
                 lstCuentasSeleccionadas = Nothing
                 lblSeleccionarCuentas.Text = "(Seleccionar Cuenta)"
-                lblSeleccionarCuentas.ForeColor = Drawing.Color.Gray
+                lblSeleccionarCuentas.ForeColor = System.Drawing.Color.Gray
             End If
         End If
     End Sub
@@ -318,7 +318,7 @@ Partial Public Class FrmReportes
     Public Sub CheckLogCategoria(ByVal checkeado As Boolean)
 
         If Me.chkLogCategoria Is Nothing Then
-            Me.chkLogCategoria = New CheckBox
+            Me.chkLogCategoria = New System.Windows.Forms.CheckBox
             Y += Me.chkLogCategoria.Margin.Top
             Me.chkLogCategoria.Location = New Point(X, Y + 10)
             ' The handler is attached only when the box is created, so repeated calls do not
@@ -334,6 +334,30 @@ Partial Public Class FrmReportes
 
     End Sub
 
+    Private Property lstLogCategorias As List(Of log_categoria)
+
+    Private Sub CheckLogCategoria_Changed(sender As Object, e As EventArgs) Handles chkLogCategoria.CheckedChanged
+        If chkLogCategoria.Checked Then
+            Dim dlg As New DlgArbolSeleccion(ClsVariablesSesion.Instancia, tvLogCategoria)
+            dlg.Text = "Seleccione uno o más categorías, o cancele para listar todas"
+            If (dlg.ShowDialog() = DialogResult.OK) Then
+                tvLogCategoria = dlg.Tag
+                lstLogCategorias = dlg.clsArbol.getLogCategoriasSeleccionadas(tvLogCategoria)
+            Else
+                tvLogCategoria = Nothing
+                ' The list is Nothing until a dialog has first been accepted, so it is cleared
+                ' only when it exists.
+                If lstLogCategorias IsNot Nothing Then
+                    lstLogCategorias.Clear()
+                End If
+            End If
+            ' The checkbox works as a button: it opens the dialog and then clears itself. Setting
+            ' Checked to False raises CheckedChanged again, but the Checked test above makes that
+            ' second pass do nothing.
+            chkLogCategoria.Checked = False
+        End If
+    End Sub
+
 #End Region
 
 #Region "Concat"
@@ -345,9 +369,9 @@ Partial Public Class FrmReportes
 
         With lblRemito
             lblRemito.Location = New Point(X, Y)
-            .ForeColor = Drawing.Color.Black
+            .ForeColor = System.Drawing.Color.Black
             Y += 15
-            .Size = New Drawing.Size(100, 20)
+            .Size = New System.Drawing.Size(100, 20)
             .Name = "lblremito"
             .Text = "Remito No Seleccionado"
             ' AutoSize is set after Size, so the label takes its size from its text, not 100 x 20.
@@ -358,7 +382,7 @@ Partial Public Class FrmReportes
         btnBuscarRemito = New Button()
         With btnBuscarRemito
             .Enabled = False
-            .ForeColor = Drawing.Color.Black
+            .ForeColor = System.Drawing.Color.Black
             .Enabled = True
 
             .Location = New Point(X, Y)
@@ -366,7 +390,7 @@ Partial Public Class FrmReportes
             .Name = "btnBuscarRemito"
             .Text = "Buscar"
 
-            .Size = New Drawing.Size(60, 24)
+            .Size = New System.Drawing.Size(60, 24)
             .TabIndex = 162
             .UseVisualStyleBackColor = True
         End With
@@ -391,7 +415,7 @@ Partial Public Class FrmReportes
 
         'CAJA DE TEXTO
         If txtTexto Is Nothing Then
-            txtTexto = New TextBox
+            txtTexto = New System.Windows.Forms.TextBox
             With txtTexto
                 Y += .Margin.Top
                 .Width = 160

@@ -294,12 +294,12 @@ Partial Public Class FrmReportes
 
     Public Sub OperacionInterna()
         If inicializar Then
-            AgrTexto("Operacion Interna", 1)
+            AgrTexto("Operacion Interna", 1, True)
             Text = "Libro Mayor"
             inicializar = False
         Else
             Dim rep As New rptOperacionInterna(ClsVariablesSesion.Instancia)
-            Dim txtInt = GetControl("txtNumero1", GetType(TextBox))
+            Dim txtInt = GetControl("txtNumero1")
             If IsNumeric(txtInt.text) Then
                 ' IsNumeric accepts decimal text. CInt then uses banker's rounding, so "12.5"
                 ' gives 12 and "13.5" gives 14.

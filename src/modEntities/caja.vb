@@ -4,6 +4,10 @@ Namespace Global.modEntities
     Public Class caja
         Inherits EntidadBase
 
+        Public Property id As Integer
+        Public Property nombre As String = ""
+        Public Property sucursal_id As Integer
+
     End Class
 
 End Namespace

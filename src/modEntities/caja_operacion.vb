@@ -4,6 +4,8 @@ Namespace Global.modEntities
     Public Class caja_operacion
         Inherits EntidadBase
 
+        Public Property id As Integer
+
     End Class
 
 End Namespace

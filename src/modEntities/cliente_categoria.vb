@@ -10,6 +10,8 @@ Namespace Global.modEntities
         Public Property mayorista As Boolean
         Public Property moneda_impresion As String = ""
         Public Property importe_cuota As Decimal
+        ''' <summary>A category that must be the only one chosen in a filter.</summary>
+        Public Property obligatorio_como_unida As Boolean
 
         Public ReadOnly Property vEsMayoristaAdic As Boolean
             Get

@@ -21,6 +21,13 @@ Namespace Global.modEntities
             End Set
         End Property
 
+        ''' <summary>The id of the branch of the deposit's sector.</summary>
+        Public ReadOnly Property sucursal As Integer
+            Get
+                Return If(Sector Is Nothing, 0, Sector.sucursal_id)
+            End Get
+        End Property
+
         Public ReadOnly Property v_NombreDesc As String
             Get
                 Return If(descripcion = "", nombre, nombre & " - " & descripcion)

@@ -9,6 +9,7 @@ Namespace Global.modEntities
         Public Property nro As Integer
         Public Property descripcion As String = ""
         Public Property factura_electronica_tipo_id As Integer
+        Public Property conciliado As Boolean
 
         Public ReadOnly Property vDescripcionNro As String
             Get

@@ -4,6 +4,9 @@ Namespace Global.modEntities
     Public Class tarjeta
         Inherits EntidadBase
 
+        Public Property id As Integer
+        Public Property nombre As String = ""
+
     End Class
 
 End Namespace

@@ -10,6 +10,13 @@ Namespace Global.modEntities
         Public Property descripcion As String = ""
         Public Property usuario_id As Integer
         Public Property usuario_chofer_id As Integer
+        Public Property baja As Boolean
+
+        Public ReadOnly Property vEsBaja As Boolean
+            Get
+                Return baja
+            End Get
+        End Property
 
         Public Property Usuario As usuario
             Get

@@ -288,6 +288,11 @@ Namespace Global.modFunciones
             Return True
         End Function
 
+        ''' <summary>True when the key event completes the test shortcut (CTRL+SHIFT+P), which shows or hides the hidden filters.</summary>
+        Public Function PresionoPrueba(e As KeyEventArgs) As Boolean
+            Return PresionoTeclas(e, "CTRL+SHIFT+P")
+        End Function
+
         Private Function LeerTecla(nombre As String) As Keys
             Select Case nombre
                 Case "ESC" : Return Keys.Escape
