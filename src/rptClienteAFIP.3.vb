@@ -5,11 +5,6 @@ Partial Public Class rptClienteAFIP
 
     Partial Private Class Deuda
 
-        ''' <summary>
-        ''' VAT rate in percent, used by v_ivaCapital and v_ivaInteres. Zero makes both VAT amounts
-        ''' zero.
-        ''' </summary>
-        Public Property iva As Decimal = 21
 
         ''' <summary>
         ''' The 1900-01-01 dates mark "no date" and match the sentinel the query uses for debts with
