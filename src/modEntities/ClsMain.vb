@@ -20,6 +20,11 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        ''' <summary>Begins the session's transaction (gettrn) when none is open.</summary>
+        Public Shared Sub IniciarTrn()
+            Dim Trn = gettrn
+        End Sub
+
         Public Shared ReadOnly Property FechaHora As Date
             Get
                 Return ClsVariablesSesion.Instancia.FechaHora
