@@ -9,7 +9,7 @@ Partial Public Class rptGeneralVentas
     Inherits Telerik.Reporting.Report
 
 #Region "FUNCIONES"
-    Private Sub BuscarDatos(desde As DateTime, hasta As DateTime, Optional vendedor As usuario = Nothing, Optional conciliados As Boolean? = Nothing)
+    Public Sub CargarDatos(desde As DateTime, hasta As DateTime, Optional vendedor As usuario = Nothing, Optional conciliados As Boolean? = Nothing)
         ' This runs outside the Try, so an error here is not caught by the message box below.
         AcomodarControles()
         Try
