@@ -192,6 +192,19 @@ Namespace Global.modEntities
             Return Panel.Controls.Cast(Of Control).FirstOrDefault(Function(c) String.Equals(c.Name, Nombre, StringComparison.OrdinalIgnoreCase) AndAlso Tipo.IsInstanceOfType(c))
         End Function
 
+        ''' <summary>Clientes con Movimientos en Cta. Cte.: each client whose current account moved in the period in a branch (every branch when none), with what was charged and paid.</summary>
+        Public Function MoviminetoClietnesCtaCte(ByVal Desde As Date, ByVal Hasta As Date, ByVal Conciliados As Boolean?, ByVal Sucursal As sucursal) As Telerik.Reporting.Report
+            Dim Rep As New Global.modReportes.RptListado("Clientes con Movimientos en Cta. Cte.")
+            Rep.Cargar(Global.modReportes.RptListado.Periodo(Desde, Hasta),
+                       "SELECT CONCAT(e.apellido, ' ', e.nombre) AS Cliente, SUM(l.debe) AS Debe, SUM(l.haber) AS Haber, SUM(l.debe - l.haber) AS Saldo" &
+                       " FROM libro_diario l JOIN proceso p ON p.id = l.proceso_id JOIN entidad e ON e.id = l.entidad_id" &
+                       " WHERE l.cuenta_id IN (SELECT cuenta_id FROM forma_pago WHERE tipo = @p0 AND aplicable LIKE 'CLIENTE%')" &
+                       " AND DATE(p.fechahora) BETWEEN @p1 AND @p2 AND (@p3 IS NULL OR l.conciliado = @p3) AND (@p4 = 0 OR l.sucursal_id = @p4)" &
+                       " GROUP BY l.entidad_id, e.apellido, e.nombre ORDER BY Cliente",
+                       "CTA CTE", Desde.Date, Hasta.Date, Conciliados, If(Sucursal Is Nothing, 0, Sucursal.id))
+            Return Rep
+        End Function
+
     End Class
 
 End Namespace
