@@ -37,7 +37,8 @@ CREATE TABLE entidad (
 CREATE TABLE caracteristica (
   id INT AUTO_INCREMENT PRIMARY KEY,
   tipo VARCHAR(100) NOT NULL DEFAULT '',
-  descripcion VARCHAR(200) NOT NULL DEFAULT ''
+  descripcion VARCHAR(200) NOT NULL DEFAULT '',
+  baja TINYINT(1) NOT NULL DEFAULT 0
 );
 CREATE TABLE entidad_caracteristica (
   id INT AUTO_INCREMENT PRIMARY KEY,
@@ -857,6 +858,9 @@ CREATE TABLE sucursal (
   celular VARCHAR(50) NOT NULL DEFAULT '',
   activa TINYINT(1) NOT NULL DEFAULT 1,
   conciliada TINYINT(1) NOT NULL DEFAULT 1,
+  marca VARCHAR(100) NOT NULL DEFAULT '',
+  sucursal_sub_id INT NOT NULL DEFAULT 0,
+  prod_serv_trab TINYINT(1) NOT NULL DEFAULT 0,
   pic_header_reporte MEDIUMBLOB NULL,
   pic_header_report_full MEDIUMBLOB NULL,
   pic_icon MEDIUMBLOB NULL,
@@ -870,6 +874,7 @@ CREATE TABLE usuario (
   activo TINYINT(1) NOT NULL DEFAULT 1,
   superusuario TINYINT(1) NOT NULL DEFAULT 0,
   acceso INT NOT NULL DEFAULT 0,
+  punto_venta_id INT NOT NULL DEFAULT 0,
   adicional TEXT NULL,
   KEY ix_usuario_entidad (entidad_id)
 );
@@ -891,12 +896,14 @@ CREATE TABLE usuario_rol (
 );
 CREATE TABLE usr_grupo (
   id INT AUTO_INCREMENT PRIMARY KEY,
-  nombre VARCHAR(100) NOT NULL DEFAULT ''
+  nombre VARCHAR(100) NOT NULL DEFAULT '',
+  puede_ser_revendedor TINYINT(1) NOT NULL DEFAULT 0
 );
 CREATE TABLE usr_grupo_xusuario (
   id INT AUTO_INCREMENT PRIMARY KEY,
   usuario_id INT NOT NULL,
   usr_grupo_id INT NOT NULL,
+  bl_baja TINYINT(1) NOT NULL DEFAULT 0,
   KEY ix_usr_grupo_xusuario (usuario_id)
 );
 CREATE TABLE usr_permiso (
@@ -919,6 +926,31 @@ CREATE TABLE parametro (
   categoria VARCHAR(100) NOT NULL DEFAULT '',
   sucursal_id INT NOT NULL DEFAULT 0,
   UNIQUE KEY ux_parametro (nombre, sucursal_id)
+);
+-- lookup lists of ClsEnumerados
+CREATE TABLE ayuda_economica_tipo (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nombre VARCHAR(100) NOT NULL DEFAULT '',
+  cuenta_interes_id INT NOT NULL DEFAULT 0,
+  cuenta_iva_id INT NOT NULL DEFAULT 0,
+  cuenta_gasto_cuota_fijo_id INT NOT NULL DEFAULT 0,
+  cuenta_gasto_cuota_porc_id INT NOT NULL DEFAULT 0,
+  cuenta_iva_gastos_cuota_id INT NOT NULL DEFAULT 0
+);
+CREATE TABLE plan_financiacion (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nombre VARCHAR(100) NOT NULL DEFAULT '',
+  forma_pago_id INT NOT NULL DEFAULT 0,
+  cuenta_interes_id INT NOT NULL DEFAULT 0
+);
+CREATE TABLE fornitura (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nombre VARCHAR(100) NOT NULL DEFAULT ''
+);
+CREATE TABLE trabajo_categoria (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  descripcion VARCHAR(100) NOT NULL DEFAULT '',
+  baja TINYINT(1) NOT NULL DEFAULT 0
 );
 INSERT INTO empresa (id, razonsocial, marca) VALUES (1, 'EMPRESA', 'EMPRESA');
 INSERT INTO sucursal (id, empresa_id, nombre, nro) VALUES (1, 1, 'CASA CENTRAL', 1);

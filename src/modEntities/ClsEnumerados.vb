@@ -354,6 +354,50 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        Public ReadOnly Property lstAyudaEconomicaTipo As List(Of ayuda_economica_tipo)
+            Get
+                Return Lista(Of ayuda_economica_tipo)("lstAyudaEconomicaTipo", "SELECT * FROM ayuda_economica_tipo ORDER BY id")
+            End Get
+        End Property
+
+        ''' <summary>The agreements: the payment forms of type CONVENIO.</summary>
+        Public ReadOnly Property lstConvenios As List(Of forma_pago)
+            Get
+                Return Lista(Of forma_pago)("lstConvenios", "SELECT * FROM forma_pago WHERE tipo = 'CONVENIO' ORDER BY id")
+            End Get
+        End Property
+
+        Public ReadOnly Property lstFornituras As List(Of fornitura)
+            Get
+                Return Lista(Of fornitura)("lstFornituras", "SELECT * FROM fornitura ORDER BY id")
+            End Get
+        End Property
+
+        Public ReadOnly Property lstTrabajoCategoriaActivas As List(Of trabajo_categoria)
+            Get
+                Return Lista(Of trabajo_categoria)("lstTrabajoCategoriaActivas", "SELECT * FROM trabajo_categoria WHERE NOT baja ORDER BY id")
+            End Get
+        End Property
+
+        Public ReadOnly Property lst_PlanesFinanciacion As List(Of plan_financiacion)
+            Get
+                Return Lista(Of plan_financiacion)("lst_PlanesFinanciacion", "SELECT * FROM plan_financiacion ORDER BY id")
+            End Get
+        End Property
+
+        ''' <summary>The accounts of the bank branches, which name the branches (banco_sucursal_id).</summary>
+        Public ReadOnly Property lst_banco_sucursal As List(Of banco_sucursal_cuenta)
+            Get
+                Return lst_banco_sucursal_cuenta
+            End Get
+        End Property
+
+        Public ReadOnly Property lstCaracteristicaActivas As List(Of caracteristica)
+            Get
+                Return Lista(Of caracteristica)("lstCaracteristicaActivas", "SELECT * FROM caracteristica WHERE NOT baja ORDER BY id")
+            End Get
+        End Property
+
     End Class
 
 End Namespace

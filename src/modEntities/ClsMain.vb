@@ -3,8 +3,8 @@ Imports MySql.Data.MySqlClient
 Namespace Global.modEntities
 
     ''' <summary>
-    ''' The base of the report helper classes (Cls*): the session's connection, transaction and
-    ''' dates, and a query helper.
+    ''' The base of the report helper classes (Cls*) and of the session: the session's connection,
+    ''' transaction and dates, and a query helper.
     ''' </summary>
     Public Class ClsMain
 
@@ -20,15 +20,16 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        ''' <summary>The database server's date and time.</summary>
         Public Shared ReadOnly Property FechaHora As Date
             Get
-                Return ClsVariablesSesion.Instancia.FechaHora
+                Return CDate(Mapeo.Escalar(getConn, "SELECT NOW()"))
             End Get
         End Property
 
         Public Shared ReadOnly Property FechaHoy As Date
             Get
-                Return ClsVariablesSesion.Instancia.FechaHoy
+                Return FechaHora.Date
             End Get
         End Property
 

@@ -192,6 +192,45 @@ Namespace Global.modEntities
             Return Panel.Controls.Cast(Of Control).FirstOrDefault(Function(c) String.Equals(c.Name, Nombre, StringComparison.OrdinalIgnoreCase) AndAlso Tipo.IsInstanceOfType(c))
         End Function
 
+        ''' <summary>The visible parameters of a report and their chosen values (the texts of their available values), as "Texto: valor, valor; ...".</summary>
+        Public Shared Function getFiltrosSeleccionados(ByVal Reporte As Telerik.Reporting.Report) As String
+            Dim Partes As New List(Of String)
+            For Each P In Reporte.ReportParameters.Where(Function(x) x.Visible)
+                Dim Valores = If(TypeOf P.Value Is IEnumerable AndAlso TypeOf P.Value IsNot String, DirectCast(P.Value, IEnumerable).Cast(Of Object), {P.Value})
+                Partes.Add(If(P.Text <> "", P.Text, P.Name) & ": " & String.Join(", ", Valores.Select(Function(v) TextoDeValor(P, v))))
+            Next
+            Return String.Join("; ", Partes)
+        End Function
+
+        ''' <summary>The display member of the available value whose value member equals Valor, else Valor as text.</summary>
+        Private Shared Function TextoDeValor(ByVal P As Telerik.Reporting.ReportParameter, ByVal Valor As Object) As String
+            Dim Miembro = Function(Nombre As String) (If(Nombre, "")).TrimStart("="c).Trim.Replace("Fields.", "")
+            Dim Lista = TryCast(P.AvailableValues.DataSource, IEnumerable)
+            If Lista IsNot Nothing AndAlso Miembro(P.AvailableValues.ValueMember) <> "" AndAlso Miembro(P.AvailableValues.DisplayMember) <> "" Then
+                For Each Item In Lista
+                    Dim Tipo = Item.GetType
+                    If Object.Equals(Convert.ToString(Tipo.GetProperty(Miembro(P.AvailableValues.ValueMember))?.GetValue(Item)), Convert.ToString(Valor)) Then
+                        Return Convert.ToString(Tipo.GetProperty(Miembro(P.AvailableValues.DisplayMember))?.GetValue(Item))
+                    End If
+                Next
+            End If
+            Return Convert.ToString(Valor)
+        End Function
+
+        ''' <summary>
+        ''' The current-account balances (debe minus haber on the accounts of the CTA CTE payment forms for clients) of the clients, by their entity id (entidad_id);
+        ''' with a date, only the lines due up to that day; the lines of the invoices numbered NrosFactura are left out.
+        ''' </summary>
+        Public Shared Function getSaldosCtaCteClientes(ByVal ClientesIds As List(Of Integer), ByVal Fecha As Date?, ByVal NrosFactura As List(Of String)) As Dictionary(Of Integer, Decimal)
+            Dim F As New Filtro
+            F.Donde("l.entidad_id IN (" & F.P(ClientesIds) & ")")
+            F.Donde("l.cuenta_id IN (SELECT cuenta_id FROM forma_pago WHERE tipo = 'CTA CTE' AND aplicable LIKE '%CLIENTE%')")
+            If Fecha.HasValue AndAlso Fecha.Value <> Date.MinValue Then F.Donde("l.vencimiento < " & F.P(Fecha.Value.Date.AddDays(1)))
+            If NrosFactura IsNot Nothing AndAlso NrosFactura.Count > 0 Then F.Donde("l.proceso_id NOT IN (SELECT proceso_id FROM factura WHERE nro_factura IN (" & F.P(NrosFactura) & "))")
+            Dim Dt = Tabla(ClsVariablesSesion.Instancia.getConn, F.Texto("SELECT l.entidad_id, SUM(l.debe - l.haber) FROM libro_diario l", "GROUP BY l.entidad_id"), F.Valores.ToArray)
+            Return Dt.Rows.Cast(Of DataRow).ToDictionary(Function(r) CInt(r(0)), Function(r) CDec(r(1)))
+        End Function
+
     End Class
 
 End Namespace

@@ -8,13 +8,14 @@ Namespace Global.modEntities
     ''' work in it. The start fills it with Iniciar.
     ''' </summary>
     Public Class ClsVariablesSesion
+        Inherits ClsMain
 
         Public Shared Property Instancia As New ClsVariablesSesion
 
         Private _Conn As MySqlConnection
 
         ''' <summary>The session's open connection, from the connection string "erp" of App.config.</summary>
-        Public ReadOnly Property getConn As MySqlConnection
+        Public Shadows ReadOnly Property getConn As MySqlConnection
             Get
                 If _Conn Is Nothing Then _Conn = New MySqlConnection(ConfigurationManager.ConnectionStrings("erp").ConnectionString)
                 If _Conn.State <> ConnectionState.Open Then _Conn.Open()
@@ -25,7 +26,7 @@ Namespace Global.modEntities
         Private _Trn As MySqlTransaction
 
         ''' <summary>The open transaction of the session's connection; a new one begins after Commit or Rollback.</summary>
-        Public ReadOnly Property gettrn As MySqlTransaction
+        Public Shadows ReadOnly Property gettrn As MySqlTransaction
             Get
                 If _Trn Is Nothing OrElse _Trn.Connection Is Nothing Then _Trn = getConn.BeginTransaction()
                 Return _Trn
@@ -51,19 +52,6 @@ Namespace Global.modEntities
             Set(value As caja_operacion)
                 _CajaOperacion = value
             End Set
-        End Property
-
-        ''' <summary>The database server's date and time.</summary>
-        Public ReadOnly Property FechaHora As Date
-            Get
-                Return CDate(Mapeo.Escalar(getConn, "SELECT NOW()"))
-            End Get
-        End Property
-
-        Public ReadOnly Property FechaHoy As Date
-            Get
-                Return FechaHora.Date
-            End Get
         End Property
 
         ''' <summary>Opens the session of a user in a branch, both loaded from the database, with the branch's company.</summary>

@@ -11,7 +11,6 @@ Namespace Global.modEntities
         Public Property nombre As String
         Public Property valor As String
         Public Property descripcion As String
-        Public Property acceso As Integer
         Public Property categoria As String
         Public Property sucursal_id As Integer
 

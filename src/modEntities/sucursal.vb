@@ -16,6 +16,9 @@ Namespace Global.modEntities
         Public Property celular As String
         Public Property activa As Boolean
         Public Property conciliada As Boolean
+        Public Property marca As String
+        Public Property sucursal_sub_id As Integer
+        Public Property prod_serv_trab As Boolean
         Public Property pic_header_reporte As Byte()
         Public Property pic_header_report_full As Byte()
         Public Property pic_icon As Byte()

@@ -7,6 +7,7 @@ Namespace Global.modEntities
         Public Property id As Integer
         Public Property usuario_id As Integer
         Public Property usr_grupo_id As Integer
+        Public Property bl_baja As Boolean
 
         Private _usr_grupo As usr_grupo
 
@@ -14,6 +15,12 @@ Namespace Global.modEntities
             Get
                 If _usr_grupo Is Nothing Then _usr_grupo = Mapeo.PorId(Of usr_grupo)(ClsVariablesSesion.Instancia.getConn, "usr_grupo", usr_grupo_id)
                 Return _usr_grupo
+            End Get
+        End Property
+
+        Public ReadOnly Property grupo As usr_grupo
+            Get
+                Return usr_grupo
             End Get
         End Property
 
@@ -25,6 +32,7 @@ Namespace Global.modEntities
 
         Public Property id As Integer
         Public Property nombre As String
+        Public Property puede_ser_revendedor As Boolean
 
         Private _usr_permiso_xgrupo As List(Of usr_permiso_xgrupo)
 

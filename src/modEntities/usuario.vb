@@ -6,7 +6,7 @@ Namespace Global.modEntities
     ''' A row of the table usuario: a person of the table entidad (same id) who logs in to the ERP.
     ''' </summary>
     Public Class usuario
-        Inherits entidad
+        Inherits modEntities.entidad
 
         Friend Const CONSULTA As String = "SELECT e.*, u.* FROM usuario u LEFT JOIN entidad e ON e.id = u.entidad_id"
 
@@ -15,6 +15,8 @@ Namespace Global.modEntities
         Public Property activo As Boolean
         Public Property superusuario As Boolean
         Public Property acceso As Integer
+        Public Property punto_venta_id As Integer
+        Public Property adicional As String
 
         Public Shared Function GetById(ByVal id As Integer) As usuario
             Return Mapeo.ConsultarUno(Of usuario)(ClsVariablesSesion.Instancia.getConn, CONSULTA & " WHERE u.id = @p0", id)
@@ -68,6 +70,59 @@ Namespace Global.modEntities
         Public ReadOnly Property vLstClienteCategoria As List(Of cliente_categoria)
             Get
                 Return ClsEnumerados.Instancia.lstClienteCategoria
+            End Get
+        End Property
+
+        ''' <summary>The user's own row of entidad: the user itself.</summary>
+        Public ReadOnly Property Entidad As modEntities.entidad
+            Get
+                Return Me
+            End Get
+        End Property
+
+        Public ReadOnly Property v_ApeyNom As String
+            Get
+                Return ApeyNom
+            End Get
+        End Property
+
+        ''' <summary>The user's number, as the key nro_usuario of adicional (a JSON object) holds it.</summary>
+        Public ReadOnly Property vNroUsuarioAdic As String
+            Get
+                If String.IsNullOrWhiteSpace(adicional) Then Return ""
+                Return If(Newtonsoft.Json.Linq.JObject.Parse(adicional).Value(Of String)("nro_usuario"), "")
+            End Get
+        End Property
+
+        ''' <summary>The user's memberships of the permission groups.</summary>
+        Public ReadOnly Property UsuarioGrupo As List(Of usr_grupo_xusuario)
+            Get
+                Return usr_grupo_xusuario
+            End Get
+        End Property
+
+        Private _lst_UsuarioSucursal As List(Of usuario_sucursal)
+
+        Public ReadOnly Property lst_UsuarioSucursal As List(Of usuario_sucursal)
+            Get
+                Return Hijos(_lst_UsuarioSucursal, "usuario_sucursal", "usuario_id", id)
+            End Get
+        End Property
+
+        Private _lst_UsuarioComision As List(Of usuario_comision)
+
+        Public ReadOnly Property lst_UsuarioComision As List(Of usuario_comision)
+            Get
+                Return Hijos(_lst_UsuarioComision, "usuario_comision", "usuario_id", id)
+            End Get
+        End Property
+
+        Private _lstDepositoEntidad As List(Of deposito_entidad)
+
+        ''' <summary>The deposits of the user's entity (such as the van a seller drives).</summary>
+        Public ReadOnly Property lstDepositoEntidad As List(Of deposito_entidad)
+            Get
+                Return Hijos(_lstDepositoEntidad, "deposito_entidad", "entidad_id", entidad_id)
             End Get
         End Property
 
