@@ -891,6 +891,17 @@ CREATE TABLE rol (
   id INT AUTO_INCREMENT PRIMARY KEY,
   nombre VARCHAR(100) NOT NULL DEFAULT ''
 );
+-- What a role may not see: reports starting more than dias_consulta days back (0: no limit), and supplier categories.
+CREATE TABLE rol_restriccion (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  rol_id INT NOT NULL DEFAULT 0,
+  dias_consulta INT NOT NULL DEFAULT 0
+);
+CREATE TABLE rol_restriccion_linea (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  rol_restriccion_id INT NOT NULL,
+  proveedor_categoria_id INT NOT NULL DEFAULT 0
+);
 CREATE TABLE usuario_rol (
   id INT AUTO_INCREMENT PRIMARY KEY,
   usuario_id INT NOT NULL,
@@ -959,4 +970,3 @@ INSERT INTO empresa (id, razonsocial, marca) VALUES (1, 'EMPRESA', 'EMPRESA');
 INSERT INTO sucursal (id, empresa_id, nombre, nro) VALUES (1, 1, 'CASA CENTRAL', 1);
 INSERT INTO usuario (id, entidad_id, usuario, superusuario) VALUES (1, 1, 'admin', 1);
 INSERT INTO usuario_sucursal (usuario_id, sucursal_id) VALUES (1, 1);
-CREATE TABLE IF NOT EXISTS rol_restriccion (id INT AUTO_INCREMENT PRIMARY KEY, rol_id INT NOT NULL DEFAULT 0, dias_consulta INT NOT NULL DEFAULT 0);

@@ -398,6 +398,18 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        Public ReadOnly Property lst_RolRestriccion As List(Of rol_restriccion)
+            Get
+                Return Lista(Of rol_restriccion)("lst_RolRestriccion", "SELECT * FROM rol_restriccion ORDER BY id")
+            End Get
+        End Property
+
+        Public ReadOnly Property lst_RolRestriccionLinea As List(Of rol_restriccion_linea)
+            Get
+                Return Lista(Of rol_restriccion_linea)("lst_RolRestriccionLinea", "SELECT * FROM rol_restriccion_linea ORDER BY id")
+            End Get
+        End Property
+
     End Class
 
 End Namespace

@@ -34,6 +34,7 @@ Namespace Global.modEntities
         End Property
 
         Public Property Usuario As usuario
+        Public ReadOnly Property contexto As New ContextoConsultas
         Public Property Sucursal As sucursal
         Public Property Empresa As empresa
 

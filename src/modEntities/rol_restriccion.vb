@@ -17,7 +17,7 @@ Namespace Global.modEntities
                                "SELECT MIN(rr.dias_consulta) FROM rol_restriccion rr JOIN usuario_rol ur ON ur.rol_id = rr.rol_id WHERE ur.usuario_id = @p0 AND rr.dias_consulta > 0",
                                ClsVariablesSesion.Instancia.Usuario.id)
             If Dias Is Nothing OrElse IsDBNull(Dias) Then Return Nothing
-            Return Date.Today.AddDays(-CInt(Dias))
+            Return ClsMain.FechaHoy.AddDays(-CInt(Dias))
         End Function
 
         ''' <summary>Whether a report may start at Fecha; when not, tells the user the earliest date allowed.</summary>
