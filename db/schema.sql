@@ -360,7 +360,8 @@ CREATE TABLE lista_precio (
   id INT AUTO_INCREMENT PRIMARY KEY,
   nombre VARCHAR(100) NOT NULL DEFAULT '',
   descripcion VARCHAR(255) NOT NULL DEFAULT '',
-  lista_precio_depende_id INT NOT NULL DEFAULT 0
+  lista_precio_depende_id INT NOT NULL DEFAULT 0,
+  baja TINYINT(1) NOT NULL DEFAULT 0
 );
 
 -- contab: accounting, cash and payments (issue 19).
