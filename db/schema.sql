@@ -969,5 +969,6 @@ CREATE TABLE trabajo_categoria (
 );
 INSERT INTO empresa (id, razonsocial, marca) VALUES (1, 'EMPRESA', 'EMPRESA');
 INSERT INTO sucursal (id, empresa_id, nombre, nro) VALUES (1, 1, 'CASA CENTRAL', 1);
+INSERT INTO entidad (id, apellido, nombre) VALUES (1, 'ADMINISTRADOR', '');
 INSERT INTO usuario (id, entidad_id, usuario, superusuario) VALUES (1, 1, 'admin', 1);
 INSERT INTO usuario_sucursal (usuario_id, sucursal_id) VALUES (1, 1);

@@ -8,7 +8,7 @@ Namespace Global.modEntities
     Public Class usuario
         Inherits modEntities.entidad
 
-        Friend Const CONSULTA As String = "SELECT e.*, u.* FROM usuario u LEFT JOIN entidad e ON e.id = u.entidad_id"
+        Friend Const CONSULTA As String = "SELECT u.*, e.* FROM usuario u LEFT JOIN entidad e ON e.id = u.entidad_id"
 
         Public Property entidad_id As Integer
         Public Shadows Property usuario As String
