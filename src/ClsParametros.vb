@@ -267,7 +267,7 @@ Public Class ClsParametros
     ''' </summary>
     Public Function getFila(ByVal Nivel As Integer, Parametros As ReportParameterCollection) As String
         Dim agrupacion As New AgrupacionParametro
-        agrupacion = lstAgrupacionParametros.Find(Function(x) x.valueParameter = Parametros.Item(AGRUPACION & Nivel).Value)
+        agrupacion = lstAgrupacionParametros.Find(Function(x) x.valueParameter = Parametros.Item(ClsParametros.AGRUPACION & Nivel).Value)
 
         Dim nombreFila As String = ""
         If agrupacion.titleData.Length > 0 Then

@@ -29,7 +29,7 @@ Public Class CountDistinctAggregate
     Public Sub Merge(ByVal aggregate As IAggregateFunction) Implements IAggregateFunction.Merge
         Dim distinct = CType(aggregate, CountDistinctAggregate).distinctValues
 
-        For Each val In distinct
+        For Each val As Object In distinct
             Me.Accumulate(New Object() {val})
         Next
     End Sub

@@ -45,7 +45,7 @@ Public Class SumarDistintos
         Dim PrimVal As Double = CType(Aggregate, SumarDistintos).Sum
         Dim Prim As Boolean = True
         ' todo esto para no hacer el Accumulate con Sum + Sum,
-        For Each val In distinct
+        For Each val As Object In distinct
             If Prim AndAlso Not distinctValues.Contains(val) Then
                 Me.Accumulate(New Object() {PrimVal, val})
                 Prim = False
