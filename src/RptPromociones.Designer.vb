@@ -106,4 +106,22 @@ Partial Class RptPromociones
     Friend WithEvents TextBox99 As Telerik.Reporting.TextBox
     Friend WithEvents TextBox100 As Telerik.Reporting.TextBox
     Friend WithEvents TextBox101 As Telerik.Reporting.TextBox
+    Private Sub InitializeComponent()
+        Me.pageHeaderSection1 = New Telerik.Reporting.PageHeaderSection With {.Name = "pageHeaderSection1"}
+        Me.detail = New Telerik.Reporting.DetailSection With {.Name = "detail"}
+        Me.pageFooterSection1 = New Telerik.Reporting.PageFooterSection With {.Name = "pageFooterSection1"}
+        Me.picLogoEmpresa = New Telerik.Reporting.PictureBox With {.Name = "picLogoEmpresa"}
+        Me.TextBox77 = New Telerik.Reporting.TextBox With {.Name = "TextBox77", .Value = "Promociones"}
+        Me.txtFechas = New Telerik.Reporting.TextBox With {.Name = "txtFechas"}
+        Me.txtImpresion = New Telerik.Reporting.TextBox With {.Name = "txtImpresion"}
+        Me.ctbPromociones = New Telerik.Reporting.Crosstab With {.Name = "ctbPromociones"}
+        Me.pageHeaderSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.picLogoEmpresa, Me.TextBox77, Me.txtFechas})
+        Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.ctbPromociones})
+        Me.pageFooterSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtImpresion})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parUsuarios", .Text = "Usuarios", .Type = Telerik.Reporting.ReportParameterType.Integer, .MultiValue = True, .Visible = True})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parPromoLin", .Text = "Promociones", .Type = Telerik.Reporting.ReportParameterType.Integer, .MultiValue = True, .Visible = True})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parValor", .Text = "Bonificación mínima (%)", .Type = Telerik.Reporting.ReportParameterType.Float, .Value = 0D, .Visible = True})
+        Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1})
+        Me.Name = "RptPromociones"
+    End Sub
 End Class

@@ -70,4 +70,25 @@ Partial Public Class rptPreVentasYProductosSinRefinanciacion
     ''' use the intended one.
     ''' </summary>
     Friend WithEvents txtFechas As Telerik.Reporting.TextBox
+    Private Sub InitializeComponent()
+        Me.ReportHeaderSection1 = New Telerik.Reporting.ReportHeaderSection With {.Name = "ReportHeaderSection1"}
+        Me.DetailSection1 = New Telerik.Reporting.DetailSection With {.Name = "DetailSection1"}
+        Me.PageFooterSection1 = New Telerik.Reporting.PageFooterSection With {.Name = "PageFooterSection1"}
+        Me.picLogoEmpresa = New Telerik.Reporting.PictureBox With {.Name = "picLogoEmpresa"}
+        Me.txtReporte = New Telerik.Reporting.TextBox With {.Name = "txtReporte", .Value = "Reporte de Pre Ventas"}
+        Me.txtFechas = New Telerik.Reporting.TextBox With {.Name = "txtFechas"}
+        Me.txtFecha = New Telerik.Reporting.TextBox With {.Name = "txtFecha"}
+        Me.Crosstab1 = New Telerik.Reporting.Crosstab With {.Name = "Crosstab1"}
+        Me.Crosstab2 = New Telerik.Reporting.Crosstab With {.Name = "Crosstab2"}
+        Me.CrosstabProductos = New Telerik.Reporting.Crosstab With {.Name = "CrosstabProductos"}
+        Me.ReportHeaderSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.picLogoEmpresa, Me.txtReporte, Me.txtFechas})
+        Me.DetailSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.Crosstab1, Me.Crosstab2, Me.CrosstabProductos})
+        Me.PageFooterSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtFecha})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "movil", .Text = "Móvil", .Type = Telerik.Reporting.ReportParameterType.Integer, .MultiValue = True, .Visible = True})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parCategoria", .Text = "Categoría", .Type = Telerik.Reporting.ReportParameterType.Integer, .MultiValue = True, .Visible = True})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parFormaPago", .Text = "Forma de Pago", .Type = Telerik.Reporting.ReportParameterType.Integer, .MultiValue = True, .Visible = True})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "visualizaImportes", .Text = "Visualiza Importes", .Type = Telerik.Reporting.ReportParameterType.Boolean, .Value = True, .Visible = True})
+        Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.ReportHeaderSection1, Me.DetailSection1, Me.PageFooterSection1})
+        Me.Name = "rptPreVentasYProductosSinRefinanciacion"
+    End Sub
 End Class

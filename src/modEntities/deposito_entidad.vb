@@ -1,8 +1,12 @@
 Namespace Global.modEntities
 
-    ''' <summary>A row of the table deposito_entidad.</summary>
+    ''' <summary>A warehouse assigned to an entity (a user's mobile warehouse, table deposito_entidad).</summary>
     Public Class deposito_entidad
         Inherits EntidadBase
+
+        Public Property id As Integer
+        Public Property deposito_id As Integer
+        Public Property entidad_id As Integer
 
     End Class
 
