@@ -366,7 +366,9 @@ CREATE TABLE cuenta (
   descripcion VARCHAR(200) NOT NULL DEFAULT '',
   moneda_id INT NOT NULL DEFAULT 1,
   tipo INT NOT NULL DEFAULT 0,
-  imputable TINYINT(1) NOT NULL DEFAULT 1
+  imputable TINYINT(1) NOT NULL DEFAULT 1,
+  ingreso INT NOT NULL DEFAULT 0,
+  acobrar INT NOT NULL DEFAULT 0
 );
 CREATE TABLE moneda (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
@@ -454,6 +456,7 @@ CREATE TABLE impuesto (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   nombre VARCHAR(100) NOT NULL DEFAULT '',
   tipo VARCHAR(20) NOT NULL DEFAULT '',
+  grupo VARCHAR(20) NOT NULL DEFAULT '',
   valor DECIMAL(10,4) NOT NULL DEFAULT 0,
   cuenta_id INT NOT NULL DEFAULT 0,
   orden INT NOT NULL DEFAULT 0
@@ -464,6 +467,7 @@ CREATE TABLE retencion (
   cuenta_id INT NOT NULL DEFAULT 0,
   empresa_id INT NULL,
   alicuota DECIMAL(10,4) NOT NULL DEFAULT 0,
+  alicuota_no_inscripto DECIMAL(10,4) NOT NULL DEFAULT 0,
   minimo_no_imponible DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 CREATE TABLE centro_costo (
@@ -475,7 +479,8 @@ CREATE TABLE gasto_tipo (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   descripcion VARCHAR(100) NOT NULL DEFAULT '',
   pertenece VARCHAR(60) NOT NULL DEFAULT '',
-  cuenta_id INT NOT NULL DEFAULT 0
+  cuenta_id INT NOT NULL DEFAULT 0,
+  centro_costo_id INT NOT NULL DEFAULT 0
 );
 CREATE TABLE gasto (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
@@ -484,6 +489,7 @@ CREATE TABLE gasto (
   sucursal_id INT NOT NULL DEFAULT 0,
   tarjeta_percepcion_id INT NOT NULL DEFAULT 0,
   fecha DATETIME NULL,
+  vencimiento DATETIME NULL,
   tipo VARCHAR(10) NOT NULL DEFAULT '',
   comprobante VARCHAR(60) NOT NULL DEFAULT '',
   descripcion VARCHAR(500) NOT NULL DEFAULT '',
@@ -493,6 +499,7 @@ CREATE TABLE gasto_linea (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   gasto_id INT NOT NULL,
   gasto_tipo_id INT NOT NULL DEFAULT 0,
+  impuesto_id INT NOT NULL DEFAULT 0,
   centro_costo_id INT NOT NULL DEFAULT 0,
   descripcion VARCHAR(200) NOT NULL DEFAULT '',
   cantidad DECIMAL(18,4) NOT NULL DEFAULT 1,
@@ -522,7 +529,8 @@ CREATE TABLE caja_forma_pago (
   transferencia_linea_id INT NOT NULL DEFAULT 0,
   tipo VARCHAR(20) NOT NULL DEFAULT '',
   importe DECIMAL(18,4) NOT NULL DEFAULT 0,
-  denominaciones TEXT NULL
+  denominaciones TEXT NULL,
+  adicional TEXT NULL
 );
 CREATE TABLE billete (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
@@ -540,8 +548,10 @@ CREATE TABLE cheque (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   nro_cheque VARCHAR(30) NOT NULL DEFAULT '',
   banco VARCHAR(100) NOT NULL DEFAULT '',
+  pertenece VARCHAR(20) NOT NULL DEFAULT '',
+  banco_sucursal_cuenta_id INT NOT NULL DEFAULT 0,
   importe DECIMAL(18,4) NOT NULL DEFAULT 0,
-  fecha_cobro DATETIME NULL,
+  vencimiento DATETIME NULL,
   entidad_id INT NOT NULL DEFAULT 0
 );
 CREATE TABLE cheque_movimiento (
@@ -551,11 +561,22 @@ CREATE TABLE cheque_movimiento (
   pago_id INT NOT NULL DEFAULT 0,
   pago_prov_id INT NOT NULL DEFAULT 0
 );
+CREATE TABLE banco_sucursal (
+  id INT NOT NULL PRIMARY KEY,
+  nombre VARCHAR(100) NOT NULL DEFAULT ''
+);
 CREATE TABLE banco_sucursal_cuenta (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  banco_sucursal_id INT NOT NULL DEFAULT 0,
   descripcion VARCHAR(100) NOT NULL DEFAULT '',
   nro_cuenta VARCHAR(60) NOT NULL DEFAULT '',
   cuenta_id INT NOT NULL DEFAULT 0
+);
+CREATE TABLE banco_operacion (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  proceso_id INT NOT NULL DEFAULT 0,
+  banco_sucursal_cuenta_origen_id INT NOT NULL DEFAULT 0,
+  banco_sucursal_cuenta_destino_id INT NOT NULL DEFAULT 0
 );
 CREATE TABLE banco_gasto (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
@@ -568,22 +589,26 @@ CREATE TABLE banco_gasto_linea (
   banco_gasto_id INT NOT NULL,
   proceso_id INT NOT NULL DEFAULT 0,
   gasto_tipo_id INT NOT NULL DEFAULT 0,
+  impuesto_id INT NOT NULL DEFAULT 0,
   importe DECIMAL(18,4) NOT NULL DEFAULT 0
 );
 CREATE TABLE tarjeta (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   nombre VARCHAR(100) NOT NULL DEFAULT '',
+  cuit VARCHAR(20) NOT NULL DEFAULT '',
   cuenta_id INT NOT NULL DEFAULT 0
 );
 CREATE TABLE tarjeta_cobro (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   tarjeta_id INT NOT NULL,
-  nombre VARCHAR(100) NOT NULL DEFAULT ''
+  nombre VARCHAR(100) NOT NULL DEFAULT '',
+  cuota INT NOT NULL DEFAULT 1
 );
 CREATE TABLE tarjeta_cuenta (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   tarjeta_id INT NOT NULL DEFAULT 0,
   tarjeta_cobro_id INT NOT NULL DEFAULT 0,
+  cuenta_id INT NOT NULL DEFAULT 0,
   plan_cuotas INT NOT NULL DEFAULT 1,
   coeficiente DECIMAL(10,6) NOT NULL DEFAULT 1
 );
@@ -608,6 +633,36 @@ CREATE TABLE tarjeta_liquidacion_linea (
   pago_tarjeta_id INT NOT NULL DEFAULT 0,
   importe DECIMAL(18,4) NOT NULL DEFAULT 0
 );
+CREATE TABLE tarjeta_liquidacion_gasto (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  tarjeta_liquidacion_id INT NOT NULL DEFAULT 0,
+  pago_tarjeta_id INT NOT NULL DEFAULT 0,
+  tarjeta_percepcion_id INT NOT NULL DEFAULT 0,
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0
+);
+CREATE TABLE tarjeta_liquidacion_gasto_extra (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  tarjeta_liquidacion_id INT NOT NULL,
+  gasto_tipo_id INT NOT NULL DEFAULT 0,
+  impuesto_id INT NOT NULL DEFAULT 0,
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0
+);
+CREATE TABLE tarjeta_plastico (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  tarjeta_id INT NOT NULL DEFAULT 0,
+  nro VARCHAR(30) NOT NULL DEFAULT '',
+  descripcion VARCHAR(100) NOT NULL DEFAULT ''
+);
+CREATE TABLE lote (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  nro_lote INT NOT NULL DEFAULT 0,
+  tarjeta_id INT NOT NULL DEFAULT 0,
+  sucursal_id INT NOT NULL DEFAULT 0,
+  caja_id INT NOT NULL DEFAULT 0,
+  fecha DATETIME NULL,
+  estado VARCHAR(5) NOT NULL DEFAULT 'A',
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0
+);
 CREATE TABLE operacion_moneda (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   nro_operacion INT NOT NULL DEFAULT 0,
@@ -615,14 +670,30 @@ CREATE TABLE operacion_moneda (
   proceso_anulado_id INT NOT NULL DEFAULT 0,
   entidad_id INT NOT NULL DEFAULT 0,
   moneda_id INT NOT NULL DEFAULT 1,
-  fecha DATETIME NULL
+  fecha DATETIME NULL,
+  iva DECIMAL(10,4) NOT NULL DEFAULT 0,
+  suntuario DECIMAL(10,4) NOT NULL DEFAULT 0,
+  observacion VARCHAR(500) NOT NULL DEFAULT ''
+);
+CREATE TABLE operacion_moneda_linea (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  operacion_moneda_id INT NOT NULL,
+  moneda_id INT NOT NULL DEFAULT 1,
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0,
+  cotizacion DECIMAL(18,6) NOT NULL DEFAULT 1
 );
 CREATE TABLE cred_deb (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   factura_id INT NOT NULL DEFAULT 0,
   factura_linea_id INT NOT NULL DEFAULT 0,
   cred_deb_linea_id INT NOT NULL DEFAULT 0,
-  origen VARCHAR(30) NOT NULL DEFAULT ''
+  cred_deb_origen_id INT NOT NULL DEFAULT 0,
+  vendedor_id INT NOT NULL DEFAULT 0
+);
+CREATE TABLE cred_deb_origen (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  tipo VARCHAR(30) NOT NULL DEFAULT '',
+  factura_id INT NOT NULL DEFAULT 0
 );
 CREATE TABLE recibo (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
@@ -637,12 +708,14 @@ CREATE TABLE recibo (
   fechahora DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP,
   observaciones VARCHAR(500) NOT NULL DEFAULT '',
   conciliado TINYINT(1) NOT NULL DEFAULT 1,
-  entregado TINYINT(1) NOT NULL DEFAULT 0
+  entregado TINYINT(1) NOT NULL DEFAULT 0,
+  adicional TEXT NULL
 );
 CREATE TABLE recibo_linea (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   recibo_id INT NOT NULL,
   factura_id INT NOT NULL DEFAULT 0,
+  cuenta_id INT NOT NULL DEFAULT 0,
   importe DECIMAL(18,4) NOT NULL DEFAULT 0
 );
 CREATE TABLE pago (
@@ -654,7 +727,7 @@ CREATE TABLE pago (
   moneda_id INT NOT NULL DEFAULT 1,
   importe DECIMAL(18,4) NOT NULL DEFAULT 0,
   recargo DECIMAL(18,4) NOT NULL DEFAULT 0,
-  vuelto DECIMAL(18,4) NOT NULL DEFAULT 0
+  vuelto TINYINT(1) NOT NULL DEFAULT 0
 );
 CREATE TABLE pago_ctacte (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
@@ -678,6 +751,7 @@ CREATE TABLE pago_retencion (
   pago_id INT NOT NULL,
   retencion_id INT NOT NULL DEFAULT 0,
   nro_retencion VARCHAR(30) NOT NULL DEFAULT '',
+  fecha DATETIME NULL,
   importe DECIMAL(18,4) NOT NULL DEFAULT 0
 );
 CREATE TABLE orden_pago (
@@ -692,6 +766,7 @@ CREATE TABLE orden_pago (
   total_orden DECIMAL(18,4) NOT NULL DEFAULT 0,
   estado VARCHAR(20) NOT NULL DEFAULT '',
   pago_prov_saldo_id INT NOT NULL DEFAULT 0,
+  cbte_prov VARCHAR(60) NOT NULL DEFAULT '',
   observaciones VARCHAR(500) NOT NULL DEFAULT ''
 );
 CREATE TABLE orden_pago_linea (
@@ -708,6 +783,7 @@ CREATE TABLE orden_pago_retencion (
   pago_prov_id INT NOT NULL DEFAULT 0,
   proceso_id INT NOT NULL DEFAULT 0,
   retencion_id INT NOT NULL DEFAULT 0,
+  nro_retencion VARCHAR(30) NOT NULL DEFAULT '',
   importe_retenido DECIMAL(18,4) NOT NULL DEFAULT 0
 );
 CREATE TABLE pago_prov (
@@ -717,7 +793,21 @@ CREATE TABLE pago_prov (
   libro_diario_id INT NOT NULL DEFAULT 0,
   forma_pago_id INT NOT NULL DEFAULT 0,
   fecha DATETIME NULL,
-  importe DECIMAL(18,4) NOT NULL DEFAULT 0
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0,
+  detalle VARCHAR(200) NOT NULL DEFAULT ''
+);
+CREATE TABLE pago_prov_cuenta (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  pago_prov_id INT NOT NULL,
+  banco VARCHAR(100) NOT NULL DEFAULT '',
+  cbu VARCHAR(30) NOT NULL DEFAULT ''
+);
+CREATE TABLE pago_prov_tarjeta (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  pago_prov_id INT NOT NULL,
+  tarjeta_plastico_id INT NOT NULL DEFAULT 0,
+  cupon VARCHAR(30) NOT NULL DEFAULT '',
+  cuotas INT NOT NULL DEFAULT 1
 );
 CREATE TABLE pago_prov_proceso (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
@@ -727,7 +817,9 @@ CREATE TABLE pago_prov_proceso (
   moneda_id INT NOT NULL DEFAULT 1,
   apagar_moneda_id INT NOT NULL DEFAULT 1,
   apagar DECIMAL(18,4) NOT NULL DEFAULT 0,
-  monto_pagado DECIMAL(18,4) NOT NULL DEFAULT 0
+  monto_pagado DECIMAL(18,4) NOT NULL DEFAULT 0,
+  conciliado TINYINT(1) NOT NULL DEFAULT 1,
+  reg_real TINYINT(1) NOT NULL DEFAULT 1
 );
 CREATE TABLE ayuda_economica (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
@@ -738,13 +830,19 @@ CREATE TABLE ayuda_economica (
   entidad_id INT NOT NULL DEFAULT 0,
   sucursal_id INT NOT NULL DEFAULT 0,
   usuario_id INT NOT NULL DEFAULT 0,
-  presupuesto_id INT NOT NULL DEFAULT 0,
+  presupuesto TINYINT(1) NOT NULL DEFAULT 0,
   fecha DATETIME NULL,
   neto DECIMAL(18,4) NOT NULL DEFAULT 0,
   tasa_interes DECIMAL(10,4) NOT NULL DEFAULT 0,
   cuotas INT NOT NULL DEFAULT 1,
   gastos DECIMAL(18,4) NOT NULL DEFAULT 0,
   forma_pago_id INT NOT NULL DEFAULT 0
+);
+CREATE TABLE ayuda_cancela (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  ayuda_economica_id INT NOT NULL,
+  ayuda_cancelada_id INT NOT NULL DEFAULT 0,
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0
 );
 CREATE TABLE relacion (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,

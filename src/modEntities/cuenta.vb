@@ -13,6 +13,10 @@ Namespace Global.modEntities
         Public Property tipo As Integer
         Public Property imputable As Boolean = True
         Public Property EstadoFila As String = ""
+        ''' <summary>The income account paired with this one (the other side of a sale), 0 when none.</summary>
+        Public Property ingreso As Integer
+        ''' <summary>The receivable account paired with this one, 0 when none.</summary>
+        Public Property acobrar As Integer
         Public Property DescripcionModif As String = ""
 
         Private _Moneda As moneda
@@ -31,6 +35,32 @@ Namespace Global.modEntities
                 Return id & " - " & descripcion
             End Get
         End Property
+
+        Private _vCuentaIngreso As cuenta
+        Public ReadOnly Property vCuentaIngreso As cuenta
+            Get
+                Return Referencia(_vCuentaIngreso, "cuenta", ingreso)
+            End Get
+        End Property
+
+        Private _vCuentaACobrar As cuenta
+        Public ReadOnly Property vCuentaACobrar As cuenta
+            Get
+                Return Referencia(_vCuentaACobrar, "cuenta", acobrar)
+            End Get
+        End Property
+
+        ''' <summary>The account of the stock this account belongs to: itself or the nearest parent that has an income account.</summary>
+        Public Function GetCuentaStk() As cuenta
+            Dim Actual = Me
+            Dim Vistos As New HashSet(Of Integer)
+            While Actual.ingreso = 0 AndAlso Actual.madre_id > 0 AndAlso Vistos.Add(Actual.id)
+                Dim Madre = PorId(Of cuenta)(ClsVariablesSesion.Instancia.getConn, "cuenta", Actual.madre_id)
+                If Madre Is Nothing Then Exit While
+                Actual = Madre
+            End While
+            Return Actual
+        End Function
 
         ''' <summary>The direct child accounts.</summary>
         Public ReadOnly Property vLstHijos As List(Of cuenta)

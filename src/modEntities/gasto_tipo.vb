@@ -1,8 +1,21 @@
 Namespace Global.modEntities
 
-    ''' <summary>A row of the table gasto_tipo.</summary>
+    ''' <summary>An expense type, booked to cuenta_id.</summary>
     Public Class gasto_tipo
         Inherits EntidadBase
+
+        Public Property id As Integer
+        Public Property descripcion As String = ""
+        Public Property pertenece As String = ""
+        Public Property cuenta_id As Integer
+        Public Property centro_costo_id As Integer
+
+        Private _Cuenta As cuenta
+        Public ReadOnly Property Cuenta As cuenta
+            Get
+                Return Referencia(_Cuenta, "cuenta", cuenta_id)
+            End Get
+        End Property
 
     End Class
 

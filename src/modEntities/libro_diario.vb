@@ -165,6 +165,50 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        Public ReadOnly Property importe As Decimal
+            Get
+                Return v_Importe
+            End Get
+        End Property
+
+        Public ReadOnly Property v_CuentaContableId As Integer
+            Get
+                Return cuenta_id
+            End Get
+        End Property
+
+        Public ReadOnly Property ent_id As Integer
+            Get
+                Return entidad_id
+            End Get
+        End Property
+
+        ''' <summary>The invoice the line refers to (adicional factura_id), 0 when none.</summary>
+        Public ReadOnly Property factura_id As Integer
+            Get
+                Return Adicional("factura_id")
+            End Get
+        End Property
+
+        Public ReadOnly Property vEntidadAyN As String
+            Get
+                Return Entidad.ApeyNom
+            End Get
+        End Property
+
+        ''' <summary>The kind of voucher: the operation's category.</summary>
+        Public ReadOnly Property descripcion As String
+            Get
+                Return Proceso.v_CategoriaNombre
+            End Get
+        End Property
+
+        Public ReadOnly Property comprobante_codigo As String
+            Get
+                Return comprobante
+            End Get
+        End Property
+
         Public ReadOnly Property cuota_cuotas As String
             Get
                 Return If(cuotas > 1, cuota & "/" & cuotas, "")
@@ -341,7 +385,7 @@ Namespace Global.modEntities
                                                            Optional ByVal lstSucIds As List(Of Integer) = Nothing, Optional ByVal lstCuentaIds As List(Of Integer) = Nothing,
                                                            Optional ByVal conciliados As Boolean? = Nothing, Optional ByVal soloCtaCte As Boolean = True) As List(Of libro_diario)
             Dim F As New Filtro
-            F.Donde("l.entidad_id IN (SELECT entidad_id FROM cliente WHERE id=" & F.P(cliente_id) & ")")
+            F.Donde("l.entidad_id=" & F.P(cliente_id))
             If lstCuentaIds IsNot Nothing AndAlso lstCuentaIds.Count > 0 Then
                 Cuentas(F, lstCuentaIds, True)
             ElseIf soloCtaCte Then
@@ -476,7 +520,7 @@ Namespace Global.modEntities
             F.Donde("l.cuenta_id=" & F.P(cuenta_id))
             F.Donde("l.vencimiento<" & F.P(fecha.Date.AddDays(1)))
             If sucursal_id > 0 Then F.Donde("l.sucursal_id=" & F.P(sucursal_id))
-            If cliente_id > 0 Then F.Donde("l.entidad_id IN (SELECT entidad_id FROM cliente WHERE id=" & F.P(cliente_id) & ")")
+            If cliente_id > 0 Then F.Donde("l.entidad_id=" & F.P(cliente_id))
             Dim R = Escalar(Conn, F.Texto("SELECT SUM(l.debe)-SUM(l.haber)" & DESDE_LD), F.Valores.ToArray)
             Return If(R Is Nothing, 0D, CDec(R))
         End Function

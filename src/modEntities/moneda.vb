@@ -33,6 +33,21 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        Private _Moneda_Base As moneda
+        ''' <summary>The base currency (empty when it has none).</summary>
+        Public ReadOnly Property Moneda_Base As moneda
+            Get
+                Return Referencia(_Moneda_Base, "moneda", moneda_base_id)
+            End Get
+        End Property
+
+        ''' <summary>The exchange rate to pesos.</summary>
+        Public ReadOnly Property v_cotizacion As Decimal
+            Get
+                Return cotizacion
+            End Get
+        End Property
+
         Public ReadOnly Property v_BaseYCotizacion As String
             Get
                 Return v_Base_o_Moneda.nombre & " (" & cotizacion.ToString("0.00##") & ")"

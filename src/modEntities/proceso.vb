@@ -99,6 +99,54 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        Private _Factura As factura
+        ''' <summary>The first invoice of this operation (empty when there is none).</summary>
+        Public ReadOnly Property Factura As factura
+            Get
+                If _Factura Is Nothing Then _Factura = If(lstFactura.FirstOrDefault, New factura)
+                Return _Factura
+            End Get
+        End Property
+
+        Private _OrdenPago As orden_pago
+        ''' <summary>The payment order of this operation (empty when there is none).</summary>
+        Public ReadOnly Property OrdenPago As orden_pago
+            Get
+                If _OrdenPago Is Nothing Then _OrdenPago = If(ConsultarUno(Of orden_pago)(Conn, "SELECT * FROM orden_pago WHERE proceso_id=@p0", id), New orden_pago)
+                Return _OrdenPago
+            End Get
+        End Property
+
+        Private _BancoOperacion As banco_operacion
+        ''' <summary>The bank operation of this operation (empty when there is none).</summary>
+        Public ReadOnly Property BancoOperacion As banco_operacion
+            Get
+                If _BancoOperacion Is Nothing Then _BancoOperacion = If(ConsultarUno(Of banco_operacion)(Conn, "SELECT * FROM banco_operacion WHERE proceso_id=@p0", id), New banco_operacion)
+                Return _BancoOperacion
+            End Get
+        End Property
+
+        Private _lstBilleteMovimiento As List(Of billete_movimiento)
+        Public ReadOnly Property lstBilleteMovimiento As List(Of billete_movimiento)
+            Get
+                Return Hijos(_lstBilleteMovimiento, "billete_movimiento", "proceso_id", id)
+            End Get
+        End Property
+
+        Private _Usuario As usuario
+        Public ReadOnly Property Usuario As usuario
+            Get
+                Return Referencia(_Usuario, "usuario", usuario_id)
+            End Get
+        End Property
+
+        Public ReadOnly Property v_usuarioAyN As String
+            Get
+                Dim U As Object = Usuario
+                Return CStr(U.ApeyNom)
+            End Get
+        End Property
+
         Private _lst_libro_diario As List(Of libro_diario)
         Public Property lst_libro_diario As List(Of libro_diario)
             Get

@@ -8,11 +8,13 @@ Namespace Global.modEntities
 
         ''' <summary>The alias of recibo_linea in the queries that select CAMPOS.</summary>
         Protected Const prefijo As String = "r"
-        Public Const CAMPOS As String = "r.id, r.recibo_id, r.factura_id, r.importe"
+        Public Const CAMPOS As String = "r.id, r.recibo_id, r.factura_id, r.cuenta_id, r.importe"
 
         Public Property id As Integer
         Public Property recibo_id As Integer
         Public Property factura_id As Integer
+        ''' <summary>The account a line with no invoice is applied to.</summary>
+        Public Property cuenta_id As Integer
         Public Property importe As Decimal
 
         Private _Recibo As recibo
@@ -35,6 +37,20 @@ Namespace Global.modEntities
             Set(value As factura)
                 _Factura = value
             End Set
+        End Property
+
+        Private _Cuenta As cuenta
+        Public ReadOnly Property vDescripcionCuenta As String
+            Get
+                Return Referencia(_Cuenta, "cuenta", cuenta_id).descripcion
+            End Get
+        End Property
+
+        ''' <summary>The invoice's number, or the account's description for a line with no invoice.</summary>
+        Public ReadOnly Property descripcion As String
+            Get
+                Return If(factura_id > 0, Factura.v_PrefijoTipoNro, vDescripcionCuenta)
+            End Get
         End Property
 
         ''' <summary>Copies a result row into O (the columns to the properties of the same name).</summary>
