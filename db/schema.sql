@@ -715,8 +715,13 @@ CREATE TABLE recibo_linea (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   recibo_id INT NOT NULL,
   factura_id INT NOT NULL DEFAULT 0,
+  ayuda_economica_id INT NOT NULL DEFAULT 0,
   cuenta_id INT NOT NULL DEFAULT 0,
-  importe DECIMAL(18,4) NOT NULL DEFAULT 0
+  comprobante VARCHAR(60) NOT NULL DEFAULT '',
+  cuota INT NOT NULL DEFAULT 1,
+  vencimiento DATETIME NULL,
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0,
+  adicional TEXT NULL
 );
 CREATE TABLE pago (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
@@ -813,6 +818,7 @@ CREATE TABLE pago_prov_proceso (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   pago_prov_id INT NOT NULL DEFAULT 0,
   orden_pago_id INT NOT NULL DEFAULT 0,
+  orden_pago_retencion_id INT NOT NULL DEFAULT 0,
   proc_id INT NOT NULL DEFAULT 0,
   moneda_id INT NOT NULL DEFAULT 1,
   apagar_moneda_id INT NOT NULL DEFAULT 1,

@@ -39,6 +39,19 @@ Namespace Global.modEntities
         End Property
 
         ''' <summary>Whether the cash report lists this form on a receipt of its own.</summary>
+        Private _Moneda As moneda
+        Public ReadOnly Property Moneda As moneda
+            Get
+                Return Referencia(_Moneda, "moneda", moneda_id)
+            End Get
+        End Property
+
+        Public ReadOnly Property monedaNombre As String
+            Get
+                Return Moneda.nombre
+            End Get
+        End Property
+
         Public ReadOnly Property vComprobanteCajaAdic As Boolean
             Get
                 Return comprobante_caja_adic

@@ -64,6 +64,21 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        Private _PagoRetencion As pago_retencion
+        ''' <summary>The withholding suffered in the payment (empty when none).</summary>
+        Public ReadOnly Property PagoRetencion As pago_retencion
+            Get
+                If _PagoRetencion Is Nothing Then _PagoRetencion = If(ConsultarUno(Of pago_retencion)(ClsVariablesSesion.Instancia.getConn, "SELECT * FROM pago_retencion WHERE pago_id=@p0 ORDER BY id", id), New pago_retencion)
+                Return _PagoRetencion
+            End Get
+        End Property
+
+        Public ReadOnly Property NombreFormaPago As String
+            Get
+                Return Forma_pago.nombre
+            End Get
+        End Property
+
         Public ReadOnly Property ImportePesos As Decimal
             Get
                 Return Moneda.Cotizar(importe)

@@ -14,6 +14,7 @@ Namespace Global.modEntities
         Public Property pago_prov_id As Integer
         Public Property orden_pago_id As Integer
         Public Property proc_id As Integer
+        Public Property orden_pago_retencion_id As Integer
         Public Property moneda_id As Integer = 1
         Public Property apagar_moneda_id As Integer = 1
         Public Property apagar As Decimal
@@ -22,6 +23,18 @@ Namespace Global.modEntities
         Public Property reg_real As Boolean = True
         ''' <summary>apagar less monto_pagado, as the queries select it; callers may overwrite it.</summary>
         Public Property v_saldo As Decimal
+
+        ''' <summary>The voucher, date and supplier of the paid operation, as the pending-payments report fills them.</summary>
+        Public Property v_Comprobante As String = ""
+        Public Property v_fecha As Date
+        Public Property v_Proveedor As proveedor
+
+        ''' <summary>The paid operation.</summary>
+        Public ReadOnly Property proceso_id As Integer
+            Get
+                Return proc_id
+            End Get
+        End Property
 
         Private _pago_prov As pago_prov
         Public ReadOnly Property pago_prov As pago_prov

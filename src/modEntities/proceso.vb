@@ -126,6 +126,15 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        Private _OperacionMoneda As operacion_moneda
+        ''' <summary>The currency exchange of this operation (empty when there is none).</summary>
+        Public ReadOnly Property OperacionMoneda As operacion_moneda
+            Get
+                If _OperacionMoneda Is Nothing Then _OperacionMoneda = If(ConsultarUno(Of operacion_moneda)(Conn, "SELECT * FROM operacion_moneda WHERE proceso_id=@p0", id), New operacion_moneda)
+                Return _OperacionMoneda
+            End Get
+        End Property
+
         Private _lstBilleteMovimiento As List(Of billete_movimiento)
         Public ReadOnly Property lstBilleteMovimiento As List(Of billete_movimiento)
             Get
