@@ -101,7 +101,8 @@ CREATE TABLE cliente_categoria (
   padre_id INT NOT NULL DEFAULT 0,
   mayorista TINYINT(1) NOT NULL DEFAULT 0,
   moneda_impresion VARCHAR(20) NOT NULL DEFAULT '',
-  importe_cuota DECIMAL(15,2) NOT NULL DEFAULT 0
+  importe_cuota DECIMAL(15,2) NOT NULL DEFAULT 0,
+  obligatorio_como_unida TINYINT(1) NOT NULL DEFAULT 0
 );
 CREATE TABLE cliente_cliente_cat (
   id INT AUTO_INCREMENT PRIMARY KEY,
@@ -115,7 +116,8 @@ CREATE TABLE zona (
   nombre VARCHAR(100) NOT NULL DEFAULT '',
   descripcion VARCHAR(200) NOT NULL DEFAULT '',
   usuario_id INT NOT NULL DEFAULT 0,
-  usuario_chofer_id INT NOT NULL DEFAULT 0
+  usuario_chofer_id INT NOT NULL DEFAULT 0,
+  baja TINYINT(1) NOT NULL DEFAULT 0
 );
 CREATE TABLE cliente_sucursal (
   id INT AUTO_INCREMENT PRIMARY KEY,
@@ -245,6 +247,8 @@ CREATE TABLE factura (
   id_web VARCHAR(50) NOT NULL DEFAULT '',
   json TEXT NULL,
   entrega_local TINYINT(1) NOT NULL DEFAULT 0,
+  condicion_iva_id INT NOT NULL DEFAULT 0,
+  tipo_comprobante_id INT NOT NULL DEFAULT 0,
   KEY (proceso_id), KEY (anulado), KEY (fecha), KEY (entidad_id)
 );
 
@@ -274,6 +278,8 @@ CREATE TABLE factura_linea (
   costo DECIMAL(18,4) NOT NULL DEFAULT 0,
   vencimiento DATE NULL,
   cambio TINYINT(1) NOT NULL DEFAULT 0,
+  cant_bultos DECIMAL(18,4) NOT NULL DEFAULT 0,
+  adicional TEXT NULL,
   KEY (factura_id)
 );
 
@@ -349,7 +355,9 @@ CREATE TABLE pto_vta (
   sucursal_id INT NOT NULL DEFAULT 0,
   nro INT NOT NULL DEFAULT 0,
   descripcion VARCHAR(100) NOT NULL DEFAULT '',
-  factura_electronica_tipo_id INT NOT NULL DEFAULT 0
+  factura_electronica_tipo_id INT NOT NULL DEFAULT 0,
+  producto_comision_id INT NOT NULL DEFAULT 0,
+  conciliado TINYINT(1) NOT NULL DEFAULT 0
 );
 
 CREATE TABLE lista_precio (
@@ -357,6 +365,206 @@ CREATE TABLE lista_precio (
   nombre VARCHAR(100) NOT NULL DEFAULT '',
   descripcion VARCHAR(255) NOT NULL DEFAULT '',
   lista_precio_depende_id INT NOT NULL DEFAULT 0
+);
+
+CREATE TABLE tipo_comprobante (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  descripcion VARCHAR(60) NOT NULL DEFAULT '',
+  letra VARCHAR(5) NOT NULL DEFAULT ''
+);
+
+CREATE TABLE condicion_iva (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  descripcion VARCHAR(100) NOT NULL DEFAULT '',
+  afip_id INT NOT NULL DEFAULT 0
+);
+
+CREATE TABLE afip_tablas (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  codigo VARCHAR(20) NOT NULL DEFAULT '',
+  descripcion VARCHAR(255) NOT NULL DEFAULT '',
+  adicional TEXT NULL
+);
+
+CREATE TABLE servicio (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  descripcion VARCHAR(255) NOT NULL DEFAULT '',
+  tipo VARCHAR(255) NOT NULL DEFAULT '',
+  cuenta_id INT NOT NULL DEFAULT 0,
+  cuenta_items_id INT NOT NULL DEFAULT 0
+);
+
+CREATE TABLE factura_servicio (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  factura_id INT NOT NULL DEFAULT 0,
+  servicio_id INT NOT NULL DEFAULT 0,
+  condicion_iva_id INT NOT NULL DEFAULT 0,
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0,
+  KEY (factura_id)
+);
+
+CREATE TABLE comision (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  descripcion VARCHAR(100) NOT NULL DEFAULT '',
+  porcentaje DECIMAL(8,2) NOT NULL DEFAULT 0,
+  fijo DECIMAL(18,4) NOT NULL DEFAULT 0
+);
+
+CREATE TABLE comision_rubro (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  comision_id INT NOT NULL DEFAULT 0,
+  rubro_id INT NOT NULL DEFAULT 0,
+  KEY (comision_id)
+);
+
+CREATE TABLE comision_servicio (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  comision_id INT NOT NULL DEFAULT 0,
+  servicio_id INT NOT NULL DEFAULT 0,
+  KEY (comision_id)
+);
+
+CREATE TABLE comision_lista_precio (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  comision_id INT NOT NULL DEFAULT 0,
+  lista_precio_id INT NOT NULL DEFAULT 0,
+  KEY (comision_id)
+);
+
+CREATE TABLE usuario_comision (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  usuario_id INT NOT NULL DEFAULT 0,
+  comision_id INT NOT NULL DEFAULT 0,
+  KEY (usuario_id)
+);
+
+CREATE TABLE comision_devengada (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  comision_id INT NOT NULL DEFAULT 0,
+  factura_id INT NOT NULL DEFAULT 0,
+  usuario_id INT NOT NULL DEFAULT 0,
+  proceso_id INT NOT NULL DEFAULT 0,
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0,
+  total_calculo DECIMAL(18,4) NOT NULL DEFAULT 0,
+  KEY (factura_id)
+);
+
+CREATE TABLE prefactura (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nro_prefactura VARCHAR(30) NOT NULL DEFAULT '',
+  tipo_factura VARCHAR(30) NOT NULL DEFAULT '',
+  entidad_id INT NOT NULL DEFAULT 0,
+  usuario_id INT NOT NULL DEFAULT 0,
+  sucursal_id INT NOT NULL DEFAULT 0,
+  pto_vta_id INT NOT NULL DEFAULT 0,
+  cliente_sucursal_id INT NOT NULL DEFAULT 0,
+  lista_precio_id INT NOT NULL DEFAULT 0,
+  comunicacion_linea_id INT NOT NULL DEFAULT 0,
+  anulado INT NOT NULL DEFAULT 0,
+  conciliado TINYINT(1) NOT NULL DEFAULT 0,
+  `real` TINYINT(1) NOT NULL DEFAULT 1,
+  fecha DATETIME NOT NULL,
+  KEY (fecha)
+);
+
+CREATE TABLE prefactura_linea (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  prefactura_id INT NOT NULL,
+  producto_id INT NOT NULL DEFAULT 0,
+  producto_stk_id INT NOT NULL DEFAULT 0,
+  servicio_id INT NOT NULL DEFAULT 0,
+  deposito_id INT NOT NULL DEFAULT 0,
+  descripcion VARCHAR(255) NOT NULL DEFAULT '',
+  cod_bar VARCHAR(50) NOT NULL DEFAULT '',
+  cantidad DECIMAL(18,4) NOT NULL DEFAULT 0,
+  precio DECIMAL(18,4) NOT NULL DEFAULT 0,
+  bonificacion DECIMAL(18,4) NOT NULL DEFAULT 0,
+  iva DECIMAL(8,2) NOT NULL DEFAULT 0,
+  KEY (prefactura_id)
+);
+
+CREATE TABLE prefactura_pago (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  prefactura_id INT NOT NULL,
+  forma_pago_id INT NOT NULL DEFAULT 0,
+  moneda_id INT NOT NULL DEFAULT 1,
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0,
+  recargo DECIMAL(18,4) NOT NULL DEFAULT 0,
+  cuotas INT NOT NULL DEFAULT 0,
+  KEY (prefactura_id)
+);
+
+CREATE TABLE regla_aplica (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nombre VARCHAR(100) NOT NULL DEFAULT '',
+  descripcion VARCHAR(255) NOT NULL DEFAULT '',
+  baja TINYINT(1) NOT NULL DEFAULT 0
+);
+
+CREATE TABLE regla (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  regla_aplica_id INT NOT NULL DEFAULT 0,
+  nombre VARCHAR(100) NOT NULL DEFAULT '',
+  color VARCHAR(30) NOT NULL DEFAULT ''
+);
+
+CREATE TABLE regla_campo (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  regla_aplica_id INT NOT NULL DEFAULT 0,
+  nombre VARCHAR(100) NOT NULL DEFAULT '',
+  tipo VARCHAR(20) NOT NULL DEFAULT '',
+  descripcion VARCHAR(255) NOT NULL DEFAULT ''
+);
+
+CREATE TABLE regla_condicion (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  regla_id INT NOT NULL DEFAULT 0,
+  regla_campo_id INT NOT NULL DEFAULT 0,
+  operador VARCHAR(20) NOT NULL DEFAULT '',
+  valor VARCHAR(255) NOT NULL DEFAULT ''
+);
+
+CREATE TABLE formulario_configuracion (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nombre_form VARCHAR(100) NOT NULL DEFAULT '',
+  configuracion TEXT NULL
+);
+
+CREATE TABLE promocion (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  empresa_id INT NOT NULL DEFAULT 0,
+  descripcion VARCHAR(255) NOT NULL DEFAULT '',
+  aplicable VARCHAR(60) NOT NULL DEFAULT '',
+  bonificacion TINYINT(1) NOT NULL DEFAULT 1,
+  cuenta_id INT NOT NULL DEFAULT 0,
+  cuenta_recargo_id INT NOT NULL DEFAULT 0,
+  fecha_inicio DATE NULL,
+  fecha_fin DATE NULL
+);
+
+CREATE TABLE promocion_linea (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  promocion_id INT NOT NULL DEFAULT 0,
+  producto_id INT NOT NULL DEFAULT 0,
+  descripcion VARCHAR(255) NOT NULL DEFAULT '',
+  tipo VARCHAR(20) NOT NULL DEFAULT '',
+  descuento DECIMAL(18,4) NOT NULL DEFAULT 0,
+  KEY (producto_id)
+);
+
+CREATE TABLE salutacion (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  descripcion VARCHAR(100) NOT NULL DEFAULT '',
+  tipo VARCHAR(30) NOT NULL DEFAULT '',
+  texto TEXT NULL
+);
+
+CREATE TABLE salutacion_linea (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  salutacion_id INT NOT NULL DEFAULT 0,
+  cliente_id INT NOT NULL DEFAULT 0,
+  numero INT NOT NULL DEFAULT 0,
+  fecha_salutacion DATE NULL
 );
 
 -- contab: accounting, cash and payments (issue 19).
@@ -552,6 +760,7 @@ CREATE TABLE cheque (
   banco_sucursal_cuenta_id INT NOT NULL DEFAULT 0,
   importe DECIMAL(18,4) NOT NULL DEFAULT 0,
   vencimiento DATETIME NULL,
+  fecha_cobro DATETIME NULL,
   entidad_id INT NOT NULL DEFAULT 0
 );
 CREATE TABLE cheque_movimiento (
@@ -603,6 +812,18 @@ CREATE TABLE tarjeta_cobro (
   tarjeta_id INT NOT NULL,
   nombre VARCHAR(100) NOT NULL DEFAULT '',
   cuota INT NOT NULL DEFAULT 1
+);
+CREATE TABLE trabajo (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  descripcion VARCHAR(200) NOT NULL DEFAULT '',
+  rubro_id INT NOT NULL DEFAULT 0
+);
+CREATE TABLE trabajo_precio (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  trabajo_id INT NOT NULL DEFAULT 0,
+  precio DECIMAL(18,4) NOT NULL DEFAULT 0,
+  moneda_id INT NOT NULL DEFAULT 1,
+  observacion VARCHAR(500) NOT NULL DEFAULT ''
 );
 CREATE TABLE tarjeta_cuenta (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
@@ -747,7 +968,7 @@ CREATE TABLE pago_tarjeta (
   pago_tarjeta_id INT NOT NULL DEFAULT 0,
   importe DECIMAL(18,4) NOT NULL DEFAULT 0,
   cupon VARCHAR(30) NOT NULL DEFAULT '',
-  lote VARCHAR(30) NOT NULL DEFAULT '',
+  lote INT NOT NULL DEFAULT 0,
   cuotas INT NOT NULL DEFAULT 1,
   conciliado TINYINT(1) NOT NULL DEFAULT 0
 );
@@ -879,7 +1100,7 @@ CREATE TABLE IF NOT EXISTS foto (id INT AUTO_INCREMENT PRIMARY KEY, producto_id 
 CREATE TABLE IF NOT EXISTS receta (id INT AUTO_INCREMENT PRIMARY KEY, producto_id INT NOT NULL DEFAULT 0);
 CREATE TABLE IF NOT EXISTS receta_producto (id INT AUTO_INCREMENT PRIMARY KEY, receta_id INT NOT NULL DEFAULT 0, producto_id INT NOT NULL DEFAULT 0, cantidad DECIMAL(14,3) NOT NULL DEFAULT 0);
 CREATE TABLE IF NOT EXISTS lista_producto (id INT AUTO_INCREMENT PRIMARY KEY, producto_id INT NOT NULL DEFAULT 0);
-CREATE TABLE IF NOT EXISTS marca (id INT AUTO_INCREMENT PRIMARY KEY, descripcion VARCHAR(100) NOT NULL DEFAULT '');
+CREATE TABLE IF NOT EXISTS marca (id INT AUTO_INCREMENT PRIMARY KEY, descripcion VARCHAR(100) NOT NULL DEFAULT '', pertenece VARCHAR(100) NOT NULL DEFAULT '');
 CREATE TABLE IF NOT EXISTS rubro (
   id INT AUTO_INCREMENT PRIMARY KEY, descripcion VARCHAR(100) NOT NULL DEFAULT '', rubro_padre_id INT NOT NULL DEFAULT 0, orden INT NOT NULL DEFAULT 0,
   cuenta_id INT NOT NULL DEFAULT 0, sucursal_id INT NOT NULL DEFAULT 0, baja TINYINT(1) NOT NULL DEFAULT 0
@@ -935,3 +1156,97 @@ CREATE TABLE hoja_ruta (
 -- An amount of a currency in pesos, as the ledger queries sum amounts of several currencies.
 CREATE FUNCTION spCotizar(p_moneda_id INT, p_importe DECIMAL(18,4)) RETURNS DECIMAL(18,4) READS SQL DATA
   RETURN p_importe * COALESCE((SELECT cotizacion FROM moneda WHERE id = p_moneda_id), 1);
+
+-- session: the session's user, branch and company, the users' roles and permission groups, and the
+-- settings (parametro); with the rows the start needs: company 1, branch 1, user 1 (App.config).
+CREATE TABLE empresa (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  razonsocial VARCHAR(200) NOT NULL DEFAULT '',
+  marca VARCHAR(100) NOT NULL DEFAULT '',
+  cuit VARCHAR(20) NOT NULL DEFAULT '',
+  ingreso_bruto VARCHAR(30) NOT NULL DEFAULT '',
+  condicion_iva VARCHAR(50) NOT NULL DEFAULT '',
+  inicio_actividades DATE NULL,
+  adicional TEXT NULL
+);
+CREATE TABLE sucursal (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  empresa_id INT NOT NULL DEFAULT 0,
+  entidad_id INT NOT NULL DEFAULT 0,
+  localidad_id INT NOT NULL DEFAULT 0,
+  nombre VARCHAR(100) NOT NULL DEFAULT '',
+  descripcion VARCHAR(200) NOT NULL DEFAULT '',
+  nro INT NOT NULL DEFAULT 0,
+  direccion VARCHAR(200) NOT NULL DEFAULT '',
+  telefono VARCHAR(50) NOT NULL DEFAULT '',
+  celular VARCHAR(50) NOT NULL DEFAULT '',
+  activa TINYINT(1) NOT NULL DEFAULT 1,
+  conciliada TINYINT(1) NOT NULL DEFAULT 1,
+  pic_header_reporte MEDIUMBLOB NULL,
+  pic_header_report_full MEDIUMBLOB NULL,
+  pic_icon MEDIUMBLOB NULL,
+  adicional TEXT NULL
+);
+-- A user is a row of entidad: usuario.id is that row's id, and entidad_id holds it too.
+CREATE TABLE usuario (
+  id INT PRIMARY KEY,
+  entidad_id INT NOT NULL,
+  usuario VARCHAR(50) NOT NULL DEFAULT '',
+  activo TINYINT(1) NOT NULL DEFAULT 1,
+  superusuario TINYINT(1) NOT NULL DEFAULT 0,
+  acceso INT NOT NULL DEFAULT 0,
+  adicional TEXT NULL,
+  KEY ix_usuario_entidad (entidad_id)
+);
+CREATE TABLE usuario_sucursal (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  usuario_id INT NOT NULL,
+  sucursal_id INT NOT NULL,
+  KEY ix_usuario_sucursal (sucursal_id, usuario_id)
+);
+CREATE TABLE rol (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nombre VARCHAR(100) NOT NULL DEFAULT ''
+);
+CREATE TABLE usuario_rol (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  usuario_id INT NOT NULL,
+  rol_id INT NOT NULL,
+  KEY ix_usuario_rol (usuario_id)
+);
+CREATE TABLE usr_grupo (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nombre VARCHAR(100) NOT NULL DEFAULT ''
+);
+CREATE TABLE usr_grupo_xusuario (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  usuario_id INT NOT NULL,
+  usr_grupo_id INT NOT NULL,
+  KEY ix_usr_grupo_xusuario (usuario_id)
+);
+CREATE TABLE usr_permiso (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  valor VARCHAR(200) NOT NULL DEFAULT ''
+);
+CREATE TABLE usr_permiso_xgrupo (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  usr_grupo_id INT NOT NULL,
+  usr_permiso_id INT NOT NULL,
+  KEY ix_usr_permiso_xgrupo (usr_grupo_id)
+);
+-- One named setting for every branch (sucursal_id 0) or for one branch.
+CREATE TABLE parametro (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nombre VARCHAR(100) NOT NULL,
+  valor TEXT NULL,
+  descripcion TEXT NULL,
+  acceso INT NOT NULL DEFAULT 0,
+  categoria VARCHAR(100) NOT NULL DEFAULT '',
+  sucursal_id INT NOT NULL DEFAULT 0,
+  UNIQUE KEY ux_parametro (nombre, sucursal_id)
+);
+INSERT INTO empresa (id, razonsocial, marca) VALUES (1, 'EMPRESA', 'EMPRESA');
+INSERT INTO sucursal (id, empresa_id, nombre, nro) VALUES (1, 1, 'CASA CENTRAL', 1);
+INSERT INTO usuario (id, entidad_id, usuario, superusuario) VALUES (1, 1, 'admin', 1);
+INSERT INTO usuario_sucursal (usuario_id, sucursal_id) VALUES (1, 1);
+CREATE TABLE IF NOT EXISTS rol_restriccion (id INT AUTO_INCREMENT PRIMARY KEY, rol_id INT NOT NULL DEFAULT 0, dias_consulta INT NOT NULL DEFAULT 0);

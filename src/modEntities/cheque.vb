@@ -16,6 +16,7 @@ Namespace Global.modEntities
         Public Property banco_sucursal_cuenta_id As Integer
         Public Property importe As Decimal
         Public Property vencimiento As Date
+        Public Property fecha_cobro As Date
         Public Property entidad_id As Integer
 
         Private _Banco_sucursal_cuenta As banco_sucursal_cuenta

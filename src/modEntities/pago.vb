@@ -21,10 +21,13 @@ Namespace Global.modEntities
         Public Property vuelto As Boolean
 
         Private _Forma_pago As forma_pago
-        Public ReadOnly Property Forma_pago As forma_pago
+        Public Property Forma_pago As forma_pago
             Get
                 Return Referencia(_Forma_pago, "forma_pago", forma_pago_id)
             End Get
+            Set(value As forma_pago)
+                _Forma_pago = value
+            End Set
         End Property
 
         Private _Moneda As moneda

@@ -151,8 +151,7 @@ Namespace Global.modEntities
 
         Public ReadOnly Property v_usuarioAyN As String
             Get
-                Dim U As Object = Usuario
-                Return CStr(U.ApeyNom)
+                Return Usuario.ApeyNom
             End Get
         End Property
 

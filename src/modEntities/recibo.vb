@@ -110,8 +110,7 @@ Namespace Global.modEntities
 
         Public ReadOnly Property vUsuarioNombre As String
             Get
-                Dim U As Object = Usuario
-                Return CStr(U.nombre)
+                Return Usuario.nombre
             End Get
         End Property
 
@@ -129,10 +128,10 @@ Namespace Global.modEntities
             End Get
         End Property
 
-        ''' <summary>The payments as form name and amount, joined by " | ".</summary>
+        ''' <summary>The names of the receipt's forms of payment.</summary>
         Public ReadOnly Property vDetallePagosAbrev As String
             Get
-                Return String.Join(" | ", lst_Pago.FindAll(Function(x) Not x.vuelto).Select(Function(x) x.Forma_pago.nombre & " " & FormatCurrency(x.importe, 2)))
+                Return String.Join(", ", Tabla(Conn, "SELECT DISTINCT fp.nombre FROM pago p JOIN forma_pago fp ON fp.id = p.forma_pago_id WHERE p.recibo_id = @p0", id).Rows.Cast(Of DataRow).Select(Function(r) CStr(r(0))))
             End Get
         End Property
 
@@ -162,14 +161,14 @@ Namespace Global.modEntities
         End Function
 
         ''' <summary>
-        ''' The receipts dated desde..hasta (whole days, or to the minute with filtrarPorHora) of a branch
-        ''' (0: the session's; todasSucursales: every branch of the session's company; todasEmpresas: every
-        ''' branch), a collector (usuario_id) and a client (entidad_id) (0: all), conciliated "SI" / "NO"
-        ''' (else both), with the annulled ones (conAnulados) and of one cash register (caja_id, 0: all).
+        ''' The receipts dated desde..hasta (whole days, or to the minute with filtrarPorHora) of a client
+        ''' (entidad_id) and a collector (usuario_id) (0: all); of a branch (sucursal_id, 0: the session's),
+        ''' of every branch (todasSucursales) or of every company's branch (todasEmpresas); conciliated
+        ''' "SI" / "NO" (else both); with the annulled ones (conAnulados); of a cash register (caja_id, 0: all).
         ''' </summary>
-        Public Shared Function FillListByFilter(ByVal Conn As MySqlConnection, ByVal desde As Date, ByVal hasta As Date, Optional ByVal sucursal_id As Integer = 0,
+        Public Shared Function FillListByFilter(ByVal Conn As MySqlConnection, ByVal desde As Date, ByVal hasta As Date, Optional ByVal entidad_id As Integer = 0,
                                                 Optional ByVal todasSucursales As Boolean = False, Optional ByVal usuario_id As Integer = 0, Optional ByVal conciliados As String = "AMBOS",
-                                                Optional ByVal conAnulados As Boolean = True, Optional ByVal entidad_id As Integer = 0, Optional ByVal filtrarPorHora As Boolean = False,
+                                                Optional ByVal conAnulados As Boolean = False, Optional ByVal sucursal_id As Integer = 0, Optional ByVal filtrarPorHora As Boolean = False,
                                                 Optional ByVal caja_id As Integer = 0, Optional ByVal todasEmpresas As Boolean = False) As List(Of recibo)
             Dim F As New Filtro
             If filtrarPorHora Then
@@ -179,15 +178,10 @@ Namespace Global.modEntities
                 F.Donde("r.fechahora>=" & F.P(desde.Date))
                 F.Donde("r.fechahora<" & F.P(hasta.Date.AddDays(1)))
             End If
-            If Not todasEmpresas Then
-                If todasSucursales Then
-                    F.Donde("r.sucursal_id IN (SELECT s.id FROM sucursal s JOIN sucursal ss ON ss.empresa_id=s.empresa_id WHERE ss.id=" & F.P(factura.SucursalSesion()) & ")")
-                Else
-                    F.Donde("r.sucursal_id=" & F.P(If(sucursal_id > 0, sucursal_id, factura.SucursalSesion())))
-                End If
-            End If
-            If usuario_id > 0 Then F.Donde("r.usuario_id=" & F.P(usuario_id))
+            If Not todasSucursales AndAlso Not todasEmpresas Then F.Donde("r.sucursal_id=" & F.P(If(sucursal_id > 0, sucursal_id, factura.SucursalSesion())))
+            If todasSucursales AndAlso Not todasEmpresas Then F.Donde("r.sucursal_id IN (SELECT s.id FROM sucursal s JOIN sucursal ss ON ss.empresa_id=s.empresa_id WHERE ss.id=" & F.P(factura.SucursalSesion()) & ")")
             If entidad_id > 0 Then F.Donde("r.cliente_id=" & F.P(entidad_id))
+            If usuario_id > 0 Then F.Donde("r.usuario_id=" & F.P(usuario_id))
             Select Case If(conciliados, "").ToUpper
                 Case "SI" : F.Donde("r.conciliado=1")
                 Case "NO" : F.Donde("r.conciliado=0")

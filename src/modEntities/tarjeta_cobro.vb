@@ -10,10 +10,13 @@ Namespace Global.modEntities
         Public Property cuota As Integer = 1
 
         Private _Tarjeta As tarjeta
-        Public ReadOnly Property Tarjeta As tarjeta
+        Public Property Tarjeta As tarjeta
             Get
                 Return Referencia(_Tarjeta, "tarjeta", tarjeta_id)
             End Get
+            Set(value As tarjeta)
+                _Tarjeta = value
+            End Set
         End Property
 
         Private _lst_TarjetaCuenta As List(Of tarjeta_cuenta)
