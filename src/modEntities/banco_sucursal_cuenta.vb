@@ -9,6 +9,16 @@ Namespace Global.modEntities
         Public Property descripcion As String = ""
         Public Property nro_cuenta As String = ""
         Public Property cuenta_id As Integer
+        Public Property empresa_id As Integer
+        ''' <summary>The kind of account (CUENTA TARJETA for a card settlement account, ...).</summary>
+        Public Property tipo As String = ""
+
+        Private _Cuenta As cuenta
+        Public ReadOnly Property Cuenta As cuenta
+            Get
+                Return Referencia(_Cuenta, "cuenta", cuenta_id)
+            End Get
+        End Property
 
         Private _Banco_sucursal As banco_sucursal
         Public ReadOnly Property Banco_sucursal As banco_sucursal

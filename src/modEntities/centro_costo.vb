@@ -8,7 +8,7 @@ Namespace Global.modEntities
 
         Public Property id As Integer
         Public Property entidad_id As Integer
-        Public Property descripcion As String = ""
+        Public Property nombre As String = ""
 
         Private _Entidad As entidad
         ''' <summary>The name of the cost centre's entity.</summary>

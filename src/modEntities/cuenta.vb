@@ -17,6 +17,11 @@ Namespace Global.modEntities
         Public Property ingreso As Integer
         ''' <summary>The receivable account paired with this one, 0 when none.</summary>
         Public Property acobrar As Integer
+        ''' <summary>The tax, discount, surcharge and voucher-payment accounts paired with this one, 0 when none.</summary>
+        Public Property impuesto As Integer
+        Public Property bonificacion As Integer
+        Public Property recargo As Integer
+        Public Property pagoVale As Integer
         Public Property DescripcionModif As String = ""
 
         Private _Moneda As moneda
@@ -35,6 +40,17 @@ Namespace Global.modEntities
                 Return id & " - " & descripcion
             End Get
         End Property
+
+        Private _CuentaMadre As cuenta
+        Public ReadOnly Property CuentaMadre As cuenta
+            Get
+                Return Referencia(_CuentaMadre, "cuenta", madre_id)
+            End Get
+        End Property
+
+        Public Function Clone() As cuenta
+            Return DirectCast(MemberwiseClone(), cuenta)
+        End Function
 
         Private _vCuentaIngreso As cuenta
         Public ReadOnly Property vCuentaIngreso As cuenta

@@ -14,6 +14,7 @@ Namespace Global.modEntities
         Public Property moneda_id As Integer = 1
         Public Property orden As Integer
         Public Property comprobante_caja_adic As Boolean
+        Public Property Activo As Boolean = True
         Public Property EstadoFila As String = ""
 
         Private _Cuenta As cuenta

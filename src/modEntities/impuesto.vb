@@ -11,6 +11,7 @@ Namespace Global.modEntities
         Public Property valor As Decimal
         Public Property cuenta_id As Integer
         Public Property orden As Integer
+        Public Property es_retencion As Boolean
 
         Private _Cuenta As cuenta
         Public ReadOnly Property Cuenta As cuenta

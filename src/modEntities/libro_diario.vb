@@ -190,6 +190,21 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        Private _CuentaMadre As cuenta
+        ''' <summary>The description of the account's parent account.</summary>
+        Public ReadOnly Property vCuentaMadre As String
+            Get
+                Return Referencia(_CuentaMadre, "cuenta", Cuenta.madre_id).descripcion
+            End Get
+        End Property
+
+        ''' <summary>The account of a tax line (the key of its impuesto).</summary>
+        Public ReadOnly Property impid As Integer
+            Get
+                Return cuenta_id
+            End Get
+        End Property
+
         Public ReadOnly Property vEntidadAyN As String
             Get
                 Return Entidad.ApeyNom

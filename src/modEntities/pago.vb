@@ -19,6 +19,8 @@ Namespace Global.modEntities
         Public Property importe As Decimal
         Public Property recargo As Decimal
         Public Property vuelto As Boolean
+        ''' <summary>Whether the cash was deposited in a bank account.</summary>
+        Public Property deposito As Boolean
 
         Private _Forma_pago As forma_pago
         Public Property Forma_pago As forma_pago
@@ -73,6 +75,15 @@ Namespace Global.modEntities
             Get
                 If _PagoRetencion Is Nothing Then _PagoRetencion = If(ConsultarUno(Of pago_retencion)(ClsVariablesSesion.Instancia.getConn, "SELECT * FROM pago_retencion WHERE pago_id=@p0 ORDER BY id", id), New pago_retencion)
                 Return _PagoRetencion
+            End Get
+        End Property
+
+        ''' <summary>The payment's detail: the card and coupon, the cheque, or the payment form's name.</summary>
+        Public ReadOnly Property vFormaPago As String
+            Get
+                If PagoTarjeta.id > 0 Then Return PagoTarjeta.Tarjeta_Cobro.Tarjeta.nombre & " Cp:" & PagoTarjeta.cupon
+                If ChequeMovimiento.id > 0 Then Return ChequeMovimiento.Cheque.vDetalle
+                Return Forma_pago.nombre
             End Get
         End Property
 
