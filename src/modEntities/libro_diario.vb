@@ -194,7 +194,7 @@ Namespace Global.modEntities
         ''' <summary>The description of the account's parent account.</summary>
         Public ReadOnly Property vCuentaMadre As String
             Get
-                Return Referencia(_CuentaMadre, "cuenta", Cuenta.madre_id).descripcion
+                Return Mapeo.Referencia(_CuentaMadre, "cuenta", Cuenta.madre_id).descripcion
             End Get
         End Property
 
