@@ -1,6 +1,6 @@
 Imports modEntities
 
-''' <summary>The query rules of the ledger (libro_diario) that the accounting reports rest on.</summary>
+''' <summary>The query rules of the ledger and of the payment entities that the accounting, cash and payment reports rest on.</summary>
 Public Class ContabEntidadesTests
 
     Private Shared ReadOnly Property Conn As MySql.Data.MySqlClient.MySqlConnection
@@ -10,7 +10,7 @@ Public Class ContabEntidadesTests
     End Property
 
     Private Shared Sub Limpiar()
-        For Each T In {"libro_diario", "proceso", "cuenta", "forma_pago"}
+        For Each T In {"libro_diario", "proceso", "cuenta", "forma_pago", "recibo", "orden_pago", "pago_prov_proceso", "proveedor", "gasto", "gasto_linea", "pago", "pago_tarjeta", "tarjeta_liquidacion", "tarjeta_liquidacion_linea"}
             Mapeo.Ejecutar(Conn, "DELETE FROM " & T & " WHERE id>=9000")
         Next
     End Sub
@@ -64,6 +64,74 @@ Public Class ContabEntidadesTests
         Assert.Single(L)
         Assert.Equal(2, L(0).cuota)
         Assert.Equal("9002", L(0).group_concat_id)
+        Limpiar()
+    End Sub
+
+
+    <Fact>
+    Public Sub FillEstCtaCliFechaOperacion_FiltraPorLaEntidadDelCliente()
+        Datos()
+        Mapeo.Ejecutar(Conn, "INSERT INTO forma_pago (id, nombre, tipo, aplicable, cuenta_id) VALUES (9000, 'CC', 'CTA CTE', 'CLIENTE', 9000)")
+        Linea(9001, 9001, #2024-03-05#, 1, entidad_id:=9500)
+        Linea(9002, 9001, #2024-03-05#, 2, entidad_id:=9501)
+        Assert.Equal(1D, libro_diario.FillEstCtaCliFechaOperacion(9500, #2024-03-01#, #2024-03-31#).Sum(Function(x) x.debe))
+        Limpiar()
+    End Sub
+
+    <Fact>
+    Public Sub ReciboFillListByFilter_DiasEnterosSucursalConciliadoYAnulados()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Limpiar()
+        Mapeo.Ejecutar(Conn, "INSERT INTO recibo (id, nro_recibo, cliente_id, sucursal_id, fechahora, conciliado, anulado) VALUES " &
+                       "(9001, 1, 9500, 1, '2024-03-01 00:00', 1, NULL), (9002, 2, 9500, 1, '2024-03-31 20:00', 0, NULL), (9003, 3, 9500, 1, '2024-04-01 00:00', 1, NULL), " &
+                       "(9004, 4, 9500, 2, '2024-03-10', 1, NULL), (9005, 5, 9500, 1, '2024-03-10', 1, 9999)")
+        Dim Nros = Function(L As List(Of recibo)) L.Select(Function(r) r.nro_recibo).ToArray
+        Assert.Equal({1, 2}, Nros(recibo.FillListByFilter(Conn, #2024-03-01#, #2024-03-31#)))
+        Assert.Equal({1, 5, 2}, Nros(recibo.FillListByFilter(Conn, #2024-03-01#, #2024-03-31#, conAnulados:=True)))
+        Assert.Equal({1}, Nros(recibo.FillListByFilter(Conn, #2024-03-01#, #2024-03-31#, conciliados:="SI")))
+        Assert.Equal({4}, Nros(recibo.FillListByFilter(Conn, #2024-03-01#, #2024-03-31#, sucursal_id:=2)))
+        Limpiar()
+    End Sub
+
+    <Fact>
+    Public Sub PagoProvProceso_PendientesDelProveedorYSaldoAnteriorPorMoneda()
+        Limpiar()
+        Mapeo.Ejecutar(Conn, "INSERT INTO proveedor (id, entidad_id) VALUES (9000, 9500), (9001, 9501)")
+        Mapeo.Ejecutar(Conn, "INSERT INTO orden_pago (id, entidad_id, fechahora) VALUES (9000, 9500, '2024-02-20'), (9001, 9500, '2024-03-31 18:00'), (9002, 9501, '2024-03-10'), (9003, 9500, '2024-02-25')")
+        Mapeo.Ejecutar(Conn, "INSERT INTO pago_prov_proceso (id, orden_pago_id, apagar_moneda_id, apagar, monto_pagado, conciliado) VALUES " &
+                       "(9000, 9000, 1, 100, 40, 1), (9001, 9001, 1, 50, 0, 1), (9002, 9002, 1, 70, 0, 1), (9003, 9003, 2, 30, 10, 1), (9004, 9003, 1, 5, 0, 0)")
+        Dim Pend = pago_prov_proceso.FillListByFilter(Conn, #2024-03-01#, #2024-03-31#, 9000, Nothing, Nothing)
+        Assert.Equal(9001, Pend.Single.id)
+        Assert.Equal(50D, Pend.Single.v_saldo)
+        Dim Ant = pago_prov_proceso.FillListSaldoAnterior(Conn, #2024-03-01#, 9000, True, Nothing)
+        Assert.Equal({60D, 20D}, Ant.OrderBy(Function(x) x.apagar_moneda_id).Select(Function(x) x.v_saldo).ToArray)
+        Limpiar()
+    End Sub
+
+    <Fact>
+    Public Sub GastoLineaFillListByFilter_FechasSucursalYConciliadoDelGasto()
+        Limpiar()
+        Mapeo.Ejecutar(Conn, "INSERT INTO gasto (id, proceso_id, proveedor_id, sucursal_id, fecha) VALUES (9000, 9000, 9000, 1, '2024-03-31 12:00'), (9001, 9001, 9000, 2, '2024-03-05'), (9002, 9002, 9000, 1, '2024-04-01')")
+        Mapeo.Ejecutar(Conn, "INSERT INTO gasto_linea (id, gasto_id, importe, cantidad, iva) VALUES (9000, 9000, 121, 2, 21), (9001, 9001, 10, 1, 0), (9002, 9002, 10, 1, 0)")
+        Mapeo.Ejecutar(Conn, "INSERT INTO libro_diario (id, proceso_id, cuenta_id, conciliado) VALUES (9000, 9000, 1, 0), (9001, 9001, 1, 1)")
+        Dim L = gasto_linea.FillListByFilter(Conn, #2024-03-01#, #2024-03-31#, 1, Nothing)
+        Assert.Equal(9000, L.Single.id)
+        Assert.Equal(100D, L.Single.vImporteSinIva)
+        Assert.Equal(9000, L.Single.proveedor_id)
+        Assert.Empty(gasto_linea.FillListByFilter(Conn, #2024-03-01#, #2024-03-31#, 1, True))
+        Assert.Equal(2, gasto_linea.FillListByFilter(Conn, #2024-03-01#, #2024-03-31#, 0, Nothing).Count)
+        Limpiar()
+    End Sub
+
+    <Fact>
+    Public Sub PagoTarjetaFillListByParameters_PendientesSonLosQueNingunaLiquidacionPago()
+        Limpiar()
+        Mapeo.Ejecutar(Conn, "INSERT INTO proceso (id, fechahora, sucursal_id) VALUES (9000, '2024-03-10', 1)")
+        Mapeo.Ejecutar(Conn, "INSERT INTO pago (id, proceso_id) VALUES (9000, 9000)")
+        Mapeo.Ejecutar(Conn, "INSERT INTO pago_tarjeta (id, pago_id, importe) VALUES (9000, 9000, 10), (9001, 9000, 20)")
+        Mapeo.Ejecutar(Conn, "INSERT INTO tarjeta_liquidacion_linea (id, tarjeta_liquidacion_id, pago_tarjeta_id, importe) VALUES (9000, 9000, 9001, 20)")
+        Dim L = pago_tarjeta.FillListByParameters(Conn, #2024-03-01#, #2024-03-31#, 0, 0, False, True, False, False, True, 0, False)
+        Assert.Equal(9000, L.Single.id)
         Limpiar()
     End Sub
 
