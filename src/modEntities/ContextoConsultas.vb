@@ -3,8 +3,8 @@ Imports System.Runtime.CompilerServices
 Namespace Global.modEntities
 
     ''' <summary>
-    ''' The tables that the reports query with LINQ through ClsVariablesSesion.contexto, each one all its
-    ''' rows read on the session's connection when asked for.
+    ''' The tables that the reports query with LINQ through ClsVariablesSesion.contexto (as they would an
+    ''' Entity Framework context), each one all its rows read by the shared mapper when asked for.
     ''' </summary>
     Public Class ContextoConsultas
 
