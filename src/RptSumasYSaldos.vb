@@ -58,7 +58,7 @@ Public Class RptSumasYSaldos
     End Sub
 
     Private Function BuscarSumasYSaldos(desde As Date, hasta As Date, Optional lstCuentas As List(Of modEntities.cuenta) = Nothing,
-                            Optional conSaldoAnt As Boolean = True, Optional conciliados? As Boolean = Nothing, Optional Suc As sucursal = Nothing, Optional Real? As Boolean = Nothing) As List(Of modEntities.oLibroDiario)
+                            Optional conSaldoAnt As Boolean = True, Optional conciliados? As Boolean = Nothing, Optional Suc As sucursal = Nothing, Optional Real? As Boolean = Nothing) As List(Of oLibroDiario)
 
         'Proceso
         Dim txCuentas As String = ""
@@ -74,15 +74,15 @@ Public Class RptSumasYSaldos
         End If
 
         'Muestra Con o Sin Saldos Anteriores.
-        Dim lstLibroDiario As List(Of modEntities.oLibroDiario) = modEntities.oLibroDiario.FillSumasYSaldos(desde, hasta, txCuentas, conciliados, Suc, Real)
+        Dim lstLibroDiario As List(Of oLibroDiario) = oLibroDiario.FillSumasYSaldos(desde, hasta, txCuentas, conciliados, Suc, Real)
 
         If conSaldoAnt Then
             'Carga Saldo Anterior
-            Dim lstSaldoAnt As List(Of modEntities.oLibroDiario) = modEntities.oLibroDiario.FillSumasYSaldos(System.DateTime.MinValue, desde, txCuentas, conciliados, Suc, Real)
+            Dim lstSaldoAnt As List(Of oLibroDiario) = oLibroDiario.FillSumasYSaldos(System.DateTime.MinValue, desde, txCuentas, conciliados, Suc, Real)
 
             For Each sumysal As oLibroDiario In lstLibroDiario
 
-                Dim ctSalAnt As modEntities.oLibroDiario = lstSaldoAnt.Find(Function(x) x.cuenta_id = sumysal.cuenta_id)
+                Dim ctSalAnt As oLibroDiario = lstSaldoAnt.Find(Function(x) x.cuenta_id = sumysal.cuenta_id)
                 If ctSalAnt IsNot Nothing Then
                     sumysal.SaldoAnte = ctSalAnt.saldo
                 End If

@@ -225,6 +225,161 @@ LEFT JOIN proceso p3 ON p3.id=l3.proceso_id
             Return Math.Round(v_getTotalCapitalconIva() - v_ivaCapital(), 2, MidpointRounding.AwayFromZero)
         End Function
 
+        Public ReadOnly Property proceso_id As Integer
+            Get
+                Return procesoId_deLaFactura
+            End Get
+        End Property
+
+        Public ReadOnly Property proceso As String
+            Get
+                Return ProcesoDeLaFactura.v_CategoriaNombre
+            End Get
+        End Property
+
+        Public ReadOnly Property Cliente_id As Integer
+            Get
+                Return entidad_id
+            End Get
+        End Property
+
+        Public ReadOnly Property cliente As String
+            Get
+                Return Entidad.ApeyNom
+            End Get
+        End Property
+
+        ''' <summary>The client's VAT condition.</summary>
+        Public ReadOnly Property Cliente_State As String
+            Get
+                Return Entidad.iva
+            End Get
+        End Property
+
+        ''' <summary>The debtor's CUIT or document number.</summary>
+        Public ReadOnly Property deudor As String
+            Get
+                Return Entidad.cuitOdni
+            End Get
+        End Property
+
+        Public ReadOnly Property expediente As String
+            Get
+                Return ProcesoDeLaFactura.comprobante
+            End Get
+        End Property
+
+        Public ReadOnly Property Nro_Factura As String
+            Get
+                Return ProcesoDeLaFactura.Factura.nro_factura
+            End Get
+        End Property
+
+        Public ReadOnly Property tFc As String
+            Get
+                Return ProcesoDeLaFactura.Factura.tipo
+            End Get
+        End Property
+
+        Public ReadOnly Property fFc As Date
+            Get
+                Return ProcesoDeLaFactura.Factura.fecha
+            End Get
+        End Property
+
+        Public ReadOnly Property fecha_inicial As Date
+            Get
+                Return fFc
+            End Get
+        End Property
+
+        Public ReadOnly Property importeOriginalFacturado As Decimal
+            Get
+                Return ProcesoDeLaFactura.Factura.v_TotalFactura
+            End Get
+        End Property
+
+        ''' <summary>Due date of the first open instalment.</summary>
+        Public ReadOnly Property fv As Date
+            Get
+                Return venc_cuota
+            End Get
+        End Property
+
+        Public ReadOnly Property Vencimiento_original As Date
+            Get
+                Return venc_cuota
+            End Get
+        End Property
+
+        Public ReadOnly Property Cuotas_original As Integer
+            Get
+                Return cuotas
+            End Get
+        End Property
+
+        ''' <summary>Date of the last payment.</summary>
+        Public ReadOnly Property ultimo_dia As Date
+            Get
+                Return fechahora
+            End Get
+        End Property
+
+        Public ReadOnly Property importe_original As Decimal
+            Get
+                Return debe
+            End Get
+        End Property
+
+        Public ReadOnly Property importe_cobrado As Decimal
+            Get
+                Return haber
+            End Get
+        End Property
+
+        Public ReadOnly Property importe_regularizado As Decimal
+            Get
+                Return importe
+            End Get
+        End Property
+
+        ''' <summary>Instalments paid of the total, as "3/12".</summary>
+        Public ReadOnly Property estado_detalle As String
+            Get
+                Return cobrado & "/" & cuotas
+            End Get
+        End Property
+
+        Public ReadOnly Property Estado As String
+            Get
+                Return If(cobrado < cuotas, "DEUDOR", "CANCELADO")
+            End Get
+        End Property
+
+        Public ReadOnly Property DeudaOriginal As Decimal
+            Get
+                Return vTotal()
+            End Get
+        End Property
+
+        Public ReadOnly Property interes As Decimal
+            Get
+                Return v_getTotalInteresConIva()
+            End Get
+        End Property
+
+        Public ReadOnly Property regularizado As Decimal
+            Get
+                Return v_getTotalCapitalconIva()
+            End Get
+        End Property
+
+        Public ReadOnly Property total_deuda As Decimal
+            Get
+                Return vTotal()
+            End Get
+        End Property
+
     End Class
 
 End Class
