@@ -406,7 +406,7 @@ Partial Public Class FrmReportes
             CargarFecha1Fecha2(True)
 
             Dim Rep As New rptRetirosPersonales(ClsVariablesSesion.Instancia)
-            Rep.CargarDatos(fecha1, fecha2, Nothing)
+            Rep.CargarDatos(fecha1, fecha2, entidad:=Nothing)
 
             ReportViewer1.Report = Rep
             ReportViewer1.RefreshReport()

@@ -89,7 +89,7 @@ Partial Public Class RptLibroIVAVentaCross
 
         ' The task is built unstarted so that Start below launches it only after the progress form
         ' is visible.
-        Dim tskRepo As New Threading.Tasks.Task(Sub() BuscarDatos(desde, hasta, Suc, lstPtvta))
+        Dim tskRepo As New Threading.Tasks.Task(Sub() cargarFiltros(desde, hasta, Suc, lstPtvta))
         tskRepo.Start()
         ' Waits by polling rather than blocking, and pumps messages so the progress form keeps
         ' animating. The loop ends only when the task completes or faults, and lst and lstT are

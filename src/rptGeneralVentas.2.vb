@@ -22,6 +22,7 @@ Partial Public Class rptGeneralVentas
 
     Private Sub CargarCrosstab(ByVal crossTab As Crosstab, ByVal lstLD As List(Of libro_diario), ByVal total As Decimal, Optional ByVal lstFactJoin As List(Of factura) = Nothing, Optional ByVal tipoFact As String = "", Optional ByVal strCuentas As String = "", Optional ByVal enListaProcesos As Boolean? = Nothing, Optional ByVal lstProcesosIdsContiene As List(Of Integer) = Nothing)
 
+        Dim lstCuentasId = strCuentas.Split({","c}, StringSplitOptions.RemoveEmptyEntries).Select(Function(s) CInt(s)).ToList
         If lstFactJoin IsNot Nothing Then
             ' Ledger rows in currencies other than moneda_id 1 are joined to the invoices by
             ' proceso_id, so a row appears once per matching invoice. When lstCuentasId is Nothing

@@ -11,7 +11,7 @@ Partial Public Class rptGralVentasDet
         Dim registro_tipo As String
         ' Journal lines are grouped by process. The group's first line gives the invoice, and
         ' groups whose invoice is not loaded are skipped.
-        For Each lst_ld_factura In (From ld In lstLDVentas Group By proceso_id Into group Select group.ToList).ToList
+        For Each lst_ld_factura In (From ld In lstLDVentas Group By ld.proceso_id Into group Select group.ToList).ToList
             Dim factura = lstFacturas.Find(Function(f) f.id = lst_ld_factura.FirstOrDefault.comprobante_id)
             If factura Is Nothing Then Continue For
             Dim lstFacturaLineas = lstFacturasLineas.FindAll(Function(fl) fl.factura_id = factura.id)

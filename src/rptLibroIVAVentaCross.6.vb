@@ -16,12 +16,12 @@ Partial Public Class RptLibroIVAVentaCross
         ' point-of-sale changes can trigger a reload.
         If Me.ReportParameters("parProvincia").Visible Then
             pco = New List(Of Integer)()
-            For Each val In processingReport.Parameters("parProvincia").Value
+            For Each val As Object In processingReport.Parameters("parProvincia").Value
                 pco.Add(CInt(val))
             Next
         End If
 
-        For Each val In processingReport.Parameters("parPtoVta").Value
+        For Each val As Object In processingReport.Parameters("parPtoVta").Value
             pcp.Add(CInt(val))
         Next
 

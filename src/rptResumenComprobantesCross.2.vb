@@ -59,7 +59,8 @@ Partial Public Class rptResumenComprobantesCross
         Try
             frm = CargarBarraDeProgreso()
             Dim tarea As New Task(Sub()
-
+                                      Dim Carga As New blu With {.ydn = desde, .ydo = hasta, .ydp = Con, .ydq = SucursalSeleccionada, .ydr = regReal, .yds = filtrarPorHora, .ydt = cajaId, .ydu = mostrarCostosRemitos, .ydv = Me}
+                                      Carga.ydy()
                                   End Sub)
             tarea.Start()
             ' Polls while pumping UI messages so the progress bar keeps painting. A faulted task
@@ -105,7 +106,7 @@ Partial Public Class rptResumenComprobantesCross
         End Select
     End Function
     Private Function getPtoVtaNro(pto_vta_id As Integer) As String
-        Dim pto_vta As pto_vta = ClsEnumerados.Instancia.lstPtoVta.Find(Function(x) x.pto_vta_id = pto_vta_id)
+        Dim pto_vta As pto_vta = ClsEnumerados.Instancia.lstPtoVta.Find(Function(x) x.id = pto_vta_id)
         ' An unknown point-of-sale id yields an empty string.
         If pto_vta IsNot Nothing Then
             Return CerosAIzq(pto_vta.nro, 4, "0", True)

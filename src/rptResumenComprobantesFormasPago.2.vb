@@ -65,9 +65,9 @@ Partial Public Class rptResumenComprobantesFormasPago
             ' are lazy and are evaluated while the query builds its rows.
             Dim tarea = New Task(Sub()
 
-                                     Dim _sql As String = mcVentaGlobal(SucursalSeleccionada.id, desde, hasta, filtrarPorHora, cajaId)
+                                     Dim _sql = mcVentaGlobal(SucursalSeleccionada.id, desde, hasta, filtrarPorHora, cajaId)
 
-                                     Dim lstfc As List(Of factura) = ClsMain.getList(Of factura)(_sql)
+                                     Dim lstfc As List(Of factura) = getList(Of factura)(_sql)
 
                                      ' The discount is the sum of line bonificacion values, and
                                      ' the total is taken as the invoice reports it.

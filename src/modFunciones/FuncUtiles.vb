@@ -77,7 +77,8 @@ Namespace Global.modFunciones
         End Function
 
         ''' <summary>Pads valor with caracter up to largo: on the left when izquierda, else on the right. Longer values are kept whole.</summary>
-        Public Function CerosAIzq(valor As String, largo As Integer, caracter As String, izquierda As Boolean) As String
+        <Runtime.CompilerServices.Extension>
+        Public Function CerosAIzq(valor As String, largo As Integer, Optional caracter As String = "0", Optional izquierda As Boolean = True) As String
             If valor Is Nothing Then valor = ""
             Dim c As Char = If(String.IsNullOrEmpty(caracter), "0"c, caracter(0))
             Return If(izquierda, valor.PadLeft(largo, c), valor.PadRight(largo, c))
