@@ -37,7 +37,8 @@ CREATE TABLE entidad (
 CREATE TABLE caracteristica (
   id INT AUTO_INCREMENT PRIMARY KEY,
   tipo VARCHAR(100) NOT NULL DEFAULT '',
-  descripcion VARCHAR(200) NOT NULL DEFAULT ''
+  descripcion VARCHAR(200) NOT NULL DEFAULT '',
+  baja TINYINT(1) NOT NULL DEFAULT 0
 );
 CREATE TABLE entidad_caracteristica (
   id INT AUTO_INCREMENT PRIMARY KEY,
@@ -247,6 +248,8 @@ CREATE TABLE factura (
   id_web VARCHAR(50) NOT NULL DEFAULT '',
   json TEXT NULL,
   entrega_local TINYINT(1) NOT NULL DEFAULT 0,
+  condicion_iva_id INT NOT NULL DEFAULT 0,
+  tipo_comprobante_id INT NOT NULL DEFAULT 0,
   KEY (proceso_id), KEY (anulado), KEY (fecha), KEY (entidad_id)
 );
 
@@ -276,6 +279,8 @@ CREATE TABLE factura_linea (
   costo DECIMAL(18,4) NOT NULL DEFAULT 0,
   vencimiento DATE NULL,
   cambio TINYINT(1) NOT NULL DEFAULT 0,
+  cant_bultos DECIMAL(18,4) NOT NULL DEFAULT 0,
+  adicional TEXT NULL,
   KEY (factura_id)
 );
 
@@ -352,6 +357,7 @@ CREATE TABLE pto_vta (
   nro INT NOT NULL DEFAULT 0,
   descripcion VARCHAR(100) NOT NULL DEFAULT '',
   factura_electronica_tipo_id INT NOT NULL DEFAULT 0,
+  producto_comision_id INT NOT NULL DEFAULT 0,
   conciliado TINYINT(1) NOT NULL DEFAULT 0
 );
 
@@ -359,7 +365,208 @@ CREATE TABLE lista_precio (
   id INT AUTO_INCREMENT PRIMARY KEY,
   nombre VARCHAR(100) NOT NULL DEFAULT '',
   descripcion VARCHAR(255) NOT NULL DEFAULT '',
-  lista_precio_depende_id INT NOT NULL DEFAULT 0
+  lista_precio_depende_id INT NOT NULL DEFAULT 0,
+  baja TINYINT(1) NOT NULL DEFAULT 0
+);
+
+CREATE TABLE tipo_comprobante (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  descripcion VARCHAR(60) NOT NULL DEFAULT '',
+  letra VARCHAR(5) NOT NULL DEFAULT ''
+);
+
+CREATE TABLE condicion_iva (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  descripcion VARCHAR(100) NOT NULL DEFAULT '',
+  afip_id INT NOT NULL DEFAULT 0
+);
+
+CREATE TABLE afip_tablas (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  codigo VARCHAR(20) NOT NULL DEFAULT '',
+  descripcion VARCHAR(255) NOT NULL DEFAULT '',
+  adicional TEXT NULL
+);
+
+CREATE TABLE servicio (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  descripcion VARCHAR(255) NOT NULL DEFAULT '',
+  tipo VARCHAR(255) NOT NULL DEFAULT '',
+  cuenta_id INT NOT NULL DEFAULT 0,
+  cuenta_items_id INT NOT NULL DEFAULT 0
+);
+
+CREATE TABLE factura_servicio (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  factura_id INT NOT NULL DEFAULT 0,
+  servicio_id INT NOT NULL DEFAULT 0,
+  condicion_iva_id INT NOT NULL DEFAULT 0,
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0,
+  KEY (factura_id)
+);
+
+CREATE TABLE comision (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  descripcion VARCHAR(100) NOT NULL DEFAULT '',
+  porcentaje DECIMAL(8,2) NOT NULL DEFAULT 0,
+  fijo DECIMAL(18,4) NOT NULL DEFAULT 0
+);
+
+CREATE TABLE comision_rubro (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  comision_id INT NOT NULL DEFAULT 0,
+  rubro_id INT NOT NULL DEFAULT 0,
+  KEY (comision_id)
+);
+
+CREATE TABLE comision_servicio (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  comision_id INT NOT NULL DEFAULT 0,
+  servicio_id INT NOT NULL DEFAULT 0,
+  KEY (comision_id)
+);
+
+CREATE TABLE comision_lista_precio (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  comision_id INT NOT NULL DEFAULT 0,
+  lista_precio_id INT NOT NULL DEFAULT 0,
+  KEY (comision_id)
+);
+
+CREATE TABLE usuario_comision (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  usuario_id INT NOT NULL DEFAULT 0,
+  comision_id INT NOT NULL DEFAULT 0,
+  KEY (usuario_id)
+);
+
+CREATE TABLE comision_devengada (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  comision_id INT NOT NULL DEFAULT 0,
+  factura_id INT NOT NULL DEFAULT 0,
+  usuario_id INT NOT NULL DEFAULT 0,
+  proceso_id INT NOT NULL DEFAULT 0,
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0,
+  total_calculo DECIMAL(18,4) NOT NULL DEFAULT 0,
+  KEY (factura_id)
+);
+
+CREATE TABLE prefactura (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nro_prefactura VARCHAR(30) NOT NULL DEFAULT '',
+  tipo_factura VARCHAR(30) NOT NULL DEFAULT '',
+  entidad_id INT NOT NULL DEFAULT 0,
+  usuario_id INT NOT NULL DEFAULT 0,
+  sucursal_id INT NOT NULL DEFAULT 0,
+  pto_vta_id INT NOT NULL DEFAULT 0,
+  cliente_sucursal_id INT NOT NULL DEFAULT 0,
+  lista_precio_id INT NOT NULL DEFAULT 0,
+  comunicacion_linea_id INT NOT NULL DEFAULT 0,
+  anulado INT NOT NULL DEFAULT 0,
+  conciliado TINYINT(1) NOT NULL DEFAULT 0,
+  `real` TINYINT(1) NOT NULL DEFAULT 1,
+  fecha DATETIME NOT NULL,
+  KEY (fecha)
+);
+
+CREATE TABLE prefactura_linea (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  prefactura_id INT NOT NULL,
+  producto_id INT NOT NULL DEFAULT 0,
+  producto_stk_id INT NOT NULL DEFAULT 0,
+  servicio_id INT NOT NULL DEFAULT 0,
+  deposito_id INT NOT NULL DEFAULT 0,
+  descripcion VARCHAR(255) NOT NULL DEFAULT '',
+  cod_bar VARCHAR(50) NOT NULL DEFAULT '',
+  cantidad DECIMAL(18,4) NOT NULL DEFAULT 0,
+  precio DECIMAL(18,4) NOT NULL DEFAULT 0,
+  bonificacion DECIMAL(18,4) NOT NULL DEFAULT 0,
+  iva DECIMAL(8,2) NOT NULL DEFAULT 0,
+  KEY (prefactura_id)
+);
+
+CREATE TABLE prefactura_pago (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  prefactura_id INT NOT NULL,
+  forma_pago_id INT NOT NULL DEFAULT 0,
+  moneda_id INT NOT NULL DEFAULT 1,
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0,
+  recargo DECIMAL(18,4) NOT NULL DEFAULT 0,
+  cuotas INT NOT NULL DEFAULT 0,
+  KEY (prefactura_id)
+);
+
+CREATE TABLE regla_aplica (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nombre VARCHAR(100) NOT NULL DEFAULT '',
+  descripcion VARCHAR(255) NOT NULL DEFAULT '',
+  baja TINYINT(1) NOT NULL DEFAULT 0
+);
+
+CREATE TABLE regla (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  regla_aplica_id INT NOT NULL DEFAULT 0,
+  nombre VARCHAR(100) NOT NULL DEFAULT '',
+  color VARCHAR(30) NOT NULL DEFAULT ''
+);
+
+CREATE TABLE regla_campo (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  regla_aplica_id INT NOT NULL DEFAULT 0,
+  nombre VARCHAR(100) NOT NULL DEFAULT '',
+  tipo VARCHAR(20) NOT NULL DEFAULT '',
+  descripcion VARCHAR(255) NOT NULL DEFAULT ''
+);
+
+CREATE TABLE regla_condicion (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  regla_id INT NOT NULL DEFAULT 0,
+  regla_campo_id INT NOT NULL DEFAULT 0,
+  operador VARCHAR(20) NOT NULL DEFAULT '',
+  valor VARCHAR(255) NOT NULL DEFAULT ''
+);
+
+CREATE TABLE formulario_configuracion (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nombre_form VARCHAR(100) NOT NULL DEFAULT '',
+  configuracion TEXT NULL
+);
+
+CREATE TABLE promocion (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  empresa_id INT NOT NULL DEFAULT 0,
+  descripcion VARCHAR(255) NOT NULL DEFAULT '',
+  aplicable VARCHAR(60) NOT NULL DEFAULT '',
+  bonificacion TINYINT(1) NOT NULL DEFAULT 1,
+  cuenta_id INT NOT NULL DEFAULT 0,
+  cuenta_recargo_id INT NOT NULL DEFAULT 0,
+  fecha_inicio DATE NULL,
+  fecha_fin DATE NULL
+);
+
+CREATE TABLE promocion_linea (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  promocion_id INT NOT NULL DEFAULT 0,
+  producto_id INT NOT NULL DEFAULT 0,
+  descripcion VARCHAR(255) NOT NULL DEFAULT '',
+  tipo VARCHAR(20) NOT NULL DEFAULT '',
+  descuento DECIMAL(18,4) NOT NULL DEFAULT 0,
+  KEY (producto_id)
+);
+
+CREATE TABLE salutacion (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  descripcion VARCHAR(100) NOT NULL DEFAULT '',
+  tipo VARCHAR(30) NOT NULL DEFAULT '',
+  texto TEXT NULL
+);
+
+CREATE TABLE salutacion_linea (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  salutacion_id INT NOT NULL DEFAULT 0,
+  cliente_id INT NOT NULL DEFAULT 0,
+  numero INT NOT NULL DEFAULT 0,
+  fecha_salutacion DATE NULL
 );
 
 -- contab: accounting, cash and payments (issue 19).
@@ -874,6 +1081,9 @@ CREATE TABLE sucursal (
   celular VARCHAR(50) NOT NULL DEFAULT '',
   activa TINYINT(1) NOT NULL DEFAULT 1,
   conciliada TINYINT(1) NOT NULL DEFAULT 1,
+  marca VARCHAR(100) NOT NULL DEFAULT '',
+  sucursal_sub_id INT NOT NULL DEFAULT 0,
+  prod_serv_trab TINYINT(1) NOT NULL DEFAULT 0,
   pic_header_reporte MEDIUMBLOB NULL,
   pic_header_report_full MEDIUMBLOB NULL,
   pic_icon MEDIUMBLOB NULL,
@@ -887,6 +1097,7 @@ CREATE TABLE usuario (
   activo TINYINT(1) NOT NULL DEFAULT 1,
   superusuario TINYINT(1) NOT NULL DEFAULT 0,
   acceso INT NOT NULL DEFAULT 0,
+  punto_venta_id INT NOT NULL DEFAULT 0,
   adicional TEXT NULL,
   KEY ix_usuario_entidad (entidad_id)
 );
@@ -900,6 +1111,17 @@ CREATE TABLE rol (
   id INT AUTO_INCREMENT PRIMARY KEY,
   nombre VARCHAR(100) NOT NULL DEFAULT ''
 );
+-- What a role may not see: reports starting more than dias_consulta days back (0: no limit), and supplier categories.
+CREATE TABLE rol_restriccion (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  rol_id INT NOT NULL DEFAULT 0,
+  dias_consulta INT NOT NULL DEFAULT 0
+);
+CREATE TABLE rol_restriccion_linea (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  rol_restriccion_id INT NOT NULL,
+  proveedor_categoria_id INT NOT NULL DEFAULT 0
+);
 CREATE TABLE usuario_rol (
   id INT AUTO_INCREMENT PRIMARY KEY,
   usuario_id INT NOT NULL,
@@ -908,12 +1130,14 @@ CREATE TABLE usuario_rol (
 );
 CREATE TABLE usr_grupo (
   id INT AUTO_INCREMENT PRIMARY KEY,
-  nombre VARCHAR(100) NOT NULL DEFAULT ''
+  nombre VARCHAR(100) NOT NULL DEFAULT '',
+  puede_ser_revendedor TINYINT(1) NOT NULL DEFAULT 0
 );
 CREATE TABLE usr_grupo_xusuario (
   id INT AUTO_INCREMENT PRIMARY KEY,
   usuario_id INT NOT NULL,
   usr_grupo_id INT NOT NULL,
+  bl_baja TINYINT(1) NOT NULL DEFAULT 0,
   KEY ix_usr_grupo_xusuario (usuario_id)
 );
 CREATE TABLE usr_permiso (
@@ -937,8 +1161,33 @@ CREATE TABLE parametro (
   sucursal_id INT NOT NULL DEFAULT 0,
   UNIQUE KEY ux_parametro (nombre, sucursal_id)
 );
+-- lookup lists of ClsEnumerados
+CREATE TABLE ayuda_economica_tipo (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nombre VARCHAR(100) NOT NULL DEFAULT '',
+  cuenta_interes_id INT NOT NULL DEFAULT 0,
+  cuenta_iva_id INT NOT NULL DEFAULT 0,
+  cuenta_gasto_cuota_fijo_id INT NOT NULL DEFAULT 0,
+  cuenta_gasto_cuota_porc_id INT NOT NULL DEFAULT 0,
+  cuenta_iva_gastos_cuota_id INT NOT NULL DEFAULT 0
+);
+CREATE TABLE plan_financiacion (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nombre VARCHAR(100) NOT NULL DEFAULT '',
+  forma_pago_id INT NOT NULL DEFAULT 0,
+  cuenta_interes_id INT NOT NULL DEFAULT 0
+);
+CREATE TABLE fornitura (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nombre VARCHAR(100) NOT NULL DEFAULT ''
+);
+CREATE TABLE trabajo_categoria (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  descripcion VARCHAR(100) NOT NULL DEFAULT '',
+  baja TINYINT(1) NOT NULL DEFAULT 0
+);
 INSERT INTO empresa (id, razonsocial, marca) VALUES (1, 'EMPRESA', 'EMPRESA');
 INSERT INTO sucursal (id, empresa_id, nombre, nro) VALUES (1, 1, 'CASA CENTRAL', 1);
+INSERT INTO entidad (id, apellido, nombre) VALUES (1, 'ADMINISTRADOR', '');
 INSERT INTO usuario (id, entidad_id, usuario, superusuario) VALUES (1, 1, 'admin', 1);
 INSERT INTO usuario_sucursal (usuario_id, sucursal_id) VALUES (1, 1);
-CREATE TABLE IF NOT EXISTS rol_restriccion (id INT AUTO_INCREMENT PRIMARY KEY, rol_id INT NOT NULL DEFAULT 0, dias_consulta INT NOT NULL DEFAULT 0);
