@@ -845,6 +845,26 @@ CREATE TABLE hoja_ruta (
   descarga_validada TINYINT(1) NOT NULL DEFAULT 0,
   liquidada TINYINT(1) NOT NULL DEFAULT 0
 );
+-- rep10: the properties of products (ClsPropiedadProducto), their values and a product's value of each.
+CREATE TABLE propiedad (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nombre VARCHAR(100) NOT NULL DEFAULT '',
+  pertenece VARCHAR(30) NOT NULL DEFAULT '',
+  tipo VARCHAR(30) NOT NULL DEFAULT ''
+);
+CREATE TABLE propiedad_valor (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  propiedad_id INT NOT NULL DEFAULT 0,
+  valor VARCHAR(200) NOT NULL DEFAULT '',
+  KEY (propiedad_id)
+);
+CREATE TABLE propiedad_producto (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  producto_id INT NOT NULL DEFAULT 0,
+  propiedad_id INT NOT NULL DEFAULT 0,
+  valor VARCHAR(200) NOT NULL DEFAULT '',
+  KEY (producto_id)
+);
 -- An amount of a currency in pesos, as the ledger queries sum amounts of several currencies.
 CREATE FUNCTION spCotizar(p_moneda_id INT, p_importe DECIMAL(18,4)) RETURNS DECIMAL(18,4) READS SQL DATA
   RETURN p_importe * COALESCE((SELECT cotizacion FROM moneda WHERE id = p_moneda_id), 1);

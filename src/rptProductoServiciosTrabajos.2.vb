@@ -88,7 +88,7 @@ Partial Public Class rptProductoServiciosTrabajos
 
         Dim trabajoDefault As trabajo_precio = Nothing
 
-        For Each x In lstFacturaLinea
+        For Each x As factura_linea In lstFacturaLinea
             ' Throws KeyNotFoundException unless the invoice of every line was loaded by the batch
             ' step above.
             x.Factura = lstFacturasDic(x.factura_id)

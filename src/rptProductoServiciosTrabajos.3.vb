@@ -81,6 +81,21 @@ Partial Public Class rptProductoServiciosTrabajos
         End If
     End Sub
 
+    ''' <summary>
+    ''' Keeps the crosstab's rows whose rubro, brand, seller and concept are among the values chosen in
+    ''' parRubro, parMarca, parVendedor and parConceptos: the four filters that PasarFiltrosACodigo took off it.
+    ''' </summary>
+    Private Sub FiltroXCodigo(ByVal ctb As Telerik.Reporting.Processing.Table)
+        Dim par = ctb.Report.Parameters
+        Dim rubros = ValoresParametro(par("parRubro").Value)
+        Dim marcas = ValoresParametro(par("parMarca").Value)
+        Dim vendedores = ValoresParametro(par("parVendedor").Value)
+        Dim conceptos = ValoresParametro(par("parConceptos").Value)
+        ctb.DataSource = CType(ctbProductoVenta.DataSource, IEnumerable(Of wl(Of String, Integer, String, Integer, String, String, String, Decimal, Decimal, Decimal, Decimal, Integer, Integer))).Where(
+            Function(f) rubros.Contains(ClaveParametro(f.rubro_id)) AndAlso marcas.Contains(ClaveParametro(f.marca_id)) AndAlso
+                        vendedores.Contains(ClaveParametro(f.usuario_id)) AndAlso conceptos.Contains(f.id)).ToList
+    End Sub
+
     Private Shared Function ClaveParametro(ByVal valor As Integer) As String
         ' The invariant culture makes keys match the strings built by ValoresParametro.
         Return valor.ToString(Globalization.CultureInfo.InvariantCulture)

@@ -54,6 +54,16 @@ Partial Public Class rptProductoServiciosTrabajos
     Private mostrarProp As Boolean = False
     Private _filtrosEnCodigo As Boolean = False
 
+    ''' <summary>Shows the column of the amount before the invoice's promotions.</summary>
+    Public Property MostrarTotalSinPromo As Boolean
+        Get
+            Return TextBox13.Visible
+        End Get
+        Set(value As Boolean)
+            TextBox13.Visible = value
+        End Set
+    End Property
+
     ''' <summary>
     ''' Without InitializeComponent, the sections and controls declared above stay Nothing.
     ''' </summary>

@@ -1,8 +1,13 @@
 Namespace Global.modEntities
 
-    ''' <summary>A row of the table propiedad.</summary>
+    ''' <summary>A property that products (pertenece PRODUCTO) may have, of tipo SELECCION, MULTIPLE, ...</summary>
     Public Class propiedad
         Inherits EntidadBase
+
+        Public Property id As Integer
+        Public Property nombre As String = ""
+        Public Property pertenece As String = ""
+        Public Property tipo As String = ""
 
     End Class
 

@@ -1,8 +1,16 @@
 Namespace Global.modEntities
 
-    ''' <summary>A row of the table propiedad_valor.</summary>
+    ''' <summary>A value that a property offers.</summary>
     Public Class propiedad_valor
         Inherits EntidadBase
+
+        Public Property id As Integer
+        Public Property propiedad_id As Integer
+        Public Property valor As String = ""
+
+        Public Shared Function FillListByPropiedadIds(ByVal ids As List(Of Integer), ByVal Conn As MySql.Data.MySqlClient.MySqlConnection) As List(Of propiedad_valor)
+            Return Consultar(Of propiedad_valor)(Conn, "SELECT * FROM propiedad_valor WHERE propiedad_id IN (@p0) ORDER BY id", ids)
+        End Function
 
     End Class
 
