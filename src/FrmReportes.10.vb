@@ -243,7 +243,7 @@ Partial Public Class FrmReportes
                 AgrFecha(2, "Hasta:")
             End If
 
-            ComboboxVendedores()
+            cbxUsuarios = ClsRep.ComboboxVendedores(X, Y, spcIzq.Panel1, cbxUsuarios, lblVendedor, True)
             ComboSucursales(True)
             ComboConciliados("", "AMBAS")
             AgrCheckTotalSinPromo()
@@ -289,7 +289,7 @@ Partial Public Class FrmReportes
                 AgrFecha(1, "Desde:")
                 AgrFecha(2, "Hasta:")
             End If
-            ComboboxVendedores()
+            cbxUsuarios = ClsRep.ComboboxVendedores(X, Y, spcIzq.Panel1, cbxUsuarios, lblVendedor, True)
             ComboSucursales(True)
             ComboConciliados("", "AMBAS")
             SelectorRubros(False, True)
@@ -642,5 +642,12 @@ Partial Public Class FrmReportes
     ' Custom Controls 
 
 #End Region
+
+    Private Sub cbxSucursal_SelectedValueChanged_ActualizarCajas(sender As Object, e As EventArgs)
+        If Me.cbxSucursal IsNot Nothing Then
+            ' Rebuilds the cash-box combo for the branch now selected in cbxSucursal.
+            AgrComboboxCajas(cbxSucursal.SelectedValue, True)
+        End If
+    End Sub
 
 End Class

@@ -510,7 +510,7 @@ Partial Public Class FrmReportes
         ClsRep.AgrFechaAnio(X, Y, spcIzq.Panel1, Nro, Lba, fechaDefecto)
     End Sub
 
-    Public Sub AgrComboboxCajas(sucursalId As Integer, opcionTodas As Boolean)
+    Public Sub AgrComboboxCajas(sucursalId As Integer, Optional opcionTodas As Boolean = True)
         ' Only registers of the given branch are listed, so ordering by branch first leaves them
         ' effectively sorted by name.
         Dim lstCajaSucursal = (From cj In ClsEnumerados.Instancia.lstCaja
