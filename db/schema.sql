@@ -865,6 +865,16 @@ CREATE TABLE propiedad_producto (
   valor VARCHAR(200) NOT NULL DEFAULT '',
   KEY (producto_id)
 );
+-- rep10: cash transfers between branches (oLibroDiario, oPlanillaCaja).
+CREATE TABLE transferencia (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  proceso_id INT NOT NULL DEFAULT 0,
+  proceso_recibido_id INT NOT NULL DEFAULT 0,
+  sucursal_origen_id INT NOT NULL DEFAULT 0,
+  sucursal_destino_id INT NOT NULL DEFAULT 0,
+  nro_transferencia INT NOT NULL DEFAULT 0,
+  KEY (proceso_id), KEY (proceso_recibido_id)
+);
 -- An amount of a currency in pesos, as the ledger queries sum amounts of several currencies.
 CREATE FUNCTION spCotizar(p_moneda_id INT, p_importe DECIMAL(18,4)) RETURNS DECIMAL(18,4) READS SQL DATA
   RETURN p_importe * COALESCE((SELECT cotizacion FROM moneda WHERE id = p_moneda_id), 1);

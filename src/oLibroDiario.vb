@@ -917,7 +917,7 @@ Public Class oLibroDiario
                     strSucIds = ClsVariablesSesion.Instancia.Empresa.StringIdsSucursalesConciliadas
                 End If
                 If lstPv IsNot Nothing AndAlso lstPv.Count <> 0 Then
-                    For Each pv In lstPv
+                    For Each pv As pto_vta In lstPv
                         strPvIds &= pv.id & ","
                     Next
                     ' Safe here because lstPv has at least one item, so strPvIds ends with a
@@ -1253,7 +1253,7 @@ Public Class oLibroDiario
         'ahora traigo las cuotas del proceso
         Dim gpIds As New List(Of Integer)
         For Each [Lib] In l.Select(Function(tmp) tmp.group_concat_id).ToList
-            For Each Id In [Lib].Split(","c)
+            For Each Id As String In [Lib].Split(","c)
                 If IsNumeric(Id) Then
                     gpIds.Add(CInt(Id))
                 End If
