@@ -76,4 +76,24 @@ Partial Class rptVentasRepartidor
     Friend WithEvents TextBox38 As Telerik.Reporting.TextBox
     Friend WithEvents TextBox39 As Telerik.Reporting.TextBox
     Friend WithEvents TextBox12 As Telerik.Reporting.TextBox
+    Private Sub InitializeComponent()
+        Me.ReportHeaderSection1 = New Telerik.Reporting.ReportHeaderSection With {.Name = "ReportHeaderSection1"}
+        Me.DetailSection1 = New Telerik.Reporting.DetailSection With {.Name = "DetailSection1"}
+        Me.PageFooterSection1 = New Telerik.Reporting.PageFooterSection With {.Name = "PageFooterSection1"}
+        Me.picLogoEmpresa = New Telerik.Reporting.PictureBox With {.Name = "picLogoEmpresa"}
+        Me.txtReporte = New Telerik.Reporting.TextBox With {.Name = "txtReporte", .Value = "Rendición de Ventas por Repartidor"}
+        Me.txtFechas = New Telerik.Reporting.TextBox With {.Name = "txtFechas"}
+        Me.txtFecha = New Telerik.Reporting.TextBox With {.Name = "txtFecha"}
+        Me.ctbVentas = New Telerik.Reporting.Crosstab With {.Name = "ctbVentas"}
+        Me.TextBox4 = New Telerik.Reporting.TextBox With {.Name = "TextBox4", .Value = "Ventas de Venta Directa"}
+        Me.ctbFacturasDirectas = New Telerik.Reporting.Crosstab With {.Name = "ctbFacturasDirectas"}
+        Me.txtReimpresionFacturas = New Telerik.Reporting.TextBox With {.Name = "txtReimpresionFacturas", .Value = "Facturas Reimpresas"}
+        Me.ctbReimpresionFacturas = New Telerik.Reporting.Crosstab With {.Name = "ctbReimpresionFacturas"}
+        Me.ReportHeaderSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.picLogoEmpresa, Me.txtReporte, Me.txtFechas})
+        Me.DetailSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.ctbVentas, Me.TextBox4, Me.ctbFacturasDirectas, Me.txtReimpresionFacturas, Me.ctbReimpresionFacturas})
+        Me.PageFooterSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtFecha})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parRepartidor", .Text = "Repartidor", .Type = Telerik.Reporting.ReportParameterType.Integer, .MultiValue = True, .Visible = True})
+        Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.ReportHeaderSection1, Me.DetailSection1, Me.PageFooterSection1})
+        Me.Name = "rptVentasRepartidor"
+    End Sub
 End Class
