@@ -72,6 +72,13 @@ Namespace Global.modEntities
             End Set
         End Property
 
+        Private _Sucursal As sucursal
+        Public ReadOnly Property Sucursal As sucursal
+            Get
+                Return Mapeo.Referencia(_Sucursal, "sucursal", sucursal_id)
+            End Get
+        End Property
+
         Private _Proceso As proceso
         Public Property Proceso As proceso
             Get
@@ -103,6 +110,15 @@ Namespace Global.modEntities
             Set(value As entidad)
                 _Entidad = value
             End Set
+        End Property
+
+        Private _Banco_Conciliacion As banco_conciliacion
+        ''' <summary>The line's bank reconciliation (an unreconciled one when there is none).</summary>
+        Public ReadOnly Property Banco_Conciliacion As banco_conciliacion
+            Get
+                If _Banco_Conciliacion Is Nothing Then _Banco_Conciliacion = If(ConsultarUno(Of banco_conciliacion)(Conn, "SELECT * FROM banco_conciliacion WHERE libro_diario_id=@p0", id), New banco_conciliacion With {.libro_diario_id = id})
+                Return _Banco_Conciliacion
+            End Get
         End Property
 
         Private _Libro_Iva_Linea As libro_iva_linea
@@ -162,6 +178,65 @@ Namespace Global.modEntities
         Public ReadOnly Property v_relacion As Decimal
             Get
                 Return Moneda.Cotizar(v_Importe)
+            End Get
+        End Property
+
+        Public ReadOnly Property importe As Decimal
+            Get
+                Return v_Importe
+            End Get
+        End Property
+
+        Public ReadOnly Property v_CuentaContableId As Integer
+            Get
+                Return cuenta_id
+            End Get
+        End Property
+
+        Public ReadOnly Property ent_id As Integer
+            Get
+                Return entidad_id
+            End Get
+        End Property
+
+        ''' <summary>The invoice the line refers to (adicional factura_id), 0 when none.</summary>
+        Public ReadOnly Property factura_id As Integer
+            Get
+                Return Adicional("factura_id")
+            End Get
+        End Property
+
+        Private _CuentaMadre As cuenta
+        ''' <summary>The description of the account's parent account.</summary>
+        Public ReadOnly Property vCuentaMadre As String
+            Get
+                Return Mapeo.Referencia(_CuentaMadre, "cuenta", Cuenta.madre_id).descripcion
+            End Get
+        End Property
+
+        ''' <summary>The account of a tax line (the key of its impuesto).</summary>
+        Public ReadOnly Property impid As Integer
+            Get
+                Return cuenta_id
+            End Get
+        End Property
+
+        Public ReadOnly Property vEntidadAyN As String
+            Get
+                Return Entidad.ApeyNom
+            End Get
+        End Property
+
+        ''' <summary>The kind of voucher: the operation's category.</summary>
+        Public ReadOnly Property descripcion As String
+            Get
+                Return Proceso.v_CategoriaNombre
+            End Get
+        End Property
+
+        Public ReadOnly Property comprobante_codigo As String
+            Get
+                Return comprobante
             End Get
         End Property
 
@@ -341,7 +416,7 @@ Namespace Global.modEntities
                                                            Optional ByVal lstSucIds As List(Of Integer) = Nothing, Optional ByVal lstCuentaIds As List(Of Integer) = Nothing,
                                                            Optional ByVal conciliados As Boolean? = Nothing, Optional ByVal soloCtaCte As Boolean = True) As List(Of libro_diario)
             Dim F As New Filtro
-            F.Donde("l.entidad_id IN (SELECT entidad_id FROM cliente WHERE id=" & F.P(cliente_id) & ")")
+            F.Donde("l.entidad_id=" & F.P(cliente_id))
             If lstCuentaIds IsNot Nothing AndAlso lstCuentaIds.Count > 0 Then
                 Cuentas(F, lstCuentaIds, True)
             ElseIf soloCtaCte Then
@@ -476,7 +551,7 @@ Namespace Global.modEntities
             F.Donde("l.cuenta_id=" & F.P(cuenta_id))
             F.Donde("l.vencimiento<" & F.P(fecha.Date.AddDays(1)))
             If sucursal_id > 0 Then F.Donde("l.sucursal_id=" & F.P(sucursal_id))
-            If cliente_id > 0 Then F.Donde("l.entidad_id IN (SELECT entidad_id FROM cliente WHERE id=" & F.P(cliente_id) & ")")
+            If cliente_id > 0 Then F.Donde("l.entidad_id=" & F.P(cliente_id))
             Dim R = Escalar(Conn, F.Texto("SELECT SUM(l.debe)-SUM(l.haber)" & DESDE_LD), F.Valores.ToArray)
             Return If(R Is Nothing, 0D, CDec(R))
         End Function
