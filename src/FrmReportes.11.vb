@@ -251,8 +251,7 @@ Partial Public Class FrmReportes
             lstClienteCategorias = clb.CheckedItems.Cast(Of Object).Select(Function(item) CType(item, cliente_categoria)).ToList
         End If
         Dim rpt = New rptPreVentasYProductosSinRefinanciacion(ClsVariablesSesion.Instancia)
-        ' The last argument is True only when getComboGenerico returns 2.
-        rpt.CargarDatos(fecha1, fecha2, ClsVariablesSesion.Instancia.Sucursal.id, mayorista, visualizarImprtes, lstClienteCategorias, getComboGenerico = 2)
+        rpt.CargarDatos(fecha1, fecha2, ClsVariablesSesion.Instancia.Sucursal.id, mayorista, visualizarImprtes, lstClienteCategorias)
         ReportViewer1.Report = rpt
         ReportViewer1.RefreshReport()
     End Sub
