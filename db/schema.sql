@@ -537,7 +537,38 @@ CREATE TABLE billete_movimiento (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   billete_id INT NOT NULL,
   proceso_id INT NOT NULL DEFAULT 0,
-  tipo VARCHAR(20) NOT NULL DEFAULT ''
+  tipo VARCHAR(20) NOT NULL DEFAULT '',
+  fechahora DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP
+);
+CREATE TABLE transferencia (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  nro_transferencia INT NOT NULL DEFAULT 0,
+  proceso_id INT NOT NULL DEFAULT 0,
+  proceso_recibido_id INT NOT NULL DEFAULT 0,
+  sucursal_origen_id INT NOT NULL DEFAULT 0,
+  sucursal_destino_id INT NOT NULL DEFAULT 0,
+  observacion VARCHAR(500) NOT NULL DEFAULT ''
+);
+CREATE TABLE transferencia_linea (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  transferencia_id INT NOT NULL,
+  cuenta_id INT NOT NULL DEFAULT 0,
+  pago_cuenta_id INT NOT NULL DEFAULT 0,
+  cheque_id INT NOT NULL DEFAULT 0,
+  pago_tarjeta_id INT NOT NULL DEFAULT 0,
+  pago_vale_id INT NOT NULL DEFAULT 0,
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0,
+  comprobante VARCHAR(60) NOT NULL DEFAULT ''
+);
+CREATE TABLE banco_sucursal (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  nombre VARCHAR(100) NOT NULL DEFAULT ''
+);
+CREATE TABLE banco_operacion (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  proceso_id INT NOT NULL DEFAULT 0,
+  banco_sucursal_cuenta_origen_id INT NOT NULL DEFAULT 0,
+  banco_sucursal_cuenta_destino_id INT NOT NULL DEFAULT 0
 );
 CREATE TABLE cheque (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
@@ -559,7 +590,8 @@ CREATE TABLE banco_sucursal_cuenta (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   descripcion VARCHAR(100) NOT NULL DEFAULT '',
   nro_cuenta VARCHAR(60) NOT NULL DEFAULT '',
-  cuenta_id INT NOT NULL DEFAULT 0
+  cuenta_id INT NOT NULL DEFAULT 0,
+  banco_sucursal_id INT NOT NULL DEFAULT 0
 );
 CREATE TABLE banco_gasto (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,

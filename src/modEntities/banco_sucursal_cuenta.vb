@@ -10,6 +10,14 @@ Namespace Global.modEntities
         Public Property descripcion As String = ""
         Public Property nro_cuenta As String = ""
         Public Property cuenta_id As Integer
+        Public Property banco_sucursal_id As Integer
+
+        Private _Banco_sucursal As banco_sucursal
+        Public ReadOnly Property Banco_sucursal As banco_sucursal
+            Get
+                Return Referencia(_Banco_sucursal, "banco_sucursal", banco_sucursal_id)
+            End Get
+        End Property
 
         Public ReadOnly Property v_Descripcion As String
             Get

@@ -15,6 +15,15 @@ Namespace Global.modEntities
         Public Property fechahora As Date
         Public Property total_orden As Decimal
 
+        Private _Proveedor As proveedor
+        ''' <summary>The supplier paid: the row of proveedor of entidad_id.</summary>
+        Public ReadOnly Property Proveedor As proveedor
+            Get
+                If _Proveedor Is Nothing Then _Proveedor = If(ConsultarUno(Of proveedor)(ClsVariablesSesion.Instancia.getConn, "SELECT * FROM proveedor WHERE entidad_id = @p0", entidad_id), New proveedor)
+                Return _Proveedor
+            End Get
+        End Property
+
         Public Shared Function FillListByProcesoIds(ByVal Ids As List(Of Integer), ByVal Conn As MySqlConnection) As List(Of orden_pago)
             Return Consultar(Of orden_pago)(Conn, "SELECT * FROM orden_pago WHERE proceso_id IN (@p0) ORDER BY id", Ids)
         End Function

@@ -110,6 +110,54 @@ Namespace Global.modEntities
             End Set
         End Property
 
+        ''' <summary>Surname and name of the user who registered the operation.</summary>
+        Public ReadOnly Property v_usuarioAyN As String
+            Get
+                Dim U = usuario.GetById(usuario_id)
+                Return If(U Is Nothing, "", U.AyN)
+            End Get
+        End Property
+
+        Private _OrdenPago As orden_pago
+        Public ReadOnly Property OrdenPago As orden_pago
+            Get
+                If _OrdenPago Is Nothing Then _OrdenPago = If(ConsultarUno(Of orden_pago)(Conn, "SELECT * FROM orden_pago WHERE proceso_id=@p0", id), New orden_pago)
+                Return _OrdenPago
+            End Get
+        End Property
+
+        Private _Factura As factura
+        Public ReadOnly Property Factura As factura
+            Get
+                If _Factura Is Nothing Then _Factura = If(lstFactura.FirstOrDefault, New factura)
+                Return _Factura
+            End Get
+        End Property
+
+        Private _OperacionMoneda As operacion_moneda
+        Public ReadOnly Property OperacionMoneda As operacion_moneda
+            Get
+                If _OperacionMoneda Is Nothing Then _OperacionMoneda = If(ConsultarUno(Of operacion_moneda)(Conn, "SELECT * FROM operacion_moneda WHERE proceso_id=@p0", id), New operacion_moneda)
+                Return _OperacionMoneda
+            End Get
+        End Property
+
+        Private _BancoOperacion As banco_operacion
+        Public ReadOnly Property BancoOperacion As banco_operacion
+            Get
+                If _BancoOperacion Is Nothing Then _BancoOperacion = If(ConsultarUno(Of banco_operacion)(Conn, "SELECT * FROM banco_operacion WHERE proceso_id=@p0", id), New banco_operacion)
+                Return _BancoOperacion
+            End Get
+        End Property
+
+        Private _lstBilleteMovimiento As List(Of billete_movimiento)
+        ''' <summary>The banknotes that went in or out in this operation.</summary>
+        Public ReadOnly Property lstBilleteMovimiento As List(Of billete_movimiento)
+            Get
+                Return Hijos(_lstBilleteMovimiento, "billete_movimiento", "proceso_id", id)
+            End Get
+        End Property
+
         Public Shared Function FillListByProcesoIds(ByVal Ids As List(Of Integer), ByVal Conn As MySqlConnection) As List(Of proceso)
             Return Consultar(Of proceso)(Conn, "SELECT * FROM proceso WHERE id IN (@p0)", Ids)
         End Function

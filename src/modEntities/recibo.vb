@@ -20,6 +20,15 @@ Namespace Global.modEntities
         Public Property conciliado As Boolean
         Public Property entregado As Boolean
 
+        Private _Cliente As cliente
+        ''' <summary>The client who paid, with its entidad's columns.</summary>
+        Public ReadOnly Property Cliente As cliente
+            Get
+                If _Cliente Is Nothing Then _Cliente = If(ConsultarUno(Of cliente)(ClsVariablesSesion.Instancia.getConn, "SELECT e.*, c.* FROM cliente c JOIN entidad e ON e.id = c.entidad_id WHERE c.entidad_id = @p0", cliente_id), New cliente)
+                Return _Cliente
+            End Get
+        End Property
+
         Private _Sucursal As sucursal
         Public ReadOnly Property Sucursal As sucursal
             Get

@@ -1,9 +1,36 @@
 Namespace Global.modEntities
 
-    ''' <summary>A row of the table transferencia.</summary>
+    ''' <summary>A transfer of values between branches (table transferencia) and its lines.</summary>
     Public Class transferencia
         Inherits EntidadBase
 
+        Public Property id As Integer
+        Public Property nro_transferencia As Integer
+        Public Property proceso_id As Integer
+        Public Property proceso_recibido_id As Integer
+        Public Property sucursal_origen_id As Integer
+        Public Property sucursal_destino_id As Integer
+        Public Property observacion As String = ""
+
+        Public ReadOnly Property vObservacion As String
+            Get
+                Return observacion
+            End Get
+        End Property
+
+        Private _Proceso As proceso
+        Public ReadOnly Property Proceso As proceso
+            Get
+                Return Referencia(_Proceso, "proceso", proceso_id)
+            End Get
+        End Property
+
+        Private _lst_TransferenciaLinea As List(Of transferencia_linea)
+        Public ReadOnly Property lst_TransferenciaLinea As List(Of transferencia_linea)
+            Get
+                Return Hijos(_lst_TransferenciaLinea, "transferencia_linea", "transferencia_id", id)
+            End Get
+        End Property
     End Class
 
 End Namespace

@@ -1,9 +1,46 @@
 Namespace Global.modEntities
 
-    ''' <summary>A row of the table transferencia_linea.</summary>
+    ''' <summary>
+    ''' A value moved by a transfer (table transferencia_linea): cash of an account, or the cheque, card
+    ''' coupon, voucher or account payment it names, for importe in the account's currency.
+    ''' </summary>
     Public Class transferencia_linea
         Inherits EntidadBase
 
+        Public Property id As Integer
+        Public Property transferencia_id As Integer
+        Public Property cuenta_id As Integer
+        Public Property pago_cuenta_id As Integer
+        Public Property cheque_id As Integer
+        Public Property pago_tarjeta_id As Integer
+        Public Property pago_vale_id As Integer
+        Public Property importe As Decimal
+        Public Property comprobante As String = ""
+
+        Private _Cuenta As cuenta
+        Public ReadOnly Property Cuenta As cuenta
+            Get
+                Return Referencia(_Cuenta, "cuenta", cuenta_id)
+            End Get
+        End Property
+
+        Public ReadOnly Property vComprobante As String
+            Get
+                Return comprobante
+            End Get
+        End Property
+
+        Public ReadOnly Property v_importePeso As Decimal
+            Get
+                Return Cuenta.Moneda.Cotizar(importe)
+            End Get
+        End Property
+
+        Public ReadOnly Property v_cuentaDescripcion As String
+            Get
+                Return Cuenta.descripcion
+            End Get
+        End Property
     End Class
 
 End Namespace

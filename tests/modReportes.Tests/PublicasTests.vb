@@ -1,0 +1,106 @@
+Imports System.Reflection
+Imports System.Windows.Forms
+Imports modEntities
+Imports modReportes
+Imports Telerik.Reporting.Processing
+
+''' <summary>The screens and public classes that other modules of the ERP call, on rows inserted in MariaDB.</summary>
+Public Class PublicasTests
+
+    Private Const Cliente As Integer = 992601
+
+    Private Shared Function Sql(Texto As String, ParamArray Valores() As Object) As Integer
+        Return CInt(Mapeo.Ejecutar(ClsVariablesSesion.Instancia.getConn, Texto, Valores))
+    End Function
+
+    ''' <summary>The client 992601 and the branch's entity 992600, then the session on the start's rows.</summary>
+    Private Shared Sub Preparar()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Sql("DELETE FROM entidad WHERE id = 992600")
+        Sql("INSERT INTO entidad (id, apellido, domicilio) VALUES (992600, 'SUCURSAL', 'SAN MARTIN 100')")
+        Sql("UPDATE sucursal SET entidad_id = 992600 WHERE id = 1")
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Sql("DELETE FROM entidad WHERE id = @p0", Cliente)
+        Sql("DELETE FROM cliente WHERE entidad_id = @p0", Cliente)
+        Sql("INSERT INTO entidad (id, apellido, nombre) VALUES (@p0, 'PEREZ', 'JUAN')", Cliente)
+        Sql("INSERT INTO cliente (entidad_id) VALUES (@p0)", Cliente)
+    End Sub
+
+    ''' <summary>Runs Accion and returns the texts of the message boxes it opened meanwhile, each closed as it is read.</summary>
+    Private Shared Function Mensajes(Accion As Action, ParamArray Abiertas() As Form) As List(Of String)
+        Dim Textos As New List(Of String)
+        Dim T As New Timer With {.Interval = 200}
+        AddHandler T.Tick, Sub()
+                               For Each F In Application.OpenForms.Cast(Of Form).Where(Function(x) Not Abiertas.Contains(x)).ToList
+                                   Dim Campo = F.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                   Textos.Add(If(Campo Is Nothing, F.Text, CStr(Campo.GetValue(F))))
+                                   F.Close()
+                               Next
+                           End Sub
+        T.Start()
+        Accion()
+        T.Stop()
+        Return Textos
+    End Function
+
+    ''' <summary>A currency, one note of Denominacion in it, and its movement of Tipo in the operation Proceso.</summary>
+    Private Shared Sub Billete(Proceso As Integer, Moneda As Integer, Denominacion As Decimal, Serie As String, Tipo As String)
+        Dim id = Sql("INSERT INTO billete (moneda_id, denominacion, nro_serie) VALUES (@p0, @p1, @p2)", Moneda, Denominacion, Serie)
+        Sql("INSERT INTO billete_movimiento (billete_id, proceso_id, tipo, fechahora) VALUES (@p0, @p1, @p2, '2019-05-10 10:00')", id, Proceso, Tipo)
+    End Sub
+
+    ' The notes received for an invoice: the client, the amount in words per currency and one cell per note.
+    <Fact>
+    Public Sub ConsultaReportsBilletesDeUnaFactura()
+        Preparar()
+        Dim Moneda = Sql("INSERT INTO moneda (nombre, simbolo) VALUES ('PESOS', '$')")
+        Dim Proceso = Sql("INSERT INTO proceso (usuario_id, sucursal_id) VALUES (1, 1)")
+        Sql("INSERT INTO factura (proceso_id, entidad_id, usuario_id, sucursal_id, fecha, tipo) VALUES (@p0, @p1, 1, 1, '2019-05-10', 'VENTA')", Proceso, Cliente)
+        Billete(Proceso, Moneda, 100, "A001", "INGRESO")
+        Billete(Proceso, Moneda, 20, "A002", "INGRESO")
+        Billete(Proceso, Moneda, 10, "A003", "EGRESO")
+        Dim frm As New FrmConsultaReports
+        frm.ReporteBilletes(BilletesDe(Proceso))
+        Dim Listado = frm.ReportViewer1.Listado
+        Assert.Contains("txtDetalle: Recibí de PEREZ, JUAN la suma de: PESOS ciento veinte.", Listado)
+        Assert.Contains("| A002 | 20.00 |", Listado)
+        Assert.DoesNotContain("A003", Listado)
+        frm.Close()
+    End Sub
+
+    Private Shared Function BilletesDe(Proceso As Integer) As List(Of billete_movimiento)
+        Return Mapeo.Consultar(Of billete_movimiento)(ClsVariablesSesion.Instancia.getConn, "SELECT * FROM billete_movimiento WHERE proceso_id = @p0", Proceso)
+    End Function
+
+    <Fact>
+    Public Sub ConsultaReportsSinBilletesAvisa()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Dim frm As New FrmConsultaReports
+        Assert.Equal({"No se encontraron billetes."}, Mensajes(Sub() frm.ReporteBilletes(New List(Of billete_movimiento))))
+        Assert.Null(frm.ReportViewer1.Report)
+        frm.Close()
+    End Sub
+
+    ' A transfer shows its values grouped by kind and the notes it carried, and the form opens.
+    <Fact>
+    Public Sub ConsultaReportsTransferencia()
+        Preparar()
+        Dim Moneda = Sql("INSERT INTO moneda (nombre, simbolo) VALUES ('DOLAR', 'U$S')")
+        Dim Cuenta = Sql("INSERT INTO cuenta (descripcion, moneda_id) VALUES ('CAJA DOLARES', @p0)", Moneda)
+        Dim Proceso = Sql("INSERT INTO proceso (usuario_id, sucursal_id) VALUES (1, 1)")
+        Dim Tr = Sql("INSERT INTO transferencia (nro_transferencia, proceso_id, sucursal_origen_id, sucursal_destino_id, observacion) VALUES (7, @p0, 1, 1, 'URGENTE')", Proceso)
+        Sql("INSERT INTO transferencia_linea (transferencia_id, cuenta_id, importe) VALUES (@p0, @p1, 30), (@p0, @p1, 20)", Tr, Cuenta)
+        Sql("INSERT INTO transferencia_linea (transferencia_id, cuenta_id, cheque_id, importe, comprobante) VALUES (@p0, @p1, 5, 70, 'CH 123')", Tr, Cuenta)
+        Billete(Proceso, Moneda, 50, "D001", "EGRESO")
+        Dim frm As New FrmConsultaReports
+        frm.ReporteTransferencia(Mapeo.PorId(Of transferencia)(ClsVariablesSesion.Instancia.getConn, "transferencia", Tr))
+        Dim Listado = frm.ReportViewer1.Listado
+        Assert.True(frm.Visible)
+        Assert.Contains("txtObservacion: Observaciones: URGENTE", Listado)
+        Assert.Contains("CAJA | 0 | 50.0000 |", Listado)
+        Assert.Contains("CHEQUES | " & Cuenta & " | 70.0000 | CH 123 |", Listado)
+        Assert.Contains("D001 | 50.00 |", Listado)
+        frm.Close()
+    End Sub
+
+End Class
