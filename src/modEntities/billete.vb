@@ -1,6 +1,6 @@
 Namespace Global.modEntities
 
-    ''' <summary>A banknote (table billete): its currency, face value and serial number.</summary>
+    ''' <summary>A banknote of a currency: its denomination and serial number.</summary>
     Public Class billete
         Inherits EntidadBase
 
@@ -8,11 +8,19 @@ Namespace Global.modEntities
         Public Property moneda_id As Integer = 1
         Public Property denominacion As Decimal
         Public Property nro_serie As String = ""
+        Public Property nro_cupon As Integer
 
         Private _Moneda As moneda
         Public ReadOnly Property Moneda As moneda
             Get
                 Return Referencia(_Moneda, "moneda", moneda_id)
+            End Get
+        End Property
+
+        ''' <summary>The denomination in pesos.</summary>
+        Public ReadOnly Property Monto As Decimal
+            Get
+                Return Moneda.Cotizar(denominacion)
             End Get
         End Property
 
@@ -33,6 +41,7 @@ Namespace Global.modEntities
                 Return Moneda.v_Base_o_Moneda.simbolo
             End Get
         End Property
+
     End Class
 
 End Namespace

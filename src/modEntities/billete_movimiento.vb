@@ -1,6 +1,6 @@
 Namespace Global.modEntities
 
-    ''' <summary>A banknote going in (INGRESO) or out (EGRESO) in an operation (table billete_movimiento).</summary>
+    ''' <summary>A banknote taken in (tipo INGRESO) or given out (EGRESO) by an operation.</summary>
     Public Class billete_movimiento
         Inherits EntidadBase
 
@@ -8,7 +8,6 @@ Namespace Global.modEntities
         Public Property billete_id As Integer
         Public Property proceso_id As Integer
         Public Property tipo As String = ""
-        Public Property fechahora As Date
 
         Private _Billete As billete
         Public ReadOnly Property Billete As billete
@@ -23,6 +22,13 @@ Namespace Global.modEntities
                 Return Referencia(_Proceso, "proceso", proceso_id)
             End Get
         End Property
+
+        Public ReadOnly Property fechahora As Date
+            Get
+                Return Proceso.fechahora
+            End Get
+        End Property
+
     End Class
 
 End Namespace

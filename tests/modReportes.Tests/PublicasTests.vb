@@ -46,7 +46,7 @@ Public Class PublicasTests
     ''' <summary>A currency, one note of Denominacion in it, and its movement of Tipo in the operation Proceso.</summary>
     Private Shared Sub Billete(Proceso As Integer, Moneda As Integer, Denominacion As Decimal, Serie As String, Tipo As String)
         Dim id = Sql("INSERT INTO billete (moneda_id, denominacion, nro_serie) VALUES (@p0, @p1, @p2)", Moneda, Denominacion, Serie)
-        Sql("INSERT INTO billete_movimiento (billete_id, proceso_id, tipo, fechahora) VALUES (@p0, @p1, @p2, '2019-05-10 10:00')", id, Proceso, Tipo)
+        Sql("INSERT INTO billete_movimiento (billete_id, proceso_id, tipo) VALUES (@p0, @p1, @p2)", id, Proceso, Tipo)
     End Sub
 
     ' The notes received for an invoice: the client, the amount in words per currency and one cell per note.
