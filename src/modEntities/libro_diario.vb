@@ -105,6 +105,15 @@ Namespace Global.modEntities
             End Set
         End Property
 
+        Private _Banco_Conciliacion As banco_conciliacion
+        ''' <summary>The bank matching of this entry (an unmatched one when there is none).</summary>
+        Public ReadOnly Property Banco_Conciliacion As banco_conciliacion
+            Get
+                If _Banco_Conciliacion Is Nothing Then _Banco_Conciliacion = If(ConsultarUno(Of banco_conciliacion)(Conn, "SELECT * FROM banco_conciliacion WHERE libro_diario_id=@p0", id), New banco_conciliacion)
+                Return _Banco_Conciliacion
+            End Get
+        End Property
+
         Private _Libro_Iva_Linea As libro_iva_linea
         Public Property Libro_Iva_Linea As libro_iva_linea
             Get
