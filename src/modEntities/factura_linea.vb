@@ -165,10 +165,13 @@ Namespace Global.modEntities
         End Property
 
         Private _Moneda As moneda
-        Public ReadOnly Property Moneda As moneda
+        Public Property Moneda As moneda
             Get
                 Return Relacion(_Moneda, "moneda", moneda_id)
             End Get
+            Set(value As moneda)
+                _Moneda = value
+            End Set
         End Property
 
         Private _Contrato As contrato

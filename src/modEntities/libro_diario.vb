@@ -72,6 +72,13 @@ Namespace Global.modEntities
             End Set
         End Property
 
+        Private _Sucursal As sucursal
+        Public ReadOnly Property Sucursal As sucursal
+            Get
+                Return Referencia(_Sucursal, "sucursal", sucursal_id)
+            End Get
+        End Property
+
         Private _Proceso As proceso
         Public Property Proceso As proceso
             Get
