@@ -760,6 +760,27 @@ CREATE TABLE billete_movimiento (
   proceso_id INT NOT NULL DEFAULT 0,
   tipo VARCHAR(20) NOT NULL DEFAULT ''
 );
+CREATE TABLE transferencia (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  nro_transferencia INT NOT NULL DEFAULT 0,
+  proceso_id INT NOT NULL DEFAULT 0,
+  proceso_recibido_id INT NOT NULL DEFAULT 0,
+  sucursal_origen_id INT NOT NULL DEFAULT 0,
+  sucursal_destino_id INT NOT NULL DEFAULT 0,
+  observacion VARCHAR(500) NOT NULL DEFAULT '',
+  KEY (proceso_id), KEY (proceso_recibido_id)
+);
+CREATE TABLE transferencia_linea (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  transferencia_id INT NOT NULL,
+  cuenta_id INT NOT NULL DEFAULT 0,
+  pago_cuenta_id INT NOT NULL DEFAULT 0,
+  cheque_id INT NOT NULL DEFAULT 0,
+  pago_tarjeta_id INT NOT NULL DEFAULT 0,
+  pago_vale_id INT NOT NULL DEFAULT 0,
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0,
+  comprobante VARCHAR(60) NOT NULL DEFAULT ''
+);
 CREATE TABLE cheque (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   nro_cheque VARCHAR(30) NOT NULL DEFAULT '',
@@ -1185,15 +1206,6 @@ CREATE TABLE propiedad_producto (
   KEY (producto_id)
 );
 -- rep10: cash transfers between branches (oLibroDiario, oPlanillaCaja).
-CREATE TABLE transferencia (
-  id INT AUTO_INCREMENT PRIMARY KEY,
-  proceso_id INT NOT NULL DEFAULT 0,
-  proceso_recibido_id INT NOT NULL DEFAULT 0,
-  sucursal_origen_id INT NOT NULL DEFAULT 0,
-  sucursal_destino_id INT NOT NULL DEFAULT 0,
-  nro_transferencia INT NOT NULL DEFAULT 0,
-  KEY (proceso_id), KEY (proceso_recibido_id)
-);
 -- An amount of a currency in pesos, as the ledger queries sum amounts of several currencies.
 CREATE FUNCTION spCotizar(p_moneda_id INT, p_importe DECIMAL(18,4)) RETURNS DECIMAL(18,4) READS SQL DATA
   RETURN p_importe * COALESCE((SELECT cotizacion FROM moneda WHERE id = p_moneda_id), 1);

@@ -1,6 +1,6 @@
 Namespace Global.modEntities
 
-    ''' <summary>A cash transfer from one branch to another: sent by proceso_id, received by proceso_recibido_id.</summary>
+    ''' <summary>A cash transfer from one branch to another: sent by proceso_id, received by proceso_recibido_id, with its lines.</summary>
     Public Class transferencia
         Inherits EntidadBase
 
@@ -10,6 +10,27 @@ Namespace Global.modEntities
         Public Property sucursal_origen_id As Integer
         Public Property sucursal_destino_id As Integer
         Public Property nro_transferencia As Integer
+        Public Property observacion As String = ""
+
+        Public ReadOnly Property vObservacion As String
+            Get
+                Return observacion
+            End Get
+        End Property
+
+        Private _Proceso As proceso
+        Public ReadOnly Property Proceso As proceso
+            Get
+                Return Referencia(_Proceso, "proceso", proceso_id)
+            End Get
+        End Property
+
+        Private _lst_TransferenciaLinea As List(Of transferencia_linea)
+        Public ReadOnly Property lst_TransferenciaLinea As List(Of transferencia_linea)
+            Get
+                Return Hijos(_lst_TransferenciaLinea, "transferencia_linea", "transferencia_id", id)
+            End Get
+        End Property
 
         Private _SucursalOrigen As sucursal
         Public ReadOnly Property SucursalOrigen As sucursal
