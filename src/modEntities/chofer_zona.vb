@@ -1,8 +1,12 @@
 Namespace Global.modEntities
 
-    ''' <summary>A row of the table chofer_zona.</summary>
+    ''' <summary>A delivery zone that a driver covers (table chofer_zona).</summary>
     Public Class chofer_zona
         Inherits EntidadBase
+
+        Public Property id As Integer
+        Public Property chofer_id As Integer
+        Public Property zona_id As Integer
 
     End Class
 

@@ -1,8 +1,12 @@
 Namespace Global.modEntities
 
-    ''' <summary>A row of the table error_stock.</summary>
+    ''' <summary>A kind of stock error (table error_stock) that counts and inventories record.</summary>
     Public Class error_stock
         Inherits EntidadBase
+
+        Public Property id As Integer
+        Public Property descripcion As String = ""
+        Public Property tipo As String = ""
 
     End Class
 
