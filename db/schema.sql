@@ -858,6 +858,51 @@ CREATE TABLE IF NOT EXISTS orden_fornitura (
 );
 CREATE TABLE IF NOT EXISTS orden_extraordinaria (id INT AUTO_INCREMENT PRIMARY KEY, orden_linea_id INT NOT NULL DEFAULT 0, orden_trabajo_id INT NOT NULL DEFAULT 0, orden_material_id INT NOT NULL DEFAULT 0);
 CREATE TABLE IF NOT EXISTS orden_produccion (id INT AUTO_INCREMENT PRIMARY KEY, nro_orden VARCHAR(30) NOT NULL DEFAULT '', fechahora DATETIME NULL);
+CREATE TABLE IF NOT EXISTS remito (
+  id INT AUTO_INCREMENT PRIMARY KEY, num_remito VARCHAR(30) NOT NULL DEFAULT '', fechahora DATETIME NOT NULL, entregado DATETIME NULL,
+  sucursal_origen_id INT NOT NULL DEFAULT 0, sucursal_destino_id INT NOT NULL DEFAULT 0, entidad_origen_id INT NOT NULL DEFAULT 0, entidad_destino_id INT NOT NULL DEFAULT 0,
+  cliente_sucursal_id INT NOT NULL DEFAULT 0, transporte_id INT NOT NULL DEFAULT 0, usuario_id INT NOT NULL DEFAULT 0, factura_id INT NOT NULL DEFAULT 0,
+  ordencompra_id INT NOT NULL DEFAULT 0, orden_entrega_id INT NOT NULL DEFAULT 0, pto_vta_id INT NOT NULL DEFAULT 0, pertenece VARCHAR(30) NOT NULL DEFAULT '',
+  observaciones TEXT NULL, nro_acta VARCHAR(30) NOT NULL DEFAULT '', anulado TINYINT(1) NOT NULL DEFAULT 0, adicional TEXT NULL
+);
+CREATE TABLE IF NOT EXISTS remito_linea (
+  id INT AUTO_INCREMENT PRIMARY KEY, remito_id INT NOT NULL DEFAULT 0, producto_id INT NOT NULL DEFAULT 0, producto_stk_id INT NOT NULL DEFAULT 0, servicio_id INT NOT NULL DEFAULT 0,
+  deposito_origen_id INT NOT NULL DEFAULT 0, deposito_destino_id INT NOT NULL DEFAULT 0, orden_entrega_retiro_linea_id INT NOT NULL DEFAULT 0,
+  cantidad DECIMAL(14,3) NOT NULL DEFAULT 0, costo DECIMAL(14,4) NOT NULL DEFAULT 0, precio DECIMAL(14,4) NOT NULL DEFAULT 0, descripcion VARCHAR(200) NOT NULL DEFAULT '',
+  tipo_bolsa VARCHAR(30) NOT NULL DEFAULT '', nro_bolsa INT NOT NULL DEFAULT 0, KEY (remito_id)
+);
+CREATE TABLE IF NOT EXISTS orden_entrega (
+  id INT AUTO_INCREMENT PRIMARY KEY, nro_orden VARCHAR(30) NOT NULL DEFAULT '', fechahora DATETIME NOT NULL, fecha_entrega DATETIME NULL, entidad_id INT NOT NULL DEFAULT 0,
+  cliente_sucursal_id INT NOT NULL DEFAULT 0, sucursal_id INT NOT NULL DEFAULT 0, presupuesto_id INT NOT NULL DEFAULT 0, factura_id INT NOT NULL DEFAULT 0, adicional TEXT NULL
+);
+CREATE TABLE IF NOT EXISTS orden_entrega_linea (
+  id INT AUTO_INCREMENT PRIMARY KEY, orden_entrega_id INT NOT NULL DEFAULT 0, factura_linea_id INT NOT NULL DEFAULT 0, producto_id INT NOT NULL DEFAULT 0,
+  cantidad DECIMAL(14,3) NOT NULL DEFAULT 0, cantidad_pickear DECIMAL(14,3) NOT NULL DEFAULT 0, descripcion_extra VARCHAR(200) NOT NULL DEFAULT '', KEY (orden_entrega_id)
+);
+CREATE TABLE IF NOT EXISTS orden_entrega_retiro_linea (id INT AUTO_INCREMENT PRIMARY KEY, orden_entrega_linea_id INT NOT NULL DEFAULT 0, cantidad DECIMAL(14,3) NOT NULL DEFAULT 0);
+CREATE TABLE IF NOT EXISTS ordencompra (
+  id INT AUTO_INCREMENT PRIMARY KEY, nro_orden VARCHAR(30) NOT NULL DEFAULT '', fecha DATETIME NOT NULL, proveedor_id INT NOT NULL DEFAULT 0, sucursal_id INT NOT NULL DEFAULT 0,
+  factura_id INT NOT NULL DEFAULT 0, estado VARCHAR(30) NOT NULL DEFAULT '', usuario_id INT NOT NULL DEFAULT 0, usuario_auth_id INT NOT NULL DEFAULT 0,
+  usuario_compra_id INT NOT NULL DEFAULT 0, usuario_recibe_id INT NOT NULL DEFAULT 0, fechahora_auth DATETIME NULL, fechahora_recepcion DATETIME NULL,
+  observaciones TEXT NULL, adicional TEXT NULL
+);
+CREATE TABLE IF NOT EXISTS ordencompra_linea (
+  id INT AUTO_INCREMENT PRIMARY KEY, ordencompra_id INT NOT NULL DEFAULT 0, entidad_id INT NOT NULL DEFAULT 0, impuesto_id INT NOT NULL DEFAULT 0, sucursal_id INT NOT NULL DEFAULT 0,
+  producto_id INT NOT NULL DEFAULT 0, gasto_tipo_id INT NOT NULL DEFAULT 0, servicio_id INT NOT NULL DEFAULT 0, descripcion VARCHAR(200) NOT NULL DEFAULT '',
+  cantidad DECIMAL(14,3) NOT NULL DEFAULT 0, precio DECIMAL(14,4) NOT NULL DEFAULT 0, vencimiento DATETIME NULL, KEY (ordencompra_id)
+);
+CREATE TABLE IF NOT EXISTS ordencompra_linea_comprobante_linea (
+  id INT AUTO_INCREMENT PRIMARY KEY, ordencompra_linea_id INT NOT NULL DEFAULT 0, remito_linea_id INT NOT NULL DEFAULT 0, factura_linea_id INT NOT NULL DEFAULT 0
+);
+CREATE TABLE IF NOT EXISTS transferencia (
+  id INT AUTO_INCREMENT PRIMARY KEY, nro_transferencia INT NOT NULL DEFAULT 0, proceso_id INT NOT NULL DEFAULT 0, proceso_recibido_id INT NOT NULL DEFAULT 0,
+  sucursal_origen INT NOT NULL DEFAULT 0, sucursal_destino INT NOT NULL DEFAULT 0, usuario_origen_id INT NOT NULL DEFAULT 0, fechahora DATETIME NULL, observacion TEXT NULL
+);
+CREATE TABLE IF NOT EXISTS transferencia_linea (
+  id INT AUTO_INCREMENT PRIMARY KEY, transferencia_id INT NOT NULL DEFAULT 0, cuenta_id INT NOT NULL DEFAULT 0, cheque_id INT NOT NULL DEFAULT 0, pago_tarjeta_id INT NOT NULL DEFAULT 0,
+  pago_vale_id INT NOT NULL DEFAULT 0, pago_cuenta_id INT NOT NULL DEFAULT 0, importe DECIMAL(14,2) NOT NULL DEFAULT 0, KEY (transferencia_id)
+);
+CREATE TABLE IF NOT EXISTS pago_cuenta (id INT AUTO_INCREMENT PRIMARY KEY, banco_sucursal_cuenta_id INT NOT NULL DEFAULT 0, importe DECIMAL(14,2) NOT NULL DEFAULT 0);
 CREATE TABLE IF NOT EXISTS trabajo (id INT AUTO_INCREMENT PRIMARY KEY, descripcion VARCHAR(200) NOT NULL DEFAULT '', rubro_id INT NOT NULL DEFAULT 0);
 CREATE TABLE IF NOT EXISTS trabajo_precio (
   id INT AUTO_INCREMENT PRIMARY KEY, trabajo_id INT NOT NULL DEFAULT 0, descripcion VARCHAR(200) NOT NULL DEFAULT '', observacion VARCHAR(200) NOT NULL DEFAULT '',

@@ -1,8 +1,95 @@
 Namespace Global.modEntities
 
-    ''' <summary>A row of the table transferencia.</summary>
+    ''' <summary>
+    ''' A transfer of cash and values between branches' cash desks (table transferencia): proceso_id is the
+    ''' process that sent it, proceso_recibido_id the one that received it.
+    ''' </summary>
     Public Class transferencia
         Inherits EntidadBase
+
+        Public Property id As Integer
+        Public Property nro_transferencia As Integer
+        Public Property proceso_id As Integer
+        Public Property proceso_recibido_id As Integer
+        Public Property sucursal_origen As Integer
+        Public Property sucursal_destino As Integer
+        Public Property usuario_origen_id As Integer
+        Public Property fechahora As Date
+        Public Property observacion As String = ""
+
+        Private _lst_TransferenciaLinea As List(Of transferencia_linea)
+        Public Property lst_TransferenciaLinea As List(Of transferencia_linea)
+            Get
+                Return Hijos(_lst_TransferenciaLinea, "transferencia_linea", "transferencia_id", id)
+            End Get
+            Set(value As List(Of transferencia_linea))
+                _lst_TransferenciaLinea = value
+            End Set
+        End Property
+
+        Private _Proceso As proceso
+        Public Property Proceso As proceso
+            Get
+                Return Referencia(_Proceso, "proceso", proceso_id)
+            End Get
+            Set(value As proceso)
+                _Proceso = value
+            End Set
+        End Property
+
+        Private _SucursalOrigen As sucursal
+        Public Property SucursalOrigen As sucursal
+            Get
+                Return Referencia(_SucursalOrigen, "sucursal", sucursal_origen)
+            End Get
+            Set(value As sucursal)
+                _SucursalOrigen = value
+            End Set
+        End Property
+
+        Private _SucursalDestino As sucursal
+        Public Property SucursalDestino As sucursal
+            Get
+                Return Referencia(_SucursalDestino, "sucursal", sucursal_destino)
+            End Get
+            Set(value As sucursal)
+                _SucursalDestino = value
+            End Set
+        End Property
+
+        Private _UsuarioOrigen As usuario
+        Public Property UsuarioOrigen As usuario
+            Get
+                Return Referencia(_UsuarioOrigen, "usuario", usuario_origen_id)
+            End Get
+            Set(value As usuario)
+                _UsuarioOrigen = value
+            End Set
+        End Property
+
+        Public ReadOnly Property vUsuarioOrigenAyN As String
+            Get
+                Return CStr(CObj(UsuarioOrigen).ApeyNom)
+            End Get
+        End Property
+
+        Public ReadOnly Property v_SucursalOrigen As String
+            Get
+                Return CStr(CObj(SucursalOrigen).nombre)
+            End Get
+        End Property
+
+        Public ReadOnly Property v_nro_transferencia As String
+            Get
+                Return modFunciones.FuncUtiles.CerosAIzq(nro_transferencia, 8, "0", True)
+            End Get
+        End Property
+
+        Public ReadOnly Property vObservacion As String
+            Get
+                Return observacion
+            End Get
+        End Property
 
     End Class
 
