@@ -241,24 +241,41 @@ Namespace Global.modEntities
             Return Consultar(Of producto)(_Conexion, "SELECT i.* FROM producto i WHERE " & If(Filtro = "", "1", Filtro) & If(Orden = "", "", " ORDER BY " & Orden))
         End Function
 
-        ''' <summary>Products of the given rubros (none: all) among the given ids (none: all), active unless baja.</summary>
+        ''' <summary>
+        ''' Products of the given rubros (none: all) among the given ids (none: all), active unless baja, by code,
+        ''' description, brand name, brand ids and supplier, only stock products when soloStk, with a photo when
+        ''' conFoto, sold at one of the branches (none: all), with a price calculation of the supplier
+        ''' proveedor_calculo_id when &gt; 0, ordered by the column orden (default descripcion).
+        ''' </summary>
         Public Shared Function FillListByFilter(ByRef _Conexion As MySqlConnection, ByVal lstRubroIds As List(Of Integer), ByVal lstProductoIds As List(Of Integer), ByVal cod_bar As String, ByVal descripcion As String, ByVal marca As String,
-                                                ByVal lstMarcaIds As List(Of Integer), ByVal proveedor_id As Integer, ByVal baja As Integer, ByVal soloStk As Boolean, ByVal orden As String, ByVal conFoto As Boolean, ByVal lstSucursalIds As List(Of Integer), ByVal padre_producto_id As Integer) As List(Of producto)
-            Dim Sql = "SELECT p.* FROM producto p WHERE p.baja = @p0"
-            If lstRubroIds IsNot Nothing AndAlso lstRubroIds.Any Then Sql &= " AND p.rubro_id IN (@p1)"
-            If lstProductoIds IsNot Nothing AndAlso lstProductoIds.Any Then Sql &= " AND p.id IN (@p2)"
-            If cod_bar <> "" Then Sql &= " AND p.cod_bar = @p3"
-            If descripcion <> "" Then Sql &= " AND p.descripcion LIKE CONCAT('%', @p4, '%')"
-            If lstMarcaIds IsNot Nothing AndAlso lstMarcaIds.Any Then Sql &= " AND p.marca_id IN (@p5)"
-            If proveedor_id > 0 Then Sql &= " AND p.proveedor_id = @p6"
-            If soloStk Then Sql &= " AND p.es_producto_stk"
-            If padre_producto_id > 0 Then Sql &= " AND p.padre_producto_id = @p7"
-            Return Consultar(Of producto)(_Conexion, Sql & " ORDER BY p.descripcion", If(baja <> 0, 1, 0), lstRubroIds, lstProductoIds, cod_bar, descripcion, lstMarcaIds, proveedor_id, padre_producto_id)
+                                                ByVal lstMarcaIds As List(Of Integer), ByVal proveedor_id As Integer, ByVal baja As Integer, ByVal soloStk As Boolean, ByVal orden As String, ByVal conFoto As Boolean, ByVal lstSucursalIds As List(Of Integer), ByVal proveedor_calculo_id As Integer) As List(Of producto)
+            Dim F = FiltroProductos(lstRubroIds, lstProductoIds, cod_bar, descripcion, marca, lstMarcaIds, proveedor_id, baja, soloStk, conFoto, lstSucursalIds)
+            If proveedor_calculo_id > 0 Then F.Donde("EXISTS (SELECT 1 FROM producto_calculo pc WHERE pc.producto_id = p.id AND pc.proveedor_id = " & F.P(proveedor_calculo_id) & ")")
+            Return F.Consultar(Of producto)("SELECT p.* FROM producto p", "ORDER BY " & If(orden = "", "p.descripcion", orden), _Conexion)
+        End Function
+
+        Private Shared Function FiltroProductos(ByVal lstRubroIds As List(Of Integer), ByVal lstProductoIds As List(Of Integer), ByVal cod_bar As String, ByVal descripcion As String, ByVal marca As String,
+                                                ByVal lstMarcaIds As List(Of Integer), ByVal proveedor_id As Integer, ByVal baja As Integer, ByVal soloStk As Boolean, ByVal conFoto As Boolean, ByVal lstSucursalIds As List(Of Integer)) As Filtro
+            Dim F As New Filtro
+            F.Donde("p.baja = " & F.P(If(baja <> 0, 1, 0)))
+            If lstRubroIds IsNot Nothing AndAlso lstRubroIds.Any Then F.Donde("p.rubro_id IN (" & F.P(lstRubroIds) & ")")
+            If lstProductoIds IsNot Nothing AndAlso lstProductoIds.Any Then F.Donde("p.id IN (" & F.P(lstProductoIds) & ")")
+            If cod_bar <> "" Then F.Donde("p.cod_bar = " & F.P(cod_bar))
+            If descripcion <> "" Then F.Donde("p.descripcion LIKE CONCAT('%', " & F.P(descripcion) & ", '%')")
+            If marca <> "" Then F.Donde("p.marca_id IN (SELECT id FROM marca WHERE descripcion LIKE CONCAT('%', " & F.P(marca) & ", '%'))")
+            If lstMarcaIds IsNot Nothing AndAlso lstMarcaIds.Any Then F.Donde("p.marca_id IN (" & F.P(lstMarcaIds) & ")")
+            If proveedor_id > 0 Then F.Donde("p.proveedor_id = " & F.P(proveedor_id))
+            If soloStk Then F.Donde("p.es_producto_stk")
+            If conFoto Then F.Donde("EXISTS (SELECT 1 FROM foto WHERE foto.producto_id = p.id)")
+            If lstSucursalIds IsNot Nothing AndAlso lstSucursalIds.Any Then F.Donde("EXISTS (SELECT 1 FROM producto_sucursal s WHERE s.producto_id = p.id AND s.sucursal_id IN (" & F.P(lstSucursalIds) & "))")
+            Return F
         End Function
 
         ''' <summary>
-        ''' Products by code, description, brand, supplier, rubro ids ("3,7"; "" all) and baja (0 active,
-        ''' else dropped); the other arguments are the screens' further options, passed neutral by every caller.
+        ''' Products by code, description (or texto against code and description), brand, supplier (or
+        ''' suppliers), a supplier's bar code, rubro ids ("3,7"; "" all) and baja (0 active, else dropped), of
+        ''' the parent product, stock products only, with or without a photo, of the branch, with stock in the
+        ''' deposits (none: any) when conStock, at most limite rows when &gt; 0; priced with the list lista_precio_id.
         ''' </summary>
         Public Shared Function FillListByFilter(ByRef _Conexion As MySqlConnection, Optional ByVal cod_bar As String = "", Optional ByVal descripcion As String = "", Optional ByVal marca As String = "", Optional ByVal proveedor_id As Integer = 0,
                                                 Optional ByVal cod_bar_proveedor As String = "", Optional ByVal lstMarcaIds As List(Of Integer) = Nothing, Optional ByVal rubroIds As String = "", Optional ByVal baja As Integer = 0,
@@ -268,7 +285,17 @@ Namespace Global.modEntities
                                                 Optional ByVal lstDepositoIds As List(Of Integer) = Nothing, Optional ByVal lstProveedorIds As List(Of Integer) = Nothing, Optional ByVal lista_precio_id As Integer = 0) As List(Of producto)
             Dim Rubros = If(String.IsNullOrWhiteSpace(rubroIds), New List(Of Integer), rubroIds.Split(","c).Where(Function(r) r.Trim <> "").Select(Function(r) CInt(r)).ToList)
             If lstRubroIds IsNot Nothing Then Rubros.AddRange(lstRubroIds)
-            Return FillListByFilter(_Conexion, Rubros, lstProductoIds, cod_bar, descripcion, marca, lstMarcaIds, proveedor_id, baja, soloStk, orden, conFoto, Nothing, padre_producto_id)
+            Dim F = FiltroProductos(Rubros, lstProductoIds, cod_bar, descripcion, marca, lstMarcaIds, proveedor_id, baja, soloStk, conFoto, If(sucursal_id > 0, New List(Of Integer) From {sucursal_id}, Nothing))
+            If padre_producto_id > 0 Then F.Donde("p.padre_producto_id = " & F.P(padre_producto_id))
+            If cod_bar_proveedor <> "" Then F.Donde("EXISTS (SELECT 1 FROM producto_calculo pc WHERE pc.producto_id = p.id AND pc.cod_bar_proveedor = " & F.P(cod_bar_proveedor) & ")")
+            If sinFoto Then F.Donde("NOT EXISTS (SELECT 1 FROM foto WHERE foto.producto_id = p.id)")
+            If texto <> "" Then F.Donde("(p.cod_bar = " & F.P(texto) & " OR p.descripcion LIKE CONCAT('%', @p" & (F.Valores.Count - 1) & ", '%'))")
+            If lstProveedorIds IsNot Nothing AndAlso lstProveedorIds.Any Then F.Donde("p.proveedor_id IN (" & F.P(lstProveedorIds) & ")")
+            If conStock Then F.Donde("EXISTS (SELECT 1 FROM producto_cantidad c WHERE c.producto_id = p.id AND c.cantidad > 0" &
+                                     If(lstDepositoIds IsNot Nothing AndAlso lstDepositoIds.Any, " AND c.deposito_id IN (" & F.P(lstDepositoIds) & ")", "") & ")")
+            Dim Lista = F.Consultar(Of producto)("SELECT p.* FROM producto p", "ORDER BY " & If(orden = "", "p.descripcion", orden) & If(limite > 0, " LIMIT " & limite, ""), _Conexion)
+            Lista.ForEach(Sub(x) x.listaPrecioId = lista_precio_id)
+            Return Lista
         End Function
 
         ''' <summary>Products with stock (units unsold in stock or quantities above 0) whose calculations are in one of the currencies.</summary>
