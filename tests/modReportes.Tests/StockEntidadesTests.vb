@@ -45,4 +45,31 @@ Public Class StockEntidadesTests
         Assert.Single(PorSucursal)
     End Sub
 
+    ' The deposit counts take both whole days, the group, and the user as counter or as responsible.
+    <Fact>
+    Public Sub ControlesPorFechaTomanLosDiasEnterosElGrupoYElUsuario()
+        Mapeo.Ejecutar(Conn, "DELETE FROM control_deposito")
+        Dim Sql = "INSERT INTO control_deposito (fecha, grupo_dep_id, usuario_id, responsable_id) VALUES (@p0, @p1, @p2, @p3)"
+        Insertar(Sql, #2024-03-01 00:00:00#, 5, 7, 0)
+        Insertar(Sql, #2024-03-10 23:59:59#, 5, 0, 7)
+        Insertar(Sql, #2024-03-11 00:00:00#, 5, 7, 0)
+        Insertar(Sql, #2024-03-05#, 6, 8, 0)
+        Assert.Equal(2, control_deposito.FillListByFecha(Conn, #2024-03-01#, #2024-03-10#, 5, 0).Count)
+        Assert.Equal(2, control_deposito.FillListByFecha(Conn, #2024-03-01#, #2024-03-10#, 0, 7).Count)
+        Assert.Equal(3, control_deposito.FillListByFecha(Conn, #2024-03-01#, #2024-03-10#, 0, 0).Count)
+    End Sub
+
+    ' The delivery notes of a branch: issued or received, and pending ones only when asked.
+    <Fact>
+    Public Sub RemitosPorParametrosFiltranSucursalYPendientes()
+        Mapeo.Ejecutar(Conn, "DELETE FROM remito")
+        Dim Sql = "INSERT INTO remito (fechahora, sucursal_origen_id, sucursal_destino_id, entregado) VALUES (@p0, @p1, @p2, @p3)"
+        Insertar(Sql, #2024-03-02#, 901, 902, Nothing)
+        Insertar(Sql, #2024-03-03#, 902, 901, #2024-03-04#)
+        Insertar(Sql, #2024-03-03#, 903, 904, Nothing)
+        Assert.Equal(2, remito.FillListByParameters(True, 901, 901).Count)
+        Assert.Single(remito.FillListByParameters(True, 901, 901, 0, "si"))
+        Assert.Empty(remito.FillListByParameters(True, 901, 901, 0, "ambos", #2024-03-05#, #2024-03-31#))
+    End Sub
+
 End Class
