@@ -37,7 +37,8 @@ CREATE TABLE entidad (
 CREATE TABLE caracteristica (
   id INT AUTO_INCREMENT PRIMARY KEY,
   tipo VARCHAR(100) NOT NULL DEFAULT '',
-  descripcion VARCHAR(200) NOT NULL DEFAULT ''
+  descripcion VARCHAR(200) NOT NULL DEFAULT '',
+  baja TINYINT(1) NOT NULL DEFAULT 0
 );
 CREATE TABLE entidad_caracteristica (
   id INT AUTO_INCREMENT PRIMARY KEY,
@@ -101,7 +102,8 @@ CREATE TABLE cliente_categoria (
   padre_id INT NOT NULL DEFAULT 0,
   mayorista TINYINT(1) NOT NULL DEFAULT 0,
   moneda_impresion VARCHAR(20) NOT NULL DEFAULT '',
-  importe_cuota DECIMAL(15,2) NOT NULL DEFAULT 0
+  importe_cuota DECIMAL(15,2) NOT NULL DEFAULT 0,
+  obligatorio_como_unida TINYINT(1) NOT NULL DEFAULT 0
 );
 CREATE TABLE cliente_cliente_cat (
   id INT AUTO_INCREMENT PRIMARY KEY,
@@ -115,7 +117,8 @@ CREATE TABLE zona (
   nombre VARCHAR(100) NOT NULL DEFAULT '',
   descripcion VARCHAR(200) NOT NULL DEFAULT '',
   usuario_id INT NOT NULL DEFAULT 0,
-  usuario_chofer_id INT NOT NULL DEFAULT 0
+  usuario_chofer_id INT NOT NULL DEFAULT 0,
+  baja TINYINT(1) NOT NULL DEFAULT 0
 );
 CREATE TABLE cliente_sucursal (
   id INT AUTO_INCREMENT PRIMARY KEY,
@@ -245,6 +248,8 @@ CREATE TABLE factura (
   id_web VARCHAR(50) NOT NULL DEFAULT '',
   json TEXT NULL,
   entrega_local TINYINT(1) NOT NULL DEFAULT 0,
+  condicion_iva_id INT NOT NULL DEFAULT 0,
+  tipo_comprobante_id INT NOT NULL DEFAULT 0,
   KEY (proceso_id), KEY (anulado), KEY (fecha), KEY (entidad_id)
 );
 
@@ -274,6 +279,8 @@ CREATE TABLE factura_linea (
   costo DECIMAL(18,4) NOT NULL DEFAULT 0,
   vencimiento DATE NULL,
   cambio TINYINT(1) NOT NULL DEFAULT 0,
+  cant_bultos DECIMAL(18,4) NOT NULL DEFAULT 0,
+  adicional TEXT NULL,
   KEY (factura_id)
 );
 
@@ -349,14 +356,217 @@ CREATE TABLE pto_vta (
   sucursal_id INT NOT NULL DEFAULT 0,
   nro INT NOT NULL DEFAULT 0,
   descripcion VARCHAR(100) NOT NULL DEFAULT '',
-  factura_electronica_tipo_id INT NOT NULL DEFAULT 0
+  factura_electronica_tipo_id INT NOT NULL DEFAULT 0,
+  producto_comision_id INT NOT NULL DEFAULT 0,
+  conciliado TINYINT(1) NOT NULL DEFAULT 0
 );
 
 CREATE TABLE lista_precio (
   id INT AUTO_INCREMENT PRIMARY KEY,
   nombre VARCHAR(100) NOT NULL DEFAULT '',
   descripcion VARCHAR(255) NOT NULL DEFAULT '',
-  lista_precio_depende_id INT NOT NULL DEFAULT 0
+  lista_precio_depende_id INT NOT NULL DEFAULT 0,
+  baja TINYINT(1) NOT NULL DEFAULT 0
+);
+
+CREATE TABLE tipo_comprobante (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  descripcion VARCHAR(60) NOT NULL DEFAULT '',
+  letra VARCHAR(5) NOT NULL DEFAULT ''
+);
+
+CREATE TABLE condicion_iva (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  descripcion VARCHAR(100) NOT NULL DEFAULT '',
+  afip_id INT NOT NULL DEFAULT 0
+);
+
+CREATE TABLE afip_tablas (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  codigo VARCHAR(20) NOT NULL DEFAULT '',
+  descripcion VARCHAR(255) NOT NULL DEFAULT '',
+  adicional TEXT NULL
+);
+
+CREATE TABLE servicio (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  descripcion VARCHAR(255) NOT NULL DEFAULT '',
+  tipo VARCHAR(255) NOT NULL DEFAULT '',
+  cuenta_id INT NOT NULL DEFAULT 0,
+  cuenta_items_id INT NOT NULL DEFAULT 0
+);
+
+CREATE TABLE factura_servicio (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  factura_id INT NOT NULL DEFAULT 0,
+  servicio_id INT NOT NULL DEFAULT 0,
+  condicion_iva_id INT NOT NULL DEFAULT 0,
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0,
+  KEY (factura_id)
+);
+
+CREATE TABLE comision (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  descripcion VARCHAR(100) NOT NULL DEFAULT '',
+  porcentaje DECIMAL(8,2) NOT NULL DEFAULT 0,
+  fijo DECIMAL(18,4) NOT NULL DEFAULT 0
+);
+
+CREATE TABLE comision_rubro (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  comision_id INT NOT NULL DEFAULT 0,
+  rubro_id INT NOT NULL DEFAULT 0,
+  KEY (comision_id)
+);
+
+CREATE TABLE comision_servicio (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  comision_id INT NOT NULL DEFAULT 0,
+  servicio_id INT NOT NULL DEFAULT 0,
+  KEY (comision_id)
+);
+
+CREATE TABLE comision_lista_precio (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  comision_id INT NOT NULL DEFAULT 0,
+  lista_precio_id INT NOT NULL DEFAULT 0,
+  KEY (comision_id)
+);
+
+CREATE TABLE usuario_comision (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  usuario_id INT NOT NULL DEFAULT 0,
+  comision_id INT NOT NULL DEFAULT 0,
+  KEY (usuario_id)
+);
+
+CREATE TABLE comision_devengada (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  comision_id INT NOT NULL DEFAULT 0,
+  factura_id INT NOT NULL DEFAULT 0,
+  usuario_id INT NOT NULL DEFAULT 0,
+  proceso_id INT NOT NULL DEFAULT 0,
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0,
+  total_calculo DECIMAL(18,4) NOT NULL DEFAULT 0,
+  KEY (factura_id)
+);
+
+CREATE TABLE prefactura (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nro_prefactura VARCHAR(30) NOT NULL DEFAULT '',
+  tipo_factura VARCHAR(30) NOT NULL DEFAULT '',
+  entidad_id INT NOT NULL DEFAULT 0,
+  usuario_id INT NOT NULL DEFAULT 0,
+  sucursal_id INT NOT NULL DEFAULT 0,
+  pto_vta_id INT NOT NULL DEFAULT 0,
+  cliente_sucursal_id INT NOT NULL DEFAULT 0,
+  lista_precio_id INT NOT NULL DEFAULT 0,
+  comunicacion_linea_id INT NOT NULL DEFAULT 0,
+  anulado INT NOT NULL DEFAULT 0,
+  conciliado TINYINT(1) NOT NULL DEFAULT 0,
+  `real` TINYINT(1) NOT NULL DEFAULT 1,
+  fecha DATETIME NOT NULL,
+  KEY (fecha)
+);
+
+CREATE TABLE prefactura_linea (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  prefactura_id INT NOT NULL,
+  producto_id INT NOT NULL DEFAULT 0,
+  producto_stk_id INT NOT NULL DEFAULT 0,
+  servicio_id INT NOT NULL DEFAULT 0,
+  deposito_id INT NOT NULL DEFAULT 0,
+  descripcion VARCHAR(255) NOT NULL DEFAULT '',
+  cod_bar VARCHAR(50) NOT NULL DEFAULT '',
+  cantidad DECIMAL(18,4) NOT NULL DEFAULT 0,
+  precio DECIMAL(18,4) NOT NULL DEFAULT 0,
+  bonificacion DECIMAL(18,4) NOT NULL DEFAULT 0,
+  iva DECIMAL(8,2) NOT NULL DEFAULT 0,
+  KEY (prefactura_id)
+);
+
+CREATE TABLE prefactura_pago (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  prefactura_id INT NOT NULL,
+  forma_pago_id INT NOT NULL DEFAULT 0,
+  moneda_id INT NOT NULL DEFAULT 1,
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0,
+  recargo DECIMAL(18,4) NOT NULL DEFAULT 0,
+  cuotas INT NOT NULL DEFAULT 0,
+  KEY (prefactura_id)
+);
+
+CREATE TABLE regla_aplica (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nombre VARCHAR(100) NOT NULL DEFAULT '',
+  descripcion VARCHAR(255) NOT NULL DEFAULT '',
+  baja TINYINT(1) NOT NULL DEFAULT 0
+);
+
+CREATE TABLE regla (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  regla_aplica_id INT NOT NULL DEFAULT 0,
+  nombre VARCHAR(100) NOT NULL DEFAULT '',
+  color VARCHAR(30) NOT NULL DEFAULT ''
+);
+
+CREATE TABLE regla_campo (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  regla_aplica_id INT NOT NULL DEFAULT 0,
+  nombre VARCHAR(100) NOT NULL DEFAULT '',
+  tipo VARCHAR(20) NOT NULL DEFAULT '',
+  descripcion VARCHAR(255) NOT NULL DEFAULT ''
+);
+
+CREATE TABLE regla_condicion (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  regla_id INT NOT NULL DEFAULT 0,
+  regla_campo_id INT NOT NULL DEFAULT 0,
+  operador VARCHAR(20) NOT NULL DEFAULT '',
+  valor VARCHAR(255) NOT NULL DEFAULT ''
+);
+
+CREATE TABLE formulario_configuracion (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nombre_form VARCHAR(100) NOT NULL DEFAULT '',
+  configuracion TEXT NULL
+);
+
+CREATE TABLE promocion (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  empresa_id INT NOT NULL DEFAULT 0,
+  descripcion VARCHAR(255) NOT NULL DEFAULT '',
+  aplicable VARCHAR(60) NOT NULL DEFAULT '',
+  bonificacion TINYINT(1) NOT NULL DEFAULT 1,
+  cuenta_id INT NOT NULL DEFAULT 0,
+  cuenta_recargo_id INT NOT NULL DEFAULT 0,
+  fecha_inicio DATE NULL,
+  fecha_fin DATE NULL
+);
+
+CREATE TABLE promocion_linea (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  promocion_id INT NOT NULL DEFAULT 0,
+  producto_id INT NOT NULL DEFAULT 0,
+  descripcion VARCHAR(255) NOT NULL DEFAULT '',
+  tipo VARCHAR(20) NOT NULL DEFAULT '',
+  descuento DECIMAL(18,4) NOT NULL DEFAULT 0,
+  KEY (producto_id)
+);
+
+CREATE TABLE salutacion (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  descripcion VARCHAR(100) NOT NULL DEFAULT '',
+  tipo VARCHAR(30) NOT NULL DEFAULT '',
+  texto TEXT NULL
+);
+
+CREATE TABLE salutacion_linea (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  salutacion_id INT NOT NULL DEFAULT 0,
+  cliente_id INT NOT NULL DEFAULT 0,
+  numero INT NOT NULL DEFAULT 0,
+  fecha_salutacion DATE NULL
 );
 
 -- contab: accounting, cash and payments (issue 19).
@@ -366,7 +576,13 @@ CREATE TABLE cuenta (
   descripcion VARCHAR(200) NOT NULL DEFAULT '',
   moneda_id INT NOT NULL DEFAULT 1,
   tipo INT NOT NULL DEFAULT 0,
-  imputable TINYINT(1) NOT NULL DEFAULT 1
+  imputable TINYINT(1) NOT NULL DEFAULT 1,
+  ingreso INT NOT NULL DEFAULT 0,
+  acobrar INT NOT NULL DEFAULT 0,
+  impuesto INT NOT NULL DEFAULT 0,
+  bonificacion INT NOT NULL DEFAULT 0,
+  recargo INT NOT NULL DEFAULT 0,
+  pagoVale INT NOT NULL DEFAULT 0
 );
 CREATE TABLE moneda (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
@@ -443,7 +659,8 @@ CREATE TABLE forma_pago (
   cuenta_id INT NOT NULL DEFAULT 0,
   moneda_id INT NOT NULL DEFAULT 1,
   orden INT NOT NULL DEFAULT 0,
-  comprobante_caja_adic TINYINT(1) NOT NULL DEFAULT 0
+  comprobante_caja_adic TINYINT(1) NOT NULL DEFAULT 0,
+  activo TINYINT(1) NOT NULL DEFAULT 1
 );
 CREATE TABLE forma_pago_sucursal (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
@@ -454,9 +671,11 @@ CREATE TABLE impuesto (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   nombre VARCHAR(100) NOT NULL DEFAULT '',
   tipo VARCHAR(20) NOT NULL DEFAULT '',
+  grupo VARCHAR(20) NOT NULL DEFAULT '',
   valor DECIMAL(10,4) NOT NULL DEFAULT 0,
   cuenta_id INT NOT NULL DEFAULT 0,
-  orden INT NOT NULL DEFAULT 0
+  orden INT NOT NULL DEFAULT 0,
+  es_retencion TINYINT(1) NOT NULL DEFAULT 0
 );
 CREATE TABLE retencion (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
@@ -464,18 +683,20 @@ CREATE TABLE retencion (
   cuenta_id INT NOT NULL DEFAULT 0,
   empresa_id INT NULL,
   alicuota DECIMAL(10,4) NOT NULL DEFAULT 0,
+  alicuota_no_inscripto DECIMAL(10,4) NOT NULL DEFAULT 0,
   minimo_no_imponible DECIMAL(18,2) NOT NULL DEFAULT 0
 );
 CREATE TABLE centro_costo (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
-  descripcion VARCHAR(100) NOT NULL DEFAULT '',
+  nombre VARCHAR(100) NOT NULL DEFAULT '',
   entidad_id INT NOT NULL DEFAULT 0
 );
 CREATE TABLE gasto_tipo (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   descripcion VARCHAR(100) NOT NULL DEFAULT '',
   pertenece VARCHAR(60) NOT NULL DEFAULT '',
-  cuenta_id INT NOT NULL DEFAULT 0
+  cuenta_id INT NOT NULL DEFAULT 0,
+  centro_costo_id INT NOT NULL DEFAULT 0
 );
 CREATE TABLE gasto (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
@@ -484,6 +705,7 @@ CREATE TABLE gasto (
   sucursal_id INT NOT NULL DEFAULT 0,
   tarjeta_percepcion_id INT NOT NULL DEFAULT 0,
   fecha DATETIME NULL,
+  vencimiento DATETIME NULL,
   tipo VARCHAR(10) NOT NULL DEFAULT '',
   comprobante VARCHAR(60) NOT NULL DEFAULT '',
   descripcion VARCHAR(500) NOT NULL DEFAULT '',
@@ -493,6 +715,7 @@ CREATE TABLE gasto_linea (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   gasto_id INT NOT NULL,
   gasto_tipo_id INT NOT NULL DEFAULT 0,
+  impuesto_id INT NOT NULL DEFAULT 0,
   centro_costo_id INT NOT NULL DEFAULT 0,
   descripcion VARCHAR(200) NOT NULL DEFAULT '',
   cantidad DECIMAL(18,4) NOT NULL DEFAULT 1,
@@ -522,7 +745,8 @@ CREATE TABLE caja_forma_pago (
   transferencia_linea_id INT NOT NULL DEFAULT 0,
   tipo VARCHAR(20) NOT NULL DEFAULT '',
   importe DECIMAL(18,4) NOT NULL DEFAULT 0,
-  denominaciones TEXT NULL
+  denominaciones TEXT NULL,
+  adicional TEXT NULL
 );
 CREATE TABLE billete (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
@@ -540,7 +764,10 @@ CREATE TABLE cheque (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   nro_cheque VARCHAR(30) NOT NULL DEFAULT '',
   banco VARCHAR(100) NOT NULL DEFAULT '',
+  pertenece VARCHAR(20) NOT NULL DEFAULT '',
+  banco_sucursal_cuenta_id INT NOT NULL DEFAULT 0,
   importe DECIMAL(18,4) NOT NULL DEFAULT 0,
+  vencimiento DATETIME NULL,
   fecha_cobro DATETIME NULL,
   entidad_id INT NOT NULL DEFAULT 0
 );
@@ -551,11 +778,24 @@ CREATE TABLE cheque_movimiento (
   pago_id INT NOT NULL DEFAULT 0,
   pago_prov_id INT NOT NULL DEFAULT 0
 );
+CREATE TABLE banco_sucursal (
+  id INT NOT NULL PRIMARY KEY,
+  nombre VARCHAR(100) NOT NULL DEFAULT ''
+);
 CREATE TABLE banco_sucursal_cuenta (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  banco_sucursal_id INT NOT NULL DEFAULT 0,
   descripcion VARCHAR(100) NOT NULL DEFAULT '',
   nro_cuenta VARCHAR(60) NOT NULL DEFAULT '',
-  cuenta_id INT NOT NULL DEFAULT 0
+  cuenta_id INT NOT NULL DEFAULT 0,
+  empresa_id INT NOT NULL DEFAULT 0,
+  tipo VARCHAR(30) NOT NULL DEFAULT ''
+);
+CREATE TABLE banco_operacion (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  proceso_id INT NOT NULL DEFAULT 0,
+  banco_sucursal_cuenta_origen_id INT NOT NULL DEFAULT 0,
+  banco_sucursal_cuenta_destino_id INT NOT NULL DEFAULT 0
 );
 CREATE TABLE banco_gasto (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
@@ -568,22 +808,39 @@ CREATE TABLE banco_gasto_linea (
   banco_gasto_id INT NOT NULL,
   proceso_id INT NOT NULL DEFAULT 0,
   gasto_tipo_id INT NOT NULL DEFAULT 0,
+  impuesto_id INT NOT NULL DEFAULT 0,
   importe DECIMAL(18,4) NOT NULL DEFAULT 0
 );
 CREATE TABLE tarjeta (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   nombre VARCHAR(100) NOT NULL DEFAULT '',
+  cuit VARCHAR(20) NOT NULL DEFAULT '',
   cuenta_id INT NOT NULL DEFAULT 0
 );
 CREATE TABLE tarjeta_cobro (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   tarjeta_id INT NOT NULL,
-  nombre VARCHAR(100) NOT NULL DEFAULT ''
+  nombre VARCHAR(100) NOT NULL DEFAULT '',
+  cuota INT NOT NULL DEFAULT 1
+);
+CREATE TABLE trabajo (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  descripcion VARCHAR(200) NOT NULL DEFAULT '',
+  rubro_id INT NOT NULL DEFAULT 0
+);
+CREATE TABLE trabajo_precio (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  trabajo_id INT NOT NULL DEFAULT 0,
+  precio DECIMAL(18,4) NOT NULL DEFAULT 0,
+  moneda_id INT NOT NULL DEFAULT 1,
+  observacion VARCHAR(500) NOT NULL DEFAULT '',
+  descripcion VARCHAR(200) NOT NULL DEFAULT ''
 );
 CREATE TABLE tarjeta_cuenta (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   tarjeta_id INT NOT NULL DEFAULT 0,
   tarjeta_cobro_id INT NOT NULL DEFAULT 0,
+  cuenta_id INT NOT NULL DEFAULT 0,
   plan_cuotas INT NOT NULL DEFAULT 1,
   coeficiente DECIMAL(10,6) NOT NULL DEFAULT 1
 );
@@ -608,6 +865,36 @@ CREATE TABLE tarjeta_liquidacion_linea (
   pago_tarjeta_id INT NOT NULL DEFAULT 0,
   importe DECIMAL(18,4) NOT NULL DEFAULT 0
 );
+CREATE TABLE tarjeta_liquidacion_gasto (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  tarjeta_liquidacion_id INT NOT NULL DEFAULT 0,
+  pago_tarjeta_id INT NOT NULL DEFAULT 0,
+  tarjeta_percepcion_id INT NOT NULL DEFAULT 0,
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0
+);
+CREATE TABLE tarjeta_liquidacion_gasto_extra (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  tarjeta_liquidacion_id INT NOT NULL,
+  gasto_tipo_id INT NOT NULL DEFAULT 0,
+  impuesto_id INT NOT NULL DEFAULT 0,
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0
+);
+CREATE TABLE tarjeta_plastico (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  tarjeta_id INT NOT NULL DEFAULT 0,
+  nro VARCHAR(30) NOT NULL DEFAULT '',
+  descripcion VARCHAR(100) NOT NULL DEFAULT ''
+);
+CREATE TABLE lote (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  nro_lote INT NOT NULL DEFAULT 0,
+  tarjeta_id INT NOT NULL DEFAULT 0,
+  sucursal_id INT NOT NULL DEFAULT 0,
+  caja_id INT NOT NULL DEFAULT 0,
+  fecha DATETIME NULL,
+  estado VARCHAR(5) NOT NULL DEFAULT 'A',
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0
+);
 CREATE TABLE operacion_moneda (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   nro_operacion INT NOT NULL DEFAULT 0,
@@ -615,14 +902,30 @@ CREATE TABLE operacion_moneda (
   proceso_anulado_id INT NOT NULL DEFAULT 0,
   entidad_id INT NOT NULL DEFAULT 0,
   moneda_id INT NOT NULL DEFAULT 1,
-  fecha DATETIME NULL
+  fecha DATETIME NULL,
+  iva DECIMAL(10,4) NOT NULL DEFAULT 0,
+  suntuario DECIMAL(10,4) NOT NULL DEFAULT 0,
+  observacion VARCHAR(500) NOT NULL DEFAULT ''
+);
+CREATE TABLE operacion_moneda_linea (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  operacion_moneda_id INT NOT NULL,
+  moneda_id INT NOT NULL DEFAULT 1,
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0,
+  cotizacion DECIMAL(18,6) NOT NULL DEFAULT 1
 );
 CREATE TABLE cred_deb (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   factura_id INT NOT NULL DEFAULT 0,
   factura_linea_id INT NOT NULL DEFAULT 0,
   cred_deb_linea_id INT NOT NULL DEFAULT 0,
-  origen VARCHAR(30) NOT NULL DEFAULT ''
+  cred_deb_origen_id INT NOT NULL DEFAULT 0,
+  vendedor_id INT NOT NULL DEFAULT 0
+);
+CREATE TABLE cred_deb_origen (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  tipo VARCHAR(30) NOT NULL DEFAULT '',
+  factura_id INT NOT NULL DEFAULT 0
 );
 CREATE TABLE recibo (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
@@ -637,13 +940,20 @@ CREATE TABLE recibo (
   fechahora DATETIME NOT NULL DEFAULT CURRENT_TIMESTAMP,
   observaciones VARCHAR(500) NOT NULL DEFAULT '',
   conciliado TINYINT(1) NOT NULL DEFAULT 1,
-  entregado TINYINT(1) NOT NULL DEFAULT 0
+  entregado TINYINT(1) NOT NULL DEFAULT 0,
+  adicional TEXT NULL
 );
 CREATE TABLE recibo_linea (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   recibo_id INT NOT NULL,
   factura_id INT NOT NULL DEFAULT 0,
-  importe DECIMAL(18,4) NOT NULL DEFAULT 0
+  ayuda_economica_id INT NOT NULL DEFAULT 0,
+  cuenta_id INT NOT NULL DEFAULT 0,
+  comprobante VARCHAR(60) NOT NULL DEFAULT '',
+  cuota INT NOT NULL DEFAULT 1,
+  vencimiento DATETIME NULL,
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0,
+  adicional TEXT NULL
 );
 CREATE TABLE pago (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
@@ -654,7 +964,8 @@ CREATE TABLE pago (
   moneda_id INT NOT NULL DEFAULT 1,
   importe DECIMAL(18,4) NOT NULL DEFAULT 0,
   recargo DECIMAL(18,4) NOT NULL DEFAULT 0,
-  vuelto DECIMAL(18,4) NOT NULL DEFAULT 0
+  vuelto TINYINT(1) NOT NULL DEFAULT 0,
+  deposito TINYINT(1) NOT NULL DEFAULT 0
 );
 CREATE TABLE pago_ctacte (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
@@ -669,7 +980,7 @@ CREATE TABLE pago_tarjeta (
   pago_tarjeta_id INT NOT NULL DEFAULT 0,
   importe DECIMAL(18,4) NOT NULL DEFAULT 0,
   cupon VARCHAR(30) NOT NULL DEFAULT '',
-  lote VARCHAR(30) NOT NULL DEFAULT '',
+  lote INT NOT NULL DEFAULT 0,
   cuotas INT NOT NULL DEFAULT 1,
   conciliado TINYINT(1) NOT NULL DEFAULT 0
 );
@@ -678,6 +989,7 @@ CREATE TABLE pago_retencion (
   pago_id INT NOT NULL,
   retencion_id INT NOT NULL DEFAULT 0,
   nro_retencion VARCHAR(30) NOT NULL DEFAULT '',
+  fecha DATETIME NULL,
   importe DECIMAL(18,4) NOT NULL DEFAULT 0
 );
 CREATE TABLE orden_pago (
@@ -692,6 +1004,7 @@ CREATE TABLE orden_pago (
   total_orden DECIMAL(18,4) NOT NULL DEFAULT 0,
   estado VARCHAR(20) NOT NULL DEFAULT '',
   pago_prov_saldo_id INT NOT NULL DEFAULT 0,
+  cbte_prov VARCHAR(60) NOT NULL DEFAULT '',
   observaciones VARCHAR(500) NOT NULL DEFAULT ''
 );
 CREATE TABLE orden_pago_linea (
@@ -708,6 +1021,7 @@ CREATE TABLE orden_pago_retencion (
   pago_prov_id INT NOT NULL DEFAULT 0,
   proceso_id INT NOT NULL DEFAULT 0,
   retencion_id INT NOT NULL DEFAULT 0,
+  nro_retencion VARCHAR(30) NOT NULL DEFAULT '',
   importe_retenido DECIMAL(18,4) NOT NULL DEFAULT 0
 );
 CREATE TABLE pago_prov (
@@ -717,17 +1031,34 @@ CREATE TABLE pago_prov (
   libro_diario_id INT NOT NULL DEFAULT 0,
   forma_pago_id INT NOT NULL DEFAULT 0,
   fecha DATETIME NULL,
-  importe DECIMAL(18,4) NOT NULL DEFAULT 0
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0,
+  detalle VARCHAR(200) NOT NULL DEFAULT ''
+);
+CREATE TABLE pago_prov_cuenta (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  pago_prov_id INT NOT NULL,
+  banco VARCHAR(100) NOT NULL DEFAULT '',
+  cbu VARCHAR(30) NOT NULL DEFAULT ''
+);
+CREATE TABLE pago_prov_tarjeta (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  pago_prov_id INT NOT NULL,
+  tarjeta_plastico_id INT NOT NULL DEFAULT 0,
+  cupon VARCHAR(30) NOT NULL DEFAULT '',
+  cuotas INT NOT NULL DEFAULT 1
 );
 CREATE TABLE pago_prov_proceso (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   pago_prov_id INT NOT NULL DEFAULT 0,
   orden_pago_id INT NOT NULL DEFAULT 0,
+  orden_pago_retencion_id INT NOT NULL DEFAULT 0,
   proc_id INT NOT NULL DEFAULT 0,
   moneda_id INT NOT NULL DEFAULT 1,
   apagar_moneda_id INT NOT NULL DEFAULT 1,
   apagar DECIMAL(18,4) NOT NULL DEFAULT 0,
-  monto_pagado DECIMAL(18,4) NOT NULL DEFAULT 0
+  monto_pagado DECIMAL(18,4) NOT NULL DEFAULT 0,
+  conciliado TINYINT(1) NOT NULL DEFAULT 1,
+  reg_real TINYINT(1) NOT NULL DEFAULT 1
 );
 CREATE TABLE ayuda_economica (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
@@ -738,13 +1069,19 @@ CREATE TABLE ayuda_economica (
   entidad_id INT NOT NULL DEFAULT 0,
   sucursal_id INT NOT NULL DEFAULT 0,
   usuario_id INT NOT NULL DEFAULT 0,
-  presupuesto_id INT NOT NULL DEFAULT 0,
+  presupuesto TINYINT(1) NOT NULL DEFAULT 0,
   fecha DATETIME NULL,
   neto DECIMAL(18,4) NOT NULL DEFAULT 0,
   tasa_interes DECIMAL(10,4) NOT NULL DEFAULT 0,
   cuotas INT NOT NULL DEFAULT 1,
   gastos DECIMAL(18,4) NOT NULL DEFAULT 0,
   forma_pago_id INT NOT NULL DEFAULT 0
+);
+CREATE TABLE ayuda_cancela (
+  id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
+  ayuda_economica_id INT NOT NULL,
+  ayuda_cancelada_id INT NOT NULL DEFAULT 0,
+  importe DECIMAL(18,4) NOT NULL DEFAULT 0
 );
 CREATE TABLE relacion (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
@@ -775,7 +1112,7 @@ CREATE TABLE IF NOT EXISTS foto (id INT AUTO_INCREMENT PRIMARY KEY, producto_id 
 CREATE TABLE IF NOT EXISTS receta (id INT AUTO_INCREMENT PRIMARY KEY, producto_id INT NOT NULL DEFAULT 0);
 CREATE TABLE IF NOT EXISTS receta_producto (id INT AUTO_INCREMENT PRIMARY KEY, receta_id INT NOT NULL DEFAULT 0, producto_id INT NOT NULL DEFAULT 0, cantidad DECIMAL(14,3) NOT NULL DEFAULT 0);
 CREATE TABLE IF NOT EXISTS lista_producto (id INT AUTO_INCREMENT PRIMARY KEY, producto_id INT NOT NULL DEFAULT 0);
-CREATE TABLE IF NOT EXISTS marca (id INT AUTO_INCREMENT PRIMARY KEY, descripcion VARCHAR(100) NOT NULL DEFAULT '');
+CREATE TABLE IF NOT EXISTS marca (id INT AUTO_INCREMENT PRIMARY KEY, descripcion VARCHAR(100) NOT NULL DEFAULT '', pertenece VARCHAR(100) NOT NULL DEFAULT '');
 CREATE TABLE IF NOT EXISTS rubro (
   id INT AUTO_INCREMENT PRIMARY KEY, descripcion VARCHAR(100) NOT NULL DEFAULT '', rubro_padre_id INT NOT NULL DEFAULT 0, orden INT NOT NULL DEFAULT 0,
   cuenta_id INT NOT NULL DEFAULT 0, sucursal_id INT NOT NULL DEFAULT 0, baja TINYINT(1) NOT NULL DEFAULT 0
@@ -894,20 +1231,11 @@ CREATE TABLE IF NOT EXISTS ordencompra_linea (
 CREATE TABLE IF NOT EXISTS ordencompra_linea_comprobante_linea (
   id INT AUTO_INCREMENT PRIMARY KEY, ordencompra_linea_id INT NOT NULL DEFAULT 0, remito_linea_id INT NOT NULL DEFAULT 0, factura_linea_id INT NOT NULL DEFAULT 0
 );
-CREATE TABLE IF NOT EXISTS transferencia (
-  id INT AUTO_INCREMENT PRIMARY KEY, nro_transferencia INT NOT NULL DEFAULT 0, proceso_id INT NOT NULL DEFAULT 0, proceso_recibido_id INT NOT NULL DEFAULT 0,
-  sucursal_origen INT NOT NULL DEFAULT 0, sucursal_destino INT NOT NULL DEFAULT 0, usuario_origen_id INT NOT NULL DEFAULT 0, fechahora DATETIME NULL, observacion TEXT NULL
-);
 CREATE TABLE IF NOT EXISTS transferencia_linea (
   id INT AUTO_INCREMENT PRIMARY KEY, transferencia_id INT NOT NULL DEFAULT 0, cuenta_id INT NOT NULL DEFAULT 0, cheque_id INT NOT NULL DEFAULT 0, pago_tarjeta_id INT NOT NULL DEFAULT 0,
   pago_vale_id INT NOT NULL DEFAULT 0, pago_cuenta_id INT NOT NULL DEFAULT 0, importe DECIMAL(14,2) NOT NULL DEFAULT 0, KEY (transferencia_id)
 );
 CREATE TABLE IF NOT EXISTS pago_cuenta (id INT AUTO_INCREMENT PRIMARY KEY, banco_sucursal_cuenta_id INT NOT NULL DEFAULT 0, importe DECIMAL(14,2) NOT NULL DEFAULT 0);
-CREATE TABLE IF NOT EXISTS trabajo (id INT AUTO_INCREMENT PRIMARY KEY, descripcion VARCHAR(200) NOT NULL DEFAULT '', rubro_id INT NOT NULL DEFAULT 0);
-CREATE TABLE IF NOT EXISTS trabajo_precio (
-  id INT AUTO_INCREMENT PRIMARY KEY, trabajo_id INT NOT NULL DEFAULT 0, descripcion VARCHAR(200) NOT NULL DEFAULT '', observacion VARCHAR(200) NOT NULL DEFAULT '',
-  variacion VARCHAR(100) NOT NULL DEFAULT '', precio DECIMAL(14,2) NOT NULL DEFAULT 0, costo DECIMAL(14,2) NOT NULL DEFAULT 0
-);
 
 CREATE TABLE pedido (
   id INT AUTO_INCREMENT PRIMARY KEY,
@@ -939,6 +1267,174 @@ CREATE TABLE hoja_ruta (
   descarga_validada TINYINT(1) NOT NULL DEFAULT 0,
   liquidada TINYINT(1) NOT NULL DEFAULT 0
 );
+-- rep10: the properties of products (ClsPropiedadProducto), their values and a product's value of each.
+CREATE TABLE propiedad (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nombre VARCHAR(100) NOT NULL DEFAULT '',
+  pertenece VARCHAR(30) NOT NULL DEFAULT '',
+  tipo VARCHAR(30) NOT NULL DEFAULT ''
+);
+CREATE TABLE propiedad_valor (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  propiedad_id INT NOT NULL DEFAULT 0,
+  valor VARCHAR(200) NOT NULL DEFAULT '',
+  KEY (propiedad_id)
+);
+CREATE TABLE propiedad_producto (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  producto_id INT NOT NULL DEFAULT 0,
+  propiedad_id INT NOT NULL DEFAULT 0,
+  valor VARCHAR(200) NOT NULL DEFAULT '',
+  KEY (producto_id)
+);
+-- rep10: cash transfers between branches (oLibroDiario, oPlanillaCaja).
+CREATE TABLE transferencia (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  proceso_id INT NOT NULL DEFAULT 0,
+  proceso_recibido_id INT NOT NULL DEFAULT 0,
+  sucursal_origen_id INT NOT NULL DEFAULT 0,
+  sucursal_destino_id INT NOT NULL DEFAULT 0,
+  nro_transferencia INT NOT NULL DEFAULT 0,
+  usuario_origen_id INT NOT NULL DEFAULT 0,
+  observacion TEXT NULL,
+  KEY (proceso_id), KEY (proceso_recibido_id)
+);
 -- An amount of a currency in pesos, as the ledger queries sum amounts of several currencies.
 CREATE FUNCTION spCotizar(p_moneda_id INT, p_importe DECIMAL(18,4)) RETURNS DECIMAL(18,4) READS SQL DATA
   RETURN p_importe * COALESCE((SELECT cotizacion FROM moneda WHERE id = p_moneda_id), 1);
+
+-- session: the session's user, branch and company, the users' roles and permission groups, and the
+-- settings (parametro); with the rows the start needs: company 1, branch 1, user 1 (App.config).
+CREATE TABLE empresa (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  razonsocial VARCHAR(200) NOT NULL DEFAULT '',
+  marca VARCHAR(100) NOT NULL DEFAULT '',
+  cuit VARCHAR(20) NOT NULL DEFAULT '',
+  ingreso_bruto VARCHAR(30) NOT NULL DEFAULT '',
+  condicion_iva VARCHAR(50) NOT NULL DEFAULT '',
+  inicio_actividades DATE NULL,
+  adicional TEXT NULL
+);
+CREATE TABLE sucursal (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  empresa_id INT NOT NULL DEFAULT 0,
+  entidad_id INT NOT NULL DEFAULT 0,
+  localidad_id INT NOT NULL DEFAULT 0,
+  nombre VARCHAR(100) NOT NULL DEFAULT '',
+  descripcion VARCHAR(200) NOT NULL DEFAULT '',
+  nro INT NOT NULL DEFAULT 0,
+  direccion VARCHAR(200) NOT NULL DEFAULT '',
+  telefono VARCHAR(50) NOT NULL DEFAULT '',
+  celular VARCHAR(50) NOT NULL DEFAULT '',
+  activa TINYINT(1) NOT NULL DEFAULT 1,
+  conciliada TINYINT(1) NOT NULL DEFAULT 1,
+  marca VARCHAR(100) NOT NULL DEFAULT '',
+  sucursal_sub_id INT NOT NULL DEFAULT 0,
+  prod_serv_trab TINYINT(1) NOT NULL DEFAULT 0,
+  pic_header_reporte MEDIUMBLOB NULL,
+  pic_header_report_full MEDIUMBLOB NULL,
+  pic_icon MEDIUMBLOB NULL,
+  adicional TEXT NULL
+);
+-- A user is a row of entidad: usuario.id is that row's id, and entidad_id holds it too.
+CREATE TABLE usuario (
+  id INT PRIMARY KEY,
+  entidad_id INT NOT NULL,
+  usuario VARCHAR(50) NOT NULL DEFAULT '',
+  activo TINYINT(1) NOT NULL DEFAULT 1,
+  superusuario TINYINT(1) NOT NULL DEFAULT 0,
+  acceso INT NOT NULL DEFAULT 0,
+  punto_venta_id INT NOT NULL DEFAULT 0,
+  adicional TEXT NULL,
+  KEY ix_usuario_entidad (entidad_id)
+);
+CREATE TABLE usuario_sucursal (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  usuario_id INT NOT NULL,
+  sucursal_id INT NOT NULL,
+  KEY ix_usuario_sucursal (sucursal_id, usuario_id)
+);
+CREATE TABLE rol (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nombre VARCHAR(100) NOT NULL DEFAULT ''
+);
+-- What a role may not see: reports starting more than dias_consulta days back (0: no limit), and supplier categories.
+CREATE TABLE rol_restriccion (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  rol_id INT NOT NULL DEFAULT 0,
+  dias_consulta INT NOT NULL DEFAULT 0
+);
+CREATE TABLE rol_restriccion_linea (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  rol_restriccion_id INT NOT NULL,
+  proveedor_categoria_id INT NOT NULL DEFAULT 0
+);
+CREATE TABLE usuario_rol (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  usuario_id INT NOT NULL,
+  rol_id INT NOT NULL,
+  KEY ix_usuario_rol (usuario_id)
+);
+CREATE TABLE usr_grupo (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nombre VARCHAR(100) NOT NULL DEFAULT '',
+  puede_ser_revendedor TINYINT(1) NOT NULL DEFAULT 0
+);
+CREATE TABLE usr_grupo_xusuario (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  usuario_id INT NOT NULL,
+  usr_grupo_id INT NOT NULL,
+  bl_baja TINYINT(1) NOT NULL DEFAULT 0,
+  KEY ix_usr_grupo_xusuario (usuario_id)
+);
+CREATE TABLE usr_permiso (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  valor VARCHAR(200) NOT NULL DEFAULT ''
+);
+CREATE TABLE usr_permiso_xgrupo (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  usr_grupo_id INT NOT NULL,
+  usr_permiso_id INT NOT NULL,
+  KEY ix_usr_permiso_xgrupo (usr_grupo_id)
+);
+-- One named setting for every branch (sucursal_id 0) or for one branch.
+CREATE TABLE parametro (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nombre VARCHAR(100) NOT NULL,
+  valor TEXT NULL,
+  descripcion TEXT NULL,
+  acceso INT NOT NULL DEFAULT 0,
+  categoria VARCHAR(100) NOT NULL DEFAULT '',
+  sucursal_id INT NOT NULL DEFAULT 0,
+  UNIQUE KEY ux_parametro (nombre, sucursal_id)
+);
+-- lookup lists of ClsEnumerados
+CREATE TABLE ayuda_economica_tipo (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nombre VARCHAR(100) NOT NULL DEFAULT '',
+  cuenta_interes_id INT NOT NULL DEFAULT 0,
+  cuenta_iva_id INT NOT NULL DEFAULT 0,
+  cuenta_gasto_cuota_fijo_id INT NOT NULL DEFAULT 0,
+  cuenta_gasto_cuota_porc_id INT NOT NULL DEFAULT 0,
+  cuenta_iva_gastos_cuota_id INT NOT NULL DEFAULT 0
+);
+CREATE TABLE plan_financiacion (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nombre VARCHAR(100) NOT NULL DEFAULT '',
+  forma_pago_id INT NOT NULL DEFAULT 0,
+  cuenta_interes_id INT NOT NULL DEFAULT 0
+);
+CREATE TABLE fornitura (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nombre VARCHAR(100) NOT NULL DEFAULT ''
+);
+CREATE TABLE trabajo_categoria (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  descripcion VARCHAR(100) NOT NULL DEFAULT '',
+  baja TINYINT(1) NOT NULL DEFAULT 0
+);
+INSERT INTO empresa (id, razonsocial, marca) VALUES (1, 'EMPRESA', 'EMPRESA');
+INSERT INTO sucursal (id, empresa_id, nombre, nro) VALUES (1, 1, 'CASA CENTRAL', 1);
+INSERT INTO entidad (id, apellido, nombre) VALUES (1, 'ADMINISTRADOR', '');
+INSERT INTO usuario (id, entidad_id, usuario, superusuario) VALUES (1, 1, 'admin', 1);
+INSERT INTO usuario_sucursal (usuario_id, sucursal_id) VALUES (1, 1);

@@ -2,7 +2,7 @@ Imports MySql.Data.MySqlClient
 
 Namespace Global.modEntities
 
-    ''' <summary>A job of the workshop's catalogue (table trabajo), classed in a rubro.</summary>
+    ''' <summary>A job that is sold (table trabajo), of a rubro.</summary>
     Public Class trabajo
         Inherits EntidadBase
 
@@ -13,20 +13,19 @@ Namespace Global.modEntities
         Private _Rubro As rubro
         Public Property Rubro As rubro
             Get
-                Return Referencia(_Rubro, "rubro", rubro_id)
+                Return Relacion(_Rubro, "rubro", rubro_id)
             End Get
             Set(value As rubro)
                 _Rubro = value
             End Set
         End Property
 
-        Public Shared Function FillListByIds(ByVal Ids As List(Of Integer), ByRef _Conexion As MySqlConnection) As List(Of trabajo)
-            Return Consultar(Of trabajo)(_Conexion, "SELECT * FROM trabajo WHERE id IN (@p0)", Ids)
+        Public Shared Function FillListByIds(ByVal Ids As List(Of Integer), ByVal Conn As MySqlConnection) As List(Of trabajo)
+            Return Consultar(Of trabajo)(Conn, "SELECT * FROM trabajo WHERE id IN (@p0) ORDER BY id", Ids)
         End Function
 
-        ''' <summary>The jobs whose SQL condition Filtro holds (alias i), ordered by Orden when given.</summary>
-        Public Shared Function FillList(ByRef _Conexion As MySqlConnection, ByVal Filtro As String, ByVal Orden As String) As List(Of trabajo)
-            Return Consultar(Of trabajo)(_Conexion, "SELECT i.* FROM trabajo i WHERE " & If(Filtro = "", "1", Filtro) & If(Orden = "", "", " ORDER BY " & Orden))
+        Public Shared Function FillList(ByVal Conn As MySqlConnection, ByVal Filtro As String, ByVal Orden As String) As List(Of trabajo)
+            Return Consultar(Of trabajo)(Conn, "SELECT i.* FROM trabajo i" & If(Filtro <> "", " WHERE " & Filtro, "") & If(Orden <> "", " ORDER BY " & Orden, ""))
         End Function
 
     End Class

@@ -1,21 +1,23 @@
 Namespace Global.modEntities
 
-    ''' <summary>
-    ''' A transfer of cash and values between branches' cash desks (table transferencia): proceso_id is the
-    ''' process that sent it, proceso_recibido_id the one that received it.
-    ''' </summary>
+    ''' <summary>A cash transfer from one branch to another: sent by proceso_id, received by proceso_recibido_id.</summary>
     Public Class transferencia
         Inherits EntidadBase
 
         Public Property id As Integer
-        Public Property nro_transferencia As Integer
         Public Property proceso_id As Integer
         Public Property proceso_recibido_id As Integer
-        Public Property sucursal_origen As Integer
-        Public Property sucursal_destino As Integer
+        Public Property sucursal_origen_id As Integer
+        Public Property sucursal_destino_id As Integer
+        Public Property nro_transferencia As Integer
         Public Property usuario_origen_id As Integer
-        Public Property fechahora As Date
         Public Property observacion As String = ""
+
+        Public ReadOnly Property sucursal_destino As Integer
+            Get
+                Return sucursal_destino_id
+            End Get
+        End Property
 
         Private _lst_TransferenciaLinea As List(Of transferencia_linea)
         Public Property lst_TransferenciaLinea As List(Of transferencia_linea)
@@ -37,34 +39,11 @@ Namespace Global.modEntities
             End Set
         End Property
 
-        Private _SucursalOrigen As sucursal
-        Public Property SucursalOrigen As sucursal
-            Get
-                Return Referencia(_SucursalOrigen, "sucursal", sucursal_origen)
-            End Get
-            Set(value As sucursal)
-                _SucursalOrigen = value
-            End Set
-        End Property
-
-        Private _SucursalDestino As sucursal
-        Public Property SucursalDestino As sucursal
-            Get
-                Return Referencia(_SucursalDestino, "sucursal", sucursal_destino)
-            End Get
-            Set(value As sucursal)
-                _SucursalDestino = value
-            End Set
-        End Property
-
         Private _UsuarioOrigen As usuario
-        Public Property UsuarioOrigen As usuario
+        Public ReadOnly Property UsuarioOrigen As usuario
             Get
                 Return Referencia(_UsuarioOrigen, "usuario", usuario_origen_id)
             End Get
-            Set(value As usuario)
-                _UsuarioOrigen = value
-            End Set
         End Property
 
         Public ReadOnly Property vUsuarioOrigenAyN As String
@@ -88,6 +67,20 @@ Namespace Global.modEntities
         Public ReadOnly Property vObservacion As String
             Get
                 Return observacion
+            End Get
+        End Property
+
+        Private _SucursalOrigen As sucursal
+        Public ReadOnly Property SucursalOrigen As sucursal
+            Get
+                Return Referencia(_SucursalOrigen, "sucursal", sucursal_origen_id)
+            End Get
+        End Property
+
+        Private _SucursalDestino As sucursal
+        Public ReadOnly Property SucursalDestino As sucursal
+            Get
+                Return Referencia(_SucursalDestino, "sucursal", sucursal_destino_id)
             End Get
         End Property
 

@@ -77,7 +77,8 @@ Namespace Global.modFunciones
         End Function
 
         ''' <summary>Pads valor with caracter up to largo: on the left when izquierda, else on the right. Longer values are kept whole.</summary>
-        Public Function CerosAIzq(valor As String, largo As Integer, caracter As String, izquierda As Boolean) As String
+        <Runtime.CompilerServices.Extension>
+        Public Function CerosAIzq(valor As String, largo As Integer, Optional caracter As String = "0", Optional izquierda As Boolean = True) As String
             If valor Is Nothing Then valor = ""
             Dim c As Char = If(String.IsNullOrEmpty(caracter), "0"c, caracter(0))
             Return If(izquierda, valor.PadLeft(largo, c), valor.PadRight(largo, c))
@@ -286,6 +287,11 @@ Namespace Global.modFunciones
             If Not ultimas.SequenceEqual(teclas) OrElse actual <> teclas.Last Then Return False
             teclasPrevias.Clear()
             Return True
+        End Function
+
+        ''' <summary>True when the key event completes the test shortcut (CTRL+SHIFT+P), which shows or hides the hidden filters.</summary>
+        Public Function PresionoPrueba(e As KeyEventArgs) As Boolean
+            Return PresionoTeclas(e, "CTRL+SHIFT+P")
         End Function
 
         Private Function LeerTecla(nombre As String) As Keys
