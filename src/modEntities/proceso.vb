@@ -101,11 +101,14 @@ Namespace Global.modEntities
 
         Private _Factura As factura
         ''' <summary>The first invoice of this operation (empty when there is none).</summary>
-        Public ReadOnly Property Factura As factura
+        Public Property Factura As factura
             Get
                 If _Factura Is Nothing Then _Factura = If(lstFactura.FirstOrDefault, New factura)
                 Return _Factura
             End Get
+            Set(value As factura)
+                _Factura = value
+            End Set
         End Property
 
         Private _OrdenPago As orden_pago
