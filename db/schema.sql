@@ -1186,6 +1186,16 @@ CREATE TABLE trabajo_categoria (
   descripcion VARCHAR(100) NOT NULL DEFAULT '',
   baja TINYINT(1) NOT NULL DEFAULT 0
 );
+CREATE TABLE fiscal_lote (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nro_lote INT NOT NULL DEFAULT 0,
+  fecha_cierre DATETIME NULL
+);
+CREATE TABLE fiscal_lote_linea (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  fiscal_lote_id INT NOT NULL DEFAULT 0,
+  factura_id INT NOT NULL DEFAULT 0
+);
 INSERT INTO empresa (id, razonsocial, marca) VALUES (1, 'EMPRESA', 'EMPRESA');
 INSERT INTO sucursal (id, empresa_id, nombre, nro) VALUES (1, 1, 'CASA CENTRAL', 1);
 INSERT INTO entidad (id, apellido, nombre) VALUES (1, 'ADMINISTRADOR', '');

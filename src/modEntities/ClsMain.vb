@@ -38,6 +38,11 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        ''' <summary>The first day of Fecha's month.</summary>
+        Public Shared Function FirstDay(ByVal Fecha As Date) As Date
+            Return New Date(Fecha.Year, Fecha.Month, 1)
+        End Function
+
         ''' <summary>The rows of a SELECT on the session's connection, each mapped to a new T.</summary>
         Public Shared Function getList(Of T As New)(ByVal Sql As String) As List(Of T)
             Return Mapeo.Consultar(Of T)(getConn, Sql)
