@@ -45,6 +45,13 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        ''' <summary>Whether it is paid at once: neither current account nor voucher (VALE).</summary>
+        Public ReadOnly Property vContado As Boolean
+            Get
+                Return tipo <> "CTA CTE" AndAlso tipo <> "VALE"
+            End Get
+        End Property
+
         ''' <summary>Its title on the listings: its name.</summary>
         Public ReadOnly Property v_titulo As String
             Get
