@@ -43,6 +43,13 @@ Namespace Global.modEntities
         Public Property vComprobante As String = ""
         Public Property vImputaAsiento As String = ""
 
+        ''' <summary>The id of its process's invoice (0 when it has none).</summary>
+        Public ReadOnly Property comprobante_id As Integer
+            Get
+                Return CInt(If(Escalar(Conn, "SELECT MIN(id) FROM factura WHERE proceso_id = @p0", proceso_id), 0))
+            End Get
+        End Property
+
         Protected _group_concat_id As String = ""
         ''' <summary>The ids of the lines grouped into this one, comma separated.</summary>
         Public Property group_concat_id As String

@@ -13,6 +13,10 @@ Namespace Global.modEntities
         Public Property tipo As String = ""
         Public Property cuenta_id As Integer
         Public Property cuenta_items_id As Integer
+        Public Property nombre As String = ""
+        Public Property aplicable As String = ""
+        Public Property es_mov_intermedio As Boolean
+        Public Property suma_intereses_tarjeta As Boolean
 
         Private _Cuenta As cuenta
         Public ReadOnly Property Cuenta As cuenta
