@@ -39,7 +39,7 @@ Namespace Global.modEntities
         End Property
 
         ''' <summary>The first day of Fecha's month.</summary>
-        Public Shared Function FirstDay(ByVal Fecha As Date) As Date
+        Public Function FirstDay(ByVal Fecha As Date) As Date
             Return New Date(Fecha.Year, Fecha.Month, 1)
         End Function
 
