@@ -123,4 +123,18 @@ Public Class Reportes11Tests
         Assert.Contains("MUEBLES 11 | 2.000 | 1.000 | 2.000", ReportProcessor.Listar(r))
     End Sub
 
+    ' Each payment of a sale is a row of the sales crosstab, counting its amount.
+    <Fact>
+    Public Sub VentasProductosSinRefinanciacionUnaFilaPorPago()
+        Preparar()
+        Sql("INSERT IGNORE INTO cliente (entidad_id) VALUES (@p0)", Cliente)
+        Dim F = Factura(#2018-03-05#, "VENTA", "MESA", 1, 70)
+        Sql("INSERT INTO pago (factura_id, forma_pago_id, importe) VALUES (@p0, 1, 70)", F)
+        Dim r As New rptVentasYProductosSinRefinanciacion
+        r.CargarDatos(#2018-03-01#, #2018-03-31#, Nothing, 0, False, True, New List(Of cliente_categoria))
+        Dim Crosstab = DirectCast(GetType(rptVentasYProductosSinRefinanciacion).GetProperty("Crosstab1", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(r), Telerik.Reporting.Crosstab)
+        Dim Fila = DirectCast(Crosstab.DataSource, IEnumerable).Cast(Of Object).Single
+        Assert.Equal(70D, CDec(CallByName(Fila, "cantidad", CallType.Get)))
+    End Sub
+
 End Class
