@@ -103,4 +103,81 @@ Public Class PublicasTests
         frm.Close()
     End Sub
 
+    ' The report engine runs an aggregate per group and merges partial results: CountDistinct counts a
+    ' value once, SumarDistintos adds an amount once per id.
+    <Fact>
+    Public Sub AgregadosCuentanYSumanDistintos()
+        Dim A As New CountDistinctAggregate, B As New CountDistinctAggregate
+        A.Init() : B.Init()
+        For Each v In {"x", "y", "x"} : A.Accumulate({v}) : Next
+        For Each v In {"y", "z"} : B.Accumulate({v}) : Next
+        A.Merge(B)
+        Assert.Equal(3, A.GetValue())
+        Dim S As New SumarDistintos, T As New SumarDistintos
+        S.Init() : T.Init()
+        S.Accumulate({100.0, 1}) : S.Accumulate({100.0, 1}) : S.Accumulate({50.0, 2})
+        T.Accumulate({25.0, 3})
+        S.Merge(T)
+        Assert.Equal(175.0, CDbl(S.GetValue()))
+        Dim C As New ConcatDistinctString
+        C.Init()
+        For Each v In {"A", "B", "A"} : C.Accumulate({v}) : Next
+        Assert.Equal("A | B", C.GetValue())
+    End Sub
+
+    ' The vehicles of the fleet come from the service at URL_API (a small one on this machine), with the
+    ' period's dates in the query.
+    <Fact>
+    Public Sub WebServicesLeeLosVehiculosDelServicio()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Dim Puerto = New Random().Next(20000, 40000)
+        Dim Pedido As String = Nothing
+        Using Servicio As New System.Net.HttpListener
+            Servicio.Prefixes.Add("http://127.0.0.1:" & Puerto & "/")
+            Servicio.Start()
+            Dim Atender = Threading.Tasks.Task.Run(Sub()
+                                                       Dim Ctx = Servicio.GetContext()
+                                                       Pedido = Ctx.Request.Url.PathAndQuery
+                                                       Dim Cuerpo = Text.Encoding.UTF8.GetBytes("[{""id"":7,""brand"":""FORD"",""plate"":""AB123CD"",""cliente_id"":5}]")
+                                                       Ctx.Response.OutputStream.Write(Cuerpo, 0, Cuerpo.Length)
+                                                       Ctx.Response.Close()
+                                                   End Sub)
+            For Each p In {"URL_API", "USUARIO_API", "CLAVE_API", "USUARIO_ID_SIUT"}
+                Sql("DELETE FROM parametro WHERE nombre = @p0", p)
+            Next
+            Sql("INSERT INTO parametro (nombre, valor) VALUES ('URL_API', @p0), ('USUARIO_API', 'u'), ('CLAVE_API', 'c'), ('USUARIO_ID_SIUT', '29')", "http://127.0.0.1:" & Puerto & "/ws")
+            Dim Vehiculos = New ClsWebServices().getVehiculosCliente(#2019-03-05#, #2019-03-31#)
+            Atender.Wait(5000)
+            Assert.Equal("/ws/reports/fleets/summary?user_id=29&date_from=2019-03-05&date_to=2019-03-31", Pedido)
+            Assert.Equal("AB123CD", Vehiculos.Single.plate)
+        End Using
+    End Sub
+
+    ' A colouring rule on importe: the report's filter keeps a row by the id of the first rule it meets.
+    <Fact>
+    Public Sub ReglasDanLaReglaQueCumpleElValor()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Sql("DELETE FROM regla_aplica WHERE nombre = 'PRUEBA PUB26'")
+        Dim Aplica = Sql("INSERT INTO regla_aplica (nombre) VALUES ('PRUEBA PUB26')")
+        Dim Campo = Sql("INSERT INTO regla_campo (regla_aplica_id, nombre, tipo) VALUES (@p0, 'importe', 'Numero')", Aplica)
+        Dim Alta = Sql("INSERT INTO regla (regla_aplica_id, nombre, color) VALUES (@p0, 'ALTA', 'Red')", Aplica)
+        Sql("INSERT INTO regla_condicion (regla_id, regla_campo_id, operador, valor) VALUES (@p0, @p1, '>=', '1000,5')", Alta, Campo)
+        Dim Reglas As New ClsReglas
+        Reglas.SetReglaAplica("PRUEBA PUB26")
+        Assert.Equal(Alta, ClsReglas.getReglaId("importe", 2000))
+        Assert.Equal(0, ClsReglas.getReglaId("importe", "999,9"))
+    End Sub
+
+    ' A credit note prints its title and the legend of a test voucher under it.
+    <Fact>
+    Public Sub TituloComprobantePruebaEnNotaDeCredito()
+        Dim Seccion As New Telerik.Reporting.PageHeaderSection
+        Dim Titulo As New Telerik.Reporting.TextBox
+        Seccion.Items.Add(Titulo)
+        Assert.True(AplicarTituloNota(New factura With {.tipo_factura = "nota de credito "}, Titulo))
+        Assert.Equal("Nota de Crédito", Titulo.Value)
+        Assert.Equal(LEYENDA_COMPROBANTE_X, CType(Seccion.Items(1), Telerik.Reporting.TextBox).Value)
+        Assert.False(AplicarTituloNota(New factura With {.tipo_factura = "VENTA"}, New Telerik.Reporting.TextBox))
+    End Sub
+
 End Class
