@@ -43,6 +43,13 @@ Namespace Global.modEntities
         Public Property vComprobante As String = ""
         Public Property vImputaAsiento As String = ""
 
+        ''' <summary>The id of its process's invoice (0 when it has none).</summary>
+        Public ReadOnly Property comprobante_id As Integer
+            Get
+                Return CInt(If(Escalar(Conn, "SELECT MIN(id) FROM factura WHERE proceso_id = @p0", proceso_id), 0))
+            End Get
+        End Property
+
         Protected _group_concat_id As String = ""
         ''' <summary>The ids of the lines grouped into this one, comma separated.</summary>
         Public Property group_concat_id As String
@@ -113,10 +120,10 @@ Namespace Global.modEntities
         End Property
 
         Private _Banco_Conciliacion As banco_conciliacion
-        ''' <summary>The bank matching of this entry (an unmatched one when there is none).</summary>
+        ''' <summary>The line's bank reconciliation (an unreconciled one when there is none).</summary>
         Public ReadOnly Property Banco_Conciliacion As banco_conciliacion
             Get
-                If _Banco_Conciliacion Is Nothing Then _Banco_Conciliacion = If(ConsultarUno(Of banco_conciliacion)(Conn, "SELECT * FROM banco_conciliacion WHERE libro_diario_id=@p0", id), New banco_conciliacion)
+                If _Banco_Conciliacion Is Nothing Then _Banco_Conciliacion = If(ConsultarUno(Of banco_conciliacion)(Conn, "SELECT * FROM banco_conciliacion WHERE libro_diario_id=@p0", id), New banco_conciliacion With {.libro_diario_id = id})
                 Return _Banco_Conciliacion
             End Get
         End Property
