@@ -85,6 +85,7 @@ Partial Public Class rptListadoComisiones
                                   Dim lstCds = modEntities.comision_devengada.GetWhere(Function(cd)
                                                                                            Return cd.factura_id <> 0 And cd.usuario_id <> 0
                                                                                        End Function, True)
+                                  lstComisionesDev = lstCds
 
                                   Dim lstIdcomision = lstCds.Select(Function(cd) cd.comision_id).Distinct.ToList()
                                   Dim lstIdproceso = lstCds.Select(Function(c) c.proceso_id).Distinct.ToList()
@@ -391,6 +392,26 @@ Partial Public Class rptListadoComisiones
 
         Return New rubro
     End Function
+
+    ''' <summary>
+    ''' The service that the line's product (its stock product when set) stands for; an empty service when
+    ''' it has none.
+    ''' </summary>
+    Private Function getServicioRubro(Linea As factura_linea) As servicio
+        Dim Prod As producto = If(Linea.producto_stk_id > 0, Linea.Producto_stk, Linea.Producto)
+        Return If(ClsEnumerados.Instancia.lstServicio.Find(Function(s) s.id = Prod.producto_servicio_id), New servicio)
+    End Function
+
+    ''' <summary>
+    ''' Adds the row of the supplies rubro (idRubroSum) for the line: the seller's commission on that
+    ''' rubro, over the invoice's entries under its account.
+    ''' </summary>
+    Private Sub Ajuste_Rubro_Suministro(Factura As factura, Linea As factura_linea, ComisionDev As comision_devengada, Vendedor As usuario, idRubroSum As Integer, ListaRenglones As List(Of ClsComisiones))
+        Dim rubSum As rubro = ClsEnumerados.Instancia.lst_Rubro.Find(Function(r) r.id = idRubroSum)
+        ListaRenglones.Add(New ClsComisiones With {.ComisionDev = ComisionDev, .ComisionTipo = "RUBRO",
+                           .ComisionRubro = getComisionRubroDev(Factura, Vendedor, rubSum), .Rubro = rubSum,
+                           .Factura = Factura, .FacturaLinea = Linea, .LstLibroDiario = Factura.lstLibroDiario})
+    End Sub
 
 
     ''' <summary>

@@ -21,6 +21,7 @@ Namespace Global.modEntities
         Public Property stock_minimo As Decimal
         Public Property stock_maximo As Decimal
         Public Property listaPrecioId As Integer
+        Public Property producto_servicio_id As Integer
 
         Private _MarKa As marca
         Public Property MarKa As marca
@@ -39,6 +40,18 @@ Namespace Global.modEntities
             End Get
             Set(value As rubro)
                 _Rubro = value
+            End Set
+        End Property
+
+        Private _lstRubro As List(Of rubro)
+        ''' <summary>The rubros the product is filed under besides its own (table producto_rubro).</summary>
+        Public Property lstRubro As List(Of rubro)
+            Get
+                If _lstRubro Is Nothing Then _lstRubro = Consultar(Of rubro)(ClsVariablesSesion.Instancia.getConn, "SELECT r.* FROM rubro r JOIN producto_rubro pr ON pr.rubro_id = r.id WHERE pr.producto_id = @p0 ORDER BY r.id", ProductoId)
+                Return _lstRubro
+            End Get
+            Set(value As List(Of rubro))
+                _lstRubro = value
             End Set
         End Property
 

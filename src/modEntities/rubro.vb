@@ -54,6 +54,26 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        Public ReadOnly Property nombre As String
+            Get
+                Return descripcion
+            End Get
+        End Property
+
+        ''' <summary>The rubros from the root of its tree down to this one.</summary>
+        Public ReadOnly Property lst_rubro_padre As List(Of rubro)
+            Get
+                Dim Lista = If(rubro_padre_id = 0, New List(Of rubro), Rubro_padre.lst_rubro_padre)
+                Lista.Add(Me)
+                Return Lista
+            End Get
+        End Property
+
+        ''' <summary>The root rubro of its tree (itself when it has no parent).</summary>
+        Public Function GetRubroPadre() As rubro
+            Return lst_rubro_padre.First
+        End Function
+
         Private _v_lst_Hijos As List(Of rubro)
         Public Property v_lst_Hijos As List(Of rubro)
             Get
