@@ -33,6 +33,9 @@ Public Class oMovimiento
         End Get
     End Property
 
+    ''' <summary>The movement of the same unit just before this one.</summary>
+    Public Property vMovimientoAnterior As oMovimiento
+
     Public ReadOnly Property vAno As Integer
         Get
             Return fechahora.Year

@@ -22,6 +22,84 @@ Partial Public Class rptMovimientosProductos
         Property nombre As String
         Property valor As String
     End Class
+    ''' <summary>A movement as read: a stock unit's or a quantity's, with the movement before it.</summary>
+    Private Class rc(Of T1, T2, T3, T4, T5, T6, T7, T8, T9, T10, T11, T12, T13, T14, T15, T16, T17)
+        Property cantidad As T1
+        Property movimiento_id As T2
+        Property v_Usuario As T3
+        Property origen As T4
+        Property destino As T5
+        Property fechahora As T6
+        Property mov_estado As T7
+        Property cod_bar As T8
+        Property descripcion As T9
+        Property v_Deposito As T10
+        Property movimiento_estado_id As T11
+        Property producto_stk_id As T12
+        Property vComprobante As T13
+        Property MovAnterior As T14
+        Property efecto As T15
+        Property tipoComprobante As T16
+        Property producto_id As T17
+        Sub New(cantidad As T1, movimiento_id As T2, v_Usuario As T3, origen As T4, destino As T5, fechahora As T6, mov_estado As T7, cod_bar As T8, descripcion As T9, v_Deposito As T10, movimiento_estado_id As T11, producto_stk_id As T12, vComprobante As T13, MovAnterior As T14, efecto As T15, tipoComprobante As T16, producto_id As T17)
+            Me.cantidad = cantidad
+            Me.movimiento_id = movimiento_id
+            Me.v_Usuario = v_Usuario
+            Me.origen = origen
+            Me.destino = destino
+            Me.fechahora = fechahora
+            Me.mov_estado = mov_estado
+            Me.cod_bar = cod_bar
+            Me.descripcion = descripcion
+            Me.v_Deposito = v_Deposito
+            Me.movimiento_estado_id = movimiento_estado_id
+            Me.producto_stk_id = producto_stk_id
+            Me.vComprobante = vComprobante
+            Me.MovAnterior = MovAnterior
+            Me.efecto = efecto
+            Me.tipoComprobante = tipoComprobante
+            Me.producto_id = producto_id
+        End Sub
+    End Class
+    ''' <summary>A row of the crosstab.</summary>
+    Private Class rd(Of T1, T2, T3, T4, T5, T6, T7, T8, T9, T10, T11, T12, T13, T14, T15, T16, T17)
+        Property cantidad As T1
+        Property efecto As T2
+        Property movimiento_id As T3
+        Property v_Usuario As T4
+        Property origen As T5
+        Property destino As T6
+        Property fechahora As T7
+        Property mov_estado As T8
+        Property cod_bar As T9
+        Property descripcion As T10
+        Property v_Deposito As T11
+        Property movimiento_estado_id As T12
+        Property producto_stk_id As T13
+        Property vComprobante As T14
+        Property vDepAnterior As T15
+        Property tipoComprobante As T16
+        Property producto_id As T17
+        Sub New(cantidad As T1, efecto As T2, movimiento_id As T3, v_Usuario As T4, origen As T5, destino As T6, fechahora As T7, mov_estado As T8, cod_bar As T9, descripcion As T10, v_Deposito As T11, movimiento_estado_id As T12, producto_stk_id As T13, vComprobante As T14, vDepAnterior As T15, tipoComprobante As T16, producto_id As T17)
+            Me.cantidad = cantidad
+            Me.efecto = efecto
+            Me.movimiento_id = movimiento_id
+            Me.v_Usuario = v_Usuario
+            Me.origen = origen
+            Me.destino = destino
+            Me.fechahora = fechahora
+            Me.mov_estado = mov_estado
+            Me.cod_bar = cod_bar
+            Me.descripcion = descripcion
+            Me.v_Deposito = v_Deposito
+            Me.movimiento_estado_id = movimiento_estado_id
+            Me.producto_stk_id = producto_stk_id
+            Me.vComprobante = vComprobante
+            Me.vDepAnterior = vDepAnterior
+            Me.tipoComprobante = tipoComprobante
+            Me.producto_id = producto_id
+        End Sub
+    End Class
 #Region "Constructores"
     Public Sub New()
         ' Required for telerik Reporting designer support

@@ -33,6 +33,41 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        Private _Usuario As usuario
+        Public ReadOnly Property v_Usuario As String
+            Get
+                Return Referencia(_Usuario, "usuario", usuario_id).v_ApeyNom
+            End Get
+        End Property
+
+        Public ReadOnly Property v_Deposito As String
+            Get
+                Return Deposito.nombre
+            End Get
+        End Property
+
+        Public ReadOnly Property v_EstadoEfecto As String
+            Get
+                Return Movimiento_estado.efecto
+            End Get
+        End Property
+
+        ''' <summary>Where the goods came from: on an ingress, the sender of its remito or the party of its invoice; else its deposit.</summary>
+        Public ReadOnly Property vOrigen As String
+            Get
+                If v_EstadoEfecto <> "INGRESO" Then Return v_Deposito
+                Return If(remito_id > 0, Remito.EntidadOrigen.ApeyNom, If(factura_id > 0, Factura.Entidad.ApeyNom, ""))
+            End Get
+        End Property
+
+        ''' <summary>Where the goods went: on an egress, the receiver of its remito or the party of its invoice; else its deposit.</summary>
+        Public ReadOnly Property vDestino As String
+            Get
+                If v_EstadoEfecto <> "EGRESO" Then Return v_Deposito
+                Return If(remito_id > 0, Remito.EntidadDestino.ApeyNom, If(factura_id > 0, Factura.Entidad.ApeyNom, ""))
+            End Get
+        End Property
+
         Private _Movimiento_estado As movimiento_estado
         Public Property Movimiento_estado As movimiento_estado
             Get
