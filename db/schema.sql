@@ -1467,7 +1467,7 @@ CREATE TABLE fiscal_lote_linea (
   factura_id INT NOT NULL DEFAULT 0
 );
 INSERT INTO empresa (id, razonsocial, marca) VALUES (1, 'EMPRESA', 'EMPRESA');
-INSERT INTO sucursal (id, empresa_id, nombre, nro) VALUES (1, 1, 'CASA CENTRAL', 1);
+INSERT INTO sucursal (id, empresa_id, nombre, nro, sucursal_sub_id) VALUES (1, 1, 'CASA CENTRAL', 1, 1);
 INSERT INTO entidad (id, apellido, nombre) VALUES (1, 'ADMINISTRADOR', '');
 INSERT INTO usuario (id, entidad_id, usuario, superusuario) VALUES (1, 1, 'admin', 1);
 INSERT INTO usuario_sucursal (usuario_id, sucursal_id) VALUES (1, 1);

@@ -212,6 +212,17 @@ Partial Public Class FrmReportes
         SeleccionarFuncion(Me)
     End Sub
 
+    ''' <summary>Report phase for the export: the report method fills its grid and offers it to Excel.</summary>
+    Private Sub btnExcel_Click(sender As Object, e As EventArgs) Handles btnExcel.Click
+        ExportaExcel = True
+        dgvExportarExcel = New DataGridView
+        Try
+            SeleccionarFuncion(Me)
+        Finally
+            ExportaExcel = False
+        End Try
+    End Sub
+
     Private Sub btnCancelar_Click(sender As Object, e As EventArgs) Handles btnCancelar.Click
         Me.Close()
     End Sub
@@ -389,6 +400,14 @@ Partial Public Class FrmReportes
             lblCliente.Text = Cliente.ApeyNom
         End If
 
+    End Sub
+
+    ''' <summary>Asks for the number of a remito and loads it as the report's remito.</summary>
+    Private Sub btnBuscarRemito_Click(sender As Object, e As EventArgs) Handles btnBuscarRemito.Click
+        Dim Numero = InputBox("Número de remito:", "Buscar Remito").Trim
+        If Numero = "" Then Exit Sub
+        remito = Mapeo.ConsultarUno(Of remito)(ClsVariablesSesion.Instancia.getConn, "SELECT * FROM remito WHERE num_remito = @p0 ORDER BY id DESC", Numero)
+        lblRemito.Text = If(remito Is Nothing, "Remito No Seleccionado", "Remito " & remito.num_remito)
     End Sub
 
     ''' <summary>

@@ -11,6 +11,7 @@ Partial Class FrmReportes
         Me.spcIzq = New System.Windows.Forms.SplitContainer()
         Me.btnAceptar = New System.Windows.Forms.Button()
         Me.btnCancelar = New System.Windows.Forms.Button()
+        Me.btnExcel = New System.Windows.Forms.Button()
         Me.pnlAutorizacion = New System.Windows.Forms.Panel()
         Me.lblTitAutorizacion = New System.Windows.Forms.Label()
         Me.lblAutorizacion = New System.Windows.Forms.Label()
@@ -51,6 +52,7 @@ Partial Class FrmReportes
         Me.spcIzq.Panel1.AutoScroll = True
         Me.spcIzq.Panel1.Controls.Add(Me.btnAceptar)
         Me.spcIzq.Panel1.Controls.Add(Me.btnCancelar)
+        Me.spcIzq.Panel1.Controls.Add(Me.btnExcel)
         Me.spcIzq.Panel2.Controls.Add(Me.pnlAutorizacion)
         Me.spcIzq.Size = New System.Drawing.Size(260, 640)
         Me.spcIzq.SplitterDistance = 540
@@ -76,6 +78,17 @@ Partial Class FrmReportes
         Me.btnCancelar.TabIndex = 101
         Me.btnCancelar.Text = "Cancelar"
         Me.btnCancelar.UseVisualStyleBackColor = True
+        '
+        'btnExcel
+        '
+        Me.btnExcel.Anchor = CType((System.Windows.Forms.AnchorStyles.Bottom Or System.Windows.Forms.AnchorStyles.Left), System.Windows.Forms.AnchorStyles)
+        Me.btnExcel.Location = New System.Drawing.Point(10, 475)
+        Me.btnExcel.Name = "btnExcel"
+        Me.btnExcel.Size = New System.Drawing.Size(90, 26)
+        Me.btnExcel.TabIndex = 102
+        Me.btnExcel.Text = "Excel"
+        Me.btnExcel.UseVisualStyleBackColor = True
+        Me.btnExcel.Visible = False
         '
         'pnlAutorizacion
         '
