@@ -522,7 +522,10 @@ Partial Public Class FrmReportes
         If opcionTodas Then lstCajaSucursal.Insert(0, New caja With {.nombre = "(TODAS)"})
 
         AgrComboboxCajas(lstCajaSucursal)
+    End Sub
 
+    Private Sub cbxSucursal_SelectedValueChanged_ActualizarCajas(sender As Object, e As EventArgs)
+        If Me.cbxSucursal IsNot Nothing Then AgrComboboxCajas(cbxSucursal.SelectedValue, True)
     End Sub
 
 End Class

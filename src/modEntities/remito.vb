@@ -189,6 +189,96 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        ''' <summary>INGRESO when the goods come into the session's branch or from a supplier, else EGRESO.</summary>
+        Public ReadOnly Property v_Tipo As String
+            Get
+                Return If(sucursal_destino_id = ClsVariablesSesion.Instancia.Sucursal.id OrElse entidad_origen_id > 0, "INGRESO", "EGRESO")
+            End Get
+        End Property
+
+        Public ReadOnly Property tipo As String
+            Get
+                Return v_Tipo
+            End Get
+        End Property
+
+        ''' <summary>The other side of the note seen from the branch sucursal_id: a branch or an entity.</summary>
+        Public Function vContraparte(ByVal sucursal_id As Integer) As String
+            If sucursal_origen_id = sucursal_id OrElse entidad_origen_id > 0 Then
+                Return If(sucursal_destino_id > 0, Sucursal_destino.v_EmpresaSucursal, If(entidad_destino_id > 0, EntidadDestino.ApeyNom, ""))
+            End If
+            Return If(sucursal_origen_id > 0, Sucursal_origen.v_EmpresaSucursal, If(entidad_origen_id > 0, EntidadOrigen.ApeyNom, ""))
+        End Function
+
+        Public ReadOnly Property empresa_proveedor_id As String
+            Get
+                Return vContraparte(ClsVariablesSesion.Instancia.Sucursal.id)
+            End Get
+        End Property
+
+        Public ReadOnly Property get_Cliente_ApeyNom As String
+            Get
+                Return If(entidad_destino_id > 0, EntidadDestino.ApeyNom, "")
+            End Get
+        End Property
+
+        Public ReadOnly Property fecha As Date
+            Get
+                Return fechahora
+            End Get
+        End Property
+
+        Public ReadOnly Property v_Numero As String
+            Get
+                Return num_remito
+            End Get
+        End Property
+
+        ''' <summary>The printed number, Nothing when the note has none (nro, its id, stands instead).</summary>
+        Public ReadOnly Property v_NroRemito As String
+            Get
+                Return If(num_remito = "", Nothing, num_remito)
+            End Get
+        End Property
+
+        Public ReadOnly Property nro As Integer
+            Get
+                Return id
+            End Get
+        End Property
+
+        Public ReadOnly Property estado_id As Integer
+            Get
+                Return If(anulado, 1, 0)
+            End Get
+        End Property
+
+        Public ReadOnly Property fecha_baja As String
+            Get
+                Return If(anulado, fechahora.ToShortDateString, "")
+            End Get
+        End Property
+
+        ''' <summary>A note carries no discount.</summary>
+        Public ReadOnly Property v_descuento As Decimal
+            Get
+                Return 0@
+            End Get
+        End Property
+
+        Public ReadOnly Property v_total As Decimal
+            Get
+                Return lst_RemitoLinea.Sum(Function(l) l.precio * l.cantidad)
+            End Get
+        End Property
+
+        ''' <summary>A note is paid through its invoice: it has no payments of its own.</summary>
+        Public ReadOnly Property lst_Pago As List(Of pago)
+            Get
+                Return New List(Of pago)
+            End Get
+        End Property
+
         Public Property vTransporteAdic As String
             Get
                 Return CStr(getAdicional("transporte"))
