@@ -80,7 +80,7 @@ Partial Public Class rptResumenComprobantesCross
                                   Select(Function(a) New With {
                         .Comprobante = $"{a.vTipoComprobante} {a.r.tipo}",
                         .Fecha = a.r.fechahora.Date,
-                        .Numero = a.r.nro_recibo,
+                        .Numero = CStr(a.r.nro_recibo),
                         .Nombre = a.r.Cliente.ApeyNom,
                         .Unidades = CDec(a.r.lst_ReciboLinea.Count),
                         .prcDesc = a.descuento,

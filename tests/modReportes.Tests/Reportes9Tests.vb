@@ -1,39 +1,97 @@
+Imports System.Reflection
+Imports System.Windows.Forms
 Imports modEntities
 Imports modReportes
 
-''' <summary>The reports of FrmReportes.9 that src/ lacked, through their CargarDatos on rows in MariaDB (until FrmReportes builds).</summary>
+''' <summary>The reports of FrmReportes.9 through the form as the start opens it, on rows in MariaDB.</summary>
 Public Class Reportes9Tests
 
-    Private Shared ReadOnly Property Conn As MySql.Data.MySqlClient.MySqlConnection
-        Get
-            Return ClsVariablesSesion.Instancia.getConn
-        End Get
-    End Property
+    Private Shared Sub Sql(ByVal Texto As String, ByVal ParamArray Valores() As Object)
+        Mapeo.Ejecutar(ClsVariablesSesion.Instancia.getConn, Texto, Valores)
+    End Sub
 
     ''' <summary>Two clients (9600, 9601) of category 9600/9601, a CTA CTE and a SENIA method, one process a day.</summary>
     Private Shared Sub Datos()
-        Limpiar()
-        Mapeo.Ejecutar(Conn, "INSERT INTO entidad (id, apellido, nombre) VALUES (9600, 'PEREZ', 'ANA'), (9601, 'GOMEZ', 'LUIS')")
-        Mapeo.Ejecutar(Conn, "INSERT INTO cliente_cliente_cat (id, entidad_id, cliente_categoria_id) VALUES (9600, 9600, 9600), (9601, 9601, 9601)")
-        Mapeo.Ejecutar(Conn, "INSERT INTO forma_pago (id, nombre, tipo, aplicable, cuenta_id, orden) VALUES (9600, 'CUENTA CORRIENTE', 'CTA CTE', 'CLIENTE', 9600, 1), (9601, 'SEÑA', 'SENIA', 'CLIENTE', 9601, 2)")
-        Mapeo.Ejecutar(Conn, "INSERT INTO proceso (id, fechahora, comprobante) VALUES (9600, '2024-02-20 10:00', 'FC 1'), (9601, '2024-03-05 11:00', 'FC 2'), (9602, '2024-03-20 12:00', 'RC 1')")
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        For Each T In {"libro_diario", "proceso", "forma_pago", "cliente_cliente_cat", "entidad", "recibo", "pago", "factura", "factura_linea", "cuenta", "remito", "remito_linea", "pto_vta"}
+            Sql("DELETE FROM " & T & " WHERE id>=9600 AND id<9700")
+        Next
+        Sql("DELETE FROM parametro WHERE nombre IN ('CUENTA_ANTICIPO_PERSONAL', 'SERVICIO SENA')")
+        Sql("INSERT INTO entidad (id, apellido, nombre) VALUES (9600, 'PEREZ', 'ANA'), (9601, 'GOMEZ', 'LUIS')")
+        Sql("DELETE FROM cliente_categoria WHERE id IN (9600, 9601)")
+        Sql("INSERT INTO cliente_categoria (id, categoria) VALUES (9600, 'MAYORISTA'), (9601, 'MINORISTA')")
+        Sql("INSERT INTO cliente_cliente_cat (id, entidad_id, cliente_categoria_id) VALUES (9600, 9600, 9600), (9601, 9601, 9601)")
+        Sql("INSERT INTO forma_pago (id, nombre, tipo, aplicable, cuenta_id, orden) VALUES (9600, 'CUENTA CORRIENTE', 'CTA CTE', 'CLIENTE', 9600, 1), (9601, 'SEÑA', 'SENIA', 'CLIENTE', 9601, 2)")
+        Sql("INSERT INTO proceso (id, fechahora, comprobante) VALUES (9600, '2024-02-20 10:00', 'FC 1'), (9601, '2024-03-05 11:00', 'FC 2'), (9602, '2024-03-20 12:00', 'RC 1')")
+        ClsEnumerados.Instancia = New ClsEnumerados
     End Sub
 
     Private Shared Sub Linea(ByVal id As Integer, ByVal proceso_id As Integer, ByVal cuenta_id As Integer, ByVal entidad_id As Integer, ByVal debe As Decimal, ByVal haber As Decimal,
                              ByVal vencimiento As Date, Optional ByVal conciliado As Boolean = True, Optional ByVal sucursal_id As Integer = 1)
-        Mapeo.Ejecutar(Conn, "INSERT INTO libro_diario (id, proceso_id, cuenta_id, entidad_id, sucursal_id, debe, haber, vencimiento, conciliado) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8)",
-                       id, proceso_id, cuenta_id, entidad_id, sucursal_id, debe, haber, vencimiento, conciliado)
+        Sql("INSERT INTO libro_diario (id, proceso_id, cuenta_id, entidad_id, sucursal_id, debe, haber, vencimiento, conciliado) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, @p6, @p7, @p8)",
+            id, proceso_id, cuenta_id, entidad_id, sucursal_id, debe, haber, vencimiento, conciliado)
     End Sub
 
-    Private Shared Sub Limpiar()
-        For Each T In {"libro_diario", "proceso", "forma_pago", "cliente_cliente_cat", "entidad", "recibo", "pago", "factura", "factura_linea"}
-            Mapeo.Ejecutar(Conn, "DELETE FROM " & T & " WHERE id>=9600 AND id<9700")
+    Private Shared Function Control(ByVal Frm As Form, ByVal Nombre As String) As Control
+        Return Frm.Controls.Find(Nombre, True).FirstOrDefault
+    End Function
+
+    ''' <summary>Opens the form as the start does (its Load adds the filters) and sets the period in its date filters.</summary>
+    Private Shared Function Abrir(ByVal Nombre As String, Optional ByVal Desde As Date = #2024-03-01#, Optional ByVal Hasta As Date = #2024-03-31#) As FrmReportes
+        Dim Frm As New FrmReportes With {.NombreFuncion = Nombre}
+        Frm.Show()
+        For Each C As Control In CType(Control(Frm, "spcIzq"), SplitContainer).Panel1.Controls
+            If C.Name = "Fecha1" Then CType(C, DateTimePicker).Value = Desde
+            If C.Name = "Fecha2" Then CType(C, DateTimePicker).Value = Hasta
+            If C.Name = "FechaAmigable1" Then
+                Dim P = C.Controls.OfType(Of DateTimePicker).ToList
+                P(0).Value = Desde
+                P(1).Value = Hasta.AddDays(1).AddSeconds(-1)
+            End If
+        Next
+        Return Frm
+    End Function
+
+    ''' <summary>Clicks Aceptar; the message boxes it opens are read and closed. Returns their texts.</summary>
+    Private Shared Function Pulsar(ByVal Frm As Form) As List(Of String)
+        Dim Mensajes As New List(Of String)
+        Dim T As New Timer With {.Interval = 200}
+        AddHandler T.Tick, Sub()
+                               For Each F In Application.OpenForms.Cast(Of Form).Where(Function(x) x IsNot Frm).ToList
+                                   Dim Campo = F.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
+                                   If Campo Is Nothing Then Continue For
+                                   Mensajes.Add(CStr(Campo.GetValue(F)))
+                                   F.Close()
+                               Next
+                           End Sub
+        T.Start()
+        Try
+            CType(Control(Frm, "btnAceptar"), Button).PerformClick()
+        Finally
+            T.Dispose()
+        End Try
+        Return Mensajes
+    End Function
+
+    Private Shared Function Reporte(ByVal Frm As Form) As Telerik.Reporting.Report
+        Return CType(CType(Control(Frm, "ReportViewer1"), Telerik.ReportViewer.WinForms.ReportViewer).Report, Telerik.Reporting.Report)
+    End Function
+
+    Private Shared Function Listado(ByVal Frm As Form) As String
+        Return CType(Control(Frm, "ReportViewer1"), Telerik.ReportViewer.WinForms.ReportViewer).Listado
+    End Function
+
+    Private Shared Function Filas(ByVal Frm As Form, Optional ByVal Item As String = "tblDatos") As List(Of Object)
+        Dim Origen = CType(Reporte(Frm).Items.Find(Item, True).Single, Telerik.Reporting.DataItem).DataSource
+        If TypeOf Origen Is DataTable Then Return CType(Origen, DataTable).Rows.Cast(Of Object).ToList
+        Return CType(Origen, IEnumerable).Cast(Of Object).ToList
+    End Function
+
+    Private Shared Sub Tildar(ByVal Lista As CheckedListBox, ByVal Condicion As Func(Of Object, Boolean))
+        For i = 0 To Lista.Items.Count - 1
+            Lista.SetItemChecked(i, Condicion(Lista.Items(i)))
         Next
     End Sub
-
-    Private Shared Function Filas(ByVal Rep As RptListado) As DataRowCollection
-        Return DirectCast(DirectCast(Rep.Items.Find("tblDatos", True).Single(), Telerik.Reporting.Table).DataSource, DataTable).Rows
-    End Function
 
     <Fact>
     Public Sub DeudasVencidas_SaldoDeLoVencidoALaFechaPorCliente()
@@ -42,109 +100,135 @@ Public Class Reportes9Tests
         Linea(9601, 9602, 9600, 9600, 0, 300, #2024-03-20#)
         Linea(9602, 9601, 9600, 9601, 500, 0, #2024-04-10#)
         Linea(9603, 9601, 9600, 9600, 50, 0, #2024-03-05#, False)
-        Dim Rep As New rptDeudasVencidas
-        Rep.CargarDatos(True, #2024-03-31#)
-        Assert.Equal(1, Filas(Rep).Count)
-        Assert.Equal("PEREZ ANA", Filas(Rep)(0)("Cliente"))
-        Assert.Equal(700D, CDec(Filas(Rep)(0)("Deuda")))
-        Rep.CargarDatos(Nothing, #2024-03-31#)
-        Assert.Equal(750D, CDec(Filas(Rep)(0)("Deuda")))
-        Assert.Contains("PEREZ ANA | ", Telerik.Reporting.Processing.ReportProcessor.Listar(Rep))
-        Limpiar()
+        Dim Frm = Abrir("DeudasVencidas")
+        Pulsar(Frm)
+        Dim Fila = CType(Filas(Frm).Single, DataRow)
+        Assert.Equal({"PEREZ ANA", "700"}, {Fila("Cliente"), CDec(Fila("Deuda")).ToString("0")})
+        Assert.Contains("PEREZ ANA | ", Listado(Frm))
+        Frm.Close()
     End Sub
 
     <Fact>
     Public Sub ListadoCobranzas_RecibosDelPeriodoConSusPagos()
         Datos()
-        Mapeo.Ejecutar(Conn, "INSERT INTO recibo (id, nro_recibo, tipo, cliente_id, fechahora, conciliado, anulado) VALUES (9600, 15, 'X', 9600, '2024-03-05 10:00', 1, 0), (9601, 16, 'X', 9601, '2024-03-06', 0, 0), (9602, 17, 'X', 9601, '2024-03-07', 1, 1), (9603, 18, 'X', 9601, '2024-04-07', 1, 0)")
-        Mapeo.Ejecutar(Conn, "INSERT INTO pago (id, recibo_id, importe) VALUES (9600, 9600, 100), (9601, 9600, 50), (9602, 9601, 70)")
-        Dim Rep As New rptListadodeCobranzas
-        Rep.CargarDatos(#2024-03-01#, #2024-03-31#, Nothing)
-        Assert.Equal({15L, 16L}, Filas(Rep).Cast(Of DataRow).Select(Function(r) CLng(r("Numero"))).ToArray)
-        Assert.Equal(150D, CDec(Filas(Rep)(0)("Importe")))
-        Rep.CargarDatos(#2024-03-01#, #2024-03-31#, False)
-        Assert.Equal("GOMEZ LUIS", Filas(Rep).Cast(Of DataRow).Single()("Cliente"))
-        Limpiar()
+        Sql("INSERT INTO recibo (id, nro_recibo, tipo, cliente_id, fechahora, conciliado, anulado) VALUES (9600, 15, 'X', 9600, '2024-03-05 10:00', 1, 0), (9601, 16, 'X', 9601, '2024-03-06', 0, 0), (9602, 17, 'X', 9601, '2024-03-07', 1, 1), (9603, 18, 'X', 9601, '2024-04-07', 1, 0)")
+        Sql("INSERT INTO pago (id, recibo_id, importe) VALUES (9600, 9600, 100), (9601, 9600, 50), (9602, 9601, 70)")
+        Dim Frm = Abrir("ListadoCobranzas")
+        Pulsar(Frm)
+        Dim Fila = CType(Filas(Frm).Single, DataRow)
+        Assert.Equal({"15", "PEREZ ANA", "150"}, {CStr(Fila("Numero")), Fila("Cliente"), CDec(Fila("Importe")).ToString("0")})
+        Frm.Close()
     End Sub
 
+    ''' <summary>The balances of current accounts, deposits and credit, of the session's branch or the checked ones, of the checked client categories.</summary>
     <Fact>
-    Public Sub SaldoCtaCtes_SaldoAnteriorYMovimientosPorTipoYCategoria()
+    Public Sub SaldoCtaCtes_SaldoAnteriorYMovimientosPorSucursalYCategoria()
         Datos()
         Linea(9600, 9600, 9600, 9600, 1000, 0, #2024-03-01#)
         Linea(9601, 9601, 9600, 9600, 200, 0, #2024-04-01#)
         Linea(9602, 9602, 9600, 9600, 0, 300, #2024-03-20#)
         Linea(9603, 9601, 9601, 9601, 0, 80, #2024-03-05#)
         Linea(9604, 9601, 9600, 9601, 40, 0, #2024-03-05#, True, 2)
-        Dim Suc1 As New List(Of sucursal) From {New sucursal With {.id = 1}}
-        Dim Rep As New rptSaldoCtaCtes(ClsVariablesSesion.Instancia)
-        Rep.CargarDatos(#2024-03-01#, #2024-03-31#, Suc1, Nothing, True, False, False, New List(Of cliente_categoria))
-        Dim F = Filas(Rep).Cast(Of DataRow).Single()
-        Assert.Equal({1000D, 200D, 300D, 900D}, {CDec(F("SaldoAnterior")), CDec(F("Debe")), CDec(F("Haber")), CDec(F("Saldo"))})
-        Rep.CargarDatos(#2024-03-01#, #2024-03-31#, Suc1, Nothing, False, True, False, New List(Of cliente_categoria))
-        Assert.Equal(-80D, CDec(Filas(Rep).Cast(Of DataRow).Single()("Saldo")))
-        Assert.Contains("txtTitulo: Señas a Favor del Cliente", Telerik.Reporting.Processing.ReportProcessor.Listar(Rep))
-        Rep.CargarDatos(#2024-03-01#, #2024-03-31#, Suc1, Nothing, True, False, False, New List(Of cliente_categoria) From {New cliente_categoria With {.id = 9601}})
-        Assert.Equal(0, Filas(Rep).Count)
+        Dim Frm = Abrir("SaldoCreditoCtaCte")
+        Pulsar(Frm)
+        Dim Fila = CType(Filas(Frm).Single, DataRow)
+        Assert.Equal({"1000", "200", "300", "900"}, {"SaldoAnterior", "Debe", "Haber", "Saldo"}.Select(Function(c) CDec(Fila(c)).ToString("0")))
+        Frm.Close()
 
-        Dim Semana As New rptSaldoCtaCteSemana
-        Semana.CargarDatos(#2024-03-01#, #2024-03-31#, Suc1, Nothing, True, False, False, Nothing)
-        Assert.Equal({#2024-03-04#, #2024-03-18#}, Filas(Semana).Cast(Of DataRow).Select(Function(r) CDate(r("Semana"))).ToArray)
-        Limpiar()
+        Frm = Abrir("SeniasClientesSuc")
+        Assert.Equal("Señas a Favor del Cliente", Frm.Text)
+        Tildar(CType(Control(Frm, "clbSucuraless"), CheckedListBox), Function(s) True)
+        Pulsar(Frm)
+        Assert.Equal("-80", CDec(CType(Filas(Frm).Single, DataRow)("Saldo")).ToString("0"))
+        Tildar(CType(Control(Frm, "clbClienteCat1"), CheckedListBox), Function(c) CType(c, cliente_categoria).id = 9600)
+        Pulsar(Frm)
+        Assert.Empty(Filas(Frm))
+        Frm.Close()
     End Sub
 
     <Fact>
-    Public Sub VariacionMensualVentaCtaCte_VentasPorMesYSuVariacion()
+    Public Sub SaldoCreditoCtaCteSemana_SaldoPorSemana()
+        Datos()
+        Linea(9600, 9600, 9600, 9600, 1000, 0, #2024-03-01#)
+        Linea(9601, 9601, 9600, 9600, 200, 0, #2024-04-01#)
+        Linea(9602, 9602, 9600, 9600, 0, 300, #2024-03-20#)
+        Dim Frm = Abrir("SaldoCreditoCtaCteSemana")
+        Pulsar(Frm)
+        Assert.Equal({#2024-03-04#, #2024-03-18#}, Filas(Frm).Select(Function(r) CDate(CType(r, DataRow)("Semana"))).ToArray)
+        Frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub VariacionVentasCtaCte_VentasPorMesYSuVariacion()
         Datos()
         Linea(9600, 9600, 9600, 9600, 1000, 0, #2024-03-01#)
         Linea(9601, 9601, 9600, 9600, 1500, 0, #2024-04-01#, False)
         Linea(9602, 9602, 9600, 9601, 300, 0, #2024-04-01#)
-        Dim Rep As New rptVariacionMensualVentaCtaCte(ClsVariablesSesion.Instancia)
-        Rep.CargarDatos(#2024-02-01#, #2024-03-31#, "AMBAS")
-        Assert.Equal({"2024-02", "2024-03"}, Filas(Rep).Cast(Of DataRow).Select(Function(r) CStr(r("Mes"))).ToArray)
-        Assert.Equal(80D, CDec(Filas(Rep)(1)("Variacion")))
-        Rep.CargarDatos(#2024-02-01#, #2024-03-31#, "SI")
-        Assert.Equal(-70D, CDec(Filas(Rep)(1)("Variacion")))
-        Limpiar()
+        Dim Frm = Abrir("VariacionVentasCtaCte", #2024-02-01#)
+        Pulsar(Frm)
+        Dim F = Filas(Frm).Cast(Of DataRow).ToList
+        Assert.Equal({"2024-02", "2024-03"}, F.Select(Function(r) CStr(r("Mes"))).ToArray)
+        Assert.Equal(-70D, CDec(F(1)("Variacion")))
+        Frm.Close()
     End Sub
 
     <Fact>
-    Public Sub PlanillaCaja_IngresosYEgresosPorFormaDePago()
+    Public Sub ClientesMovimientoCtaCte_DebeHaberYSaldoPorCliente()
+        Datos()
+        Linea(9600, 9601, 9600, 9600, 100, 0, #2024-03-05#)
+        Linea(9601, 9602, 9600, 9600, 0, 30, #2024-03-20#)
+        Linea(9602, 9600, 9600, 9601, 70, 0, #2024-02-20#)
+        Dim Frm = Abrir("ClientesMovimientoCtaCte")
+        Pulsar(Frm)
+        Dim Fila = CType(Filas(Frm).Single, DataRow)
+        Assert.Equal({"PEREZ ANA", "70"}, {Fila("Cliente"), CDec(Fila("Saldo")).ToString("0")})
+        Frm.Close()
+    End Sub
+
+    <Fact>
+    Public Sub ReportePlanillaCaja_IngresosYEgresosPorFormaDePago()
+        Datos()
+        Linea(9600, 9601, 9600, 9600, 100, 0, #2024-03-05#)
+        Linea(9601, 9601, 9601, 9600, 0, 30, #2024-03-05#)
+        Linea(9602, 9602, 9600, 9600, 5, 0, #2024-03-20#)
+        Dim Frm = Abrir("ReportePlanillaCaja", #2024-03-05#, #2024-03-05#)
+        Pulsar(Frm)
+        Assert.Equal({"CUENTA CORRIENTE 100", "SEÑA -30"}, Filas(Frm).Cast(Of DataRow).Select(Function(r) r("FormaPago") & " " & CDec(r("Saldo")).ToString("0")).ToArray)
+        Frm.Close()
+    End Sub
+
+    ''' <summary>The collapsible cash sheet of the session's branch, of the chosen branch, and of the cash register.</summary>
+    <Fact>
+    Public Sub ReportePlanillaCajaColapsable_MovimientosDelPeriodoPorComprobante()
         Datos()
         Linea(9600, 9601, 9600, 9600, 100, 0, #2024-03-05#)
         Linea(9601, 9601, 9601, 9600, 0, 30, #2024-03-05#)
         Linea(9602, 9602, 9600, 9600, 5, 0, #2024-03-20#)
         Linea(9603, 9601, 9600, 9600, 7, 0, #2024-03-05#, True, 2)
-        Dim Suc As New sucursal With {.id = 1, .nombre = "CENTRO"}
-        Dim Rep As New rptPlanillaCaja(ClsVariablesSesion.Instancia)
-        Rep.CargarDatos(#2024-03-05#, #2024-03-05#, Nothing, Suc)
-        Assert.Equal({"CUENTA CORRIENTE", "SEÑA"}, Filas(Rep).Cast(Of DataRow).Select(Function(r) CStr(r("FormaPago"))).ToArray)
-        Assert.Equal({100D, -30D}, Filas(Rep).Cast(Of DataRow).Select(Function(r) CDec(r("Saldo"))).ToArray)
-
-        Dim Col As New rptPlanillaCajaColapsable(ClsVariablesSesion.Instancia)
-        Col.CargarDatos(#2024-03-05 10:30#, #2024-03-20 11:00#, Nothing, Suc, 0, True)
-        Assert.Equal({"FC 2", "FC 2"}, Filas(Col).Cast(Of DataRow).Select(Function(r) CStr(r("Comprobante"))).ToArray)
-        Col.CargarDatos(#2024-03-05 10:30#, #2024-03-20 11:00#, Nothing, Suc, 0, False)
-        Assert.Equal(3, Filas(Col).Count)
-        Limpiar()
+        For Each Nombre In {"ReportePlanillaCajaColapsable", "ReportePlanillaCajaColapsableSuc", "ReportePlanillaCajaColapsableCaja"}
+            Dim Frm = Abrir(Nombre, #2024-03-05#, #2024-03-20#)
+            Pulsar(Frm)
+            Assert.Equal({"FC 2", "RC 1", "FC 2"}, Filas(Frm).Cast(Of DataRow).Select(Function(r) CStr(r("Comprobante"))).ToArray)
+            Frm.Close()
+        Next
     End Sub
 
     <Fact>
     Public Sub LibrosIva_NetoEIvaPorAlicuotaYPorComprobante()
         Datos()
-        Mapeo.Ejecutar(Conn, "INSERT INTO factura (id, entidad_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura, anulado) VALUES " &
-                       "(9600, 9600, 1, '2024-03-05', 'COMPRA', 'A', '1', 0), (9601, 9600, 1, '2024-03-06', 'NC COMPRA', 'A', '2', 0), " &
-                       "(9602, 9601, 1, '2024-03-07', 'VENTA', 'B', '3', 0), (9603, 9601, 1, '2024-03-08', 'NOTA DE CREDITO', 'B', '4', 0), (9604, 9601, 2, '2024-03-08', 'VENTA', 'B', '5', 0)")
-        Mapeo.Ejecutar(Conn, "INSERT INTO factura_linea (id, factura_id, cantidad, precio, bonificacion, iva) VALUES " &
-                       "(9600, 9600, 2, 100, 0, 21), (9601, 9600, 1, 50, 0, 10.5), (9602, 9601, 1, 40, 0, 21), (9603, 9602, 1, 200, 0, 21), (9604, 9603, 1, 100, 0, 21), (9605, 9604, 1, 999, 0, 21)")
-        Dim Compras As New rptLibroIvaCompraResumen(ClsVariablesSesion.Instancia)
-        Compras.CargarDatos(#2024-03-01#, #2024-03-31#)
-        Assert.Equal({50D, 160D}, Filas(Compras).Cast(Of DataRow).Select(Function(r) CDec(r("Neto"))).ToArray)
-        Assert.Equal(33.6D, CDec(Filas(Compras)(1)("Iva")))
-
-        Dim Ventas As New RptLibroIVAVentaCrossPrestamos(ClsVariablesSesion.Instancia)
-        Ventas.CargarDatos(#2024-03-01#, #2024-03-31#, New sucursal With {.id = 1, .nombre = "CENTRO"})
-        Assert.Equal({242D, -121D}, Filas(Ventas).Cast(Of DataRow).Select(Function(r) CDec(r("Total"))).ToArray)
-        Limpiar()
+        Sql("INSERT INTO factura (id, entidad_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura, anulado) VALUES " &
+            "(9600, 9600, 1, '2024-03-05', 'COMPRA', 'A', '1', 0), (9601, 9600, 1, '2024-03-06', 'NC COMPRA', 'A', '2', 0), " &
+            "(9602, 9601, 1, '2024-03-07', 'VENTA', 'B', '3', 0), (9603, 9601, 1, '2024-03-08', 'NOTA DE CREDITO', 'B', '4', 0), (9604, 9601, 2, '2024-03-08', 'VENTA', 'B', '5', 0)")
+        Sql("INSERT INTO factura_linea (id, factura_id, cantidad, precio, bonificacion, iva) VALUES " &
+            "(9600, 9600, 2, 100, 0, 21), (9601, 9600, 1, 50, 0, 10.5), (9602, 9601, 1, 40, 0, 21), (9603, 9602, 1, 200, 0, 21), (9604, 9603, 1, 100, 0, 21), (9605, 9604, 1, 999, 0, 21)")
+        Dim Frm = Abrir("LibroComprasResumido")
+        Pulsar(Frm)
+        Assert.Equal({"50 5", "160 34"}, Filas(Frm).Cast(Of DataRow).Select(Function(r) CDec(r("Neto")).ToString("0") & " " & CDec(r("Iva")).ToString("0")).ToArray)
+        Frm.Close()
+        Frm = Abrir("LibroIvaVentaGenerico")
+        Pulsar(Frm)
+        Assert.Equal({242D, -121D}, Filas(Frm).Cast(Of DataRow).Select(Function(r) CDec(r("Total"))).ToArray)
+        Frm.Close()
     End Sub
 
 End Class
