@@ -244,7 +244,7 @@ Partial Class rptGralVentas
         Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.Crosstab2, Me.ctbFacturacion, Me.Crosstab3, Me.ctbRecaudacion, Me.txtCosto, Me.txtUtilidad, Me.txtUtilPorc, Me.txtBonificacion, Me.txtRecargo, Me.txtACobrar})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1})
         Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parImputa"})
-        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parSucursales"})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parSucursales", .MultiValue = True})
     End Sub
 End Class
 

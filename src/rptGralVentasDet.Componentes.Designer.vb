@@ -607,7 +607,7 @@ Partial Class rptGralVentasDet
         Me.pageHeaderSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.picLogoEmpresa, Me.txtFechas, Me.txtImpresion})
         Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.ctbPruebas, Me.ctbRecaudacion, Me.txtRec, Me.txtACobrar, Me.ctbFacturacion, Me.txtCosto, Me.txtUtilidad, Me.txtUtilPorc})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1})
-        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parSucursales"})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parSucursales", .MultiValue = True})
     End Sub
 End Class
 
