@@ -231,4 +231,58 @@ Public Class Reportes9Tests
         Frm.Close()
     End Sub
 
+    ''' <summary>An invoice of 100 paid in cash, a receipt of 40 and a delivery note of 3 x 10 to a client, of branch 1 in March.</summary>
+    Private Shared Sub Comprobantes()
+        Datos()
+        Sql("INSERT INTO forma_pago (id, nombre, tipo, aplicable, cuenta_id, orden) VALUES (9602, 'EFECTIVO', 'EFECTIVO', 'CLIENTE', 9662, 1)")
+        Sql("INSERT INTO factura (id, entidad_id, usuario_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura, conciliado, anulado) VALUES (9610, 9600, 1, 1, '2024-03-05', 'VENTA', 'B', '0001-00000010', 1, 0)")
+        Sql("INSERT INTO factura_linea (id, factura_id, cantidad, precio, bonificacion, iva) VALUES (9610, 9610, 2, 50, 0, 21)")
+        Sql("INSERT INTO pago (id, factura_id, forma_pago_id, importe) VALUES (9610, 9610, 9602, 100)")
+        Sql("INSERT INTO recibo (id, nro_recibo, tipo, cliente_id, sucursal_id, fechahora, conciliado, anulado) VALUES (9610, 15, 'X', 9601, 1, '2024-03-06 10:00', 1, 0)")
+        Sql("INSERT INTO pago (id, recibo_id, forma_pago_id, importe) VALUES (9611, 9610, 9602, 40)")
+        Sql("INSERT INTO remito (id, num_remito, fechahora, sucursal_origen_id, entidad_destino_id, usuario_id) VALUES (9610, 'R-7', '2024-03-07 09:00', 1, 9601, 1)")
+        Sql("INSERT INTO remito_linea (id, remito_id, cantidad, precio, costo) VALUES (9610, 9610, 3, 10, 4)")
+    End Sub
+
+    ''' <summary>The summaries of the session's branch or of the chosen one, with the delivery notes' costs or not.</summary>
+    <Fact>
+    Public Sub ResumenComprobantes_FacturasRecibosYRemitosDelPeriodo()
+        Comprobantes()
+        For Each Nombre In {"ResumenComprobantes", "ResumenComprobantesSuc", "ResumenComprobantesCostosCaja", "ResumenComprobantesSucCostosCaja", "ResumenComprobantesAgrupado", "ResumenComprobantesAgrupadoSuc"}
+            Dim Frm = Abrir(Nombre)
+            Assert.Empty(Pulsar(Frm))
+            Assert.Equal({"VENTA/DEBITO B 0001-00000010 PEREZ, ANA 100", "RECIBO X 15  40", "REMITO CLIENTE R-7 GOMEZ, LUIS 30"},
+                         Filas(Frm, "ctbComprobantes").Select(Function(f) f.Comprobante & " " & f.Numero & " " & f.Nombre & " " & CDec(f.TotalPagos).ToString("0")).ToArray)
+            Frm.Close()
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub ResumenComprobantesFormasPago_ComprobantesConSuFormaDePago()
+        Comprobantes()
+        For Each Nombre In {"ResumenComprobantesFormasPago", "ResumenComprobantesFormasPagoSuc"}
+            Dim Frm = Abrir(Nombre)
+            Assert.Empty(Pulsar(Frm))
+            Assert.Equal({"VENTA/DEBITO B EFECTIVO 100", "RECIBO X EFECTIVO 40"},
+                         CType(Reporte(Frm).DataSource, IEnumerable).Cast(Of Object).Select(Function(f) f.v_Comprobante & " " & f.formaPago & " " & CDec(f.importePago).ToString("0")).ToArray)
+            Frm.Close()
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub RetirosPersonales_RetirosDeLaCuentaDelParametro()
+        Datos()
+        Sql("INSERT INTO parametro (nombre, valor) VALUES ('CUENTA_ANTICIPO_PERSONAL', '9650')")
+        Sql("INSERT INTO cuenta (id, descripcion) VALUES (9650, 'ANTICIPOS PERSONAL')")
+        Linea(9650, 9601, 9650, 9600, 80, 0, #2024-03-05#)
+        Linea(9651, 9600, 9650, 9600, 20, 0, #2024-02-20#)
+        Dim Frm = Abrir("RetirosPersonales")
+        Assert.Empty(Pulsar(Frm))
+        Assert.Contains("PEREZ", Listado(Frm))
+        Frm.Close()
+        Frm = Abrir("RetirosPersonales", #2024-04-01#, #2024-04-30#)
+        Assert.Equal({"No se encontraron resultados para la fecha indicada."}, Pulsar(Frm))
+        Frm.Close()
+    End Sub
+
 End Class
