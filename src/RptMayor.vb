@@ -80,7 +80,7 @@ Partial Public Class RptMayor
                 ' balance of 100, a debit of 50 and then a credit of 20, it reads 150 and then
                 ' 130. It follows the row order returned by FillMayor.
                 v_SaldoAnt += lg.debe - lg.haber
-                lg.saldo += v_SaldoAnt
+                lg.saldo = v_SaldoAnt
             Next
         Next
         Dim lstEntidades = entidad.FillListByEntidadIds((lstLD.Select(Function(x) x.entidad_id).Distinct).ToList, ClsVariablesSesion.Instancia.getConn)

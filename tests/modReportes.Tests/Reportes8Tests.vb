@@ -110,7 +110,7 @@ Public Class Reportes8Tests
             Dim Fila = CType(Reporte(Frm).DataSource, IList).Cast(Of Object).Single
             Assert.Equal(50D, CDec(Fila.SaldoAnte))
             Assert.Equal(150D, CDec(Fila.saldo))
-            Assert.Equal("PEREZ ANA", Fila.vEntidadAyN)
+            Assert.Equal("PEREZ, ANA", Fila.vEntidadAyN)
             Assert.Equal(If(Nombre = "LibroMayor", "", "Op:9800 ") & " VENTA CONTADO", Fila.v_observacion)
             Frm.Close()
         Next
