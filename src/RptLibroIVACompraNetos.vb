@@ -17,7 +17,7 @@ Public Class RptLibroIVACompraNetos
                                Where Tasas.ContainsKey(l.cuenta_id)
                                Group l By l.proceso_id, l.cuenta_id Into Group
                                Let Tasa = Tasas(cuenta_id)
-                               Let Iva = Group.Sum(Function(x) x.v_Importe)
+                               Let Iva = Group.Sum(Function(x) x.v_ImporteAcreedor)
                                Select Fecha = Group.First.vencimiento.ToShortDateString, Comprobante = Group.First.comprobante,
                                       Proveedor = Group.First.Entidad.ApeyNom, Impuesto = CStr(Tasa("nombre")), Alicuota = CDec(Tasa("valor")),
                                       Neto = Math.Round(Iva * 100 / CDec(Tasa("valor")), 2), Iva).ToList
