@@ -59,8 +59,7 @@ Namespace Global.modEntities
 
         Public ReadOnly Property Localidad As localidad
             Get
-                If _Localidad Is Nothing Then _Localidad = Mapeo.PorId(Of localidad)(ClsVariablesSesion.Instancia.getConn, "localidad", localidad_id)
-                Return _Localidad
+                Return Mapeo.Referencia(_Localidad, "localidad", localidad_id)
             End Get
         End Property
 

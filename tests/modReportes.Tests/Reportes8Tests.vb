@@ -183,7 +183,7 @@ Public Class Reportes8Tests
         Sql("INSERT INTO recibo_linea (id, recibo_id, factura_id, importe) VALUES (9820, 9820, 9820, 60)")
         Dim Frm = Abrir("InformeContadorZentanix")
         Pulsar(Frm)
-        Assert.Equal({"Comprobante PEREZ ANA", "Cobranza PEREZ ANA 60"},
+        Assert.Equal({"Comprobante PEREZ, ANA", "Cobranza PEREZ, ANA 60"},
                      Filas(Frm).Cast(Of Object).Select(Function(f) f.Tipo & " " & f.Cliente & If(f.Tipo = "Cobranza", " " & CDec(f.Importe).ToString("0"), "")).ToArray)
         Frm.Close()
     End Sub
