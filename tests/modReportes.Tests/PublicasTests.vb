@@ -26,23 +26,6 @@ Public Class PublicasTests
         Sql("INSERT INTO cliente (entidad_id) VALUES (@p0)", Cliente)
     End Sub
 
-    ''' <summary>Runs Accion and returns the texts of the message boxes it opened meanwhile, each closed as it is read.</summary>
-    Private Shared Function Mensajes(Accion As Action, ParamArray Abiertas() As Form) As List(Of String)
-        Dim Textos As New List(Of String)
-        Dim T As New Timer With {.Interval = 200}
-        AddHandler T.Tick, Sub()
-                               For Each F In Application.OpenForms.Cast(Of Form).Where(Function(x) Not Abiertas.Contains(x)).ToList
-                                   Dim Campo = F.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                   Textos.Add(If(Campo Is Nothing, F.Text, CStr(Campo.GetValue(F))))
-                                   F.Close()
-                               Next
-                           End Sub
-        T.Start()
-        Accion()
-        T.Stop()
-        Return Textos
-    End Function
-
     ''' <summary>A currency, one note of Denominacion in it, and its movement of Tipo in the operation Proceso.</summary>
     Private Shared Sub Billete(Proceso As Integer, Moneda As Integer, Denominacion As Decimal, Serie As String, Tipo As String)
         Dim id = Sql("INSERT INTO billete (moneda_id, denominacion, nro_serie) VALUES (@p0, @p1, @p2)", Moneda, Denominacion, Serie)

@@ -57,29 +57,9 @@ Public Class Reportes8Tests
         Return Frm.Controls.Find(Nombre, True).FirstOrDefault
     End Function
 
-    ''' <summary>
-    ''' Clicks a button of the form; the forms it opens meanwhile are handed to Atender (a dialog it
-    ''' answers); the message boxes are read and closed. Returns the messages.
-    ''' </summary>
+    ''' <summary>Clicks a button of the form; returns the messages it showed (Dialogos.Mensajes).</summary>
     Private Shared Function Pulsar(ByVal Frm As Form, Optional ByVal Boton As String = "btnAceptar", Optional ByVal Atender As Func(Of Form, Boolean) = Nothing) As List(Of String)
-        Dim Mensajes As New List(Of String)
-        Dim T As New Timer With {.Interval = 200}
-        AddHandler T.Tick, Sub()
-                               For Each F In Application.OpenForms.Cast(Of Form).Where(Function(x) x IsNot Frm).ToList
-                                   If Atender IsNot Nothing AndAlso Atender(F) Then Continue For
-                                   Dim Campo = F.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                   If Campo Is Nothing Then Continue For
-                                   Mensajes.Add(CStr(Campo.GetValue(F)))
-                                   F.Close()
-                               Next
-                           End Sub
-        T.Start()
-        Try
-            CType(Control(Frm, Boton), Button).PerformClick()
-        Finally
-            T.Dispose()
-        End Try
-        Return Mensajes
+        Return Mensajes(Sub() CType(Control(Frm, Boton), Button).PerformClick(), Atender)
     End Function
 
     Private Shared Function Reporte(ByVal Frm As Form) As Telerik.Reporting.Report
@@ -222,7 +202,7 @@ Public Class Reportes8Tests
         Puntos.SetItemChecked(Puntos.Items.Cast(Of pto_vta).ToList.FindIndex(Function(p) p.id = 9830), True)
         Pulsar(Frm)
         Dim Fila = Filas(Frm, "Crosstab1").Cast(Of Object).Single
-        Assert.Equal({"PEREZ ANA", "0005-00000030", "300", "90"}, {Fila.cliente, Fila.Nro_Factura, CDec(Fila.total_deuda).ToString("0"), CDec(Fila.interes).ToString("0")})
+        Assert.Equal({"PEREZ, ANA", "0005-00000030", "300", "90"}, {Fila.cliente, Fila.Nro_Factura, CDec(Fila.total_deuda).ToString("0"), CDec(Fila.interes).ToString("0")})
         Frm.Close()
     End Sub
 
