@@ -358,7 +358,27 @@ CREATE TABLE pto_vta (
   descripcion VARCHAR(100) NOT NULL DEFAULT '',
   factura_electronica_tipo_id INT NOT NULL DEFAULT 0,
   producto_comision_id INT NOT NULL DEFAULT 0,
-  conciliado TINYINT(1) NOT NULL DEFAULT 0
+  conciliado TINYINT(1) NOT NULL DEFAULT 0,
+  adicional TEXT NULL
+);
+
+CREATE TABLE factura_electronica (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  factura_id INT NOT NULL,
+  fe_CodigoTipoComprobante INT NOT NULL DEFAULT 0,
+  fe_NumeroPuntoVenta INT NOT NULL DEFAULT 0,
+  fe_NumeroComprobante BIGINT NOT NULL DEFAULT 0,
+  DocTipoCodigo INT NOT NULL DEFAULT 0,
+  fe_NumeroDocumento VARCHAR(20) NOT NULL DEFAULT '',
+  fe_FechaCbte DATE NULL,
+  fe_FechaServicioDesde DATE NULL,
+  fe_FechaServicioHasta DATE NULL,
+  fe_FchVtoPago DATE NULL,
+  fe_Mon VARCHAR(3) NOT NULL DEFAULT 'PES',
+  fe_MonCtz DECIMAL(18,6) NOT NULL DEFAULT 1,
+  fe_CAE VARCHAR(20) NOT NULL DEFAULT '',
+  fe_CAEVto DATE NULL,
+  KEY (factura_id)
 );
 
 CREATE TABLE lista_precio (

@@ -1,0 +1,60 @@
+Partial Class rptFacturaRemito
+    Inherits Telerik.Reporting.Report
+
+    Friend WithEvents ctbVentasVendedorRubro As Telerik.Reporting.Crosstab
+    Friend WithEvents detail As Telerik.Reporting.DetailSection
+    Friend WithEvents GroupFooterSection1 As Telerik.Reporting.GroupFooterSection
+    Friend WithEvents GroupHeaderSection1 As Telerik.Reporting.GroupHeaderSection
+    Friend WithEvents pnlCliente As Telerik.Reporting.Panel
+    Friend WithEvents ReportFooterSection1 As Telerik.Reporting.ReportFooterSection
+    Friend WithEvents Shape5 As Telerik.Reporting.Shape
+    Friend WithEvents TextBox12 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox13 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox14 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox15 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox16 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox17 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox18 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox19 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox2 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox20 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox21 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox22 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox23 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox24 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox25 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox26 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox27 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox28 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox29 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox3 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox30 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox31 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox32 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox33 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox34 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox35 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox36 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox37 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox38 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox39 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox4 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox40 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox41 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox42 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox5 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox50 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox51 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox52 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox54 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox57 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox58 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox59 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox6 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox60 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox62 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox63 As Telerik.Reporting.TextBox
+    Friend WithEvents TextBox7 As Telerik.Reporting.TextBox
+    Friend WithEvents txtTitDni As Telerik.Reporting.TextBox
+
+End Class
