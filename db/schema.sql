@@ -38,7 +38,8 @@ CREATE TABLE caracteristica (
   id INT AUTO_INCREMENT PRIMARY KEY,
   tipo VARCHAR(100) NOT NULL DEFAULT '',
   descripcion VARCHAR(200) NOT NULL DEFAULT '',
-  baja TINYINT(1) NOT NULL DEFAULT 0
+  baja TINYINT(1) NOT NULL DEFAULT 0,
+  adicional TEXT NULL
 );
 CREATE TABLE entidad_caracteristica (
   id INT AUTO_INCREMENT PRIMARY KEY,
@@ -502,6 +503,7 @@ CREATE TABLE prefactura_linea (
   precio DECIMAL(18,4) NOT NULL DEFAULT 0,
   bonificacion DECIMAL(18,4) NOT NULL DEFAULT 0,
   iva DECIMAL(8,2) NOT NULL DEFAULT 0,
+  promocion_linea_id INT NOT NULL DEFAULT 0,
   KEY (prefactura_id)
 );
 
@@ -1297,7 +1299,23 @@ CREATE TABLE pedido_linea (
   cantidad DECIMAL(18,4) NOT NULL DEFAULT 0,
   precio DECIMAL(18,4) NOT NULL DEFAULT 0,
   bonificacion DECIMAL(18,4) NOT NULL DEFAULT 0,
+  producto_id INT NOT NULL DEFAULT 0,
+  descripcion VARCHAR(255) NOT NULL DEFAULT '',
   KEY (pedido_id), KEY (factura_linea_id)
+);
+
+CREATE TABLE contrato (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  numero VARCHAR(30) NOT NULL DEFAULT '',
+  entidad_id INT NOT NULL DEFAULT 0,
+  fecha_inicio DATE NULL
+);
+
+CREATE TABLE contrato_entidad (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  contrato_id INT NOT NULL,
+  entidad_id INT NOT NULL,
+  KEY (contrato_id)
 );
 
 CREATE TABLE hoja_ruta (

@@ -109,7 +109,7 @@ Namespace Telerik.Reporting.Processing
             Dim sb As New StringBuilder
             Dim libro = TryCast(doc, Telerik.Reporting.ReportBook)
             If libro IsNot Nothing Then
-                For Each rpt In libro.Reports
+                For Each rpt In libro.Reports.Concat(libro.ReportSources.Select(Function(f) TryCast(f.Documento, Telerik.Reporting.Report)).Where(Function(r) r IsNot Nothing))
                     ProcesarReporte(rpt, sb, "")
                 Next
             ElseIf doc IsNot Nothing Then

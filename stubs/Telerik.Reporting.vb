@@ -537,6 +537,8 @@ Namespace Telerik.Reporting
 
     Public Class ReportFooterSection
         Inherits SectionBase
+
+        Public Property PrintAtBottom As Boolean
     End Class
 
     Public Class DetailSection
@@ -609,6 +611,8 @@ Namespace Telerik.Reporting
         Implements IReportDocument
 
         Public ReadOnly Property Reports As New List(Of Report)
+        ''' <summary>Where the book's further reports come from, listed after Reports.</summary>
+        Public ReadOnly Property ReportSources As New List(Of ReportSource)
         Public Property DocumentName As String = "" Implements IReportDocument.DocumentName
     End Class
 

@@ -158,10 +158,10 @@ Namespace Global.modEntities
             End Get
         End Property
 
-        ''' <summary>The first phone of the type Tipo, or "".</summary>
-        Public ReadOnly Property v_FirstTelefono(Tipo As String) As String
+        ''' <summary>The first phone of the type Tipo (of any type when Tipo is ""), or "".</summary>
+        Public ReadOnly Property v_FirstTelefono(Optional Tipo As String = "") As String
             Get
-                Dim t = lst_Telefono.Find(Function(x) String.Equals(x.tipo, Tipo, StringComparison.OrdinalIgnoreCase))
+                Dim t = lst_Telefono.Find(Function(x) Tipo = "" OrElse String.Equals(x.tipo, Tipo, StringComparison.OrdinalIgnoreCase))
                 Return If(t Is Nothing, "", t.v_telefono)
             End Get
         End Property

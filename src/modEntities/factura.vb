@@ -905,6 +905,21 @@ Namespace Global.modEntities
             Return CInt(Sesion.Sucursal.id)
         End Function
 
+        ''' <summary>The condition of sale printed on the voucher (adicional condicion_venta).</summary>
+        Public ReadOnly Property vCondicionVentaAdic As String
+            Get
+                Return If(Adicional("condicion_venta"), "")
+            End Get
+        End Property
+
+        ''' <summary>The client's branch the voucher goes to (adicional cliente_sucursal_id, else cliente_sucursal_id).</summary>
+        Public ReadOnly Property vIdClienteSucAdic As Integer
+            Get
+                Dim V = Adicional("cliente_sucursal_id")
+                Return If(V Is Nothing, cliente_sucursal_id, CInt(Val(V)))
+            End Get
+        End Property
+
     End Class
 
 End Namespace

@@ -28,6 +28,22 @@ Namespace Global.modEntities
             Return Consultar(Of pedido_linea)(Conn, "SELECT * FROM pedido_linea WHERE factura_linea_id IN (@p0) ORDER BY id", ids)
         End Function
 
+        Public Property producto_id As Integer
+        Public Property descripcion As String = ""
+
+        Private _Producto As producto
+        Public ReadOnly Property Producto As producto
+            Get
+                Return Referencia(_Producto, "producto", producto_id)
+            End Get
+        End Property
+
+        Public ReadOnly Property v_SubTotal As Decimal
+            Get
+                Return cantidad * precio - bonificacion
+            End Get
+        End Property
+
     End Class
 
 End Namespace

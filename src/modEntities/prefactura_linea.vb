@@ -65,6 +65,14 @@ Namespace Global.modEntities
             Return lstLineas
         End Function
 
+        Public Property promocion_linea_id As Integer
+
+        Public ReadOnly Property v_CodigoBarra As String
+            Get
+                Return If(cod_bar <> "", cod_bar, Producto.cod_bar)
+            End Get
+        End Property
+
     End Class
 
 End Namespace

@@ -9,6 +9,12 @@ Namespace Global.modEntities
         Public Property pertenece As String = ""
         Public Property tipo As String = ""
 
+        Public ReadOnly Property v_Nombre As String
+            Get
+                Return nombre
+            End Get
+        End Property
+
     End Class
 
 End Namespace
