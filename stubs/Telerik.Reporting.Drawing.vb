@@ -14,6 +14,8 @@ Namespace Telerik.Reporting.Drawing
 
     ''' <summary>A length with its unit.</summary>
     Public Structure Unit
+        Implements IComparable
+
         Public ReadOnly Value As Double
         Public ReadOnly Type As UnitType
 
@@ -116,6 +118,10 @@ Namespace Telerik.Reporting.Drawing
         Public Shared Operator <>(a As Unit, b As Unit) As Boolean
             Return Not a = b
         End Operator
+
+        Public Function CompareTo(obj As Object) As Integer Implements IComparable.CompareTo
+            Return Value.CompareTo(DirectCast(obj, Unit).ToUnit(Type).Value)
+        End Function
 
         Public Overrides Function ToString() As String
             Return Value.ToString(Globalization.CultureInfo.InvariantCulture) & Type.ToString().ToLowerInvariant()
