@@ -88,7 +88,7 @@ Namespace Global.modEntities
         Private _Producto As producto
         Public Property Producto As producto
             Get
-                Return Relacion(_Producto, "producto", producto_id)
+                Return Referencia(_Producto, "producto", producto_id)
             End Get
             Set(value As producto)
                 _Producto = value
@@ -558,6 +558,13 @@ Namespace Global.modEntities
             Next
             Return Ids
         End Function
+
+        ''' <summary>The discounted unit price without its taxes, as a positive amount.</summary>
+        Public ReadOnly Property ImporteNeto As Decimal
+            Get
+                Return Math.Abs(v_PrecioBonificado / FactorImpuestos)
+            End Get
+        End Property
 
     End Class
 

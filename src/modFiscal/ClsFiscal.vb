@@ -69,7 +69,7 @@ Namespace Global.modFiscal
         Public Function lstFormaPagoInfoCuotas(moneda As moneda) As List(Of FormaPagoFactura)
             Dim f As Object = _factura
             Dim lista As New List(Of FormaPagoFactura)
-            For Each grupo In CType(f.lst_Pago, IEnumerable).Cast(Of Object).GroupBy(Function(p) CStr(p.Forma_pago.descripcion))
+            For Each grupo In CType(f.lst_Pago, IEnumerable).Cast(Of Object).GroupBy(Function(p) CStr(p.Forma_pago.nombre))
                 Dim total = grupo.Sum(Function(p) CDec(p.importe))
                 Dim fp As New FormaPagoFactura With {.descripcion = grupo.Key, .total = If(moneda Is Nothing, total, CDec(CType(moneda, Object).CotizarDePeso(total)))}
                 For Each p In grupo

@@ -1,0 +1,264 @@
+Imports modEntities
+Imports modReportes
+Imports Telerik.Reporting.Processing
+
+''' <summary>The invoices and sales vouchers that other modules of the ERP print, on rows inserted in MariaDB for the client 992101.</summary>
+Public Class Documentos21Tests
+
+    Private Const Cliente As Integer = 992101
+
+    Private Shared Function Sql(Texto As String, ParamArray Valores() As Object) As Integer
+        Return CInt(Mapeo.Ejecutar(ClsVariablesSesion.Instancia.getConn, Texto, Valores))
+    End Function
+
+    ''' <summary>
+    ''' The client with its CUIT and the point of sale 7 with its voucher settings, then a sale of Tipo: 2 CHAIRS at
+    ''' 121 (21% VAT) and 1 TABLE at 50 (exempt), paid in cash; the invoice loaded as the ERP loads it.
+    ''' </summary>
+    Private Shared Function Factura(Tipo As String, Optional AdicPtoVta As String = Nothing) As factura
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Sql("DELETE FROM entidad WHERE id = 992100")
+        Sql("INSERT INTO entidad (id, apellido, domicilio) VALUES (992100, 'SUCURSAL', 'SAN MARTIN 100')")
+        Sql("DELETE FROM localidad WHERE id = 992100")
+        Sql("INSERT INTO localidad (id, nombre) VALUES (992100, 'POSADAS')")
+        Sql("UPDATE sucursal SET entidad_id = 992100, localidad_id = 992100, direccion = 'SAN MARTIN 100' WHERE id = 1")
+        Sql("UPDATE empresa e JOIN sucursal s ON s.empresa_id = e.id SET e.cuit = '30-71234567-8', e.razonsocial = 'COMERCIAL NORTE SA', e.condicion_iva = 'Responsable Inscripto' WHERE s.id = 1")
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Sql("DELETE fe FROM factura_electronica fe JOIN factura f ON f.id = fe.factura_id WHERE f.entidad_id = @p0", Cliente)
+        Sql("DELETE p FROM pago p JOIN factura f ON f.id = p.factura_id WHERE f.entidad_id = @p0", Cliente)
+        Sql("DELETE fl FROM factura_linea fl JOIN factura f ON f.id = fl.factura_id WHERE f.entidad_id = @p0", Cliente)
+        Sql("DELETE FROM factura WHERE entidad_id = @p0", Cliente)
+        Sql("DELETE FROM cliente WHERE entidad_id = @p0", Cliente)
+        Sql("DELETE FROM entidad WHERE id = @p0", Cliente)
+        Sql("DELETE FROM pto_vta WHERE nro = 7")
+        Sql("INSERT INTO entidad (id, apellido, nombre, domicilio, cuil, iva) VALUES (@p0, 'PEREZ', 'JUAN', 'MITRE 55', '20123456789', 'RESPONSABLE INSCRIPTO')", Cliente)
+        Sql("INSERT INTO cliente (entidad_id) VALUES (@p0)", Cliente)
+        Dim PtoVta = Sql("INSERT INTO pto_vta (sucursal_id, nro, descripcion, adicional) VALUES (1, 7, 'CAJA 7', @p0)", AdicPtoVta)
+        Dim Forma = Mapeo.Escalar(ClsVariablesSesion.Instancia.getConn, "SELECT id FROM forma_pago WHERE nombre = 'EFECTIVO PRUEBA'")
+        If Forma Is Nothing Then Forma = Sql("INSERT INTO forma_pago (nombre, tipo) VALUES ('EFECTIVO PRUEBA', 'EFECTIVO')")
+        If Mapeo.Escalar(ClsVariablesSesion.Instancia.getConn, "SELECT COUNT(*) FROM moneda") = 0 Then Sql("INSERT INTO moneda (nombre, simbolo) VALUES ('PESOS', '$')")
+        Dim Lista = Sql("INSERT INTO lista_precio (nombre, descripcion) VALUES ('MINORISTA', 'PRECIO AL PUBLICO')")
+        Dim Proceso = Sql("INSERT INTO proceso (usuario_id, sucursal_id, fechahora) VALUES (1, 1, '2019-05-10 10:00:00')")
+        Dim id = Sql("INSERT INTO factura (proceso_id, entidad_id, usuario_id, sucursal_id, pto_vta_id, lista_precio_id, fecha, tipo_factura, tipo, nro_factura) VALUES (@p0, @p1, 1, 1, @p2, @p3, '2019-05-10 10:00:00', 'VENTA', @p4, '0007-00000123')", Proceso, Cliente, PtoVta, Lista, Tipo)
+        Sql("INSERT INTO factura_linea (factura_id, descripcion, cod_bar, cantidad, precio, iva) VALUES (@p0, 'SILLA', '779001', 2, 121, 21)", id)
+        Sql("INSERT INTO factura_linea (factura_id, descripcion, cod_bar, cantidad, precio, iva) VALUES (@p0, 'MESA', '779002', 1, 50, 0)", id)
+        Sql("INSERT INTO pago (factura_id, forma_pago_id, importe) VALUES (@p0, @p1, 292)", id, Forma)
+        Return Mapeo.PorId(Of factura)(ClsVariablesSesion.Instancia.getConn, "factura", id)
+    End Function
+
+    ''' <summary>The electronic voucher of the invoice: AFIP type Codigo, point of sale 7, number 123 and its CAE.</summary>
+    Private Shared Sub Electronica(F As factura, Codigo As Integer)
+        Sql("INSERT INTO factura_electronica (factura_id, fe_CodigoTipoComprobante, fe_NumeroPuntoVenta, fe_NumeroComprobante, DocTipoCodigo, fe_NumeroDocumento, fe_FechaCbte, fe_CAE, fe_CAEVto) VALUES (@p0, @p1, 7, 123, 80, '20123456789', '2019-05-10', '69123456789012', '2019-05-20')", F.id, Codigo)
+    End Sub
+
+    ' The A invoice shows the net lines, the VAT breakdown by rate, the CAE and the AFIP QR of its voucher data.
+    <Fact>
+    Public Sub FacturaElectronicaA()
+        Dim F = Factura("A") : Electronica(F, 1)
+        Dim r As New rptFacturaElectronica
+        r.CargarDatos(F)
+        Dim Listado = ReportProcessor.Listar(r)
+        Assert.Contains("txtFacTipo: A", Listado)
+        Assert.Contains("txtFacNro: 123", Listado)
+        Assert.Contains("| SILLA |  | 200.00 |", Listado)
+        Assert.Contains("21.00% | 42.00 | 200.00", Listado)
+        Assert.Contains("txtPieCAE: 69123456789012", Listado)
+        Dim Codigo = DirectCast(r.GetType.GetProperty("codigoBarra", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(r), Telerik.Reporting.Barcode)
+        Dim Qr = Text.Encoding.ASCII.GetString(Convert.FromBase64String(Codigo.Value.Substring(Codigo.Value.IndexOf("?p=") + 3)))
+        Assert.Contains("""cuit"":30712345678", Qr)
+        Assert.Contains("""codAut"":69123456789012", Qr)
+    End Sub
+
+    ' The B invoice with its pick-up stub: gross lines and the stub with the voucher's number and the client.
+    <Fact>
+    Public Sub FacturaElectronicaConTalonRetiro()
+        Dim F = Factura("B") : Electronica(F, 6)
+        Dim r As New rptFacturaElectronicaConTalonRetiro
+        r.CargarDatos(F)
+        Dim Listado = ReportProcessor.Listar(r)
+        Assert.Contains("| 779001 | SILLA | 2.0000 | 121.00 |", Listado)
+        Assert.Contains("txtNroComprobante: 7-123", Listado)
+        Assert.Contains("txtNombreClienteTalon: PEREZ, JUAN", Listado)
+    End Sub
+
+    <Fact>
+    Public Sub FacturaElectronicaWsmtxa()
+        Dim F = Factura("A") : Electronica(F, 1)
+        Dim r As New rptFacturaElectronicaWsmtxa
+        r.CargarDatos(F)
+        Dim Listado = ReportProcessor.Listar(r)
+        Assert.Contains("txtCliApeYNom: PEREZ, JUAN", Listado)
+        Assert.Contains("txtPieCAE: 69123456789012", Listado)
+    End Sub
+
+    ' The parent takes the point of sale's default copies and embeds the electronic invoice once.
+    <Fact>
+    Public Sub FEPadreEmbebeLaFacturaConLasCopiasDelPuntoDeVenta()
+        Dim F = Factura("A", "{""copias"":""ORIGINAL,DUPLICADO""}") : Electronica(F, 1)
+        Dim r As New rptFEPadre
+        r.CargarDatos(F)
+        Dim Listado = ReportProcessor.Listar(r)
+        Assert.Equal({"ORIGINAL", "DUPLICADO"}, CType(r.ReportParameters("parCopias").Value, String()))
+        Assert.Contains("txtFacTipoCod: 001", Listado)
+        Assert.Single(Listado.Split({vbLf}, StringSplitOptions.None).Where(Function(l) l.Trim = "txtPieCAE: 69123456789012"))
+    End Sub
+
+    <Fact>
+    Public Sub FacturaEComanda()
+        Dim F = Factura("B") : Electronica(F, 6)
+        Dim r As New rptFacturaEComanda
+        r.CargarDatos(F)
+        Dim Listado = ReportProcessor.Listar(r)
+        Assert.Contains("txtNroTicket: 123", Listado)
+        Assert.Contains("txtTotalFactura: 292.00", Listado)
+    End Sub
+
+    ' The point of sale attaches the discount authorization after the invoice, in one book.
+    <Fact>
+    Public Sub ComprobanteConAdjuntosAgregaLaAutorizacion()
+        Dim F = Factura("B", "{""comprobante_factura_adjuntos"":""AUTORIZACION DESCUENTO ECOM""}") : Electronica(F, 6)
+        Dim CtaCte = Sql("INSERT INTO forma_pago (nombre, tipo) VALUES ('CUENTA PRUEBA', 'CTA CTE')")
+        Sql("INSERT INTO pago (factura_id, forma_pago_id, importe) VALUES (@p0, @p1, 100)", F.id, CtaCte)
+        Dim fe As New rptFacturaElectronica
+        fe.CargarDatos(F)
+        Dim Listado = ReportProcessor.Listar(rptComprobanteConAdjuntos.Armar(fe, F))
+        Assert.InRange(Listado.IndexOf("[Autorizacion de Compra FC B 0007-00000123]"), Listado.IndexOf("txtPieCAE: 69123456789012"), Integer.MaxValue)
+    End Sub
+
+    <Fact>
+    Public Sub AutorizacionDescuento()
+        Dim r As New rptAutorizacionDescuento
+        r.CargarDatos(Factura("B"))
+        Dim Listado = ReportProcessor.Listar(r)
+        Assert.Contains("Apellido y Nombres: PEREZ, JUAN", Listado)
+        Assert.Contains("CUIT N° 30-71234567-8", Listado)
+    End Sub
+
+    <Fact>
+    Public Sub ChequeraFacturaVta()
+        Dim r As New rptChequeraFacturaVta(ClsVariablesSesion.Instancia)
+        r.CargarDatos(Factura("B"))
+        Dim Listado = ReportProcessor.Listar(r)
+        Assert.Contains("txtCliente: PEREZ, JUAN", Listado)
+        Assert.Contains("txtNroComprobante: 0007-00000123", Listado)
+    End Sub
+
+    <Fact>
+    Public Sub Comanda()
+        Dim r As New rptComanda
+        r.CargarDatos(Factura("B"))
+        Dim Listado = ReportProcessor.Listar(r)
+        Assert.Contains("txtCliente: PEREZ, JUAN", Listado)
+        Assert.Contains("| SILLA | SILLA | 779001 |", Listado)
+    End Sub
+
+    <Fact>
+    Public Sub ComprobanteBajaStockComanda()
+        Dim r As New rptComprobanteBajaStockComanda(ClsVariablesSesion.Instancia)
+        r.CargarDatos(Factura("B"))
+        Dim Listado = ReportProcessor.Listar(r)
+        Assert.Contains("txtEntidad: PEREZ, JUAN", Listado)
+        Assert.Contains("txtTotal: Total: $292,00", Listado)
+    End Sub
+
+    <Fact>
+    Public Sub ComprobanteExpediciones()
+        Dim r As New rptComprobanteExpediciones
+        r.CargarDatos(Factura("B"))
+        Dim Listado = ReportProcessor.Listar(r)
+        Assert.Contains("txtNroPresupuesto: 0007-00000123", Listado)
+    End Sub
+
+    <Fact>
+    Public Sub ComprobanteVenta()
+        Dim r As New rptComprobanteVenta(ClsVariablesSesion.Instancia)
+        r.CargarDatos(Factura("B"))
+        Dim Listado = ReportProcessor.Listar(r)
+        Assert.Contains("2.0000 | 2 | SILLA | 779001 | 121 | 242 | 0", Listado)
+    End Sub
+
+    ' The lines are sorted by description, the total includes every line.
+    <Fact>
+    Public Sub FacturaNoConciliada()
+        Dim r As New rptFacturaNoConciliada
+        r.CargarDatos(ClsVariablesSesion.Instancia, Factura("X"))
+        Dim Listado = ReportProcessor.Listar(r)
+        Assert.True(Listado.IndexOf("| MESA |") < Listado.IndexOf("| SILLA | 121 | 242.00"))
+        Assert.Contains("tbxTotal: 292.00", Listado)
+    End Sub
+
+    <Fact>
+    Public Sub FacturaNoConciliadaSrJalravio()
+        Dim r As New rptFacturaNoConciliadaSrJalravio
+        r.CargarDatos(ClsVariablesSesion.Instancia, Factura("X"))
+        Assert.Contains("| SILLA | 121 | 242.00", ReportProcessor.Listar(r))
+    End Sub
+
+    <Fact>
+    Public Sub FacturaPreImpreso()
+        Dim r As New rptFacturaPreImpreso
+        r.CargarDatos(Factura("B"))
+        Dim Listado = ReportProcessor.Listar(r)
+        Assert.Contains("txtRuc: 20123456789", Listado)
+        Assert.Contains("txtImporteTotal: 292.00", Listado)
+    End Sub
+
+    <Fact>
+    Public Sub FacturaPreImpresoBelvitixPy()
+        Dim r As New rptFacturaPreImpresoBelvitixPy
+        r.CargarDatos(Factura("B"))
+        Assert.Contains("779001 | 2 | SILLA | 121 |", ReportProcessor.Listar(r))
+    End Sub
+
+    <Fact>
+    Public Sub FacturaPreImpresoGarsania()
+        Dim r As New rptFacturaPreImpresoGarsania
+        r.CargarDatos(Factura("B"))
+        Dim Listado = ReportProcessor.Listar(r)
+        Assert.Contains("779001 | 2 | 2 | SILLA | 100 | 242 |", Listado)
+        Assert.Contains("txtFormaPago: EFECTIVO PRUEBA 292.00", Listado)
+    End Sub
+
+    ' The book holds the Belvitix pre-printed invoice; its line shows the net price 100 of 121 with 21% VAT.
+    <Fact>
+    Public Sub FacturaPreImpresoZenriLinBelvitix()
+        Dim r As New rptFacturaPreImpresoZenriLinBelvitix(ClsVariablesSesion.Instancia)
+        r.CargarDatos(Factura("B"))
+        Dim Listado = ReportProcessor.Listar(r)
+        Assert.Contains("[rptFacturaPreImpresoBelvitix]", Listado)
+        Assert.Contains("779001 | 2 | SILLA | 100 | 0 | 21.00 |", Listado)
+    End Sub
+
+    <Fact>
+    Public Sub FacturaPrueba()
+        Dim r As New rptFacturaPrueba(ClsVariablesSesion.Instancia)
+        r.CargarDatos(Factura("X"))
+        Dim Listado = ReportProcessor.Listar(r)
+        Assert.Contains("txtCliente: PEREZ, JUAN", Listado)
+        Assert.Contains("tbxListaPrecios: MINORISTA - PRECIO AL PUBLICO", Listado)
+    End Sub
+
+    <Fact>
+    Public Sub FacturaPruebaComanda()
+        Dim r As New rptFacturaPruebaComanda
+        r.CargarDatos(Factura("X"))
+        Assert.Contains("txtCliApeYNom: PEREZ, JUAN", ReportProcessor.Listar(r))
+    End Sub
+
+    <Fact>
+    Public Sub FacturaPruebaConTalonRetiro()
+        Dim r As New rptFacturaPruebaConTalonRetiro(ClsVariablesSesion.Instancia)
+        r.CargarDatos(Factura("X"))
+        Assert.Contains("txtNombreClienteTalon: PEREZ, JUAN", ReportProcessor.Listar(r))
+    End Sub
+
+    <Fact>
+    Public Sub FacturaVentaCopia()
+        Dim r As New rptFacturaVentaCopia
+        r.CargarDatos(Factura("B"))
+        Dim Listado = ReportProcessor.Listar(r)
+        Assert.Contains("779001 | SILLA | 2 | 121.00 | 242 | PEREZ, JUAN |", Listado)
+        Assert.Contains("txtImporteTotal: 292.00", Listado)
+    End Sub
+
+End Class
