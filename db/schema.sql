@@ -38,7 +38,8 @@ CREATE TABLE caracteristica (
   id INT AUTO_INCREMENT PRIMARY KEY,
   tipo VARCHAR(100) NOT NULL DEFAULT '',
   descripcion VARCHAR(200) NOT NULL DEFAULT '',
-  baja TINYINT(1) NOT NULL DEFAULT 0
+  baja TINYINT(1) NOT NULL DEFAULT 0,
+  adicional TEXT NULL
 );
 CREATE TABLE entidad_caracteristica (
   id INT AUTO_INCREMENT PRIMARY KEY,
@@ -358,7 +359,27 @@ CREATE TABLE pto_vta (
   descripcion VARCHAR(100) NOT NULL DEFAULT '',
   factura_electronica_tipo_id INT NOT NULL DEFAULT 0,
   producto_comision_id INT NOT NULL DEFAULT 0,
-  conciliado TINYINT(1) NOT NULL DEFAULT 0
+  conciliado TINYINT(1) NOT NULL DEFAULT 0,
+  adicional TEXT NULL
+);
+
+CREATE TABLE factura_electronica (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  factura_id INT NOT NULL,
+  fe_CodigoTipoComprobante INT NOT NULL DEFAULT 0,
+  fe_NumeroPuntoVenta INT NOT NULL DEFAULT 0,
+  fe_NumeroComprobante BIGINT NOT NULL DEFAULT 0,
+  DocTipoCodigo INT NOT NULL DEFAULT 0,
+  fe_NumeroDocumento VARCHAR(20) NOT NULL DEFAULT '',
+  fe_FechaCbte DATE NULL,
+  fe_FechaServicioDesde DATE NULL,
+  fe_FechaServicioHasta DATE NULL,
+  fe_FchVtoPago DATE NULL,
+  fe_Mon VARCHAR(3) NOT NULL DEFAULT 'PES',
+  fe_MonCtz DECIMAL(18,6) NOT NULL DEFAULT 1,
+  fe_CAE VARCHAR(20) NOT NULL DEFAULT '',
+  fe_CAEVto DATE NULL,
+  KEY (factura_id)
 );
 
 CREATE TABLE lista_precio (
@@ -486,6 +507,7 @@ CREATE TABLE prefactura_linea (
   precio DECIMAL(18,4) NOT NULL DEFAULT 0,
   bonificacion DECIMAL(18,4) NOT NULL DEFAULT 0,
   iva DECIMAL(8,2) NOT NULL DEFAULT 0,
+  promocion_linea_id INT NOT NULL DEFAULT 0,
   KEY (prefactura_id)
 );
 
@@ -1282,7 +1304,23 @@ CREATE TABLE pedido_linea (
   cantidad DECIMAL(18,4) NOT NULL DEFAULT 0,
   precio DECIMAL(18,4) NOT NULL DEFAULT 0,
   bonificacion DECIMAL(18,4) NOT NULL DEFAULT 0,
+  producto_id INT NOT NULL DEFAULT 0,
+  descripcion VARCHAR(255) NOT NULL DEFAULT '',
   KEY (pedido_id), KEY (factura_linea_id)
+);
+
+CREATE TABLE contrato (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  numero VARCHAR(30) NOT NULL DEFAULT '',
+  entidad_id INT NOT NULL DEFAULT 0,
+  fecha_inicio DATE NULL
+);
+
+CREATE TABLE contrato_entidad (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  contrato_id INT NOT NULL,
+  entidad_id INT NOT NULL,
+  KEY (contrato_id)
 );
 
 CREATE TABLE hoja_ruta (
