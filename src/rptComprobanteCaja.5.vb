@@ -6,9 +6,6 @@ Imports MySql.Data.MySqlClient
 Partial Public Class rptComprobanteCaja
     Inherits Telerik.Reporting.Report
 
-    Private lstLD As List(Of libro_diario)
-    Private lstCajaFormaPagoResumen As List(Of caja_forma_pago)
-
     ''' <summary>
     ''' Fills the QR-wallet and current-account grids; each grid is hidden when no enabled customer
     ''' payment form gives it any account.
@@ -97,8 +94,6 @@ Partial Public Class rptComprobanteCaja
 
     End Sub
 
-
-    Private lstBilleteMovimiento As List(Of billete_movimiento)
 
     Private Sub cargarBilletes()
         ' de lstBilleteMovimiento hago la lista con transferencia
