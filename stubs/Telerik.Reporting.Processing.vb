@@ -229,9 +229,11 @@ Namespace Telerik.Reporting.Processing
                 d("Value") = Texto(fila)
             Else
                 For Each p In fila.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
-                    If p.GetIndexParameters().Length > 0 OrElse Not p.CanRead OrElse Not EsSimple(p.PropertyType) Then Continue For
+                    If p.GetIndexParameters().Length > 0 OrElse Not p.CanRead OrElse Not (EsSimple(p.PropertyType) OrElse p.PropertyType Is GetType(Object)) Then Continue For
                     Try
-                        d(p.Name) = Texto(p.GetValue(fila))
+                        Dim v = p.GetValue(fila)
+                        If p.PropertyType Is GetType(Object) AndAlso v IsNot Nothing AndAlso Not EsSimple(v.GetType()) Then Continue For
+                        d(p.Name) = Texto(v)
                     Catch ex As Exception
                         d(p.Name) = ""
                     End Try

@@ -21,9 +21,18 @@ Namespace Telerik.Reporting
         Implements ISupportInitialize
 
         Public Property Name As String = ""
-        Public Property Visible As Boolean = True
         Public Property StyleName As String = ""
         Public ReadOnly Property Style As New Style
+
+        ''' <summary>The same switch as Style.Visible.</summary>
+        Public Property Visible As Boolean
+            Get
+                Return Style.Visible
+            End Get
+            Set(value As Boolean)
+                Style.Visible = value
+            End Set
+        End Property
         Public ReadOnly Property Items As ItemCollection
         Public ReadOnly Property Bindings As New List(Of Binding)
         Public ReadOnly Property ConditionalFormatting As New List(Of FormattingRule)
