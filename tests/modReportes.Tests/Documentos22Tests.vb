@@ -1,0 +1,195 @@
+Imports modEntities
+Imports modReportes
+Imports Telerik.Reporting.Processing
+
+''' <summary>The documents of receipts, payments, cash and purchases, as other modules print them: entities from rows in MariaDB, CargarDatos, the listing.</summary>
+Public Class Documentos22Tests
+
+    Private Shared Function Sql(Texto As String, ParamArray Valores() As Object) As Integer
+        Return CInt(Mapeo.Ejecutar(ClsVariablesSesion.Instancia.getConn, Texto, Valores))
+    End Function
+
+    Private Shared Function Cargar(Of T As New)(Tabla As String, Id As Integer) As T
+        Return Mapeo.PorId(Of T)(ClsVariablesSesion.Instancia.getConn, Tabla, Id)
+    End Function
+
+    Private Shared Function Listar(Rpt As Telerik.Reporting.Report) As String
+        Dim L = ReportProcessor.Listar(Rpt)
+        Return L
+    End Function
+
+    ''' <summary>The session on branch 1, whose entity and town are set.</summary>
+    Private Shared Sub Sesion()
+        Dim Pais = Sql("INSERT INTO pais (nombre) VALUES ('ARGENTINA')")
+        Dim Provincia = Sql("INSERT INTO provincia (nombre, pais_id) VALUES ('SALTA', @p0)", Pais)
+        Dim Localidad = Sql("INSERT INTO localidad (nombre, provincia_id) VALUES ('ORAN', @p0)", Provincia)
+        Dim Ent = Sql("INSERT INTO entidad (apellido, domicilio, localidad_id, cuil) VALUES ('CASA CENTRAL', 'BELGRANO 1', @p0, '30-70000000-1')", Localidad)
+        Sql("UPDATE sucursal SET entidad_id = @p0, localidad_id = @p1 WHERE id = 1", Ent, Localidad)
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+    End Sub
+
+    ''' <summary>A supplier (entity and proveedor) named Razon; returns its entity id.</summary>
+    Private Shared Function Proveedor(Razon As String) As Integer
+        Dim Ent = Sql("INSERT INTO entidad (apellido, nombre, cuil, domicilio) VALUES ('GOMEZ', 'LUIS', '20-11111111-2', 'MITRE 10')")
+        Sql("INSERT INTO proveedor (entidad_id, legajo, razon_social) VALUES (@p0, 'P-7', @p1)", Ent, Razon)
+        Return Ent
+    End Function
+
+    ''' <summary>
+    ''' Payment order 15 to a supplier: a line of 1500, a cash payment of 1000, a cheque payment of 300 (cheque 4455)
+    ''' and a withholding GANANCIAS R-1 of 200; one banknote of 100 given out by its operation.
+    ''' </summary>
+    Private Shared Function OrdenPago(Optional Total As Decimal = 1500) As orden_pago
+        Sesion()
+        Dim Ent = Proveedor("DISTRIBUIDORA SUR SA")
+        Dim Proceso = Sql("INSERT INTO proceso (usuario_id, sucursal_id, comprobante) VALUES (1, 1, 'OP 15')")
+        Dim Op = Sql("INSERT INTO orden_pago (nro_orden, proceso_id, entidad_id, sucursal_id, fechahora, total_orden, observaciones) VALUES (15, @p0, @p1, 1, '2024-05-10 10:00', @p2, 'PAGO PARCIAL')", Proceso, Ent, Total)
+        Sql("INSERT INTO orden_pago_linea (orden_pago_id, descripcion, importe) VALUES (@p0, 'FC A 0001-00000123', 1500)", Op)
+        Dim Efectivo = Sql("INSERT INTO forma_pago (nombre, tipo, aplicable) VALUES ('EFECTIVO', 'EFECTIVO', 'PROVEEDOR')")
+        Dim Cheques = Sql("INSERT INTO forma_pago (nombre, tipo, aplicable) VALUES ('CHEQUE PROPIO', 'CHEQUE', 'PROVEEDOR')")
+        Sql("INSERT INTO pago_prov (orden_pago_id, proceso_id, forma_pago_id, fecha, importe) VALUES (@p0, @p1, @p2, '2024-05-10', 1000)", Op, Proceso, Efectivo)
+        Dim PagoCheque = Sql("INSERT INTO pago_prov (orden_pago_id, proceso_id, forma_pago_id, fecha, importe) VALUES (@p0, @p1, @p2, '2024-05-10', 300)", Op, Proceso, Cheques)
+        Dim Cheque = Sql("INSERT INTO cheque (nro_cheque, banco, pertenece, importe, vencimiento) VALUES ('4455', 'BANCO NACION', 'TERCERO', 300, '2024-06-01')")
+        Sql("INSERT INTO cheque_movimiento (cheque_id, pago_prov_id) VALUES (@p0, @p1)", Cheque, PagoCheque)
+        Dim Ret = Sql("INSERT INTO retencion (nombre) VALUES ('GANANCIAS')")
+        Sql("INSERT INTO orden_pago_retencion (orden_pago_id, retencion_id, nro_retencion, importe_retenido) VALUES (@p0, @p1, 'R-1', 200)", Op, Ret)
+        Dim Moneda = Sql("INSERT INTO moneda (nombre, simbolo) VALUES ('PESOS', '$')")
+        Dim Billete = Sql("INSERT INTO billete (moneda_id, denominacion, nro_serie) VALUES (@p0, 100, 'B0099')", Moneda)
+        Sql("INSERT INTO billete_movimiento (billete_id, proceso_id, tipo) VALUES (@p0, @p1, 'EGRESO')", Billete, Proceso)
+        Return Cargar(Of orden_pago)("orden_pago", Op)
+    End Function
+
+    ' The payment order: number, supplier, the lines it pays, payments and withholdings, and the total in words.
+    <Fact>
+    Public Sub OrdenPagoProveedor()
+        Dim Rpt As New rptOrdenPagoProveedor(ClsVariablesSesion.Instancia)
+        Rpt.CargarDatos(OrdenPago())
+        Dim Listado = Listar(Rpt)
+        Assert.Contains("txtComprobante: Número: 00000015", Listado)
+        Assert.Contains("Proveedor: GOMEZ, LUIS (DISTRIBUIDORA SUR SA)", Listado)
+        Assert.Contains("FC A 0001-00000123", Listado)
+        Assert.Contains("RETENCION GANANCIAS R-1 | 200", Listado)
+        Assert.Contains("(mil quinientos)", Listado)
+    End Sub
+
+    ' The detailed order also shows what stays on the current account when the payments fall short of the order's total.
+    <Fact>
+    Public Sub OrdenPagoProveedorDetallado()
+        Dim Rpt As New rptOrdenPagoProveedorDetallado(ClsVariablesSesion.Instancia)
+        Rpt.CargarDatos(OrdenPago(2000))
+        Dim Listado = Listar(Rpt)
+        Assert.Contains("txtCtaCte: En Cta. Cte.  " & String.Format("{0:C2}", 500D), Listado)
+        Assert.Contains("EFECTIVO | 1000", Listado)
+        Assert.Contains("(mil quinientos)", Listado)
+    End Sub
+
+    ' The supplier payment embeds its subreports: lines, payments, the cheque, the banknote and the withholding.
+    <Fact>
+    Public Sub PagoProveedores()
+        Dim Rpt As New rptPagoProveedores
+        Rpt.ReportePagoProveedores(OrdenPago())
+        Dim Listado = Listar(Rpt)
+        Assert.Contains("txtRazonSocial: Proveedor: DISTRIBUIDORA SUR SA - Legajo: P-7", Listado)
+        Assert.Contains("[rptLstResumen]", Listado)
+        Assert.Contains("[rptLstPagos]", Listado)
+        Assert.Contains("4455 | BANCO NACION", Listado)
+        Assert.Contains("B0099", Listado)
+        Assert.Contains("R-1 | 200", Listado)
+        Assert.Contains("txtFecha: Fecha de Pago: " & CStr(#2024-05-10#), Listado)
+    End Sub
+
+    ' The banknotes handed over for a supplier payment: who got them and for which order.
+    <Fact>
+    Public Sub Billetes()
+        Dim Op = OrdenPago()
+        Dim Rpt As New rptBilletes(ClsVariablesSesion.Instancia)
+        Rpt.CargarDatos(Op.v_lst_Billete, PagoProv:=Op.lst_PagoProv.First)
+        Dim Listado = Listar(Rpt)
+        Assert.Contains("txtDetalle: Entregué a DISTRIBUIDORA SUR SA en concepto de la orden de pago Nro 15:", Listado)
+        Assert.Contains("B0099", Listado)
+    End Sub
+
+    ' The receipt of an expense paid by a payment order: the amount in words, the concept and the order's number.
+    <Fact>
+    Public Sub ReciboPago()
+        Dim Op = OrdenPago()
+        Dim Gasto = Sql("INSERT INTO gasto (sucursal_id, fecha, descripcion) VALUES (1, '2024-05-11', 'LIMPIEZA DE OFICINA')")
+        Sql("INSERT INTO gasto_linea (gasto_id, descripcion, cantidad, importe) VALUES (@p0, 'SERVICIO', 2, 250)", Gasto)
+        Sql("INSERT INTO orden_pago_linea (orden_pago_id, gasto_id, importe) VALUES (@p0, @p1, 500)", Op.id, Gasto)
+        Dim Rpt As New rptReciboPago(ClsVariablesSesion.Instancia)
+        Rpt.ReportePagoProveedores(Cargar(Of gasto)("gasto", Gasto))
+        Dim Listado = Listar(Rpt)
+        Assert.Contains("quinientos", Listado)
+        Assert.Contains(" en concepto de LIMPIEZA DE OFICINA", Listado)
+        Assert.Contains("txtNroPago: 00000015", Listado)
+        Assert.Contains("SERVICIO", Listado)
+    End Sub
+
+    ' The promissory note of an economic aid, with the receipt of the debts it cancels.
+    <Fact>
+    Public Sub PagareAsociado()
+        Sesion()
+        Dim Cli = Sql("INSERT INTO entidad (apellido, nombre, nro_documento, domicilio) VALUES ('SOSA', 'ANA', 30111222, 'ROCA 5')")
+        Sql("INSERT INTO cliente (entidad_id) VALUES (@p0)", Cli)
+        Dim Ayuda = Sql("INSERT INTO ayuda_economica (nro_ayuda_economica, cliente_id, entidad_id, sucursal_id, fecha, neto, tasa_interes) VALUES (77, @p0, @p0, 1, '2024-05-10', 1000, 10)", Cli)
+        Sql("INSERT INTO ayuda_cancela (ayuda_economica_id, importe) VALUES (@p0, 300)", Ayuda)
+        Dim Rpt As New rptPagareAsociado(ClsVariablesSesion.Instancia)
+        Rpt.CargarDatos(Cargar(Of ayuda_economica)("ayuda_economica", Ayuda))
+        Dim Listado = Listar(Rpt)
+        Assert.Contains("| 77 | 1100.00 |", Listado)
+        Assert.Contains("| 300.00 |", Listado)
+        Assert.Contains("SOSA", Listado)
+        Assert.Contains("PAGARÉ", Listado)
+    End Sub
+
+    ' The pre-printed currency operation prints the same operation twice on one page.
+    <Fact>
+    Public Sub PreimpresoOpMonZenriLin()
+        Sesion()
+        Dim Ent = Sql("INSERT INTO entidad (apellido, nombre, domicilio, cuil) VALUES ('DIAZ', 'EVA', 'SARMIENTO 9', '27-22222222-3')")
+        Dim Om = Sql("INSERT INTO operacion_moneda (nro_operacion, entidad_id, fecha, observacion) VALUES (3, @p0, '2024-05-12', 'COMPRA DE ORO')", Ent)
+        Dim Rpt As New rptPreimpresoOpMonZenriLin
+        Rpt.CargarDatos(Cargar(Of operacion_moneda)("operacion_moneda", Om))
+        Dim Listado = Listar(Rpt)
+        Assert.Equal(2, Listado.Split({vbLf}, StringSplitOptions.None).Count(Function(l) l.Contains("txtCuit: 27-22222222-3")))
+        Assert.Contains("COMPRA DE ORO", Listado)
+    End Sub
+
+    ' The credit totals: each account's instalment grouped, named by the aid type's accounts, and paid, overdue or to fall due.
+    <Fact>
+    Public Sub TotalesCreditos()
+        Sesion()
+        Sql("INSERT INTO ayuda_economica_tipo (nombre, cuenta_interes_id) VALUES ('PERSONAL', 992202)")
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Proceso = Sql("INSERT INTO proceso (usuario_id, sucursal_id) VALUES (1, 1)")
+        For Each L In {(992201, 1, 100D, 0D, #2024-04-10#), (992201, 1, 0D, 100D, #2024-04-10#), (992202, 1, 20D, 0D, #2024-04-10#), (992201, 2, 100D, 0D, #2024-06-10#)}
+            Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, cuota, debe, haber, vencimiento, comprobante) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, 'AE 77')", Proceso, L.Item1, L.Item2, L.Item3, L.Item4, L.Item5)
+        Next
+        Dim Lineas = Mapeo.Consultar(Of libro_diario)(ClsVariablesSesion.Instancia.getConn, "SELECT * FROM libro_diario WHERE proceso_id = @p0", Proceso)
+        Dim Rpt As New rptTotalesCreditos(ClsVariablesSesion.Instancia)
+        Rpt.CargarDatos(Lineas, #2024-05-01#)
+        Dim Listado = Listar(Rpt)
+        Assert.Contains("992201 | Capital | AE 77 | 1 |", Listado)
+        Assert.Contains("| Pagado", Listado)
+        Assert.Contains("992202 | Interés | AE 77 | 1 |", Listado)
+        Assert.Contains("| Vencido", Listado)
+        Assert.Contains("| A Vencer", Listado)
+    End Sub
+
+    ' The purchase invoice: supplier, number, its lines and the total.
+    <Fact>
+    Public Sub FacturaCompra()
+        Sesion()
+        Dim Ent = Proveedor("INSUMOS DEL PLATA SRL")
+        Dim Fc = Sql("INSERT INTO factura (entidad_id, sucursal_id, usuario_id, fecha, nro_factura, observacion) VALUES (@p0, 1, 1, '2024-05-13', '0003-00000456', 'ENTREGA EN DEPOSITO')", Ent)
+        Sql("INSERT INTO factura_linea (factura_id, descripcion, cantidad, precio) VALUES (@p0, 'TORNILLOS X 100', 3, 50)", Fc)
+        Dim Rpt As New rptFacturaCompra
+        Rpt.CargarDatos(Cargar(Of factura)("factura", Fc))
+        Dim Listado = Listar(Rpt)
+        Assert.Contains("txtProveedor: INSUMOS DEL PLATA SRL", Listado)
+        Assert.Contains("txtNroPresupuesto: 0003-00000456", Listado)
+        Assert.Contains("TORNILLOS X 100", Listado)
+        Assert.Contains("txtTotal: " & String.Format("{0:C2}", 150D), Listado)
+    End Sub
+
+End Class
