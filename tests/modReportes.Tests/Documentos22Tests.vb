@@ -192,4 +192,31 @@ Public Class Documentos22Tests
         Assert.Contains("txtTotal: " & String.Format("{0:C2}", 150D), Listado)
     End Sub
 
+    ' The supplier payment prints the payment order twice: values, withholdings, the banknote and the total.
+    <Fact>
+    Public Sub PagoProv()
+        Dim Rpt As New rptPagoProv(ClsVariablesSesion.Instancia)
+        Rpt.CargarDatos(OrdenPago())
+        Dim Listado = Listar(Rpt)
+        Assert.Contains("[rptOrdenPagoProvCopia]", Listado)
+        Assert.Equal(2, Listado.Split({vbLf}, StringSplitOptions.None).Count(Function(l) l.Contains("txtRazonSocial: Proveedor: DISTRIBUIDORA SUR SA - Legajo: P-7")))
+        Assert.Contains("PAGO | EFECTIVO | $ | 1000.0000 |", Listado)
+        Assert.Contains("RETENCION | GANANCIAS | $ | 200.0000 |", Listado)
+        Assert.Contains("B0099 | 100.00 |", Listado)
+        Assert.Contains("txtTotal: " & String.Format("{0:c}", 1500D), Listado)
+    End Sub
+
+    ' A cash income or expense: its kind as the title, who registered it, the note and the amount.
+    <Fact>
+    Public Sub RegistroIngresoEgreso()
+        Sesion()
+        Dim Rpt As New rptRegistroIngresoEgreso
+        Rpt.CargarDatos("APORTE DE SOCIO", 2500.456D, "ingreso")
+        Dim Listado = Listar(Rpt)
+        Assert.Contains("txtTitulo: INGRESO", Listado)
+        Assert.Contains("txtUsuarioRegistro: Registró el usuario: ", Listado)
+        Assert.Contains("APORTE DE SOCIO | 2500.456", Listado)
+        Assert.Contains("txtTotal: 2500.46", Listado)
+    End Sub
+
 End Class
