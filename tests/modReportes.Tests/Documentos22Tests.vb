@@ -59,6 +59,19 @@ Public Class Documentos22Tests
         Return Cargar(Of orden_pago)("orden_pago", Op)
     End Function
 
+    ''' <summary>Receipt 31 of client SOSA ANA (legajo C-9) on 2024-05-14: two lines (FC 1 of 600, FC 2 of 400) paid 1000 in cash.</summary>
+    Private Shared Function Recibo() As recibo
+        Sesion()
+        Dim Cli = Sql("INSERT INTO entidad (apellido, nombre, domicilio) VALUES ('SOSA', 'ANA', 'ROCA 5')")
+        Sql("INSERT INTO cliente (entidad_id, legajo) VALUES (@p0, 'C-9')", Cli)
+        Dim Proceso = Sql("INSERT INTO proceso (usuario_id, sucursal_id, fechahora) VALUES (1, 1, '2024-05-14 09:30')")
+        Dim Rc = Sql("INSERT INTO recibo (nro_recibo, tipo, proceso_id, cliente_id, sucursal_id, usuario_id, fechahora, observaciones) VALUES (31, 'X', @p0, @p1, 1, 1, '2024-05-14', 'CUOTA MAYO')", Proceso, Cli)
+        Sql("INSERT INTO recibo_linea (recibo_id, comprobante, importe) VALUES (@p0, 'FC 1', 600), (@p0, 'FC 2', 400)", Rc)
+        Dim Efectivo = Sql("INSERT INTO forma_pago (nombre, tipo, aplicable) VALUES ('EFECTIVO', 'EFECTIVO', 'CLIENTE')")
+        Sql("INSERT INTO pago (proceso_id, recibo_id, forma_pago_id, importe) VALUES (@p0, @p1, @p2, 1000)", Proceso, Rc, Efectivo)
+        Return Cargar(Of recibo)("recibo", Rc)
+    End Function
+
     ' The payment order: number, supplier, the lines it pays, payments and withholdings, and the total in words.
     <Fact>
     Public Sub OrdenPagoProveedor()
@@ -217,6 +230,19 @@ Public Class Documentos22Tests
         Assert.Contains("txtUsuarioRegistro: Registró el usuario: ", Listado)
         Assert.Contains("APORTE DE SOCIO | 2500.456", Listado)
         Assert.Contains("txtTotal: 2500.46", Listado)
+    End Sub
+
+    ' The ticket receipt: the client, the lines it pays, one total a payment and the amount in words.
+    <Fact>
+    Public Sub ReciboTicket()
+        Dim Rpt As New rptReciboTicket
+        Rpt.CargarDatos(Recibo())
+        Dim Listado = Listar(Rpt)
+        Assert.Contains("txtNombreCliente: Sr/a: SOSA ANA", Listado)
+        Assert.Contains("txtHora: HORA: 09:30", Listado)
+        Assert.Contains("FC 2", Listado)
+        Assert.Contains("| TOTAL EFECTIVO | 1000", Listado)
+        Assert.Contains("SON: MIL", Listado)
     End Sub
 
 End Class
