@@ -1237,11 +1237,18 @@ CREATE TABLE IF NOT EXISTS remito_linea (
 );
 CREATE TABLE IF NOT EXISTS orden_entrega (
   id INT AUTO_INCREMENT PRIMARY KEY, nro_orden VARCHAR(30) NOT NULL DEFAULT '', fechahora DATETIME NOT NULL, fecha_entrega DATETIME NULL, entidad_id INT NOT NULL DEFAULT 0,
-  cliente_sucursal_id INT NOT NULL DEFAULT 0, sucursal_id INT NOT NULL DEFAULT 0, presupuesto_id INT NOT NULL DEFAULT 0, factura_id INT NOT NULL DEFAULT 0, adicional TEXT NULL
+  cliente_sucursal_id INT NOT NULL DEFAULT 0, sucursal_id INT NOT NULL DEFAULT 0, presupuesto_id INT NOT NULL DEFAULT 0, usuario_id INT NOT NULL DEFAULT 0,
+  observacion TEXT NULL, horario VARCHAR(100) NOT NULL DEFAULT '', nro_factura VARCHAR(30) NOT NULL DEFAULT '', adicional TEXT NULL
 );
 CREATE TABLE IF NOT EXISTS orden_entrega_linea (
   id INT AUTO_INCREMENT PRIMARY KEY, orden_entrega_id INT NOT NULL DEFAULT 0, factura_linea_id INT NOT NULL DEFAULT 0, producto_id INT NOT NULL DEFAULT 0,
-  cantidad DECIMAL(14,3) NOT NULL DEFAULT 0, cantidad_pickear DECIMAL(14,3) NOT NULL DEFAULT 0, descripcion_extra VARCHAR(200) NOT NULL DEFAULT '', KEY (orden_entrega_id)
+  deposito_id INT NOT NULL DEFAULT 0, cantidad DECIMAL(14,3) NOT NULL DEFAULT 0, cantidad_pickear DECIMAL(14,3) NOT NULL DEFAULT 0,
+  descripcion_extra VARCHAR(200) NOT NULL DEFAULT '', tipo_entrega VARCHAR(30) NOT NULL DEFAULT '', fecha_entrega DATETIME NULL, KEY (orden_entrega_id)
+);
+CREATE TABLE IF NOT EXISTS orden_pickeo (id INT AUTO_INCREMENT PRIMARY KEY, nro_orden VARCHAR(30) NOT NULL DEFAULT '', fechahora DATETIME NOT NULL);
+CREATE TABLE IF NOT EXISTS orden_pickeo_entrega (id INT AUTO_INCREMENT PRIMARY KEY, orden_pickeo_id INT NOT NULL DEFAULT 0, orden_entrega_id INT NOT NULL DEFAULT 0, KEY (orden_pickeo_id));
+CREATE TABLE IF NOT EXISTS orden_pickeo_linea (
+  id INT AUTO_INCREMENT PRIMARY KEY, orden_pickeo_id INT NOT NULL DEFAULT 0, producto_id INT NOT NULL DEFAULT 0, cantidad_pickear DECIMAL(14,3) NOT NULL DEFAULT 0, KEY (orden_pickeo_id)
 );
 CREATE TABLE IF NOT EXISTS orden_entrega_retiro_linea (id INT AUTO_INCREMENT PRIMARY KEY, orden_entrega_linea_id INT NOT NULL DEFAULT 0, cantidad DECIMAL(14,3) NOT NULL DEFAULT 0);
 CREATE TABLE IF NOT EXISTS ordencompra (
@@ -1253,14 +1260,10 @@ CREATE TABLE IF NOT EXISTS ordencompra (
 CREATE TABLE IF NOT EXISTS ordencompra_linea (
   id INT AUTO_INCREMENT PRIMARY KEY, ordencompra_id INT NOT NULL DEFAULT 0, entidad_id INT NOT NULL DEFAULT 0, impuesto_id INT NOT NULL DEFAULT 0, sucursal_id INT NOT NULL DEFAULT 0,
   producto_id INT NOT NULL DEFAULT 0, gasto_tipo_id INT NOT NULL DEFAULT 0, servicio_id INT NOT NULL DEFAULT 0, descripcion VARCHAR(200) NOT NULL DEFAULT '',
-  cantidad DECIMAL(14,3) NOT NULL DEFAULT 0, precio DECIMAL(14,4) NOT NULL DEFAULT 0, vencimiento DATETIME NULL, KEY (ordencompra_id)
+  cantidad DECIMAL(14,3) NOT NULL DEFAULT 0, importe DECIMAL(14,4) NOT NULL DEFAULT 0, vencimiento DATETIME NULL, KEY (ordencompra_id)
 );
 CREATE TABLE IF NOT EXISTS ordencompra_linea_comprobante_linea (
   id INT AUTO_INCREMENT PRIMARY KEY, ordencompra_linea_id INT NOT NULL DEFAULT 0, remito_linea_id INT NOT NULL DEFAULT 0, factura_linea_id INT NOT NULL DEFAULT 0
-);
-CREATE TABLE IF NOT EXISTS transferencia_linea (
-  id INT AUTO_INCREMENT PRIMARY KEY, transferencia_id INT NOT NULL DEFAULT 0, cuenta_id INT NOT NULL DEFAULT 0, cheque_id INT NOT NULL DEFAULT 0, pago_tarjeta_id INT NOT NULL DEFAULT 0,
-  pago_vale_id INT NOT NULL DEFAULT 0, pago_cuenta_id INT NOT NULL DEFAULT 0, importe DECIMAL(14,2) NOT NULL DEFAULT 0, KEY (transferencia_id)
 );
 CREATE TABLE IF NOT EXISTS pago_cuenta (id INT AUTO_INCREMENT PRIMARY KEY, banco_sucursal_cuenta_id INT NOT NULL DEFAULT 0, importe DECIMAL(14,2) NOT NULL DEFAULT 0);
 
