@@ -180,4 +180,28 @@ Public Class PublicasTests
         Assert.False(AplicarTituloNota(New factura With {.tipo_factura = "VENTA"}, New Telerik.Reporting.TextBox))
     End Sub
 
+    ' The book of FrmReportes.15's ReporteTrabajosMecanicos: the branch's jobs under a guarantee in the period, one row
+    ' a job with its mechanic, and the pie counting them and those of the sales guarantee.
+    <Fact>
+    Public Sub ReportBookTrabajosGarantiaPorMecanico()
+        Preparar()
+        Sql("DELETE ot FROM orden_trabajo ot JOIN orden o ON o.id = ot.orden_id WHERE o.fecha_hora < '2016-12-31'")
+        Sql("DELETE FROM orden WHERE fecha_hora < '2016-12-31'")
+        Dim Promo = Sql("INSERT INTO promocion_linea (descripcion) VALUES ('GARANTIA VENTA')")
+        Sql("DELETE FROM parametro WHERE nombre IN ('IDENTIFICADOR_GARANTIA_VENTA', 'IDENTIFICADOR_GARANTIA_TALLER')")
+        Sql("INSERT INTO parametro (nombre, valor) VALUES ('IDENTIFICADOR_GARANTIA_VENTA', @p0)", Promo)
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Precio = Sql("INSERT INTO trabajo_precio (precio) VALUES (500)")
+        Dim Orden = Sql("INSERT INTO orden (nro_orden, fecha_hora, sucursal_id, usuario_id) VALUES ('OT-26', '2016-04-03 10:00', 1, 1)")
+        Dim Otra = Sql("INSERT INTO orden (nro_orden, fecha_hora, sucursal_id, usuario_id) VALUES ('OT-27', '2016-05-03 10:00', 1, 1)")
+        Sql("INSERT INTO orden_trabajo (orden_id, trabajo_precio_id, promocion_linea_cliente_id, trabajo) VALUES (@p0, @p1, @p2, 'CAMBIO DE ACEITE'), (@p0, @p1, 0, 'LAVADO'), (@p3, @p1, @p2, 'FRENOS')", Orden, Precio, Promo, Otra)
+        Dim Fc = Sql("INSERT INTO factura (entidad_id, usuario_id, sucursal_id, fecha, tipo_factura) VALUES (@p0, 1, 1, '2016-04-04', 'VENTA')", Cliente)
+        Sql("INSERT INTO factura_linea (factura_id, orden_id, trabajo_precio_id, cantidad, precio) VALUES (@p0, @p1, @p2, 1, 120)", Fc, Orden, Precio)
+        Dim Listado = ReportProcessor.Listar(New ClsReportBook().getRptTrabajosGarantiaMecanicos(#2016-04-01#, #2016-04-30#))
+        Assert.Contains("admin | OT-26 | 04/03/2016 10:00:00 | CAMBIO DE ACEITE | GARANTIA VENTA | 500.0000 | 120", Listado)
+        Assert.DoesNotContain("LAVADO", Listado)
+        Assert.DoesNotContain("FRENOS", Listado)
+        Assert.Contains("Trabajos realizados: Trabajos=1 | GarantiaVenta=1 | GarantiaTaller=0", Listado)
+    End Sub
+
 End Class
