@@ -204,4 +204,64 @@ Public Class PublicasTests
         Assert.Contains("Trabajos realizados: Trabajos=1 | GarantiaVenta=1 | GarantiaTaller=0", Listado)
     End Sub
 
+    ' rptSalutacion's anniversaries: a wedding on 29 February greets on the 28th of a common year, with the client's
+    ' phone, its relation with both ends loaded, and its salesperson.
+    <Fact>
+    Public Sub SalutacionesAniversarioConTelefonoRelacionYVendedor()
+        Preparar()
+        Sql("UPDATE cliente SET fecha_casamiento = '2008-02-29' WHERE entidad_id = @p0", Cliente)
+        Sql("DELETE FROM telefono WHERE entidad_id = @p0", Cliente)
+        Sql("DELETE FROM relacion WHERE entidad_id_Origen = @p0", Cliente)
+        Sql("DELETE FROM cliente_usuario_sucursal WHERE cliente_id = @p0", Cliente)
+        Sql("INSERT INTO telefono (entidad_id, numero) VALUES (@p0, '555-0126')", Cliente)
+        Sql("INSERT INTO relacion (entidad_id_Origen, entidad_id_Destino, relacion) VALUES (@p0, 992600, 'CONYUGE')", Cliente)
+        Sql("INSERT INTO cliente_usuario_sucursal (cliente_id, usuario_id, sucursal_id) VALUES (@p0, 1, 1)", Cliente)
+        Dim Cls As New ClsRptSalutaciones
+        Cls.FillAniversario(#2023-02-01#, #2023-03-01#, Nothing, Nothing, False)
+        Dim Linea = Cls.Salutacion.lst_SalutacionLinea.Single(Function(l) l.Cliente.entidad_id = Cliente)
+        Assert.Equal(#2023-02-28#, Linea.fecha_salutacion)
+        Assert.Equal("555-0126", Linea.Cliente.lst_Telefono.Single.numero)
+        Assert.Equal("SUCURSAL", Linea.Cliente.lst_Relacion.Single.Entidad_destino.apellido)
+        Assert.Equal(1, Cls.lstClienteUsuarioSucursal.Single(Function(c) c.cliente_id = Cliente).usuario_id)
+    End Sub
+
+    ' The stock error reports count a responsible user's differences per day, one column per kind of error; a day
+    ' whose differences were all notified shows the latest notice.
+    <Fact>
+    Public Sub ControlInventarioYStockCuentanErroresPorDia()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Const Responsable As Integer = 992602
+        Sql("DELETE FROM inventario_diferencia WHERE usuario_diferencia_id = @p0", Responsable)
+        Sql("DELETE FROM control_deposito_diferencia WHERE usuario_diferencia_id = @p0", Responsable)
+        Dim Falta = Sql("INSERT INTO error_stock (descripcion, tipo) VALUES ('Falta (u.)', 'FALTANTE')")
+        Sql("INSERT INTO inventario_diferencia (fechahora, tipo, error_stock_id, usuario_diferencia_id) VALUES ('2016-06-01 09:00', 'INVENTARIO', @p0, @p1), ('2016-06-01 18:00', 'SERVICIO', @p0, @p1), ('2016-06-01 19:00', 'OTRO', @p0, @p1)", Falta, Responsable)
+        Sql("INSERT INTO inventario_diferencia (fechahora, tipo, error_stock_id, usuario_diferencia_id, notificacion_diferencia) VALUES ('2016-06-02 09:00', 'INVENTARIO', @p0, @p1, '2016-06-05')", Falta, Responsable)
+        Dim Columna = "v_total_" & Falta & "Faltau"
+        Dim Inventario = New ClsControlInventario().ControlInventarioSource(#2016-06-01#, #2016-06-30#, Responsable)
+        Assert.Equal({"2", "1"}, Inventario.Rows.Cast(Of DataRow).Select(Function(r) CStr(r(Columna))))
+        Assert.Equal({"", #2016-06-05#.ToShortDateString}, Inventario.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("vNotificacionDiferencia"))))
+        Dim Control = Sql("INSERT INTO control_deposito (fecha) VALUES ('2016-06-01')")
+        Sql("INSERT INTO control_deposito_diferencia (control_deposito_id, error_stock_id, usuario_diferencia_id, fecha_correccion) VALUES (@p0, @p1, @p2, '2016-06-03 10:00'), (@p0, @p1, @p2, '2016-06-03 11:00')", Control, Falta, Responsable)
+        Dim Stock = New ClsControlStock().ControlStockSource(#2016-06-01#, #2016-06-30#, 0, Responsable)
+        Assert.Equal(2D, Stock.Rows.Cast(Of DataRow).Single()(Columna))
+    End Sub
+
+    ' A card settlement: its coupons, the withholdings on them and its extra expenses give the net, with a column
+    ' per withholding and per expense.
+    <Fact>
+    Public Sub LiquidacionesNetoConColumnaPorRetencionYGasto()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Dim Tarjeta = Sql("INSERT INTO tarjeta (nombre) VALUES ('VISA PUB26')")
+        Dim Liq = Sql("INSERT INTO tarjeta_liquidacion (tarjeta_id, nro_liquidacion, fecha, fechapago) VALUES (@p0, 'L-26', '2016-07-04', '2016-07-10')", Tarjeta)
+        Dim Cupon = Sql("INSERT INTO pago_tarjeta (pago_id, importe) VALUES (0, 1000)")
+        Sql("INSERT INTO tarjeta_liquidacion_linea (tarjeta_liquidacion_id, pago_tarjeta_id, importe) VALUES (@p0, @p1, 1000)", Liq, Cupon)
+        Dim Ret = Sql("INSERT INTO tarjeta_percepcion (descripcion) VALUES ('Ret. IVA 3%')")
+        Sql("INSERT INTO tarjeta_liquidacion_gasto (pago_tarjeta_id, tarjeta_percepcion_id, importe) VALUES (@p0, @p1, 30)", Cupon, Ret)
+        Dim Gasto = Sql("INSERT INTO gasto_tipo (descripcion) VALUES ('COMISION BANCO')")
+        Sql("INSERT INTO tarjeta_liquidacion_gasto_extra (tarjeta_liquidacion_id, gasto_tipo_id, importe) VALUES (@p0, @p1, 20)", Liq, Gasto)
+        Dim Fila = New ClsLiquidaciones().LiquidcionesSource(#2016-07-01#, #2016-07-31#, Mapeo.PorId(Of tarjeta)(ClsVariablesSesion.Instancia.getConn, "tarjeta", Tarjeta)).Rows.Cast(Of DataRow).Single
+        Assert.Equal("VISA PUB26", Fila("v_Tarjeta"))
+        Assert.Equal({1000D, 30D, 20D, 950D, 30D, 20D}, {"v_Total", "v_TotalDesc", "v_TotalGastos", "v_TotalNeto", "v_totalP_RetIVA3", "v_totalG_COMISIONBANCO"}.Select(Function(c) CDec(Fila(c))))
+    End Sub
+
 End Class
