@@ -264,4 +264,37 @@ Public Class PublicasTests
         Assert.Equal({1000D, 30D, 20D, 950D, 30D, 20D}, {"v_Total", "v_TotalDesc", "v_TotalGastos", "v_TotalNeto", "v_totalP_RetIVA3", "v_totalG_COMISIONBANCO"}.Select(Function(c) CDec(Fila(c))))
     End Sub
 
+    ' ClsCrearPreImpreso sends raw text to a Windows printer through winspool, a device not on this machine: an invoice
+    ' and a delivery note each reach that call with their first row, the number right-aligned to column 80, for the
+    ' default printer when no installed one has the configured name.
+    <Fact>
+    Public Sub CrearPreImpresoLlegaAlSpoolerConElNumero()
+        Preparar()
+        Dim Conn = ClsVariablesSesion.Instancia.getConn
+        Dim Fc = Sql("INSERT INTO factura (entidad_id, usuario_id, sucursal_id, fecha, tipo_factura, tipo, conciliado, nro_factura) VALUES (@p0, 1, 1, '2016-08-01', 'VENTA', 'A', 1, '0003-00000125')", Cliente)
+        Sql("INSERT INTO factura_linea (factura_id, descripcion, cantidad, precio, iva) VALUES (@p0, 'MESA', 1, 121, 21)", Fc)
+        Dim Rm = Sql("INSERT INTO remito (num_remito, fechahora, entidad_destino_id) VALUES ('0004-00000077', '2016-08-01', @p0)", Cliente)
+        Sql("INSERT INTO remito_linea (remito_id, cantidad, descripcion) VALUES (@p0, 2, 'SILLA')", Rm)
+        Dim Cadena = GetType(ClsCrearPreImpreso).GetField("cadena", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Dim Impresion As New ClsCrearPreImpreso(ClsVariablesSesion.Instancia)
+        Assert.Contains("winspool", Assert.Throws(Of DllNotFoundException)(Sub() Impresion.ImprimirFactura(Mapeo.PorId(Of factura)(Conn, "factura", Fc))).Message)
+        Assert.Equal(Space(67) & "0003-00000125" & vbNewLine, Cadena.GetValue(Impresion))
+        Assert.Equal(New Drawing.Printing.PrinterSettings().PrinterName, Impresion.impresora)
+        Assert.Throws(Of DllNotFoundException)(Sub() Impresion.ImprimirRemito(Mapeo.PorId(Of remito)(Conn, "remito", Rm)))
+        Assert.Equal(Space(67) & "0004-00000077" & vbNewLine, Cadena.GetValue(Impresion))
+    End Sub
+
+    ' The delivery orders of invoices, each tagged with the invoice its line points to.
+    <Fact>
+    Public Sub OrdenEntregaPorFacturas()
+        Preparar()
+        Dim Fc = Sql("INSERT INTO factura (entidad_id, usuario_id, sucursal_id, fecha, tipo_factura) VALUES (@p0, 1, 1, '2016-08-02', 'VENTA')", Cliente)
+        Dim Fl = Sql("INSERT INTO factura_linea (factura_id, descripcion, cantidad, precio) VALUES (@p0, 'MESA', 1, 100)", Fc)
+        Dim Oe = Sql("INSERT INTO orden_entrega (nro_orden, fechahora, entidad_id, horario) VALUES ('OE-26', '2016-08-02', @p0, '9 a 13')", Cliente)
+        Sql("INSERT INTO orden_entrega_linea (orden_entrega_id, factura_linea_id, cantidad) VALUES (@p0, @p1, 1)", Oe, Fl)
+        Dim Orden = oOrden_entrega.FillListByFacturaIds(New List(Of Integer) From {Fc}, ClsVariablesSesion.Instancia.getConn).Single
+        Assert.Equal({"OE-26", "9 a 13", CStr(Fc)}, {Orden.nro_orden, Orden.horario, CStr(Orden.factura_id)})
+        Assert.Empty(oOrden_entrega.FillListByFacturaIds(New List(Of Integer), ClsVariablesSesion.Instancia.getConn))
+    End Sub
+
 End Class
