@@ -38,7 +38,8 @@ CREATE TABLE caracteristica (
   id INT AUTO_INCREMENT PRIMARY KEY,
   tipo VARCHAR(100) NOT NULL DEFAULT '',
   descripcion VARCHAR(200) NOT NULL DEFAULT '',
-  baja TINYINT(1) NOT NULL DEFAULT 0
+  baja TINYINT(1) NOT NULL DEFAULT 0,
+  adicional TEXT NULL
 );
 CREATE TABLE entidad_caracteristica (
   id INT AUTO_INCREMENT PRIMARY KEY,
@@ -358,7 +359,27 @@ CREATE TABLE pto_vta (
   descripcion VARCHAR(100) NOT NULL DEFAULT '',
   factura_electronica_tipo_id INT NOT NULL DEFAULT 0,
   producto_comision_id INT NOT NULL DEFAULT 0,
-  conciliado TINYINT(1) NOT NULL DEFAULT 0
+  conciliado TINYINT(1) NOT NULL DEFAULT 0,
+  adicional TEXT NULL
+);
+
+CREATE TABLE factura_electronica (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  factura_id INT NOT NULL,
+  fe_CodigoTipoComprobante INT NOT NULL DEFAULT 0,
+  fe_NumeroPuntoVenta INT NOT NULL DEFAULT 0,
+  fe_NumeroComprobante BIGINT NOT NULL DEFAULT 0,
+  DocTipoCodigo INT NOT NULL DEFAULT 0,
+  fe_NumeroDocumento VARCHAR(20) NOT NULL DEFAULT '',
+  fe_FechaCbte DATE NULL,
+  fe_FechaServicioDesde DATE NULL,
+  fe_FechaServicioHasta DATE NULL,
+  fe_FchVtoPago DATE NULL,
+  fe_Mon VARCHAR(3) NOT NULL DEFAULT 'PES',
+  fe_MonCtz DECIMAL(18,6) NOT NULL DEFAULT 1,
+  fe_CAE VARCHAR(20) NOT NULL DEFAULT '',
+  fe_CAEVto DATE NULL,
+  KEY (factura_id)
 );
 
 CREATE TABLE lista_precio (
@@ -486,6 +507,7 @@ CREATE TABLE prefactura_linea (
   precio DECIMAL(18,4) NOT NULL DEFAULT 0,
   bonificacion DECIMAL(18,4) NOT NULL DEFAULT 0,
   iva DECIMAL(8,2) NOT NULL DEFAULT 0,
+  promocion_linea_id INT NOT NULL DEFAULT 0,
   KEY (prefactura_id)
 );
 
@@ -1244,11 +1266,18 @@ CREATE TABLE IF NOT EXISTS remito_linea (
 );
 CREATE TABLE IF NOT EXISTS orden_entrega (
   id INT AUTO_INCREMENT PRIMARY KEY, nro_orden VARCHAR(30) NOT NULL DEFAULT '', fechahora DATETIME NOT NULL, fecha_entrega DATETIME NULL, entidad_id INT NOT NULL DEFAULT 0,
-  cliente_sucursal_id INT NOT NULL DEFAULT 0, sucursal_id INT NOT NULL DEFAULT 0, presupuesto_id INT NOT NULL DEFAULT 0, factura_id INT NOT NULL DEFAULT 0, adicional TEXT NULL
+  cliente_sucursal_id INT NOT NULL DEFAULT 0, sucursal_id INT NOT NULL DEFAULT 0, presupuesto_id INT NOT NULL DEFAULT 0, usuario_id INT NOT NULL DEFAULT 0,
+  observacion TEXT NULL, horario VARCHAR(100) NOT NULL DEFAULT '', nro_factura VARCHAR(30) NOT NULL DEFAULT '', adicional TEXT NULL
 );
 CREATE TABLE IF NOT EXISTS orden_entrega_linea (
   id INT AUTO_INCREMENT PRIMARY KEY, orden_entrega_id INT NOT NULL DEFAULT 0, factura_linea_id INT NOT NULL DEFAULT 0, producto_id INT NOT NULL DEFAULT 0,
-  cantidad DECIMAL(14,3) NOT NULL DEFAULT 0, cantidad_pickear DECIMAL(14,3) NOT NULL DEFAULT 0, descripcion_extra VARCHAR(200) NOT NULL DEFAULT '', KEY (orden_entrega_id)
+  deposito_id INT NOT NULL DEFAULT 0, cantidad DECIMAL(14,3) NOT NULL DEFAULT 0, cantidad_pickear DECIMAL(14,3) NOT NULL DEFAULT 0,
+  descripcion_extra VARCHAR(200) NOT NULL DEFAULT '', tipo_entrega VARCHAR(30) NOT NULL DEFAULT '', fecha_entrega DATETIME NULL, KEY (orden_entrega_id)
+);
+CREATE TABLE IF NOT EXISTS orden_pickeo (id INT AUTO_INCREMENT PRIMARY KEY, nro_orden VARCHAR(30) NOT NULL DEFAULT '', fechahora DATETIME NOT NULL);
+CREATE TABLE IF NOT EXISTS orden_pickeo_entrega (id INT AUTO_INCREMENT PRIMARY KEY, orden_pickeo_id INT NOT NULL DEFAULT 0, orden_entrega_id INT NOT NULL DEFAULT 0, KEY (orden_pickeo_id));
+CREATE TABLE IF NOT EXISTS orden_pickeo_linea (
+  id INT AUTO_INCREMENT PRIMARY KEY, orden_pickeo_id INT NOT NULL DEFAULT 0, producto_id INT NOT NULL DEFAULT 0, cantidad_pickear DECIMAL(14,3) NOT NULL DEFAULT 0, KEY (orden_pickeo_id)
 );
 CREATE TABLE IF NOT EXISTS orden_entrega_retiro_linea (id INT AUTO_INCREMENT PRIMARY KEY, orden_entrega_linea_id INT NOT NULL DEFAULT 0, cantidad DECIMAL(14,3) NOT NULL DEFAULT 0);
 CREATE TABLE IF NOT EXISTS ordencompra (
@@ -1260,14 +1289,10 @@ CREATE TABLE IF NOT EXISTS ordencompra (
 CREATE TABLE IF NOT EXISTS ordencompra_linea (
   id INT AUTO_INCREMENT PRIMARY KEY, ordencompra_id INT NOT NULL DEFAULT 0, entidad_id INT NOT NULL DEFAULT 0, impuesto_id INT NOT NULL DEFAULT 0, sucursal_id INT NOT NULL DEFAULT 0,
   producto_id INT NOT NULL DEFAULT 0, gasto_tipo_id INT NOT NULL DEFAULT 0, servicio_id INT NOT NULL DEFAULT 0, descripcion VARCHAR(200) NOT NULL DEFAULT '',
-  cantidad DECIMAL(14,3) NOT NULL DEFAULT 0, precio DECIMAL(14,4) NOT NULL DEFAULT 0, vencimiento DATETIME NULL, KEY (ordencompra_id)
+  cantidad DECIMAL(14,3) NOT NULL DEFAULT 0, importe DECIMAL(14,4) NOT NULL DEFAULT 0, vencimiento DATETIME NULL, KEY (ordencompra_id)
 );
 CREATE TABLE IF NOT EXISTS ordencompra_linea_comprobante_linea (
   id INT AUTO_INCREMENT PRIMARY KEY, ordencompra_linea_id INT NOT NULL DEFAULT 0, remito_linea_id INT NOT NULL DEFAULT 0, factura_linea_id INT NOT NULL DEFAULT 0
-);
-CREATE TABLE IF NOT EXISTS transferencia_linea (
-  id INT AUTO_INCREMENT PRIMARY KEY, transferencia_id INT NOT NULL DEFAULT 0, cuenta_id INT NOT NULL DEFAULT 0, cheque_id INT NOT NULL DEFAULT 0, pago_tarjeta_id INT NOT NULL DEFAULT 0,
-  pago_vale_id INT NOT NULL DEFAULT 0, pago_cuenta_id INT NOT NULL DEFAULT 0, importe DECIMAL(14,2) NOT NULL DEFAULT 0, KEY (transferencia_id)
 );
 CREATE TABLE IF NOT EXISTS pago_cuenta (id INT AUTO_INCREMENT PRIMARY KEY, banco_sucursal_cuenta_id INT NOT NULL DEFAULT 0, importe DECIMAL(14,2) NOT NULL DEFAULT 0);
 
@@ -1289,7 +1314,23 @@ CREATE TABLE pedido_linea (
   cantidad DECIMAL(18,4) NOT NULL DEFAULT 0,
   precio DECIMAL(18,4) NOT NULL DEFAULT 0,
   bonificacion DECIMAL(18,4) NOT NULL DEFAULT 0,
+  producto_id INT NOT NULL DEFAULT 0,
+  descripcion VARCHAR(255) NOT NULL DEFAULT '',
   KEY (pedido_id), KEY (factura_linea_id)
+);
+
+CREATE TABLE contrato (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  numero VARCHAR(30) NOT NULL DEFAULT '',
+  entidad_id INT NOT NULL DEFAULT 0,
+  fecha_inicio DATE NULL
+);
+
+CREATE TABLE contrato_entidad (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  contrato_id INT NOT NULL,
+  entidad_id INT NOT NULL,
+  KEY (contrato_id)
 );
 
 CREATE TABLE hoja_ruta (

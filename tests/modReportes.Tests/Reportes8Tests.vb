@@ -57,29 +57,9 @@ Public Class Reportes8Tests
         Return Frm.Controls.Find(Nombre, True).FirstOrDefault
     End Function
 
-    ''' <summary>
-    ''' Clicks a button of the form; the forms it opens meanwhile are handed to Atender (a dialog it
-    ''' answers); the message boxes are read and closed. Returns the messages.
-    ''' </summary>
+    ''' <summary>Clicks a button of the form; returns the messages it showed (Dialogos.Mensajes).</summary>
     Private Shared Function Pulsar(ByVal Frm As Form, Optional ByVal Boton As String = "btnAceptar", Optional ByVal Atender As Func(Of Form, Boolean) = Nothing) As List(Of String)
-        Dim Mensajes As New List(Of String)
-        Dim T As New Timer With {.Interval = 200}
-        AddHandler T.Tick, Sub()
-                               For Each F In Application.OpenForms.Cast(Of Form).Where(Function(x) x IsNot Frm).ToList
-                                   If Atender IsNot Nothing AndAlso Atender(F) Then Continue For
-                                   Dim Campo = F.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                   If Campo Is Nothing Then Continue For
-                                   Mensajes.Add(CStr(Campo.GetValue(F)))
-                                   F.Close()
-                               Next
-                           End Sub
-        T.Start()
-        Try
-            CType(Control(Frm, Boton), Button).PerformClick()
-        Finally
-            T.Dispose()
-        End Try
-        Return Mensajes
+        Return Mensajes(Sub() CType(Control(Frm, Boton), Button).PerformClick(), Atender)
     End Function
 
     Private Shared Function Reporte(ByVal Frm As Form) As Telerik.Reporting.Report
@@ -110,7 +90,7 @@ Public Class Reportes8Tests
             Dim Fila = CType(Reporte(Frm).DataSource, IList).Cast(Of Object).Single
             Assert.Equal(50D, CDec(Fila.SaldoAnte))
             Assert.Equal(150D, CDec(Fila.saldo))
-            Assert.Equal("PEREZ ANA", Fila.vEntidadAyN)
+            Assert.Equal("PEREZ, ANA", Fila.vEntidadAyN)
             Assert.Equal(If(Nombre = "LibroMayor", "", "Op:9800 ") & " VENTA CONTADO", Fila.v_observacion)
             Frm.Close()
         Next
@@ -160,11 +140,12 @@ Public Class Reportes8Tests
         Datos()
         Sql("INSERT INTO impuesto (id, nombre, tipo, valor, cuenta_id) VALUES (9810, 'IVA', 'CREDITO', 21, 9810)")
         Sql("INSERT INTO proceso (id, fechahora, fecha_operacion) VALUES (9810, '2024-03-12', '2024-03-12')")
-        Linea(9810, 9810, 9810, 0, 42, "2024-03-12", 1, "FC A 0001-00000007")
+        Linea(9810, 9810, 9810, 0, 42, "2024-03-12")
+        Sql("INSERT INTO factura (id, proceso_id, entidad_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura) VALUES (9810, 9810, 9800, 1, '2024-03-12', 'COMPRA', 'A', '0001-00000007')")
         Dim Frm = Abrir("LibroIvaCompra")
         Pulsar(Frm)
         Dim Fila = Filas(Frm).Cast(Of Object).Single
-        Assert.Equal({"FC A 0001-00000007", "PEREZ ANA", "42"}, {Fila.Comprobante, Fila.Proveedor, CDec(Fila.Iva).ToString("0")})
+        Assert.Equal({"FCC A 0001-00000007", "PEREZ, ANA", "42"}, {Fila.Comprobante, Fila.Proveedor, CDec(Fila.Iva).ToString("0")})
         Frm.Close()
         Frm = Abrir("LibroIvaCompraNetos")
         Pulsar(Frm)
@@ -182,7 +163,7 @@ Public Class Reportes8Tests
         Sql("INSERT INTO recibo_linea (id, recibo_id, factura_id, importe) VALUES (9820, 9820, 9820, 60)")
         Dim Frm = Abrir("InformeContadorZentanix")
         Pulsar(Frm)
-        Assert.Equal({"Comprobante PEREZ ANA", "Cobranza PEREZ ANA 60"},
+        Assert.Equal({"Comprobante PEREZ, ANA", "Cobranza PEREZ, ANA 60"},
                      Filas(Frm).Cast(Of Object).Select(Function(f) f.Tipo & " " & f.Cliente & If(f.Tipo = "Cobranza", " " & CDec(f.Importe).ToString("0"), "")).ToArray)
         Frm.Close()
     End Sub
@@ -221,7 +202,7 @@ Public Class Reportes8Tests
         Puntos.SetItemChecked(Puntos.Items.Cast(Of pto_vta).ToList.FindIndex(Function(p) p.id = 9830), True)
         Pulsar(Frm)
         Dim Fila = Filas(Frm, "Crosstab1").Cast(Of Object).Single
-        Assert.Equal({"PEREZ ANA", "0005-00000030", "300", "90"}, {Fila.cliente, Fila.Nro_Factura, CDec(Fila.total_deuda).ToString("0"), CDec(Fila.interes).ToString("0")})
+        Assert.Equal({"PEREZ, ANA", "0005-00000030", "300", "90"}, {Fila.cliente, Fila.Nro_Factura, CDec(Fila.total_deuda).ToString("0"), CDec(Fila.interes).ToString("0")})
         Frm.Close()
     End Sub
 
