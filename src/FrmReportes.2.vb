@@ -215,7 +215,7 @@ Partial Public Class FrmReportes
     ''' <summary>Report phase for the export: the report method fills its grid and offers it to Excel.</summary>
     Private Sub btnExcel_Click(sender As Object, e As EventArgs) Handles btnExcel.Click
         ExportaExcel = True
-        dgvExportarExcel = New DataGridView
+        dgvExportarExcel = New DataGridView With {.AllowUserToAddRows = False}
         Try
             SeleccionarFuncion(Me)
         Finally

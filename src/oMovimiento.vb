@@ -308,7 +308,7 @@ Public Class oMovimiento
 "
                     .CommandText &= " HAVING CONCAT(producto_stk_id, ' ', fechahora) IN (SELECT CONCAT(producto_stk_id, ' ', max(fechahora)) 
 "
-                    .CommandText &= " FROM movimiento " & vWhere & " GROUP BY producto_stk_id)"
+                    .CommandText &= " FROM movimiento m " & vWhere & " GROUP BY producto_stk_id)"
                     .Connection = _Conexion
 
                     Dim Dt As New DataTable

@@ -84,7 +84,7 @@ Namespace Global.modEntities
         Private _Usuario As usuario
         Public ReadOnly Property v_Usuario As String
             Get
-                Return Referencia(_Usuario, "usuario", usuario_id).v_ApeyNom
+                Return Referencia(_Usuario, "usuario", usuario_id).usuario
             End Get
         End Property
 

@@ -17,7 +17,6 @@ Namespace Global.modEntities
         Public Property detalle_id As Integer
         Public Property utilidad As Decimal
         Public Property porcentaje As Decimal
-        Public Property fechahora As Date
 
         Private _Producto As producto
         Public Property Producto As producto
