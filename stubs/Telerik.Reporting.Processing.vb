@@ -50,7 +50,7 @@ Namespace Telerik.Reporting.Processing
         Public Property Value As Object
     End Class
 
-    ''' <summary>A report while it is processed, with its parameters' current values (a multivalue one's as an object array, on the definition too).</summary>
+    ''' <summary>A report while it is processed, with its parameters' current values (a multivalue one's as an object array, on the definition too unless it holds integers of an integer parameter).</summary>
     Public Class Report
         Inherits DataItem
 
@@ -66,7 +66,7 @@ Namespace Telerik.Reporting.Processing
                     Else
                         v = New Object() {v}
                     End If
-                    p.Value = v
+                    If Not (p.Type = Telerik.Reporting.ReportParameterType.Integer AndAlso TypeOf p.Value Is Integer()) Then p.Value = v
                 End If
                 Parameters(p.Name) = New Parameter With {.Name = p.Name, .Value = v}
             Next

@@ -87,7 +87,7 @@ Namespace Global.modEntities
         ''' <summary>What the lines of the promotions apply to (promocion_linea.aplicable).</summary>
         Public ReadOnly Property LstPromocionLineaAplicable As List(Of String)
             Get
-                Return Mapeo.Tabla(ClsVariablesSesion.Instancia.getConn, "SELECT DISTINCT aplicable FROM promocion_linea WHERE aplicable IS NOT NULL ORDER BY 1").
+                Return Mapeo.Tabla(ClsVariablesSesion.Instancia.getConn, "SELECT DISTINCT aplicable FROM promocion WHERE aplicable IS NOT NULL ORDER BY 1").
                     Rows.Cast(Of DataRow).Select(Function(r) r(0).ToString).ToList
             End Get
         End Property

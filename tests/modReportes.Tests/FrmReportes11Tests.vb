@@ -295,4 +295,29 @@ Public Class FrmReportes11Tests
         frm.Close()
     End Sub
 
+    ' The client promotions' lines of the checked branches' sales, a discounted one marked; with no branch checked, none.
+    <Fact>
+    Public Sub PromocionesVentasLineasConPromocionDeCliente()
+        Preparar()
+        Sql("DELETE FROM promocion_linea WHERE descripcion = 'CLIENTE NUEVO 11'")
+        Dim Promo = Sql("INSERT INTO promocion (descripcion, aplicable, fecha_inicio) VALUES ('PROMO 11', 'CLIENTE', '2018-01-01')")
+        Dim Linea = Sql("INSERT INTO promocion_linea (promocion_id, descripcion) VALUES (@p0, 'CLIENTE NUEVO 11')", Promo)
+        Dim F = Factura(#2018-03-05#, "VENTA", "MESA", 2, 50)
+        Sql("UPDATE factura_linea SET promocion_linea_id = @p0, bonificacion = 10 WHERE factura_id = @p1", Linea, F)
+        Dim frm = Abrir("PromocionesVentas")
+        Dim Sucursales = Filtro(Of CheckedListBox)(frm, "clbSucuraless")
+        For i = 0 To Sucursales.Items.Count - 1
+            Sucursales.SetItemChecked(i, False)
+        Next
+        Assert.Equal({"Indique las sucursales"}, Pulsar(frm))
+        Marcar(Sucursales, "CASA CENTRAL")
+        Assert.Empty(Pulsar(frm))
+        Dim Texto = Listado(frm)
+        Assert.Contains("Promociones: CLIENTE NUEVO 11", Texto)
+        Assert.Contains("| GOMEZ, ANA | admin | CASA CENTRAL | 1 | 03/05/2018 00:00:00 |", Texto)
+        Assert.Contains("| 50.0000 | 10.0000 | True | False | 100.00000000 |", Texto)
+        Assert.Contains("| CLIENTE NUEVO 11 | BON |", Texto)
+        frm.Close()
+    End Sub
+
 End Class
