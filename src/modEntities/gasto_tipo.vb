@@ -7,6 +7,7 @@ Namespace Global.modEntities
         Public Property id As Integer
         Public Property descripcion As String = ""
         Public Property pertenece As String = ""
+        Public Property tipo As String = ""
         Public Property cuenta_id As Integer
         Public Property centro_costo_id As Integer
 

@@ -11,6 +11,8 @@ Namespace Global.modEntities
         Public Property id As Integer
         Public Property descripcion As String = ""
         Public Property tipo As String = ""
+        ''' <summary>Who the service applies to: CLIENTE, PROVEEDOR, ...</summary>
+        Public Property aplicable As String = ""
         Public Property cuenta_id As Integer
         Public Property cuenta_items_id As Integer
 
