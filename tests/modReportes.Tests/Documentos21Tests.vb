@@ -98,7 +98,7 @@ Public Class Documentos21Tests
         Dim r As New rptFEPadre
         r.CargarDatos(F)
         Dim Listado = ReportProcessor.Listar(r)
-        Assert.Equal({"ORIGINAL", "DUPLICADO"}, CType(r.ReportParameters("parCopias").Value, String()))
+        Assert.Equal({"ORIGINAL", "DUPLICADO"}, CType(r.ReportParameters("parCopias").Value, IEnumerable).Cast(Of Object).Select(Function(x) CStr(x)))
         Assert.Contains("txtFacTipoCod: 001", Listado)
         Assert.Single(Listado.Split({vbLf}, StringSplitOptions.None).Where(Function(l) l.Trim = "txtPieCAE: 69123456789012"))
     End Sub

@@ -280,7 +280,7 @@ Public Class Reportes9Tests
         Assert.Empty(Pulsar(Frm))
         Assert.Contains("PEREZ", Listado(Frm))
         Frm.Close()
-        Frm = Abrir("RetirosPersonales", #2024-04-01#, #2024-04-30#)
+        Frm = Abrir("RetirosPersonales", #2024-01-01#, #2024-01-31#)
         Assert.Equal({"No se encontraron resultados para la fecha indicada."}, Pulsar(Frm))
         Frm.Close()
     End Sub
