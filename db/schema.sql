@@ -414,7 +414,11 @@ CREATE TABLE servicio (
   descripcion VARCHAR(255) NOT NULL DEFAULT '',
   tipo VARCHAR(255) NOT NULL DEFAULT '',
   cuenta_id INT NOT NULL DEFAULT 0,
-  cuenta_items_id INT NOT NULL DEFAULT 0
+  cuenta_items_id INT NOT NULL DEFAULT 0,
+  nombre VARCHAR(100) NOT NULL DEFAULT '',
+  aplicable VARCHAR(100) NOT NULL DEFAULT '',
+  es_mov_intermedio TINYINT(1) NOT NULL DEFAULT 0,
+  suma_intereses_tarjeta TINYINT(1) NOT NULL DEFAULT 0
 );
 
 CREATE TABLE factura_servicio (
@@ -1165,6 +1169,7 @@ CREATE TABLE IF NOT EXISTS deposito (
   id INT AUTO_INCREMENT PRIMARY KEY, nombre VARCHAR(100) NOT NULL DEFAULT '', descripcion VARCHAR(200) NOT NULL DEFAULT '', nro_deposito INT NOT NULL DEFAULT 0,
   sector_id INT NOT NULL DEFAULT 0, tipo VARCHAR(30) NOT NULL DEFAULT ''
 );
+CREATE TABLE IF NOT EXISTS deposito_entidad (id INT AUTO_INCREMENT PRIMARY KEY, deposito_id INT NOT NULL DEFAULT 0, entidad_id INT NOT NULL DEFAULT 0, KEY (entidad_id));
 CREATE TABLE IF NOT EXISTS movimiento_estado (id INT AUTO_INCREMENT PRIMARY KEY, nombre VARCHAR(60) NOT NULL DEFAULT '', efecto VARCHAR(20) NOT NULL DEFAULT 'NEUTRO');
 CREATE TABLE IF NOT EXISTS movimiento (
   id INT AUTO_INCREMENT PRIMARY KEY, fechahora DATETIME NOT NULL, estado VARCHAR(30) NOT NULL DEFAULT '', producto_stk_id INT NOT NULL DEFAULT 0,
@@ -1481,6 +1486,16 @@ CREATE TABLE trabajo_categoria (
   id INT AUTO_INCREMENT PRIMARY KEY,
   descripcion VARCHAR(100) NOT NULL DEFAULT '',
   baja TINYINT(1) NOT NULL DEFAULT 0
+);
+CREATE TABLE fiscal_lote (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  nro_lote INT NOT NULL DEFAULT 0,
+  fecha_cierre DATETIME NULL
+);
+CREATE TABLE fiscal_lote_linea (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  fiscal_lote_id INT NOT NULL DEFAULT 0,
+  factura_id INT NOT NULL DEFAULT 0
 );
 INSERT INTO empresa (id, razonsocial, marca) VALUES (1, 'EMPRESA', 'EMPRESA');
 INSERT INTO sucursal (id, empresa_id, nombre, nro) VALUES (1, 1, 'CASA CENTRAL', 1);
