@@ -38,8 +38,8 @@ Public Class Documentos21Tests
         If Forma Is Nothing Then Forma = Sql("INSERT INTO forma_pago (nombre, tipo) VALUES ('EFECTIVO PRUEBA', 'EFECTIVO')")
         If Mapeo.Escalar(ClsVariablesSesion.Instancia.getConn, "SELECT COUNT(*) FROM moneda") = 0 Then Sql("INSERT INTO moneda (nombre, simbolo) VALUES ('PESOS', '$')")
         Dim Lista = Sql("INSERT INTO lista_precio (nombre, descripcion) VALUES ('MINORISTA', 'PRECIO AL PUBLICO')")
-        Dim Proceso = Sql("INSERT INTO proceso (usuario_id, sucursal_id, fechahora) VALUES (1, 1, '2019-05-10 10:00:00')")
-        Dim id = Sql("INSERT INTO factura (proceso_id, entidad_id, usuario_id, sucursal_id, pto_vta_id, lista_precio_id, fecha, tipo_factura, tipo, nro_factura) VALUES (@p0, @p1, 1, 1, @p2, @p3, '2019-05-10 10:00:00', 'VENTA', @p4, '0007-00000123')", Proceso, Cliente, PtoVta, Lista, Tipo)
+        Dim Proceso = Sql("INSERT INTO proceso (usuario_id, sucursal_id, fechahora) VALUES (1, 1, '2017-03-10 10:00:00')")
+        Dim id = Sql("INSERT INTO factura (proceso_id, entidad_id, usuario_id, sucursal_id, pto_vta_id, lista_precio_id, fecha, tipo_factura, tipo, nro_factura) VALUES (@p0, @p1, 1, 1, @p2, @p3, '2017-03-10 10:00:00', 'VENTA', @p4, '0007-00000123')", Proceso, Cliente, PtoVta, Lista, Tipo)
         Sql("INSERT INTO factura_linea (factura_id, descripcion, cod_bar, cantidad, precio, iva) VALUES (@p0, 'SILLA', '779001', 2, 121, 21)", id)
         Sql("INSERT INTO factura_linea (factura_id, descripcion, cod_bar, cantidad, precio, iva) VALUES (@p0, 'MESA', '779002', 1, 50, 0)", id)
         Sql("INSERT INTO pago (factura_id, forma_pago_id, importe) VALUES (@p0, @p1, 292)", id, Forma)
@@ -48,7 +48,7 @@ Public Class Documentos21Tests
 
     ''' <summary>The electronic voucher of the invoice: AFIP type Codigo, point of sale 7, number 123 and its CAE.</summary>
     Private Shared Sub Electronica(F As factura, Codigo As Integer)
-        Sql("INSERT INTO factura_electronica (factura_id, fe_CodigoTipoComprobante, fe_NumeroPuntoVenta, fe_NumeroComprobante, DocTipoCodigo, fe_NumeroDocumento, fe_FechaCbte, fe_CAE, fe_CAEVto) VALUES (@p0, @p1, 7, 123, 80, '20123456789', '2019-05-10', '69123456789012', '2019-05-20')", F.id, Codigo)
+        Sql("INSERT INTO factura_electronica (factura_id, fe_CodigoTipoComprobante, fe_NumeroPuntoVenta, fe_NumeroComprobante, DocTipoCodigo, fe_NumeroDocumento, fe_FechaCbte, fe_CAE, fe_CAEVto) VALUES (@p0, @p1, 7, 123, 80, '20123456789', '2017-03-10', '69123456789012', '2017-03-20')", F.id, Codigo)
     End Sub
 
     ' The A invoice shows the net lines, the VAT breakdown by rate, the CAE and the AFIP QR of its voucher data.
@@ -98,7 +98,7 @@ Public Class Documentos21Tests
         Dim r As New rptFEPadre
         r.CargarDatos(F)
         Dim Listado = ReportProcessor.Listar(r)
-        Assert.Equal({"ORIGINAL", "DUPLICADO"}, CType(r.ReportParameters("parCopias").Value, String()))
+        Assert.Equal({"ORIGINAL", "DUPLICADO"}, CType(r.ReportParameters("parCopias").Value, IEnumerable).Cast(Of Object).Select(Function(x) CStr(x)))
         Assert.Contains("txtFacTipoCod: 001", Listado)
         Assert.Single(Listado.Split({vbLf}, StringSplitOptions.None).Where(Function(l) l.Trim = "txtPieCAE: 69123456789012"))
     End Sub
