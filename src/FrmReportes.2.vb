@@ -524,8 +524,4 @@ Partial Public Class FrmReportes
         AgrComboboxCajas(lstCajaSucursal)
     End Sub
 
-    Private Sub cbxSucursal_SelectedValueChanged_ActualizarCajas(sender As Object, e As EventArgs)
-        If Me.cbxSucursal IsNot Nothing Then AgrComboboxCajas(cbxSucursal.SelectedValue, True)
-    End Sub
-
 End Class

@@ -163,4 +163,121 @@ Public Class PublicasTests
         Assert.False(AplicarTituloNota(New factura With {.tipo_factura = "VENTA"}, New Telerik.Reporting.TextBox))
     End Sub
 
+    ' The book of FrmReportes.15's ReporteTrabajosMecanicos: the branch's jobs under a guarantee in the period, one row
+    ' a job with its mechanic, and the pie counting them and those of the sales guarantee.
+    <Fact>
+    Public Sub ReportBookTrabajosGarantiaPorMecanico()
+        Preparar()
+        Sql("DELETE ot FROM orden_trabajo ot JOIN orden o ON o.id = ot.orden_id WHERE o.fecha_hora < '2016-12-31'")
+        Sql("DELETE FROM orden WHERE fecha_hora < '2016-12-31'")
+        Dim Promo = Sql("INSERT INTO promocion_linea (descripcion) VALUES ('GARANTIA VENTA')")
+        Sql("DELETE FROM parametro WHERE nombre IN ('IDENTIFICADOR_GARANTIA_VENTA', 'IDENTIFICADOR_GARANTIA_TALLER')")
+        Sql("INSERT INTO parametro (nombre, valor) VALUES ('IDENTIFICADOR_GARANTIA_VENTA', @p0)", Promo)
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Precio = Sql("INSERT INTO trabajo_precio (precio) VALUES (500)")
+        Dim Orden = Sql("INSERT INTO orden (nro_orden, fecha_hora, sucursal_id, usuario_id) VALUES ('OT-26', '2016-04-03 10:00', 1, 1)")
+        Dim Otra = Sql("INSERT INTO orden (nro_orden, fecha_hora, sucursal_id, usuario_id) VALUES ('OT-27', '2016-05-03 10:00', 1, 1)")
+        Sql("INSERT INTO orden_trabajo (orden_id, trabajo_precio_id, promocion_linea_cliente_id, trabajo) VALUES (@p0, @p1, @p2, 'CAMBIO DE ACEITE'), (@p0, @p1, 0, 'LAVADO'), (@p3, @p1, @p2, 'FRENOS')", Orden, Precio, Promo, Otra)
+        Dim Fc = Sql("INSERT INTO factura (entidad_id, usuario_id, sucursal_id, fecha, tipo_factura) VALUES (@p0, 1, 1, '2016-04-04', 'VENTA')", Cliente)
+        Sql("INSERT INTO factura_linea (factura_id, orden_id, trabajo_precio_id, cantidad, precio) VALUES (@p0, @p1, @p2, 1, 120)", Fc, Orden, Precio)
+        Dim Listado = ReportProcessor.Listar(New ClsReportBook().getRptTrabajosGarantiaMecanicos(#2016-04-01#, #2016-04-30#))
+        Assert.Contains("admin | OT-26 | 04/03/2016 10:00:00 | CAMBIO DE ACEITE | GARANTIA VENTA | 500.0000 | 120", Listado)
+        Assert.DoesNotContain("LAVADO", Listado)
+        Assert.DoesNotContain("FRENOS", Listado)
+        Assert.Contains("Trabajos realizados: Trabajos=1 | GarantiaVenta=1 | GarantiaTaller=0", Listado)
+    End Sub
+
+    ' rptSalutacion's anniversaries: a wedding on 29 February greets on the 28th of a common year, with the client's
+    ' phone, its relation with both ends loaded, and its salesperson.
+    <Fact>
+    Public Sub SalutacionesAniversarioConTelefonoRelacionYVendedor()
+        Preparar()
+        Sql("UPDATE cliente SET fecha_casamiento = '2008-02-29' WHERE entidad_id = @p0", Cliente)
+        Sql("DELETE FROM telefono WHERE entidad_id = @p0", Cliente)
+        Sql("DELETE FROM relacion WHERE entidad_id_Origen = @p0", Cliente)
+        Sql("DELETE FROM cliente_usuario_sucursal WHERE cliente_id = @p0", Cliente)
+        Sql("INSERT INTO telefono (entidad_id, numero) VALUES (@p0, '555-0126')", Cliente)
+        Sql("INSERT INTO relacion (entidad_id_Origen, entidad_id_Destino, relacion) VALUES (@p0, 992600, 'CONYUGE')", Cliente)
+        Sql("INSERT INTO cliente_usuario_sucursal (cliente_id, usuario_id, sucursal_id) VALUES (@p0, 1, 1)", Cliente)
+        Dim Cls As New ClsRptSalutaciones
+        Cls.FillAniversario(#2023-02-01#, #2023-03-01#, Nothing, Nothing, False)
+        Dim Linea = Cls.Salutacion.lst_SalutacionLinea.Single(Function(l) l.Cliente.entidad_id = Cliente)
+        Assert.Equal(#2023-02-28#, Linea.fecha_salutacion)
+        Assert.Equal("555-0126", Linea.Cliente.lst_Telefono.Single.numero)
+        Assert.Equal("SUCURSAL", Linea.Cliente.lst_Relacion.Single.Entidad_destino.apellido)
+        Assert.Equal(1, Cls.lstClienteUsuarioSucursal.Single(Function(c) c.cliente_id = Cliente).usuario_id)
+    End Sub
+
+    ' The stock error reports count a responsible user's differences per day, one column per kind of error; a day
+    ' whose differences were all notified shows the latest notice.
+    <Fact>
+    Public Sub ControlInventarioYStockCuentanErroresPorDia()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Const Responsable As Integer = 992602
+        Sql("DELETE FROM inventario_diferencia WHERE usuario_diferencia_id = @p0", Responsable)
+        Sql("DELETE FROM control_deposito_diferencia WHERE usuario_diferencia_id = @p0", Responsable)
+        Dim Falta = Sql("INSERT INTO error_stock (descripcion, tipo) VALUES ('Falta (u.)', 'FALTANTE')")
+        Sql("INSERT INTO inventario_diferencia (fechahora, tipo, error_stock_id, usuario_diferencia_id) VALUES ('2016-06-01 09:00', 'INVENTARIO', @p0, @p1), ('2016-06-01 18:00', 'SERVICIO', @p0, @p1), ('2016-06-01 19:00', 'OTRO', @p0, @p1)", Falta, Responsable)
+        Sql("INSERT INTO inventario_diferencia (fechahora, tipo, error_stock_id, usuario_diferencia_id, notificacion_diferencia) VALUES ('2016-06-02 09:00', 'INVENTARIO', @p0, @p1, '2016-06-05')", Falta, Responsable)
+        Dim Columna = "v_total_" & Falta & "Faltau"
+        Dim Inventario = New ClsControlInventario().ControlInventarioSource(#2016-06-01#, #2016-06-30#, Responsable)
+        Assert.Equal({"2", "1"}, Inventario.Rows.Cast(Of DataRow).Select(Function(r) CStr(r(Columna))))
+        Assert.Equal({"", #2016-06-05#.ToShortDateString}, Inventario.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("vNotificacionDiferencia"))))
+        Dim Control = Sql("INSERT INTO control_deposito (fecha) VALUES ('2016-06-01')")
+        Sql("INSERT INTO control_deposito_diferencia (control_deposito_id, error_stock_id, usuario_diferencia_id, fecha_correccion) VALUES (@p0, @p1, @p2, '2016-06-03 10:00'), (@p0, @p1, @p2, '2016-06-03 11:00')", Control, Falta, Responsable)
+        Dim Stock = New ClsControlStock().ControlStockSource(#2016-06-01#, #2016-06-30#, 0, Responsable)
+        Assert.Equal(2D, Stock.Rows.Cast(Of DataRow).Single()(Columna))
+    End Sub
+
+    ' A card settlement: its coupons, the withholdings on them and its extra expenses give the net, with a column
+    ' per withholding and per expense.
+    <Fact>
+    Public Sub LiquidacionesNetoConColumnaPorRetencionYGasto()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Dim Tarjeta = Sql("INSERT INTO tarjeta (nombre) VALUES ('VISA PUB26')")
+        Dim Liq = Sql("INSERT INTO tarjeta_liquidacion (tarjeta_id, nro_liquidacion, fecha, fechapago) VALUES (@p0, 'L-26', '2016-07-04', '2016-07-10')", Tarjeta)
+        Dim Cupon = Sql("INSERT INTO pago_tarjeta (pago_id, importe) VALUES (0, 1000)")
+        Sql("INSERT INTO tarjeta_liquidacion_linea (tarjeta_liquidacion_id, pago_tarjeta_id, importe) VALUES (@p0, @p1, 1000)", Liq, Cupon)
+        Dim Ret = Sql("INSERT INTO tarjeta_percepcion (descripcion) VALUES ('Ret. IVA 3%')")
+        Sql("INSERT INTO tarjeta_liquidacion_gasto (pago_tarjeta_id, tarjeta_percepcion_id, importe) VALUES (@p0, @p1, 30)", Cupon, Ret)
+        Dim Gasto = Sql("INSERT INTO gasto_tipo (descripcion) VALUES ('COMISION BANCO')")
+        Sql("INSERT INTO tarjeta_liquidacion_gasto_extra (tarjeta_liquidacion_id, gasto_tipo_id, importe) VALUES (@p0, @p1, 20)", Liq, Gasto)
+        Dim Fila = New ClsLiquidaciones().LiquidcionesSource(#2016-07-01#, #2016-07-31#, Mapeo.PorId(Of tarjeta)(ClsVariablesSesion.Instancia.getConn, "tarjeta", Tarjeta)).Rows.Cast(Of DataRow).Single
+        Assert.Equal("VISA PUB26", Fila("v_Tarjeta"))
+        Assert.Equal({1000D, 30D, 20D, 950D, 30D, 20D}, {"v_Total", "v_TotalDesc", "v_TotalGastos", "v_TotalNeto", "v_totalP_RetIVA3", "v_totalG_COMISIONBANCO"}.Select(Function(c) CDec(Fila(c))))
+    End Sub
+
+    ' ClsCrearPreImpreso sends raw text to a Windows printer through winspool, a device not on this machine: an invoice
+    ' and a delivery note each reach that call with their first row, the number right-aligned to column 80, for the
+    ' default printer when no installed one has the configured name.
+    <Fact>
+    Public Sub CrearPreImpresoLlegaAlSpoolerConElNumero()
+        Preparar()
+        Dim Conn = ClsVariablesSesion.Instancia.getConn
+        Dim Fc = Sql("INSERT INTO factura (entidad_id, usuario_id, sucursal_id, fecha, tipo_factura, tipo, conciliado, nro_factura) VALUES (@p0, 1, 1, '2016-08-01', 'VENTA', 'A', 1, '0003-00000125')", Cliente)
+        Sql("INSERT INTO factura_linea (factura_id, descripcion, cantidad, precio, iva) VALUES (@p0, 'MESA', 1, 121, 21)", Fc)
+        Dim Rm = Sql("INSERT INTO remito (num_remito, fechahora, entidad_destino_id) VALUES ('0004-00000077', '2016-08-01', @p0)", Cliente)
+        Sql("INSERT INTO remito_linea (remito_id, cantidad, descripcion) VALUES (@p0, 2, 'SILLA')", Rm)
+        Dim Cadena = GetType(ClsCrearPreImpreso).GetField("cadena", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Dim Impresion As New ClsCrearPreImpreso(ClsVariablesSesion.Instancia)
+        Assert.Contains("winspool", Assert.Throws(Of DllNotFoundException)(Sub() Impresion.ImprimirFactura(Mapeo.PorId(Of factura)(Conn, "factura", Fc))).Message)
+        Assert.Equal(Space(67) & "0003-00000125" & vbNewLine, Cadena.GetValue(Impresion))
+        Assert.Equal(New Drawing.Printing.PrinterSettings().PrinterName, Impresion.impresora)
+        Assert.Throws(Of DllNotFoundException)(Sub() Impresion.ImprimirRemito(Mapeo.PorId(Of remito)(Conn, "remito", Rm)))
+        Assert.Equal(Space(67) & "0004-00000077" & vbNewLine, Cadena.GetValue(Impresion))
+    End Sub
+
+    ' The delivery orders of invoices, each tagged with the invoice its line points to.
+    <Fact>
+    Public Sub OrdenEntregaPorFacturas()
+        Preparar()
+        Dim Fc = Sql("INSERT INTO factura (entidad_id, usuario_id, sucursal_id, fecha, tipo_factura) VALUES (@p0, 1, 1, '2016-08-02', 'VENTA')", Cliente)
+        Dim Fl = Sql("INSERT INTO factura_linea (factura_id, descripcion, cantidad, precio) VALUES (@p0, 'MESA', 1, 100)", Fc)
+        Dim Oe = Sql("INSERT INTO orden_entrega (nro_orden, fechahora, entidad_id, horario) VALUES ('OE-26', '2016-08-02', @p0, '9 a 13')", Cliente)
+        Sql("INSERT INTO orden_entrega_linea (orden_entrega_id, factura_linea_id, cantidad) VALUES (@p0, @p1, 1)", Oe, Fl)
+        Dim Orden = oOrden_entrega.FillListByFacturaIds(New List(Of Integer) From {Fc}, ClsVariablesSesion.Instancia.getConn).Single
+        Assert.Equal({"OE-26", "9 a 13", CStr(Fc)}, {Orden.nro_orden, Orden.horario, CStr(Orden.factura_id)})
+        Assert.Empty(oOrden_entrega.FillListByFacturaIds(New List(Of Integer), ClsVariablesSesion.Instancia.getConn))
+    End Sub
+
 End Class
