@@ -1157,6 +1157,17 @@ CREATE TABLE IF NOT EXISTS movimiento (
 );
 CREATE TABLE IF NOT EXISTS producto_sucursal (id INT AUTO_INCREMENT PRIMARY KEY, producto_id INT NOT NULL DEFAULT 0, sucursal_id INT NOT NULL DEFAULT 0, stock_minimo DECIMAL(14,2) NOT NULL DEFAULT 0, stock_maximo DECIMAL(14,2) NOT NULL DEFAULT 0);
 CREATE TABLE IF NOT EXISTS producto_cantidad (id INT AUTO_INCREMENT PRIMARY KEY, producto_id INT NOT NULL DEFAULT 0, deposito_id INT NOT NULL DEFAULT 0, cantidad DECIMAL(14,3) NOT NULL DEFAULT 0);
+CREATE TABLE IF NOT EXISTS movimiento_cantidad (
+  id INT AUTO_INCREMENT PRIMARY KEY, fechahora DATETIME NOT NULL, producto_id INT NOT NULL DEFAULT 0, deposito_id INT NOT NULL DEFAULT 0, cantidad DECIMAL(14,3) NOT NULL DEFAULT 0,
+  usuario_id INT NOT NULL DEFAULT 0, movimiento_estado_id INT NOT NULL DEFAULT 0, factura_id INT NOT NULL DEFAULT 0, orden_linea_id INT NOT NULL DEFAULT 0,
+  remito_id INT NOT NULL DEFAULT 0, orden_produccion_id INT NOT NULL DEFAULT 0, KEY (producto_id, fechahora)
+);
+CREATE TABLE IF NOT EXISTS producto_lote (
+  id INT AUTO_INCREMENT PRIMARY KEY, producto_id INT NOT NULL DEFAULT 0, deposito_id INT NOT NULL DEFAULT 0, nro_lote VARCHAR(60) NOT NULL DEFAULT '',
+  vencimiento DATE NOT NULL, cantidad DECIMAL(14,3) NOT NULL DEFAULT 0, KEY (producto_id)
+);
+CREATE TABLE IF NOT EXISTS producto_stk_conversion (id INT AUTO_INCREMENT PRIMARY KEY, producto_stk_alta_id INT NOT NULL DEFAULT 0, producto_stk_baja_id INT NOT NULL DEFAULT 0);
+CREATE OR REPLACE VIEW yg_productos_en_stock AS SELECT producto_id, deposito_id, SUM(cantidad) AS cantidad FROM producto_cantidad GROUP BY producto_id, deposito_id;
 CREATE TABLE IF NOT EXISTS material (id INT AUTO_INCREMENT PRIMARY KEY, descripcion VARCHAR(200) NOT NULL DEFAULT '', costo DECIMAL(14,4) NOT NULL DEFAULT 0, moneda_id INT NOT NULL DEFAULT 0);
 CREATE TABLE IF NOT EXISTS costo_material (id INT AUTO_INCREMENT PRIMARY KEY, producto_stk_id INT NOT NULL DEFAULT 0, material_id INT NOT NULL DEFAULT 0, cantidad DECIMAL(14,3) NOT NULL DEFAULT 0);
 CREATE TABLE IF NOT EXISTS grupo_dep (id INT AUTO_INCREMENT PRIMARY KEY, descripcion VARCHAR(100) NOT NULL DEFAULT '', sucursal_id INT NOT NULL DEFAULT 0);
@@ -1301,21 +1312,44 @@ CREATE TABLE hoja_ruta (
 CREATE TABLE propiedad (
   id INT AUTO_INCREMENT PRIMARY KEY,
   nombre VARCHAR(100) NOT NULL DEFAULT '',
+  titulo VARCHAR(100) NOT NULL DEFAULT '',
+  descripcion VARCHAR(200) NOT NULL DEFAULT '',
   pertenece VARCHAR(30) NOT NULL DEFAULT '',
-  tipo VARCHAR(30) NOT NULL DEFAULT ''
+  tipo VARCHAR(30) NOT NULL DEFAULT '',
+  visibilidad VARCHAR(30) NOT NULL DEFAULT '',
+  rubro_id INT NOT NULL DEFAULT 0,
+  orden INT NOT NULL DEFAULT 0,
+  muestra_masivo TINYINT(1) NOT NULL DEFAULT 0,
+  baja TINYINT(1) NOT NULL DEFAULT 0
 );
 CREATE TABLE propiedad_valor (
   id INT AUTO_INCREMENT PRIMARY KEY,
   propiedad_id INT NOT NULL DEFAULT 0,
   valor VARCHAR(200) NOT NULL DEFAULT '',
+  codigo VARCHAR(30) NOT NULL DEFAULT '',
   KEY (propiedad_id)
 );
 CREATE TABLE propiedad_producto (
   id INT AUTO_INCREMENT PRIMARY KEY,
   producto_id INT NOT NULL DEFAULT 0,
   propiedad_id INT NOT NULL DEFAULT 0,
+  propiedad_valor_id INT NOT NULL DEFAULT 0,
+  producto_stk_propiedad_id INT NOT NULL DEFAULT 0,
   valor VARCHAR(200) NOT NULL DEFAULT '',
+  responsable VARCHAR(100) NOT NULL DEFAULT '',
+  dep1 DECIMAL(14,3) NOT NULL DEFAULT 0, dep2 DECIMAL(14,3) NOT NULL DEFAULT 0, dep3 DECIMAL(14,3) NOT NULL DEFAULT 0, dep4 DECIMAL(14,3) NOT NULL DEFAULT 0, dep5 DECIMAL(14,3) NOT NULL DEFAULT 0, dep6 DECIMAL(14,3) NOT NULL DEFAULT 0, dep7 DECIMAL(14,3) NOT NULL DEFAULT 0, dep8 DECIMAL(14,3) NOT NULL DEFAULT 0, dep9 DECIMAL(14,3) NOT NULL DEFAULT 0, dep10 DECIMAL(14,3) NOT NULL DEFAULT 0, dep11 DECIMAL(14,3) NOT NULL DEFAULT 0, dep12 DECIMAL(14,3) NOT NULL DEFAULT 0, 
+  filtro1cant DECIMAL(14,3) NOT NULL DEFAULT 0, filtro2cant DECIMAL(14,3) NOT NULL DEFAULT 0,
   KEY (producto_id)
+);
+CREATE TABLE propiedad_producto_stk (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  producto_stk_id INT NOT NULL DEFAULT 0,
+  propiedad_id INT NOT NULL DEFAULT 0,
+  valor VARCHAR(200) NOT NULL DEFAULT '',
+  observaciones VARCHAR(200) NOT NULL DEFAULT '',
+  responsable VARCHAR(100) NOT NULL DEFAULT '',
+  fecha_hora DATETIME NULL,
+  KEY (producto_stk_id, propiedad_id)
 );
 -- rep10: cash transfers between branches (oLibroDiario, oPlanillaCaja).
 -- An amount of a currency in pesos, as the ledger queries sum amounts of several currencies.

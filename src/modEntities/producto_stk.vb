@@ -59,6 +59,11 @@ Namespace Global.modEntities
             End Set
         End Property
 
+        ''' <summary>The property values recorded for the unit between Desde and Hasta.</summary>
+        Public Function v_lstPropiedadesProductoStk(ByVal Desde As Date, ByVal Hasta As Date) As List(Of propiedad_producto_stk)
+            Return Consultar(Of propiedad_producto_stk)(ClsVariablesSesion.Instancia.getConn, "SELECT * FROM propiedad_producto_stk WHERE producto_stk_id = @p0 AND fecha_hora BETWEEN @p1 AND @p2 ORDER BY fecha_hora, id", id, Desde, Hasta)
+        End Function
+
         ''' <summary>The kit this unit was taken out of (see producto_stk_conversion), Nothing when none.</summary>
         Public Property vNpComboPadre As producto_stk
 
