@@ -163,7 +163,7 @@ Namespace Global.modEntities
 
         ''' <summary>One line per rate: the stamp duty of the total at that rate per thousand.</summary>
         Public Shared Function GetRenglonesSellado(ByVal Total As Decimal, ByVal Alicuotas As Decimal()) As List(Of String)
-            Return Alicuotas.Select(Function(a) String.Format("Sellado del {0:0.##} por mil: $ {1:N2}", a, Math.Round(Total * a / 1000, 2))).ToList()
+            Return Alicuotas.Select(Function(a) String.Format("Sellado del {0:0.##} por mil: $ {1:N2}", a, Math.Round(Total * a / 1000, 2, MidpointRounding.AwayFromZero))).ToList()
         End Function
 
         ''' <summary>The orders of the supplier (any when 0) dated between the whole days Desde and Hasta that an invoice settled.</summary>

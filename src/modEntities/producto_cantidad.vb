@@ -63,7 +63,8 @@ Namespace Global.modEntities
             If conCantidad Then Sql &= " AND pc.cantidad > 0"
             If deposito_id > 0 Then Sql &= " AND d.id = @p4"
             If sucursal_id > 0 Then Sql &= " AND se.sucursal_id = @p5"
-            Return Consultar(Of producto_cantidad)(ClsVariablesSesion.Instancia.getConn, Sql, cod_bar, descripcion, proveedor_id, lstRubros, deposito_id, sucursal_id)
+            If marca <> "" Then Sql &= " AND p.marca = @p6"
+            Return Consultar(Of producto_cantidad)(ClsVariablesSesion.Instancia.getConn, Sql, cod_bar, descripcion, proveedor_id, lstRubros, deposito_id, sucursal_id, marca)
         End Function
 
     End Class

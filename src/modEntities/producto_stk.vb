@@ -223,9 +223,10 @@ Namespace Global.modEntities
         End Function
 
         ''' <summary>
-        ''' Units by product code or supplier code (cod_bar of the unit or of its product), rubros "3,7", branch
-        ''' and supplier; sinStock also returns the sold units. Further arguments are the screens' other options,
-        ''' passed neutral by every caller.
+        ''' Units in stock (with incluirVendidos or sinStock, also the sold ones and those that left) by description,
+        ''' brand name, product code or supplier's code, rubros "3,7", branch, supplier, deposit, product, lot and
+        ''' the whole days of their entry (Date.MinValue: any); propios leaves out the consigned units. The pNN
+        ''' arguments are the screens' other options, passed neutral by every caller.
         ''' </summary>
         Public Shared Function FillListByParameters(ByVal incluirVendidos As Boolean, Optional ByVal descripcion As String = "", Optional ByVal marca As String = "", Optional ByVal cod_bar As String = "", Optional ByVal Rubros As String = "",
                                                     Optional ByVal cod_bar_proveedor As String = "", Optional ByVal sucursal_id As Integer = 0, Optional ByVal proveedor_id As Integer = 0, Optional ByVal deposito_id As Integer = 0,
@@ -234,15 +235,24 @@ Namespace Global.modEntities
                                                     Optional ByVal p19 As Object = Nothing, Optional ByVal p20 As Boolean = False, Optional ByVal p21 As Object = Nothing, Optional ByVal p22 As Boolean = False, Optional ByVal p23 As Object = Nothing,
                                                     Optional ByVal fechaDesde As Date = Nothing, Optional ByVal fechaHasta As Date = Nothing, Optional ByVal p26 As Boolean = False, Optional ByVal p27 As Integer = 0, Optional ByVal p28 As Boolean = False,
                                                     Optional ByVal p29 As Decimal = 0, Optional ByVal p30 As Object = Nothing, Optional ByVal p31 As Object = Nothing) As List(Of producto_stk)
-            Dim Sql = "SELECT ps.*" & EN_STOCK.Replace(" WHERE me.efecto = 'INGRESO' AND NOT ps.vendido", " WHERE (me.efecto = 'INGRESO' AND NOT ps.vendido" & If(incluirVendidos OrElse sinStock, " OR TRUE)", ")"))
-            If descripcion <> "" Then Sql &= " AND p.descripcion LIKE CONCAT('%', @p0, '%')"
-            If cod_bar <> "" OrElse cod_bar_proveedor <> "" Then Sql &= " AND (ps.cod_bar = @p1 OR p.cod_bar = @p1 OR EXISTS (SELECT 1 FROM producto_calculo pc WHERE pc.producto_id = p.id AND pc.cod_bar_proveedor = @p2))"
-            If Not String.IsNullOrWhiteSpace(Rubros) Then Sql &= " AND p.rubro_id IN (@p3)"
-            If sucursal_id > 0 Then Sql &= " AND se.sucursal_id = @p4"
-            If proveedor_id > 0 Then Sql &= " AND ps.proveedor_id = @p5"
-            If deposito_id > 0 Then Sql &= " AND d.id = @p6"
-            If producto_id > 0 Then Sql &= " AND p.id = @p7"
-            Return Completar(Consultar(Of producto_stk)(ClsVariablesSesion.Instancia.getConn, Sql, descripcion, cod_bar, cod_bar_proveedor, Ids(Rubros), sucursal_id, proveedor_id, deposito_id, producto_id))
+            Dim F As New Filtro
+            If Not (incluirVendidos OrElse sinStock) Then F.Donde("me.efecto = 'INGRESO' AND NOT ps.vendido")
+            If descripcion <> "" Then F.Donde("p.descripcion LIKE CONCAT('%', " & F.P(descripcion) & ", '%')")
+            If marca <> "" Then F.Donde("p.marca = " & F.P(marca))
+            Dim Codigos As New List(Of String)
+            If cod_bar <> "" Then Codigos.Add("ps.cod_bar = " & F.P(cod_bar) & " OR p.cod_bar = " & F.P(cod_bar))
+            If cod_bar_proveedor <> "" Then Codigos.Add("EXISTS (SELECT 1 FROM producto_calculo pc WHERE pc.producto_id = p.id AND pc.cod_bar_proveedor = " & F.P(cod_bar_proveedor) & ")")
+            If Codigos.Count > 0 Then F.Donde("(" & String.Join(" OR ", Codigos) & ")")
+            If Not String.IsNullOrWhiteSpace(Rubros) Then F.Donde("p.rubro_id IN (" & F.P(Ids(Rubros)) & ")")
+            If sucursal_id > 0 Then F.Donde("se.sucursal_id = " & F.P(sucursal_id))
+            If proveedor_id > 0 Then F.Donde("ps.proveedor_id = " & F.P(proveedor_id))
+            If deposito_id > 0 Then F.Donde("d.id = " & F.P(deposito_id))
+            If propios Then F.Donde("m.propio")
+            If producto_id > 0 Then F.Donde("p.id = " & F.P(producto_id))
+            If lote <> "" Then F.Donde("ps.lote = " & F.P(lote))
+            If fechaDesde > Date.MinValue Then F.Donde("ps.fechahora >= " & F.P(fechaDesde.Date))
+            If fechaHasta > Date.MinValue Then F.Donde("ps.fechahora < " & F.P(fechaHasta.Date.AddDays(1)))
+            Return Completar(F.Consultar(Of producto_stk)("SELECT ps.*" & EN_STOCK.Replace(" WHERE me.efecto = 'INGRESO' AND NOT ps.vendido", "")))
         End Function
 
         ''' <summary>The unsold units of the products in the deposits given (none: any).</summary>
