@@ -1,9 +1,10 @@
+Imports MySql.Data.MySqlClient
+
 Namespace Global.modEntities
 
     ''' <summary>
-    ''' A movement of a quantity of a product without stock units (table movimiento_cantidad): into or out of
-    ''' a deposit, by the state's efecto (INGRESO, EGRESO), for a delivery note, invoice, work order or
-    ''' production order.
+    ''' A movement of a quantity of a product with no stock units (table movimiento_cantidad): its kind,
+    ''' deposit, time and the voucher it comes from (remito, factura, order line, production order).
     ''' </summary>
     Public Class movimiento_cantidad
         Inherits EntidadBase
@@ -12,13 +13,33 @@ Namespace Global.modEntities
         Public Property fechahora As Date
         Public Property producto_id As Integer
         Public Property deposito_id As Integer
-        Public Property cantidad As Decimal
         Public Property usuario_id As Integer
+        Public Property cantidad As Decimal
         Public Property movimiento_estado_id As Integer
         Public Property factura_id As Integer
         Public Property orden_linea_id As Integer
         Public Property remito_id As Integer
         Public Property orden_produccion_id As Integer
+
+        Private _Movimiento_estado As movimiento_estado
+        Public Property Movimiento_estado As movimiento_estado
+            Get
+                Return Referencia(_Movimiento_estado, "movimiento_estado", movimiento_estado_id)
+            End Get
+            Set(value As movimiento_estado)
+                _Movimiento_estado = value
+            End Set
+        End Property
+
+        Private _Deposito As deposito
+        Public Property Deposito As deposito
+            Get
+                Return Referencia(_Deposito, "deposito", deposito_id)
+            End Get
+            Set(value As deposito)
+                _Deposito = value
+            End Set
+        End Property
 
         Private _Factura As factura
         Public Property Factura As factura
@@ -60,25 +81,10 @@ Namespace Global.modEntities
             End Set
         End Property
 
-        Private _Movimiento_estado As movimiento_estado
-        Public ReadOnly Property Movimiento_estado As movimiento_estado
-            Get
-                Return Referencia(_Movimiento_estado, "movimiento_estado", movimiento_estado_id)
-            End Get
-        End Property
-
-        Private _Deposito As deposito
-        Public ReadOnly Property Deposito As deposito
-            Get
-                Return Referencia(_Deposito, "deposito", deposito_id)
-            End Get
-        End Property
-
         Private _Usuario As usuario
         Public ReadOnly Property v_Usuario As String
             Get
-                If _Usuario Is Nothing Then _Usuario = If(If(usuario_id > 0, usuario.GetById(usuario_id), Nothing), New usuario)
-                Return _Usuario.ApeyNom
+                Return Referencia(_Usuario, "usuario", usuario_id).v_ApeyNom
             End Get
         End Property
 
@@ -94,7 +100,23 @@ Namespace Global.modEntities
             End Get
         End Property
 
-        ''' <summary>The voucher of the movement: the delivery note, invoice, work order or production order, "" when none.</summary>
+        ''' <summary>Where the goods came from: on an ingress, the sender of its remito or the party of its invoice; else its deposit.</summary>
+        Public ReadOnly Property vOrigen As String
+            Get
+                If v_EstadoEfecto <> "INGRESO" Then Return v_Deposito
+                Return If(remito_id > 0, Remito.EntidadOrigen.ApeyNom, If(factura_id > 0, Factura.Entidad.ApeyNom, ""))
+            End Get
+        End Property
+
+        ''' <summary>Where the goods went: on an egress, the receiver of its remito or the party of its invoice; else its deposit.</summary>
+        Public ReadOnly Property vDestino As String
+            Get
+                If v_EstadoEfecto <> "EGRESO" Then Return v_Deposito
+                Return If(remito_id > 0, Remito.EntidadDestino.ApeyNom, If(factura_id > 0, Factura.Entidad.ApeyNom, ""))
+            End Get
+        End Property
+
+        ''' <summary>Its voucher: the first of remito, factura, order line and production order that it has.</summary>
         Public ReadOnly Property vComprobante As String
             Get
                 If remito_id > 0 Then Return "Re." & Remito.num_remito
@@ -105,36 +127,22 @@ Namespace Global.modEntities
             End Get
         End Property
 
-        ''' <summary>Where the quantity came from: the voucher for an ingress, else the deposit.</summary>
-        Public ReadOnly Property vOrigen As String
-            Get
-                Return If(v_EstadoEfecto = "INGRESO", vComprobante, v_Deposito)
-            End Get
-        End Property
-
-        ''' <summary>Where the quantity went: the voucher for an egress, else the deposit.</summary>
-        Public ReadOnly Property vDestino As String
-            Get
-                Return If(v_EstadoEfecto = "EGRESO", vComprobante, v_Deposito)
-            End Get
-        End Property
-
         ''' <summary>
-        ''' The movements between the whole days Desde and Hasta, of the product, state and deposit given
-        ''' (any when 0), of the state name and effect given (any when ""), within the deposits of the
-        ''' comma-separated list ids_deposito (any when "").
+        ''' The movements between the days desde and hasta (whole days), of the product, user, deposit, effect
+        ''' and kind of movement when given, in the deposits of ids_deposito (ids joined by commas) when not "".
         ''' </summary>
-        Public Shared Function FillListByParameters(ByVal producto_id As Integer, ByVal Desde As Date, ByVal Hasta As Date, ByVal movimiento_estado_id As Integer, ByVal deposito_id As Integer,
-                                                    ByVal estado As String, ByVal efecto As String, ByVal ids_deposito As String) As List(Of movimiento_cantidad)
-            Dim F As New Filtro
-            F.Donde("mc.fechahora >= " & F.P(Desde.Date) & " AND mc.fechahora < " & F.P(Hasta.Date.AddDays(1)))
-            If producto_id > 0 Then F.Donde("mc.producto_id = " & F.P(producto_id))
-            If movimiento_estado_id > 0 Then F.Donde("mc.movimiento_estado_id = " & F.P(movimiento_estado_id))
-            If deposito_id > 0 Then F.Donde("mc.deposito_id = " & F.P(deposito_id))
-            If estado <> "" Then F.Donde("me.nombre = " & F.P(estado))
-            If efecto <> "" Then F.Donde("me.efecto = " & F.P(efecto))
-            If ids_deposito <> "" Then F.Donde("mc.deposito_id IN (" & F.P(ids_deposito.Split(","c).Select(Function(i) CInt(i)).ToList()) & ")")
-            Return F.Consultar(Of movimiento_cantidad)("SELECT mc.* FROM movimiento_cantidad mc LEFT JOIN movimiento_estado me ON me.id = mc.movimiento_estado_id", "ORDER BY mc.fechahora, mc.id")
+        Public Shared Function FillListByParameters(ByVal producto_id As Integer, ByVal desde As Date, ByVal hasta As Date, ByVal usuario_id As Integer, ByVal deposito_id As Integer,
+                                                    ByVal efecto As String, ByVal estado As String, ByVal ids_deposito As String) As List(Of movimiento_cantidad)
+            Dim Sql = "SELECT mc.* FROM movimiento_cantidad mc JOIN movimiento_estado me ON me.id = mc.movimiento_estado_id WHERE mc.fechahora >= @p0 AND mc.fechahora < @p1"
+            If producto_id > 0 Then Sql &= " AND mc.producto_id = @p2"
+            If usuario_id > 0 Then Sql &= " AND mc.usuario_id = @p3"
+            If deposito_id > 0 Then Sql &= " AND mc.deposito_id = @p4"
+            If efecto <> "" Then Sql &= " AND me.efecto = @p5"
+            If estado <> "" Then Sql &= " AND me.nombre = @p6"
+            If ids_deposito <> "" Then Sql &= " AND mc.deposito_id IN (@p7)"
+            Dim Ids = ids_deposito.Split({","c}, StringSplitOptions.RemoveEmptyEntries).Select(Function(x) CInt(x)).ToList
+            Return Consultar(Of movimiento_cantidad)(ClsVariablesSesion.Instancia.getConn, Sql & " ORDER BY mc.fechahora, mc.id",
+                                                     desde.Date, hasta.Date.AddDays(1), producto_id, usuario_id, deposito_id, efecto, estado, Ids)
         End Function
 
     End Class

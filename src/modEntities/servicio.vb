@@ -11,10 +11,11 @@ Namespace Global.modEntities
         Public Property id As Integer
         Public Property descripcion As String = ""
         Public Property tipo As String = ""
+        ''' <summary>Who the service applies to: CLIENTE, PROVEEDOR, ...</summary>
+        Public Property aplicable As String = ""
         Public Property cuenta_id As Integer
         Public Property cuenta_items_id As Integer
         Public Property nombre As String = ""
-        Public Property aplicable As String = ""
         Public Property es_mov_intermedio As Boolean
         Public Property suma_intereses_tarjeta As Boolean
 
