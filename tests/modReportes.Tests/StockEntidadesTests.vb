@@ -146,7 +146,8 @@ Public Class StockEntidadesTests
     <Fact>
     Public Sub MovimientosDeCantidadPorDiasYDepositos()
         Mapeo.Ejecutar(Conn, "DELETE FROM movimiento_cantidad")
-        Dim Sql = "INSERT INTO movimiento_cantidad (fechahora, producto_id, deposito_id, cantidad) VALUES (@p0, 3, @p1, 1)"
+        Dim Estado = Insertar("INSERT INTO movimiento_estado (nombre, efecto) VALUES ('INGRESO', 'INGRESO')")
+        Dim Sql = "INSERT INTO movimiento_cantidad (fechahora, producto_id, deposito_id, cantidad, movimiento_estado_id) VALUES (@p0, 3, @p1, 1, " & Estado & ")"
         Insertar(Sql, #2024-03-01 00:00:00#, 1)
         Insertar(Sql, #2024-03-10 23:59:59#, 2)
         Insertar(Sql, #2024-03-11 00:00:00#, 1)
