@@ -297,4 +297,33 @@ Public Class PublicasTests
         Assert.Empty(oOrden_entrega.FillListByFacturaIds(New List(Of Integer), ClsVariablesSesion.Instancia.getConn))
     End Sub
 
+    ' The category tree of ClsProducto: each category right after its parent, named by its path; the leaves alone
+    ' on request.
+    <Fact>
+    Public Sub ProductoArbolDeRubros()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Dim Almacen = Sql("INSERT INTO rubro (descripcion) VALUES ('ALMACEN PUB26')")
+        Dim Bebidas = Sql("INSERT INTO rubro (descripcion, rubro_padre_id) VALUES ('BEBIDAS', @p0)", Almacen)
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Arbol = New ClsProducto().TreeRubros(True)
+        Assert.Equal("(TODOS)", Arbol.First.DescripcionModif)
+        Assert.Equal({"ALMACEN PUB26", "ALMACEN PUB26 -> BEBIDAS"}, Arbol.Skip(Arbol.FindIndex(Function(r) r.id = Almacen)).Take(2).Select(Function(r) r.DescripcionModif))
+        Assert.Equal({Bebidas}, New ClsProducto().TreeRubrosHojas.Where(Function(r) r.id = Almacen Or r.id = Bebidas).Select(Function(r) r.id))
+    End Sub
+
+    ' The cash sheet of oPlanillaCaja: a payment method's account gets one row a process in the period, summed, with
+    ' the balance carried from before it.
+    <Fact>
+    Public Sub PlanillaCajaMovimientosYSaldoAnterior()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Dim Moneda = Sql("INSERT INTO moneda (nombre) VALUES ('PESOS')")
+        Dim Cuenta = Sql("INSERT INTO cuenta (descripcion, moneda_id) VALUES ('CAJA PUB26', @p0)", Moneda)
+        Sql("INSERT INTO forma_pago (nombre, tipo, cuenta_id) VALUES ('EFECTIVO PUB26', 'EFECTIVO', @p0)", Cuenta)
+        Dim Antes = Sql("INSERT INTO proceso (sucursal_id, fechahora) VALUES (1, '2015-08-20 10:00')")
+        Dim Venta = Sql("INSERT INTO proceso (sucursal_id, fechahora) VALUES (1, '2015-09-05 10:00')")
+        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, moneda_id, sucursal_id, debe, haber, vencimiento) VALUES (@p0, @p2, @p3, 1, 100, 0, '2015-08-20'), (@p1, @p2, @p3, 1, 500, 0, '2015-09-05'), (@p1, @p2, @p3, 1, 0, 120, '2015-09-05')", Antes, Venta, Cuenta, Moneda)
+        Dim Fila = oPlanillaCaja.FillList(#2015-09-01#, #2015-09-30#, ClsVariablesSesion.Instancia.getConn).Single(Function(x) x.cuenta_id = Cuenta)
+        Assert.Equal({CDec(Venta), 380D, 100D}, {CDec(Fila.proceso_id), Fila.Ingresos, Fila.SaldoAnte})
+    End Sub
+
 End Class
