@@ -38,7 +38,8 @@ CREATE TABLE caracteristica (
   id INT AUTO_INCREMENT PRIMARY KEY,
   tipo VARCHAR(100) NOT NULL DEFAULT '',
   descripcion VARCHAR(200) NOT NULL DEFAULT '',
-  baja TINYINT(1) NOT NULL DEFAULT 0
+  baja TINYINT(1) NOT NULL DEFAULT 0,
+  adicional TEXT NULL
 );
 CREATE TABLE entidad_caracteristica (
   id INT AUTO_INCREMENT PRIMARY KEY,
@@ -358,7 +359,27 @@ CREATE TABLE pto_vta (
   descripcion VARCHAR(100) NOT NULL DEFAULT '',
   factura_electronica_tipo_id INT NOT NULL DEFAULT 0,
   producto_comision_id INT NOT NULL DEFAULT 0,
-  conciliado TINYINT(1) NOT NULL DEFAULT 0
+  conciliado TINYINT(1) NOT NULL DEFAULT 0,
+  adicional TEXT NULL
+);
+
+CREATE TABLE factura_electronica (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  factura_id INT NOT NULL,
+  fe_CodigoTipoComprobante INT NOT NULL DEFAULT 0,
+  fe_NumeroPuntoVenta INT NOT NULL DEFAULT 0,
+  fe_NumeroComprobante BIGINT NOT NULL DEFAULT 0,
+  DocTipoCodigo INT NOT NULL DEFAULT 0,
+  fe_NumeroDocumento VARCHAR(20) NOT NULL DEFAULT '',
+  fe_FechaCbte DATE NULL,
+  fe_FechaServicioDesde DATE NULL,
+  fe_FechaServicioHasta DATE NULL,
+  fe_FchVtoPago DATE NULL,
+  fe_Mon VARCHAR(3) NOT NULL DEFAULT 'PES',
+  fe_MonCtz DECIMAL(18,6) NOT NULL DEFAULT 1,
+  fe_CAE VARCHAR(20) NOT NULL DEFAULT '',
+  fe_CAEVto DATE NULL,
+  KEY (factura_id)
 );
 
 CREATE TABLE lista_precio (
@@ -392,6 +413,7 @@ CREATE TABLE servicio (
   id INT AUTO_INCREMENT PRIMARY KEY,
   descripcion VARCHAR(255) NOT NULL DEFAULT '',
   tipo VARCHAR(255) NOT NULL DEFAULT '',
+  aplicable VARCHAR(100) NOT NULL DEFAULT '',
   cuenta_id INT NOT NULL DEFAULT 0,
   cuenta_items_id INT NOT NULL DEFAULT 0,
   nombre VARCHAR(100) NOT NULL DEFAULT '',
@@ -486,6 +508,7 @@ CREATE TABLE prefactura_linea (
   precio DECIMAL(18,4) NOT NULL DEFAULT 0,
   bonificacion DECIMAL(18,4) NOT NULL DEFAULT 0,
   iva DECIMAL(8,2) NOT NULL DEFAULT 0,
+  promocion_linea_id INT NOT NULL DEFAULT 0,
   KEY (prefactura_id)
 );
 
@@ -699,6 +722,7 @@ CREATE TABLE gasto_tipo (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   descripcion VARCHAR(100) NOT NULL DEFAULT '',
   pertenece VARCHAR(60) NOT NULL DEFAULT '',
+  tipo VARCHAR(60) NOT NULL DEFAULT '',
   cuenta_id INT NOT NULL DEFAULT 0,
   centro_costo_id INT NOT NULL DEFAULT 0
 );
@@ -1120,8 +1144,10 @@ CREATE TABLE IF NOT EXISTS producto (
   id INT AUTO_INCREMENT PRIMARY KEY, cod_bar VARCHAR(60) NOT NULL DEFAULT '', descripcion VARCHAR(200) NOT NULL DEFAULT '',
   marca VARCHAR(100) NOT NULL DEFAULT '', marca_id INT NOT NULL DEFAULT 0, rubro_id INT NOT NULL DEFAULT 0, proveedor_id INT NOT NULL DEFAULT 0,
   padre_producto_id INT NOT NULL DEFAULT 0, baja TINYINT(1) NOT NULL DEFAULT 0, es_producto_stk TINYINT(1) NOT NULL DEFAULT 0,
-  control_lote TINYINT(1) NOT NULL DEFAULT 0, stock_minimo DECIMAL(14,2) NOT NULL DEFAULT 0, stock_maximo DECIMAL(14,2) NOT NULL DEFAULT 0
+  control_lote TINYINT(1) NOT NULL DEFAULT 0, stock_minimo DECIMAL(14,2) NOT NULL DEFAULT 0, stock_maximo DECIMAL(14,2) NOT NULL DEFAULT 0,
+  producto_servicio_id INT NOT NULL DEFAULT 0
 );
+CREATE TABLE IF NOT EXISTS producto_rubro (id INT AUTO_INCREMENT PRIMARY KEY, producto_id INT NOT NULL DEFAULT 0, rubro_id INT NOT NULL DEFAULT 0, KEY (producto_id));
 CREATE TABLE IF NOT EXISTS producto_stk (
   id INT AUTO_INCREMENT PRIMARY KEY, producto_id INT NOT NULL DEFAULT 0, proveedor_id INT NOT NULL DEFAULT 0, cod_bar VARCHAR(60) NOT NULL DEFAULT '',
   cantidad DECIMAL(14,3) NOT NULL DEFAULT 0, vendido TINYINT(1) NOT NULL DEFAULT 0, lote VARCHAR(60) NOT NULL DEFAULT '',
@@ -1154,6 +1180,11 @@ CREATE TABLE IF NOT EXISTS movimiento (
   deposito_id INT NOT NULL DEFAULT 0, usuario_id INT NOT NULL DEFAULT 0, factura_id INT NOT NULL DEFAULT 0, orden_linea_id INT NOT NULL DEFAULT 0,
   remito_id INT NOT NULL DEFAULT 0, prefactura_id INT NOT NULL DEFAULT 0, orden_produccion_id INT NOT NULL DEFAULT 0, movimiento_estado_id INT NOT NULL DEFAULT 0,
   propio TINYINT(1) NOT NULL DEFAULT 1, cantidad DECIMAL(14,3) NOT NULL DEFAULT 1, vendido TINYINT(1) NOT NULL DEFAULT 0, KEY (producto_stk_id, fechahora)
+);
+CREATE TABLE IF NOT EXISTS movimiento_cantidad (
+  id INT AUTO_INCREMENT PRIMARY KEY, fechahora DATETIME NOT NULL, producto_id INT NOT NULL DEFAULT 0, deposito_id INT NOT NULL DEFAULT 0,
+  usuario_id INT NOT NULL DEFAULT 0, cantidad DECIMAL(14,3) NOT NULL DEFAULT 0, movimiento_estado_id INT NOT NULL DEFAULT 0, factura_id INT NOT NULL DEFAULT 0,
+  orden_linea_id INT NOT NULL DEFAULT 0, remito_id INT NOT NULL DEFAULT 0, orden_produccion_id INT NOT NULL DEFAULT 0, KEY (producto_id, fechahora)
 );
 CREATE TABLE IF NOT EXISTS producto_sucursal (id INT AUTO_INCREMENT PRIMARY KEY, producto_id INT NOT NULL DEFAULT 0, sucursal_id INT NOT NULL DEFAULT 0, stock_minimo DECIMAL(14,2) NOT NULL DEFAULT 0, stock_maximo DECIMAL(14,2) NOT NULL DEFAULT 0);
 CREATE TABLE IF NOT EXISTS producto_cantidad (id INT AUTO_INCREMENT PRIMARY KEY, producto_id INT NOT NULL DEFAULT 0, deposito_id INT NOT NULL DEFAULT 0, cantidad DECIMAL(14,3) NOT NULL DEFAULT 0);
@@ -1285,7 +1316,23 @@ CREATE TABLE pedido_linea (
   cantidad DECIMAL(18,4) NOT NULL DEFAULT 0,
   precio DECIMAL(18,4) NOT NULL DEFAULT 0,
   bonificacion DECIMAL(18,4) NOT NULL DEFAULT 0,
+  producto_id INT NOT NULL DEFAULT 0,
+  descripcion VARCHAR(255) NOT NULL DEFAULT '',
   KEY (pedido_id), KEY (factura_linea_id)
+);
+
+CREATE TABLE contrato (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  numero VARCHAR(30) NOT NULL DEFAULT '',
+  entidad_id INT NOT NULL DEFAULT 0,
+  fecha_inicio DATE NULL
+);
+
+CREATE TABLE contrato_entidad (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  contrato_id INT NOT NULL,
+  entidad_id INT NOT NULL,
+  KEY (contrato_id)
 );
 
 CREATE TABLE hoja_ruta (

@@ -522,7 +522,6 @@ Partial Public Class FrmReportes
         If opcionTodas Then lstCajaSucursal.Insert(0, New caja With {.nombre = "(TODAS)"})
 
         AgrComboboxCajas(lstCajaSucursal)
-
     End Sub
 
 End Class
