@@ -417,7 +417,6 @@ CREATE TABLE servicio (
   cuenta_id INT NOT NULL DEFAULT 0,
   cuenta_items_id INT NOT NULL DEFAULT 0,
   nombre VARCHAR(100) NOT NULL DEFAULT '',
-  aplicable VARCHAR(100) NOT NULL DEFAULT '',
   es_mov_intermedio TINYINT(1) NOT NULL DEFAULT 0,
   suma_intereses_tarjeta TINYINT(1) NOT NULL DEFAULT 0
 );
