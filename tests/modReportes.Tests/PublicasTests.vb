@@ -38,7 +38,7 @@ Public Class PublicasTests
         Preparar()
         Dim Moneda = Sql("INSERT INTO moneda (nombre, simbolo) VALUES ('PESOS', '$')")
         Dim Proceso = Sql("INSERT INTO proceso (usuario_id, sucursal_id) VALUES (1, 1)")
-        Sql("INSERT INTO factura (proceso_id, entidad_id, usuario_id, sucursal_id, fecha, tipo) VALUES (@p0, @p1, 1, 1, '2019-05-10', 'VENTA')", Proceso, Cliente)
+        Sql("INSERT INTO factura (proceso_id, entidad_id, usuario_id, sucursal_id, fecha, tipo) VALUES (@p0, @p1, 1, 1, '2016-09-10', 'VENTA')", Proceso, Cliente)
         Billete(Proceso, Moneda, 100, "A001", "INGRESO")
         Billete(Proceso, Moneda, 20, "A002", "INGRESO")
         Billete(Proceso, Moneda, 10, "A003", "EGRESO")
@@ -300,13 +300,19 @@ Public Class PublicasTests
     Public Sub PlanillaCajaMovimientosYSaldoAnterior()
         ClsVariablesSesion.Instancia.Iniciar(1, 1)
         Dim Moneda = Sql("INSERT INTO moneda (nombre) VALUES ('PESOS')")
-        Dim Cuenta = Sql("INSERT INTO cuenta (descripcion, moneda_id) VALUES ('CAJA PUB26', @p0)", Moneda)
-        Sql("INSERT INTO forma_pago (nombre, tipo, cuenta_id) VALUES ('EFECTIVO PUB26', 'EFECTIVO', @p0)", Cuenta)
+        Dim Cajas = Sql("INSERT INTO cuenta (descripcion, moneda_id) VALUES ('CAJAS PUB26', @p0)", Moneda)
+        Dim Cuenta = Sql("INSERT INTO cuenta (descripcion, moneda_id, madre_id) VALUES ('CAJA PUB26', @p0, @p1)", Moneda, Cajas)
+        Dim Forma = Sql("INSERT INTO forma_pago (nombre, tipo, cuenta_id) VALUES ('EFECTIVO PUB26', 'EFECTIVO', @p0)", Cuenta)
         Dim Antes = Sql("INSERT INTO proceso (sucursal_id, fechahora) VALUES (1, '2015-08-20 10:00')")
         Dim Venta = Sql("INSERT INTO proceso (sucursal_id, fechahora) VALUES (1, '2015-09-05 10:00')")
         Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, moneda_id, sucursal_id, debe, haber, vencimiento) VALUES (@p0, @p2, @p3, 1, 100, 0, '2015-08-20'), (@p1, @p2, @p3, 1, 500, 0, '2015-09-05'), (@p1, @p2, @p3, 1, 0, 120, '2015-09-05')", Antes, Venta, Cuenta, Moneda)
-        Dim Fila = oPlanillaCaja.FillList(#2015-09-01#, #2015-09-30#, ClsVariablesSesion.Instancia.getConn).Single(Function(x) x.cuenta_id = Cuenta)
-        Assert.Equal({CDec(Venta), 380D, 100D}, {CDec(Fila.proceso_id), Fila.Ingresos, Fila.SaldoAnte})
+        Try
+            Dim Fila = oPlanillaCaja.FillList(#2015-09-01#, #2015-09-30#, ClsVariablesSesion.Instancia.getConn).Single(Function(x) x.cuenta_id = Cuenta)
+            Assert.Equal({CDec(Venta), 380D, 100D}, {CDec(Fila.proceso_id), Fila.Ingresos, Fila.SaldoAnte})
+        Finally
+            Sql("DELETE FROM libro_diario WHERE cuenta_id = @p0", Cuenta)
+            Sql("DELETE FROM forma_pago WHERE id = @p0", Forma)
+        End Try
     End Sub
 
 End Class
