@@ -248,6 +248,12 @@ Public Class oLibroDiario
             _madre_id = value
         End Set
     End Property
+    ''' <summary>The description of the parent account (madre_id).</summary>
+    Public ReadOnly Property vCuentaMadre As String
+        Get
+            Return If(PorId(Of cuenta)(ClsVariablesSesion.Instancia.getConn, "cuenta", madre_id), New cuenta).descripcion
+        End Get
+    End Property
     Public Property v_ivaComprob As String 'p/el libro de ventas x Factura
     Public Property v_ivaNombre As String
     Public Property v_observacion As String

@@ -21,9 +21,18 @@ Namespace Telerik.Reporting
         Implements ISupportInitialize
 
         Public Property Name As String = ""
-        Public Property Visible As Boolean = True
         Public Property StyleName As String = ""
         Public ReadOnly Property Style As New Style
+
+        ''' <summary>The same switch as Style.Visible.</summary>
+        Public Property Visible As Boolean
+            Get
+                Return Style.Visible
+            End Get
+            Set(value As Boolean)
+                Style.Visible = value
+            End Set
+        End Property
         Public ReadOnly Property Items As ItemCollection
         Public ReadOnly Property Bindings As New List(Of Binding)
         Public ReadOnly Property ConditionalFormatting As New List(Of FormattingRule)
@@ -537,6 +546,8 @@ Namespace Telerik.Reporting
 
     Public Class ReportFooterSection
         Inherits SectionBase
+
+        Public Property PrintAtBottom As Boolean
     End Class
 
     Public Class DetailSection
@@ -609,6 +620,8 @@ Namespace Telerik.Reporting
         Implements IReportDocument
 
         Public ReadOnly Property Reports As New List(Of Report)
+        ''' <summary>Where the book's further reports come from, listed after Reports.</summary>
+        Public ReadOnly Property ReportSources As New List(Of ReportSource)
         Public Property DocumentName As String = "" Implements IReportDocument.DocumentName
     End Class
 

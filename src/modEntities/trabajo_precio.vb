@@ -11,6 +11,7 @@ Namespace Global.modEntities
         Public Property precio As Decimal
         Public Property moneda_id As Integer = 1
         Public Property observacion As String = ""
+        Public Property descripcion As String = ""
 
         Private _Trabajo As trabajo
         Public Property Trabajo As trabajo
@@ -22,7 +23,7 @@ Namespace Global.modEntities
             End Set
         End Property
 
-        Public Shared Function FillListByIds(ByVal Ids As List(Of Integer), ByVal Conn As MySqlConnection) As List(Of trabajo_precio)
+        Public Shared Function FillListByIds(ByVal Ids As List(Of Integer), ByVal Conn As MySqlConnection, Optional ByVal Trans As MySqlTransaction = Nothing, Optional ByVal p3 As Integer = 0) As List(Of trabajo_precio)
             Return Consultar(Of trabajo_precio)(Conn, "SELECT * FROM trabajo_precio WHERE id IN (@p0) ORDER BY id", Ids)
         End Function
 

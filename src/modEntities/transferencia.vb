@@ -1,6 +1,6 @@
 Namespace Global.modEntities
 
-    ''' <summary>A cash transfer from one branch to another: sent by proceso_id, received by proceso_recibido_id.</summary>
+    ''' <summary>A cash transfer from one branch to another: sent by proceso_id, received by proceso_recibido_id, with its lines.</summary>
     Public Class transferencia
         Inherits EntidadBase
 
@@ -10,6 +10,65 @@ Namespace Global.modEntities
         Public Property sucursal_origen_id As Integer
         Public Property sucursal_destino_id As Integer
         Public Property nro_transferencia As Integer
+        Public Property usuario_origen_id As Integer
+        Public Property observacion As String = ""
+
+        Public ReadOnly Property sucursal_destino As Integer
+            Get
+                Return sucursal_destino_id
+            End Get
+        End Property
+
+        Private _lst_TransferenciaLinea As List(Of transferencia_linea)
+        Public Property lst_TransferenciaLinea As List(Of transferencia_linea)
+            Get
+                Return Hijos(_lst_TransferenciaLinea, "transferencia_linea", "transferencia_id", id)
+            End Get
+            Set(value As List(Of transferencia_linea))
+                _lst_TransferenciaLinea = value
+            End Set
+        End Property
+
+        Private _Proceso As proceso
+        Public Property Proceso As proceso
+            Get
+                Return Referencia(_Proceso, "proceso", proceso_id)
+            End Get
+            Set(value As proceso)
+                _Proceso = value
+            End Set
+        End Property
+
+        Private _UsuarioOrigen As usuario
+        Public ReadOnly Property UsuarioOrigen As usuario
+            Get
+                Return Referencia(_UsuarioOrigen, "usuario", usuario_origen_id)
+            End Get
+        End Property
+
+        Public ReadOnly Property vUsuarioOrigenAyN As String
+            Get
+                Return CStr(CObj(UsuarioOrigen).ApeyNom)
+            End Get
+        End Property
+
+        Public ReadOnly Property v_SucursalOrigen As String
+            Get
+                Return CStr(CObj(SucursalOrigen).nombre)
+            End Get
+        End Property
+
+        Public ReadOnly Property v_nro_transferencia As String
+            Get
+                Return modFunciones.FuncUtiles.CerosAIzq(nro_transferencia, 8, "0", True)
+            End Get
+        End Property
+
+        Public ReadOnly Property vObservacion As String
+            Get
+                Return observacion
+            End Get
+        End Property
 
         Private _SucursalOrigen As sucursal
         Public ReadOnly Property SucursalOrigen As sucursal
