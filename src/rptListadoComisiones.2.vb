@@ -476,7 +476,18 @@ Partial Public Class rptListadoComisiones
     ''' </summary>
     Public Class ClsComisiones
         Public Property ComisionServicio As comision_servicio
+        ''' <summary>An empty one until set, like Comision.</summary>
         Public Property ComisionRubro As comision_rubro
+            Get
+                If _ComisionRubro Is Nothing Then
+                    _ComisionRubro = New comision_rubro
+                End If
+                Return _ComisionRubro
+            End Get
+            Set(value As comision_rubro)
+                _ComisionRubro = value
+            End Set
+        End Property
         Public Property Rubro As rubro
         Public Property Servicio As servicio
         Public Property LstLibroDiario As List(Of libro_diario)
@@ -523,6 +534,7 @@ Partial Public Class rptListadoComisiones
         Public Property vSubTotalLinea As Decimal
         Public Property Orden As Integer
 
+        Dim _ComisionRubro As comision_rubro
         Dim _Comision As comision
         Dim _ComisionDev As comision_devengada
         Dim _ListaPrecio As lista_precio

@@ -78,7 +78,7 @@ Namespace Global.modEntities
         Private _Producto_stk As producto_stk
         Public Property Producto_stk As producto_stk
             Get
-                Return Relacion(_Producto_stk, "producto_stk", producto_stk_id)
+                Return Referencia(_Producto_stk, "producto_stk", producto_stk_id)
             End Get
             Set(value As producto_stk)
                 _Producto_stk = value

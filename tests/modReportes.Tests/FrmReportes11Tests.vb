@@ -175,6 +175,7 @@ Public Class FrmReportes11Tests
             Dim Stk = Sql("INSERT INTO producto_stk (producto_id) VALUES (@p0)", Prod)
             Sql("INSERT INTO movimiento (fechahora, producto_stk_id, deposito_id, usuario_id, movimiento_estado_id) VALUES (@p0, @p1, @p2, 1, @p3)", Mov.Item1, Stk, Dep, Estado)
         Next
+        ClsEnumerados.Instancia = New ClsEnumerados
         Return (Dep, Prod)
     End Function
 
@@ -317,6 +318,34 @@ Public Class FrmReportes11Tests
         Assert.Contains("| GOMEZ, ANA | admin | CASA CENTRAL | 1 | 03/05/2018 00:00:00 |", Texto)
         Assert.Contains("| 50.0000 | 10.0000 | True | False | 100.00000000 |", Texto)
         Assert.Contains("| CLIENTE NUEVO 11 | BON |", Texto)
+        frm.Close()
+    End Sub
+
+    ' A conciliated sale of a product of a rubro with an accrued commission: the rubro's row sums the sale's
+    ' entries under the rubro's income account and the commission accrued.
+    <Fact>
+    Public Sub ListadoDeComisionesPorRubro()
+        Preparar()
+        Sql("DELETE FROM libro_diario WHERE proceso_id = 99110")
+        Sql("DELETE FROM comision_devengada WHERE proceso_id = 99110")
+        Sql("DELETE FROM cuenta WHERE id IN (99110000, 99111000, 99112000)")
+        Sql("INSERT INTO cuenta (id, madre_id, descripcion, ingreso) VALUES (99110000, 0, 'VENTAS 11', 0), (99111000, 99110000, 'VENTAS MUEBLES 11', 0), (99112000, 0, 'STOCK MUEBLES 11', 99111000)")
+        Dim Rubro = Sql("INSERT INTO rubro (descripcion, cuenta_id) VALUES ('MUEBLES 11', 99112000)")
+        Dim Prod = Sql("INSERT INTO producto (descripcion, rubro_id) VALUES ('MESA', @p0)", Rubro)
+        Dim Comision = Sql("INSERT INTO comision (descripcion, porcentaje) VALUES ('VENDEDORES 11', 5)")
+        Sql("INSERT INTO comision_rubro (comision_id, rubro_id) VALUES (@p0, @p1)", Comision, Rubro)
+        Dim Iva = Sql("INSERT INTO condicion_iva (descripcion, afip_id) VALUES ('RESPONSABLE INSCRIPTO', 1)")
+        Dim Tipo = Sql("INSERT INTO tipo_comprobante (descripcion, letra) VALUES ('FACTURA B', 'B')")
+        Dim Pv = Sql("INSERT INTO pto_vta (sucursal_id, nro, factura_electronica_tipo_id) VALUES (1, 11, 2)")
+        Dim F = Factura(#2018-03-05#, "VENTA", "MESA", 1, 200)
+        Sql("UPDATE factura SET condicion_iva_id = @p0, tipo_comprobante_id = @p1, pto_vta_id = @p2, proceso_id = 99110 WHERE id = @p3", Iva, Tipo, Pv, F)
+        Sql("UPDATE factura_linea SET producto_id = @p0 WHERE factura_id = @p1", Prod, F)
+        Sql("INSERT IGNORE INTO proceso (id, sucursal_id, usuario_id, fechahora) VALUES (99110, 1, 1, '2018-03-05')")
+        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, haber) VALUES (99110, 99111000, 200)")
+        Sql("INSERT INTO comision_devengada (comision_id, factura_id, usuario_id, proceso_id, importe, total_calculo) VALUES (@p0, @p1, 1, 99110, 200, 10)", Comision, F)
+        Dim frm = Abrir("ListadoDeComisiones")
+        Assert.Empty(Pulsar(frm))
+        Assert.Contains("| MUEBLES 11 | 5.00 | 03/05/2018 00:00:00 |  | 200 | 10.0000", Listado(frm))
         frm.Close()
     End Sub
 
