@@ -1324,7 +1324,9 @@ CREATE TABLE contrato (
   id INT AUTO_INCREMENT PRIMARY KEY,
   numero VARCHAR(30) NOT NULL DEFAULT '',
   entidad_id INT NOT NULL DEFAULT 0,
-  fecha_inicio DATE NULL
+  fecha_inicio DATE NULL,
+  contrato_id INT NOT NULL DEFAULT 0,
+  descripcion VARCHAR(200) NOT NULL DEFAULT ''
 );
 
 CREATE TABLE contrato_entidad (

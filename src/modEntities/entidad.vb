@@ -158,6 +158,15 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        ''' <summary>The name, the address and town, and the phones, one a line (empty parts left out).</summary>
+        Public ReadOnly Property ApeyNomDireccLocalidadTel As String
+            Get
+                Dim Direccion = String.Join(" - ", {domicilio, Localidad.nombre}.Where(Function(x) Not String.IsNullOrWhiteSpace(x)))
+                Dim Tel = If(lst_Telefono.Any, "Tel.: " & v_telefonosLinea, "")
+                Return String.Join(vbNewLine, {ApeyNom, Direccion, Tel}.Where(Function(x) x <> ""))
+            End Get
+        End Property
+
         ''' <summary>The first phone of the type Tipo (of any type when Tipo is ""), or "".</summary>
         Public ReadOnly Property v_FirstTelefono(Optional Tipo As String = "") As String
             Get

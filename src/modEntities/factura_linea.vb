@@ -174,6 +174,13 @@ Namespace Global.modEntities
             End Set
         End Property
 
+        ''' <summary>The unit price in pesos: in the line's currency converted by its rate.</summary>
+        Public ReadOnly Property PrecioPeso As Decimal
+            Get
+                Return If(Moneda Is Nothing, precio, Moneda.Cotizar(precio))
+            End Get
+        End Property
+
         Private _Contrato As contrato
         Public ReadOnly Property Contrato As contrato
             Get

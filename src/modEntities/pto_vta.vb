@@ -36,6 +36,13 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        ''' <summary>The layout of the receipts of this point of sale ("comprobante_recibo" of adicional).</summary>
+        Public ReadOnly Property vComprobanteReciboAdic As String
+            Get
+                Return If(CStr(getAdicional("comprobante_recibo")), "")
+            End Get
+        End Property
+
         ''' <summary>The documents attached to its invoices: "comprobante_factura_adjuntos" of adicional, comma-separated.</summary>
         Public ReadOnly Property vComprobanteFacturaAdjuntosAdic As List(Of String)
             Get
