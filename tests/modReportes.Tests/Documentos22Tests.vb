@@ -18,13 +18,15 @@ Public Class Documentos22Tests
         Return L
     End Function
 
-    ''' <summary>The session on branch 1, whose entity and town are set.</summary>
+    ''' <summary>The session on branch 1, whose entity and town are set, with the peso (currency 1).</summary>
     Private Shared Sub Sesion()
         Dim Pais = Sql("INSERT INTO pais (nombre) VALUES ('ARGENTINA')")
         Dim Provincia = Sql("INSERT INTO provincia (nombre, pais_id) VALUES ('SALTA', @p0)", Pais)
         Dim Localidad = Sql("INSERT INTO localidad (nombre, provincia_id) VALUES ('ORAN', @p0)", Provincia)
         Dim Ent = Sql("INSERT INTO entidad (apellido, domicilio, localidad_id, cuil) VALUES ('CASA CENTRAL', 'BELGRANO 1', @p0, '30-70000000-1')", Localidad)
         Sql("UPDATE sucursal SET entidad_id = @p0, localidad_id = @p1 WHERE id = 1", Ent, Localidad)
+        Sql("INSERT INTO moneda (id, nombre, simbolo, cotizacion) VALUES (1, 'PESOS', '$', 1)")
+        ClsEnumerados.Instancia = New ClsEnumerados
         ClsVariablesSesion.Instancia.Iniciar(1, 1)
     End Sub
 
@@ -53,8 +55,7 @@ Public Class Documentos22Tests
         Sql("INSERT INTO cheque_movimiento (cheque_id, pago_prov_id) VALUES (@p0, @p1)", Cheque, PagoCheque)
         Dim Ret = Sql("INSERT INTO retencion (nombre) VALUES ('GANANCIAS')")
         Sql("INSERT INTO orden_pago_retencion (orden_pago_id, retencion_id, nro_retencion, importe_retenido) VALUES (@p0, @p1, 'R-1', 200)", Op, Ret)
-        Dim Moneda = Sql("INSERT INTO moneda (nombre, simbolo) VALUES ('PESOS', '$')")
-        Dim Billete = Sql("INSERT INTO billete (moneda_id, denominacion, nro_serie) VALUES (@p0, 100, 'B0099')", Moneda)
+        Dim Billete = Sql("INSERT INTO billete (moneda_id, denominacion, nro_serie) VALUES (1, 100, 'B0099')")
         Sql("INSERT INTO billete_movimiento (billete_id, proceso_id, tipo) VALUES (@p0, @p1, 'EGRESO')", Billete, Proceso)
         Return Cargar(Of orden_pago)("orden_pago", Op)
     End Function
@@ -70,6 +71,18 @@ Public Class Documentos22Tests
         Dim Efectivo = Sql("INSERT INTO forma_pago (nombre, tipo, aplicable) VALUES ('EFECTIVO', 'EFECTIVO', 'CLIENTE')")
         Sql("INSERT INTO pago (proceso_id, recibo_id, forma_pago_id, importe) VALUES (@p0, @p1, @p2, 1000)", Proceso, Rc, Efectivo)
         Return Cargar(Of recibo)("recibo", Rc)
+    End Function
+
+    ''' <summary>Invoice FC 0001-00000077 of Cliente (at its address in zone NORTE) with a line billing contract C-100 (holder Cliente, adherent PAZ JUAN); returns the invoice's id.</summary>
+    Private Shared Function FacturaConContrato(Cliente As Integer) As Integer
+        Dim Adherente = Sql("INSERT INTO entidad (apellido, nombre) VALUES ('PAZ', 'JUAN')")
+        Dim Contrato = Sql("INSERT INTO contrato (numero, entidad_id, fecha_inicio, descripcion) VALUES ('C-100', @p0, '2024-01-01', 'PLAN FAMILIAR')", Cliente)
+        Sql("INSERT INTO contrato_entidad (contrato_id, entidad_id) VALUES (@p0, @p1), (@p0, @p2)", Contrato, Cliente, Adherente)
+        Dim Zona = Sql("INSERT INTO zona (nombre) VALUES ('NORTE')")
+        Dim Domicilio = Sql("INSERT INTO cliente_sucursal (cliente_id, nombre, zona_id) VALUES (@p0, 'CASA', @p1)", Cliente, Zona)
+        Dim Fc = Sql("INSERT INTO factura (entidad_id, cliente_sucursal_id, sucursal_id, usuario_id, fecha, nro_factura) VALUES (@p0, @p1, 1, 1, '2024-05-01', '0001-00000077')", Cliente, Domicilio)
+        Sql("INSERT INTO factura_linea (factura_id, contrato_id, descripcion, cantidad, precio) VALUES (@p0, @p1, 'CUOTA SERVICIO', 1, 600)", Fc, Contrato)
+        Return Fc
     End Function
 
     ' The payment order: number, supplier, the lines it pays, payments and withholdings, and the total in words.
@@ -173,7 +186,6 @@ Public Class Documentos22Tests
     Public Sub TotalesCreditos()
         Sesion()
         Sql("INSERT INTO ayuda_economica_tipo (nombre, cuenta_interes_id) VALUES ('PERSONAL', 992202)")
-        ClsEnumerados.Instancia = New ClsEnumerados
         Dim Proceso = Sql("INSERT INTO proceso (usuario_id, sucursal_id) VALUES (1, 1)")
         For Each L In {(992201, 1, 100D, 0D, #2024-04-10#), (992201, 1, 0D, 100D, #2024-04-10#), (992202, 1, 20D, 0D, #2024-04-10#), (992201, 2, 100D, 0D, #2024-06-10#)}
             Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, cuota, debe, haber, vencimiento, comprobante) VALUES (@p0, @p1, @p2, @p3, @p4, @p5, 'AE 77')", Proceso, L.Item1, L.Item2, L.Item3, L.Item4, L.Item5)
@@ -243,6 +255,67 @@ Public Class Documentos22Tests
         Assert.Contains("FC 2", Listado)
         Assert.Contains("| TOTAL EFECTIVO | 1000", Listado)
         Assert.Contains("SON: MIL", Listado)
+    End Sub
+
+    ' The point of sale asks for the original and its duplicate: two copies side by side, each with the receipt's text,
+    ' lines, payments and the contracts its invoices bill.
+    <Fact>
+    Public Sub ReciboOriginalDuplicado()
+        Dim Rc = Recibo()
+        Dim Pv = Sql("INSERT INTO pto_vta (sucursal_id, nro, adicional) VALUES (1, 2, '{""comprobante_recibo"": ""Recibo Original-Duplicado""}')")
+        Sql("UPDATE recibo SET pto_vta_id = @p0 WHERE id = @p1", Pv, Rc.id)
+        Sql("UPDATE recibo_linea SET factura_id = @p0 WHERE recibo_id = @p1 AND comprobante = 'FC 1'", FacturaConContrato(Rc.cliente_id), Rc.id)
+        Sql("INSERT INTO parametro (nombre, valor) VALUES ('DETALLE CONTRATOS EN RECIBO', '1')")
+        Dim Rpt As New rptReciboOriginalDuplicado
+        Rpt.CargarDatos(Cargar(Of recibo)("recibo", Rc.id), False)
+        Dim Listado = Listar(Rpt)
+        Assert.Equal(2, Listado.Split({vbLf}, StringSplitOptions.None).Count(Function(l) l.Contains("txtCuerpo: Recibí de SOSA, ANA")))
+        Assert.Contains("en concepto de CUOTA MAYO.", Listado)
+        Assert.Contains("| FC 2 |", Listado)
+        Assert.Contains("| EFECTIVO | 1000", Listado)
+        Assert.Contains("| C-100 | ", Listado)
+        Assert.Contains("PAZ, JUAN", Listado)
+    End Sub
+
+    ' The detailed receipt: the text, the lines, the payments and the contract as the holder's or an adherent's.
+    <Fact>
+    Public Sub ReciboDetallado()
+        Dim Rc = Recibo()
+        Sql("UPDATE recibo_linea SET factura_id = @p0 WHERE recibo_id = @p1 AND comprobante = 'FC 1'", FacturaConContrato(Rc.cliente_id), Rc.id)
+        Sql("INSERT INTO parametro (nombre, valor) VALUES ('DETALLE CONTRATOS EN RECIBO', '1')")
+        Dim Rpt As New rptReciboDetallado(ClsVariablesSesion.Instancia)
+        Rpt.CargarDatos(Cargar(Of recibo)("recibo", Rc.id))
+        Dim Listado = Listar(Rpt)
+        Assert.Contains("Recibí de SOSA, ANA", Listado)
+        Assert.Contains("| 400.0000", Listado)
+        Assert.Contains("| SOSA, ANA | PLAN FAMILIAR | PAZ, JUAN | TITULAR | ", Listado)
+    End Sub
+
+    ' The collection receipt: the client, the amount in words, the concept and what the invoices paid hold.
+    <Fact>
+    Public Sub ReciboCobro()
+        Dim Rc = Recibo()
+        Sql("UPDATE recibo_linea SET factura_id = @p0 WHERE recibo_id = @p1 AND comprobante = 'FC 1'", FacturaConContrato(Rc.cliente_id), Rc.id)
+        Dim Rpt As New rptReciboCobro(ClsVariablesSesion.Instancia)
+        Rpt.ReportePagoProveedores(Cargar(Of recibo)("recibo", Rc.id))
+        Dim Listado = Listar(Rpt)
+        Assert.Contains("Recibi de SOSA, ANA  la cantidad de pesos: mil", Listado)
+        Assert.Contains("En concepto de: CUOTA MAYO", Listado)
+        Assert.Contains("| CUOTA SERVICIO | 600", Listado)
+    End Sub
+
+    ' Many receipts on one sheet, after the blank rows asked for: client, contract, amount and collector.
+    <Fact>
+    Public Sub RecibosMasivosSyribex()
+        Dim Rc = Recibo()
+        Sql("UPDATE recibo_linea SET factura_id = @p0 WHERE recibo_id = @p1 AND comprobante = 'FC 1'", FacturaConContrato(Rc.cliente_id), Rc.id)
+        Dim Rpt As New rptRecibosMasivosSyribex
+        Rpt.CargarDatos(New List(Of recibo) From {Cargar(Of recibo)("recibo", Rc.id)}, 2)
+        Dim Listado = Listar(Rpt)
+        Assert.Contains("SOSA, ANA" & vbNewLine & "ROCA 5", Listado)
+        Assert.Contains("| NORTE | C-9 | 31 | ", Listado)
+        Assert.Contains("| 1000.00 |", Listado)
+        Assert.Equal(2, Listado.Split({vbLf}, StringSplitOptions.None).Count(Function(l) l.Trim.StartsWith("|  |  |")))
     End Sub
 
 End Class
