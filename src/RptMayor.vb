@@ -55,9 +55,9 @@ Partial Public Class RptMayor
         Dim lstLD = oLibroDiario.FillMayor(desde, hasta, sCuentas, conciliados, Real)
         Dim lstSaldosAnt As New List(Of oLibroDiario)
         If conSaldoAnt Then
-            ' Prior balances cover everything from Date.MinValue up to desde, with the same
-            ' account and conciliation filters as the postings.
-            lstSaldosAnt = oLibroDiario.FillSumasYSaldos(Date.MinValue, desde, sCuentas, conciliados, Nothing, Real)
+            ' Prior balances cover everything before desde, with the same account and
+            ' conciliation filters as the postings.
+            lstSaldosAnt = oLibroDiario.FillSumasYSaldos(Date.MinValue, desde.AddSeconds(-1), sCuentas, conciliados, Nothing, Real)
         Else
             OcultarSaldoAnt()
         End If

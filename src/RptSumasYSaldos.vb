@@ -78,7 +78,7 @@ Public Class RptSumasYSaldos
 
         If conSaldoAnt Then
             'Carga Saldo Anterior
-            Dim lstSaldoAnt As List(Of oLibroDiario) = oLibroDiario.FillSumasYSaldos(System.DateTime.MinValue, desde, txCuentas, conciliados, Suc, Real)
+            Dim lstSaldoAnt As List(Of oLibroDiario) = oLibroDiario.FillSumasYSaldos(System.DateTime.MinValue, desde.AddSeconds(-1), txCuentas, conciliados, Suc, Real)
 
             For Each sumysal As oLibroDiario In lstLibroDiario
 

@@ -84,7 +84,7 @@ Public Class Reportes8Tests
     Public Sub LibroMayor_MovimientosDeLaCuentaElegidaConSaldoArrastrado()
         For Each Nombre In {"LibroMayor", "LibroMayorOPInt"}
             Datos()
-            Dim Frm = Abrir(Nombre)
+            Dim Frm = Abrir(Nombre, "2024-03-10")
             Pulsar(Frm, "btnSeleccionarCuentas", Function(F) ElegirCuenta(F, 9800))
             Assert.Empty(Pulsar(Frm))
             Dim Fila = CType(Reporte(Frm).DataSource, IList).Cast(Of Object).Single
@@ -110,7 +110,7 @@ Public Class Reportes8Tests
     <Fact>
     Public Sub BalanceSumasYSaldos_CancelarLasCuentasListaTodasConSaldoAnterior()
         Datos()
-        Dim Frm = Abrir("BalanceSumasYSaldos")
+        Dim Frm = Abrir("BalanceSumasYSaldos", "2024-03-10")
         Pulsar(Frm, , Function(F)
                            If TypeOf F IsNot DlgLstCuenta Then Return False
                            F.Close()
