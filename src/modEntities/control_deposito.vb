@@ -73,6 +73,10 @@ Namespace Global.modEntities
             Return F.Consultar(Of control_deposito)("SELECT * FROM control_deposito", "ORDER BY fecha, id", _Conexion)
         End Function
 
+        Public Function Clone() As control_deposito
+            Return DirectCast(MemberwiseClone(), control_deposito)
+        End Function
+
     End Class
 
 End Namespace

@@ -10,6 +10,14 @@ Namespace Global.modEntities
         Public Property nro_deposito As Integer
         Public Property sector_id As Integer
         Public Property tipo As String = ""
+        Public Property EstadoFila As String = ""
+
+        Private _lst_DepositoEntidad As List(Of deposito_entidad)
+        Public ReadOnly Property lst_DepositoEntidad As List(Of deposito_entidad)
+            Get
+                Return Hijos(_lst_DepositoEntidad, "deposito_entidad", "deposito_id", id)
+            End Get
+        End Property
 
         Private _Sector As sector
         Public Property Sector As sector

@@ -7,6 +7,7 @@ Namespace Global.modEntities
         Public Property id As Integer
         Public Property deposito_id As Integer
         Public Property entidad_id As Integer
+        Public Property es_logico As Boolean
 
     End Class
 

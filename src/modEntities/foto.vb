@@ -10,6 +10,14 @@ Namespace Global.modEntities
         Public Property producto_id As Integer
         Public Property nombre As String = ""
         Public Property fechahora As Date
+        Public Property nro_orden As Integer
+        Public Property baja As Boolean
+
+        Public ReadOnly Property vBaja As Boolean
+            Get
+                Return baja
+            End Get
+        End Property
 
         Public ReadOnly Property vEsImagen As Boolean
             Get

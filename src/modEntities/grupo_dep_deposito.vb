@@ -8,6 +8,8 @@ Namespace Global.modEntities
         Public Property grupo_dep_id As Integer
         Public Property deposito_id As Integer
         Public Property orden As Integer
+        Public Property activo As Boolean = True
+        Public Property tiempo_referencia As Integer
 
         Private _Grupo_dep As grupo_dep
         Public Property Grupo_dep As grupo_dep

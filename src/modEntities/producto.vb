@@ -204,6 +204,41 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        Public ReadOnly Property DescMarc As String
+            Get
+                Return (descripcion & " " & v_Marca).Trim
+            End Get
+        End Property
+
+        Public ReadOnly Property v_CodigoBarra As String
+            Get
+                Return cod_bar
+            End Get
+        End Property
+
+        Public ReadOnly Property v_cod_bar As String
+            Get
+                Return cod_bar
+            End Get
+        End Property
+
+        Public ReadOnly Property marcaId As Integer
+            Get
+                Return marca_id
+            End Get
+        End Property
+
+        ''' <summary>The product's supplier and those of its price calculations.</summary>
+        Public ReadOnly Property vLstProvedores As List(Of proveedor)
+            Get
+                Return Consultar(Of proveedor)(ClsVariablesSesion.Instancia.getConn, "SELECT * FROM proveedor WHERE id = @p1 OR id IN (SELECT proveedor_id FROM producto_calculo WHERE producto_id = @p0) ORDER BY id", ProductoId, proveedor_id)
+            End Get
+        End Property
+
+        Public Function vStockminimo(ByVal sucursal_id As Integer) As Decimal
+            Return get_vStockminimo(sucursal_id)
+        End Function
+
         Public Function get_vStockminimo(ByVal sucursal_id As Integer) As Decimal
             Dim ps = lstProductoSucursal.Find(Function(x) x.sucursal_id = sucursal_id)
             Return If(ps Is Nothing, stock_minimo, ps.stock_minimo)

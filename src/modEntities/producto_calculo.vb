@@ -18,6 +18,16 @@ Namespace Global.modEntities
         Public Property cod_bar_proveedor As String = ""
         Public Property fecha As Date
 
+        Private _Proveedor As proveedor
+        Public Property Proveedor As proveedor
+            Get
+                Return Referencia(_Proveedor, "proveedor", proveedor_id)
+            End Get
+            Set(value As proveedor)
+                _Proveedor = value
+            End Set
+        End Property
+
         Public ReadOnly Property productoId As Integer
             Get
                 Return producto_id

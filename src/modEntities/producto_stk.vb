@@ -16,6 +16,7 @@ Namespace Global.modEntities
         Public Property producto_unidad_t As String = ""
         Public Property detalle_id As Integer
         Public Property utilidad As Decimal
+        Public Property costo As Decimal
         Public Property porcentaje As Decimal
         Public Property fechahora As Date
 

@@ -14,6 +14,8 @@ Namespace Global.modEntities
         Public Property deposito_origen_id As Integer
         Public Property deposito_destino_id As Integer
         Public Property orden_entrega_retiro_linea_id As Integer
+        Public Property factura_linea_id As Integer
+        Public Property gasto_tipo_id As Integer
         Public Property cantidad As Decimal
         Public Property costo As Decimal
         Public Property precio As Decimal
@@ -138,6 +140,43 @@ Namespace Global.modEntities
         Public ReadOnly Property vNroBolsa As Integer
             Get
                 Return nro_bolsa
+            End Get
+        End Property
+
+        Private _Factura_Linea As factura_linea
+        Public ReadOnly Property Factura_Linea As factura_linea
+            Get
+                Return Referencia(_Factura_Linea, "factura_linea", factura_linea_id)
+            End Get
+        End Property
+
+        Public ReadOnly Property cod_bar As String
+            Get
+                Return v_CodigoBarra
+            End Get
+        End Property
+
+        Public ReadOnly Property v_CodBarProducto As String
+            Get
+                Return Producto.cod_bar
+            End Get
+        End Property
+
+        Public ReadOnly Property v_ProductoCodBar As String
+            Get
+                Return Producto.cod_bar
+            End Get
+        End Property
+
+        Public ReadOnly Property v_DepositoDestinoNombre As String
+            Get
+                Return Deposito_Destino.nombre
+            End Get
+        End Property
+
+        Public ReadOnly Property vSubTotal As Decimal
+            Get
+                Return Math.Round(cantidad * precio, 2)
             End Get
         End Property
 

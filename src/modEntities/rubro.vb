@@ -84,6 +84,31 @@ Namespace Global.modEntities
             End Set
         End Property
 
+        ''' <summary>The rubros above this one, from the root down.</summary>
+        Public ReadOnly Property RubrosPadres As List(Of rubro)
+            Get
+                Return lst_rubro_padre.Where(Function(r) r IsNot Me).ToList
+            End Get
+        End Property
+
+        Public ReadOnly Property vRaiz As rubro
+            Get
+                Return GetRubroPadre()
+            End Get
+        End Property
+
+        ''' <summary>Every rubro below R, at any depth.</summary>
+        Public Function lstHijosRecursivo(ByVal R As rubro) As List(Of rubro)
+            Return R.v_lst_Hijos.SelectMany(Function(h) {h}.Concat(lstHijosRecursivo(h))).ToList
+        End Function
+
+        Private _lst_Propiedad As List(Of propiedad)
+        Public ReadOnly Property lst_Propiedad As List(Of propiedad)
+            Get
+                Return Hijos(_lst_Propiedad, "propiedad", "rubro_id", id)
+            End Get
+        End Property
+
     End Class
 
 End Namespace

@@ -7,6 +7,7 @@ Namespace Global.modEntities
         Public Property id As Integer
         Public Property tipo As String = ""
         Public Property define_precio As Boolean
+        Public Property formacalculo As String = ""
 
         Public ReadOnly Property vDefinePrecio As Boolean
             Get

@@ -15,6 +15,13 @@ Namespace Global.modEntities
         Public Property pago_vale_id As Integer
         Public Property pago_cuenta_id As Integer
         Public Property importe As Decimal
+
+        ''' <summary>Whether the line moves cash: no cheque, card, voucher or bank payment.</summary>
+        Public ReadOnly Property vEsEfectivo As Boolean
+            Get
+                Return cheque_id = 0 AndAlso pago_tarjeta_id = 0 AndAlso pago_vale_id = 0 AndAlso pago_cuenta_id = 0
+            End Get
+        End Property
         Public Property CajaFormaPago As caja_forma_pago
 
         Private _Transferencia As transferencia
