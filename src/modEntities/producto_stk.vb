@@ -18,7 +18,6 @@ Namespace Global.modEntities
         Public Property utilidad As Decimal
         Public Property costo As Decimal
         Public Property porcentaje As Decimal
-        Public Property fechahora As Date
 
         Private _Producto As producto
         Public Property Producto As producto
