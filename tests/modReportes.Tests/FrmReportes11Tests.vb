@@ -305,6 +305,7 @@ Public Class FrmReportes11Tests
         Dim Linea = Sql("INSERT INTO promocion_linea (promocion_id, descripcion) VALUES (@p0, 'CLIENTE NUEVO 11')", Promo)
         Dim F = Factura(#2018-03-05#, "VENTA", "MESA", 2, 50)
         Sql("UPDATE factura_linea SET promocion_linea_id = @p0, bonificacion = 10 WHERE factura_id = @p1", Linea, F)
+        ClsEnumerados.Instancia = New ClsEnumerados
         Dim frm = Abrir("PromocionesVentas")
         Dim Sucursales = Filtro(Of CheckedListBox)(frm, "clbSucuraless")
         For i = 0 To Sucursales.Items.Count - 1
