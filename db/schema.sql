@@ -38,7 +38,8 @@ CREATE TABLE caracteristica (
   id INT AUTO_INCREMENT PRIMARY KEY,
   tipo VARCHAR(100) NOT NULL DEFAULT '',
   descripcion VARCHAR(200) NOT NULL DEFAULT '',
-  baja TINYINT(1) NOT NULL DEFAULT 0
+  baja TINYINT(1) NOT NULL DEFAULT 0,
+  adicional TEXT NULL
 );
 CREATE TABLE entidad_caracteristica (
   id INT AUTO_INCREMENT PRIMARY KEY,
@@ -358,7 +359,27 @@ CREATE TABLE pto_vta (
   descripcion VARCHAR(100) NOT NULL DEFAULT '',
   factura_electronica_tipo_id INT NOT NULL DEFAULT 0,
   producto_comision_id INT NOT NULL DEFAULT 0,
-  conciliado TINYINT(1) NOT NULL DEFAULT 0
+  conciliado TINYINT(1) NOT NULL DEFAULT 0,
+  adicional TEXT NULL
+);
+
+CREATE TABLE factura_electronica (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  factura_id INT NOT NULL,
+  fe_CodigoTipoComprobante INT NOT NULL DEFAULT 0,
+  fe_NumeroPuntoVenta INT NOT NULL DEFAULT 0,
+  fe_NumeroComprobante BIGINT NOT NULL DEFAULT 0,
+  DocTipoCodigo INT NOT NULL DEFAULT 0,
+  fe_NumeroDocumento VARCHAR(20) NOT NULL DEFAULT '',
+  fe_FechaCbte DATE NULL,
+  fe_FechaServicioDesde DATE NULL,
+  fe_FechaServicioHasta DATE NULL,
+  fe_FchVtoPago DATE NULL,
+  fe_Mon VARCHAR(3) NOT NULL DEFAULT 'PES',
+  fe_MonCtz DECIMAL(18,6) NOT NULL DEFAULT 1,
+  fe_CAE VARCHAR(20) NOT NULL DEFAULT '',
+  fe_CAEVto DATE NULL,
+  KEY (factura_id)
 );
 
 CREATE TABLE lista_precio (
@@ -392,10 +413,10 @@ CREATE TABLE servicio (
   id INT AUTO_INCREMENT PRIMARY KEY,
   descripcion VARCHAR(255) NOT NULL DEFAULT '',
   tipo VARCHAR(255) NOT NULL DEFAULT '',
+  aplicable VARCHAR(100) NOT NULL DEFAULT '',
   cuenta_id INT NOT NULL DEFAULT 0,
   cuenta_items_id INT NOT NULL DEFAULT 0,
   nombre VARCHAR(100) NOT NULL DEFAULT '',
-  aplicable VARCHAR(100) NOT NULL DEFAULT '',
   es_mov_intermedio TINYINT(1) NOT NULL DEFAULT 0,
   suma_intereses_tarjeta TINYINT(1) NOT NULL DEFAULT 0
 );
@@ -486,6 +507,7 @@ CREATE TABLE prefactura_linea (
   precio DECIMAL(18,4) NOT NULL DEFAULT 0,
   bonificacion DECIMAL(18,4) NOT NULL DEFAULT 0,
   iva DECIMAL(8,2) NOT NULL DEFAULT 0,
+  promocion_linea_id INT NOT NULL DEFAULT 0,
   KEY (prefactura_id)
 );
 
@@ -699,6 +721,7 @@ CREATE TABLE gasto_tipo (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   descripcion VARCHAR(100) NOT NULL DEFAULT '',
   pertenece VARCHAR(60) NOT NULL DEFAULT '',
+  tipo VARCHAR(60) NOT NULL DEFAULT '',
   cuenta_id INT NOT NULL DEFAULT 0,
   centro_costo_id INT NOT NULL DEFAULT 0
 );
@@ -1120,21 +1143,23 @@ CREATE TABLE IF NOT EXISTS producto (
   id INT AUTO_INCREMENT PRIMARY KEY, cod_bar VARCHAR(60) NOT NULL DEFAULT '', descripcion VARCHAR(200) NOT NULL DEFAULT '',
   marca VARCHAR(100) NOT NULL DEFAULT '', marca_id INT NOT NULL DEFAULT 0, rubro_id INT NOT NULL DEFAULT 0, proveedor_id INT NOT NULL DEFAULT 0,
   padre_producto_id INT NOT NULL DEFAULT 0, baja TINYINT(1) NOT NULL DEFAULT 0, es_producto_stk TINYINT(1) NOT NULL DEFAULT 0,
-  control_lote TINYINT(1) NOT NULL DEFAULT 0, stock_minimo DECIMAL(14,2) NOT NULL DEFAULT 0, stock_maximo DECIMAL(14,2) NOT NULL DEFAULT 0
+  control_lote TINYINT(1) NOT NULL DEFAULT 0, stock_minimo DECIMAL(14,2) NOT NULL DEFAULT 0, stock_maximo DECIMAL(14,2) NOT NULL DEFAULT 0,
+  producto_servicio_id INT NOT NULL DEFAULT 0
 );
+CREATE TABLE IF NOT EXISTS producto_rubro (id INT AUTO_INCREMENT PRIMARY KEY, producto_id INT NOT NULL DEFAULT 0, rubro_id INT NOT NULL DEFAULT 0, KEY (producto_id));
 CREATE TABLE IF NOT EXISTS producto_stk (
   id INT AUTO_INCREMENT PRIMARY KEY, producto_id INT NOT NULL DEFAULT 0, proveedor_id INT NOT NULL DEFAULT 0, cod_bar VARCHAR(60) NOT NULL DEFAULT '',
   cantidad DECIMAL(14,3) NOT NULL DEFAULT 0, vendido TINYINT(1) NOT NULL DEFAULT 0, lote VARCHAR(60) NOT NULL DEFAULT '',
   producto_unidad_t VARCHAR(30) NOT NULL DEFAULT '', detalle_id INT NOT NULL DEFAULT 0, utilidad DECIMAL(14,2) NOT NULL DEFAULT 0,
-  porcentaje DECIMAL(14,2) NOT NULL DEFAULT 0, fechahora DATETIME NULL
+  porcentaje DECIMAL(14,2) NOT NULL DEFAULT 0, costo DECIMAL(14,4) NOT NULL DEFAULT 0, fechahora DATETIME NULL
 );
-CREATE TABLE IF NOT EXISTS tipo_producto_calculo (id INT AUTO_INCREMENT PRIMARY KEY, tipo VARCHAR(60) NOT NULL DEFAULT '', define_precio TINYINT(1) NOT NULL DEFAULT 0);
+CREATE TABLE IF NOT EXISTS tipo_producto_calculo (id INT AUTO_INCREMENT PRIMARY KEY, tipo VARCHAR(60) NOT NULL DEFAULT '', define_precio TINYINT(1) NOT NULL DEFAULT 0, formacalculo VARCHAR(30) NOT NULL DEFAULT '');
 CREATE TABLE IF NOT EXISTS producto_calculo (
   id INT AUTO_INCREMENT PRIMARY KEY, producto_id INT NOT NULL DEFAULT 0, tipo_producto_calculo_id INT NOT NULL DEFAULT 0, importe DECIMAL(14,4) NOT NULL DEFAULT 0,
   proveedor_id INT NOT NULL DEFAULT 0, empresa_id INT NOT NULL DEFAULT 0, moneda_id INT NOT NULL DEFAULT 0, lista_precio_id INT NOT NULL DEFAULT 0,
   cliente_categoria_id INT NOT NULL DEFAULT 0, cod_bar_proveedor VARCHAR(60) NOT NULL DEFAULT '', fecha DATETIME NULL
 );
-CREATE TABLE IF NOT EXISTS foto (id INT AUTO_INCREMENT PRIMARY KEY, producto_id INT NOT NULL DEFAULT 0, nombre VARCHAR(200) NOT NULL DEFAULT '', fechahora DATETIME NULL);
+CREATE TABLE IF NOT EXISTS foto (id INT AUTO_INCREMENT PRIMARY KEY, producto_id INT NOT NULL DEFAULT 0, nombre VARCHAR(200) NOT NULL DEFAULT '', fechahora DATETIME NULL, nro_orden INT NOT NULL DEFAULT 0, baja TINYINT(1) NOT NULL DEFAULT 0);
 CREATE TABLE IF NOT EXISTS receta (id INT AUTO_INCREMENT PRIMARY KEY, producto_id INT NOT NULL DEFAULT 0);
 CREATE TABLE IF NOT EXISTS receta_producto (id INT AUTO_INCREMENT PRIMARY KEY, receta_id INT NOT NULL DEFAULT 0, producto_id INT NOT NULL DEFAULT 0, cantidad DECIMAL(14,3) NOT NULL DEFAULT 0);
 CREATE TABLE IF NOT EXISTS lista_producto (id INT AUTO_INCREMENT PRIMARY KEY, producto_id INT NOT NULL DEFAULT 0);
@@ -1147,7 +1172,7 @@ CREATE TABLE IF NOT EXISTS deposito (
   id INT AUTO_INCREMENT PRIMARY KEY, nombre VARCHAR(100) NOT NULL DEFAULT '', descripcion VARCHAR(200) NOT NULL DEFAULT '', nro_deposito INT NOT NULL DEFAULT 0,
   sector_id INT NOT NULL DEFAULT 0, tipo VARCHAR(30) NOT NULL DEFAULT ''
 );
-CREATE TABLE IF NOT EXISTS deposito_entidad (id INT AUTO_INCREMENT PRIMARY KEY, deposito_id INT NOT NULL DEFAULT 0, entidad_id INT NOT NULL DEFAULT 0, KEY (entidad_id));
+CREATE TABLE IF NOT EXISTS deposito_entidad (id INT AUTO_INCREMENT PRIMARY KEY, deposito_id INT NOT NULL DEFAULT 0, entidad_id INT NOT NULL DEFAULT 0, es_logico TINYINT(1) NOT NULL DEFAULT 0, KEY (entidad_id));
 CREATE TABLE IF NOT EXISTS movimiento_estado (id INT AUTO_INCREMENT PRIMARY KEY, nombre VARCHAR(60) NOT NULL DEFAULT '', efecto VARCHAR(20) NOT NULL DEFAULT 'NEUTRO');
 CREATE TABLE IF NOT EXISTS movimiento (
   id INT AUTO_INCREMENT PRIMARY KEY, fechahora DATETIME NOT NULL, estado VARCHAR(30) NOT NULL DEFAULT '', producto_stk_id INT NOT NULL DEFAULT 0,
@@ -1155,12 +1180,23 @@ CREATE TABLE IF NOT EXISTS movimiento (
   remito_id INT NOT NULL DEFAULT 0, prefactura_id INT NOT NULL DEFAULT 0, orden_produccion_id INT NOT NULL DEFAULT 0, movimiento_estado_id INT NOT NULL DEFAULT 0,
   propio TINYINT(1) NOT NULL DEFAULT 1, cantidad DECIMAL(14,3) NOT NULL DEFAULT 1, vendido TINYINT(1) NOT NULL DEFAULT 0, KEY (producto_stk_id, fechahora)
 );
+CREATE TABLE IF NOT EXISTS movimiento_cantidad (
+  id INT AUTO_INCREMENT PRIMARY KEY, fechahora DATETIME NOT NULL, producto_id INT NOT NULL DEFAULT 0, deposito_id INT NOT NULL DEFAULT 0,
+  usuario_id INT NOT NULL DEFAULT 0, cantidad DECIMAL(14,3) NOT NULL DEFAULT 0, movimiento_estado_id INT NOT NULL DEFAULT 0, factura_id INT NOT NULL DEFAULT 0,
+  orden_linea_id INT NOT NULL DEFAULT 0, remito_id INT NOT NULL DEFAULT 0, orden_produccion_id INT NOT NULL DEFAULT 0, KEY (producto_id, fechahora)
+);
 CREATE TABLE IF NOT EXISTS producto_sucursal (id INT AUTO_INCREMENT PRIMARY KEY, producto_id INT NOT NULL DEFAULT 0, sucursal_id INT NOT NULL DEFAULT 0, stock_minimo DECIMAL(14,2) NOT NULL DEFAULT 0, stock_maximo DECIMAL(14,2) NOT NULL DEFAULT 0);
 CREATE TABLE IF NOT EXISTS producto_cantidad (id INT AUTO_INCREMENT PRIMARY KEY, producto_id INT NOT NULL DEFAULT 0, deposito_id INT NOT NULL DEFAULT 0, cantidad DECIMAL(14,3) NOT NULL DEFAULT 0);
+CREATE TABLE IF NOT EXISTS producto_lote (
+  id INT AUTO_INCREMENT PRIMARY KEY, producto_id INT NOT NULL DEFAULT 0, deposito_id INT NOT NULL DEFAULT 0, nro_lote VARCHAR(60) NOT NULL DEFAULT '',
+  vencimiento DATE NOT NULL, cantidad DECIMAL(14,3) NOT NULL DEFAULT 0, KEY (producto_id)
+);
+CREATE TABLE IF NOT EXISTS producto_stk_conversion (id INT AUTO_INCREMENT PRIMARY KEY, producto_stk_alta_id INT NOT NULL DEFAULT 0, producto_stk_baja_id INT NOT NULL DEFAULT 0);
+CREATE OR REPLACE VIEW yg_productos_en_stock AS SELECT producto_id, deposito_id, SUM(cantidad) AS cantidad FROM producto_cantidad GROUP BY producto_id, deposito_id;
 CREATE TABLE IF NOT EXISTS material (id INT AUTO_INCREMENT PRIMARY KEY, descripcion VARCHAR(200) NOT NULL DEFAULT '', costo DECIMAL(14,4) NOT NULL DEFAULT 0, moneda_id INT NOT NULL DEFAULT 0);
 CREATE TABLE IF NOT EXISTS costo_material (id INT AUTO_INCREMENT PRIMARY KEY, producto_stk_id INT NOT NULL DEFAULT 0, material_id INT NOT NULL DEFAULT 0, cantidad DECIMAL(14,3) NOT NULL DEFAULT 0);
 CREATE TABLE IF NOT EXISTS grupo_dep (id INT AUTO_INCREMENT PRIMARY KEY, descripcion VARCHAR(100) NOT NULL DEFAULT '', sucursal_id INT NOT NULL DEFAULT 0);
-CREATE TABLE IF NOT EXISTS grupo_dep_deposito (id INT AUTO_INCREMENT PRIMARY KEY, grupo_dep_id INT NOT NULL DEFAULT 0, deposito_id INT NOT NULL DEFAULT 0, orden INT NOT NULL DEFAULT 0);
+CREATE TABLE IF NOT EXISTS grupo_dep_deposito (id INT AUTO_INCREMENT PRIMARY KEY, grupo_dep_id INT NOT NULL DEFAULT 0, deposito_id INT NOT NULL DEFAULT 0, orden INT NOT NULL DEFAULT 0, activo TINYINT(1) NOT NULL DEFAULT 1, tiempo_referencia INT NOT NULL DEFAULT 0);
 CREATE TABLE IF NOT EXISTS error_stock (id INT AUTO_INCREMENT PRIMARY KEY, descripcion VARCHAR(100) NOT NULL DEFAULT '', tipo VARCHAR(60) NOT NULL DEFAULT '');
 CREATE TABLE IF NOT EXISTS control_deposito (
   id INT AUTO_INCREMENT PRIMARY KEY, fecha DATETIME NOT NULL, confirmado DATETIME NULL, deposito_id INT NOT NULL DEFAULT 0, grupo_dep_id INT NOT NULL DEFAULT 0,
@@ -1231,17 +1267,24 @@ CREATE TABLE IF NOT EXISTS remito (
 );
 CREATE TABLE IF NOT EXISTS remito_linea (
   id INT AUTO_INCREMENT PRIMARY KEY, remito_id INT NOT NULL DEFAULT 0, producto_id INT NOT NULL DEFAULT 0, producto_stk_id INT NOT NULL DEFAULT 0, servicio_id INT NOT NULL DEFAULT 0,
-  deposito_origen_id INT NOT NULL DEFAULT 0, deposito_destino_id INT NOT NULL DEFAULT 0, orden_entrega_retiro_linea_id INT NOT NULL DEFAULT 0,
+  deposito_origen_id INT NOT NULL DEFAULT 0, deposito_destino_id INT NOT NULL DEFAULT 0, orden_entrega_retiro_linea_id INT NOT NULL DEFAULT 0, factura_linea_id INT NOT NULL DEFAULT 0, gasto_tipo_id INT NOT NULL DEFAULT 0,
   cantidad DECIMAL(14,3) NOT NULL DEFAULT 0, costo DECIMAL(14,4) NOT NULL DEFAULT 0, precio DECIMAL(14,4) NOT NULL DEFAULT 0, descripcion VARCHAR(200) NOT NULL DEFAULT '',
   tipo_bolsa VARCHAR(30) NOT NULL DEFAULT '', nro_bolsa INT NOT NULL DEFAULT 0, KEY (remito_id)
 );
 CREATE TABLE IF NOT EXISTS orden_entrega (
   id INT AUTO_INCREMENT PRIMARY KEY, nro_orden VARCHAR(30) NOT NULL DEFAULT '', fechahora DATETIME NOT NULL, fecha_entrega DATETIME NULL, entidad_id INT NOT NULL DEFAULT 0,
-  cliente_sucursal_id INT NOT NULL DEFAULT 0, sucursal_id INT NOT NULL DEFAULT 0, presupuesto_id INT NOT NULL DEFAULT 0, factura_id INT NOT NULL DEFAULT 0, adicional TEXT NULL
+  cliente_sucursal_id INT NOT NULL DEFAULT 0, sucursal_id INT NOT NULL DEFAULT 0, presupuesto_id INT NOT NULL DEFAULT 0, usuario_id INT NOT NULL DEFAULT 0,
+  observacion TEXT NULL, horario VARCHAR(100) NOT NULL DEFAULT '', nro_factura VARCHAR(30) NOT NULL DEFAULT '', adicional TEXT NULL
 );
 CREATE TABLE IF NOT EXISTS orden_entrega_linea (
   id INT AUTO_INCREMENT PRIMARY KEY, orden_entrega_id INT NOT NULL DEFAULT 0, factura_linea_id INT NOT NULL DEFAULT 0, producto_id INT NOT NULL DEFAULT 0,
-  cantidad DECIMAL(14,3) NOT NULL DEFAULT 0, cantidad_pickear DECIMAL(14,3) NOT NULL DEFAULT 0, descripcion_extra VARCHAR(200) NOT NULL DEFAULT '', KEY (orden_entrega_id)
+  deposito_id INT NOT NULL DEFAULT 0, cantidad DECIMAL(14,3) NOT NULL DEFAULT 0, cantidad_pickear DECIMAL(14,3) NOT NULL DEFAULT 0,
+  descripcion_extra VARCHAR(200) NOT NULL DEFAULT '', tipo_entrega VARCHAR(30) NOT NULL DEFAULT '', fecha_entrega DATETIME NULL, KEY (orden_entrega_id)
+);
+CREATE TABLE IF NOT EXISTS orden_pickeo (id INT AUTO_INCREMENT PRIMARY KEY, nro_orden VARCHAR(30) NOT NULL DEFAULT '', fechahora DATETIME NOT NULL);
+CREATE TABLE IF NOT EXISTS orden_pickeo_entrega (id INT AUTO_INCREMENT PRIMARY KEY, orden_pickeo_id INT NOT NULL DEFAULT 0, orden_entrega_id INT NOT NULL DEFAULT 0, KEY (orden_pickeo_id));
+CREATE TABLE IF NOT EXISTS orden_pickeo_linea (
+  id INT AUTO_INCREMENT PRIMARY KEY, orden_pickeo_id INT NOT NULL DEFAULT 0, producto_id INT NOT NULL DEFAULT 0, cantidad_pickear DECIMAL(14,3) NOT NULL DEFAULT 0, KEY (orden_pickeo_id)
 );
 CREATE TABLE IF NOT EXISTS orden_entrega_retiro_linea (id INT AUTO_INCREMENT PRIMARY KEY, orden_entrega_linea_id INT NOT NULL DEFAULT 0, cantidad DECIMAL(14,3) NOT NULL DEFAULT 0);
 CREATE TABLE IF NOT EXISTS ordencompra (
@@ -1253,14 +1296,10 @@ CREATE TABLE IF NOT EXISTS ordencompra (
 CREATE TABLE IF NOT EXISTS ordencompra_linea (
   id INT AUTO_INCREMENT PRIMARY KEY, ordencompra_id INT NOT NULL DEFAULT 0, entidad_id INT NOT NULL DEFAULT 0, impuesto_id INT NOT NULL DEFAULT 0, sucursal_id INT NOT NULL DEFAULT 0,
   producto_id INT NOT NULL DEFAULT 0, gasto_tipo_id INT NOT NULL DEFAULT 0, servicio_id INT NOT NULL DEFAULT 0, descripcion VARCHAR(200) NOT NULL DEFAULT '',
-  cantidad DECIMAL(14,3) NOT NULL DEFAULT 0, precio DECIMAL(14,4) NOT NULL DEFAULT 0, vencimiento DATETIME NULL, KEY (ordencompra_id)
+  cantidad DECIMAL(14,3) NOT NULL DEFAULT 0, importe DECIMAL(14,4) NOT NULL DEFAULT 0, vencimiento DATETIME NULL, KEY (ordencompra_id)
 );
 CREATE TABLE IF NOT EXISTS ordencompra_linea_comprobante_linea (
   id INT AUTO_INCREMENT PRIMARY KEY, ordencompra_linea_id INT NOT NULL DEFAULT 0, remito_linea_id INT NOT NULL DEFAULT 0, factura_linea_id INT NOT NULL DEFAULT 0
-);
-CREATE TABLE IF NOT EXISTS transferencia_linea (
-  id INT AUTO_INCREMENT PRIMARY KEY, transferencia_id INT NOT NULL DEFAULT 0, cuenta_id INT NOT NULL DEFAULT 0, cheque_id INT NOT NULL DEFAULT 0, pago_tarjeta_id INT NOT NULL DEFAULT 0,
-  pago_vale_id INT NOT NULL DEFAULT 0, pago_cuenta_id INT NOT NULL DEFAULT 0, importe DECIMAL(14,2) NOT NULL DEFAULT 0, KEY (transferencia_id)
 );
 CREATE TABLE IF NOT EXISTS pago_cuenta (id INT AUTO_INCREMENT PRIMARY KEY, banco_sucursal_cuenta_id INT NOT NULL DEFAULT 0, importe DECIMAL(14,2) NOT NULL DEFAULT 0);
 
@@ -1282,7 +1321,25 @@ CREATE TABLE pedido_linea (
   cantidad DECIMAL(18,4) NOT NULL DEFAULT 0,
   precio DECIMAL(18,4) NOT NULL DEFAULT 0,
   bonificacion DECIMAL(18,4) NOT NULL DEFAULT 0,
+  producto_id INT NOT NULL DEFAULT 0,
+  descripcion VARCHAR(255) NOT NULL DEFAULT '',
   KEY (pedido_id), KEY (factura_linea_id)
+);
+
+CREATE TABLE contrato (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  numero VARCHAR(30) NOT NULL DEFAULT '',
+  entidad_id INT NOT NULL DEFAULT 0,
+  fecha_inicio DATE NULL,
+  contrato_id INT NOT NULL DEFAULT 0,
+  descripcion VARCHAR(200) NOT NULL DEFAULT ''
+);
+
+CREATE TABLE contrato_entidad (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  contrato_id INT NOT NULL,
+  entidad_id INT NOT NULL,
+  KEY (contrato_id)
 );
 
 CREATE TABLE hoja_ruta (
@@ -1298,21 +1355,44 @@ CREATE TABLE hoja_ruta (
 CREATE TABLE propiedad (
   id INT AUTO_INCREMENT PRIMARY KEY,
   nombre VARCHAR(100) NOT NULL DEFAULT '',
+  titulo VARCHAR(100) NOT NULL DEFAULT '',
+  descripcion VARCHAR(200) NOT NULL DEFAULT '',
   pertenece VARCHAR(30) NOT NULL DEFAULT '',
-  tipo VARCHAR(30) NOT NULL DEFAULT ''
+  tipo VARCHAR(30) NOT NULL DEFAULT '',
+  visibilidad VARCHAR(30) NOT NULL DEFAULT '',
+  rubro_id INT NOT NULL DEFAULT 0,
+  orden INT NOT NULL DEFAULT 0,
+  muestra_masivo TINYINT(1) NOT NULL DEFAULT 0,
+  baja TINYINT(1) NOT NULL DEFAULT 0
 );
 CREATE TABLE propiedad_valor (
   id INT AUTO_INCREMENT PRIMARY KEY,
   propiedad_id INT NOT NULL DEFAULT 0,
   valor VARCHAR(200) NOT NULL DEFAULT '',
+  codigo VARCHAR(30) NOT NULL DEFAULT '',
   KEY (propiedad_id)
 );
 CREATE TABLE propiedad_producto (
   id INT AUTO_INCREMENT PRIMARY KEY,
   producto_id INT NOT NULL DEFAULT 0,
   propiedad_id INT NOT NULL DEFAULT 0,
+  propiedad_valor_id INT NOT NULL DEFAULT 0,
+  producto_stk_propiedad_id INT NOT NULL DEFAULT 0,
   valor VARCHAR(200) NOT NULL DEFAULT '',
+  responsable VARCHAR(100) NOT NULL DEFAULT '',
+  dep1 DECIMAL(14,3) NOT NULL DEFAULT 0, dep2 DECIMAL(14,3) NOT NULL DEFAULT 0, dep3 DECIMAL(14,3) NOT NULL DEFAULT 0, dep4 DECIMAL(14,3) NOT NULL DEFAULT 0, dep5 DECIMAL(14,3) NOT NULL DEFAULT 0, dep6 DECIMAL(14,3) NOT NULL DEFAULT 0, dep7 DECIMAL(14,3) NOT NULL DEFAULT 0, dep8 DECIMAL(14,3) NOT NULL DEFAULT 0, dep9 DECIMAL(14,3) NOT NULL DEFAULT 0, dep10 DECIMAL(14,3) NOT NULL DEFAULT 0, dep11 DECIMAL(14,3) NOT NULL DEFAULT 0, dep12 DECIMAL(14,3) NOT NULL DEFAULT 0, 
+  filtro1cant DECIMAL(14,3) NOT NULL DEFAULT 0, filtro2cant DECIMAL(14,3) NOT NULL DEFAULT 0,
   KEY (producto_id)
+);
+CREATE TABLE propiedad_producto_stk (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  producto_stk_id INT NOT NULL DEFAULT 0,
+  propiedad_id INT NOT NULL DEFAULT 0,
+  valor VARCHAR(200) NOT NULL DEFAULT '',
+  observaciones VARCHAR(200) NOT NULL DEFAULT '',
+  responsable VARCHAR(100) NOT NULL DEFAULT '',
+  fecha_hora DATETIME NULL,
+  KEY (producto_stk_id, propiedad_id)
 );
 -- rep10: cash transfers between branches (oLibroDiario, oPlanillaCaja).
 -- An amount of a currency in pesos, as the ledger queries sum amounts of several currencies.
@@ -1460,7 +1540,7 @@ CREATE TABLE fiscal_lote_linea (
   factura_id INT NOT NULL DEFAULT 0
 );
 INSERT INTO empresa (id, razonsocial, marca) VALUES (1, 'EMPRESA', 'EMPRESA');
-INSERT INTO sucursal (id, empresa_id, nombre, nro) VALUES (1, 1, 'CASA CENTRAL', 1);
+INSERT INTO sucursal (id, empresa_id, nombre, nro, sucursal_sub_id) VALUES (1, 1, 'CASA CENTRAL', 1, 1);
 INSERT INTO entidad (id, apellido, nombre) VALUES (1, 'ADMINISTRADOR', '');
 INSERT INTO usuario (id, entidad_id, usuario, superusuario) VALUES (1, 1, 'admin', 1);
 INSERT INTO usuario_sucursal (usuario_id, sucursal_id) VALUES (1, 1);

@@ -50,7 +50,7 @@ Namespace Telerik.Reporting.Processing
         Public Property Value As Object
     End Class
 
-    ''' <summary>A report while it is processed, with its parameters' current values.</summary>
+    ''' <summary>A report while it is processed, with its parameters' current values (a multivalue one's as an object array, on the definition too unless it holds integers of an integer parameter).</summary>
     Public Class Report
         Inherits DataItem
 
@@ -66,6 +66,7 @@ Namespace Telerik.Reporting.Processing
                     Else
                         v = New Object() {v}
                     End If
+                    If Not (p.Type = Telerik.Reporting.ReportParameterType.Integer AndAlso TypeOf p.Value Is Integer()) Then p.Value = v
                 End If
                 Parameters(p.Name) = New Parameter With {.Name = p.Name, .Value = v}
             Next
@@ -109,7 +110,7 @@ Namespace Telerik.Reporting.Processing
             Dim sb As New StringBuilder
             Dim libro = TryCast(doc, Telerik.Reporting.ReportBook)
             If libro IsNot Nothing Then
-                For Each rpt In libro.Reports
+                For Each rpt In libro.Reports.Concat(libro.ReportSources.Select(Function(f) TryCast(f.Documento, Telerik.Reporting.Report)).Where(Function(r) r IsNot Nothing))
                     ProcesarReporte(rpt, sb, "")
                 Next
             ElseIf doc IsNot Nothing Then
@@ -229,9 +230,11 @@ Namespace Telerik.Reporting.Processing
                 d("Value") = Texto(fila)
             Else
                 For Each p In fila.GetType().GetProperties(BindingFlags.Public Or BindingFlags.Instance)
-                    If p.GetIndexParameters().Length > 0 OrElse Not p.CanRead OrElse Not EsSimple(p.PropertyType) Then Continue For
+                    If p.GetIndexParameters().Length > 0 OrElse Not p.CanRead OrElse Not (EsSimple(p.PropertyType) OrElse p.PropertyType Is GetType(Object)) Then Continue For
                     Try
-                        d(p.Name) = Texto(p.GetValue(fila))
+                        Dim v = p.GetValue(fila)
+                        If p.PropertyType Is GetType(Object) AndAlso v IsNot Nothing AndAlso Not EsSimple(v.GetType()) Then Continue For
+                        d(p.Name) = Texto(v)
                     Catch ex As Exception
                         d(p.Name) = ""
                     End Try

@@ -158,10 +158,19 @@ Namespace Global.modEntities
             End Get
         End Property
 
-        ''' <summary>The first phone of the type Tipo, or "".</summary>
-        Public ReadOnly Property v_FirstTelefono(Tipo As String) As String
+        ''' <summary>The name, the address and town, and the phones, one a line (empty parts left out).</summary>
+        Public ReadOnly Property ApeyNomDireccLocalidadTel As String
             Get
-                Dim t = lst_Telefono.Find(Function(x) String.Equals(x.tipo, Tipo, StringComparison.OrdinalIgnoreCase))
+                Dim Direccion = String.Join(" - ", {domicilio, Localidad.nombre}.Where(Function(x) Not String.IsNullOrWhiteSpace(x)))
+                Dim Tel = If(lst_Telefono.Any, "Tel.: " & v_telefonosLinea, "")
+                Return String.Join(vbNewLine, {ApeyNom, Direccion, Tel}.Where(Function(x) x <> ""))
+            End Get
+        End Property
+
+        ''' <summary>The first phone of the type Tipo (of any type when Tipo is ""), or "".</summary>
+        Public ReadOnly Property v_FirstTelefono(Optional Tipo As String = "") As String
+            Get
+                Dim t = lst_Telefono.Find(Function(x) Tipo = "" OrElse String.Equals(x.tipo, Tipo, StringComparison.OrdinalIgnoreCase))
                 Return If(t Is Nothing, "", t.v_telefono)
             End Get
         End Property

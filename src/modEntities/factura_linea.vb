@@ -88,7 +88,7 @@ Namespace Global.modEntities
         Private _Producto As producto
         Public Property Producto As producto
             Get
-                Return Relacion(_Producto, "producto", producto_id)
+                Return Referencia(_Producto, "producto", producto_id)
             End Get
             Set(value As producto)
                 _Producto = value
@@ -172,6 +172,13 @@ Namespace Global.modEntities
             Set(value As moneda)
                 _Moneda = value
             End Set
+        End Property
+
+        ''' <summary>The unit price in pesos: in the line's currency converted by its rate.</summary>
+        Public ReadOnly Property PrecioPeso As Decimal
+            Get
+                Return If(Moneda Is Nothing, precio, Moneda.Cotizar(precio))
+            End Get
         End Property
 
         Private _Contrato As contrato
@@ -558,6 +565,13 @@ Namespace Global.modEntities
             Next
             Return Ids
         End Function
+
+        ''' <summary>The discounted unit price without its taxes, as a positive amount.</summary>
+        Public ReadOnly Property ImporteNeto As Decimal
+            Get
+                Return Math.Abs(v_PrecioBonificado / FactorImpuestos)
+            End Get
+        End Property
 
     End Class
 

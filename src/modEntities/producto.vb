@@ -21,6 +21,7 @@ Namespace Global.modEntities
         Public Property stock_minimo As Decimal
         Public Property stock_maximo As Decimal
         Public Property listaPrecioId As Integer
+        Public Property producto_servicio_id As Integer
 
         Private _MarKa As marca
         Public Property MarKa As marca
@@ -39,6 +40,18 @@ Namespace Global.modEntities
             End Get
             Set(value As rubro)
                 _Rubro = value
+            End Set
+        End Property
+
+        Private _lstRubro As List(Of rubro)
+        ''' <summary>The rubros the product is filed under besides its own (table producto_rubro).</summary>
+        Public Property lstRubro As List(Of rubro)
+            Get
+                If _lstRubro Is Nothing Then _lstRubro = Consultar(Of rubro)(ClsVariablesSesion.Instancia.getConn, "SELECT r.* FROM rubro r JOIN producto_rubro pr ON pr.rubro_id = r.id WHERE pr.producto_id = @p0 ORDER BY r.id", ProductoId)
+                Return _lstRubro
+            End Get
+            Set(value As List(Of rubro))
+                _lstRubro = value
             End Set
         End Property
 
@@ -191,6 +204,41 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        Public ReadOnly Property DescMarc As String
+            Get
+                Return (descripcion & " " & v_Marca).Trim
+            End Get
+        End Property
+
+        Public ReadOnly Property v_CodigoBarra As String
+            Get
+                Return cod_bar
+            End Get
+        End Property
+
+        Public ReadOnly Property v_cod_bar As String
+            Get
+                Return cod_bar
+            End Get
+        End Property
+
+        Public ReadOnly Property marcaId As Integer
+            Get
+                Return marca_id
+            End Get
+        End Property
+
+        ''' <summary>The product's supplier and those of its price calculations.</summary>
+        Public ReadOnly Property vLstProvedores As List(Of proveedor)
+            Get
+                Return Consultar(Of proveedor)(ClsVariablesSesion.Instancia.getConn, "SELECT * FROM proveedor WHERE id = @p1 OR id IN (SELECT proveedor_id FROM producto_calculo WHERE producto_id = @p0) ORDER BY id", ProductoId, proveedor_id)
+            End Get
+        End Property
+
+        Public Function vStockminimo(ByVal sucursal_id As Integer) As Decimal
+            Return get_vStockminimo(sucursal_id)
+        End Function
+
         Public Function get_vStockminimo(ByVal sucursal_id As Integer) As Decimal
             Dim ps = lstProductoSucursal.Find(Function(x) x.sucursal_id = sucursal_id)
             Return If(ps Is Nothing, stock_minimo, ps.stock_minimo)
@@ -304,6 +352,19 @@ Namespace Global.modEntities
  WHERE pc.moneda_id IN (@p0) AND NOT p.baja AND (EXISTS (SELECT 1 FROM producto_cantidad c WHERE c.producto_id = p.id AND c.cantidad > 0)
  OR EXISTS (SELECT 1 FROM producto_stk ps WHERE ps.producto_id = p.id AND NOT ps.vendido))", lstMonedaIds)
         End Function
+
+        ''' <summary>
+        ''' The bundles that Cantidad fills: Cantidad over the units a bundle holds, the value of the product's
+        ''' property named in the parameter PROPIEDAD BULTO; 0 when the product has none.
+        ''' </summary>
+        Public ReadOnly Property vCantBultos(Cantidad As Decimal) As Decimal
+            Get
+                Dim Nombres = CStr(parametro.GetValor("PROPIEDAD BULTO", "m2 por CAJA,UNIDAD POR CAJA", "Indicar, separadas por coma, los nombres de las propiedades que permiten indicar la cantidad unitaria por cada bulto. Ej: m2 por CAJA,Metros por Rollo, etc.")).ToUpper.Split(","c).Select(Function(x) x.Trim).ToList
+                Dim Prop = lst_PropiedadProducto.Find(Function(p) Nombres.Contains(p.vNombreProp.ToUpper.Trim))
+                Dim PorBulto = If(Prop Is Nothing, 0D, CDec(Val(Prop.valor)))
+                Return If(PorBulto = 0, 0D, Cantidad / PorBulto)
+            End Get
+        End Property
 
     End Class
 

@@ -54,6 +54,26 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        Public ReadOnly Property nombre As String
+            Get
+                Return descripcion
+            End Get
+        End Property
+
+        ''' <summary>The rubros from the root of its tree down to this one.</summary>
+        Public ReadOnly Property lst_rubro_padre As List(Of rubro)
+            Get
+                Dim Lista = If(rubro_padre_id = 0, New List(Of rubro), Rubro_padre.lst_rubro_padre)
+                Lista.Add(Me)
+                Return Lista
+            End Get
+        End Property
+
+        ''' <summary>The root rubro of its tree (itself when it has no parent).</summary>
+        Public Function GetRubroPadre() As rubro
+            Return lst_rubro_padre.First
+        End Function
+
         Private _v_lst_Hijos As List(Of rubro)
         Public Property v_lst_Hijos As List(Of rubro)
             Get
@@ -62,6 +82,31 @@ Namespace Global.modEntities
             Set(value As List(Of rubro))
                 _v_lst_Hijos = value
             End Set
+        End Property
+
+        ''' <summary>The rubros above this one, from the root down.</summary>
+        Public ReadOnly Property RubrosPadres As List(Of rubro)
+            Get
+                Return lst_rubro_padre.Where(Function(r) r IsNot Me).ToList
+            End Get
+        End Property
+
+        Public ReadOnly Property vRaiz As rubro
+            Get
+                Return GetRubroPadre()
+            End Get
+        End Property
+
+        ''' <summary>Every rubro below R, at any depth.</summary>
+        Public Function lstHijosRecursivo(ByVal R As rubro) As List(Of rubro)
+            Return R.v_lst_Hijos.SelectMany(Function(h) {h}.Concat(lstHijosRecursivo(h))).ToList
+        End Function
+
+        Private _lst_Propiedad As List(Of propiedad)
+        Public ReadOnly Property lst_Propiedad As List(Of propiedad)
+            Get
+                Return Hijos(_lst_Propiedad, "propiedad", "rubro_id", id)
+            End Get
         End Property
 
     End Class
