@@ -12,29 +12,16 @@ Public Class FrmReportes10Tests
         Return CInt(Mapeo.Ejecutar(ClsVariablesSesion.Instancia.getConn, Texto, Valores))
     End Function
 
-    ' Runs Accion while a timer closes the message boxes it opens.
-    Private Shared Sub CerrandoMensajes(frm As Form, Accion As Action)
-        Dim T As New Timer With {.Interval = 200}
-        AddHandler T.Tick, Sub()
-                               For Each F In Application.OpenForms.Cast(Of Form).Where(Function(x) x IsNot frm).ToList
-                                   F.Close()
-                               Next
-                           End Sub
-        T.Start()
-        Accion()
-        T.Stop()
-    End Sub
-
     ''' <summary>The viewer's listing of the report named Nombre, on the dates Desde..Hasta and the filters Filtros sets.</summary>
     Private Shared Function Listar(Nombre As String, Desde As Date, Hasta As Date, Optional Filtros As Action(Of Control.ControlCollection) = Nothing) As String
         ClsVariablesSesion.Instancia.Iniciar(1, 1)
         Dim frm As New FrmReportes With {.NombreFuncion = Nombre}
-        CerrandoMensajes(frm, AddressOf frm.Show)
+        Mensajes(AddressOf frm.Show)
         Dim Panel = CType(frm.Controls.Find("spcIzq", True).Single, SplitContainer).Panel1
         CType(Panel.Controls("Fecha1"), DateTimePicker).Value = Desde
         CType(Panel.Controls("Fecha2"), DateTimePicker).Value = Hasta
         Filtros?.Invoke(Panel.Controls)
-        CerrandoMensajes(frm, AddressOf CType(frm.Controls.Find("btnAceptar", True).Single, Button).PerformClick)
+        Mensajes(AddressOf CType(frm.Controls.Find("btnAceptar", True).Single, Button).PerformClick)
         Dim Listado = CType(frm.Controls.Find("ReportViewer1", True).Single, Telerik.ReportViewer.WinForms.ReportViewer).Listado
         frm.Close()
         Return Listado

@@ -54,23 +54,7 @@ Public Class Reportes9Tests
 
     ''' <summary>Clicks Aceptar; the message boxes it opens are read and closed. Returns their texts.</summary>
     Private Shared Function Pulsar(ByVal Frm As Form) As List(Of String)
-        Dim Mensajes As New List(Of String)
-        Dim T As New Timer With {.Interval = 200}
-        AddHandler T.Tick, Sub()
-                               For Each F In Application.OpenForms.Cast(Of Form).Where(Function(x) x IsNot Frm).ToList
-                                   Dim Campo = F.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                   If Campo Is Nothing Then Continue For
-                                   Mensajes.Add(CStr(Campo.GetValue(F)))
-                                   F.Close()
-                               Next
-                           End Sub
-        T.Start()
-        Try
-            CType(Control(Frm, "btnAceptar"), Button).PerformClick()
-        Finally
-            T.Dispose()
-        End Try
-        Return Mensajes
+        Return Mensajes(AddressOf CType(Control(Frm, "btnAceptar"), Button).PerformClick)
     End Function
 
     Private Shared Function Reporte(ByVal Frm As Form) As Telerik.Reporting.Report
