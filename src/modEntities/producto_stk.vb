@@ -250,8 +250,8 @@ Namespace Global.modEntities
             If propios Then F.Donde("m.propio")
             If producto_id > 0 Then F.Donde("p.id = " & F.P(producto_id))
             If lote <> "" Then F.Donde("ps.lote = " & F.P(lote))
-            If fechaDesde > Date.MinValue Then F.Donde("ps.fechahora >= " & F.P(fechaDesde.Date))
-            If fechaHasta > Date.MinValue Then F.Donde("ps.fechahora < " & F.P(fechaHasta.Date.AddDays(1)))
+            If fechaDesde > Date.MinValue Then F.Donde("ps.fecha_alta >= " & F.P(fechaDesde.Date))
+            If fechaHasta > Date.MinValue Then F.Donde("ps.fecha_alta < " & F.P(fechaHasta.Date.AddDays(1)))
             Return Completar(F.Consultar(Of producto_stk)("SELECT ps.*" & EN_STOCK.Replace(" WHERE me.efecto = 'INGRESO' AND NOT ps.vendido", "")))
         End Function
 
