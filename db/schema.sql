@@ -1144,7 +1144,7 @@ CREATE TABLE IF NOT EXISTS producto (
   marca VARCHAR(100) NOT NULL DEFAULT '', marca_id INT NOT NULL DEFAULT 0, rubro_id INT NOT NULL DEFAULT 0, proveedor_id INT NOT NULL DEFAULT 0,
   padre_producto_id INT NOT NULL DEFAULT 0, baja TINYINT(1) NOT NULL DEFAULT 0, es_producto_stk TINYINT(1) NOT NULL DEFAULT 0,
   control_lote TINYINT(1) NOT NULL DEFAULT 0, stock_minimo DECIMAL(14,2) NOT NULL DEFAULT 0, stock_maximo DECIMAL(14,2) NOT NULL DEFAULT 0,
-  producto_servicio_id INT NOT NULL DEFAULT 0
+  producto_servicio_id INT NOT NULL DEFAULT 0, magnitud VARCHAR(20) NOT NULL DEFAULT ''
 );
 CREATE TABLE IF NOT EXISTS producto_rubro (id INT AUTO_INCREMENT PRIMARY KEY, producto_id INT NOT NULL DEFAULT 0, rubro_id INT NOT NULL DEFAULT 0, KEY (producto_id));
 CREATE TABLE IF NOT EXISTS producto_stk (
@@ -1269,7 +1269,11 @@ CREATE TABLE IF NOT EXISTS remito_linea (
   id INT AUTO_INCREMENT PRIMARY KEY, remito_id INT NOT NULL DEFAULT 0, producto_id INT NOT NULL DEFAULT 0, producto_stk_id INT NOT NULL DEFAULT 0, servicio_id INT NOT NULL DEFAULT 0,
   deposito_origen_id INT NOT NULL DEFAULT 0, deposito_destino_id INT NOT NULL DEFAULT 0, orden_entrega_retiro_linea_id INT NOT NULL DEFAULT 0, factura_linea_id INT NOT NULL DEFAULT 0, gasto_tipo_id INT NOT NULL DEFAULT 0,
   cantidad DECIMAL(14,3) NOT NULL DEFAULT 0, costo DECIMAL(14,4) NOT NULL DEFAULT 0, precio DECIMAL(14,4) NOT NULL DEFAULT 0, descripcion VARCHAR(200) NOT NULL DEFAULT '',
-  tipo_bolsa VARCHAR(30) NOT NULL DEFAULT '', nro_bolsa INT NOT NULL DEFAULT 0, KEY (remito_id)
+  tipo_bolsa VARCHAR(30) NOT NULL DEFAULT '', nro_bolsa INT NOT NULL DEFAULT 0, adicional TEXT NULL, KEY (remito_id)
+);
+CREATE TABLE IF NOT EXISTS tramite (
+  id INT AUTO_INCREMENT PRIMARY KEY, numero VARCHAR(30) NOT NULL DEFAULT '', sucursal_id INT NOT NULL DEFAULT 0, cliente_id INT NOT NULL DEFAULT 0,
+  cliente_beneficiario_id INT NOT NULL DEFAULT 0
 );
 CREATE TABLE IF NOT EXISTS orden_entrega (
   id INT AUTO_INCREMENT PRIMARY KEY, nro_orden VARCHAR(30) NOT NULL DEFAULT '', fechahora DATETIME NOT NULL, fecha_entrega DATETIME NULL, entidad_id INT NOT NULL DEFAULT 0,

@@ -216,6 +216,13 @@ Namespace Global.modEntities
             Return FillListByEntidadIds(Ids, Conn)
         End Function
 
+        ''' <summary>The sale invoices issued to the entity.</summary>
+        Public ReadOnly Property vCantFacturasVentaCliente As Integer
+            Get
+                Return CInt(Escalar(ClsVariablesSesion.Instancia.getConn, "SELECT COUNT(*) FROM factura WHERE entidad_id = @p0 AND tipo_factura = 'VENTA'", id))
+            End Get
+        End Property
+
     End Class
 
 End Namespace

@@ -920,6 +920,13 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        ''' <summary>The kind and letter of the document, e.g. "FC A".</summary>
+        Public ReadOnly Property v_TipoComprobante As String
+            Get
+                Return (vAbreviacionTipoFac & " " & tipo).Trim
+            End Get
+        End Property
+
     End Class
 
 End Namespace

@@ -573,6 +573,13 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        ''' <summary>The bundles the line fills, e.g. "2 bultos"; "" when none.</summary>
+        Public ReadOnly Property vStrEmpaque As String
+            Get
+                Return If(cant_bultos > 0, cant_bultos.ToString("G29") & " bultos", "")
+            End Get
+        End Property
+
     End Class
 
 End Namespace

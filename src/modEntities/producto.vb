@@ -276,8 +276,8 @@ Namespace Global.modEntities
             Return ObtenerPrecioVta(lstCalculo, False, 0, If(Cliente Is Nothing, 0, CInt(CObj(Cliente).lista_precio_id)))
         End Function
 
-        Public Function ObtenerPrecioVtaByCategoriaCliente(ByVal Categoria As cliente_categoria) As Decimal
-            Return ObtenerPrecioVta(lstProductoCalculo, False, If(Categoria Is Nothing, 0, CInt(CObj(Categoria).id)), 0)
+        Public Function ObtenerPrecioVtaByCategoriaCliente(ByVal CategoriaClienteId As Integer) As Decimal
+            Return ObtenerPrecioVta(lstProductoCalculo, False, CategoriaClienteId, 0)
         End Function
 
         Public Shared Function FillListByIds(ByVal Ids As List(Of Integer), ByRef _Conexion As MySqlConnection, Optional ByVal Trans As MySqlTransaction = Nothing) As List(Of producto)
@@ -365,6 +365,20 @@ Namespace Global.modEntities
                 Return If(PorBulto = 0, 0D, Cantidad / PorBulto)
             End Get
         End Property
+
+        ''' <summary>The product's unit of measure as printed on a line ("u" stands when it is empty).</summary>
+        Public Property magnitud As String = ""
+
+        Public ReadOnly Property vMagnitudAbreviada As String
+            Get
+                Return magnitud
+            End Get
+        End Property
+
+        ''' <summary>The wholesale sale price (UTILIDAD MAYORISTA margin) of the price list ListaPrecioId (0: any).</summary>
+        Public Function vPrecioMayoristaPc(Optional ByVal ListaPrecioId As Integer = 0) As Decimal
+            Return ObtenerPrecioMayorista(lstProductoCalculo, True, ListaPrecioId)
+        End Function
 
     End Class
 

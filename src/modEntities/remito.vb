@@ -394,6 +394,11 @@ Namespace Global.modEntities
             Return lstRemitos
         End Function
 
+        ''' <summary>The note's lines as a document prints them: invoice line, description, quantity, bar code, price and the line itself.</summary>
+        Public Function getSourceLineas() As IList
+            Return lst_RemitoLinea.Select(Function(l) New With {l.factura_linea_id, .descripcion = l.v_Descripcion, .v_cantidad = l.cantidad, l.cod_bar, l.vPrecioVta, .RemitoLinea = l}).ToList()
+        End Function
+
     End Class
 
 End Namespace

@@ -184,6 +184,21 @@ Namespace Global.modEntities
             Return Consultar(Of remito_linea)(_Conexion, "SELECT * FROM remito_linea WHERE remito_id IN (@p0) ORDER BY remito_id, id", Ids)
         End Function
 
+        Public Property adicional As String = ""
+
+        Public ReadOnly Property v_DepositoOrigenNombre As String
+            Get
+                Return Deposito_Origen.nombre
+            End Get
+        End Property
+
+        ''' <summary>The code printed on the line's bag (adicional nro_cod_bulto), "" when none.</summary>
+        Public ReadOnly Property vNroCodBolsa As String
+            Get
+                Return Convert.ToString(getAdicional("nro_cod_bulto"))
+            End Get
+        End Property
+
     End Class
 
 End Namespace
