@@ -104,7 +104,8 @@ Namespace Global.modEntities
         Private _Usuario As usuario
         Public Property Usuario As usuario
             Get
-                Return Referencia(_Usuario, "usuario", usuario_id)
+                If _Usuario Is Nothing Then _Usuario = If(If(usuario_id > 0, usuario.GetById(usuario_id), Nothing), New usuario)
+                Return _Usuario
             End Get
             Set(value As usuario)
                 _Usuario = value
