@@ -601,7 +601,7 @@ CREATE TABLE cuenta (
   madre_id INT NOT NULL DEFAULT 0,
   descripcion VARCHAR(200) NOT NULL DEFAULT '',
   moneda_id INT NOT NULL DEFAULT 1,
-  tipo INT NOT NULL DEFAULT 0,
+  tipo_cuenta INT NOT NULL DEFAULT 0,
   imputable TINYINT(1) NOT NULL DEFAULT 1,
   ingreso INT NOT NULL DEFAULT 0,
   acobrar INT NOT NULL DEFAULT 0,

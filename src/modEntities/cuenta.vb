@@ -10,7 +10,8 @@ Namespace Global.modEntities
         Public Property madre_id As Integer
         Public Property descripcion As String = ""
         Public Property moneda_id As Integer = 1
-        Public Property tipo As Integer
+        ''' <summary>The type of the account's tree, read on its root (esTipo); the column is tipo_cuenta, as forma_pago's tipo is read bare where the two tables join.</summary>
+        Public Property tipo_cuenta As Integer
         Public Property imputable As Boolean = True
         Public Property EstadoFila As String = ""
         ''' <summary>The income account paired with this one (the other side of a sale), 0 when none.</summary>
@@ -98,7 +99,7 @@ Namespace Global.modEntities
         End Function
 
         Public Function esTipo(ByVal Tipo As Integer) As Boolean
-            Return getRoot().tipo = Tipo
+            Return getRoot().tipo_cuenta = Tipo
         End Function
 
         ''' <summary>Every descendant of Madre (children, their children, ...), Madre left out.</summary>
@@ -127,15 +128,15 @@ Namespace Global.modEntities
 
         Public Function Insert(ByVal Conn As MySqlConnection, Optional ByVal Trn As MySqlTransaction = Nothing) As Integer
             If id > 0 Then
-                Ejecutar(Conn, "INSERT INTO cuenta (id, madre_id, descripcion, moneda_id, tipo, imputable) VALUES (@p0, @p1, @p2, @p3, @p4, @p5)", id, madre_id, descripcion, moneda_id, tipo, imputable)
+                Ejecutar(Conn, "INSERT INTO cuenta (id, madre_id, descripcion, moneda_id, tipo_cuenta, imputable) VALUES (@p0, @p1, @p2, @p3, @p4, @p5)", id, madre_id, descripcion, moneda_id, tipo_cuenta, imputable)
             Else
-                id = CInt(Ejecutar(Conn, "INSERT INTO cuenta (madre_id, descripcion, moneda_id, tipo, imputable) VALUES (@p0, @p1, @p2, @p3, @p4)", madre_id, descripcion, moneda_id, tipo, imputable))
+                id = CInt(Ejecutar(Conn, "INSERT INTO cuenta (madre_id, descripcion, moneda_id, tipo_cuenta, imputable) VALUES (@p0, @p1, @p2, @p3, @p4)", madre_id, descripcion, moneda_id, tipo_cuenta, imputable))
             End If
             Return id
         End Function
 
         Public Sub Update(ByVal Conn As MySqlConnection, Optional ByVal Trn As MySqlTransaction = Nothing)
-            Ejecutar(Conn, "UPDATE cuenta SET madre_id=@p0, descripcion=@p1, moneda_id=@p2, tipo=@p3, imputable=@p4 WHERE id=@p5", madre_id, descripcion, moneda_id, tipo, imputable, id)
+            Ejecutar(Conn, "UPDATE cuenta SET madre_id=@p0, descripcion=@p1, moneda_id=@p2, tipo_cuenta=@p3, imputable=@p4 WHERE id=@p5", madre_id, descripcion, moneda_id, tipo_cuenta, imputable, id)
         End Sub
 
         Public Sub Delete(ByVal Conn As MySqlConnection, Optional ByVal Trn As MySqlTransaction = Nothing)

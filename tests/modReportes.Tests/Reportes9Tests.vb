@@ -1,4 +1,3 @@
-Imports System.Reflection
 Imports System.Windows.Forms
 Imports modEntities
 Imports modReportes
@@ -32,59 +31,8 @@ Public Class Reportes9Tests
             id, proceso_id, cuenta_id, entidad_id, sucursal_id, debe, haber, vencimiento, conciliado)
     End Sub
 
-    Private Shared Function Control(ByVal Frm As Form, ByVal Nombre As String) As Control
-        Return Frm.Controls.Find(Nombre, True).FirstOrDefault
-    End Function
-
-    ''' <summary>Opens the form as the start does (its Load adds the filters) and sets the period in its date filters.</summary>
     Private Shared Function Abrir(ByVal Nombre As String, Optional ByVal Desde As Date = #2024-03-01#, Optional ByVal Hasta As Date = #2024-03-31#) As FrmReportes
-        Dim Frm As New FrmReportes With {.NombreFuncion = Nombre}
-        Frm.Show()
-        For Each C As Control In CType(Control(Frm, "spcIzq"), SplitContainer).Panel1.Controls
-            If C.Name = "Fecha1" Then CType(C, DateTimePicker).Value = Desde
-            If C.Name = "Fecha2" Then CType(C, DateTimePicker).Value = Hasta
-            If C.Name = "FechaAmigable1" Then
-                Dim P = C.Controls.OfType(Of DateTimePicker).ToList
-                P(0).Value = Desde
-                P(1).Value = Hasta.AddDays(1).AddSeconds(-1)
-            End If
-        Next
-        Return Frm
-    End Function
-
-    ''' <summary>Clicks Aceptar; the message boxes it opens are read and closed. Returns their texts.</summary>
-    Private Shared Function Pulsar(ByVal Frm As Form) As List(Of String)
-        Dim Mensajes As New List(Of String)
-        Dim T As New Timer With {.Interval = 200}
-        AddHandler T.Tick, Sub()
-                               For Each F In Application.OpenForms.Cast(Of Form).Where(Function(x) x IsNot Frm).ToList
-                                   Dim Campo = F.GetType.GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
-                                   If Campo Is Nothing Then Continue For
-                                   Mensajes.Add(CStr(Campo.GetValue(F)))
-                                   F.Close()
-                               Next
-                           End Sub
-        T.Start()
-        Try
-            CType(Control(Frm, "btnAceptar"), Button).PerformClick()
-        Finally
-            T.Dispose()
-        End Try
-        Return Mensajes
-    End Function
-
-    Private Shared Function Reporte(ByVal Frm As Form) As Telerik.Reporting.Report
-        Return CType(CType(Control(Frm, "ReportViewer1"), Telerik.ReportViewer.WinForms.ReportViewer).Report, Telerik.Reporting.Report)
-    End Function
-
-    Private Shared Function Listado(ByVal Frm As Form) As String
-        Return CType(Control(Frm, "ReportViewer1"), Telerik.ReportViewer.WinForms.ReportViewer).Listado
-    End Function
-
-    Private Shared Function Filas(ByVal Frm As Form, Optional ByVal Item As String = "tblDatos") As List(Of Object)
-        Dim Origen = CType(Reporte(Frm).Items.Find(Item, True).Single, Telerik.Reporting.DataItem).DataSource
-        If TypeOf Origen Is DataTable Then Return CType(Origen, DataTable).Rows.Cast(Of Object).ToList
-        Return CType(Origen, IEnumerable).Cast(Of Object).ToList
+        Return Formulario.Abrir(Nombre, Desde, Hasta)
     End Function
 
     Private Shared Sub Tildar(ByVal Lista As CheckedListBox, ByVal Condicion As Func(Of Object, Boolean))
