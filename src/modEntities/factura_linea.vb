@@ -118,7 +118,7 @@ Namespace Global.modEntities
         Private _TrabajoPrecio As trabajo_precio
         Public Property TrabajoPrecio As trabajo_precio
             Get
-                Return Relacion(_TrabajoPrecio, "trabajo_precio", trabajo_precio_id)
+                Return Referencia(_TrabajoPrecio, "trabajo_precio", trabajo_precio_id)
             End Get
             Set(value As trabajo_precio)
                 _TrabajoPrecio = value

@@ -76,10 +76,10 @@ Namespace Global.modEntities
         End Property
 
         Private _Receta As receta
-        ''' <summary>The product's recipe, Nothing when it has none.</summary>
+        ''' <summary>The product's recipe; an empty one (no rows) when it has none, as its readers list its rows directly.</summary>
         Public Property Receta As receta
             Get
-                If _Receta Is Nothing AndAlso id > 0 Then _Receta = ConsultarUno(Of receta)(ClsVariablesSesion.Instancia.getConn, "SELECT * FROM receta WHERE producto_id = @p0", id)
+                If _Receta Is Nothing Then _Receta = If(If(id > 0, ConsultarUno(Of receta)(ClsVariablesSesion.Instancia.getConn, "SELECT * FROM receta WHERE producto_id = @p0", id), Nothing), New receta)
                 Return _Receta
             End Get
             Set(value As receta)

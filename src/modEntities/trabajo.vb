@@ -13,7 +13,7 @@ Namespace Global.modEntities
         Private _Rubro As rubro
         Public Property Rubro As rubro
             Get
-                Return Relacion(_Rubro, "rubro", rubro_id)
+                Return Referencia(_Rubro, "rubro", rubro_id)
             End Get
             Set(value As rubro)
                 _Rubro = value

@@ -16,7 +16,7 @@ Namespace Global.modEntities
         Private _Trabajo As trabajo
         Public Property Trabajo As trabajo
             Get
-                Return Relacion(_Trabajo, "trabajo", trabajo_id)
+                Return Referencia(_Trabajo, "trabajo", trabajo_id)
             End Get
             Set(value As trabajo)
                 _Trabajo = value
