@@ -16,8 +16,8 @@ Namespace Global.modEntities
         Public Property producto_unidad_t As String = ""
         Public Property detalle_id As Integer
         Public Property utilidad As Decimal
+        Public Property costo As Decimal
         Public Property porcentaje As Decimal
-        Public Property fechahora As Date
 
         Private _Producto As producto
         Public Property Producto As producto
@@ -250,8 +250,8 @@ Namespace Global.modEntities
             If propios Then F.Donde("m.propio")
             If producto_id > 0 Then F.Donde("p.id = " & F.P(producto_id))
             If lote <> "" Then F.Donde("ps.lote = " & F.P(lote))
-            If fechaDesde > Date.MinValue Then F.Donde("ps.fechahora >= " & F.P(fechaDesde.Date))
-            If fechaHasta > Date.MinValue Then F.Donde("ps.fechahora < " & F.P(fechaHasta.Date.AddDays(1)))
+            If fechaDesde > Date.MinValue Then F.Donde("ps.fecha_alta >= " & F.P(fechaDesde.Date))
+            If fechaHasta > Date.MinValue Then F.Donde("ps.fecha_alta < " & F.P(fechaHasta.Date.AddDays(1)))
             Return Completar(F.Consultar(Of producto_stk)("SELECT ps.*" & EN_STOCK.Replace(" WHERE me.efecto = 'INGRESO' AND NOT ps.vendido", "")))
         End Function
 
