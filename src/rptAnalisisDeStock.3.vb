@@ -58,7 +58,7 @@ Partial Public Class rptAnalisisDeStock
 
         For Each p In lstCompletoProd
             ' Keeps only the rows for this product in the current branch.
-            Dim lpSuc As List(Of producto_sucursal) = lstPS.FindAll(Function(x) x.producto_id = p.id And x.sucursal_id = intIDSucursal)
+            Dim lpSuc As List(Of producto_sucursal) = lstPS.FindAll(Function(x) x.producto_id = p.id And x.sucursal_id = sucursal_id)
 
             If lpSuc IsNot Nothing Then
                 p.lstProductoSucursal = lpSuc

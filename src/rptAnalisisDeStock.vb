@@ -78,4 +78,26 @@ Partial Public Class rptAnalisisDeStock
     ''' </summary>
     Dim formaCalculoStockFaltante As Integer
 
+    Private Sub InitializeComponent()
+        Me.pageHeaderSection1 = New Telerik.Reporting.PageHeaderSection With {.Name = "pageHeaderSection1"}
+        Me.detail = New Telerik.Reporting.DetailSection With {.Name = "detail"}
+        Me.pageFooterSection1 = New Telerik.Reporting.PageFooterSection With {.Name = "pageFooterSection1"}
+        Me.picLogoEmpresa = New Telerik.Reporting.PictureBox With {.Name = "picLogoEmpresa"}
+        Me.TextBox77 = New Telerik.Reporting.TextBox With {.Name = "TextBox77", .Value = "Análisis de Stock"}
+        Me.txtSucursal = New Telerik.Reporting.TextBox With {.Name = "txtSucursal"}
+        Me.txtDeposito = New Telerik.Reporting.TextBox With {.Name = "txtDeposito"}
+        Me.txtImpresion = New Telerik.Reporting.TextBox With {.Name = "txtImpresion"}
+        Me.Crosstab1 = New Telerik.Reporting.Crosstab With {.Name = "Crosstab1"}
+        Me.pageHeaderSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.picLogoEmpresa, Me.TextBox77, Me.txtSucursal, Me.txtDeposito})
+        Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.Crosstab1})
+        Me.pageFooterSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtImpresion})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parStockMin", .Text = "Stock mínimo", .Type = Telerik.Reporting.ReportParameterType.Boolean, .MultiValue = True, .Visible = True})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parStockMax", .Text = "Stock máximo", .Type = Telerik.Reporting.ReportParameterType.Boolean, .MultiValue = True, .Visible = True})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parMostrarFaltantes", .Text = "Faltantes", .Type = Telerik.Reporting.ReportParameterType.Boolean, .MultiValue = True, .Visible = True})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parMostrarExcedentes", .Text = "Excedentes", .Type = Telerik.Reporting.ReportParameterType.Boolean, .MultiValue = True, .Visible = True})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parProveedor", .Text = "Proveedor", .Type = Telerik.Reporting.ReportParameterType.Integer, .MultiValue = True, .Visible = True})
+        Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1})
+        Me.Name = "rptAnalisisDeStock"
+    End Sub
+
 End Class

@@ -77,4 +77,31 @@ Partial Class rptControlesDepositos
     Friend WithEvents TextBox63 As Telerik.Reporting.TextBox
     Friend WithEvents TextBox64 As Telerik.Reporting.TextBox
     Friend WithEvents TextBox65 As Telerik.Reporting.TextBox
+    Private Sub InitializeComponent()
+        Me.pageHeaderSection1 = New Telerik.Reporting.PageHeaderSection With {.Name = "pageHeaderSection1"}
+        Me.detail = New Telerik.Reporting.DetailSection With {.Name = "detail"}
+        Me.pageFooterSection1 = New Telerik.Reporting.PageFooterSection With {.Name = "pageFooterSection1"}
+        Me.picLogoEmpresa = New Telerik.Reporting.PictureBox With {.Name = "picLogoEmpresa"}
+        Me.TextBox1 = New Telerik.Reporting.TextBox With {.Name = "TextBox1", .Value = "Controles Diarios de Depósitos"}
+        Me.txtFechas = New Telerik.Reporting.TextBox With {.Name = "txtFechas"}
+        Me.txtImpresion = New Telerik.Reporting.TextBox With {.Name = "txtImpresion"}
+        Me.txtColapsarDeposito = New Telerik.Reporting.TextBox With {.Name = "txtColapsarDeposito", .Value = "Depósito"}
+        Me.ctbConteos = New Telerik.Reporting.Crosstab With {.Name = "ctbConteos"}
+        Dim grupoAgrupa As New Telerik.Reporting.TableGroup With {.Name = "grupoAgrupa"}
+        Dim grupoTipo As New Telerik.Reporting.TableGroup With {.Name = "grupoTipo"}
+        grupoTipo.ChildGroups.AddRange({New Telerik.Reporting.TableGroup With {.Name = "grupoFecha"}, New Telerik.Reporting.TableGroup With {.Name = "grupoDeposito"}})
+        grupoAgrupa.ChildGroups.AddRange({New Telerik.Reporting.TableGroup With {.Name = "grupoTotal"}, grupoTipo})
+        Me.ctbConteos.RowGroups.Add(grupoAgrupa)
+        Me.ctbConteos.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtColapsarDeposito})
+        Me.pageHeaderSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.picLogoEmpresa, Me.TextBox1, Me.txtFechas})
+        Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.ctbConteos})
+        Me.pageFooterSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtImpresion})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parGrupo", .Text = "Grupo", .Type = Telerik.Reporting.ReportParameterType.Integer, .MultiValue = True, .Visible = True})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parUsuario", .Text = "Usuario", .Type = Telerik.Reporting.ReportParameterType.Integer, .MultiValue = True, .Visible = True})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parAgruparPorGrupo", .Text = "Agrupar por", .Type = Telerik.Reporting.ReportParameterType.Boolean, .MultiValue = False, .Visible = True})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parDetalle", .Text = "Detalle por depósito", .Type = Telerik.Reporting.ReportParameterType.Boolean, .MultiValue = False, .Visible = True})
+        Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1})
+        Me.Name = "rptControlesDepositos"
+    End Sub
+
 End Class

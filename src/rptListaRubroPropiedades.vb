@@ -26,10 +26,10 @@ Partial Public Class rptListaRubroPropiedades
         Dim cCat As New ClsProducto
         ' The value list is not checked here, so an empty one gives an empty report without this
         ' message.
-        If cCat.get_TreeRubros(False).Count > 0 And ClsEnumerados.Instancia.lst_Propiedad.Count > 0 Then
+        If cCat.TreeRubros(False).Count > 0 And ClsEnumerados.Instancia.lst_Propiedad.Count > 0 Then
             ' Inner joins drop categories without properties and properties without values. Field
             ' names must match the report expressions and the rubro_id and propiedad_id groupings.
-            Dim res = From r In cCat.get_TreeRubros(False)
+            Dim res = From r In cCat.TreeRubros(False)
                       Join m In ClsEnumerados.Instancia.lst_Propiedad
                       On r.id Equals m.rubro_id
                       Join pv In ClsEnumerados.Instancia.lst_PropiedadValor

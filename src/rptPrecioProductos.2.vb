@@ -60,14 +60,14 @@ Partial Public Class rptPrecioProductos
         Dim lstRubroId As List(Of Integer) = CType(Me.ReportParameters("Rubro").Value, Integer()).
             Select(Function(x) x).
             ToList
-        lstProducto = producto.FillListByFilter(ClsVariablesSesion.Instancia.getConn, lstRubroId)
+        lstProducto = producto.FillListByFilter(ClsVariablesSesion.Instancia.getConn, lstRubroIds:=lstRubroId)
         lstProductoCalculo = producto_calculo.FillListByProductoIds(lstProducto.Select(Function(p) p.id).Distinct().ToList, ClsVariablesSesion.Instancia.getConn)
         Dim lstMarcas As New List(Of marca)
         lstMarcas = marca.FillList(ClsVariablesSesion.Instancia.getConn)
         For Each p In lstProducto
             p.lstProductoCalculo = lstProductoCalculo.FindAll(Function(pr) pr.productoId = p.id)
             ' Left empty when no brand has the product's marcaId.
-            p.MarKa = lstMarcas.Find(Function(m) m.id = p.marcaId)
+            p.MarKa = lstMarcas.Find(Function(m) m.id = p.marca_id)
         Next
         Dim lstProdIds As New List(Of Integer)
         lstProdIds = lstProducto.Select(Function(p) p.id).ToList

@@ -175,8 +175,8 @@ Partial Public Class rptPrecioProductos
 
                 Crosstab1.DataSource = (From s In lstProducto
                                         Select s.Rubro,
-                               s.deposito_id,
-                               s.cantidad,
+                               deposito_id = 0,
+                               cantidad = s.vCantidadStock,
                                s.id,
                                s.marca_id,
                                s.modelo_id,

@@ -74,4 +74,45 @@ Partial Class rptPrecioProductos
     Friend WithEvents txtRazonSocial As Telerik.Reporting.TextBox
     Friend WithEvents txtDireccion As Telerik.Reporting.TextBox
     Friend WithEvents txtTelefono As Telerik.Reporting.TextBox
+    Private Sub InitializeComponent()
+        Me.pageHeaderSection1 = New Telerik.Reporting.PageHeaderSection With {.Name = "pageHeaderSection1"}
+        Me.detail = New Telerik.Reporting.DetailSection With {.Name = "detail"}
+        Me.pageFooterSection1 = New Telerik.Reporting.PageFooterSection With {.Name = "pageFooterSection1"}
+        Me.picLogoEmpresa = New Telerik.Reporting.PictureBox With {.Name = "picLogoEmpresa"}
+        Me.txtReporte = New Telerik.Reporting.TextBox With {.Name = "txtReporte", .Value = "Precio de Productos"}
+        Me.txtBuscar = New Telerik.Reporting.TextBox With {.Name = "txtBuscar", .Value = "Nota de Pedido"}
+        Me.txtRazonSocial = New Telerik.Reporting.TextBox With {.Name = "txtRazonSocial"}
+        Me.txtDireccion = New Telerik.Reporting.TextBox With {.Name = "txtDireccion"}
+        Me.txtTelefono = New Telerik.Reporting.TextBox With {.Name = "txtTelefono"}
+        Me.txtFecha = New Telerik.Reporting.TextBox With {.Name = "txtFecha"}
+        Me.txtRubro = New Telerik.Reporting.TextBox With {.Name = "txtRubro", .Width = Telerik.Reporting.Drawing.Unit.Cm(8R)}
+        Me.txtProducto = New Telerik.Reporting.TextBox With {.Name = "txtProducto", .Width = Telerik.Reporting.Drawing.Unit.Cm(8R)}
+        Me.txtDescripcion = New Telerik.Reporting.TextBox With {.Name = "txtDescripcion", .Width = Telerik.Reporting.Drawing.Unit.Cm(8R)}
+        Me.txtAbajoDescripcion = New Telerik.Reporting.TextBox With {.Name = "txtAbajoDescripcion", .Width = Telerik.Reporting.Drawing.Unit.Cm(8R)}
+        Me.txtVend = New Telerik.Reporting.TextBox With {.Name = "txtVend", .Width = Telerik.Reporting.Drawing.Unit.Cm(2R)}
+        Me.txtPu = New Telerik.Reporting.TextBox With {.Name = "txtPu", .Width = Telerik.Reporting.Drawing.Unit.Cm(2R)}
+        Me.txtSubTotal = New Telerik.Reporting.TextBox With {.Name = "txtSubTotal", .Width = Telerik.Reporting.Drawing.Unit.Cm(2.5R)}
+        Me.Crosstab1 = New Telerik.Reporting.Crosstab With {.Name = "Crosstab1"}
+        Me.ctbPropriedades = New Telerik.Reporting.Crosstab With {.Name = "ctbPropriedades"}
+        Me.Crosstab1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtRubro, Me.txtProducto, Me.txtDescripcion, Me.txtAbajoDescripcion, Me.txtVend, Me.txtPu, Me.txtSubTotal})
+        Me.pageHeaderSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.picLogoEmpresa, Me.txtReporte, Me.txtBuscar, Me.txtRazonSocial, Me.txtDireccion, Me.txtTelefono})
+        Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.Crosstab1, Me.ctbPropriedades})
+        Me.pageFooterSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtFecha})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "Rubro", .Text = "Rubro", .Type = Telerik.Reporting.ReportParameterType.Integer, .MultiValue = True, .Visible = True})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "Marca", .Text = "Marca", .Type = Telerik.Reporting.ReportParameterType.Integer, .MultiValue = True, .Visible = True})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "Sector", .Text = "Sector", .Type = Telerik.Reporting.ReportParameterType.Integer, .MultiValue = True, .Visible = True})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "Deposito", .Text = "Depósito", .Type = Telerik.Reporting.ReportParameterType.Integer, .MultiValue = True, .Visible = True})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "ListaDePrecio", .Text = "Lista de Precio", .Type = Telerik.Reporting.ReportParameterType.Integer, .MultiValue = False, .Visible = True})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "SortColumn", .Text = "Ordenar por", .Type = Telerik.Reporting.ReportParameterType.String, .MultiValue = False, .Visible = True})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "Criterio", .Text = "Criterio", .Type = Telerik.Reporting.ReportParameterType.String, .MultiValue = False, .Visible = True})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "OcultarColumna", .Text = "Precio Mayorista", .Type = Telerik.Reporting.ReportParameterType.Boolean, .MultiValue = False, .Visible = False})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "Productos", .Text = "Productos", .Type = Telerik.Reporting.ReportParameterType.Integer, .MultiValue = False, .Visible = True})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "NotaPedido", .Text = "Nota de Pedido", .Type = Telerik.Reporting.ReportParameterType.Boolean, .MultiValue = False, .Visible = True})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "Propiedades", .Text = "Propiedades", .Type = Telerik.Reporting.ReportParameterType.String, .MultiValue = False, .Visible = True})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "CantStock", .Text = "Stock mínimo", .Type = Telerik.Reporting.ReportParameterType.Integer, .MultiValue = False, .Visible = True})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "Agrupacion", .Text = "Agrupar por", .Type = Telerik.Reporting.ReportParameterType.String, .MultiValue = False, .Visible = True})
+        Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1})
+        Me.Name = "rptPrecioProductos"
+    End Sub
+
 End Class

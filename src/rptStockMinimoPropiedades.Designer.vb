@@ -73,4 +73,39 @@ Partial Class rptStockMinimoPropiedades
     Friend WithEvents TextBox30 As Telerik.Reporting.TextBox
     Friend WithEvents TextBox31 As Telerik.Reporting.TextBox
     Friend WithEvents TextBox1 As Telerik.Reporting.TextBox
+    Private Sub InitializeComponent()
+        Me.pageHeaderSection1 = New Telerik.Reporting.PageHeaderSection With {.Name = "pageHeaderSection1"}
+        Me.detail = New Telerik.Reporting.DetailSection With {.Name = "detail"}
+        Me.pageFooterSection1 = New Telerik.Reporting.PageFooterSection With {.Name = "pageFooterSection1"}
+        Me.picLogoEmpresa = New Telerik.Reporting.PictureBox With {.Name = "picLogoEmpresa"}
+        Me.TextBox77 = New Telerik.Reporting.TextBox With {.Name = "TextBox77", .Value = "Stock Mínimo"}
+        Me.txtFechas = New Telerik.Reporting.TextBox With {.Name = "txtFechas"}
+        Me.txtImpresion = New Telerik.Reporting.TextBox With {.Name = "txtImpresion"}
+        Me.txtTitRubro = New Telerik.Reporting.TextBox With {.Name = "txtTitRubro", .Value = "Rubro", .Width = Telerik.Reporting.Drawing.Unit.Cm(3R)}
+        Me.txtTitCodPropio = New Telerik.Reporting.TextBox With {.Name = "txtTitCodPropio", .Value = "Cód Propio", .Width = Telerik.Reporting.Drawing.Unit.Cm(2R)}
+        Me.txtTitCodProv = New Telerik.Reporting.TextBox With {.Name = "txtTitCodProv", .Value = "Cód Prov", .Width = Telerik.Reporting.Drawing.Unit.Cm(2R)}
+        Me.txtTitDesc = New Telerik.Reporting.TextBox With {.Name = "txtTitDesc", .Value = "Descripción", .Width = Telerik.Reporting.Drawing.Unit.Cm(5R)}
+        Me.txtTitActual = New Telerik.Reporting.TextBox With {.Name = "txtTitActual", .Value = "Stock Actual", .Width = Telerik.Reporting.Drawing.Unit.Cm(1.5R)}
+        Me.txtTitStockMin = New Telerik.Reporting.TextBox With {.Name = "txtTitStockMin", .Value = "Stock Mínimo", .Width = Telerik.Reporting.Drawing.Unit.Cm(1.5R)}
+        Me.txtTitFaltante = New Telerik.Reporting.TextBox With {.Name = "txtTitFaltante", .Value = "Faltante", .Width = Telerik.Reporting.Drawing.Unit.Cm(1.5R)}
+        Me.txtTitSobrante = New Telerik.Reporting.TextBox With {.Name = "txtTitSobrante", .Value = "Sobrante", .Width = Telerik.Reporting.Drawing.Unit.Cm(1.5R)}
+        Me.txtTitImagen = New Telerik.Reporting.TextBox With {.Name = "txtTitImagen", .Value = "Imagen", .Width = Telerik.Reporting.Drawing.Unit.Cm(2R)}
+        Me.txtTitPropiedad = New Telerik.Reporting.TextBox With {.Name = "txtTitPropiedad", .Value = "Propiedad", .Width = Telerik.Reporting.Drawing.Unit.Cm(2R)}
+        Me.ctbStock = New Telerik.Reporting.Crosstab With {.Name = "ctbStock"}
+        Me.ctbStock.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtTitRubro, Me.txtTitCodPropio, Me.txtTitCodProv, Me.txtTitDesc, Me.txtTitActual, Me.txtTitStockMin, Me.txtTitFaltante, Me.txtTitSobrante, Me.txtTitImagen, Me.txtTitPropiedad})
+        Me.pageHeaderSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.picLogoEmpresa, Me.TextBox77, Me.txtFechas})
+        Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.ctbStock})
+        Me.pageFooterSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtImpresion})
+        Me.PageSettings.PaperSize = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Mm(210), Telerik.Reporting.Drawing.Unit.Mm(297))
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parProveedor", .Text = "Proveedor", .Type = Telerik.Reporting.ReportParameterType.Integer, .MultiValue = True, .Visible = True})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parStockMin", .Text = "Stock Mínimo", .Type = Telerik.Reporting.ReportParameterType.Boolean, .MultiValue = True, .Visible = True})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parFaltante", .Text = "Faltante", .Type = Telerik.Reporting.ReportParameterType.Boolean, .MultiValue = True, .Visible = True})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parSobrante", .Text = "Sobrante", .Type = Telerik.Reporting.ReportParameterType.Boolean, .MultiValue = True, .Visible = True})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parPropiedadesMostrar", .Text = "Propiedades", .Type = Telerik.Reporting.ReportParameterType.String, .MultiValue = True, .Visible = True})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parOrdenar", .Text = "Ordenar", .Type = Telerik.Reporting.ReportParameterType.String, .MultiValue = False, .Visible = True})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parMostrar", .Text = "Mostrar", .Type = Telerik.Reporting.ReportParameterType.String, .MultiValue = True, .Visible = True})
+        Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1})
+        Me.Name = "rptStockMinimoPropiedades"
+    End Sub
+
 End Class

@@ -290,7 +290,7 @@ Partial Public Class rptStockMinimoPropiedades
                Group Join ppAux In lstPropMostrar
                On ps.producto_id Equals ppAux.producto_id Into grpPP = Group
                From pp In grpPP.DefaultIfEmpty(New propiedad_producto)
-               Select ps, pp, ps.cantidad, stockminimo = ps.vStockminimo(sucursal_id)).
+               Select ps, pp, ps.cantidad, stockminimo = ps.get_vStockminimo(sucursal_id)).
             Select(Function(a) New With {
                    .orden = a.ps.Rubro.vOrden,
                    .producto_id = a.ps.producto_id,
@@ -320,7 +320,7 @@ Partial Public Class rptStockMinimoPropiedades
                      Group Join ppAux In lstPropMostrar
                      On p.id Equals ppAux.producto_id Into grpPP = Group
                      From pp In grpPP.DefaultIfEmpty(New propiedad_producto)
-                     Select p, pp, cantidad = 0, stockminimo = p.vStockminimo(sucursal_id)).
+                     Select p, pp, cantidad = 0, stockminimo = p.get_vStockminimo(sucursal_id)).
             Select(Function(a) New With {
                    .orden = a.p.Rubro.vOrden,
                    .producto_id = a.p.id,

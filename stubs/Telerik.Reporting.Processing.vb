@@ -50,7 +50,10 @@ Namespace Telerik.Reporting.Processing
         Public Property Value As Object
     End Class
 
-    ''' <summary>A report while it is processed, with its parameters' current values (a multivalue one's as an object array, on the definition too).</summary>
+    ''' <summary>
+    ''' A report while it is processed, with its parameters' current values: a multivalue one's as an object array (on the
+    ''' definition too, unless the code set an array there), all its available values when none is set.
+    ''' </summary>
     Public Class Report
         Inherits DataItem
 
@@ -60,13 +63,16 @@ Namespace Telerik.Reporting.Processing
             MyBase.New(definicion, Nothing)
             For Each p In definicion.ReportParameters
                 Dim v = p.Value
+                If p.MultiValue AndAlso v Is Nothing AndAlso TypeOf p.AvailableValues.DataSource Is IEnumerable AndAlso Not String.IsNullOrEmpty(p.AvailableValues.ValueMember) Then
+                    v = CType(p.AvailableValues.DataSource, IEnumerable).Cast(Of Object)().Select(Function(o) o.GetType().GetProperty(p.AvailableValues.ValueMember, BindingFlags.Public Or BindingFlags.Instance Or BindingFlags.IgnoreCase).GetValue(o)).ToArray()
+                End If
                 If p.MultiValue AndAlso v IsNot Nothing Then
                     If TypeOf v Is IEnumerable AndAlso TypeOf v IsNot String Then
                         v = CType(v, IEnumerable).Cast(Of Object)().ToArray()
                     Else
                         v = New Object() {v}
                     End If
-                    p.Value = v
+                    If TypeOf p.Value IsNot Array Then p.Value = v
                 End If
                 Parameters(p.Name) = New Parameter With {.Name = p.Name, .Value = v}
             Next

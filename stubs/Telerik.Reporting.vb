@@ -591,6 +591,7 @@ Namespace Telerik.Reporting
         Implements IReportDocument
 
         Public Property DataSource As Object
+        Public Property Action As Action
         Public Property Width As Unit
         Public Property UnitOfMeasure As UnitType = UnitType.Cm
         Public Property PageNumberingStyle As PageNumberingStyle

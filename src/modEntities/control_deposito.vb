@@ -64,6 +64,44 @@ Namespace Global.modEntities
             End Set
         End Property
 
+        Public Function Clone() As control_deposito
+            Return CType(MemberwiseClone(), control_deposito)
+        End Function
+
+        ''' <summary>The minutes from the count's start to its confirmation (0 while unconfirmed).</summary>
+        Public ReadOnly Property vDuracion As Integer
+            Get
+                Return If(vConfirmado, CInt((confirmado - fecha).TotalMinutes), 0)
+            End Get
+        End Property
+
+        Public ReadOnly Property vUsuario As String
+            Get
+                Return Usuario.usuario
+            End Get
+        End Property
+
+        Public ReadOnly Property vResponsable As String
+            Get
+                Return Responsable.usuario
+            End Get
+        End Property
+
+        Private _Grupo As grupo_dep
+        Private _Deposito As deposito
+
+        Public ReadOnly Property vGrupo As String
+            Get
+                Return Referencia(_Grupo, "grupo_dep", grupo_dep_id).descripcion
+            End Get
+        End Property
+
+        Public ReadOnly Property v_deposito_NombreDesc As String
+            Get
+                Return Referencia(_Deposito, "deposito", deposito_id).v_NombreDesc
+            End Get
+        End Property
+
         ''' <summary>The counts of the days Desde to Hasta (whole days), of the deposit group and of the user (as counter or responsible) when &gt; 0.</summary>
         Public Shared Function FillListByFecha(ByRef _Conexion As MySqlConnection, ByVal Desde As Date, ByVal Hasta As Date, ByVal grupo_dep_id As Integer, ByVal usuario_id As Integer) As List(Of control_deposito)
             Dim F As New Filtro

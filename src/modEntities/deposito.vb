@@ -10,6 +10,7 @@ Namespace Global.modEntities
         Public Property nro_deposito As Integer
         Public Property sector_id As Integer
         Public Property tipo As String = ""
+        Public Property EstadoFila As String = ""
 
         Private _Sector As sector
         Public Property Sector As sector

@@ -238,6 +238,19 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        ''' <summary>The seller's id: the user who made it.</summary>
+        Public ReadOnly Property vendedor_id As Integer
+            Get
+                Return usuario_id
+            End Get
+        End Property
+
+        Public ReadOnly Property activo As Boolean
+            Get
+                Return anulado = 0
+            End Get
+        End Property
+
         ''' <summary>The seller: the user who made it.</summary>
         Public ReadOnly Property v_Vendedor As usuario
             Get

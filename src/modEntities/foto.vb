@@ -10,6 +10,16 @@ Namespace Global.modEntities
         Public Property producto_id As Integer
         Public Property nombre As String = ""
         Public Property fechahora As Date
+        Public Property nro_orden As Integer
+        Public Property baja As Boolean
+        ''' <summary>The picture's bytes, as the photo service returns them.</summary>
+        Public Property foto As Byte()
+
+        Public ReadOnly Property vBaja As Boolean
+            Get
+                Return baja
+            End Get
+        End Property
 
         Public ReadOnly Property vEsImagen As Boolean
             Get

@@ -8,6 +8,9 @@ Namespace Global.modEntities
         Public Property grupo_dep_id As Integer
         Public Property deposito_id As Integer
         Public Property orden As Integer
+        Public Property activo As Boolean = True
+        ''' <summary>The minutes a count of the deposit is expected to take.</summary>
+        Public Property tiempo_referencia As Integer
 
         Private _Grupo_dep As grupo_dep
         Public Property Grupo_dep As grupo_dep

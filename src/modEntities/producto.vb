@@ -22,6 +22,17 @@ Namespace Global.modEntities
         Public Property stock_maximo As Decimal
         Public Property listaPrecioId As Integer
         Public Property producto_servicio_id As Integer
+        Public Property modelo_id As Integer
+        Public Property precio As Decimal
+        Public Property cant_bulto_cerrado As Decimal
+        Public Property descripcion_proveedor As String = ""
+        Public Property cod_barra As String = ""
+        Public Property productos_tipos As String = ""
+        Public Property moneda_pcompra As Integer
+        Public Property impuesto As Decimal
+        Public Property forzado As Boolean
+        Public Property requerido As Boolean
+        Public Property Prioridad As Integer
 
         Private _MarKa As marca
         Public Property MarKa As marca
@@ -160,6 +171,26 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        Public ReadOnly Property DescMarc As String
+            Get
+                Return descripcion & If(String.IsNullOrEmpty(MarKa.descripcion), "", " - " & MarKa.descripcion)
+            End Get
+        End Property
+
+        Public Overridable ReadOnly Property v_CodigoBarra As String
+            Get
+                Return cod_bar
+            End Get
+        End Property
+
+        ''' <summary>The suppliers of the product's calculations; an empty one (id 0) stands for a calculation without supplier or a product without calculations.</summary>
+        Public ReadOnly Property vLstProvedores As List(Of proveedor)
+            Get
+                Return lstProductoCalculo.Select(Function(c) c.proveedor_id).DefaultIfEmpty(0).Distinct.
+                    Select(Function(i) If(If(i > 0, PorId(Of proveedor)(ClsVariablesSesion.Instancia.getConn, "proveedor", i), Nothing), New proveedor)).ToList
+            End Get
+        End Property
+
         Public ReadOnly Property vCodDesc As String
             Get
                 Return cod_bar & " - " & descripcion
@@ -175,6 +206,13 @@ Namespace Global.modEntities
         Public ReadOnly Property vNombreProveedorCatalogo As String
             Get
                 Return CObj(Proveedor).ApeyNom
+            End Get
+        End Property
+
+        ''' <summary>The suppliers' codes of the product's calculations, of Proveedor's alone when given, joined by ", ".</summary>
+        Public ReadOnly Property vCodigoLegajoProveedores(Optional ByVal Proveedor As proveedor = Nothing) As String
+            Get
+                Return String.Join(", ", lstProductoCalculo.Where(Function(c) Not String.IsNullOrWhiteSpace(c.cod_bar_proveedor) AndAlso (Proveedor Is Nothing OrElse c.proveedor_id = Proveedor.id)).Select(Function(c) c.cod_bar_proveedor).Distinct())
             End Get
         End Property
 

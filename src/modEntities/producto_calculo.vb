@@ -44,6 +44,16 @@ Namespace Global.modEntities
             End Set
         End Property
 
+        Private _Proveedor As proveedor
+        Public Property Proveedor As proveedor
+            Get
+                Return Referencia(_Proveedor, "proveedor", proveedor_id)
+            End Get
+            Set(value As proveedor)
+                _Proveedor = value
+            End Set
+        End Property
+
         Private _Moneda As moneda
         Public Property Moneda As moneda
             Get

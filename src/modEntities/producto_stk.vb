@@ -85,7 +85,7 @@ Namespace Global.modEntities
             End Get
         End Property
 
-        Public ReadOnly Property v_CodigoBarra As String
+        Public Overrides ReadOnly Property v_CodigoBarra As String
             Get
                 Return If(String.IsNullOrWhiteSpace(cod_bar), Producto.cod_bar, cod_bar)
             End Get

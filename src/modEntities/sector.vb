@@ -8,6 +8,7 @@ Namespace Global.modEntities
         Public Property nombre As String = ""
         Public Property tipo As String = ""
         Public Property sucursal_id As Integer
+        Public Property EstadoFila As String = ""
 
         Public Property Sucursal As sucursal
             Get
