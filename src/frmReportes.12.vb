@@ -270,13 +270,13 @@ Partial Public Class FrmReportes
             ' Reads the ticked nodes of tvRubros; the result can be empty.
             rubs = ClsRubro.getRubrosSeleccionados(Me.tvRubros)
 
-            Dim Reporte As New rptProductosXRubro(ClsVariablesSesion.Instancia)
+            Dim Reporte As New rptProductosXRubroGarsania(ClsVariablesSesion.Instancia)
             ' Unlike the stock-minimum reports, an empty category selection still produces a
             ' report; Nothing is passed instead of the empty list.
             If rubs.Count > 0 Then
-                Reporte.CargarDatos(rubs, False, mostrarSucursales, CType(Me.getValorCombo("Propiedades"), Boolean), False)
+                Reporte.CargarDatos(rubs, False, mostrarSucursales, CType(Me.getValorCombo("Propiedades"), Boolean), mostrarCosto)
             Else
-                Reporte.CargarDatos(Nothing, False, mostrarSucursales, CType(Me.getValorCombo("Propiedades"), Boolean), False)
+                Reporte.CargarDatos(Nothing, False, mostrarSucursales, CType(Me.getValorCombo("Propiedades"), Boolean), mostrarCosto)
             End If
 
             ReportViewer1.Report = Reporte
@@ -349,7 +349,7 @@ Partial Public Class FrmReportes
         Dim rubs As New List(Of rubro)
         rubs = ClsRubro.getRubrosSeleccionados(Me.tvRubros)
 
-        Dim Reporte As New rptStockMinimo(ClsVariablesSesion.Instancia)
+        Dim Reporte As New rptStockMinimoPropiedades(ClsVariablesSesion.Instancia)
         If rubs.Count > 0 Then
             Reporte.CargarDatos(rubs, Suc)
             ReportViewer1.Report = Reporte

@@ -69,6 +69,29 @@ Partial Public Class rptProductosXRubroGarsania
     Friend WithEvents TextBox29 As Telerik.Reporting.TextBox
     Friend WithEvents TextBox30 As Telerik.Reporting.TextBox
 
+    Private Sub InitializeComponent()
+        Me.pageHeaderSection1 = New Telerik.Reporting.PageHeaderSection With {.Name = "pageHeaderSection1"}
+        Me.detail = New Telerik.Reporting.DetailSection With {.Name = "detail"}
+        Me.pageFooterSection1 = New Telerik.Reporting.PageFooterSection With {.Name = "pageFooterSection1"}
+        Me.picLogoEmpresa = New Telerik.Reporting.PictureBox With {.Name = "picLogoEmpresa"}
+        Me.txtTitulo = New Telerik.Reporting.TextBox With {.Name = "txtTitulo", .Value = "Stock de Productos por Rubro"}
+        Me.txtSucursal = New Telerik.Reporting.TextBox With {.Name = "txtSucursal"}
+        Me.txtPropiedades = New Telerik.Reporting.TextBox With {.Name = "txtPropiedades"}
+        Me.txtFechaImpresion = New Telerik.Reporting.TextBox With {.Name = "txtFechaImpresion"}
+        Me.ctbProductos = New Telerik.Reporting.Crosstab With {.Name = "ctbProductos"}
+        Me.pageHeaderSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.picLogoEmpresa, Me.txtTitulo, Me.txtSucursal, Me.txtPropiedades})
+        Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.ctbProductos})
+        Me.pageFooterSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtFechaImpresion})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "deposito", .Text = "Depósito", .Type = Telerik.Reporting.ReportParameterType.Integer, .MultiValue = True, .Visible = True})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "cantidad", .Text = "Stock", .Type = Telerik.Reporting.ReportParameterType.Boolean, .MultiValue = True, .Visible = True})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parSucursales", .Text = "Sucursales", .Type = Telerik.Reporting.ReportParameterType.Integer, .MultiValue = True, .Visible = True})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parProveedor", .Text = "Proveedor", .Type = Telerik.Reporting.ReportParameterType.Integer, .MultiValue = True, .Visible = True})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parMarca", .Text = "Marca", .Type = Telerik.Reporting.ReportParameterType.Integer, .MultiValue = True, .Visible = True})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parMostrar", .Text = "Mostrar", .Type = Telerik.Reporting.ReportParameterType.String, .MultiValue = True, .Visible = True})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parOrden", .Text = "Ordenar", .Type = Telerik.Reporting.ReportParameterType.String, .MultiValue = False, .Visible = True})
+        Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1})
+    End Sub
+
     Private lstProdStk As New List(Of producto_stk)
     Private lstProd As New List(Of producto)
     Private LstCostoMaterial As New List(Of costo_material)
