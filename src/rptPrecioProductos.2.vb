@@ -67,7 +67,7 @@ Partial Public Class rptPrecioProductos
         For Each p In lstProducto
             p.lstProductoCalculo = lstProductoCalculo.FindAll(Function(pr) pr.productoId = p.id)
             ' Left empty when no brand has the product's marcaId.
-            p.MarKa = lstMarcas.Find(Function(m) m.id = p.marca_id)
+            p.MarKa = lstMarcas.Find(Function(m) m.id = p.marcaId)
         Next
         Dim lstProdIds As New List(Of Integer)
         lstProdIds = lstProducto.Select(Function(p) p.id).ToList

@@ -64,10 +64,6 @@ Namespace Global.modEntities
             End Set
         End Property
 
-        Public Function Clone() As control_deposito
-            Return CType(MemberwiseClone(), control_deposito)
-        End Function
-
         ''' <summary>The minutes from the count's start to its confirmation (0 while unconfirmed).</summary>
         Public ReadOnly Property vDuracion As Integer
             Get
@@ -109,6 +105,10 @@ Namespace Global.modEntities
             If grupo_dep_id > 0 Then F.Donde("grupo_dep_id = " & F.P(grupo_dep_id))
             If usuario_id > 0 Then F.Donde("(usuario_id = " & F.P(usuario_id) & " OR responsable_id = @p" & (F.Valores.Count - 1) & ")")
             Return F.Consultar(Of control_deposito)("SELECT * FROM control_deposito", "ORDER BY fecha, id", _Conexion)
+        End Function
+
+        Public Function Clone() As control_deposito
+            Return DirectCast(MemberwiseClone(), control_deposito)
         End Function
 
     End Class

@@ -171,26 +171,6 @@ Namespace Global.modEntities
             End Get
         End Property
 
-        Public ReadOnly Property DescMarc As String
-            Get
-                Return descripcion & If(String.IsNullOrEmpty(MarKa.descripcion), "", " - " & MarKa.descripcion)
-            End Get
-        End Property
-
-        Public Overridable ReadOnly Property v_CodigoBarra As String
-            Get
-                Return cod_bar
-            End Get
-        End Property
-
-        ''' <summary>The suppliers of the product's calculations; an empty one (id 0) stands for a calculation without supplier or a product without calculations.</summary>
-        Public ReadOnly Property vLstProvedores As List(Of proveedor)
-            Get
-                Return lstProductoCalculo.Select(Function(c) c.proveedor_id).DefaultIfEmpty(0).Distinct.
-                    Select(Function(i) If(If(i > 0, PorId(Of proveedor)(ClsVariablesSesion.Instancia.getConn, "proveedor", i), Nothing), New proveedor)).ToList
-            End Get
-        End Property
-
         Public ReadOnly Property vCodDesc As String
             Get
                 Return cod_bar & " - " & descripcion
@@ -241,6 +221,41 @@ Namespace Global.modEntities
                 Return ObtenerPrecioVta(lstProductoCalculo, False, 0, listaPrecioId)
             End Get
         End Property
+
+        Public ReadOnly Property DescMarc As String
+            Get
+                Return (descripcion & " " & v_Marca).Trim
+            End Get
+        End Property
+
+        Public ReadOnly Property v_CodigoBarra As String
+            Get
+                Return cod_bar
+            End Get
+        End Property
+
+        Public ReadOnly Property v_cod_bar As String
+            Get
+                Return cod_bar
+            End Get
+        End Property
+
+        Public ReadOnly Property marcaId As Integer
+            Get
+                Return marca_id
+            End Get
+        End Property
+
+        ''' <summary>The product's supplier and those of its price calculations.</summary>
+        Public ReadOnly Property vLstProvedores As List(Of proveedor)
+            Get
+                Return Consultar(Of proveedor)(ClsVariablesSesion.Instancia.getConn, "SELECT * FROM proveedor WHERE id = @p1 OR id IN (SELECT proveedor_id FROM producto_calculo WHERE producto_id = @p0) ORDER BY id", ProductoId, proveedor_id)
+            End Get
+        End Property
+
+        Public Function vStockminimo(ByVal sucursal_id As Integer) As Decimal
+            Return get_vStockminimo(sucursal_id)
+        End Function
 
         Public Function get_vStockminimo(ByVal sucursal_id As Integer) As Decimal
             Dim ps = lstProductoSucursal.Find(Function(x) x.sucursal_id = sucursal_id)
