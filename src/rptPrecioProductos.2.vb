@@ -60,7 +60,7 @@ Partial Public Class rptPrecioProductos
         Dim lstRubroId As List(Of Integer) = CType(Me.ReportParameters("Rubro").Value, Integer()).
             Select(Function(x) x).
             ToList
-        lstProducto = producto.FillListByFilter(ClsVariablesSesion.Instancia.getConn, lstRubroId)
+        lstProducto = producto.FillListByFilter(ClsVariablesSesion.Instancia.getConn, lstRubroIds:=lstRubroId)
         lstProductoCalculo = producto_calculo.FillListByProductoIds(lstProducto.Select(Function(p) p.id).Distinct().ToList, ClsVariablesSesion.Instancia.getConn)
         Dim lstMarcas As New List(Of marca)
         lstMarcas = marca.FillList(ClsVariablesSesion.Instancia.getConn)

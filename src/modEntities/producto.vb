@@ -22,6 +22,17 @@ Namespace Global.modEntities
         Public Property stock_maximo As Decimal
         Public Property listaPrecioId As Integer
         Public Property producto_servicio_id As Integer
+        Public Property modelo_id As Integer
+        Public Property precio As Decimal
+        Public Property cant_bulto_cerrado As Decimal
+        Public Property descripcion_proveedor As String = ""
+        Public Property cod_barra As String = ""
+        Public Property productos_tipos As String = ""
+        Public Property moneda_pcompra As Integer
+        Public Property impuesto As Decimal
+        Public Property forzado As Boolean
+        Public Property requerido As Boolean
+        Public Property Prioridad As Integer
 
         Private _MarKa As marca
         Public Property MarKa As marca
@@ -175,6 +186,13 @@ Namespace Global.modEntities
         Public ReadOnly Property vNombreProveedorCatalogo As String
             Get
                 Return CObj(Proveedor).ApeyNom
+            End Get
+        End Property
+
+        ''' <summary>The suppliers' codes of the product's calculations, of Proveedor's alone when given, joined by ", ".</summary>
+        Public ReadOnly Property vCodigoLegajoProveedores(Optional ByVal Proveedor As proveedor = Nothing) As String
+            Get
+                Return String.Join(", ", lstProductoCalculo.Where(Function(c) Not String.IsNullOrWhiteSpace(c.cod_bar_proveedor) AndAlso (Proveedor Is Nothing OrElse c.proveedor_id = Proveedor.id)).Select(Function(c) c.cod_bar_proveedor).Distinct())
             End Get
         End Property
 
