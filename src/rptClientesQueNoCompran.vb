@@ -85,7 +85,7 @@ Partial Public Class rptClientesQueNoCompran
         lbl.Text = "Procesando información . . . " & If(Pro.Maximum > 0, CInt((Pro.Value * 100) / Pro.Maximum), 0) & "%"
         Frm.Refresh()
 
-        For Each clienteSucursal In lstClienteSucursales
+        For Each clienteSucursal As modEntities.cliente_sucursal In lstClienteSucursales
             Pro.Value += 1
             lbl.Text = "Procesando información . . . " & CInt((Pro.Value * 100) / Pro.Maximum) & "%"
             Frm.Refresh()

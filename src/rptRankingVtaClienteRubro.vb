@@ -427,6 +427,44 @@ Partial Public Class rptRankingVtaClienteRubro
         Return New rubro
     End Function
 
+    ''' <summary>
+    ''' Builds ctbVentas in the detail: a row a client (or seller) under grpFila and the totals row; the columns
+    ''' grouped by rubro, the root at level 1 and deeper levels inside it down to the rubro itself, each with its
+    ''' five figures and a TOTAL beside each level, then the TOTAL GENERAL.
+    ''' </summary>
+    Private Sub CrearCrostab(niveles As Integer)
+        niveles = Math.Max(niveles, 1)
+        ctbVentas = New Crosstab With {.Name = "ctbVentas"}
+        detail.Items.Add(ctbVentas)
+        ctbVentas.Body.Rows.Add(New TableBodyRow(Unit.Cm(ALTO_DATO)))
+        ctbVentas.Body.Rows.Add(New TableBodyRow(Unit.Cm(ALTO_DATO)))
+        grpFila = New TableGroup With {.Name = "grpFila", .ReportItem = crearTxtAfuera("txtFila", "=vFilaApeyNom", niveles, ANCHO_LARGO)}
+        grpFila.Groupings.Add(New Grouping("=fila_id"))
+        ctbVentas.RowGroups.Add(grpFila)
+        ctbVentas.RowGroups.Add(New TableGroup With {.Name = "grpPie", .ReportItem = crearTxt("txtPie", "TOTAL", 0, ANCHO_LARGO, ALTO_DATO, True)})
+
+        Dim arbol As New TableGroup With {.Name = "tgRubro", .ReportItem = crearTxtPadre("txtRubro", "=vGrupo", 0)}
+        arbol.Groupings.Add(New Grouping("=GrupoId"))
+        Dim cifras = {({"$", "=sum(vImporte)", FORM_DECIMAL}), ({"%$", "=Iif(TotalImporteFila(fila_id)=0, 0, SUM(vImporte)/TotalImporteFila(fila_id))", FORM_PERCENTAGE}),
+                      ({"#", "=sum(cantidad)", FORM_INTEGER}), ({"%#", "=Iif(TotalCantidadFila(fila_id)=0, 0, SUM(cantidad)/TotalCantidadFila(fila_id))", FORM_PERCENTAGE}),
+                      ({"#NC", "=sum(vCantidadNC)", FORM_INTEGER})}
+        For i = 0 To cifras.Length - 1
+            Dim txtVal = crearTxt("txtValRubro" & i, cifras(i)(1), 0, ANCHO_IMP, ALTO_DATO, False, cifras(i)(2))
+            arbol.ChildGroups.Add(New TableGroup With {.Name = "tgCifra" & i, .ReportItem = crearTxt("txtTitRubro" & i, cifras(i)(0), 0, ANCHO_IMP, ALTO_SUBT, True, FORM_STRING_CENTER)})
+            ctbVentas.Body.Columns.Add(New TableBodyColumn(Unit.Cm(ANCHO_IMP)))
+            ctbVentas.Body.SetCellContent(0, niveles - 1 + i, txtVal)
+            ctbVentas.Items.Add(txtVal)
+        Next
+        For nivel = niveles - 1 To 1 Step -1
+            Dim padre As New TableGroup With {.Name = "tgPadre_" & nivel, .ReportItem = crearTxtPadre("txtPadre", "=vGrupoPadre(tipo, Rubro, " & nivel & ")", nivel)}
+            padre.Groupings.Add(New Grouping("=GrupoPadreId(tipo, Rubro, " & nivel & ")"))
+            AgregarTotales(nivel, niveles, padre, arbol)
+            arbol = padre
+        Next
+        ctbVentas.ColumnGroups.Add(arbol)
+        AgregarTotales(0, niveles, Nothing, Nothing)
+    End Sub
+
     Private Sub AgregarTotales(nivel As Integer, niveles As Integer, ByRef tg2grupo001 As TableGroup, ByRef padreDelArbolAnterior As TableGroup)
 
         Dim txtTitTotPadrei As TextBox

@@ -10,6 +10,7 @@ Namespace Global.modEntities
         Public Property nro_deposito As Integer
         Public Property sector_id As Integer
         Public Property tipo As String = ""
+        Public Property usuario_id As Integer
 
         Private _Sector As sector
         Public Property Sector As sector
@@ -25,6 +26,28 @@ Namespace Global.modEntities
         Public ReadOnly Property sucursal As Integer
             Get
                 Return If(Sector Is Nothing, 0, Sector.sucursal_id)
+            End Get
+        End Property
+
+        Public ReadOnly Property sucursal_id As Integer
+            Get
+                Return sucursal
+            End Get
+        End Property
+
+        Private _Usuario As usuario
+        ''' <summary>The user in charge of the deposit.</summary>
+        Public ReadOnly Property Usuario As usuario
+            Get
+                If _Usuario Is Nothing AndAlso usuario_id > 0 Then _Usuario = usuario.GetById(usuario_id)
+                Return _Usuario
+            End Get
+        End Property
+
+        Private _lst_DepositoEntidad As List(Of deposito_entidad)
+        Public ReadOnly Property lst_DepositoEntidad As List(Of deposito_entidad)
+            Get
+                Return Hijos(_lst_DepositoEntidad, "deposito_entidad", "deposito_id", id)
             End Get
         End Property
 

@@ -7,6 +7,17 @@ Namespace Global.modEntities
         Public Property id As Integer
         Public Property deposito_id As Integer
         Public Property entidad_id As Integer
+        Public Property es_propietario As Boolean
+
+        Private _Deposito As deposito
+        Public Property Deposito As deposito
+            Get
+                Return Referencia(_Deposito, "deposito", deposito_id)
+            End Get
+            Set(value As deposito)
+                _Deposito = value
+            End Set
+        End Property
 
     End Class
 

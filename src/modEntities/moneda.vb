@@ -15,6 +15,15 @@ Namespace Global.modEntities
         Public Property orden As Integer
         Public Property EstadoFila As String = ""
 
+        Public Sub New()
+        End Sub
+
+        ''' <summary>The currency of that id as the table holds it.</summary>
+        Public Sub New(ByVal id As Integer)
+            Dim Filas = Mapeo.Tabla(ClsVariablesSesion.Instancia.getConn, "SELECT * FROM moneda WHERE id = @p0", id).Rows
+            If Filas.Count > 0 Then CargarFila(Filas(0), Me)
+        End Sub
+
         ''' <summary>An amount of this currency in pesos.</summary>
         Public Function Cotizar(ByVal Importe As Decimal) As Decimal
             Return Importe * cotizacion

@@ -29,6 +29,27 @@ Namespace Global.modEntities
         Public Property v_fecha As Date
         Public Property v_Proveedor As proveedor
 
+        ''' <summary>What the payment paid of the operation, in its own currency (moneda_id).</summary>
+        Public ReadOnly Property importe As Decimal
+            Get
+                Return monto_pagado
+            End Get
+        End Property
+
+        Public ReadOnly Property v_Detalle As String
+            Get
+                Return pago_prov.v_Detalle
+            End Get
+        End Property
+
+        ''' <summary>The retention of the order's retention row that this row pays (0: none).</summary>
+        Public ReadOnly Property retencion_id As Integer
+            Get
+                If orden_pago_retencion_id = 0 Then Return 0
+                Return CInt(If(Escalar(ClsVariablesSesion.Instancia.getConn, "SELECT retencion_id FROM orden_pago_retencion WHERE id = @p0", orden_pago_retencion_id), 0))
+            End Get
+        End Property
+
         ''' <summary>The paid operation.</summary>
         Public ReadOnly Property proceso_id As Integer
             Get

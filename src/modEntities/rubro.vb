@@ -69,6 +69,26 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        ''' <summary>Its parents, from the nearest up to the root.</summary>
+        Public ReadOnly Property RubrosPadres As List(Of rubro)
+            Get
+                Dim Lista = lst_rubro_padre
+                Lista.Remove(Me)
+                Lista.Reverse()
+                Return Lista
+            End Get
+        End Property
+
+        ''' <summary>The children of Padre, each followed by its own descendants.</summary>
+        Public Function lstHijosRecursivo(Padre As rubro) As List(Of rubro)
+            Dim Lista As New List(Of rubro)
+            For Each Hijo In Padre.v_lst_Hijos
+                Lista.Add(Hijo)
+                Lista.AddRange(lstHijosRecursivo(Hijo))
+            Next
+            Return Lista
+        End Function
+
         ''' <summary>The root rubro of its tree (itself when it has no parent).</summary>
         Public Function GetRubroPadre() As rubro
             Return lst_rubro_padre.First
