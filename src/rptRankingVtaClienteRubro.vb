@@ -429,8 +429,8 @@ Partial Public Class rptRankingVtaClienteRubro
 
     ''' <summary>
     ''' Builds ctbVentas in the detail: a row a client (or seller) under grpFila and the totals row; the columns
-    ''' grouped by rubro, the root at level 1 and deeper levels inside it down to the rubro itself, each with its
-    ''' five figures and a TOTAL beside each level, then the TOTAL GENERAL.
+    ''' grouped by rubro: the rubro itself with its five figures inside its parent (level 1), that inside the next
+    ''' parent up to the root, a TOTAL beside each parent level, then the TOTAL GENERAL.
     ''' </summary>
     Private Sub CrearCrostab(niveles As Integer)
         niveles = Math.Max(niveles, 1)
@@ -455,7 +455,7 @@ Partial Public Class rptRankingVtaClienteRubro
             ctbVentas.Body.SetCellContent(0, niveles - 1 + i, txtVal)
             ctbVentas.Items.Add(txtVal)
         Next
-        For nivel = niveles - 1 To 1 Step -1
+        For nivel = 1 To niveles - 1
             Dim padre As New TableGroup With {.Name = "tgPadre_" & nivel, .ReportItem = crearTxtPadre("txtPadre", "=vGrupoPadre(tipo, Rubro, " & nivel & ")", nivel)}
             padre.Groupings.Add(New Grouping("=GrupoPadreId(tipo, Rubro, " & nivel & ")"))
             AgregarTotales(nivel, niveles, padre, arbol)

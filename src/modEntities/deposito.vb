@@ -11,6 +11,14 @@ Namespace Global.modEntities
         Public Property sector_id As Integer
         Public Property tipo As String = ""
         Public Property usuario_id As Integer
+        Public Property EstadoFila As String = ""
+
+        Private _lst_DepositoEntidad As List(Of deposito_entidad)
+        Public ReadOnly Property lst_DepositoEntidad As List(Of deposito_entidad)
+            Get
+                Return Hijos(_lst_DepositoEntidad, "deposito_entidad", "deposito_id", id)
+            End Get
+        End Property
 
         Private _Sector As sector
         Public Property Sector As sector
@@ -41,13 +49,6 @@ Namespace Global.modEntities
             Get
                 If _Usuario Is Nothing AndAlso usuario_id > 0 Then _Usuario = usuario.GetById(usuario_id)
                 Return _Usuario
-            End Get
-        End Property
-
-        Private _lst_DepositoEntidad As List(Of deposito_entidad)
-        Public ReadOnly Property lst_DepositoEntidad As List(Of deposito_entidad)
-            Get
-                Return Hijos(_lst_DepositoEntidad, "deposito_entidad", "deposito_id", id)
             End Get
         End Property
 

@@ -78,7 +78,7 @@ Namespace Global.modEntities
         Private _Producto_stk As producto_stk
         Public Property Producto_stk As producto_stk
             Get
-                Return Relacion(_Producto_stk, "producto_stk", producto_stk_id)
+                Return Referencia(_Producto_stk, "producto_stk", producto_stk_id)
             End Get
             Set(value As producto_stk)
                 _Producto_stk = value
@@ -172,6 +172,13 @@ Namespace Global.modEntities
             Set(value As moneda)
                 _Moneda = value
             End Set
+        End Property
+
+        ''' <summary>The unit price in pesos: in the line's currency converted by its rate.</summary>
+        Public ReadOnly Property PrecioPeso As Decimal
+            Get
+                Return If(Moneda Is Nothing, precio, Moneda.Cotizar(precio))
+            End Get
         End Property
 
         Private _Contrato As contrato

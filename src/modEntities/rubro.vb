@@ -69,26 +69,6 @@ Namespace Global.modEntities
             End Get
         End Property
 
-        ''' <summary>Its parents, from the nearest up to the root.</summary>
-        Public ReadOnly Property RubrosPadres As List(Of rubro)
-            Get
-                Dim Lista = lst_rubro_padre
-                Lista.Remove(Me)
-                Lista.Reverse()
-                Return Lista
-            End Get
-        End Property
-
-        ''' <summary>The children of Padre, each followed by its own descendants.</summary>
-        Public Function lstHijosRecursivo(Padre As rubro) As List(Of rubro)
-            Dim Lista As New List(Of rubro)
-            For Each Hijo In Padre.v_lst_Hijos
-                Lista.Add(Hijo)
-                Lista.AddRange(lstHijosRecursivo(Hijo))
-            Next
-            Return Lista
-        End Function
-
         ''' <summary>The root rubro of its tree (itself when it has no parent).</summary>
         Public Function GetRubroPadre() As rubro
             Return lst_rubro_padre.First
@@ -102,6 +82,31 @@ Namespace Global.modEntities
             Set(value As List(Of rubro))
                 _v_lst_Hijos = value
             End Set
+        End Property
+
+        ''' <summary>The rubros above this one, from the root down.</summary>
+        Public ReadOnly Property RubrosPadres As List(Of rubro)
+            Get
+                Return lst_rubro_padre.Where(Function(r) r IsNot Me).ToList
+            End Get
+        End Property
+
+        Public ReadOnly Property vRaiz As rubro
+            Get
+                Return GetRubroPadre()
+            End Get
+        End Property
+
+        ''' <summary>Every rubro below R, at any depth.</summary>
+        Public Function lstHijosRecursivo(ByVal R As rubro) As List(Of rubro)
+            Return R.v_lst_Hijos.SelectMany(Function(h) {h}.Concat(lstHijosRecursivo(h))).ToList
+        End Function
+
+        Private _lst_Propiedad As List(Of propiedad)
+        Public ReadOnly Property lst_Propiedad As List(Of propiedad)
+            Get
+                Return Hijos(_lst_Propiedad, "propiedad", "rubro_id", id)
+            End Get
         End Property
 
     End Class
