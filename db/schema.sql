@@ -90,6 +90,12 @@ CREATE TABLE cliente (
   cliente_titulo VARCHAR(100) NOT NULL DEFAULT '',
   fecha_ingreso_laboral DATE NULL
 );
+-- A client's profession and the day it is celebrated.
+CREATE TABLE profesion (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  profesion VARCHAR(100) NOT NULL DEFAULT '',
+  fecha_celebracion DATE NULL
+);
 CREATE TABLE dato_crediticio (
   id INT AUTO_INCREMENT PRIMARY KEY,
   entidad_id INT NOT NULL,
@@ -360,6 +366,7 @@ CREATE TABLE pto_vta (
   factura_electronica_tipo_id INT NOT NULL DEFAULT 0,
   producto_comision_id INT NOT NULL DEFAULT 0,
   conciliado TINYINT(1) NOT NULL DEFAULT 0,
+  baja TINYINT(1) NOT NULL DEFAULT 0,
   adicional TEXT NULL
 );
 

@@ -653,16 +653,17 @@ Namespace Global.modEntities
 
         ''' <summary>
         ''' The card coupons of the clients (TARJETA forms for CLIENTE) due within desde..hasta that no
-        ''' bank reconciliation has collected; liquidados also keeps the coupons already settled.
+        ''' bank reconciliation has collected; liquidados True keeps only the coupons already settled, False only the
+        ''' unsettled ones, Nothing both.
         ''' </summary>
-        Public Shared Function FillCuponesNoCobrados(ByVal desde As Date, ByVal hasta As Date, Optional ByVal liquidados As Boolean = False, Optional ByVal soloPesos As Boolean = False,
+        Public Shared Function FillCuponesNoCobrados(ByVal desde As Date, ByVal hasta As Date, Optional ByVal liquidados As Boolean? = Nothing, Optional ByVal soloPesos As Boolean = False,
                                                      Optional ByVal soloConEntidad As Boolean = False, Optional ByVal ordenarPorVencimiento As Boolean = False, Optional ByVal lstSucIds As List(Of Integer) = Nothing) As List(Of libro_diario)
             Dim F As New Filtro
             CuentasFormaPago(F, "TARJETA", "CLIENTE")
             Fechas(F, "l.vencimiento", desde, hasta)
             F.Donde("l.debe>0")
             F.Donde("l.id NOT IN (SELECT libro_diario_id FROM banco_conciliacion)")
-            If Not liquidados Then F.Donde("NOT EXISTS (SELECT 1 FROM pago pg JOIN pago_tarjeta pt ON pt.pago_id=pg.id JOIN tarjeta_liquidacion_linea tll ON tll.pago_tarjeta_id=pt.id WHERE pg.proceso_id=l.proceso_id)")
+            If liquidados.HasValue Then F.Donde(If(liquidados.Value, "", "NOT ") & "EXISTS (SELECT 1 FROM pago pg JOIN pago_tarjeta pt ON pt.pago_id=pg.id JOIN tarjeta_liquidacion_linea tll ON tll.pago_tarjeta_id=pt.id WHERE pg.proceso_id=l.proceso_id)")
             If soloPesos Then F.Donde("l.moneda_id=1")
             If soloConEntidad Then F.Donde("l.entidad_id>0")
             Comunes(F, 0, 0, Nothing, Nothing, lstSucIds)

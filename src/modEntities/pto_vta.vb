@@ -11,6 +11,7 @@ Namespace Global.modEntities
         Public Property factura_electronica_tipo_id As Integer
         Public Property conciliado As Boolean
         Public Property adicional As String = ""
+        Public Property baja As Boolean
 
         Private _Sucursal As sucursal
         Public Property Sucursal As sucursal
@@ -53,6 +54,12 @@ Namespace Global.modEntities
         Private Function ListaAdic(Nombre As String) As List(Of String)
             Return CStr(If(getAdicional(Nombre), "")).Split(","c).Select(Function(x) x.Trim).Where(Function(x) x <> "").ToList
         End Function
+
+        Public ReadOnly Property v_Baja As Boolean
+            Get
+                Return baja
+            End Get
+        End Property
 
         Public ReadOnly Property vDescripcionNro As String
             Get
