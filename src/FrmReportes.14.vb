@@ -66,8 +66,8 @@ Partial Public Class FrmReportes
                 End If
 
                 Dim clbCategoriaSeleccionada As CheckedListBox = ClsRep.getControl(spcIzq.Panel1, "clbClienteCat1", GetType(CheckedListBox))
-                Dim txtImporteInferior As TextBox = ClsRep.getControl(spcIzq.Panel1, "txtNUMERO1", GetType(TextBox))
-                Dim txtImporteSuperior As TextBox = ClsRep.getControl(spcIzq.Panel1, "txtNUMERO2", GetType(TextBox))
+                Dim txtImporteInferior As System.Windows.Forms.TextBox = ClsRep.getControl(spcIzq.Panel1, "txtNUMERO1", GetType(System.Windows.Forms.TextBox))
+                Dim txtImporteSuperior As System.Windows.Forms.TextBox = ClsRep.getControl(spcIzq.Panel1, "txtNUMERO2", GetType(System.Windows.Forms.TextBox))
 
                 Dim listadoCadenas As New List(Of datoCadena)
                 ' Uses the form's own GetControl over the same panel; "clbCheckedListBox" & 1

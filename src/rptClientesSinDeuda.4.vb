@@ -16,7 +16,7 @@ Partial Public Class rptClientesSinDeuda
 
         ' The four sets are built once, outside the lambda, so each row costs only hash lookups.
         ' An empty set means that filter is off. A non-empty convenio filter drops rows with no
-        ' convenio, and a non-empty point-of-sale filter drops rows whose idPuntoVta is 0 or less,
+        ' convenio, and a non-empty point-of-sale filter drops rows whose pto_vta_id is 0 or less,
         ' even when every listed value is selected. Ids are compared as strings, so parameter
         ' values must stringify the same way as the row fields.
         Return filas.Where(Function(r)
@@ -28,8 +28,8 @@ Partial Public Class rptClientesSinDeuda
                                Dim okLocalidad = (dLocalidades.Count = 0) OrElse
                                         dLocalidades.Contains(r.idLocalidad.ToString())
                                Dim okPtoVta = (dPtosVta.Count = 0) OrElse
-                                      (r.idPuntoVta > 0 AndAlso
-                                       dPtosVta.Contains(r.idPuntoVta.ToString()))
+                                      (r.pto_vta_id > 0 AndAlso
+                                       dPtosVta.Contains(r.pto_vta_id.ToString()))
                                Return okVendedor AndAlso okConvenio AndAlso okLocalidad AndAlso okPtoVta
                            End Function)
     End Function
