@@ -160,12 +160,6 @@ Namespace Global.modEntities
             End Get
         End Property
 
-        Public ReadOnly Property v_CodigoBarra As String
-            Get
-                Return cod_bar
-            End Get
-        End Property
-
         Public ReadOnly Property vCodDesc As String
             Get
                 Return cod_bar & " - " & descripcion
