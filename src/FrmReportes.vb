@@ -401,9 +401,13 @@ Partial Public Class FrmReportes
             AddHandler txtBuscar.TextChanged, Sub(r, e) Filtrar()
 
             ' The cue banner needs a window handle, so it is sent on HandleCreated. A wParam of 1
-            ' keeps the banner visible while the box has focus.
+            ' keeps the banner visible while the box has focus. Mono's user32 has no SendMessage:
+            ' there the box goes without its banner.
             AddHandler txtBuscar.HandleCreated, Sub(s, e)
-                                                    SendMessage(txtBuscar.Handle, EM_SETCUEBANNER, New IntPtr(1), "Buscar " & titulo.ToLower() & "...")
+                                                    Try
+                                                        SendMessage(txtBuscar.Handle, EM_SETCUEBANNER, New IntPtr(1), "Buscar " & titulo.ToLower() & "...")
+                                                    Catch ex As EntryPointNotFoundException
+                                                    End Try
                                                 End Sub
 
             AddHandler clb.ItemCheck, AddressOf clb_ItemCheck

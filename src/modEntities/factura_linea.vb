@@ -63,7 +63,16 @@ Namespace Global.modEntities
         Public Property npCantidad As Decimal
 
         Public Property lst_Factura_Linea_Precio As New List(Of factura_linea_precio)
-        Public Property lst_OrdenEntregaLinea As New List(Of orden_entrega_linea)
+        Private _lst_OrdenEntregaLinea As List(Of orden_entrega_linea)
+        ''' <summary>The delivery-order lines that deliver this line.</summary>
+        Public Property lst_OrdenEntregaLinea As List(Of orden_entrega_linea)
+            Get
+                Return Hijos(_lst_OrdenEntregaLinea, "orden_entrega_linea", "factura_linea_id", id)
+            End Get
+            Set(value As List(Of orden_entrega_linea))
+                _lst_OrdenEntregaLinea = value
+            End Set
+        End Property
 
         Private _Factura As factura
         Public Property Factura As factura
