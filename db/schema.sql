@@ -1539,6 +1539,8 @@ CREATE TABLE fiscal_lote_linea (
   fiscal_lote_id INT NOT NULL DEFAULT 0,
   factura_id INT NOT NULL DEFAULT 0
 );
+-- rep16: the marks of the time clock (ANVIZ), which the clock's own software writes: one row a mark of a user.
+CREATE TABLE asistencia (id INT AUTO_INCREMENT PRIMARY KEY, usuario_id INT NOT NULL DEFAULT 0, fechahora DATETIME NOT NULL, KEY (usuario_id, fechahora));
 INSERT INTO empresa (id, razonsocial, marca) VALUES (1, 'EMPRESA', 'EMPRESA');
 INSERT INTO sucursal (id, empresa_id, nombre, nro, sucursal_sub_id) VALUES (1, 1, 'CASA CENTRAL', 1, 1);
 INSERT INTO entidad (id, apellido, nombre) VALUES (1, 'ADMINISTRADOR', '');
