@@ -349,8 +349,11 @@ CREATE TABLE presupuesto_linea (
   iva DECIMAL(8,2) NOT NULL DEFAULT 0,
   cant_bultos DECIMAL(18,4) NOT NULL DEFAULT 0,
   magnitud VARCHAR(30) NOT NULL DEFAULT '',
+  adicional TEXT NULL,
   KEY (presupuesto_id)
 );
+CREATE TABLE equipo_estado_presupuesto (id INT AUTO_INCREMENT PRIMARY KEY, equipo_estado_id INT NOT NULL DEFAULT 0, presupuesto_id INT NOT NULL DEFAULT 0, KEY (presupuesto_id));
+CREATE TABLE vehiculo_estado_presupuesto (id INT AUTO_INCREMENT PRIMARY KEY, vehiculo_estado_id INT NOT NULL DEFAULT 0, presupuesto_id INT NOT NULL DEFAULT 0, KEY (presupuesto_id));
 
 CREATE TABLE pto_vta (
   id INT AUTO_INCREMENT PRIMARY KEY,
@@ -1144,7 +1147,7 @@ CREATE TABLE IF NOT EXISTS producto (
   marca VARCHAR(100) NOT NULL DEFAULT '', marca_id INT NOT NULL DEFAULT 0, rubro_id INT NOT NULL DEFAULT 0, proveedor_id INT NOT NULL DEFAULT 0,
   padre_producto_id INT NOT NULL DEFAULT 0, baja TINYINT(1) NOT NULL DEFAULT 0, es_producto_stk TINYINT(1) NOT NULL DEFAULT 0,
   control_lote TINYINT(1) NOT NULL DEFAULT 0, stock_minimo DECIMAL(14,2) NOT NULL DEFAULT 0, stock_maximo DECIMAL(14,2) NOT NULL DEFAULT 0,
-  producto_servicio_id INT NOT NULL DEFAULT 0
+  producto_servicio_id INT NOT NULL DEFAULT 0, magnitud VARCHAR(30) NOT NULL DEFAULT ''
 );
 CREATE TABLE IF NOT EXISTS producto_rubro (id INT AUTO_INCREMENT PRIMARY KEY, producto_id INT NOT NULL DEFAULT 0, rubro_id INT NOT NULL DEFAULT 0, KEY (producto_id));
 CREATE TABLE IF NOT EXISTS producto_stk (

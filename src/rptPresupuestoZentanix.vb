@@ -68,10 +68,9 @@ Partial Public Class rptPresupuestoZentanix
             ' The designer binds v_Codigo, cantidad, descripcion, precio and vTotalLinea by name,
             ' so each row must expose those names; the unit price shown is the discounted one.
             Dim DataSource = (From pl As presupuesto_linea In Presupuesto.lstPresupuestoLinea
-                              Select New lm(Of String, Decimal, String, Decimal, Decimal)(
-                              pl.v_Codigo, pl.cantidad, pl.descripcion, pl.vPrecioBonificado, pl.vTotalLinea))
+                              Select New With {pl.v_Codigo, pl.cantidad, pl.descripcion, .precio = pl.vPrecioBonificado, pl.vTotalLinea})
 
-            Dim lst As List(Of lm(Of String, Decimal, String, Decimal, Decimal))
+            Dim lst As IList
 
             ' Lines with zero or negative quantity are dropped, so the footer total, which sums
             ' vTotalLinea over the bound rows, covers only the printed lines.

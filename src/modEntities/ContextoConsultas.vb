@@ -34,6 +34,13 @@ Namespace Global.modEntities
             Return Consulta
         End Function
 
+        ''' <summary>The value under Nombre of the JSON object in an adicional text, Nothing when it is blank or lacks it.</summary>
+        <Extension>
+        Public Function getAdicional(ByVal Adicional As String, ByVal Nombre As String) As String
+            If String.IsNullOrWhiteSpace(Adicional) Then Return Nothing
+            Return Newtonsoft.Json.Linq.JObject.Parse(Adicional)(Nombre)?.ToString()
+        End Function
+
     End Module
 
 End Namespace

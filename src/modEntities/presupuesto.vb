@@ -77,6 +77,27 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        Private _Equipo As equipo
+        Public ReadOnly Property Equipo As equipo
+            Get
+                Return Referencia(_Equipo, "equipo", equipo_id)
+            End Get
+        End Property
+
+        ''' <summary>The equipment's state recorded with this quote; an empty one (presupuesto_id 0) when none.</summary>
+        Public ReadOnly Property EquipoEstadoPresupuesto As equipo_estado_presupuesto
+            Get
+                Return If(ConsultarUno(Of equipo_estado_presupuesto)(ClsVariablesSesion.Instancia.getConn, "SELECT * FROM equipo_estado_presupuesto WHERE presupuesto_id = @p0 ORDER BY id DESC LIMIT 1", id), New equipo_estado_presupuesto)
+            End Get
+        End Property
+
+        ''' <summary>The vehicle's check recorded with this quote; an empty one (presupuesto_id 0) when none.</summary>
+        Public ReadOnly Property VehiculoEstadoPresupuesto As vehiculo_estado_presupuesto
+            Get
+                Return If(ConsultarUno(Of vehiculo_estado_presupuesto)(ClsVariablesSesion.Instancia.getConn, "SELECT * FROM vehiculo_estado_presupuesto WHERE presupuesto_id = @p0 ORDER BY id DESC LIMIT 1", id), New vehiculo_estado_presupuesto)
+            End Get
+        End Property
+
         Private _ListaPrecio As lista_precio
         Public ReadOnly Property vListaPrecio As lista_precio
             Get
@@ -120,9 +141,28 @@ Namespace Global.modEntities
             End Get
         End Property
 
-        ''' <summary>The lines with a quantity, in their order.</summary>
-        Public Function GetSourceLineas(ByVal Moneda As Object) As List(Of presupuesto_linea)
-            Return lstPresupuestoLinea.FindAll(Function(x) x.cantidad <> 0)
+        Public ReadOnly Property vPrecioTotalCotizado(ByVal Moneda As moneda) As Decimal
+            Get
+                Return GetSourceLineas(Moneda).Sum(Function(x) x.vTotalLinea)
+            End Get
+        End Property
+
+        Public ReadOnly Property vTotalNetoCotizado(ByVal Moneda As moneda) As Decimal
+            Get
+                Return GetSourceLineas(Moneda).Sum(Function(x) x.vTotalLineaSinIva)
+            End Get
+        End Property
+
+        Public ReadOnly Property vTotalIvaCotizado(ByVal Moneda As moneda) As Decimal
+            Get
+                Return vPrecioTotalCotizado(Moneda) - vTotalNetoCotizado(Moneda)
+            End Get
+        End Property
+
+        ''' <summary>The lines with a quantity, in their order; priced in the currency when one is given.</summary>
+        Public Function GetSourceLineas(Optional ByVal Moneda As moneda = Nothing) As List(Of presupuesto_linea)
+            Dim Lineas = lstPresupuestoLinea.FindAll(Function(x) x.cantidad <> 0)
+            Return If(Moneda Is Nothing, Lineas, Lineas.ConvertAll(Function(x) x.Cotizada(Moneda)))
         End Function
 
         ''' <summary>The footer legend of the quotes printed by the named report: the parameter LEYENDA_PIE_PRESUPUESTO_{report}.</summary>

@@ -18,6 +18,7 @@ Namespace Global.modEntities
         Public Property iva As Decimal
         Public Property cant_bultos As Decimal
         Public Property magnitud As String = ""
+        Public Property EstadoFila As String = ""
 
         Private _Producto As producto
         Public Property Producto As producto
@@ -65,11 +66,39 @@ Namespace Global.modEntities
             End Get
         End Property
 
-        Public ReadOnly Property vTipoIvaLinea As String
+        Public ReadOnly Property vTipoIvaLinea As Decimal
             Get
-                Return iva.ToString("0.##") & "%"
+                Return iva
             End Get
         End Property
+
+        ''' <summary>The IVA rate that a promotion adds to the line (adicional iva_promocion; 0 when unset).</summary>
+        Public ReadOnly Property vIvaLineaPromocion As Decimal
+            Get
+                Return CDec(If(getAdicional("iva_promocion"), 0))
+            End Get
+        End Property
+
+        ''' <summary>The discount of one unit, without IVA.</summary>
+        Public ReadOnly Property vDescuentoSinIva As Decimal
+            Get
+                Return vPrecioSinIva - vPrecioBonificadoSinIva
+            End Get
+        End Property
+
+        ''' <summary>The place of the line on the printed quote (adicional orden; 0 when unset).</summary>
+        Public ReadOnly Property vOrdenAdic As Integer
+            Get
+                Return CInt(If(getAdicional("orden"), 0))
+            End Get
+        End Property
+
+        ''' <summary>A copy of the line with its price in the currency.</summary>
+        Public Function Cotizada(ByVal Moneda As moneda) As presupuesto_linea
+            Dim Copia = DirectCast(MemberwiseClone(), presupuesto_linea)
+            Copia.precio = Moneda.CotizarDePeso(precio)
+            Return Copia
+        End Function
 
         Public ReadOnly Property v_Codigo As String
             Get

@@ -22,6 +22,7 @@ Namespace Global.modEntities
         Public Property stock_maximo As Decimal
         Public Property listaPrecioId As Integer
         Public Property producto_servicio_id As Integer
+        Public Property magnitud As String = ""
 
         Private _MarKa As marca
         Public Property MarKa As marca
@@ -207,6 +208,13 @@ Namespace Global.modEntities
         Public ReadOnly Property DescMarc As String
             Get
                 Return (descripcion & " " & v_Marca).Trim
+            End Get
+        End Property
+
+        ''' <summary>The short name of the product's unit of measure (m2, kg, ...), empty when it is sold by the unit.</summary>
+        Public ReadOnly Property vMagnitudAbreviada As String
+            Get
+                Return magnitud
             End Get
         End Property
 

@@ -35,6 +35,13 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        ''' <summary>"Property: value", with the observations in brackets when there are any.</summary>
+        Public ReadOnly Property vPropriedadNombreObservacion As String
+            Get
+                Return vPropriedadNombre & If(String.IsNullOrWhiteSpace(observaciones), "", " (" & observaciones & ")")
+            End Get
+        End Property
+
         ''' <summary>For each unit and property of the lists, its latest value.</summary>
         Public Shared Function FillListByProdStk_Ultima(ByVal Conn As MySqlConnection, ByVal ProductoStkIds As List(Of Integer), ByVal PropiedadIds As List(Of Integer)) As List(Of propiedad_producto_stk)
             Return Consultar(Of propiedad_producto_stk)(Conn, "SELECT pps.* FROM propiedad_producto_stk pps WHERE pps.producto_stk_id IN (@p0) AND pps.propiedad_id IN (@p1) " &
