@@ -355,8 +355,11 @@ CREATE TABLE presupuesto_linea (
   iva DECIMAL(8,2) NOT NULL DEFAULT 0,
   cant_bultos DECIMAL(18,4) NOT NULL DEFAULT 0,
   magnitud VARCHAR(30) NOT NULL DEFAULT '',
+  adicional TEXT NULL,
   KEY (presupuesto_id)
 );
+CREATE TABLE equipo_estado_presupuesto (id INT AUTO_INCREMENT PRIMARY KEY, equipo_estado_id INT NOT NULL DEFAULT 0, presupuesto_id INT NOT NULL DEFAULT 0, KEY (presupuesto_id));
+CREATE TABLE vehiculo_estado_presupuesto (id INT AUTO_INCREMENT PRIMARY KEY, vehiculo_estado_id INT NOT NULL DEFAULT 0, presupuesto_id INT NOT NULL DEFAULT 0, KEY (presupuesto_id));
 
 CREATE TABLE pto_vta (
   id INT AUTO_INCREMENT PRIMARY KEY,
@@ -1154,6 +1157,7 @@ CREATE TABLE IF NOT EXISTS producto (
   producto_servicio_id INT NOT NULL DEFAULT 0, modelo_id INT NOT NULL DEFAULT 0, precio DECIMAL(14,4) NOT NULL DEFAULT 0, cant_bulto_cerrado DECIMAL(14,3) NOT NULL DEFAULT 0,
   descripcion_proveedor VARCHAR(200) NOT NULL DEFAULT '', cod_barra VARCHAR(60) NOT NULL DEFAULT '', productos_tipos VARCHAR(60) NOT NULL DEFAULT '', moneda_pcompra INT NOT NULL DEFAULT 0,
   impuesto DECIMAL(14,4) NOT NULL DEFAULT 0, forzado TINYINT(1) NOT NULL DEFAULT 0, requerido TINYINT(1) NOT NULL DEFAULT 0, Prioridad INT NOT NULL DEFAULT 0
+  producto_servicio_id INT NOT NULL DEFAULT 0, magnitud VARCHAR(30) NOT NULL DEFAULT ''
 );
 CREATE TABLE IF NOT EXISTS producto_rubro (id INT AUTO_INCREMENT PRIMARY KEY, producto_id INT NOT NULL DEFAULT 0, rubro_id INT NOT NULL DEFAULT 0, KEY (producto_id));
 CREATE TABLE IF NOT EXISTS producto_stk (
