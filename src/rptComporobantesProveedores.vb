@@ -11,7 +11,7 @@ Public Class rptComporobantesProveedores
 
     Public Sub CargarDatos(ByVal desde As Date, ByVal hasta As Date, ByVal tipos As List(Of String), ByVal conciliado As Boolean?)
         Cargar(Periodo(desde, hasta),
-               "SELECT f.fecha AS Fecha, f.tipo_factura AS Tipo, CONCAT(f.tipo, ' ', f.nro_factura) AS Comprobante, CONCAT(e.apellido, ' ', e.nombre) AS Proveedor," &
+               "SELECT f.fecha AS Fecha, f.tipo_factura AS Tipo, CONCAT(f.tipo, ' ', f.nro_factura) AS Comprobante, TRIM(CONCAT(e.apellido, ' ', e.nombre)) AS Proveedor," &
                " COALESCE(SUM(ROUND(fl.cantidad * fl.precio - fl.bonificacion, 2)), 0) AS Total" &
                " FROM factura f JOIN entidad e ON e.id = f.entidad_id LEFT JOIN factura_linea fl ON fl.factura_id = f.id" &
                " WHERE DATE(f.fecha) BETWEEN @p0 AND @p1 AND f.tipo_factura IN (@p2) AND f.anulado = 0 AND (@p3 IS NULL OR f.conciliado = @p3)" &

@@ -11,7 +11,7 @@ Public Class rptDeudores
 
     Public Sub CargarDatos(ByVal desde As Date, ByVal hasta As Date, ByVal sucursal_id As Integer)
         Cargar(Periodo(desde, hasta),
-               "SELECT CONCAT(e.apellido, ' ', e.nombre) AS Cliente, SUM(l.debe) AS Debe, SUM(l.haber) AS Haber, SUM(l.debe - l.haber) AS Deuda" &
+               "SELECT TRIM(CONCAT(e.apellido, ' ', e.nombre)) AS Cliente, SUM(l.debe) AS Debe, SUM(l.haber) AS Haber, SUM(l.debe - l.haber) AS Deuda" &
                " FROM libro_diario l JOIN entidad e ON e.id = l.entidad_id" &
                " WHERE l.cuenta_id IN (SELECT cuenta_id FROM forma_pago WHERE tipo = 'CTA CTE' AND aplicable LIKE 'CLIENTE%')" &
                " AND DATE(l.vencimiento) BETWEEN @p0 AND @p1 AND (@p2 = 0 OR l.sucursal_id = @p2)" &

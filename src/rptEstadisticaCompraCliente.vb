@@ -13,7 +13,7 @@ Public Class rptEstadisticaCompraCliente
 
     Public Sub CargarDatos(ByVal desde As Date, ByVal hasta As Date)
         Cargar(Periodo(desde, hasta),
-               "SELECT CONCAT(e.apellido, ' ', e.nombre) AS Cliente," &
+               "SELECT TRIM(CONCAT(e.apellido, ' ', e.nombre)) AS Cliente," &
                " (SELECT GROUP_CONCAT(cc.categoria ORDER BY cc.categoria SEPARATOR ', ') FROM cliente_cliente_cat ccc JOIN cliente_categoria cc ON cc.id = ccc.cliente_categoria_id WHERE ccc.entidad_id = e.id) AS Categoria," &
                " COUNT(DISTINCT f.id) AS Compras, SUM(ROUND(fl.cantidad * fl.precio - fl.bonificacion, 2)) AS Importe," &
                " SUM(ROUND(fl.cantidad * fl.precio - fl.bonificacion, 2)) / COUNT(DISTINCT f.id) AS Promedio, MAX(f.fecha) AS UltimaCompra," &

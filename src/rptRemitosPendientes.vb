@@ -11,7 +11,7 @@ Public Class rptRemitosPendientes
 
     Public Sub CargarDatos(ByVal Proveedor As entidad)
         Cargar("al " & ClsMain.FechaHoy.ToShortDateString,
-               "SELECT r.fechahora AS Fecha, r.num_remito AS Numero, CONCAT(e.apellido, ' ', e.nombre) AS Proveedor, COALESCE(SUM(rl.cantidad), 0) AS Cantidad" &
+               "SELECT r.fechahora AS Fecha, r.num_remito AS Numero, TRIM(CONCAT(e.apellido, ' ', e.nombre)) AS Proveedor, COALESCE(SUM(rl.cantidad), 0) AS Cantidad" &
                " FROM remito r JOIN entidad e ON e.id = r.entidad_origen_id LEFT JOIN remito_linea rl ON rl.remito_id = r.id" &
                " WHERE r.factura_id = 0 AND r.anulado = 0 AND (@p0 = 0 OR r.entidad_origen_id = @p0)" &
                " GROUP BY r.id, r.fechahora, r.num_remito, e.apellido, e.nombre ORDER BY r.fechahora, r.id",

@@ -10,7 +10,7 @@ Public Class rptRetencionesPercepciones
 
     Public Sub CargarDatos(ByVal desde As Date, ByVal hasta As Date, ByVal provincias As String, ByVal Proveedor As entidad)
         Cargar(Periodo(desde, hasta),
-               "SELECT op.fechahora AS Fecha, op.nro_orden AS Orden, CONCAT(e.apellido, ' ', e.nombre) AS Proveedor, pr.nombre AS Provincia," &
+               "SELECT op.fechahora AS Fecha, op.nro_orden AS Orden, TRIM(CONCAT(e.apellido, ' ', e.nombre)) AS Proveedor, pr.nombre AS Provincia," &
                " r.nombre AS Retencion, opr.nro_retencion AS Numero, opr.importe_retenido AS Importe" &
                " FROM orden_pago_retencion opr JOIN orden_pago op ON op.id = opr.orden_pago_id JOIN retencion r ON r.id = opr.retencion_id" &
                " JOIN entidad e ON e.id = op.entidad_id JOIN localidad lo ON lo.id = e.localidad_id JOIN provincia pr ON pr.id = lo.provincia_id" &

@@ -64,8 +64,17 @@ Namespace Global.modEntities
             Return Consultar(Of propiedad_producto_stk)(ClsVariablesSesion.Instancia.getConn, "SELECT * FROM propiedad_producto_stk WHERE producto_stk_id = @p0 AND fecha_hora BETWEEN @p1 AND @p2 ORDER BY fecha_hora, id", id, Desde, Hasta)
         End Function
 
-        ''' <summary>The kit this unit was taken out of (see producto_stk_conversion), Nothing when none.</summary>
+        Private _vNpComboPadre As producto_stk
+        ''' <summary>The kit this unit was taken out of (see producto_stk_conversion), an empty unit (id 0) when none.</summary>
         Public Property vNpComboPadre As producto_stk
+            Get
+                If _vNpComboPadre Is Nothing Then _vNpComboPadre = New producto_stk
+                Return _vNpComboPadre
+            End Get
+            Set(value As producto_stk)
+                _vNpComboPadre = value
+            End Set
+        End Property
 
         Protected Overrides ReadOnly Property ProductoId As Integer
             Get
@@ -79,9 +88,12 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        Private _v_EsCombo As Boolean?
+        ''' <summary>Whether the unit is a kit: the alta of conversion rows whose bajas are its parts.</summary>
         Public ReadOnly Property v_EsCombo As Boolean
             Get
-                Return vNpComboPadre IsNot Nothing
+                If _v_EsCombo Is Nothing Then _v_EsCombo = id > 0 AndAlso CInt(Escalar(ClsVariablesSesion.Instancia.getConn, "SELECT COUNT(*) FROM producto_stk_conversion WHERE producto_stk_alta_id = @p0", id)) > 0
+                Return _v_EsCombo.Value
             End Get
         End Property
 

@@ -8,11 +8,11 @@ Namespace Global.modEntities
         Public Property categoria As String = ""
         Public Property padre_id As Integer
 
-        ''' <summary>The ancestors, from the parent up to the root.</summary>
+        ''' <summary>The category and its ancestors, up to the root (the supplier filter of rptCuentasAPagar takes a category by itself or by any of them).</summary>
         Public ReadOnly Property vLstPadres As List(Of proveedor_categoria)
             Get
                 If _vLstPadres Is Nothing Then
-                    _vLstPadres = New List(Of proveedor_categoria)
+                    _vLstPadres = New List(Of proveedor_categoria) From {Me}
                     Dim Padre = PorId(Of proveedor_categoria)(ClsVariablesSesion.Instancia.getConn, "proveedor_categoria", padre_id)
                     While Padre IsNot Nothing AndAlso Not _vLstPadres.Exists(Function(x) x.id = Padre.id)
                         _vLstPadres.Add(Padre)

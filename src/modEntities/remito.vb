@@ -299,7 +299,7 @@ Namespace Global.modEntities
 
         Private Sub SetAdicional(ByVal Nombre As String, ByVal Valor As Object)
             Dim J = If(String.IsNullOrWhiteSpace(adicional), New Newtonsoft.Json.Linq.JObject, Newtonsoft.Json.Linq.JObject.Parse(adicional))
-            J(Nombre) = Newtonsoft.Json.Linq.JToken.FromObject(Valor)
+            J(Nombre) = If(Valor Is Nothing, Newtonsoft.Json.Linq.JValue.CreateNull, Newtonsoft.Json.Linq.JToken.FromObject(Valor))
             adicional = J.ToString(Newtonsoft.Json.Formatting.None)
             Valores("adicional") = adicional
         End Sub

@@ -20,7 +20,7 @@ Namespace Global.modEntities
 
         Public Property Usuario As usuario
             Get
-                If _Usuario Is Nothing Then _Usuario = If(PorId(Of usuario)(ClsVariablesSesion.Instancia.getConn, "usuario", usuario_id), New usuario)
+                If _Usuario Is Nothing Then _Usuario = If(usuario.GetById(usuario_id), New usuario)
                 Return _Usuario
             End Get
             Set(value As usuario)
