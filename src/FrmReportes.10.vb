@@ -643,11 +643,4 @@ Partial Public Class FrmReportes
 
 #End Region
 
-    Private Sub cbxSucursal_SelectedValueChanged_ActualizarCajas(sender As Object, e As EventArgs)
-        If Me.cbxSucursal IsNot Nothing Then
-            ' Rebuilds the cash-box combo for the branch now selected in cbxSucursal.
-            AgrComboboxCajas(cbxSucursal.SelectedValue, True)
-        End If
-    End Sub
-
 End Class
