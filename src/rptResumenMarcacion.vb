@@ -11,9 +11,9 @@ Public Class rptResumenMarcacion
 
     Public Sub CargarDatos(ByVal desde As Date, ByVal hasta As Date)
         Cargar(Periodo(desde, hasta),
-               "SELECT DATE(ps.fechahora) AS Fecha, r.descripcion AS Rubro, COUNT(*) AS Unidades, SUM(ps.cantidad) AS Cantidad" &
+               "SELECT DATE(ps.fecha_alta) AS Fecha, r.descripcion AS Rubro, COUNT(*) AS Unidades, SUM(ps.cantidad) AS Cantidad" &
                " FROM producto_stk ps JOIN producto p ON p.id = ps.producto_id LEFT JOIN rubro r ON r.id = p.rubro_id" &
-               " WHERE ps.fechahora >= @p0 AND ps.fechahora < @p1 GROUP BY DATE(ps.fechahora), r.descripcion ORDER BY Fecha, Rubro",
+               " WHERE ps.fecha_alta >= @p0 AND ps.fecha_alta < @p1 GROUP BY DATE(ps.fecha_alta), r.descripcion ORDER BY Fecha, Rubro",
                desde.Date, hasta.Date.AddDays(1))
     End Sub
 

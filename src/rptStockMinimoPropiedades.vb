@@ -320,7 +320,7 @@ Partial Public Class rptStockMinimoPropiedades
                      Group Join ppAux In lstPropMostrar
                      On p.id Equals ppAux.producto_id Into grpPP = Group
                      From pp In grpPP.DefaultIfEmpty(New propiedad_producto)
-                     Select p, pp, cantidad = 0, stockminimo = p.vStockminimo(sucursal_id)).
+                     Select p, pp, cantidad = 0D, stockminimo = p.vStockminimo(sucursal_id)).
             Select(Function(a) New With {
                    .orden = a.p.Rubro.vOrden,
                    .producto_id = a.p.id,
@@ -334,7 +334,7 @@ Partial Public Class rptStockMinimoPropiedades
                    .cantidad = a.cantidad,
                    .stockminimo = a.stockminimo,
                    .faltante = a.stockminimo,
-                   .sobrante = 0,
+                   .sobrante = 0D,
                    .proveedor_id = 0,
                    .lstPV = clsPP.getLstPV(If(mostrarProp, a.p.lst_PropiedadProducto, New List(Of modEntities.propiedad_producto))),
                    .propiedad_id = a.pp.propiedad_id,

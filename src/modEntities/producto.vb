@@ -185,7 +185,7 @@ Namespace Global.modEntities
 
         Public ReadOnly Property vNombreProveedorCatalogo As String
             Get
-                Return CObj(Proveedor).ApeyNom
+                Return Proveedor.v_ProveedorAyN
             End Get
         End Property
 
@@ -308,14 +308,15 @@ Namespace Global.modEntities
         End Function
 
         ''' <summary>
-        ''' Products of the given rubros (none: all) among the given ids (none: all), active unless baja, by code,
+        ''' Products of the given rubros (none: all) but the given ids (those already loaded with stock), active unless baja, by code,
         ''' description, brand name, brand ids and supplier, only stock products when soloStk, with a photo when
         ''' conFoto, sold at one of the branches (none: all), with a price calculation of the supplier
         ''' proveedor_calculo_id when &gt; 0, ordered by the column orden (default descripcion).
         ''' </summary>
         Public Shared Function FillListByFilter(ByRef _Conexion As MySqlConnection, ByVal lstRubroIds As List(Of Integer), ByVal lstProductoIds As List(Of Integer), ByVal cod_bar As String, ByVal descripcion As String, ByVal marca As String,
                                                 ByVal lstMarcaIds As List(Of Integer), ByVal proveedor_id As Integer, ByVal baja As Integer, ByVal soloStk As Boolean, ByVal orden As String, ByVal conFoto As Boolean, ByVal lstSucursalIds As List(Of Integer), ByVal proveedor_calculo_id As Integer) As List(Of producto)
-            Dim F = FiltroProductos(lstRubroIds, lstProductoIds, cod_bar, descripcion, marca, lstMarcaIds, proveedor_id, baja, soloStk, conFoto, lstSucursalIds)
+            Dim F = FiltroProductos(lstRubroIds, Nothing, cod_bar, descripcion, marca, lstMarcaIds, proveedor_id, baja, soloStk, conFoto, lstSucursalIds)
+            If lstProductoIds IsNot Nothing AndAlso lstProductoIds.Any Then F.Donde("p.id NOT IN (" & F.P(lstProductoIds) & ")")
             If proveedor_calculo_id > 0 Then F.Donde("EXISTS (SELECT 1 FROM producto_calculo pc WHERE pc.producto_id = p.id AND pc.proveedor_id = " & F.P(proveedor_calculo_id) & ")")
             Return F.Consultar(Of producto)("SELECT p.* FROM producto p", "ORDER BY " & If(orden = "", "p.descripcion", orden), _Conexion)
         End Function

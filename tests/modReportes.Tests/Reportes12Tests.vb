@@ -13,7 +13,7 @@ Public Class Reportes12Tests
     Private Shared Sub Datos()
         ClsVariablesSesion.Instancia.Iniciar(1, 1)
         Sql("INSERT INTO sector (id, nombre, tipo, sucursal_id) VALUES (9700, 'SALON', 'VENTA', 1)")
-        Sql("INSERT INTO deposito (id, nombre, sector_id) VALUES (9700, 'D1', 9700), (9701, 'D2', 9700)")
+        Sql("INSERT INTO deposito (id, nombre, sector_id, tipo) VALUES (9700, 'D1', 9700, 'VENTA'), (9701, 'D2', 9700, 'VENTA')")
         Sql("INSERT INTO grupo_dep (id, descripcion, sucursal_id) VALUES (9700, 'G1', 1)")
         Sql("INSERT INTO grupo_dep_deposito (grupo_dep_id, deposito_id, orden, activo) VALUES (9700, 9700, 1, 1), (9700, 9701, 2, 0)")
         Sql("INSERT INTO rubro (id, descripcion, rubro_padre_id) VALUES (9700, 'ALMACEN', 0), (9701, 'BEBIDAS', 9700)")
@@ -173,6 +173,34 @@ Public Class Reportes12Tests
         Aceptar(Frm)
         Dim Fila = Datos(Frm, "tblDatos").Cast(Of DataRow).Single
         Assert.Equal({"4", "10", "6", "6"}, {"Stock", "StockMinimo", "Comprado", "Faltante"}.Select(Function(c) CDec(Fila(c)).ToString("0")))
+        Frm.Close()
+    End Sub
+
+    ''' <summary>Stock analysis of the categories ticked: a product counted once, its stock against its minimum.</summary>
+    <Fact>
+    Public Sub AnalisisDeStock_ProductoUnaVezConSuFaltante()
+        Datos()
+        Sql("INSERT INTO producto_cantidad (producto_id, deposito_id, cantidad) VALUES (9700, 9700, 4)")
+        Dim Frm = Abrir("AnalisisDeStock")
+        TildarRubro(Frm, "ALMACEN")
+        Aceptar(Frm)
+        Dim Fila = Datos(Frm, "Crosstab1").Single
+        Assert.Equal({"GASEOSA", "4", "10", "6"}, {Fila.descripcion, CDec(Fila.TotCantidad).ToString("0"), CDec(Fila.stockminimo).ToString("0"), CDec(Fila.cantidadFaltante).ToString("0")})
+        Frm.Close()
+    End Sub
+
+    ''' <summary>Stock minimum of the session's branch: a stock unit and a product without units (its whole minimum missing) in one list.</summary>
+    <Fact>
+    Public Sub StockMinimo_UnidadesYProductosSinStock()
+        Datos()
+        Sql("INSERT INTO producto (id, cod_bar, descripcion, rubro_id, stock_minimo, es_producto_stk) VALUES (9701, 'A1', 'AGUA', 9701, 5, 1)")
+        Sql("INSERT INTO producto_stk (id, producto_id, cantidad) VALUES (9700, 9701, 2)")
+        Sql("INSERT INTO movimiento_estado (id, nombre, efecto) VALUES (9700, 'COMPRA', 'INGRESO')")
+        Sql("INSERT INTO movimiento (fechahora, producto_stk_id, deposito_id, movimiento_estado_id) VALUES ('2024-03-01', 9700, 9700, 9700)")
+        Dim Frm = Abrir("StockMinimo")
+        TildarRubro(Frm, "BEBIDAS")
+        Aceptar(Frm)
+        Assert.Equal({"AGUA 2 3", "GASEOSA 0 10"}, Datos(Frm, "ctbStock").Select(Function(f) f.descripcion & " " & CDec(f.cantidad).ToString("0") & " " & CDec(f.faltante).ToString("0")).OrderBy(Function(x) x))
         Frm.Close()
     End Sub
 
