@@ -90,6 +90,12 @@ CREATE TABLE cliente (
   cliente_titulo VARCHAR(100) NOT NULL DEFAULT '',
   fecha_ingreso_laboral DATE NULL
 );
+-- A client's profession and the day it is celebrated.
+CREATE TABLE profesion (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  profesion VARCHAR(100) NOT NULL DEFAULT '',
+  fecha_celebracion DATE NULL
+);
 CREATE TABLE dato_crediticio (
   id INT AUTO_INCREMENT PRIMARY KEY,
   entidad_id INT NOT NULL,
@@ -360,6 +366,7 @@ CREATE TABLE pto_vta (
   factura_electronica_tipo_id INT NOT NULL DEFAULT 0,
   producto_comision_id INT NOT NULL DEFAULT 0,
   conciliado TINYINT(1) NOT NULL DEFAULT 0,
+  baja TINYINT(1) NOT NULL DEFAULT 0,
   adicional TEXT NULL
 );
 
@@ -601,7 +608,7 @@ CREATE TABLE cuenta (
   madre_id INT NOT NULL DEFAULT 0,
   descripcion VARCHAR(200) NOT NULL DEFAULT '',
   moneda_id INT NOT NULL DEFAULT 1,
-  tipo INT NOT NULL DEFAULT 0,
+  tipo_cuenta INT NOT NULL DEFAULT 0,
   imputable TINYINT(1) NOT NULL DEFAULT 1,
   ingreso INT NOT NULL DEFAULT 0,
   acobrar INT NOT NULL DEFAULT 0,
@@ -1172,9 +1179,9 @@ CREATE TABLE IF NOT EXISTS rubro (
 );
 CREATE TABLE IF NOT EXISTS deposito (
   id INT AUTO_INCREMENT PRIMARY KEY, nombre VARCHAR(100) NOT NULL DEFAULT '', descripcion VARCHAR(200) NOT NULL DEFAULT '', nro_deposito INT NOT NULL DEFAULT 0,
-  sector_id INT NOT NULL DEFAULT 0, tipo VARCHAR(30) NOT NULL DEFAULT ''
+  sector_id INT NOT NULL DEFAULT 0, tipo VARCHAR(30) NOT NULL DEFAULT '', usuario_id INT NOT NULL DEFAULT 0
 );
-CREATE TABLE IF NOT EXISTS deposito_entidad (id INT AUTO_INCREMENT PRIMARY KEY, deposito_id INT NOT NULL DEFAULT 0, entidad_id INT NOT NULL DEFAULT 0, es_logico TINYINT(1) NOT NULL DEFAULT 0, KEY (entidad_id));
+CREATE TABLE IF NOT EXISTS deposito_entidad (id INT AUTO_INCREMENT PRIMARY KEY, deposito_id INT NOT NULL DEFAULT 0, entidad_id INT NOT NULL DEFAULT 0, es_logico TINYINT(1) NOT NULL DEFAULT 0, es_propietario TINYINT(1) NOT NULL DEFAULT 0, KEY (entidad_id));
 CREATE TABLE IF NOT EXISTS movimiento_estado (id INT AUTO_INCREMENT PRIMARY KEY, nombre VARCHAR(60) NOT NULL DEFAULT '', efecto VARCHAR(20) NOT NULL DEFAULT 'NEUTRO');
 CREATE TABLE IF NOT EXISTS movimiento (
   id INT AUTO_INCREMENT PRIMARY KEY, fechahora DATETIME NOT NULL, estado VARCHAR(30) NOT NULL DEFAULT '', producto_stk_id INT NOT NULL DEFAULT 0,
