@@ -31,9 +31,9 @@ Public Class rptRankingCliente
         ''' </summary>
         Public Shared Function FillListByDesdeHasta(ByVal desde As Date, ByVal hasta As Date, ByVal Conn As MySqlConnection) As List(Of FacturaAuxiliar)
             Return Mapeo.Consultar(Of FacturaAuxiliar)(Conn,
-                "SELECT CONCAT(e.apellido, ', ', e.nombre) AS cliente," &
+                "SELECT CONCAT_WS(', ', NULLIF(e.apellido, ''), NULLIF(e.nombre, '')) AS cliente," &
                 " IFNULL((SELECT z.nombre FROM cliente_sucursal cs JOIN zona z ON z.id = cs.zona_id WHERE cs.cliente_id = f.entidad_id ORDER BY cs.id LIMIT 1), '') AS zona," &
-                " IFNULL((SELECT CONCAT(u.apellido, ', ', u.nombre) FROM factura fu JOIN entidad u ON u.id = fu.usuario_id WHERE fu.entidad_id = f.entidad_id AND fu.tipo_factura IN ('VENTA', 'NOTA DE DEBITO', 'NOTA DE CREDITO') AND fu.anulado = 0" &
+                " IFNULL((SELECT CONCAT_WS(', ', NULLIF(u.apellido, ''), NULLIF(u.nombre, '')) FROM factura fu JOIN entidad u ON u.id = fu.usuario_id WHERE fu.entidad_id = f.entidad_id AND fu.tipo_factura IN ('VENTA', 'NOTA DE DEBITO', 'NOTA DE CREDITO') AND fu.anulado = 0" &
                 " AND DATE(fu.fecha) BETWEEN @p0 AND @p1 ORDER BY fu.fecha DESC, fu.id DESC LIMIT 1), '') AS usuario," &
                 " MAX(f.fecha) AS ultimaCompra, SUM(f.tipo_factura <> 'NOTA DE CREDITO') AS cantidadFactura," &
                 " SUM(IF(f.tipo_factura <> 'NOTA DE CREDITO', t.total, 0)) AS totalFc, SUM(f.tipo_factura = 'NOTA DE CREDITO') AS cantidadNC," &
