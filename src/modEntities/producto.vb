@@ -22,6 +22,18 @@ Namespace Global.modEntities
         Public Property stock_maximo As Decimal
         Public Property listaPrecioId As Integer
         Public Property producto_servicio_id As Integer
+        Public Property modelo_id As Integer
+        Public Property precio As Decimal
+        Public Property cant_bulto_cerrado As Decimal
+        Public Property descripcion_proveedor As String = ""
+        Public Property cod_barra As String = ""
+        Public Property productos_tipos As String = ""
+        Public Property moneda_pcompra As Integer
+        Public Property impuesto As Decimal
+        Public Property forzado As Boolean
+        Public Property requerido As Boolean
+        Public Property Prioridad As Integer
+        Public Property magnitud As String = ""
 
         Private _MarKa As marca
         Public Property MarKa As marca
@@ -76,10 +88,10 @@ Namespace Global.modEntities
         End Property
 
         Private _Receta As receta
-        ''' <summary>The product's recipe, Nothing when it has none.</summary>
+        ''' <summary>The product's recipe; an empty one (no rows) when it has none, as its readers list its rows directly.</summary>
         Public Property Receta As receta
             Get
-                If _Receta Is Nothing AndAlso id > 0 Then _Receta = ConsultarUno(Of receta)(ClsVariablesSesion.Instancia.getConn, "SELECT * FROM receta WHERE producto_id = @p0", id)
+                If _Receta Is Nothing Then _Receta = If(If(id > 0, ConsultarUno(Of receta)(ClsVariablesSesion.Instancia.getConn, "SELECT * FROM receta WHERE producto_id = @p0", id), Nothing), New receta)
                 Return _Receta
             End Get
             Set(value As receta)
@@ -174,7 +186,14 @@ Namespace Global.modEntities
 
         Public ReadOnly Property vNombreProveedorCatalogo As String
             Get
-                Return CObj(Proveedor).ApeyNom
+                Return Proveedor.v_ProveedorAyN
+            End Get
+        End Property
+
+        ''' <summary>The suppliers' codes of the product's calculations, of Proveedor's alone when given, joined by ", ".</summary>
+        Public ReadOnly Property vCodigoLegajoProveedores(Optional ByVal Proveedor As proveedor = Nothing) As String
+            Get
+                Return String.Join(", ", lstProductoCalculo.Where(Function(c) Not String.IsNullOrWhiteSpace(c.cod_bar_proveedor) AndAlso (Proveedor Is Nothing OrElse c.proveedor_id = Proveedor.id)).Select(Function(c) c.cod_bar_proveedor).Distinct())
             End Get
         End Property
 
@@ -207,6 +226,13 @@ Namespace Global.modEntities
         Public ReadOnly Property DescMarc As String
             Get
                 Return (descripcion & " " & v_Marca).Trim
+            End Get
+        End Property
+
+        ''' <summary>The short name of the product's unit of measure (m2, kg, ...), empty when it is sold by the unit.</summary>
+        Public ReadOnly Property vMagnitudAbreviada As String
+            Get
+                Return magnitud
             End Get
         End Property
 
@@ -290,14 +316,15 @@ Namespace Global.modEntities
         End Function
 
         ''' <summary>
-        ''' Products of the given rubros (none: all) among the given ids (none: all), active unless baja, by code,
+        ''' Products of the given rubros (none: all) but the given ids (those already loaded with stock), active unless baja, by code,
         ''' description, brand name, brand ids and supplier, only stock products when soloStk, with a photo when
         ''' conFoto, sold at one of the branches (none: all), with a price calculation of the supplier
         ''' proveedor_calculo_id when &gt; 0, ordered by the column orden (default descripcion).
         ''' </summary>
         Public Shared Function FillListByFilter(ByRef _Conexion As MySqlConnection, ByVal lstRubroIds As List(Of Integer), ByVal lstProductoIds As List(Of Integer), ByVal cod_bar As String, ByVal descripcion As String, ByVal marca As String,
                                                 ByVal lstMarcaIds As List(Of Integer), ByVal proveedor_id As Integer, ByVal baja As Integer, ByVal soloStk As Boolean, ByVal orden As String, ByVal conFoto As Boolean, ByVal lstSucursalIds As List(Of Integer), ByVal proveedor_calculo_id As Integer) As List(Of producto)
-            Dim F = FiltroProductos(lstRubroIds, lstProductoIds, cod_bar, descripcion, marca, lstMarcaIds, proveedor_id, baja, soloStk, conFoto, lstSucursalIds)
+            Dim F = FiltroProductos(lstRubroIds, Nothing, cod_bar, descripcion, marca, lstMarcaIds, proveedor_id, baja, soloStk, conFoto, lstSucursalIds)
+            If lstProductoIds IsNot Nothing AndAlso lstProductoIds.Any Then F.Donde("p.id NOT IN (" & F.P(lstProductoIds) & ")")
             If proveedor_calculo_id > 0 Then F.Donde("EXISTS (SELECT 1 FROM producto_calculo pc WHERE pc.producto_id = p.id AND pc.proveedor_id = " & F.P(proveedor_calculo_id) & ")")
             Return F.Consultar(Of producto)("SELECT p.* FROM producto p", "ORDER BY " & If(orden = "", "p.descripcion", orden), _Conexion)
         End Function
