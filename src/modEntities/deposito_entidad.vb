@@ -10,6 +10,16 @@ Namespace Global.modEntities
         Public Property es_logico As Boolean
         Public Property es_propietario As Boolean
 
+        Private _Entidad As entidad
+        Public Property Entidad As entidad
+            Get
+                Return Referencia(_Entidad, "entidad", entidad_id)
+            End Get
+            Set(value As entidad)
+                _Entidad = value
+            End Set
+        End Property
+
         Private _Deposito As deposito
         Public Property Deposito As deposito
             Get
