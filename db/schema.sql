@@ -281,6 +281,7 @@ CREATE TABLE factura_linea (
   vencimiento DATE NULL,
   cambio TINYINT(1) NOT NULL DEFAULT 0,
   cant_bultos DECIMAL(18,4) NOT NULL DEFAULT 0,
+  producto_unidad_mult DECIMAL(18,4) NOT NULL DEFAULT 1,
   adicional TEXT NULL,
   KEY (factura_id)
 );

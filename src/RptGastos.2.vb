@@ -11,8 +11,6 @@ Imports modFunciones
 Partial Public Class RptGastos
     Inherits Telerik.Reporting.Report
 
-    Private Const NombreBase As String = NameOf(RptGastos)
-
     Public Sub New()
         ' This call is required by the designer.
         InitializeComponent()

@@ -415,6 +415,10 @@ Namespace Telerik.Reporting
             Me.Expression = expression
             Me.Direction = direction
         End Sub
+
+        Public Sub New(expression As String)
+            Me.Expression = expression
+        End Sub
     End Class
 
     Public Class SortingCollection
@@ -793,6 +797,94 @@ Namespace Telerik.Reporting.Barcodes
     End Class
 
     Public Class Code128Encoder
+        Inherits Encoder
+    End Class
+
+    Public Class Code11Encoder
+        Inherits Encoder
+    End Class
+
+    Public Class Code25Encoder
+        Inherits Encoder
+    End Class
+
+    Public Class Code25InterleavedEncoder
+        Inherits Encoder
+    End Class
+
+    Public Class Code39Encoder
+        Inherits Encoder
+    End Class
+
+    Public Class Code39ExtendedEncoder
+        Inherits Encoder
+    End Class
+
+    Public Class Code93Encoder
+        Inherits Encoder
+    End Class
+
+    Public Class Code93ExtendedEncoder
+        Inherits Encoder
+    End Class
+
+    Public Class Code128AEncoder
+        Inherits Encoder
+    End Class
+
+    Public Class Code128BEncoder
+        Inherits Encoder
+    End Class
+
+    Public Class Code128CEncoder
+        Inherits Encoder
+    End Class
+
+    Public Class CodeMSIEncoder
+        Inherits Encoder
+    End Class
+
+    Public Class EAN8Encoder
+        Inherits Encoder
+    End Class
+
+    Public Class EAN13Encoder
+        Inherits Encoder
+    End Class
+
+    Public Class EAN128Encoder
+        Inherits Encoder
+    End Class
+
+    Public Class EAN128BEncoder
+        Inherits Encoder
+    End Class
+
+    Public Class EAN128CEncoder
+        Inherits Encoder
+    End Class
+
+    Public Class PostnetEncoder
+        Inherits Encoder
+    End Class
+
+    Public Class UPCAEncoder
+        Inherits Encoder
+    End Class
+
+    Public Class UPCEEncoder
+        Inherits Encoder
+    End Class
+
+    Public Class UPCSupplement2Encoder
+        Inherits Encoder
+    End Class
+
+    Public Class UPCSupplement5Encoder
+        Inherits Encoder
+    End Class
+
+    Public Class PDF417Encoder
         Inherits Encoder
     End Class
 

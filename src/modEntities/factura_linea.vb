@@ -298,6 +298,7 @@ Namespace Global.modEntities
         End Property
 
         Public Property cant_bultos As Decimal
+        Public Property producto_unidad_mult As Decimal = 1
         ''' <summary>The line's additional data, a JSON object (tipo_iva, orden, ...).</summary>
         Public Property adicional As String = ""
 

@@ -24,6 +24,8 @@ Namespace Global.modEntities
         Public Property vencimiento As Date
         Public Property tipo As String = ""
         Public Property comprobante As String = ""
+        Public Property sucursal_id As Integer
+        Public Property sucursal_nombre As String = ""
 
         Private _Gasto_tipo As gasto_tipo
         Public ReadOnly Property Gasto_tipo As gasto_tipo
@@ -59,7 +61,7 @@ Namespace Global.modEntities
             End Get
         End Property
 
-        Private Const SELECT_GL As String = "SELECT gl.*, g.proceso_id, g.proveedor_id, g.fecha, g.vencimiento, g.tipo, g.comprobante FROM gasto_linea gl JOIN gasto g ON g.id=gl.gasto_id"
+        Private Const SELECT_GL As String = "SELECT gl.*, g.proceso_id, g.proveedor_id, g.fecha, g.vencimiento, g.tipo, g.comprobante, g.sucursal_id, IFNULL(s.nombre, '') AS sucursal_nombre FROM gasto_linea gl JOIN gasto g ON g.id=gl.gasto_id LEFT JOIN sucursal s ON s.id=g.sucursal_id"
 
         Public Shared Function FillListByGastoIds(ByVal Ids As List(Of Integer), ByVal Conn As MySqlConnection) As List(Of gasto_linea)
             Return Consultar(Of gasto_linea)(Conn, SELECT_GL & " WHERE gl.gasto_id IN (@p0) ORDER BY gl.id", Ids)

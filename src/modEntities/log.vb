@@ -30,6 +30,12 @@ Namespace Global.modEntities
         End Property
         Private _Log_categoria As log_categoria
 
+        Public ReadOnly Property vCategoria As String
+            Get
+                Return Log_categoria.descripcion
+            End Get
+        End Property
+
         Public ReadOnly Property vPuntos As Decimal
             Get
                 Return Log_categoria.puntos

@@ -53,6 +53,13 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        ''' <summary>The pesos that a point is worth (parameter COTIZACION PUNTOS LOG).</summary>
+        Public Shared ReadOnly Property vCotizacionPuntos As Decimal
+            Get
+                Return CDec(parametro.GetValor("COTIZACION PUNTOS LOG", "1", "Valor en pesos de un punto del log de operaciones"))
+            End Get
+        End Property
+
         ''' <summary>The id of the category named Descripcion, 0 when there is none.</summary>
         Public Shared Function getLogCategoriaId(Descripcion As String) As Integer
             Return CInt(If(Escalar(ClsVariablesSesion.Instancia.getConn, "SELECT id FROM log_categoria WHERE descripcion = @p0 ORDER BY id LIMIT 1", Descripcion), 0))

@@ -62,6 +62,11 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        ''' <summary>How a spare part came to the step: taken from another stock unit (STOCK), else the step's workshop (3RO, PROPIO).</summary>
+        Public Function v_TipoAsociadoGTS(ByVal producto_stk_origen_id As Integer) As String
+            Return If(producto_stk_origen_id > 0, "STOCK", v_tipoTaller)
+        End Function
+
         Public Shared Function FillListByIds(ByVal Ids As List(Of Integer), ByRef _Conexion As MySqlConnection) As List(Of orden_linea)
             Return Consultar(Of orden_linea)(_Conexion, "SELECT * FROM orden_linea WHERE id IN (@p0) ORDER BY id", Ids)
         End Function
