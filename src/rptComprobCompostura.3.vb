@@ -71,13 +71,13 @@ Partial Public Class rptComprobCompostura
             ' Stock rows are kept only when their value is not blank, and they carry their own
             ' stock property id.
             lstGeneral.AddRange(( _
-                (From pp In opStk.Producto_stk.Producto.lst_PropiedadProducto Join pr In lstPropiedades On pp.propiedad_id Equals pr.id Where bCopiarProp Select New With {.tipo = getTipoProp(pr.pertenece), .producto_stk_prop_id = pp.producto_stk_propiedad_id, .producto_stk_id = opStk.producto_stk_id, .producto_prop_id = pp.producto_propiedad_id, .propiedad = pr.titulo, .descripcion = pr.descripcion, .valor = pp.valor, .responsable = pp.responsable, .producto = opStk.producto_stk.producto_id, .stk_prop_id = "", .orden = pr.orden}) _
-                ).Union((From pps In lstPropStk Join pr In lstPropiedades On pps.propiedad_id Equals pr.id Where pps.valor.Trim.Length > 0 Select New With {.tipo = getTipoProp(pr.pertenece), .producto_stk_prop_id = 0, .producto_stk_id = opStk.producto_stk_id, .producto_prop_id = 0, .propiedad = pr.titulo, .descripcion = pr.descripcion, .valor = pps.valor, .responsable = pps.responsable, .producto = opStk.producto_stk.producto_id, .stk_prop_id = pps.producto_stk_propiedad_id, .orden = pr.orden}) _
+                (From pp In opStk.Producto_stk.Producto.lst_PropiedadProducto Join pr In lstPropiedades On pp.propiedad_id Equals pr.id Where bCopiarProp Select New With {.tipo = getTipoProp(pr.pertenece), .producto_stk_prop_id = pp.producto_stk_propiedad_id, .producto_stk_id = opStk.producto_stk_id, .producto_prop_id = pp.producto_propiedad_id, .propiedad = pr.titulo, .descripcion = pr.descripcion, .valor = pp.valor, .responsable = pp.responsable, .producto = opStk.producto_stk.producto_id, .stk_prop_id = "", .orden = pr.orden, .visibilidad = pr.visibilidad}) _
+                ).Union((From pps In lstPropStk Join pr In lstPropiedades On pps.propiedad_id Equals pr.id Where pps.valor.Trim.Length > 0 Select New With {.tipo = getTipoProp(pr.pertenece), .producto_stk_prop_id = 0, .producto_stk_id = opStk.producto_stk_id, .producto_prop_id = 0, .propiedad = pr.titulo, .descripcion = pr.descripcion, .valor = pps.valor, .responsable = pps.responsable, .producto = opStk.producto_stk.producto_id, .stk_prop_id = pps.producto_stk_propiedad_id, .orden = pr.orden, .visibilidad = pr.visibilidad}) _
                 ).ToList
             )
 
             If lstGeneral.Count = 0 Then
-                lstGeneral.AddRange((From x In lstPropEstadoCliente Select New With {.tipo = "ESTADO", .producto_stk_prop_id = 0, .producto_stk_id = opStk.producto_stk_id, .producto_prop_id = x.producto_propiedad_id, .propiedad = x.Propiedad.titulo, .descripcion = x.Propiedad.descripcion, .valor = "", .responsable = x.responsable, .producto = opStk.producto_stk.producto_id, .stk_prop_id = "", .orden = 1}).ToList)
+                lstGeneral.AddRange((From x In lstPropEstadoCliente Select New With {.tipo = "ESTADO", .producto_stk_prop_id = 0, .producto_stk_id = opStk.producto_stk_id, .producto_prop_id = x.producto_propiedad_id, .propiedad = x.Propiedad.titulo, .descripcion = x.Propiedad.descripcion, .valor = "", .responsable = x.responsable, .producto = opStk.producto_stk.producto_id, .stk_prop_id = "", .orden = 1, .visibilidad = x.Propiedad.visibilidad}).ToList)
             End If
         Next
 

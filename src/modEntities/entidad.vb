@@ -183,16 +183,17 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        ''' <summary>The first mail of the mail table; an empty one when there is none.</summary>
         Public ReadOnly Property vFirstMail As mail
             Get
-                Return lstMail.FirstOrDefault
+                Return If(lstMail.FirstOrDefault, New mail)
             End Get
         End Property
 
         ''' <summary>The first mail address: of the mail table, else the column mail.</summary>
         Public ReadOnly Property v_FirstMail As String
             Get
-                Return If(vFirstMail Is Nothing, If(mail, ""), vFirstMail.v_email)
+                Return If(lstMail.Count = 0, If(mail, ""), vFirstMail.v_email)
             End Get
         End Property
 

@@ -30,7 +30,8 @@ Namespace Global.modEntities
         Private _Cliente As cliente
         Public Property Cliente As cliente
             Get
-                Return Referencia(_Cliente, "cliente", cliente_id)
+                If _Cliente Is Nothing Then _Cliente = If(If(cliente_id > 0, ConsultarUno(Of cliente)(ClsVariablesSesion.Instancia.getConn, "SELECT e.*, c.* FROM cliente c JOIN entidad e ON e.id = c.entidad_id WHERE c.entidad_id = @p0", cliente_id), Nothing), New cliente)
+                Return _Cliente
             End Get
             Set(value As cliente)
                 _Cliente = value
@@ -60,7 +61,8 @@ Namespace Global.modEntities
         Private _Usuario As usuario
         Public Property Usuario As usuario
             Get
-                Return Referencia(_Usuario, "usuario", usuario_id)
+                If _Usuario Is Nothing Then _Usuario = If(If(usuario_id > 0, usuario.GetById(usuario_id), Nothing), New usuario)
+                Return _Usuario
             End Get
             Set(value As usuario)
                 _Usuario = value

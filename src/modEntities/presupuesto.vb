@@ -73,7 +73,7 @@ Namespace Global.modEntities
         Private _Vehiculo As vehiculo
         Public ReadOnly Property Vehiculo As vehiculo
             Get
-                Return Relacion(_Vehiculo, "vehiculo", vehiculo_id)
+                Return Referencia(_Vehiculo, "vehiculo", vehiculo_id)
             End Get
         End Property
 
@@ -101,7 +101,7 @@ Namespace Global.modEntities
         Private _ListaPrecio As lista_precio
         Public ReadOnly Property vListaPrecio As lista_precio
             Get
-                Return Relacion(_ListaPrecio, "lista_precio", lista_precio_id)
+                Return Referencia(_ListaPrecio, "lista_precio", lista_precio_id)
             End Get
         End Property
 

@@ -23,7 +23,7 @@ Namespace Global.modEntities
         Private _Producto As producto
         Public Property Producto As producto
             Get
-                Return Relacion(_Producto, "producto", producto_id)
+                Return Referencia(_Producto, "producto", producto_id)
             End Get
             Set(value As producto)
                 _Producto = value
@@ -76,6 +76,13 @@ Namespace Global.modEntities
         Public ReadOnly Property vIvaLineaPromocion As Decimal
             Get
                 Return CDec(If(getAdicional("iva_promocion"), 0))
+            End Get
+        End Property
+
+        ''' <summary>The discount of one unit.</summary>
+        Public ReadOnly Property vDescuentoUnitario As Decimal
+            Get
+                Return precio - vPrecioBonificado
             End Get
         End Property
 
