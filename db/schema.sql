@@ -90,6 +90,12 @@ CREATE TABLE cliente (
   cliente_titulo VARCHAR(100) NOT NULL DEFAULT '',
   fecha_ingreso_laboral DATE NULL
 );
+-- A client's profession and the day it is celebrated.
+CREATE TABLE profesion (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  profesion VARCHAR(100) NOT NULL DEFAULT '',
+  fecha_celebracion DATE NULL
+);
 CREATE TABLE dato_crediticio (
   id INT AUTO_INCREMENT PRIMARY KEY,
   entidad_id INT NOT NULL,
@@ -363,6 +369,7 @@ CREATE TABLE pto_vta (
   factura_electronica_tipo_id INT NOT NULL DEFAULT 0,
   producto_comision_id INT NOT NULL DEFAULT 0,
   conciliado TINYINT(1) NOT NULL DEFAULT 0,
+  baja TINYINT(1) NOT NULL DEFAULT 0,
   adicional TEXT NULL
 );
 
@@ -604,7 +611,7 @@ CREATE TABLE cuenta (
   madre_id INT NOT NULL DEFAULT 0,
   descripcion VARCHAR(200) NOT NULL DEFAULT '',
   moneda_id INT NOT NULL DEFAULT 1,
-  tipo INT NOT NULL DEFAULT 0,
+  tipo_cuenta INT NOT NULL DEFAULT 0,
   imputable TINYINT(1) NOT NULL DEFAULT 1,
   ingreso INT NOT NULL DEFAULT 0,
   acobrar INT NOT NULL DEFAULT 0,
@@ -1147,7 +1154,10 @@ CREATE TABLE IF NOT EXISTS producto (
   marca VARCHAR(100) NOT NULL DEFAULT '', marca_id INT NOT NULL DEFAULT 0, rubro_id INT NOT NULL DEFAULT 0, proveedor_id INT NOT NULL DEFAULT 0,
   padre_producto_id INT NOT NULL DEFAULT 0, baja TINYINT(1) NOT NULL DEFAULT 0, es_producto_stk TINYINT(1) NOT NULL DEFAULT 0,
   control_lote TINYINT(1) NOT NULL DEFAULT 0, stock_minimo DECIMAL(14,2) NOT NULL DEFAULT 0, stock_maximo DECIMAL(14,2) NOT NULL DEFAULT 0,
-  producto_servicio_id INT NOT NULL DEFAULT 0, magnitud VARCHAR(30) NOT NULL DEFAULT ''
+  producto_servicio_id INT NOT NULL DEFAULT 0, modelo_id INT NOT NULL DEFAULT 0, precio DECIMAL(14,4) NOT NULL DEFAULT 0, cant_bulto_cerrado DECIMAL(14,3) NOT NULL DEFAULT 0,
+  descripcion_proveedor VARCHAR(200) NOT NULL DEFAULT '', cod_barra VARCHAR(60) NOT NULL DEFAULT '', productos_tipos VARCHAR(60) NOT NULL DEFAULT '', moneda_pcompra INT NOT NULL DEFAULT 0,
+  impuesto DECIMAL(14,4) NOT NULL DEFAULT 0, forzado TINYINT(1) NOT NULL DEFAULT 0, requerido TINYINT(1) NOT NULL DEFAULT 0, Prioridad INT NOT NULL DEFAULT 0,
+  magnitud VARCHAR(30) NOT NULL DEFAULT ''
 );
 CREATE TABLE IF NOT EXISTS producto_rubro (id INT AUTO_INCREMENT PRIMARY KEY, producto_id INT NOT NULL DEFAULT 0, rubro_id INT NOT NULL DEFAULT 0, KEY (producto_id));
 CREATE TABLE IF NOT EXISTS producto_stk (
@@ -1173,9 +1183,9 @@ CREATE TABLE IF NOT EXISTS rubro (
 );
 CREATE TABLE IF NOT EXISTS deposito (
   id INT AUTO_INCREMENT PRIMARY KEY, nombre VARCHAR(100) NOT NULL DEFAULT '', descripcion VARCHAR(200) NOT NULL DEFAULT '', nro_deposito INT NOT NULL DEFAULT 0,
-  sector_id INT NOT NULL DEFAULT 0, tipo VARCHAR(30) NOT NULL DEFAULT ''
+  sector_id INT NOT NULL DEFAULT 0, tipo VARCHAR(30) NOT NULL DEFAULT '', usuario_id INT NOT NULL DEFAULT 0
 );
-CREATE TABLE IF NOT EXISTS deposito_entidad (id INT AUTO_INCREMENT PRIMARY KEY, deposito_id INT NOT NULL DEFAULT 0, entidad_id INT NOT NULL DEFAULT 0, es_logico TINYINT(1) NOT NULL DEFAULT 0, KEY (entidad_id));
+CREATE TABLE IF NOT EXISTS deposito_entidad (id INT AUTO_INCREMENT PRIMARY KEY, deposito_id INT NOT NULL DEFAULT 0, entidad_id INT NOT NULL DEFAULT 0, es_logico TINYINT(1) NOT NULL DEFAULT 0, es_propietario TINYINT(1) NOT NULL DEFAULT 0, KEY (entidad_id));
 CREATE TABLE IF NOT EXISTS movimiento_estado (id INT AUTO_INCREMENT PRIMARY KEY, nombre VARCHAR(60) NOT NULL DEFAULT '', efecto VARCHAR(20) NOT NULL DEFAULT 'NEUTRO');
 CREATE TABLE IF NOT EXISTS movimiento (
   id INT AUTO_INCREMENT PRIMARY KEY, fechahora DATETIME NOT NULL, estado VARCHAR(30) NOT NULL DEFAULT '', producto_stk_id INT NOT NULL DEFAULT 0,
@@ -1542,6 +1552,8 @@ CREATE TABLE fiscal_lote_linea (
   fiscal_lote_id INT NOT NULL DEFAULT 0,
   factura_id INT NOT NULL DEFAULT 0
 );
+-- rep16: the marks of the time clock (ANVIZ), which the clock's own software writes: one row a mark of a user.
+CREATE TABLE asistencia (id INT AUTO_INCREMENT PRIMARY KEY, usuario_id INT NOT NULL DEFAULT 0, fechahora DATETIME NOT NULL, KEY (usuario_id, fechahora));
 INSERT INTO empresa (id, razonsocial, marca) VALUES (1, 'EMPRESA', 'EMPRESA');
 INSERT INTO sucursal (id, empresa_id, nombre, nro, sucursal_sub_id) VALUES (1, 1, 'CASA CENTRAL', 1, 1);
 INSERT INTO entidad (id, apellido, nombre) VALUES (1, 'ADMINISTRADOR', '');
