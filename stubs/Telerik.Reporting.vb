@@ -415,6 +415,10 @@ Namespace Telerik.Reporting
             Me.Expression = expression
             Me.Direction = direction
         End Sub
+
+        Public Sub New(expression As String)
+            Me.Expression = expression
+        End Sub
     End Class
 
     Public Class SortingCollection
@@ -591,6 +595,7 @@ Namespace Telerik.Reporting
         Implements IReportDocument
 
         Public Property DataSource As Object
+        Public Property Action As Action
         Public Property Width As Unit
         Public Property UnitOfMeasure As UnitType = UnitType.Cm
         Public Property PageNumberingStyle As PageNumberingStyle

@@ -63,7 +63,16 @@ Namespace Global.modEntities
         Public Property npCantidad As Decimal
 
         Public Property lst_Factura_Linea_Precio As New List(Of factura_linea_precio)
-        Public Property lst_OrdenEntregaLinea As New List(Of orden_entrega_linea)
+        Private _lst_OrdenEntregaLinea As List(Of orden_entrega_linea)
+        ''' <summary>The delivery-order lines that deliver this line.</summary>
+        Public Property lst_OrdenEntregaLinea As List(Of orden_entrega_linea)
+            Get
+                Return Hijos(_lst_OrdenEntregaLinea, "orden_entrega_linea", "factura_linea_id", id)
+            End Get
+            Set(value As List(Of orden_entrega_linea))
+                _lst_OrdenEntregaLinea = value
+            End Set
+        End Property
 
         Private _Factura As factura
         Public Property Factura As factura
@@ -118,7 +127,7 @@ Namespace Global.modEntities
         Private _TrabajoPrecio As trabajo_precio
         Public Property TrabajoPrecio As trabajo_precio
             Get
-                Return Relacion(_TrabajoPrecio, "trabajo_precio", trabajo_precio_id)
+                Return Referencia(_TrabajoPrecio, "trabajo_precio", trabajo_precio_id)
             End Get
             Set(value As trabajo_precio)
                 _TrabajoPrecio = value
@@ -298,6 +307,7 @@ Namespace Global.modEntities
         End Property
 
         Public Property cant_bultos As Decimal
+        Public Property producto_unidad_mult As Decimal = 1
         ''' <summary>The line's additional data, a JSON object (tipo_iva, orden, ...).</summary>
         Public Property adicional As String = ""
 
