@@ -137,6 +137,38 @@ Public Class Documentos23Tests
         Assert.Contains("0001-00000045", Listado)
     End Sub
 
+    ' A delivery order of invoice FC A 0001-00000077 for 4 MESA: the quote-like order with its lines and total, and the
+    ' warehouse's order with the deposit, the client and the kind of the invoice.
+    <Fact>
+    Public Sub OrdenesEntrega()
+        Sesion()
+        Dim Provincia = Sql("INSERT INTO provincia (nombre) VALUES ('SALTA')")
+        Sql("UPDATE localidad SET provincia_id = @p0", Provincia)
+        Dim Cli = Sql("INSERT INTO entidad (apellido, nombre, domicilio, cuil) VALUES ('SOSA', 'ANA', 'ROCA 5', '27-22222222-3')")
+        Dim Prod = Producto("MESA", "M-1")
+        Dim Sector = Sql("INSERT INTO sector (nombre, sucursal_id) VALUES ('VENTAS', 1)")
+        Dim Deposito = Sql("INSERT INTO deposito (nombre, sector_id) VALUES ('CENTRAL', @p0)", Sector)
+        Dim Fc = Sql("INSERT INTO factura (entidad_id, sucursal_id, usuario_id, tipo_factura, tipo, fecha, nro_factura) VALUES (@p0, 1, 1, 'VENTA', 'A', '2024-05-02', '0001-00000077')", Cli)
+        Dim Linea = Sql("INSERT INTO factura_linea (factura_id, producto_id, descripcion, cantidad, precio) VALUES (@p0, @p1, 'MESA', 4, 150)", Fc, Prod)
+        Dim Oe = Sql("INSERT INTO orden_entrega (nro_orden, fechahora, fecha_entrega, entidad_id, sucursal_id, usuario_id, horario, nro_factura) VALUES ('OE-12', '2024-05-02 10:00', '2024-05-06', @p0, 1, 1, '9 A 13', '0001-00000077')", Cli)
+        Sql("INSERT INTO orden_entrega_linea (orden_entrega_id, factura_linea_id, producto_id, deposito_id, cantidad) VALUES (@p0, @p1, @p2, @p3, 4)", Oe, Linea, Prod, Deposito)
+        Dim Orden = Cargar(Of orden_entrega)("orden_entrega", Oe)
+        Dim Rpt As New rptOE(ClsVariablesSesion.Instancia)
+        Rpt.CargarDatos(Orden)
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("txtNroPresupuesto: OE-12", Listado)
+        Assert.Contains("txtCliente: SOSA, ANA", Listado)
+        Assert.Contains(" | 4.000 | MESA | ", Listado)
+        Assert.Contains("txtTotal: " & String.Format("{0:C2}", 600D), Listado)
+        Dim Deposito_ As New rptOrdenEntrega(ClsVariablesSesion.Instancia)
+        Deposito_.CargarDatos(Orden)
+        Listado = ReportProcessor.Listar(Deposito_)
+        Assert.Contains("txtDatos: EMPRESA", Listado)
+        Assert.Contains(" | OE-12 | ", Listado)
+        Assert.Contains(" | SOSA, ANA | ", Listado)
+        Assert.Contains(" | CASA CENTRAL | 4.000 | M-1 | MESA | CENTRAL | FC A | ", Listado)
+    End Sub
+
     ' The bag ticket of a note's line: the client, the bag's type and number, and its code in the barcode.
     <Fact>
     Public Sub TicketBolsa()
