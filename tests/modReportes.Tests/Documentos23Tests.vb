@@ -169,6 +169,33 @@ Public Class Documentos23Tests
         Assert.Contains(" | CASA CENTRAL | 4.000 | M-1 | MESA | CENTRAL | FC A | ", Listado)
     End Sub
 
+    ' A note of an invoice to a client: the picking's note with the client's invoice count and the bags of its lines,
+    ' and the note with prices, one row a line at the invoice line's price.
+    <Fact>
+    Public Sub RemitosDeFactura()
+        Sesion()
+        Dim Cli = Sql("INSERT INTO entidad (apellido, nombre, domicilio, iva) VALUES ('SOSA', 'ANA', 'ROCA 5', 'Consumidor Final')")
+        Dim Proceso = Sql("INSERT INTO proceso (usuario_id, sucursal_id, fechahora) VALUES (1, 1, '2024-05-02 10:00')")
+        Dim Fc = Sql("INSERT INTO factura (entidad_id, sucursal_id, usuario_id, proceso_id, tipo_factura, tipo, fecha, nro_factura, id_web) VALUES (@p0, 1, 1, @p1, 'VENTA', 'B', '2024-05-02', '0001-00000078', 'W-5')", Cli, Proceso)
+        Dim Nota = Remito("sucursal_origen_id = 1, entidad_destino_id = @p0, factura_id = @p1", Cli, Fc)
+        Dim Linea = Sql("INSERT INTO factura_linea (factura_id, producto_id, descripcion, cantidad, precio) VALUES (@p0, @p1, 'MESA', 5, 150)", Fc, Nota.lst_RemitoLinea.First.producto_id)
+        Sql("UPDATE remito_linea SET factura_linea_id = @p0", Linea)
+        Nota = Cargar(Of remito)("remito", Nota.id)
+        Dim Rpt As New rptFacturaRemito(ClsVariablesSesion.Instancia)
+        Rpt.CargarDatos(Cargar(Of factura)("factura", Fc), Nota, True)
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("txtNombComprobante: Remito", Listado)
+        Assert.Contains("txtApeyNomCliente: SOSA, ANA", Listado)
+        Assert.Contains("txtCodCliente: W-5/1", Listado)
+        Assert.Contains(" | CAJA - B-77 | 1 | ", Listado)
+        Dim Precios As New rptFacturaRemitoPrecios(ClsVariablesSesion.Instancia)
+        Precios.CargarDatos(Nota)
+        Listado = ReportProcessor.Listar(Precios)
+        Assert.Contains("txtNroPresupuesto: 0001-00000045", Listado)
+        Assert.Contains("txtCliente: SOSA, ANA", Listado)
+        Assert.Contains(Linea & " | MESA | 2 | M-1 | 150", Listado)
+    End Sub
+
     ' The bag ticket of a note's line: the client, the bag's type and number, and its code in the barcode.
     <Fact>
     Public Sub TicketBolsa()
