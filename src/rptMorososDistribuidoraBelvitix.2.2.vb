@@ -12,10 +12,6 @@ Partial Public Class rptMorososDistribuidoraBelvitix
     ''' this session afterwards, and passing Nothing clears it. InitializeComponent runs before the
     ''' assignment, so it still sees the previous Instancia.
     ''' </summary>
-    Public Sub New(ByVal varSesion As ClsVariablesSesion)
-        InitializeComponent()
-        ClsVariablesSesion.Instancia = varSesion
-    End Sub
 
     ''' <summary>
     ''' The field initializers run before the body of Sub New. That means every list exists, empty

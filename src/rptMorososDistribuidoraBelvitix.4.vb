@@ -255,35 +255,6 @@ Partial Public Class rptMorososDistribuidoraBelvitix
         sw.Restart()
     End Sub
 
-    Private Sub IniciarBarraDeProgresoProcesando(maximoValor As Integer)
-        ' The other progress methods use Frm, Pro and lbl, so this one has to run first.
-        Frm = FuncUtiles.FormularioProgreso(Pro, lbl)
-        Pro.Value = 0
-        Pro.Maximum = 4
-        lbl.Text = "Procesando (Paso " & 1 & " de " & 4 & " )... " & Math.Round(Pro.Value * 100 / Pro.Maximum).ToString() & "%"
-        Frm.Show()
-        Frm.Refresh()
-    End Sub
-
-    Private Sub IniciarBarraDeProgresoCargando(maximoValor As Integer)
-        Pro.Value = 0
-        Pro.Maximum = maximoValor
-        lbl.Text = "Cargando... " & Math.Round(Pro.Value * 100 / Pro.Maximum).ToString() & "%"
-        Frm.Refresh()
-    End Sub
-
-    Private Sub IncrementarBarraDeProgresoProcesando(paso As Integer)
-        ' ProgressBar throws if Value goes above Maximum, so steps past 4 are held at 4.
-        If paso >= 4 Then
-            Pro.Value = 4
-        Else
-            Pro.Value = paso
-        End If
-        Pro.Refresh()
-        lbl.Text = "Procesando(Paso " & paso & " de " & 4 & " ).. "
-        Frm.Refresh()
-    End Sub
-
     Private Sub IncrementarBarraDeProgresoCargando(cantidad As Integer)
         ' The same limit applies here. With Maximum 100 and Value 95, adding 10 stops at 100.
         Pro.Value = Math.Min(Pro.Value + cantidad, Pro.Maximum)

@@ -252,6 +252,38 @@ WHERE 1=1 " & filtros.CondicionFila(cmd, sqlConvenio, "t2.procesoId_DeLaFactura"
 
         End Function
 
+
+        Private _ProcesoDeLaFactura As proceso
+        Property ProcesoDeLaFactura As proceso
+            Get
+                If _ProcesoDeLaFactura Is Nothing Then
+                    _ProcesoDeLaFactura = New proceso
+                    ' Loaded on first access and then cached. An id of 0 yields an empty proceso
+                    ' with no query. The session connection is used, not the one passed to
+                    ' FillList.
+                    If Me.procesoId_deLaFactura > 0 Then _ProcesoDeLaFactura.FillByproceso(Me.procesoId_deLaFactura, ClsVariablesSesion.Instancia.getConn)
+                End If
+                Return _ProcesoDeLaFactura
+            End Get
+            Set(value As proceso)
+                _ProcesoDeLaFactura = value
+            End Set
+        End Property
+
+        Private _Entidad As entidad
+        Property Entidad As entidad
+            Get
+                If _Entidad Is Nothing Then
+                    _Entidad = New entidad
+                    ' As with ProcesoDeLaFactura, an entidad_id of 0 leaves an empty entidad.
+                    If Me.entidad_id > 0 Then _Entidad.FillByEntidad(Me.entidad_id, ClsVariablesSesion.Instancia.getConn)
+                End If
+                Return _Entidad
+            End Get
+            Set(value As entidad)
+                _Entidad = value
+            End Set
+        End Property
     End Class
 
 End Class
