@@ -30,7 +30,8 @@ Namespace Global.modEntities
         Private _Cliente As cliente
         Public Property Cliente As cliente
             Get
-                Return Referencia(_Cliente, "cliente", cliente_id)
+                If _Cliente Is Nothing Then _Cliente = If(cliente.FillListByClienteIds(New List(Of Integer) From {cliente_id}, ClsVariablesSesion.Instancia.getConn).FirstOrDefault, New cliente)
+                Return _Cliente
             End Get
             Set(value As cliente)
                 _Cliente = value
