@@ -12,6 +12,8 @@ Namespace Global.modEntities
         Public Property fechahora As Date
         Public Property nro_orden As Integer
         Public Property baja As Boolean
+        ''' <summary>The picture's bytes, as the photo service returns them.</summary>
+        Public Property foto As Byte()
 
         Public ReadOnly Property vBaja As Boolean
             Get
