@@ -218,6 +218,43 @@ Public Class Reportes15Tests
         Assert.DoesNotContain("0001-1", Texto)
     End Sub
 
+    ''' <summary>An expense of supplier 7 (TALLER SUR) at branch 1 in March: 2 x 121 with 21% VAT of type ALQUILERES (account 42100000), its entry reconciled.</summary>
+    Private Shared Sub Gastos()
+        Sql("INSERT INTO entidad (id, apellido, nombre) VALUES (70, 'SUR', '')")
+        Sql("INSERT INTO proveedor (id, entidad_id, razon_social) VALUES (7, 70, 'TALLER SUR')")
+        Sql("INSERT INTO cuenta (id, madre_id, descripcion) VALUES (42100000, 0, 'ALQUILERES')")
+        Sql("INSERT INTO centro_costo (id, nombre, entidad_id) VALUES (3, 'ADMINISTRACION', 80)")
+        Sql("INSERT INTO gasto_tipo (id, descripcion, cuenta_id) VALUES (1, 'ALQUILER', 42100000)")
+        Sql("INSERT INTO proceso (id, sucursal_id, usuario_id, fechahora) VALUES (1, 1, 1, '2024-03-05')")
+        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, sucursal_id, debe, conciliado) VALUES (1, 42100000, 1, 200, 1)")
+        Sql("INSERT INTO gasto (id, proceso_id, proveedor_id, sucursal_id, fecha, tipo, comprobante) VALUES (1, 1, 7, 1, '2024-03-05', 'A', '0001-7')")
+        Sql("INSERT INTO gasto_linea (gasto_id, gasto_tipo_id, centro_costo_id, descripcion, cantidad, importe, iva) VALUES (1, 1, 3, 'MARZO', 2, 121, 21)")
+    End Sub
+
+    <Fact>
+    Public Sub Gastos_LineasDeGastoConSuProveedorYCuenta()
+        Gastos()
+        Dim Texto = Listar("Gastos")
+        Assert.Contains("[ctbGastos]", Texto)
+        Assert.Contains("| 1 | CASA CENTRAL | ", Texto)
+        Assert.Contains("| ALQUILERES | TALLER SUR | ", Texto)
+        Assert.Contains("| 200.0000 | 42100000 | MARZO | 0001-7 | A | 70 | 0 | SIN DEFINIR", Texto)
+    End Sub
+
+    <Fact>
+    Public Sub ResumenGastos_GastosDelPeriodoPorCuenta()
+        Gastos()
+        Dim Texto = Listar("ResumenGastos")
+        Assert.Contains("TextBox16: Informe de Gastos", Texto)
+        Assert.Contains("| ALQUILERES | TALLER SUR | 03/05/2024 00:00:00 | 200.0000 | 42100000 | MARZO | 0001-7 | A | 70", Texto)
+    End Sub
+
+    <Fact>
+    Public Sub ResumenGastosCentroCosto_TotalPorCentroYCuenta()
+        Gastos()
+        Assert.Contains("ADMINISTRACION | ALQUILERES | 200.0000", Listar("ResumenGastosCentroCosto"))
+    End Sub
+
     ''' <summary>Loans 1 (paid in March) and 2 (annulled), quote 3, all of March.</summary>
     Private Shared Sub Ayudas()
         Sql("INSERT INTO entidad (id, apellido, nombre, nro_documento) VALUES (50, 'PEREZ', 'ANA', '20111222')")
