@@ -185,6 +185,7 @@ Public Class Documentos24Tests
         Dim Listado = Listar(Rpt)
         Assert.Contains("[subReportePresupuesto]", Listado)
         Assert.Contains("txtNroPresupuesto: P-0012", Listado)
+        Assert.Contains("tbxVendedor: ADMINISTRADOR", Listado)
         Assert.Contains("1.0000 | TERMICA | 99.000000 | 99.00" & Environment.NewLine & "    2.0000 | CABLE 2MM | 121.000000 | 242.00", Listado)
         Dim Rpt2 As New rptPresupuesto(ClsVariablesSesion.Instancia)
         Rpt2.CargarDatos(P, True)
