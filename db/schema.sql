@@ -1556,7 +1556,8 @@ CREATE TABLE fiscal_lote_linea (
 -- rep16: the marks of the time clock (ANVIZ), which the clock's own software writes: one row a mark of a user.
 CREATE TABLE asistencia (id INT AUTO_INCREMENT PRIMARY KEY, usuario_id INT NOT NULL DEFAULT 0, fechahora DATETIME NOT NULL, KEY (usuario_id, fechahora));
 INSERT INTO empresa (id, razonsocial, marca) VALUES (1, 'EMPRESA', 'EMPRESA');
-INSERT INTO sucursal (id, empresa_id, nombre, nro, sucursal_sub_id) VALUES (1, 1, 'CASA CENTRAL', 1, 1);
+INSERT INTO sucursal (id, empresa_id, entidad_id, nombre, nro, sucursal_sub_id) VALUES (1, 1, 900000, 'CASA CENTRAL', 1, 1);
 INSERT INTO entidad (id, apellido, nombre) VALUES (1, 'ADMINISTRADOR', '');
+INSERT INTO entidad (id, apellido, nombre) VALUES (900000, 'CASA CENTRAL', '');
 INSERT INTO usuario (id, entidad_id, usuario, superusuario) VALUES (1, 1, 'admin', 1);
 INSERT INTO usuario_sucursal (usuario_id, sucursal_id) VALUES (1, 1);
