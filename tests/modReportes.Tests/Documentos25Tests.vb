@@ -72,4 +72,22 @@ Public Class Documentos25Tests
         Assert.Equal(2, Filas.Count)
     End Sub
 
+
+    ' The product master of the categories given, with the stock of each product when asked.
+    <Fact>
+    Public Sub MaestroProducto_ProductosDeLosRubrosConSuStock()
+        Sesion()
+        Dim Bebidas = Sql("INSERT INTO rubro (descripcion) VALUES ('BEBIDAS')")
+        Dim Limpieza = Sql("INSERT INTO rubro (descripcion) VALUES ('LIMPIEZA')")
+        Dim Agua = Sql("INSERT INTO producto (cod_bar, descripcion, rubro_id) VALUES ('779001', 'AGUA', @p0)", Bebidas)
+        Sql("INSERT INTO producto (cod_bar, descripcion, rubro_id) VALUES ('779002', 'JABON', @p0)", Limpieza)
+        Sql("INSERT INTO producto_cantidad (producto_id, deposito_id, cantidad) VALUES (@p0, 1, 4), (@p0, 2, 6)", Agua)
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Rpt As New rptMaestroProducto(ClsVariablesSesion.Instancia)
+        Rpt.CargarDatos(New List(Of rubro) From {Mapeo.PorId(Of rubro)(ClsVariablesSesion.Instancia.getConn, "rubro", Bebidas)}, True)
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("Rubro: BEBIDAS | 779001 | AGUA | 10", Listado)
+        Assert.DoesNotContain("JABON", Listado)
+    End Sub
+
 End Class
