@@ -9,12 +9,13 @@ Public Class Documentos25Tests
         Return CInt(Mapeo.Ejecutar(ClsVariablesSesion.Instancia.getConn, Texto, Valores))
     End Function
 
-    ''' <summary>The session on branch 1, whose town is ORAN (SALTA); returns the town's id.</summary>
+    ''' <summary>The session on branch 1, with its entity, in the town ORAN (SALTA); returns the town's id.</summary>
     Private Shared Function Sesion() As Integer
         ClsVariablesSesion.Instancia.Iniciar(1, 1)
         Dim Provincia = Sql("INSERT INTO provincia (nombre) VALUES ('SALTA')")
         Dim Localidad = Sql("INSERT INTO localidad (nombre, provincia_id, cp) VALUES ('ORAN', @p0, '4530')", Provincia)
-        Sql("UPDATE sucursal SET localidad_id = @p0, direccion = 'BELGRANO 1' WHERE id = 1", Localidad)
+        Dim Ent = Sql("INSERT INTO entidad (apellido) VALUES ('CASA CENTRAL')")
+        Sql("UPDATE sucursal SET entidad_id = @p0, localidad_id = @p1, direccion = 'BELGRANO 1' WHERE id = 1", Ent, Localidad)
         ClsEnumerados.Instancia = New ClsEnumerados
         ClsVariablesSesion.Instancia.Iniciar(1, 1)
         Return Localidad
@@ -88,6 +89,19 @@ Public Class Documentos25Tests
         Dim Listado = ReportProcessor.Listar(Rpt)
         Assert.Contains("Rubro: BEBIDAS | 779001 | AGUA | 10", Listado)
         Assert.DoesNotContain("JABON", Listado)
+    End Sub
+
+    ' The envelope: the client's name and address, the branch's address, and the note of its parameter.
+    <Fact>
+    Public Sub SobreZentanix_ClienteYRemitente()
+        Dim Socio = Cliente(Sesion())
+        Dim Rpt As New rptSobreZentanix
+        Rpt.ReportParameters("nota").Value = "URGENTE"
+        Rpt.CargarDatos(Socio)
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("txtDomCliente: MITRE 10 - SALTA - ORAN", Listado)
+        Assert.Contains("txtDomicilio: Belgrano 1 Salta Oran", Listado)
+        Assert.Contains("txtNota: URGENTE", Listado)
     End Sub
 
 End Class
