@@ -315,4 +315,85 @@ Public Class PublicasTests
         End Try
     End Sub
 
+    ' The sorting a report's user picks: the first column registered until one is chosen, then the choice with the
+    ' others after it, ascending, as a tiebreaker; the parameters are added once.
+    <Fact>
+    Public Sub ParametroOrdenamientoOrdenaPorElCriterioElegido()
+        Dim Rpt As New Telerik.Reporting.Report
+        Dim Ctb As New Telerik.Reporting.Crosstab
+        Rpt.Items.Add(New Telerik.Reporting.DetailSection)
+        Rpt.Items(0).Items.Add(Ctb)
+        Dim Cls As New ClsParametroOrdenamiento
+        Cls.CargarParametroOrdenamiento("Cliente", "Cliente")
+        Cls.CargarParametroOrdenamiento("Total", "Total")
+        Cls.Ordenar(Ctb)
+        Assert.Equal({"=Cliente Asc", "= Total Asc"}, Ctb.Sortings.Select(Function(o) o.Expression & " " & o.Direction.ToString))
+        Rpt.ReportParameters("PARAMETRO_CRITERIO").Value = "Total"
+        Rpt.ReportParameters("PARAMETRO_ORDEN").Value = "2"
+        Cls.Ordenar(Ctb)
+        Assert.Equal({"=Total Desc", "= Cliente Asc"}, Ctb.Sortings.Select(Function(o) o.Expression & " " & o.Direction.ToString))
+        Assert.Equal(2, Rpt.ReportParameters.Count)
+    End Sub
+
+    ' The birthdays of the period: one row a client, phone and partner, with its locality and names.
+    <Fact>
+    Public Sub ClienteCumpleanosConTelefonoYPareja()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Dim Localidad = Sql("INSERT INTO localidad (nombre) VALUES ('SALTA')")
+        Dim Pareja = Sql("INSERT INTO entidad (apellido, nombre, mail) VALUES ('GOMEZ', 'ANA', 'ana@x')")
+        Sql("INSERT INTO entidad (id, apellido, nombre, fecha_nacimiento, localidad_id, domicilio) VALUES (@p0, 'PEREZ', 'JUAN', '1980-03-10', @p1, 'ITALIA 5')", Cliente, Localidad)
+        Sql("INSERT INTO cliente (entidad_id) VALUES (@p0)", Cliente)
+        Sql("INSERT INTO entidad (id, apellido, fecha_nacimiento) VALUES (992603, 'LOPEZ', '1980-04-10')")
+        Sql("INSERT INTO cliente (entidad_id) VALUES (992603)")
+        Sql("INSERT INTO telefono (entidad_id, tipo, cod_area, numero) VALUES (@p0, 'CELULAR', '387', '4123456')", Cliente)
+        Sql("INSERT INTO relacion (entidad_id_Origen, entidad_id_Destino, relacion) VALUES (@p0, @p1, 'PAREJA')", Cliente, Pareja)
+        Dim Fila = New oRptClienteCumpleanos().FillListByCumpleanos(#2023-03-01#, #2023-03-31#).Single
+        Assert.Equal({"PEREZ,JUAN", "387-4123456", "SALTA", "GOMEZ,ANA", "ana@x"}, {Fila.AyN, Fila.CodyNro, Fila.localidad, Fila.AyN2, Fila.mail2})
+        Assert.Equal(#1980-03-10#, Fila.fecha_nacimiento)
+    End Sub
+
+    ' The vouchers of the session's branch in a period: invoices with their discount and what was collected in cash,
+    ' receipts, and the transfer notes leaving or reaching the branch, valued by their materials.
+    <Fact>
+    Public Sub ComprobantesFacturasRecibosYRemitosDeLaSucursal()
+        Preparar()
+        Sql("INSERT INTO sucursal (id, empresa_id, nombre) VALUES (2, 1, 'NORTE')")
+        Dim Efectivo = Sql("INSERT INTO forma_pago (nombre, tipo) VALUES ('EFECTIVO', 'EFECTIVO')")
+        Dim Cheque = Sql("INSERT INTO forma_pago (nombre, tipo) VALUES ('CHEQUE', 'CHEQUE')")
+        Dim Fc = Sql("INSERT INTO factura (entidad_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura, ticket_proforma, conciliado) VALUES (@p0, 1, '2016-10-05', 'VENTA', 'B', '0001-00000009', '45', 1)", Cliente)
+        Sql("INSERT INTO factura_linea (factura_id, cantidad, precio, bonificacion) VALUES (@p0, 2, 100, 20), (@p0, 1, 50, 0)", Fc)
+        Sql("INSERT INTO pago (factura_id, forma_pago_id, importe) VALUES (@p0, @p1, 100), (@p0, @p2, 130)", Fc, Efectivo, Cheque)
+        Dim Otra = Sql("INSERT INTO factura (entidad_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura, conciliado) VALUES (@p0, 1, '2016-10-06', 'NOTA DE CREDITO', 'B', '0001-00000002', 0)", Cliente)
+        Sql("INSERT INTO factura_linea (factura_id, cantidad, precio) VALUES (@p0, 1, 10)", Otra)
+        Dim Rc = Sql("INSERT INTO recibo (nro_recibo, cliente_id, sucursal_id, fechahora, conciliado) VALUES (77, @p0, 1, '2016-10-07 10:00', 1)", Cliente)
+        Sql("INSERT INTO recibo_linea (recibo_id, importe) VALUES (@p0, 60), (@p0, 40)", Rc)
+        Dim Dolar = Sql("INSERT INTO moneda (nombre, cotizacion) VALUES ('DOLAR', 10)")
+        Dim Material = Sql("INSERT INTO material (descripcion, moneda_id) VALUES ('ORO', @p0)", Dolar)
+        Dim Stk = Sql("INSERT INTO producto_stk (producto_id) VALUES (0)")
+        Sql("INSERT INTO costo_material (producto_stk_id, material_id, cantidad) VALUES (@p0, @p1, 3)", Stk, Material)
+        Dim Rm = Sql("INSERT INTO remito (num_remito, fechahora, sucursal_origen_id, sucursal_destino_id) VALUES ('R-9', '2016-10-08', 1, 2)")
+        Sql("INSERT INTO remito_linea (remito_id, producto_stk_id) VALUES (@p0, @p1)", Rm, Stk)
+        Dim Filas = New oComprobantes().FillListComprobantes(#2016-10-01#, #2016-10-31#)
+        Assert.Equal({"NOTA DE CREDITO B 0001-00000002", "VENTA/DEBITO B 0001-00000009  (45)", "RECIBOS 77", "REMITOS DE EGRESO R-9"}, Filas.Select(Function(c) c.v_Comprobante & " " & c.comprobante))
+        Assert.Equal({"10 0 0", "230 20 100", "100 0 100", "30 0 0"}, Filas.Select(Function(c) c.total.ToString("0") & " " & c.descuento.ToString("0") & " " & c.recaudado.ToString("0")))
+        Assert.Equal("EMPRESA NORTE", Filas.Last.entidad)
+        Assert.Equal({"0001-00000009  (45)", "77", "R-9"}, New oComprobantes().FillListComprobantes(#2016-10-01#, #2016-10-31#, "SI").Select(Function(c) c.comprobante))
+        Assert.Equal(2, New oComprobantes().FillListVentas(#2016-10-01#, #2016-10-31#).Count)
+    End Sub
+
+    ' The collections of a period by salesperson: each receipt line with the user of the invoice it pays; annulled
+    ' receipts and other branches left out.
+    <Fact>
+    Public Sub ReciboLineaCobrosPorVendedor()
+        Preparar()
+        Dim Fc = Sql("INSERT INTO factura (entidad_id, usuario_id, sucursal_id, fecha, tipo_factura) VALUES (@p0, 1, 1, '2016-11-02', 'VENTA')", Cliente)
+        Dim Proceso = Sql("INSERT INTO proceso (sucursal_id, fechahora) VALUES (1, '2016-11-05 18:30')")
+        Dim Rc = Sql("INSERT INTO recibo (nro_recibo, proceso_id, cliente_id, sucursal_id) VALUES (5, @p0, @p1, 1)", Proceso, Cliente)
+        Dim Anulado = Sql("INSERT INTO recibo (nro_recibo, proceso_id, cliente_id, sucursal_id, anulado) VALUES (6, @p0, @p1, 1, 1)", Proceso, Cliente)
+        Sql("INSERT INTO recibo_linea (recibo_id, factura_id, importe) VALUES (@p0, @p2, 80), (@p1, @p2, 20)", Rc, Anulado, Fc)
+        Dim Linea = oReciboLinea.FillCobrosVendedor(#2016-11-01#, #2016-11-05#).Single
+        Assert.Equal({1D, 80D}, {CDec(Linea.vendedor_id), Linea.importe})
+        Assert.Empty(oReciboLinea.FillCobrosVendedor(#2016-11-01#, #2016-11-05#, , False))
+    End Sub
+
 End Class
