@@ -1192,7 +1192,7 @@ CREATE TABLE IF NOT EXISTS movimiento (
   id INT AUTO_INCREMENT PRIMARY KEY, fechahora DATETIME NOT NULL, estado VARCHAR(30) NOT NULL DEFAULT '', producto_stk_id INT NOT NULL DEFAULT 0,
   deposito_id INT NOT NULL DEFAULT 0, usuario_id INT NOT NULL DEFAULT 0, factura_id INT NOT NULL DEFAULT 0, orden_linea_id INT NOT NULL DEFAULT 0,
   remito_id INT NOT NULL DEFAULT 0, prefactura_id INT NOT NULL DEFAULT 0, orden_produccion_id INT NOT NULL DEFAULT 0, movimiento_estado_id INT NOT NULL DEFAULT 0,
-  propio TINYINT(1) NOT NULL DEFAULT 1, cantidad DECIMAL(14,3) NOT NULL DEFAULT 1, vendido TINYINT(1) NOT NULL DEFAULT 0, KEY (producto_stk_id, fechahora)
+  propio TINYINT(1) NOT NULL DEFAULT 1, cantidad DECIMAL(14,3) NOT NULL DEFAULT 1, KEY (producto_stk_id, fechahora)
 );
 CREATE TABLE IF NOT EXISTS movimiento_cantidad (
   id INT AUTO_INCREMENT PRIMARY KEY, fechahora DATETIME NOT NULL, producto_id INT NOT NULL DEFAULT 0, deposito_id INT NOT NULL DEFAULT 0,

@@ -396,4 +396,69 @@ Public Class PublicasTests
         Assert.Empty(oReciboLinea.FillCobrosVendedor(#2016-11-01#, #2016-11-05#, , False))
     End Sub
 
+    ' The branch's stock from the units' movements: by depot and category every entry of an unsold unit, by product
+    ' the units whose last movement is an entry, and valued at the price of the product's calculation.
+    <Fact>
+    Public Sub ProductosStockPorDepositoYValorizado()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Dim Rubro = Sql("INSERT INTO rubro (descripcion) VALUES ('MUEBLES')")
+        Dim Producto = Sql("INSERT INTO producto (descripcion, rubro_id, marca) VALUES ('MESA', @p0, 'ACME')", Rubro)
+        Dim Sector = Sql("INSERT INTO sector (nombre, sucursal_id) VALUES ('SALON', 1)")
+        Dim Deposito = Sql("INSERT INTO deposito (nombre, sector_id) VALUES ('FONDO', @p0)", Sector)
+        Dim Ingreso = Sql("INSERT INTO movimiento_estado (nombre, efecto) VALUES ('COMPRA', 'INGRESO')")
+        Dim Egreso = Sql("INSERT INTO movimiento_estado (nombre, efecto) VALUES ('TRASLADO', 'EGRESO')")
+        Dim Queda = Sql("INSERT INTO producto_stk (producto_id, proveedor_id) VALUES (@p0, 3)", Producto)
+        Dim Sale = Sql("INSERT INTO producto_stk (producto_id) VALUES (@p0)", Producto)
+        Sql("INSERT INTO movimiento (fechahora, producto_stk_id, deposito_id, movimiento_estado_id) VALUES ('2016-01-01', @p0, @p2, @p3), ('2016-01-01', @p1, @p2, @p3), ('2016-01-02', @p1, @p2, @p4)", Queda, Sale, Deposito, Ingreso, Egreso)
+        For Each c In {"COSTO BRUTO:100", "IVA:21", "UTILIDAD:30"}
+            Dim Tipo = Sql("INSERT INTO tipo_producto_calculo (tipo) VALUES (@p0)", c.Split(":"c)(0))
+            Sql("INSERT INTO producto_calculo (producto_id, tipo_producto_calculo_id, importe) VALUES (@p0, @p1, @p2)", Producto, Tipo, c.Split(":"c)(1))
+        Next
+        Dim Deposito1 = oProductos.FillStockDeposito.Single
+        Assert.Equal({"FONDO", "SALON", "MUEBLES", "2"}, {Deposito1.deposito, Deposito1.sector, Deposito1.rubro, CStr(Deposito1.cantidad)})
+        Dim Stock = oProductos.FillStock.Single
+        Assert.Equal({"MESA", "1", CStr(Rubro)}, {Stock.descripcion, CStr(Stock.cantidad), CStr(Stock.rubro_id)})
+        Dim Valorizado = oProductos.FillStockValorizado(0, "ACME").Single
+        Assert.Equal({"1", "CASA CENTRAL", "157.30"}, {CStr(Valorizado.cantidad), Valorizado.sucursal, Valorizado.precio.ToString("0.00", Globalization.CultureInfo.InvariantCulture)})
+        Assert.Empty(oProductos.FillStockValorizado(0, "OTRA"))
+        Assert.Equal({"MESA 157.30"}, oProductos.FillListaPrecios(0).Select(Function(p) p.descripcion & " " & p.precio.ToString(Globalization.CultureInfo.InvariantCulture)))
+    End Sub
+
+    ' The sales of a period by product: one row a sold line of the categories and brand asked for, and the
+    ' lines of a brand.
+    <Fact>
+    Public Sub ProductosVendidosPorRubroYMarca()
+        Preparar()
+        Dim Rubro = Sql("INSERT INTO rubro (descripcion) VALUES ('MUEBLES')")
+        Dim Mesa = Sql("INSERT INTO producto (descripcion, rubro_id, marca) VALUES ('MESA', @p0, 'ACME')", Rubro)
+        Dim Silla = Sql("INSERT INTO producto (descripcion, rubro_id, marca) VALUES ('SILLA', 0, 'OTRA')")
+        Dim StkMesa = Sql("INSERT INTO producto_stk (producto_id) VALUES (@p0)", Mesa)
+        Dim StkSilla = Sql("INSERT INTO producto_stk (producto_id) VALUES (@p0)", Silla)
+        Dim Fc = Sql("INSERT INTO factura (entidad_id, sucursal_id, fecha, tipo_factura) VALUES (@p0, 1, '2016-12-03', 'VENTA')", Cliente)
+        Dim Compra = Sql("INSERT INTO factura (entidad_id, sucursal_id, fecha, tipo_factura) VALUES (@p0, 1, '2016-12-03', 'COMPRA')", Cliente)
+        Sql("INSERT INTO factura_linea (factura_id, producto_stk_id, cantidad, descripcion) VALUES (@p0, @p1, 1, 'MESA'), (@p0, @p2, 1, 'SILLA'), (@p3, @p1, 1, 'MESA')", Fc, StkMesa, StkSilla, Compra)
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Vendido = oProductos.FillVendidos(#2016-12-01#, #2016-12-31#, New List(Of rubro) From {New rubro With {.id = Rubro}}, "AC").Single
+        Assert.Equal({"MESA", CStr(Cliente), "1"}, {Vendido.descripcion, CStr(Vendido.entidad_id), CStr(Vendido.sucursal_id)})
+        Assert.Equal(2, oProductos.FillVendidos(#2016-12-01#, #2016-12-31#).Count)
+        Assert.Equal({"SILLA"}, oFacturaLinea.FillListByFechaMarca(#2016-12-01#, #2016-12-31#, "OTR", ClsVariablesSesion.Instancia.getConn).Select(Function(l) l.descripcion))
+    End Sub
+
+    ' The units of a work order with their properties, one row a property, and a unit without any once; the
+    ' products of a price list once each.
+    <Fact>
+    Public Sub ProductosDeUnaOrdenConPropiedadesYDeLista()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Dim Producto = Sql("INSERT INTO producto (cod_bar, descripcion) VALUES ('779', 'TV')")
+        Dim Stk = Sql("INSERT INTO producto_stk (producto_id) VALUES (@p0)", Producto)
+        Dim Otro = Sql("INSERT INTO producto_stk (producto_id) VALUES (@p0)", Producto)
+        Sql("INSERT INTO orden_producto_stk (orden_id, producto_stk_id) VALUES (26, @p0), (26, @p1)", Stk, Otro)
+        Dim Serie = Sql("INSERT INTO propiedad (nombre, pertenece, visibilidad) VALUES ('SERIE', 'PRODUCTO_STK', 'PUBLICA')")
+        Sql("INSERT INTO propiedad_producto_stk (producto_stk_id, propiedad_id, valor, observaciones, fecha_hora) VALUES (@p0, @p1, 'SN-1', 'CAJA', '2016-05-05 10:00')", Stk, Serie)
+        Dim Filas = oProductos.FillList(26, ClsVariablesSesion.Instancia.getConn)
+        Assert.Equal({Stk & " 779 SERIE SN-1 CAJA P", Otro & " 779   "}, Filas.OrderBy(Function(p) p.id).Select(Function(p) p.id & " " & p.cod_bar & " " & p.propiedadnombre & " " & p.valor & " " & p.propiedadobserv & If(p.visibilidad = Nothing, "", " " & p.visibilidad)))
+        Sql("INSERT INTO lista_producto (producto_id) VALUES (@p0), (@p0)", Producto)
+        Assert.Equal({Producto}, oProductos.FillListByNorvera.Select(Function(p) p.id))
+    End Sub
+
 End Class
