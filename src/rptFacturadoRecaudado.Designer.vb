@@ -154,4 +154,67 @@ Partial Class rptFacturadoRecaudado
     Friend WithEvents TextBox109 As Telerik.Reporting.TextBox
     Friend WithEvents TextBox110 As Telerik.Reporting.TextBox
     Friend WithEvents Shape2 As Telerik.Reporting.Shape
+
+    ''' <summary>The sections, and in the detail one panel a figure: its crosstab of payments and its total.</summary>
+    Private Sub InitializeComponent()
+        Me.pageHeaderSection1 = New Telerik.Reporting.PageHeaderSection With {.Name = "pageHeaderSection1"}
+        Me.detail = New Telerik.Reporting.DetailSection With {.Name = "detail"}
+        Me.pageFooterSection1 = New Telerik.Reporting.PageFooterSection With {.Name = "pageFooterSection1"}
+        Me.picLogoEmpresa = New Telerik.Reporting.PictureBox With {.Name = "picLogoEmpresa"}
+        Me.txtFechas = New Telerik.Reporting.TextBox With {.Name = "txtFechas"}
+        Me.txtImpresion = New Telerik.Reporting.TextBox With {.Name = "txtImpresion"}
+        Me.txtAjuste = New Telerik.Reporting.TextBox With {.Name = "txtAjuste"}
+        Me.pnlFacCont = New Telerik.Reporting.Panel With {.Name = "pnlFacCont"}
+        Me.ctbFacCont = New Telerik.Reporting.Crosstab With {.Name = "ctbFacCont"}
+        Me.txtFactContado = New Telerik.Reporting.TextBox With {.Name = "txtFactContado"}
+        Me.pnlFacCont.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.ctbFacCont, Me.txtFactContado})
+        Me.pnlFacNC = New Telerik.Reporting.Panel With {.Name = "pnlFacNC"}
+        Me.ctbFacNC = New Telerik.Reporting.Crosstab With {.Name = "ctbFacNC"}
+        Me.txtFactNC = New Telerik.Reporting.TextBox With {.Name = "txtFactNC"}
+        Me.pnlFacNC.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.ctbFacNC, Me.txtFactNC})
+        Me.pnlFacND = New Telerik.Reporting.Panel With {.Name = "pnlFacND"}
+        Me.ctbFacND = New Telerik.Reporting.Crosstab With {.Name = "ctbFacND"}
+        Me.txtFactND = New Telerik.Reporting.TextBox With {.Name = "txtFactND"}
+        Me.pnlFacND.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.ctbFacND, Me.txtFactND})
+        Me.pnlFacCred = New Telerik.Reporting.Panel With {.Name = "pnlFacCred"}
+        Me.ctbFacCred = New Telerik.Reporting.Crosstab With {.Name = "ctbFacCred"}
+        Me.txtFactCred = New Telerik.Reporting.TextBox With {.Name = "txtFactCred"}
+        Me.pnlFacCred.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.ctbFacCred, Me.txtFactCred})
+        Me.pnlFacTotal = New Telerik.Reporting.Panel With {.Name = "pnlFacTotal"}
+        Me.ctbFacTotal = New Telerik.Reporting.Crosstab With {.Name = "ctbFacTotal"}
+        Me.txtFactTotal = New Telerik.Reporting.TextBox With {.Name = "txtFactTotal"}
+        Me.pnlFacTotal.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.ctbFacTotal, Me.txtFactTotal})
+        Me.pnlCosto = New Telerik.Reporting.Panel With {.Name = "pnlCosto"}
+        Me.ctbCosto = New Telerik.Reporting.Crosstab With {.Name = "ctbCosto"}
+        Me.txtCosto = New Telerik.Reporting.TextBox With {.Name = "txtCosto"}
+        Me.pnlCosto.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.ctbCosto, Me.txtCosto})
+        Me.pnlUtil = New Telerik.Reporting.Panel With {.Name = "pnlUtil"}
+        Me.txtUtilidad = New Telerik.Reporting.TextBox With {.Name = "txtUtilidad"}
+        Me.pnlUtil.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtUtilidad})
+        Me.pnlRecTotal = New Telerik.Reporting.Panel With {.Name = "pnlRecTotal"}
+        Me.ctbRecTotal = New Telerik.Reporting.Crosstab With {.Name = "ctbRecTotal"}
+        Me.txtRecTotal = New Telerik.Reporting.TextBox With {.Name = "txtRecTotal"}
+        Me.pnlRecTotal.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.ctbRecTotal, Me.txtRecTotal})
+        Me.pnlRecCont = New Telerik.Reporting.Panel With {.Name = "pnlRecCont"}
+        Me.ctbRecCont = New Telerik.Reporting.Crosstab With {.Name = "ctbRecCont"}
+        Me.txtRecContado = New Telerik.Reporting.TextBox With {.Name = "txtRecContado"}
+        Me.pnlRecCont.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.ctbRecCont, Me.txtRecContado})
+        Me.pnlRecEntr = New Telerik.Reporting.Panel With {.Name = "pnlRecEntr"}
+        Me.ctbRecEntr = New Telerik.Reporting.Crosstab With {.Name = "ctbRecEntr"}
+        Me.txtRecEntrega = New Telerik.Reporting.TextBox With {.Name = "txtRecEntrega"}
+        Me.pnlRecEntr.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.ctbRecEntr, Me.txtRecEntrega})
+        Me.pnlACobrAjus = New Telerik.Reporting.Panel With {.Name = "pnlACobrAjus"}
+        Me.txtRecACobrar = New Telerik.Reporting.TextBox With {.Name = "txtRecACobrar"}
+        Me.pnlACobrAjus.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtRecACobrar, Me.txtAjuste})
+        Me.pnlSenas = New Telerik.Reporting.Panel With {.Name = "pnlSenas"}
+        Me.ctbSenas = New Telerik.Reporting.Crosstab With {.Name = "ctbSenas"}
+        Me.txtSenas = New Telerik.Reporting.TextBox With {.Name = "txtSenas"}
+        Me.pnlSenas.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.ctbSenas, Me.txtSenas})
+        Me.pageHeaderSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.picLogoEmpresa, Me.txtFechas})
+        Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pnlFacCont, Me.pnlFacNC, Me.pnlFacND, Me.pnlFacCred, Me.pnlFacTotal, Me.pnlCosto, Me.pnlUtil, Me.pnlRecTotal, Me.pnlRecCont, Me.pnlRecEntr, Me.pnlACobrAjus, Me.pnlSenas})
+        Me.pageFooterSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtImpresion})
+        Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1})
+        Me.Name = "rptFacturadoRecaudado"
+    End Sub
+
 End Class

@@ -86,4 +86,21 @@ Partial Class rptListadoComisiones_Contable
     Friend WithEvents TextBox18 As Telerik.Reporting.TextBox
     Friend WithEvents TextBox19 As Telerik.Reporting.TextBox
     Friend WithEvents TextBox20 As Telerik.Reporting.TextBox
+
+    Private Sub InitializeComponent()
+        Me.PageHeaderSection1 = New Telerik.Reporting.PageHeaderSection With {.Name = "PageHeaderSection1"}
+        Me.DetailSection1 = New Telerik.Reporting.DetailSection With {.Name = "DetailSection1"}
+        Me.PageFooterSection1 = New Telerik.Reporting.PageFooterSection With {.Name = "PageFooterSection1"}
+        Me.picLogoEmpresa = New Telerik.Reporting.PictureBox With {.Name = "picLogoEmpresa"}
+        Me.txtFechas = New Telerik.Reporting.TextBox With {.Name = "txtFechas"}
+        Me.ctbComisiones = New Telerik.Reporting.Crosstab With {.Name = "ctbComisiones"}
+        Me.txtExpandir = New Telerik.Reporting.TextBox With {.Name = "txtExpandir", .Value = "+"}
+        Me.txtFecha = New Telerik.Reporting.TextBox With {.Name = "txtFecha"}
+        Me.PageHeaderSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.picLogoEmpresa, Me.txtFechas})
+        Me.DetailSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.ctbComisiones, Me.txtExpandir})
+        Me.PageFooterSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtFecha})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parVendedor", .Text = "Vendedor", .Type = Telerik.Reporting.ReportParameterType.Integer, .MultiValue = True, .Visible = True})
+        Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.PageHeaderSection1, Me.DetailSection1, Me.PageFooterSection1})
+        Me.Name = "rptListadoComisiones_Contable"
+    End Sub
 End Class
