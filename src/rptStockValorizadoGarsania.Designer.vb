@@ -1,0 +1,19 @@
+Partial Public Class rptStockValorizadoGarsania
+
+    Private Sub InitializeComponent()
+        Me.pageHeaderSection1 = New Telerik.Reporting.PageHeaderSection With {.Name = "pageHeaderSection1"}
+        Me.detail = New Telerik.Reporting.DetailSection With {.Name = "detail"}
+        Me.pageFooterSection1 = New Telerik.Reporting.PageFooterSection With {.Name = "pageFooterSection1"}
+        Me.picLogoEmpresa = New Telerik.Reporting.PictureBox With {.Name = "picLogoEmpresa"}
+        Me.txtTitulo = New Telerik.Reporting.TextBox With {.Name = "txtTitulo", .Value = "Stock Valorizado"}
+        Me.txtEmpresa = New Telerik.Reporting.TextBox With {.Name = "txtEmpresa"}
+        Me.Crosstab1 = New Telerik.Reporting.Crosstab With {.Name = "Crosstab1"}
+        Me.txtFechaImpresion = New Telerik.Reporting.TextBox With {.Name = "txtFechaImpresion"}
+        Me.pageHeaderSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.picLogoEmpresa, Me.txtTitulo, Me.txtEmpresa})
+        Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.Crosstab1})
+        Me.pageFooterSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtFechaImpresion})
+        Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1})
+        Me.Name = "rptStockValorizadoGarsania"
+    End Sub
+
+End Class
