@@ -45,6 +45,8 @@ Partial Public Class rptCoberturaDeVendedoresPorMes
     Dim consulta2 = Nothing
     Dim consulta3 = Nothing
     Dim consulta4 = Nothing
+    Private fechaD, fechaH As Date
+    Private cantidadDiasMostrar, cantidadDiasRetroceso As Integer
 
     Private Cls As ClsParametroOrdenamiento
 
@@ -99,9 +101,10 @@ Partial Public Class rptCoberturaDeVendedoresPorMes
     ''' The caller passes the end of the range as actual.
     ''' </summary>
     Private Sub ProcesarConsulta(desde As Date, actual As DateTime, diasProyeccion As Integer)
+        fechaD = desde : fechaH = actual : cantidadDiasMostrar = diasProyeccion : cantidadDiasRetroceso = (actual - desde).Days
 
         Dim task = New Task(Sub()
-
+                                rptDocPrincipal_NeedDataSource(Me, EventArgs.Empty)
                             End Sub)
 
         task.Start()

@@ -833,7 +833,7 @@ Namespace Global.modEntities
             Return Consultar(Of factura)(Conn, Sql & " ORDER BY f.fecha, f.id", Valores.ToArray())
         End Function
 
-        Public Shared Function FillListByParametersListaUsuarios(ByVal Conn As MySqlConnection, ByVal desde As Date, ByVal hasta As Date, ByVal entidad_id As Integer?, ByVal tipos As List(Of String),
+        Public Shared Function FillListByParametersListaUsuarios(ByVal Conn As MySqlConnection, ByVal desde As Date, ByVal hasta As Date, Optional ByVal entidad_id As Integer? = Nothing, Optional ByVal tipos As List(Of String) = Nothing,
                                                     Optional ByVal sucursal_id As Integer? = Nothing, Optional ByVal p6 As Integer? = Nothing, Optional ByVal usuario_id As Integer? = Nothing, Optional ByVal p8 As Integer? = Nothing,
                                                     Optional ByVal p9 As Boolean? = Nothing, Optional ByVal p10 As Object = Nothing, Optional ByVal p11 As Object = Nothing, Optional ByVal p12 As Object = Nothing,
                                                     Optional ByVal conciliados As String = Nothing, Optional ByVal p14 As Object = Nothing, Optional ByVal p15 As Object = Nothing, Optional ByVal p16 As Object = Nothing,
