@@ -78,4 +78,34 @@ Partial Public Class rptComisionParaRevendedor
     Friend WithEvents TextBox79 As TextBox
     Friend WithEvents TextBox80 As TextBox
     Friend WithEvents TextBox83 As TextBox
+
+    Private Sub InitializeComponent()
+        Me.pageHeaderSection1 = New PageHeaderSection With {.Name = "pageHeaderSection1"}
+        Me.detail = New DetailSection With {.Name = "detail"}
+        Me.pageFooterSection1 = New PageFooterSection With {.Name = "pageFooterSection1"}
+        Me.picLogoEmpresa = New PictureBox With {.Name = "picLogoEmpresa"}
+        Me.tbxRangoFecha = New TextBox With {.Name = "tbxRangoFecha"}
+        Me.Crosstab1 = New Crosstab With {.Name = "Crosstab1"}
+        Me.toggleVUsuarioId = New TextBox With {.Name = "toggleVUsuarioId", .Value = "=Fields.usuario_id"}
+        Me.toggleVEntidadId = New TextBox With {.Name = "toggleVEntidadId", .Value = "=Fields.entidad_id"}
+        Me.toggleVFacturaId = New TextBox With {.Name = "toggleVFacturaId", .Value = "=Fields.factura_id"}
+        Dim revendedor As New TableGroup With {.Name = "revendedor"}
+        Dim cliente As New TableGroup With {.Name = "cliente"}
+        Dim factura As New TableGroup With {.Name = "factura"}
+        cliente.ChildGroups.AddRange({New TableGroup, New TableGroup, New TableGroup, factura})
+        revendedor.ChildGroups.AddRange({New TableGroup, cliente})
+        Dim raiz As New TableGroup
+        raiz.ChildGroups.AddRange({New TableGroup, revendedor})
+        Me.Crosstab1.RowGroups.AddRange({New TableGroup, New TableGroup, raiz})
+        Me.tbxFechaImpresion = New TextBox With {.Name = "tbxFechaImpresion"}
+        Me.tbxUsuarioImpresion = New TextBox With {.Name = "tbxUsuarioImpresion"}
+        Me.pageHeaderSection1.Items.AddRange(New ReportItemBase() {Me.picLogoEmpresa, Me.tbxRangoFecha})
+        Me.detail.Items.AddRange(New ReportItemBase() {Me.Crosstab1, Me.toggleVUsuarioId, Me.toggleVEntidadId, Me.toggleVFacturaId})
+        Me.pageFooterSection1.Items.AddRange(New ReportItemBase() {Me.tbxFechaImpresion, Me.tbxUsuarioImpresion})
+        Me.ReportParameters.Add(New ReportParameter With {.Name = "Revendedores", .Text = "Revendedores", .Type = ReportParameterType.Integer, .MultiValue = True, .Visible = True})
+        Me.ReportParameters.Add(New ReportParameter With {.Name = "ComisionMinima", .Text = "Comisión mínima", .Type = ReportParameterType.Float})
+        Me.ReportParameters.Add(New ReportParameter With {.Name = "ToggleVisibility", .Text = "Ver detalle", .Type = ReportParameterType.Boolean, .Visible = True})
+        Me.Items.AddRange(New ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1})
+        Me.Name = "rptComisionParaRevendedor"
+    End Sub
 End Class

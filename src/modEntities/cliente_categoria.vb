@@ -13,6 +13,12 @@ Namespace Global.modEntities
         ''' <summary>A category that must be the only one chosen in a filter.</summary>
         Public Property obligatorio_como_unida As Boolean
 
+        Public ReadOnly Property titulo As String
+            Get
+                Return categoria
+            End Get
+        End Property
+
         Public ReadOnly Property vEsMayoristaAdic As Boolean
             Get
                 Return mayorista

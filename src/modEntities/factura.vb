@@ -251,6 +251,24 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        Public ReadOnly Property anulada As Boolean
+            Get
+                Return anulado <> 0
+            End Get
+        End Property
+
+        Public ReadOnly Property fecha_y_hora As Date
+            Get
+                Return fecha
+            End Get
+        End Property
+
+        Public ReadOnly Property confirmado As Boolean
+            Get
+                Return conciliado
+            End Get
+        End Property
+
         ''' <summary>The seller: the user who made it.</summary>
         Public ReadOnly Property v_Vendedor As usuario
             Get
