@@ -244,7 +244,7 @@ Partial Public Class rptVentasPorRubros
         ' Keeps only stock items that have at least one report row. An item with several rows is
         ' repeated once per row.
         lstPS = (From ps In lstPS
-                 Join v In lstVtasProd On ps.id Equals v.producto_stk_id
+                 Join v In CType(lstVtasProd, IEnumerable(Of Object)) On ps.id Equals v.producto_stk_id
                  Select ps).ToList
 
         ' True tells the parameters that the report covers all branches.
