@@ -9,7 +9,7 @@ Partial Public Class rptPrueba2
     ''' Builds one flat list that feeds both crosstabs: current-account rows, then client advances,
     ''' then deposits.
     ''' </summary>
-    Private Sub CargarDatos()
+    Private Sub EjecutarConsulta()
         With Me.ReportParameters("parSucursales")
             .AvailableValues.ValueMember = "id"
             .AvailableValues.DisplayMember = "nombre"
