@@ -104,4 +104,61 @@ Public Class Documentos25Tests
         Assert.Contains("txtNota: URGENTE", Listado)
     End Sub
 
+    ' The letters of the bank agreement files: the debits of the entries given, their count and total in words, the addressee of their resx.
+    <Fact>
+    Public Sub ArchivoConvenioConBanco_CartaDeLosDebitos()
+        Sesion()
+        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, debe) VALUES (1, 1, 1500), (2, 1, 250.5)")
+        Dim Asientos = Mapeo.Consultar(Of libro_diario)(ClsVariablesSesion.Instancia.getConn, "SELECT * FROM libro_diario")
+        Dim Macro As New rptArchivoConvenioConBancoMACRO(ClsVariablesSesion.Instancia)
+        Macro.CargarDatos(Asientos, "C1", #3/1/2024#, 2, #3/10/2024#)
+        Dim Nacion As New rptArchivoConvenioConBancoNacionInteligente(ClsVariablesSesion.Instancia)
+        Nacion.CargarDatos(Asientos, "C1", #3/1/2024#, 2, #3/10/2024#)
+        For Each Texto In {ReportProcessor.Listar(Macro), ReportProcessor.Listar(Nacion)}
+            Assert.Contains("la cantidad de operaciones son dos (2), y la suma total es de mil setecientos cincuenta pesos con cincuenta centavos", Texto)
+            Assert.Contains("tbxCantidadClientesProcesados: 2" & vbLf, Texto)
+        Next
+        Assert.Contains("TextBox4: Señor Gerente del Banco MACRO", ReportProcessor.Listar(Macro))
+    End Sub
+
+    ' The debit requests: the kind of debit marked, the amount and its words, the letter with its closing from the resx.
+    <Fact>
+    Public Sub SolicitudesDebito_MarcaImporteYCarta()
+        Dim BcoCtes As New SubRptSolicitudBcoCtesDDyDA
+        BcoCtes.CargarDatos("dd", #3/1/2024#, 3, 1200D, #3/10/2024#)
+        Dim Listado = ReportProcessor.Listar(BcoCtes)
+        Assert.Contains("chkBoxDirecto: True", Listado)
+        Assert.DoesNotContain("chkBoxAutomatico", Listado)
+        Assert.Contains("txtImporeLetras: mil doscientos", Listado)
+        Assert.Contains("tbxCantidadRegistrosProcesados: 3", Listado)
+        Dim Nbch As New SubRptSolicitudNBCHDebitoAutomatico
+        Nbch.CargarDatos(#3/1/2024#, 3, 1200D)
+        Listado = ReportProcessor.Listar(Nbch)
+        Assert.Contains("la cantidad de operaciones son tres (3), y la suma total es de mil doscientos pesos", Listado)
+        Assert.Contains("TextBox3: Sin otro particular, lo saludo atte.", Listado)
+    End Sub
+
+    ' The help page shows the html it is given, and its resx text when given none.
+    <Fact>
+    Public Sub Html_AyudaDadaOLaDeSuRecurso()
+        Dim Rpt As New rptHtml
+        Rpt.CargarDatos("")
+        Assert.Contains("txtHtml: <p>Ayuda</p>", ReportProcessor.Listar(Rpt))
+        Rpt.CargarDatos("<b>Cierre de caja</b>")
+        Assert.Contains("txtHtml: <b>Cierre de caja</b>", ReportProcessor.Listar(Rpt))
+    End Sub
+
+    ' The groups test lists the branches; the stock documentation and the depot differences show their titles.
+    <Fact>
+    Public Sub PruebaGruposYPlanillasFijas_SucursalesYTitulos()
+        Sesion()
+        Sql("INSERT INTO sucursal (nombre, empresa_id) VALUES ('SUCURSAL NORTE', 1)")
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Grupos As New rptPruebaGrupos
+        Grupos.CargarDatos()
+        Assert.Contains("SUCURSAL NORTE", ReportProcessor.Listar(Grupos))
+        Assert.Contains("TextBox1: Conteos Diarios de Depósitos", ReportProcessor.Listar(New rptDocumentacionStock))
+        Assert.Contains("TextBox1: Informe de Novedades", ReportProcessor.Listar(New rptDiferenciasGrupoDep))
+    End Sub
+
 End Class
