@@ -161,4 +161,38 @@ Public Class Documentos25Tests
         Assert.Contains("TextBox1: Informe de Novedades", ReportProcessor.Listar(New rptDiferenciasGrupoDep))
     End Sub
 
+    ''' <summary>A unit of AGUA (779001, rubro BEBIDAS, utilidad 30) that came into a depot of branch 1, made of 2 of the material PET at 40 PESOS; returns the rubro.</summary>
+    Private Shared Function Stock() As rubro
+        Sesion()
+        Dim Rubro = Sql("INSERT INTO rubro (descripcion) VALUES ('BEBIDAS')")
+        Dim Prod = Sql("INSERT INTO producto (cod_bar, descripcion, rubro_id) VALUES ('779001', 'AGUA', @p0)", Rubro)
+        Dim Dep = Sql("INSERT INTO deposito (nombre, sector_id) VALUES ('DEP 1', @p0)", Sql("INSERT INTO sector (nombre, sucursal_id) VALUES ('S1', 1)"))
+        Dim Stk = Sql("INSERT INTO producto_stk (producto_id, utilidad, cantidad) VALUES (@p0, 30, 1)", Prod)
+        Dim Ingreso = Sql("INSERT INTO movimiento_estado (nombre, efecto) VALUES ('INGRESO', 'INGRESO')")
+        Sql("INSERT INTO movimiento (fechahora, producto_stk_id, deposito_id, usuario_id, movimiento_estado_id) VALUES ('2024-03-01', @p0, @p1, 1, @p2)", Stk, Dep, Ingreso)
+        Dim Material = Sql("INSERT INTO material (descripcion, moneda_id, costo) VALUES ('PET', @p0, 40)", Sql("INSERT INTO moneda (nombre) VALUES ('PESOS')"))
+        Sql("INSERT INTO costo_material (producto_stk_id, material_id, cantidad) VALUES (@p0, @p1, 2)", Stk, Material)
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Return Mapeo.PorId(Of rubro)(ClsVariablesSesion.Instancia.getConn, "rubro", Rubro)
+    End Function
+
+    ' The valued stock of a category: each unit with its material's cost; the stock by category before, its cost and public price by depot.
+    <Fact>
+    Public Sub StockValorizadoYProductosPorRubro_CostoDeLosMateriales()
+        Dim Bebidas = Stock()
+        Dim Valorizado As New rptStockValorizadoGarsania(ClsVariablesSesion.Instancia)
+        Valorizado.CargarDatos(New List(Of rubro) From {Bebidas})
+        Dim Listado = ReportProcessor.Listar(Valorizado)
+        Assert.Contains("txtEmpresa: EMPRESA CASA CENTRAL", Listado)
+        Assert.Contains("PESOS | ", Listado)
+        Assert.Contains("| 2.000 | 80.0000000 | ", Listado)
+        Assert.Contains("| BEBIDAS | AGUA | 0 | 30.00 | 779001 | 1.000", Listado)
+        Dim Anterior As New rptProductosXRubroGarsania_Anterior(ClsVariablesSesion.Instancia)
+        Anterior.CargarDatos(New List(Of rubro) From {Bebidas})
+        Listado = ReportProcessor.Listar(Anterior)
+        Assert.Contains("1.000 | 2.000 | 80.0000000 | 104.00 | 1.000 | AGUA |", Listado)
+        Assert.Contains("| BEBIDAS |", Listado)
+        Assert.Contains("| 104.00 | DEP 1", Listado)
+    End Sub
+
 End Class
