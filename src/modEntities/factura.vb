@@ -156,7 +156,8 @@ Namespace Global.modEntities
         Private _Usuario As usuario
         Public Property Usuario As usuario
             Get
-                Return Relacion(_Usuario, "usuario", usuario_id)
+                If _Usuario Is Nothing AndAlso usuario_id > 0 Then _Usuario = usuario.GetById(usuario_id)
+                Return _Usuario
             End Get
             Set(value As usuario)
                 _Usuario = value

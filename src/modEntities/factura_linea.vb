@@ -148,7 +148,7 @@ Namespace Global.modEntities
         ''' <summary>The order line that this invoice line billed (pedido_linea.factura_linea_id).</summary>
         Public Property Pedido_linea As pedido_linea
             Get
-                If _Pedido_linea Is Nothing AndAlso id > 0 Then _Pedido_linea = ConsultarUno(Of pedido_linea)(ClsVariablesSesion.Instancia.getConn, "SELECT * FROM pedido_linea WHERE factura_linea_id = @p0", id)
+                If _Pedido_linea Is Nothing AndAlso id > 0 Then _Pedido_linea = If(ConsultarUno(Of pedido_linea)(ClsVariablesSesion.Instancia.getConn, "SELECT * FROM pedido_linea WHERE factura_linea_id = @p0", id), New pedido_linea)
                 Return _Pedido_linea
             End Get
             Set(value As pedido_linea)

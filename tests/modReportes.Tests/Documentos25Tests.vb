@@ -195,4 +195,41 @@ Public Class Documentos25Tests
         Assert.Contains("| 104.00 | DEP 1", Listado)
     End Sub
 
+    ''' <summary>A sale of 2024-03-05 by admin to PEREZ, ANA's branch CASA in zone Z1 NORTE: 2 AGUA (rubro BEBIDAS) at 50 and 1 JABON at 30 with 10 off; returns the zone.</summary>
+    Private Shared Function Venta() As zona
+        Dim Ana = Cliente(Sesion())
+        Dim Zona = Sql("INSERT INTO zona (codigo, nombre, descripcion) VALUES ('Z1', 'NORTE', 'ZONA NORTE')")
+        Dim Casa = Sql("INSERT INTO cliente_sucursal (cliente_id, nombre, zona_id) VALUES (@p0, 'CASA', @p1)", Ana.id, Zona)
+        Dim Bebidas = Sql("INSERT INTO rubro (descripcion) VALUES ('BEBIDAS')")
+        Dim Agua = Sql("INSERT INTO producto (cod_bar, descripcion, rubro_id) VALUES ('779001', 'AGUA', @p0)", Bebidas)
+        Dim Jabon = Sql("INSERT INTO producto (cod_bar, descripcion, rubro_id) VALUES ('779002', 'JABON', @p0)", Bebidas)
+        Dim Fc = Sql("INSERT INTO factura (entidad_id, usuario_id, sucursal_id, cliente_sucursal_id, fecha, tipo_factura, tipo, nro_factura, conciliado) VALUES (@p0, 1, 1, @p1, '2024-03-05', 'VENTA', 'B', '0001-00000001', 1)", Ana.id, Casa)
+        Sql("INSERT INTO factura_linea (factura_id, producto_id, cantidad, precio, bonificacion) VALUES (@p0, @p1, 2, 50, 0), (@p0, @p2, 1, 30, 10)", Fc, Agua, Jabon)
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Return Mapeo.PorId(Of zona)(ClsVariablesSesion.Instancia.getConn, "zona", Zona)
+    End Function
+
+    ' One salesperson's sales by product and category, highest first.
+    <Fact>
+    Public Sub VentasVendedorRubro_UnVendedor_VentasPorProducto()
+        Venta()
+        Dim Rpt As New rptVentasVendedorRubro_UnVendedor
+        Rpt.CargarDatos(#3/1/2024#, #3/31/2024#, ClsVariablesSesion.Instancia.Usuario)
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("txtVendedor: ADMINISTRADOR", Listado)
+        Assert.Contains("| BEBIDAS | AGUA | ADMINISTRADOR | 100.00" & vbLf & "    ", Listado)
+        Assert.Contains("| BEBIDAS | JABON | ADMINISTRADOR | 20.00", Listado)
+    End Sub
+
+    ' The sales of the salespeople and zones chosen, one row a line with the client's branch and zone.
+    <Fact>
+    Public Sub VentasClienteDetallado_LineasDeLaZona()
+        Dim Norte = Venta()
+        Dim Rpt As New rptVentasClienteDetallado
+        Rpt.CargarDatos(#3/1/2024#, #3/31/2024#, New List(Of usuario) From {ClsVariablesSesion.Instancia.Usuario}, New List(Of zona) From {Norte})
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("| Z1 - NORTE | ADMINISTRADOR | BEBIDAS | PEREZ, ANA | False | 0 | 100.00 | 2.0000 |", Listado)
+        Assert.Contains("| 20.00 | 1.0000 | 10 | 33.33 | VENTA | 30.0000", Listado)
+    End Sub
+
 End Class
