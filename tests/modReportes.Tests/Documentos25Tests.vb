@@ -232,4 +232,24 @@ Public Class Documentos25Tests
         Assert.Contains("| 20.00 | 1.0000 | 10 | 33.33 | VENTA | 30.0000", Listado)
     End Sub
 
+    ' Invoiced and collected: a cash sale of 100, a sale of 300 with 200 on account; what was collected leaves the account out.
+    <Fact>
+    Public Sub FacturadoRecaudado_ContadoCreditoYACobrar()
+        Dim Ana = Cliente(Sesion())
+        Sql("INSERT INTO moneda (id, nombre) VALUES (1, 'PESOS')")
+        Dim Efectivo = Sql("INSERT INTO forma_pago (nombre, tipo) VALUES ('EFECTIVO', 'EFECTIVO')")
+        Dim CtaCte = Sql("INSERT INTO forma_pago (nombre, tipo) VALUES ('CUENTA CORRIENTE', 'CTA CTE')")
+        Dim Contado = Sql("INSERT INTO factura (entidad_id, usuario_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura, conciliado) VALUES (@p0, 1, 1, '2024-03-05', 'VENTA', 'B', '0001-1', 1)", Ana.id)
+        Dim Credito = Sql("INSERT INTO factura (entidad_id, usuario_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura, conciliado) VALUES (@p0, 1, 1, '2024-03-06', 'VENTA', 'B', '0001-2', 1)", Ana.id)
+        Sql("INSERT INTO pago (factura_id, forma_pago_id, importe) VALUES (@p0, @p2, 100), (@p1, @p2, 100), (@p1, @p3, 200)", Contado, Credito, Efectivo, CtaCte)
+        Dim Rpt As New rptFacturadoRecaudado(ClsVariablesSesion.Instancia)
+        Rpt.CargarDatos(#3/1/2024#, #3/31/2024#)
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("txtFactContado: 100.0000000000", Listado)
+        Assert.Contains("txtFactCred: 300.0000000000", Listado)
+        Assert.Contains("txtRecTotal: 200.0000000000", Listado)
+        Assert.Contains("txtRecACobrar: 200.0000000000", Listado)
+        Assert.Contains("| CUENTA CORRIENTE | PESOS | 200.0000 | 200.0000000000 | 50", Listado)
+    End Sub
+
 End Class
