@@ -107,7 +107,7 @@ Namespace Global.modEntities
         Private _Servicio As servicio
         Public Property Servicio As servicio
             Get
-                Return Relacion(_Servicio, "servicio", servicio_id)
+                Return Referencia(_Servicio, "servicio", servicio_id)
             End Get
             Set(value As servicio)
                 _Servicio = value

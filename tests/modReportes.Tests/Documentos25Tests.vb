@@ -252,4 +252,47 @@ Public Class Documentos25Tests
         Assert.Contains("| CUENTA CORRIENTE | PESOS | 200.0000 | 200.0000000000 | 50", Listado)
     End Sub
 
+    ' Coverage by month: the month's sales of each salesperson, its clients, orders a day and units.
+    <Fact>
+    Public Sub CoberturaDeVendedoresPorMes_VentasDelMes()
+        Venta()
+        Dim Rpt As New rptCoberturaDeVendedoresPorMes
+        Rpt.CargarDatos(#3/1/2024#, #3/31/2024#, 10)
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("1 | ADMINISTRADOR | 3 | 2024 | 1 |", Listado)
+        Assert.Contains("| 10 | MARCH | 120.00 | 1320.00", Listado)
+        Assert.Contains("| 30 | MARCH | 1 | 3.0000", Listado)
+    End Sub
+
+    ''' <summary>The user admin sells from the depot 7 (its entity's), and the fleet service at URL_API does not answer.</summary>
+    Private Shared Sub VendedorSinFlota()
+        Dim Dep = Sql("INSERT INTO deposito (nombre, nro_deposito) VALUES ('MOVIL 7', 7)")
+        Sql("INSERT INTO deposito_entidad (deposito_id, entidad_id) VALUES (@p0, 1)", Dep)
+        Sql("INSERT INTO parametro (nombre, valor) VALUES ('URL_API', 'http://127.0.0.1:9/ws')")
+    End Sub
+
+    ' Sales and km by salesperson: sales count and total of each one with a depot, and no vehicle when the service is down.
+    <Fact>
+    Public Sub VentasYKmsPorVendedores_VentasSinConexionAlServicio()
+        Venta()
+        VendedorSinFlota()
+        Dim Rpt As New rptVentasYKmsPorVendedores
+        Rpt.CargarDatos(#3/1/2024#, #3/31/2024#, Nothing)
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("1 | admin | 1 | 120.00 | 0 | 120.00 | * Sin conexión al SIUT | 0 | 0", Listado)
+    End Sub
+
+    ' Pre-sales and km by salesperson: the pre-invoices of the branch of each one with a depot.
+    <Fact>
+    Public Sub PreVentasYKmsPorVendedores_PreventasSinConexionAlServicio()
+        Dim Ana = Cliente(Sesion())
+        VendedorSinFlota()
+        Dim Pf = Sql("INSERT INTO prefactura (entidad_id, usuario_id, sucursal_id, fecha, tipo_factura) VALUES (@p0, 1, 1, '2024-03-05', 'VENTA')", Ana.id)
+        Sql("INSERT INTO prefactura_linea (prefactura_id, cantidad, precio) VALUES (@p0, 3, 40)", Pf)
+        Dim Rpt As New rptPreVentasYKmsPorVendedores
+        Rpt.CargarDatos(#3/1/2024#, #3/31/2024#, Nothing, 1)
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("1 | admin | 1 | 120.00 | 0 | 120.00 | * Sin conexión al SIUT | 0 | 0", Listado)
+    End Sub
+
 End Class
