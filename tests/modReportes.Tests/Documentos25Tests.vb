@@ -295,4 +295,30 @@ Public Class Documentos25Tests
         Assert.Contains("1 | admin | 1 | 120.00 | 0 | 120.00 | * Sin conexión al SIUT | 0 | 0", Listado)
     End Sub
 
+    ' The print of the characteristics by entity carries the session's stamp and no rows.
+    <Fact>
+    Public Sub EntidadCaracteristica_SoloCabecera()
+        Sesion()
+        Dim Rpt As New rptEntidadCaracteristica(ClsVariablesSesion.Instancia)
+        Rpt.CargarDatos(#3/1/2024#, #3/31/2024#, "PROFESION")
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("txtImpresion: Impresión: " & ClsVariablesSesion.Instancia.FechaHora.ToShortDateString, Listado)
+        Assert.Contains("[ctbCaracteristicas]" & vbLf & "  txtImpresion", Listado)
+    End Sub
+
+    ' The ranking of bad debts: what each client owes on account past the months of arrears, with its salesperson and agreement.
+    <Fact>
+    Public Sub RankingIncobrablesPorVendedor_DeudaVencidaPorVendedor()
+        Dim Ana = Cliente(Sesion())
+        Sql("INSERT INTO cuenta (id, madre_id, descripcion) VALUES (11300000, 0, 'CONVENIO NORTE')")
+        Sql("INSERT INTO forma_pago (nombre, tipo, cuenta_id) VALUES ('CUENTA CORRIENTE', 'CTA CTE', 11300000)")
+        Sql("INSERT INTO factura (proceso_id, entidad_id, usuario_id, sucursal_id, fecha, tipo_factura) VALUES (40, @p0, 1, 1, '2020-01-05', 'VENTA')", Ana.id)
+        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, entidad_id, debe, haber, vencimiento, comprobante) VALUES (40, 11300000, @p0, 500, 0, '2020-02-05', 'C1'), (41, 11300000, @p0, 0, 200, '2020-02-10', 'C1')", Ana.id)
+        Dim Rpt As New rptRankingIncobrablesPorVendedor(ClsVariablesSesion.Instancia)
+        Rpt.CargarDatos()
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("| 1 | ADMINISTRADOR | CONVENIO NORTE | CONVENIO NORTE | 40 | 300.0000 | ORANSALTA |", Listado)
+        Assert.Equal("idVendedor", Rpt.ReportParameters("Agrupacion1").Value)
+    End Sub
+
 End Class
