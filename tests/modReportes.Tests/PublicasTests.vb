@@ -461,4 +461,38 @@ Public Class PublicasTests
         Assert.Equal({Producto}, oProductos.FillListByNorvera.Select(Function(p) p.id))
     End Sub
 
+    ' Monitoring's category box opens the log category tree; checking a category checks its children and Aceptar
+    ' hands back the checked leaves. Opened again, the tree comes back as it was left; cancelling clears the choice.
+    <Fact>
+    Public Sub ArbolSeleccionDevuelveLasCategoriasTildadas()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Dim Ventas = Sql("INSERT INTO log_categoria (descripcion, orden) VALUES ('VENTAS', 1)")
+        Dim Factura = Sql("INSERT INTO log_categoria (descripcion, orden, log_categoria_padre_id) VALUES ('FACTURA', 1, @p0)", Ventas)
+        Dim Nota = Sql("INSERT INTO log_categoria (descripcion, orden, log_categoria_padre_id) VALUES ('NOTA', 2, @p0)", Ventas)
+        Sql("INSERT INTO log_categoria (descripcion, orden) VALUES ('COMPRAS', 2)")
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Frm = Abrir("ReporteMonitoreoOperaciones", #2016-01-01#, #2016-01-31#)
+        Dim Casilla = CType(Control(Frm, "spcIzq"), SplitContainer).Panel1.Controls.OfType(Of CheckBox).Single(Function(c) c.Text = "Seleccionar Categorías")
+        Dim Elegidas = GetType(FrmReportes).GetProperty("lstLogCategorias", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Dim Textos As New List(Of String)
+        Mensajes(Sub() Casilla.Checked = True, Function(F)
+                                                   If TypeOf F IsNot DlgArbolSeleccion Then Return False
+                                                   CType(Control(F, "tvSeleccion"), TreeView).Nodes(0).Checked = True
+                                                   CType(Control(F, "btnAceptar"), Button).PerformClick()
+                                                   Return True
+                                               End Function)
+        Assert.False(Casilla.Checked)
+        Assert.Equal({Factura, Nota}, CType(Elegidas.GetValue(Frm), List(Of log_categoria)).Select(Function(c) c.id))
+        Mensajes(Sub() Casilla.Checked = True, Function(F)
+                                                   If TypeOf F IsNot DlgArbolSeleccion Then Return False
+                                                   Dim Nodo = CType(Control(F, "tvSeleccion"), TreeView).Nodes(0)
+                                                   Textos.Add(Nodo.Text & " " & Nodo.Nodes(1).Checked)
+                                                   F.Close()
+                                                   Return True
+                                               End Function)
+        Assert.Equal({"1 - VENTAS True"}, Textos)
+        Assert.Empty(CType(Elegidas.GetValue(Frm), List(Of log_categoria)))
+        Frm.Close()
+    End Sub
+
 End Class
