@@ -1283,7 +1283,11 @@ CREATE TABLE IF NOT EXISTS remito_linea (
   id INT AUTO_INCREMENT PRIMARY KEY, remito_id INT NOT NULL DEFAULT 0, producto_id INT NOT NULL DEFAULT 0, producto_stk_id INT NOT NULL DEFAULT 0, servicio_id INT NOT NULL DEFAULT 0,
   deposito_origen_id INT NOT NULL DEFAULT 0, deposito_destino_id INT NOT NULL DEFAULT 0, orden_entrega_retiro_linea_id INT NOT NULL DEFAULT 0, factura_linea_id INT NOT NULL DEFAULT 0, gasto_tipo_id INT NOT NULL DEFAULT 0,
   cantidad DECIMAL(14,3) NOT NULL DEFAULT 0, costo DECIMAL(14,4) NOT NULL DEFAULT 0, precio DECIMAL(14,4) NOT NULL DEFAULT 0, descripcion VARCHAR(200) NOT NULL DEFAULT '',
-  tipo_bolsa VARCHAR(30) NOT NULL DEFAULT '', nro_bolsa INT NOT NULL DEFAULT 0, KEY (remito_id)
+  tipo_bolsa VARCHAR(30) NOT NULL DEFAULT '', nro_bolsa INT NOT NULL DEFAULT 0, adicional TEXT NULL, KEY (remito_id)
+);
+CREATE TABLE IF NOT EXISTS tramite (
+  id INT AUTO_INCREMENT PRIMARY KEY, numero VARCHAR(30) NOT NULL DEFAULT '', sucursal_id INT NOT NULL DEFAULT 0, cliente_id INT NOT NULL DEFAULT 0,
+  cliente_beneficiario_id INT NOT NULL DEFAULT 0
 );
 CREATE TABLE IF NOT EXISTS orden_entrega (
   id INT AUTO_INCREMENT PRIMARY KEY, nro_orden VARCHAR(30) NOT NULL DEFAULT '', fechahora DATETIME NOT NULL, fecha_entrega DATETIME NULL, entidad_id INT NOT NULL DEFAULT 0,
@@ -1556,7 +1560,8 @@ CREATE TABLE fiscal_lote_linea (
 -- rep16: the marks of the time clock (ANVIZ), which the clock's own software writes: one row a mark of a user.
 CREATE TABLE asistencia (id INT AUTO_INCREMENT PRIMARY KEY, usuario_id INT NOT NULL DEFAULT 0, fechahora DATETIME NOT NULL, KEY (usuario_id, fechahora));
 INSERT INTO empresa (id, razonsocial, marca) VALUES (1, 'EMPRESA', 'EMPRESA');
-INSERT INTO sucursal (id, empresa_id, nombre, nro, sucursal_sub_id) VALUES (1, 1, 'CASA CENTRAL', 1, 1);
+INSERT INTO sucursal (id, empresa_id, entidad_id, nombre, nro, sucursal_sub_id) VALUES (1, 1, 900000, 'CASA CENTRAL', 1, 1);
 INSERT INTO entidad (id, apellido, nombre) VALUES (1, 'ADMINISTRADOR', '');
+INSERT INTO entidad (id, apellido, nombre) VALUES (900000, 'CASA CENTRAL', '');
 INSERT INTO usuario (id, entidad_id, usuario, superusuario) VALUES (1, 1, 'admin', 1);
 INSERT INTO usuario_sucursal (usuario_id, sucursal_id) VALUES (1, 1);

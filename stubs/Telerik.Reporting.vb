@@ -795,6 +795,8 @@ Namespace Telerik.Reporting.Barcodes
 
     ''' <summary>The symbology of a Barcode item.</summary>
     Public MustInherit Class Encoder
+
+        Public Property ShowText As Boolean = True
     End Class
 
     Public Class Code128Encoder

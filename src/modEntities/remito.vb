@@ -104,7 +104,8 @@ Namespace Global.modEntities
         Private _Usuario As usuario
         Public Property Usuario As usuario
             Get
-                Return Referencia(_Usuario, "usuario", usuario_id)
+                If _Usuario Is Nothing Then _Usuario = If(If(usuario_id > 0, usuario.GetById(usuario_id), Nothing), New usuario)
+                Return _Usuario
             End Get
             Set(value As usuario)
                 _Usuario = value
@@ -392,6 +393,11 @@ Namespace Global.modEntities
                 r.lst_RemitoLinea.ForEach(Sub(x) x.Remito = rc)
             Next
             Return lstRemitos
+        End Function
+
+        ''' <summary>The note's lines as a document prints them: invoice line, description, quantity, bar code, price and the line itself.</summary>
+        Public Function getSourceLineas() As IList
+            Return lst_RemitoLinea.Select(Function(l) New With {l.factura_linea_id, .descripcion = l.v_Descripcion, .v_cantidad = l.cantidad, l.cod_bar, l.vPrecioVta, .RemitoLinea = l}).ToList()
         End Function
 
     End Class
