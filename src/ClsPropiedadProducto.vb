@@ -76,7 +76,7 @@ Public Class ClsPropiedadProducto
                     .AllowNull = True
                     }
             parPV.AvailableValues.DisplayMember = "valor"
-            parPV.AvailableValues.ValueMember = "valores"
+            parPV.AvailableValues.ValueMember = "parametro"
             parPV.AvailableValues.Sortings.Add(New Sorting("=valor", SortDirection.Asc))
             parPV.AvailableValues.DataSource = lstPV
             parPV.Visible = True

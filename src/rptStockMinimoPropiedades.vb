@@ -274,7 +274,7 @@ Partial Public Class rptStockMinimoPropiedades
 
         Dim lstPropMostrar As New List(Of modEntities.propiedad_producto)
         If Me.ReportParameters("parPropiedadesMostrar").Value IsNot Nothing Then
-            lstPropMostrar = Me.lstPP.FindAll(Function(x) DirectCast(Me.ReportParameters("parPropiedadesMostrar").Value, Integer()).ToList.Exists(Function(y) y.ToString = x.Propiedad.nombre.Trim.ToUpper)).ToList
+            lstPropMostrar = Me.lstPP.FindAll(Function(x) DirectCast(Me.ReportParameters("parPropiedadesMostrar").Value, Object()).ToList.Exists(Function(y) y.ToString = x.Propiedad.nombre.Trim.ToUpper)).ToList
         End If
 
         Dim mostrarImg As Boolean = False

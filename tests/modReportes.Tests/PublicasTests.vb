@@ -495,4 +495,38 @@ Public Class PublicasTests
         Frm.Close()
     End Sub
 
+    ' Stock minimum with properties: each product property of selection becomes a report parameter offering its values
+    ' and "SIN ESPECIFICAR", the crosstab keeps a row by the values chosen, and each row carries its product's values.
+    <Fact>
+    Public Sub PropiedadProductoParametrosDelStockMinimo()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Dim Rubro = Sql("INSERT INTO rubro (descripcion) VALUES ('BEBIDAS')")
+        Sql("INSERT INTO entidad (id, apellido) VALUES (992604, 'BEBIDAS SA')")
+        Dim Proveedor = Sql("INSERT INTO proveedor (entidad_id, razon_social) VALUES (992604, 'BEBIDAS SA')")
+        Dim Producto = Sql("INSERT INTO producto (descripcion, rubro_id, stock_minimo) VALUES ('GASEOSA', @p0, 10)", Rubro)
+        Sql("INSERT INTO producto_calculo (producto_id, proveedor_id) VALUES (@p0, @p1)", Producto, Proveedor)
+        Dim Color = Sql("INSERT INTO propiedad (nombre, pertenece, tipo) VALUES ('COLOR (BASE)', 'PRODUCTO', 'SELECCION')")
+        Dim Rojo = Sql("INSERT INTO propiedad_valor (propiedad_id, valor) VALUES (@p0, 'ROJO')", Color)
+        Sql("INSERT INTO propiedad_producto (producto_id, propiedad_id, propiedad_valor_id, valor) VALUES (@p0, @p1, @p2, 'ROJO')", Producto, Color, Rojo)
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Frm = Abrir("StockMinimoPropiedades", #2016-01-01#, #2016-01-31#)
+        For Each N As TreeNode In CType(Control(Frm, "tvRubros"), TreeView).Nodes
+            N.Checked = N.Text.Contains("BEBIDAS")
+        Next
+        CType(Control(Frm, "cbxRadProveedores"), Telerik.WinControls.UI.RadDropDownList).SelectedIndex = 0
+        CType(Control(Frm, "cbxPropiedades"), ComboBox).SelectedValue = True
+        Pulsar(Frm)
+        Dim Rpt = Reporte(Frm)
+        Dim Parametro = Rpt.ReportParameters("parCOLORBASE")
+        Assert.Equal({"COLOR (BASE),SIN ESPECIFICAR", "COLOR (BASE),ROJO"}, CType(Parametro.AvailableValues.DataSource, IEnumerable).Cast(Of Object).Select(Function(v) CStr(v.parametro)))
+        Dim Ctb = CType(Rpt.Items.Find("ctbStock", True).Single, Telerik.Reporting.Crosstab)
+        Assert.Contains("COLOR (BASE): SIN ESPECIFICAR, ROJO", Listado(Frm))
+        Assert.Equal("= modReportes.ClsPropiedadProducto.tienePropiedad(lstPV, Parameters.parCOLORBASE.Value)", Ctb.Filters.Single.Expression)
+        Dim Valores = CType(CType(Ctb.DataSource, IEnumerable).Cast(Of Object).Single(Function(f) f.descripcion = "GASEOSA").lstPV, List(Of String))
+        Assert.Equal({"COLOR (BASE),ROJO"}, Valores)
+        Assert.True(ClsPropiedadProducto.tienePropiedad(Valores, New Object() {"COLOR (BASE),ROJO"}))
+        Assert.False(ClsPropiedadProducto.tienePropiedad(Valores, New Object() {"COLOR (BASE),SIN ESPECIFICAR"}))
+        Frm.Close()
+    End Sub
+
 End Class
