@@ -529,4 +529,31 @@ Public Class PublicasTests
         Frm.Close()
     End Sub
 
+    ' The detailed purchase VAT book of a month: a supplier's invoice gives its VAT entry and its net expense entry,
+    ' named after the supplier and the invoice.
+    <Fact>
+    Public Sub LibroIvaCompraDetalladoNetoEIvaDeUnaFactura()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Sql("INSERT INTO entidad (id, apellido, cuil) VALUES (992605, 'MADERERA', '30-1')")
+        Sql("INSERT INTO proveedor (entidad_id, razon_social, condicioniva) VALUES (992605, 'MADERERA SA', 'RESPONSABLE INSCRIPTO')")
+        Dim Gasto = Sql("INSERT INTO cuenta (descripcion) VALUES ('MERCADERIA')")
+        Sql("INSERT INTO gasto_tipo (descripcion, cuenta_id) VALUES ('MERCADERIA', @p0)", Gasto)
+        Dim Iva = Sql("INSERT INTO cuenta (descripcion) VALUES ('IVA CREDITO FISCAL 21%')")
+        Sql("INSERT INTO impuesto (nombre, tipo, grupo, valor, cuenta_id, orden) VALUES ('IVA 21', 'CREDITO', 'IVA', 21, @p0, 1)", Iva)
+        Dim Proveedores = Sql("INSERT INTO cuenta (descripcion) VALUES ('PROVEEDORES')")
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Proceso = Sql("INSERT INTO proceso (sucursal_id, fechahora) VALUES (1, '2016-03-10')")
+        Sql("INSERT INTO factura (proceso_id, entidad_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura) VALUES (@p0, 992605, 1, '2016-03-10', 'COMPRA', 'A', '0002-00000311')", Proceso)
+        Dim Asiento = Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, entidad_id, debe, vencimiento) VALUES (@p0, @p1, 992605, 210, '2016-03-10')", Proceso, Iva)
+        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, entidad_id, debe, haber, vencimiento) VALUES (@p0, @p1, 992605, 1000, 0, '2016-03-10'), (@p0, @p2, 992605, 0, 1210, '2016-03-10')", Proceso, Gasto, Proveedores)
+        Dim Libro = Sql("INSERT INTO libro_iva (periodo, tipo, sucursal_id) VALUES ('2016-03-01', 'COMPRA', 1)")
+        Sql("INSERT INTO libro_iva_linea (libro_iva_id, libro_diario_id) VALUES (@p0, @p1)", Libro, Asiento)
+        Dim Frm = Abrir("LibroComprasDetallado", #2016-03-01#, #2016-03-31#)
+        Assert.Empty(Pulsar(Frm))
+        Dim Texto = Listado(Frm)
+        Assert.Contains("| IVA   21% |  | 03/10/2016 00:00:00 | FCC A 0002-00000311 | MADERERA SA | 30-1 | 0 | 0 | 210.0000 | 1", Texto)
+        Assert.Contains("| MERCADERIA |  | 03/10/2016 00:00:00 | FCC A 0002-00000311 | MADERERA SA | 30-1 | 1000.0000 | 0 | 0 | 0", Texto)
+        Frm.Close()
+    End Sub
+
 End Class
