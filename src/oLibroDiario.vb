@@ -1306,9 +1306,8 @@ Public Class oLibroDiario
                 campos = campos.Replace("l.debe", "SUM(debe) as debe")
                 campos = campos.Replace("l.haber", "SUM(haber) as haber")
                 Dim strIdsCuentas = ","
-                ' The result is pasted into IN (...) below, so it must be text that SQL accepts as
-                ' an id list.
-                strIdsCuentas = String.Join(",", modEntities.ClsEnumerados.Instancia.Formas_Pago.FindAll(Function(f) f.aplicable.Contains("CLIENTE") And f.tipo = "CTA CTE"))
+                ' The parent accounts of the clients' CTA CTE forms, pasted into IN (...) below.
+                strIdsCuentas = String.Join(",", modEntities.ClsEnumerados.Instancia.Formas_Pago.FindAll(Function(f) f.aplicable.Contains("CLIENTE") And f.tipo = "CTA CTE").Select(Function(f) f.Cuenta.madre_id))
                 .CommandText = "SELECT fechahora," & campos & ",madre_id,p.observacion FROM libro_diario l " & vbNewLine &
                     " JOIN proceso as p ON p.id=l.proceso_id" & vbNewLine &
                     " JOIN cuenta ON l.cuenta_id= cuenta.id" & vbNewLine &

@@ -556,4 +556,32 @@ Public Class PublicasTests
         Frm.Close()
     End Sub
 
+    ' The clients' current accounts in the journal (the sub-accounts of the CTA CTE form's parent): debtors of a period
+    ' with the balance before it, balances by account, the total before a date, the period by kind of operation, and a
+    ' client's statement, by due date or by the date of the receipt that paid it.
+    <Fact>
+    Public Sub LibroDiarioCuentasCorrientesDeClientes()
+        Preparar()
+        Sql("UPDATE entidad SET localidad_id = @p0 WHERE id = @p1", Sql("INSERT INTO localidad (nombre) VALUES ('SALTA')"), Cliente)
+        Sql("INSERT INTO moneda (id, nombre) VALUES (1, 'PESOS')")
+        Dim Madre = Sql("INSERT INTO cuenta (descripcion) VALUES ('DEUDORES')")
+        Dim Cuenta = Sql("INSERT INTO cuenta (descripcion, madre_id) VALUES ('DEUDORES POR VENTAS', @p0)", Madre)
+        Sql("INSERT INTO forma_pago (nombre, tipo, aplicable, cuenta_id) VALUES ('CTA CTE', 'CTA CTE', 'CLIENTE', @p0)", Cuenta)
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Antes = Sql("INSERT INTO proceso (sucursal_id, proceso_cat_id, fechahora) VALUES (1, 1, '2016-01-15')")
+        Dim Venta = Sql("INSERT INTO proceso (sucursal_id, proceso_cat_id, fechahora) VALUES (1, 1, '2016-02-10')")
+        Dim Cobro = Sql("INSERT INTO proceso (sucursal_id, proceso_cat_id, fechahora) VALUES (1, 2, '2016-02-20')")
+        Sql("INSERT INTO recibo (nro_recibo, proceso_id, cliente_id, sucursal_id, fechahora) VALUES (9, @p0, @p1, 1, '2016-03-02')", Cobro, Cliente)
+        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, entidad_id, sucursal_id, debe, haber, vencimiento) VALUES (@p0, @p3, @p4, 1, 100, 0, '2016-01-15'), (@p1, @p3, @p4, 1, 300, 0, '2016-02-10'), (@p2, @p3, @p4, 1, 0, 50, '2016-02-20')", Antes, Venta, Cobro, Cuenta, Cliente)
+        Dim Deudor = oLibroDiario.FillDeudores(#2016-02-01#, #2016-02-29#).Single
+        Assert.Equal({300D, 50D, 100D}, {Deudor.debe, Deudor.haber, Deudor.SaldoAnte})
+        Dim PorCuenta = oLibroDiario.FillDeudoresxCuenta(#2016-02-29#).Single
+        Assert.Equal({CDec(Cuenta), 400D, 50D}, {CDec(PorCuenta.cuenta_id), PorCuenta.debe, PorCuenta.haber})
+        Assert.Equal(100D, oLibroDiario.getSaldosCtaCte(#2016-02-01#).Single.debe)
+        Assert.Equal({"1 300 0", "2 0 50"}, oLibroDiario.getCtaCteXconcepto(#2016-02-01#, #2016-02-29#).OrderBy(Function(x) x.proceso_cat_id).Select(Function(x) x.proceso_cat_id & " " & x.debe.ToString("0") & " " & x.haber.ToString("0")))
+        Assert.Equal({Venta, Cobro}, oLibroDiario.FillEstadoCuentaCliente(#2016-02-01#, #2016-02-29#, Cliente).Select(Function(x) x.proceso_id).OrderBy(Function(x) x))
+        Assert.Equal({Venta}, oLibroDiario.FillByEstadoCuentaCliente(#2016-02-01#, #2016-02-29#, Cliente).Select(Function(x) x.proceso_id))
+        Assert.Equal(100D, oLibroDiario.FillSaldoEstadoCuentaCliente(#2016-02-01#, Cliente).Single.debe)
+    End Sub
+
 End Class
