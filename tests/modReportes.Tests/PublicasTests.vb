@@ -584,4 +584,27 @@ Public Class PublicasTests
         Assert.Equal(100D, oLibroDiario.FillSaldoEstadoCuentaCliente(#2016-02-01#, Cliente).Single.debe)
     End Sub
 
+    ' A client's card coupon in the journal: to collect while it is due and unreconciled, pending settlement until a
+    ' settlement line takes it, and among the card's entries of the period.
+    <Fact>
+    Public Sub LibroDiarioCuponesDeTarjeta()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Sql("INSERT INTO moneda (id, nombre) VALUES (1, 'PESOS')")
+        Dim Tarjetas = Sql("INSERT INTO cuenta (descripcion) VALUES ('TARJETAS')")
+        Dim Visa = Sql("INSERT INTO cuenta (descripcion, madre_id) VALUES ('VISA', @p0)", Tarjetas)
+        Sql("INSERT INTO forma_pago (nombre, tipo, aplicable, cuenta_id) VALUES ('TARJETA', 'TARJETA', 'CLIENTE', @p0)", Tarjetas)
+        Dim Tarjeta = Sql("INSERT INTO tarjeta (nombre, cuenta_id) VALUES ('VISA', @p0)", Visa)
+        Dim Cobro = Sql("INSERT INTO tarjeta_cobro (tarjeta_id, nombre) VALUES (@p0, '1 PAGO')", Tarjeta)
+        Dim Proceso = Sql("INSERT INTO proceso (sucursal_id, fechahora) VALUES (1, '2016-04-05 11:00')")
+        Dim Pago = Sql("INSERT INTO pago (proceso_id, importe) VALUES (@p0, 500)", Proceso)
+        Dim Cupon = Sql("INSERT INTO pago_tarjeta (pago_id, pago_tarjeta_id, importe, cupon, lote) VALUES (@p0, @p1, 500, '4711', 12)", Pago, Cobro)
+        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, sucursal_id, debe, vencimiento) VALUES (@p0, @p1, 1, 500, '2016-05-05')", Proceso, Visa)
+        Assert.Equal({"4711 500"}, oLibroDiario.FillCuponesACobrar(#2016-05-01#, #2016-05-31#).Select(Function(c) c.cupon & " " & c.debe.ToString("0")))
+        Assert.Empty(oLibroDiario.FillCuponesACobrar(#2016-05-01#, #2016-05-31#, True))
+        Assert.Equal({"4711 12"}, oLibroDiario.FillCuponesPendientesLiq(#2016-04-01#, #2016-04-30#).Select(Function(c) c.cupon & " " & c.lote))
+        Assert.Equal({500D}, oLibroDiario.FillLiquidacionesTarjetas(#2016-05-01#, #2016-05-31#, Tarjeta).Select(Function(c) c.debe))
+        Sql("INSERT INTO tarjeta_liquidacion_linea (tarjeta_liquidacion_id, pago_tarjeta_id, importe) VALUES (1, @p0, 500)", Cupon)
+        Assert.Empty(oLibroDiario.FillCuponesPendientesLiq(#2016-04-01#, #2016-04-30#))
+    End Sub
+
 End Class
