@@ -235,4 +235,8 @@ Partial Public Class rptEstCtaGarsania_AntesDeT2019
 
         Return _acumuladoSenia
     End Function
+
+    Private Shared Function esSenia(s As servicio) As Boolean
+        Return s.es_senia
+    End Function
 End Class

@@ -33,6 +33,13 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        ''' <summary>Whether the service is a deposit (SENIA among its kinds).</summary>
+        Public ReadOnly Property es_senia As Boolean
+            Get
+                Return vEsTipo("SENIA")
+            End Get
+        End Property
+
         ''' <summary>Whether Clase is one of the kinds in tipo (case-insensitive).</summary>
         Public Function vEsTipo(ByVal Clase As String) As Boolean
             Return tipo.ToUpper().Split(","c).Select(Function(x) x.Trim()).Contains(Clase.ToUpper())
