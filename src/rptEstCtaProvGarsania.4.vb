@@ -2,7 +2,6 @@ Option Compare Text
 Imports Telerik.Reporting.Drawing
 Imports Telerik.Reporting
 Imports modEntities
-Imports MySql.Data.MySqlClient
 Imports modFunciones
 
 Partial Public Class rptEstCtaProvGarsania

@@ -9,6 +9,13 @@ Public Class rptRemitosPendientes
         ClsVariablesSesion.Instancia = ClsVarSess
     End Sub
 
+    ''' <summary>The table of the notes, as the supplier statements read it.</summary>
+    Friend ReadOnly Property ctbRemitos As Telerik.Reporting.Table
+        Get
+            Return tblDatos
+        End Get
+    End Property
+
     Public Sub CargarDatos(ByVal Proveedor As entidad)
         Cargar("al " & ClsMain.FechaHoy.ToShortDateString,
                "SELECT r.fechahora AS Fecha, r.num_remito AS Numero, TRIM(CONCAT(e.apellido, ' ', e.nombre)) AS Proveedor, COALESCE(SUM(rl.cantidad), 0) AS Cantidad" &
