@@ -1,7 +1,7 @@
 Partial Class rptEstCtaZentanix
     Inherits Telerik.Reporting.Report
 
-    ''' <summary>Creates the report's items: logo, title, print time and period in the page header, the pending instalments' and the whole account's crosstabs in the detail, and the branches' parameter.</summary>
+    ''' <summary>Creates the report's items: logo, title, print time and period in the page header, the pending instalments' and the whole account's crosstabs in the detail, and the branches' parameter (its value stays the list of ids that CargarDatos sets and MostrarDatos reads back).</summary>
     Private Sub InitializeComponent()
         Me.pageHeaderSection1 = New Telerik.Reporting.PageHeaderSection With {.Name = "pageHeaderSection1"}
         Me.detail = New Telerik.Reporting.DetailSection With {.Name = "detail"}
@@ -16,7 +16,7 @@ Partial Class rptEstCtaZentanix
         Me.pageHeaderSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox16, Me.picLogoEmpresa, Me.txtImpresion, Me.txtFechas})
         Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.ctbMeses, Me.txtTitCtaCte, Me.ctbTodo})
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1})
-        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parSucursales", .Text = "Sucursales", .MultiValue = True, .Visible = True})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parSucursales", .Text = "Sucursales", .Visible = True})
         Me.Name = "rptEstCtaZentanix"
     End Sub
 

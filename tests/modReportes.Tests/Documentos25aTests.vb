@@ -1,0 +1,63 @@
+Imports modEntities
+Imports modReportes
+Imports Telerik.Reporting.Processing
+
+''' <summary>The account statements as other modules print them: entities from rows in MariaDB, CargarDatos, the listing.</summary>
+Public Class Documentos25aTests
+
+    Private Shared Function Sql(Texto As String, ParamArray Valores() As Object) As Integer
+        Return CInt(Mapeo.Ejecutar(ClsVariablesSesion.Instancia.getConn, Texto, Valores))
+    End Function
+
+    ''' <summary>The session on branch 1 with pesos, and the client PEREZ, ANA; returns it loaded.</summary>
+    Private Shared Function Cliente() As cliente
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Sql("INSERT INTO moneda (id, nombre) VALUES (1, 'PESOS')")
+        Dim Id = Sql("INSERT INTO entidad (apellido, nombre) VALUES ('PEREZ', 'ANA')")
+        Sql("INSERT INTO cliente (entidad_id, sucursal_id) VALUES (@p0, 1)", Id)
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Return cliente.FillListByClienteIds(New List(Of Integer) From {Id}, ClsVariablesSesion.Instancia.getConn).Single
+    End Function
+
+    ''' <summary>A process of the category given (a new one by name) on the date given; returns its id.</summary>
+    Private Shared Function Proceso(Categoria As String, Fecha As Date) As Integer
+        Dim Cat = Sql("INSERT INTO proceso_cat (descripcion) VALUES (@p0)", Categoria)
+        Return Sql("INSERT INTO proceso (proceso_cat_id, sucursal_id, fechahora, fecha_operacion) VALUES (@p0, 1, @p1, @p1)", Cat, Fecha)
+    End Function
+
+    ''' <summary>
+    ''' The client's current account (CTA CTE of clients): an invoice of 300 before May 2019, in May an
+    ''' invoice of 1000 (FC B 0001-00000010) and a receipt of 400 (nro 77).
+    ''' </summary>
+    Private Shared Sub CuentaCorriente(Cli As cliente)
+        Sql("INSERT INTO cuenta (id, madre_id, descripcion) VALUES (11410000, 0, 'DEUDORES POR VENTAS')")
+        Sql("INSERT INTO forma_pago (nombre, tipo, aplicable, cuenta_id) VALUES ('CUENTA CORRIENTE', 'CTA CTE', 'CLIENTE', 11410000)")
+        Dim Antes = Proceso("VENTA", #2019-04-10#)
+        Sql("INSERT INTO factura (proceso_id, entidad_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura) VALUES (@p0, @p1, 1, '2019-04-10', 'VENTA', 'B', '0001-00000009')", Antes, Cli.id)
+        Dim Venta = Proceso("VENTA", #2019-05-10#)
+        Sql("INSERT INTO factura (proceso_id, entidad_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura, observacion) VALUES (@p0, @p1, 1, '2019-05-10', 'VENTA', 'B', '0001-00000010', 'MESA')", Venta, Cli.id)
+        Dim Cobro = Proceso("COBRO", #2019-05-20#)
+        Sql("INSERT INTO recibo (proceso_id, nro_recibo, tipo, cliente_id, sucursal_id, fechahora) VALUES (@p0, 77, 'X', @p1, 1, '2019-05-20')", Cobro, Cli.id)
+        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, entidad_id, sucursal_id, debe, haber, vencimiento, comprobante) VALUES " &
+            "(@p0, 11410000, @p3, 1, 300, 0, '2019-04-10', 'FC 9'), (@p1, 11410000, @p3, 1, 1000, 0, '2019-06-10', 'FC 10'), (@p2, 11410000, @p3, 1, 0, 400, '2019-05-20', 'RE 77')",
+            Antes, Venta, Cobro, Cli.id)
+        ClsEnumerados.Instancia = New ClsEnumerados
+    End Sub
+
+    ' The statements of a client's account: the balance before May, the invoice and the receipt of May.
+    <Fact>
+    Public Sub EstCtaGarsania_SaldoAnteriorFacturaYRecibo()
+        Dim Cli = Cliente()
+        CuentaCorriente(Cli)
+        For Each Rpt As Telerik.Reporting.Report In {New rptEstCtaGarsania(ClsVariablesSesion.Instancia), New rptEstCtaGarsania_AntesDeT2019(ClsVariablesSesion.Instancia), New rptEstCtaZentanix(ClsVariablesSesion.Instancia)}
+            CallByName(Rpt, "CargarDatos", CallType.Method, #2019-05-01#, #2019-05-31#, Cli)
+            Dim Listado = ReportProcessor.Listar(Rpt)
+            Assert.Contains("| 1000.0000 | 0.0000 | 1000.0000000000 | 0.0000000000 | 1 | PESOS | 0 | " & #2019-06-10#.ToString, Listado)
+            Assert.Contains("| FC B 0001-00000010 | ", Listado)
+            Assert.Contains("| RE 77 | 1 | RE X 77 | ", Listado)
+            Assert.Contains("0 | 0 | 300.0000 | 0 | 300.0000000000 |", Listado)
+            Assert.Contains(" Saldo Anterior | 1 | Saldo al " & #2019-05-01#.ToShortDateString & " | ", Listado)
+        Next
+    End Sub
+
+End Class
