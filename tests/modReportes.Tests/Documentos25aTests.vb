@@ -13,7 +13,8 @@ Public Class Documentos25aTests
     Private Shared Function Cliente() As cliente
         ClsVariablesSesion.Instancia.Iniciar(1, 1)
         Sql("INSERT INTO moneda (id, nombre) VALUES (1, 'PESOS')")
-        Dim Id = Sql("INSERT INTO entidad (apellido, nombre) VALUES ('PEREZ', 'ANA')")
+        Dim Localidad = Sql("INSERT INTO localidad (nombre) VALUES ('ORAN')")
+        Dim Id = Sql("INSERT INTO entidad (apellido, nombre, localidad_id) VALUES ('PEREZ', 'ANA', @p0)", Localidad)
         Sql("INSERT INTO cliente (entidad_id, sucursal_id) VALUES (@p0, 1)", Id)
         ClsEnumerados.Instancia = New ClsEnumerados
         Return cliente.FillListByClienteIds(New List(Of Integer) From {Id}, ClsVariablesSesion.Instancia.getConn).Single
@@ -58,6 +59,20 @@ Public Class Documentos25aTests
             Assert.Contains("0 | 0 | 300.0000 | 0 | 300.0000000000 |", Listado)
             Assert.Contains(" Saldo Anterior | 1 | Saldo al " & #2019-05-01#.ToShortDateString & " | ", Listado)
         Next
+    End Sub
+
+    ' The plain statement: the balance before May, then the lines of May (the invoice falls due in June); the total adds the balance.
+    <Fact>
+    Public Sub EstadoCuentaCliente_SaldoAnteriorYMovimientosPorFecha()
+        Dim Cli = Cliente()
+        CuentaCorriente(Cli)
+        Dim Rpt As New rptEstadoCuentaCliente(ClsVariablesSesion.Instancia)
+        Rpt.CargarDatos(#2019-05-01#, #2019-05-31#, Cli)
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("txtSaldo: " & String.Format("{0:C2}", 300D), Listado)
+        Assert.Equal(300D, CDec(Rpt.ReportParameters("saldoAnterior").Value))
+        Assert.Contains("| Re-X | 77 |  | -400.0000 | ", Listado)
+        Assert.DoesNotContain("0001-00000009", Listado)
     End Sub
 
 End Class
