@@ -45,13 +45,17 @@ Public Class Documentos25aTests
         ClsEnumerados.Instancia = New ClsEnumerados
     End Sub
 
-    ' The statements of a client's account: the balance before May, the invoice and the receipt of May.
+    ' The statements of a client's account (rptMovimientosCtaCte at the session's branch): the balance before May, the invoice and the receipt of May.
     <Fact>
     Public Sub EstCtaGarsania_SaldoAnteriorFacturaYRecibo()
         Dim Cli = Cliente()
         CuentaCorriente(Cli)
-        For Each Rpt As Telerik.Reporting.Report In {New rptEstCtaGarsania(ClsVariablesSesion.Instancia), New rptEstCtaGarsania_AntesDeT2019(ClsVariablesSesion.Instancia), New rptEstCtaZentanix(ClsVariablesSesion.Instancia)}
-            CallByName(Rpt, "CargarDatos", CallType.Method, #2019-05-01#, #2019-05-31#, Cli)
+        For Each Rpt As Telerik.Reporting.Report In {New rptEstCtaGarsania(ClsVariablesSesion.Instancia), New rptEstCtaGarsania_AntesDeT2019(ClsVariablesSesion.Instancia), New rptEstCtaZentanix(ClsVariablesSesion.Instancia), New rptMovimientosCtaCte(ClsVariablesSesion.Instancia)}
+            If TypeOf Rpt Is rptMovimientosCtaCte Then
+                CallByName(Rpt, "CargarDatos", CallType.Method, #2019-05-01#, #2019-05-31#, Cli, ClsVariablesSesion.Instancia.Sucursal)
+            Else
+                CallByName(Rpt, "CargarDatos", CallType.Method, #2019-05-01#, #2019-05-31#, Cli)
+            End If
             Dim Listado = ReportProcessor.Listar(Rpt)
             Assert.Contains("| 1000.0000 | 0.0000 | 1000.0000000000 | 0.0000000000 | 1 | PESOS | 0 | " & #2019-06-10#.ToString, Listado)
             Assert.Contains("| FC B 0001-00000010 | ", Listado)
@@ -73,6 +77,18 @@ Public Class Documentos25aTests
         Assert.Equal(300D, CDec(Rpt.ReportParameters("saldoAnterior").Value))
         Assert.Contains("| Re-X | 77 |  | -400.0000 | ", Listado)
         Assert.DoesNotContain("0001-00000009", Listado)
+    End Sub
+
+    ' The member's statement: the lines falling due in May (the invoice falls due in June).
+    <Fact>
+    Public Sub EstCtaAsoc_LineasQueVencenEnElPeriodo()
+        Dim Cli = Cliente()
+        CuentaCorriente(Cli)
+        Dim Rpt As New rptEstCtaAsoc(ClsVariablesSesion.Instancia)
+        Rpt.CargarDatos(#2019-05-01#, #2019-05-31#, Cli)
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("| 0.0000 | 400.0000 | " & #2019-05-20#.ToString & " | 1 |  | RE X 77 | ", Listado)
+        Assert.DoesNotContain("FC B 0001-00000010", Listado)
     End Sub
 
 End Class
