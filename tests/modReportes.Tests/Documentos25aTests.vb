@@ -91,4 +91,24 @@ Public Class Documentos25aTests
         Assert.DoesNotContain("FC B 0001-00000010", Listado)
     End Sub
 
+    ' The supplier's statement: the purchase invoice of May on the supplier current account, and the pending delivery notes beneath.
+    <Fact>
+    Public Sub EstCtaProvGarsania_FacturaDeCompraDelPeriodo()
+        Cliente()
+        Dim Ent = Sql("INSERT INTO entidad (apellido) VALUES ('ACME SA')")
+        Dim Prov = Sql("INSERT INTO proveedor (entidad_id, razon_social) VALUES (@p0, 'ACME SA')", Ent)
+        Sql("INSERT INTO cuenta (id, madre_id, descripcion) VALUES (21100000, 0, 'PROVEEDORES')")
+        Sql("INSERT INTO forma_pago (nombre, tipo, aplicable, cuenta_id) VALUES ('CTA CTE PROV', 'CTA CTE', 'PROVEEDOR', 21100000)")
+        Dim Compra = Proceso("COMPRA", #2019-05-12#)
+        Sql("INSERT INTO factura (proceso_id, entidad_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura) VALUES (@p0, @p1, 1, '2019-05-12', 'COMPRA', 'A', '0003-00000042')", Compra, Ent)
+        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, entidad_id, sucursal_id, debe, haber, vencimiento, comprobante) VALUES (@p0, 21100000, @p1, 1, 0, 2500, '2019-05-12', 'FC 42')", Compra, Ent)
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Rpt As New rptEstCtaProvGarsania(ClsVariablesSesion.Instancia)
+        Rpt.CargarDatos(#2019-05-01#, #2019-05-31#, proveedor.FillListByIDS(New List(Of Integer) From {Prov}, ClsVariablesSesion.Instancia.getConn).Single)
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("| FC 42 | Fc A 0003-00000042 | " & #2019-05-12#.ToString, Listado)
+        Assert.Contains("| 0.0000 | 2500.0000 | ", Listado)
+        Assert.Contains("[Remitos Pendientes]", Listado)
+    End Sub
+
 End Class
