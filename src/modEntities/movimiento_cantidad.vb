@@ -7,49 +7,10 @@ Namespace Global.modEntities
     ''' deposit, time and the voucher it comes from (remito, factura, order line, production order).
     ''' </summary>
     Public Class movimiento_cantidad
-        Inherits EntidadBase
+        Inherits MovimientoBase
 
-        Public Property id As Integer
-        Public Property fechahora As Date
         Public Property producto_id As Integer
-        Public Property deposito_id As Integer
-        Public Property usuario_id As Integer
         Public Property cantidad As Decimal
-        Public Property movimiento_estado_id As Integer
-        Public Property factura_id As Integer
-        Public Property orden_linea_id As Integer
-        Public Property remito_id As Integer
-        Public Property orden_produccion_id As Integer
-
-        Private _Movimiento_estado As movimiento_estado
-        Public Property Movimiento_estado As movimiento_estado
-            Get
-                Return Referencia(_Movimiento_estado, "movimiento_estado", movimiento_estado_id)
-            End Get
-            Set(value As movimiento_estado)
-                _Movimiento_estado = value
-            End Set
-        End Property
-
-        Private _Deposito As deposito
-        Public Property Deposito As deposito
-            Get
-                Return Referencia(_Deposito, "deposito", deposito_id)
-            End Get
-            Set(value As deposito)
-                _Deposito = value
-            End Set
-        End Property
-
-        Private _Factura As factura
-        Public Property Factura As factura
-            Get
-                Return Referencia(_Factura, "factura", factura_id)
-            End Get
-            Set(value As factura)
-                _Factura = value
-            End Set
-        End Property
 
         Private _OrdenLinea As orden_linea
         Public Property OrdenLinea As orden_linea
@@ -61,16 +22,6 @@ Namespace Global.modEntities
             End Set
         End Property
 
-        Private _Remito As remito
-        Public Property Remito As remito
-            Get
-                Return Referencia(_Remito, "remito", remito_id)
-            End Get
-            Set(value As remito)
-                _Remito = value
-            End Set
-        End Property
-
         Private _Orden_produccion As orden_produccion
         Public Property Orden_produccion As orden_produccion
             Get
@@ -79,41 +30,6 @@ Namespace Global.modEntities
             Set(value As orden_produccion)
                 _Orden_produccion = value
             End Set
-        End Property
-
-        Private _Usuario As usuario
-        Public ReadOnly Property v_Usuario As String
-            Get
-                Return Referencia(_Usuario, "usuario", usuario_id).usuario
-            End Get
-        End Property
-
-        Public ReadOnly Property v_Deposito As String
-            Get
-                Return Deposito.nombre
-            End Get
-        End Property
-
-        Public ReadOnly Property v_EstadoEfecto As String
-            Get
-                Return Movimiento_estado.efecto
-            End Get
-        End Property
-
-        ''' <summary>Where the goods came from: on an ingress, the sender of its remito or the party of its invoice; else its deposit.</summary>
-        Public ReadOnly Property vOrigen As String
-            Get
-                If v_EstadoEfecto <> "INGRESO" Then Return v_Deposito
-                Return If(remito_id > 0, Remito.EntidadOrigen.ApeyNom, If(factura_id > 0, Factura.Entidad.ApeyNom, ""))
-            End Get
-        End Property
-
-        ''' <summary>Where the goods went: on an egress, the receiver of its remito or the party of its invoice; else its deposit.</summary>
-        Public ReadOnly Property vDestino As String
-            Get
-                If v_EstadoEfecto <> "EGRESO" Then Return v_Deposito
-                Return If(remito_id > 0, Remito.EntidadDestino.ApeyNom, If(factura_id > 0, Factura.Entidad.ApeyNom, ""))
-            End Get
         End Property
 
         ''' <summary>Its voucher: the first of remito, factura, order line and production order that it has.</summary>
