@@ -60,7 +60,7 @@ Namespace Global.modEntities
         End Sub
 
         ''' <summary>The row of NombreTabla with key Id, loaded once into Cache on the session's connection; Nothing when Id is 0 or missing.</summary>
-        Protected Shared Function Relacion(Of T As New)(ByRef Cache As T, ByVal NombreTabla As String, ByVal Id As Integer) As T
+        Protected Friend Shared Function Relacion(Of T As New)(ByRef Cache As T, ByVal NombreTabla As String, ByVal Id As Integer) As T
             If Cache Is Nothing AndAlso Id > 0 Then Cache = PorId(Of T)(ClsVariablesSesion.Instancia.getConn, NombreTabla, Id)
             Return Cache
         End Function
@@ -128,7 +128,7 @@ Namespace Global.modEntities
         ''' connection into Campo; a new T when Id is 0 or the row is missing.
         ''' </summary>
         Public Function Referencia(Of T As New)(ByRef Campo As T, ByVal NombreTabla As String, ByVal Id As Integer) As T
-            If Campo Is Nothing Then Campo = If(If(Id > 0, PorId(Of T)(ClsVariablesSesion.Instancia.getConn, NombreTabla, Id), Nothing), New T)
+            If Campo Is Nothing Then Campo = If(EntidadBase.Relacion(Campo, NombreTabla, Id), New T)
             Return Campo
         End Function
 
