@@ -42,32 +42,8 @@ Public Class Reportes8Tests
             id, proceso_id, cuenta_id, debe, haber, vencimiento, cuota, comprobante)
     End Sub
 
-    ''' <summary>Opens the form as the start does (its Load adds the filters) and sets the period.</summary>
-    Private Shared Function Abrir(ByVal Nombre As String, Optional ByVal Desde As String = "2024-03-01", Optional ByVal Hasta As String = "2024-03-31") As FrmReportes
-        Dim Frm As New FrmReportes With {.NombreFuncion = Nombre}
-        Frm.Show()
-        For Each Par In {({"Fecha1", Desde}), ({"Fecha2", Hasta})}
-            Dim C = Control(Frm, Par(0))
-            If C IsNot Nothing Then CType(C, DateTimePicker).Value = Date.Parse(Par(1))
-        Next
-        Return Frm
-    End Function
-
-    Private Shared Function Control(ByVal Frm As Form, ByVal Nombre As String) As Control
-        Return Frm.Controls.Find(Nombre, True).FirstOrDefault
-    End Function
-
-    ''' <summary>Clicks a button of the form; returns the messages it showed (Dialogos.Mensajes).</summary>
-    Private Shared Function Pulsar(ByVal Frm As Form, Optional ByVal Boton As String = "btnAceptar", Optional ByVal Atender As Func(Of Form, Boolean) = Nothing) As List(Of String)
-        Return Mensajes(Sub() CType(Control(Frm, Boton), Button).PerformClick(), Atender)
-    End Function
-
-    Private Shared Function Reporte(ByVal Frm As Form) As Telerik.Reporting.Report
-        Return CType(CType(Control(Frm, "ReportViewer1"), Telerik.ReportViewer.WinForms.ReportViewer).Report, Telerik.Reporting.Report)
-    End Function
-
-    Private Shared Function Filas(ByVal Frm As Form, Optional ByVal Item As String = "tblDatos") As IList
-        Return CType(CType(Reporte(Frm).Items.Find(Item, True).Single, Telerik.Reporting.DataItem).DataSource, IList)
+    Private Shared Function Abrir(ByVal Nombre As String, Optional ByVal Desde As Date = #2024-03-01#) As FrmReportes
+        Return Formulario.Abrir(Nombre, Desde, #2024-03-31#)
     End Function
 
     ''' <summary>Checks the account in DlgLstCuenta's tree and accepts it.</summary>
@@ -84,7 +60,7 @@ Public Class Reportes8Tests
     Public Sub LibroMayor_MovimientosDeLaCuentaElegidaConSaldoArrastrado()
         For Each Nombre In {"LibroMayor", "LibroMayorOPInt"}
             Datos()
-            Dim Frm = Abrir(Nombre, "2024-03-10")
+            Dim Frm = Abrir(Nombre, #2024-03-10#)
             Pulsar(Frm, "btnSeleccionarCuentas", Function(F) ElegirCuenta(F, 9800))
             Assert.Empty(Pulsar(Frm))
             Dim Fila = CType(Reporte(Frm).DataSource, IList).Cast(Of Object).Single
@@ -110,7 +86,7 @@ Public Class Reportes8Tests
     <Fact>
     Public Sub BalanceSumasYSaldos_CancelarLasCuentasListaTodasConSaldoAnterior()
         Datos()
-        Dim Frm = Abrir("BalanceSumasYSaldos", "2024-03-10")
+        Dim Frm = Abrir("BalanceSumasYSaldos", #2024-03-10#)
         Pulsar(Frm, , Function(F)
                            If TypeOf F IsNot DlgLstCuenta Then Return False
                            F.Close()
