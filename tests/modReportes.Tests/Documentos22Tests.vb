@@ -318,4 +318,43 @@ Public Class Documentos22Tests
         Assert.Equal(2, Listado.Split({vbLf}, StringSplitOptions.None).Count(Function(l) l.Trim.StartsWith("|  |  |")))
     End Sub
 
+    ''' <summary>Purchase order 0042 to INSUMOS DEL PLATA SRL asked by the session's user and authorised by ROJAS, PEDRO: 3 TORNILLOS at 50 and 2 CLAVOS at 12.5; adicional holds the contracting data.</summary>
+    Private Shared Function OrdenCompra(Optional Adicional As String = "") As ordencompra
+        Sesion()
+        Dim Ent = Proveedor("INSUMOS DEL PLATA SRL")
+        Dim Prov = CInt(Mapeo.Escalar(ClsVariablesSesion.Instancia.getConn, "SELECT id FROM proveedor WHERE entidad_id = @p0", Ent))
+        Dim Autoriza = Sql("INSERT INTO entidad (apellido, nombre) VALUES ('ROJAS', 'PEDRO')")
+        Sql("INSERT INTO usuario (id, entidad_id, usuario) VALUES (@p0, @p0, 'projas')", Autoriza)
+        Dim Oc = Sql("INSERT INTO ordencompra (nro_orden, fecha, proveedor_id, sucursal_id, usuario_id, usuario_auth_id, fechahora_auth, observaciones, adicional) VALUES ('0042', '2024-05-15', @p0, 1, 1, @p1, '2024-05-16', 'URGENTE', @p2)", Prov, Autoriza, Adicional)
+        Sql("INSERT INTO ordencompra_linea (ordencompra_id, descripcion, cantidad, importe) VALUES (@p0, 'TORNILLOS', 3, 50), (@p0, 'CLAVOS', 2, 12.5)", Oc)
+        Return Cargar(Of ordencompra)("ordencompra", Oc)
+    End Function
+
+    ' The purchase order: number, supplier, who asked and authorised it, and its lines.
+    <Fact>
+    Public Sub OrdenCompraProveedor()
+        Dim Rpt As New rptOrdenCompra(ClsVariablesSesion.Instancia)
+        Rpt.CargarDatos(OrdenCompra())
+        Dim Listado = Listar(Rpt)
+        Assert.Contains("txtComprobante: 0042", Listado)
+        Assert.Contains("txtProveedor: Proveedor: GOMEZ, LUIS (INSUMOS DEL PLATA SRL)", Listado)
+        Assert.Contains("| TORNILLOS | 3.000 | 50.0000 |", Listado)
+        Assert.Contains("| 150.00 |", Listado)
+        Assert.Contains("txtResponsableAutorizo: ROJAS, PEDRO", Listado)
+        Assert.Contains("txtObservaciones: URGENTE", Listado)
+    End Sub
+
+    ' The ministry's purchase order: contracting data, numbered lines, the total in words and the stamp duty of each stored rate.
+    <Fact>
+    Public Sub OrdenCompraMinisterio()
+        Dim Rpt As New rptOrdenCompraMinisterio(ClsVariablesSesion.Instancia)
+        Rpt.CargarDatos(OrdenCompra("{""tipo_operacion"": ""CONCURSO DE PRECIOS"", ""nro_concurso"": ""12/2024"", ""alicuotas_sellado"": [10]}"))
+        Dim Listado = Listar(Rpt)
+        Assert.Contains("Concurso N°: 12/2024", Listado)
+        Assert.Contains("1 | 3.000 | TORNILLOS | 50.0000 | 150.00", Listado)
+        Assert.Contains("2 | 2.000 | CLAVOS | 12.5000 | 25.00", Listado)
+        Assert.Contains("txtTotalLetras: Son pesos: CIENTO SETENTA Y CINCO CON 00/100", Listado)
+        Assert.Contains("Sellado del 10 por mil: $ " & String.Format("{0:N2}", 1.75D), Listado)
+    End Sub
+
 End Class
