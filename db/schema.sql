@@ -840,6 +840,7 @@ CREATE TABLE cheque_movimiento (
 );
 CREATE TABLE banco_sucursal (
   id INT NOT NULL PRIMARY KEY,
+  banco_id INT NOT NULL DEFAULT 0,
   nombre VARCHAR(100) NOT NULL DEFAULT ''
 );
 CREATE TABLE banco_sucursal_cuenta (
@@ -1550,6 +1551,8 @@ CREATE TABLE trabajo_categoria (
 CREATE TABLE fiscal_lote (
   id INT AUTO_INCREMENT PRIMARY KEY,
   nro_lote INT NOT NULL DEFAULT 0,
+  caja_id INT NOT NULL DEFAULT 0,
+  fecha_apertura DATETIME NULL,
   fecha_cierre DATETIME NULL
 );
 CREATE TABLE fiscal_lote_linea (

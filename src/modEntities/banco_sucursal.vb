@@ -5,6 +5,7 @@ Namespace Global.modEntities
         Inherits EntidadBase
 
         Public Property id As Integer
+        Public Property banco_id As Integer
         Public Property nombre As String = ""
 
         Private _Entidad As entidad

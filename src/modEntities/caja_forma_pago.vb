@@ -39,6 +39,11 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        ''' <summary>The denominations of the given amounts, those that have any, joined.</summary>
+        Public Shared Function UnirDenominaciones(ByVal lst As List(Of caja_forma_pago)) As String
+            Return String.Join(", ", lst.Where(Function(x) x IsNot Nothing AndAlso Not String.IsNullOrWhiteSpace(x.denominaciones)).Select(Function(x) x.denominaciones))
+        End Function
+
         Public ReadOnly Property vEsTransferenciaDeCierre As Boolean
             Get
                 Return hasAdicional("cierre", "1")

@@ -713,6 +713,12 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        Public ReadOnly Property v_ComprobantePagoMPQR As String
+            Get
+                Return If(Adicional("comprobante_pago_mpqr"), "")
+            End Get
+        End Property
+
         Public ReadOnly Property vMedioPagoWeb As String
             Get
                 Return If(Adicional("medio_pago_web"), "")

@@ -8,7 +8,22 @@ Namespace Global.modEntities
 
         Public Property id As Integer
         Public Property nro_lote As Integer
+        Public Property caja_id As Integer
+        Public Property fecha_apertura As Date
         Public Property fecha_cierre As Date
+
+        ''' <summary>
+        ''' The batches of a cash register (0: all) closed desde..hasta (hasta unset: up to now);
+        ''' soloConComprobantes keeps those that hold vouchers.
+        ''' </summary>
+        Public Shared Function FillListByParameters(ByVal desde As Date, ByVal hasta As Date, ByVal caja_id As Integer, ByVal soloConComprobantes As Boolean) As List(Of fiscal_lote)
+            Dim F As New Filtro
+            F.Donde("fecha_cierre>=" & F.P(desde))
+            If hasta <> Date.MinValue Then F.Donde("fecha_cierre<=" & F.P(hasta))
+            If caja_id > 0 Then F.Donde("caja_id=" & F.P(caja_id))
+            If soloConComprobantes Then F.Donde("id IN (SELECT fiscal_lote_id FROM fiscal_lote_linea)")
+            Return F.Consultar(Of fiscal_lote)("SELECT * FROM fiscal_lote", "ORDER BY fecha_cierre, id", ClsVariablesSesion.Instancia.getConn)
+        End Function
 
         Public Shared Function FillListByIds(ByVal Ids As List(Of Integer), ByVal Conn As MySqlConnection) As List(Of fiscal_lote)
             Return Consultar(Of fiscal_lote)(Conn, "SELECT * FROM fiscal_lote WHERE id IN (@p0) ORDER BY id", Ids)

@@ -50,6 +50,13 @@ Namespace Global.modEntities
             End Set
         End Property
 
+        ''' <summary>The operation's voucher, else its invoice's.</summary>
+        Public ReadOnly Property vComprobante As String
+            Get
+                Return If(String.IsNullOrWhiteSpace(comprobante), Factura.v_PrefijoTipoNro.Trim, comprobante)
+            End Get
+        End Property
+
         Public ReadOnly Property v_CategoriaNombre As String
             Get
                 Return Proceso_cat.descripcion

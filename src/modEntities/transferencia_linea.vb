@@ -22,7 +22,18 @@ Namespace Global.modEntities
                 Return cheque_id = 0 AndAlso pago_tarjeta_id = 0 AndAlso pago_vale_id = 0 AndAlso pago_cuenta_id = 0
             End Get
         End Property
+
+        Private _CajaFormaPago As caja_forma_pago
+        ''' <summary>The cash-session amount that moved this line (empty when there is none).</summary>
         Public Property CajaFormaPago As caja_forma_pago
+            Get
+                If _CajaFormaPago Is Nothing Then _CajaFormaPago = If(If(id > 0, ConsultarUno(Of caja_forma_pago)(ClsVariablesSesion.Instancia.getConn, "SELECT * FROM caja_forma_pago WHERE transferencia_linea_id = @p0", id), Nothing), New caja_forma_pago)
+                Return _CajaFormaPago
+            End Get
+            Set(value As caja_forma_pago)
+                _CajaFormaPago = value
+            End Set
+        End Property
 
         Private _Transferencia As transferencia
         Public Property Transferencia As transferencia
@@ -56,6 +67,12 @@ Namespace Global.modEntities
         Public ReadOnly Property vComprobante As String
             Get
                 Return comprobante
+            End Get
+        End Property
+
+        Public ReadOnly Property v_comprobante As String
+            Get
+                Return vComprobante
             End Get
         End Property
 
