@@ -24,7 +24,8 @@ Namespace Global.modEntities
         Private _Usuario As usuario
         Public ReadOnly Property Usuario As usuario
             Get
-                Return Referencia(_Usuario, "usuario", usuario_id)
+                If _Usuario Is Nothing Then _Usuario = If(If(usuario_id > 0, usuario.GetById(usuario_id), Nothing), New usuario)
+                Return _Usuario
             End Get
         End Property
 
@@ -51,7 +52,8 @@ Namespace Global.modEntities
         Private _UsuarioCierre As usuario
         Public ReadOnly Property vUsuarioCierreAdic As usuario
             Get
-                Return Referencia(_UsuarioCierre, "usuario", vUsuarioCierreIdAdic)
+                If _UsuarioCierre Is Nothing Then _UsuarioCierre = If(If(vUsuarioCierreIdAdic > 0, usuario.GetById(vUsuarioCierreIdAdic), Nothing), New usuario)
+                Return _UsuarioCierre
             End Get
         End Property
 

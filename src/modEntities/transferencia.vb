@@ -42,7 +42,8 @@ Namespace Global.modEntities
         Private _UsuarioOrigen As usuario
         Public ReadOnly Property UsuarioOrigen As usuario
             Get
-                Return Referencia(_UsuarioOrigen, "usuario", usuario_origen_id)
+                If _UsuarioOrigen Is Nothing Then _UsuarioOrigen = If(If(usuario_origen_id > 0, usuario.GetById(usuario_origen_id), Nothing), New usuario)
+                Return _UsuarioOrigen
             End Get
         End Property
 

@@ -357,4 +357,38 @@ Public Class Documentos22Tests
         Assert.Contains("Sellado del 10 por mil: $ " & String.Format("{0:N2}", 1.75D), Listado)
     End Sub
 
+    ' The closing voucher of a cash session: the declaration with the closing transfer, the summary, the fiscal batch,
+    ' the transferred cash and the till float, and the invoices paid by QR with their payment's voucher.
+    <Fact>
+    Public Sub ComprobanteCajaCierre()
+        Sesion()
+        Dim Norte = Sql("INSERT INTO sucursal (empresa_id, nombre, nro) VALUES (1, 'SUCURSAL NORTE', 2)")
+        Dim CtaCaja = Sql("INSERT INTO cuenta (descripcion) VALUES ('CAJA EFECTIVO')")
+        Dim CtaQR = Sql("INSERT INTO cuenta (descripcion) VALUES ('MERCADOPAGO')")
+        Dim Efectivo = Sql("INSERT INTO forma_pago (nombre, tipo, aplicable, cuenta_id) VALUES ('EFECTIVO', 'EFECTIVO', 'CLIENTE', @p0)", CtaCaja)
+        Sql("INSERT INTO forma_pago (nombre, tipo, aplicable, cuenta_id, comprobante_caja_adic) VALUES ('QR', 'MERCADOPAGO QR', 'CLIENTE', @p0, 1)", CtaQR)
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Caja = Sql("INSERT INTO caja (nombre, sucursal_id) VALUES ('CAJA 1', 1)")
+        Dim Op = Sql("INSERT INTO caja_operacion (caja_id, nro_caja_operacion, usuario_id, apertura, cierre) VALUES (@p0, 7, 1, '2024-05-20 08:00', '2024-05-20 20:00')", Caja)
+        Dim Trf = Sql("INSERT INTO transferencia (nro_transferencia, sucursal_origen_id, sucursal_destino_id, usuario_origen_id) VALUES (55, 1, @p0, 1)", Norte)
+        Dim Linea = Sql("INSERT INTO transferencia_linea (transferencia_id, cuenta_id, importe) VALUES (@p0, @p1, 1500)", Trf, CtaCaja)
+        Sql("INSERT INTO caja_forma_pago (caja_operacion_id, forma_pago_id, tipo, importe) VALUES (@p0, @p1, 'APERTURA', 1000)", Op, Efectivo)
+        Dim Cierre = Sql("INSERT INTO caja_forma_pago (caja_operacion_id, forma_pago_id, transferencia_linea_id, tipo, importe, adicional) VALUES (@p0, @p1, @p2, 'TRANSFERENCIA', 1500, '{""cierre"": 1}')", Op, Efectivo, Linea)
+        Dim Proceso = Sql("INSERT INTO proceso (usuario_id, sucursal_id, caja_operacion_id, fechahora) VALUES (1, 1, @p0, '2024-05-20 11:00')", Op)
+        Sql("INSERT INTO factura (proceso_id, entidad_id, sucursal_id, usuario_id, fecha, tipo_factura, tipo, nro_factura, json) VALUES (@p0, 1, 1, 1, '2024-05-20', 'VENTA', 'B', '0001-00000321', '{""comprobante_pago_mpqr"": ""MP-998877""}')", Proceso)
+        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, sucursal_id, debe) VALUES (@p0, @p1, 1, 300)", Proceso, CtaQR)
+        Dim Lote = Sql("INSERT INTO fiscal_lote (nro_lote, caja_id, fecha_apertura, fecha_cierre) VALUES (12, @p0, '2024-05-20 08:00', '2024-05-20 19:00')", Caja)
+        Sql("INSERT INTO fiscal_lote_linea (fiscal_lote_id, factura_id) VALUES (@p0, 1)", Lote)
+        Dim Rpt As New rptComprobanteCaja(ClsVariablesSesion.Instancia)
+        Rpt.CargarDatos(Cargar(Of caja_forma_pago)("caja_forma_pago", Cierre))
+        Dim Listado = Listar(Rpt)
+        Assert.Contains("txtNumero: Nro: 7", Listado)
+        Assert.Contains("txtDeclaracion: Yo ADMINISTRADOR realizo el cierre de la caja CAJA 1 - Sucursal CASA CENTRAL.Transfiero en concepto de TRANSFERENCIA DE CAJA dirigido a SUCURSAL NORTE.", Listado)
+        Assert.Contains("txtTransfNro: 00000055", Listado)
+        Assert.Contains("| PESOS | 0 | APERTURA | 1 | Apertura | 1000.0000", Listado)
+        Assert.Contains("| TRANSFERENCIA | 0 | 1500.0000 |", Listado)
+        Assert.Contains("| 12 | " & Caja & " |", Listado)
+        Assert.Contains("| MERCADOPAGO | FC B 0001-00000321 | MP-998877 | 300.0000", Listado)
+    End Sub
+
 End Class
