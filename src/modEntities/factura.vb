@@ -841,12 +841,12 @@ Namespace Global.modEntities
             Return FillListByParameters(Conn, desde, hasta, entidad_id, tipos, sucursal_id, p6, usuario_id, p8, p9, p10, p11, p12, conciliados, p14, p15, p16, usuarios)
         End Function
 
-        ''' <summary>The purchases (COMPRA, NC COMPRA, ND COMPRA) between the dates, conciliated "SI" / "NO" / "AMBOS", of the session company's branches or all, of a supplier's entity (0: all) and real (Nothing: both).</summary>
-        Public Shared Function FillListByCompras(ByVal desde As Date, ByVal hasta As Date, ByVal conciliados As String, ByVal todasSucursales As Boolean, ByVal entidad_id As Integer, ByVal real As Boolean?) As List(Of factura)
+        ''' <summary>The purchases (COMPRA, NC COMPRA, ND COMPRA) between the dates, conciliated "SI" / "NO" / "AMBOS", of the session company's branches or all, of suppliers of a province (0: all) and real (Nothing: both).</summary>
+        Public Shared Function FillListByCompras(ByVal desde As Date, ByVal hasta As Date, ByVal conciliados As String, ByVal todasSucursales As Boolean, ByVal provincia_id As Integer, ByVal real As Boolean?) As List(Of factura)
             Dim Valores As New List(Of Object) From {desde.Date, hasta.Date.AddDays(1).AddSeconds(-1)}
             Dim Sql = "SELECT f.* FROM factura f WHERE f.fecha BETWEEN @p0 AND @p1"
             Sql &= Igual("f.tipo_factura", TiposProveedor.ToList(), True, Valores, " IN ")
-            Sql &= Igual("f.entidad_id", entidad_id, entidad_id > 0, Valores)
+            Sql &= Igual("(SELECT l.provincia_id FROM entidad e JOIN localidad l ON l.id = e.localidad_id WHERE e.id = f.entidad_id)", provincia_id, provincia_id > 0, Valores)
             If Not todasSucursales Then Sql &= Igual("f.sucursal_id", SucursalSesion(), True, Valores)
             Sql &= FiltroConciliado(conciliados, "f")
             If real.HasValue Then Sql &= If(real.Value, " AND f.`real`", " AND NOT f.`real`")

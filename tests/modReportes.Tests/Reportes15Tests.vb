@@ -338,4 +338,22 @@ Public Class Reportes15Tests
         frm.Close()
     End Sub
 
+    ''' <summary>Purchases of March from a supplier of the branch's province (CORDOBA, the filter's start) and from one of SALTA: the first listed with its line and VAT.</summary>
+    <Fact>
+    Public Sub ReporteFacturasCompras_FacturasDeProveedoresDeLaProvincia()
+        Sql("INSERT INTO provincia (id, nombre) VALUES (5, 'CORDOBA'), (6, 'SALTA')")
+        Sql("INSERT INTO localidad (id, nombre, provincia_id) VALUES (50, 'RIO CUARTO', 5), (60, 'ORAN', 6)")
+        Sql("UPDATE sucursal SET localidad_id = 50 WHERE id = 1")
+        Sql("INSERT INTO entidad (id, apellido, nombre, localidad_id) VALUES (70, 'SUR', '', 50), (80, 'NORTE', '', 60)")
+        Sql("INSERT INTO servicio (id, descripcion, tipo) VALUES (1, 'MERCADERIA', 'MERCADERIA')")
+        Sql("INSERT INTO impuesto (id, nombre, tipo, grupo, valor, cuenta_id) VALUES (1, 'IVA 21', 'CREDITO', 'IVA', 21, 11410000)")
+        Sql("INSERT INTO proceso (id, sucursal_id, usuario_id, fechahora) VALUES (1, 1, 1, '2024-03-05'), (2, 1, 1, '2024-03-06')")
+        Sql("INSERT INTO factura (id, proceso_id, entidad_id, sucursal_id, usuario_id, fecha, tipo_factura, tipo, nro_factura, conciliado) VALUES (1, 1, 70, 1, 1, '2024-03-05', 'COMPRA', 'A', '0001-00000045', 1), (2, 2, 80, 1, 1, '2024-03-06', 'COMPRA', 'A', '0009-00000001', 1)")
+        Sql("INSERT INTO factura_linea (factura_id, servicio_id, sucursal_id, descripcion, cantidad, precio, iva) VALUES (1, 1, 1, 'TORNILLOS', 2, 100, 21), (2, 1, 1, 'TUERCAS', 1, 50, 21)")
+        Dim Texto = Listar("ReporteFacturasCompras")
+        Assert.Contains("| FCC A 0001-00000045 | False |  SUR | admin | 200.00 | 1 | CASA CENTRAL | 2.0000 |  | TORNILLOS |  | 21.00 | 0.00 | 200.00 | True", Texto)
+        Assert.Contains("11410000 |  | 34.71", Texto)
+        Assert.DoesNotContain("TUERCAS", Texto)
+    End Sub
+
 End Class
