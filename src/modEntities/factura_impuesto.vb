@@ -14,7 +14,7 @@ Namespace Global.modEntities
         Private _Impuesto As impuesto
         Public Property Impuesto As impuesto
             Get
-                Return Relacion(_Impuesto, "impuesto", impuesto_id)
+                Return Referencia(_Impuesto, "impuesto", impuesto_id)
             End Get
             Set(value As impuesto)
                 _Impuesto = value

@@ -139,13 +139,13 @@ Namespace Global.modEntities
         End Function
 
         ''' <summary>
-        ''' The movements of units tied to work-order lines, in the branch, between the days Desde and Hasta
-        ''' (whole days): the deliveries (EGRESO) when entregadas, else the entries (INGRESO).
+        ''' The movements of units tied to work-order lines, in the branch: the deliveries (EGRESO) between the days
+        ''' Desde and Hasta (whole days) when entregadas, else all the entries (INGRESO).
         ''' </summary>
         Public Shared Function FillListOrdenFornituras(ByRef _Conexion As MySqlConnection, ByVal entregadas As Boolean?, ByVal Desde As Date, ByVal Hasta As Date, ByVal sucursal_id As Integer) As List(Of movimiento)
             Return Consultar(Of movimiento)(_Conexion, "SELECT m.* FROM movimiento m JOIN movimiento_estado me ON me.id = m.movimiento_estado_id
  JOIN deposito d ON d.id = m.deposito_id JOIN sector se ON se.id = d.sector_id
- WHERE m.orden_linea_id > 0 AND se.sucursal_id = @p0 AND m.fechahora >= @p1 AND m.fechahora < @p2 AND me.efecto = @p3 ORDER BY m.fechahora",
+ WHERE m.orden_linea_id > 0 AND se.sucursal_id = @p0 AND me.efecto = @p3" & If(entregadas.GetValueOrDefault, " AND m.fechahora >= @p1 AND m.fechahora < @p2", "") & " ORDER BY m.fechahora",
                                             sucursal_id, Desde.Date, Hasta.Date.AddDays(1), If(entregadas.GetValueOrDefault, "EGRESO", "INGRESO"))
         End Function
 

@@ -356,4 +356,108 @@ Public Class Reportes15Tests
         Assert.DoesNotContain("TUERCAS", Texto)
     End Sub
 
+    ''' <summary>VISA's settlement of March (card 1000 less 30 of fees, 970 to the bank) and one of April.</summary>
+    <Fact>
+    Public Sub ReporteResumenLiquidaciones_AsientosDeLasLiquidacionesDelPeriodo()
+        Sql("INSERT INTO cuenta (id, madre_id, descripcion) VALUES (11150000, 0, 'TARJETAS A COBRAR'), (52100000, 0, 'COMISIONES TARJETA'), (11210000, 0, 'BANCO')")
+        Sql("INSERT INTO tarjeta (id, nombre, cuenta_id) VALUES (1, 'VISA', 11150000)")
+        Sql("INSERT INTO gasto_tipo (id, descripcion, cuenta_id, pertenece) VALUES (1, 'COMISION', 52100000, 'GASTOS TARJETA')")
+        Sql("INSERT INTO proceso (id, sucursal_id, usuario_id, fechahora) VALUES (1, 1, 1, '2024-03-10'), (2, 1, 1, '2024-04-10')")
+        Sql("INSERT INTO tarjeta_liquidacion (id, tarjeta_id, proceso_id, nro_liquidacion, fecha, fechapago) VALUES (1, 1, 1, 'L-1', '2024-03-10', '2024-03-12'), (2, 1, 2, 'L-2', '2024-04-10', '2024-04-12')")
+        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, sucursal_id, debe, haber) VALUES (1, 11150000, 1, 0, 1000), (1, 52100000, 1, 30, 0), (1, 11210000, 1, 970, 0), (2, 11150000, 1, 0, 500)")
+        Dim Texto = Listar("ReporteResumenLiquidaciones")
+        Assert.Contains("| L-1 | 03/12/2024 00:00:00 | 1 | VISA | 11150000 | TARJETAS A COBRAR | 0.0000 | 1000.0000 | 1000.0000 | False", Texto)
+        Assert.Contains("| VISA | 52100000 | COMISIONES TARJETA | 30.0000 | 0.0000 | 0 | True", Texto)
+        Assert.DoesNotContain("L-2", Texto)
+    End Sub
+
+    ''' <summary>Jobs under the sale's (5) and the workshop's (6) guarantee in March, one without guarantee and one of April; the first billed 450.</summary>
+    <Fact>
+    Public Sub ReporteTrabajosMecanicos_TrabajosEnGarantiaConSuGrafico()
+        Sql("INSERT INTO promocion_linea (id, descripcion) VALUES (5, 'GARANTIA VENTA'), (6, 'GARANTIA TALLER')")
+        Sql("INSERT INTO parametro (nombre, valor) VALUES ('IDENTIFICADOR_GARANTIA_VENTA', '5'), ('IDENTIFICADOR_GARANTIA_TALLER', '6')")
+        Sql("INSERT INTO trabajo_precio (id, trabajo_id, precio) VALUES (3, 1, 500)")
+        Sql("INSERT INTO orden (id, nro_orden, fecha_hora, sucursal_id, usuario_id) VALUES (1, 'OT-1', '2024-03-05', 1, 1), (2, 'OT-2', '2024-03-06', 1, 1), (3, 'OT-3', '2024-04-06', 1, 1)")
+        Sql("INSERT INTO orden_trabajo (orden_id, trabajo_precio_id, promocion_linea_cliente_id, trabajo) VALUES (1, 3, 5, 'CAMBIO DE PILA'), (2, 3, 6, 'LIMPIEZA'), (2, 3, 0, 'PULIDO'), (3, 3, 5, 'MALLA')")
+        Sql("INSERT INTO factura (id, tipo_factura, fecha, sucursal_id) VALUES (9, 'VENTA', '2024-03-09', 1)")
+        Sql("INSERT INTO factura_linea (factura_id, orden_id, trabajo_precio_id, cantidad, precio) VALUES (9, 1, 3, 1, 450)")
+        Dim Texto = Listar("ReporteTrabajosMecanicos")
+        Assert.Contains("admin | OT-1 | 03/05/2024 00:00:00 | CAMBIO DE PILA | GARANTIA VENTA | 500.0000 | 450.00", Texto)
+        Assert.Contains("admin | OT-2 | 03/06/2024 00:00:00 | LIMPIEZA | GARANTIA TALLER | 500.0000 | 0", Texto)
+        Assert.Contains("Trabajos realizados: Trabajos=2 | GarantiaVenta=1 | GarantiaTaller=1", Texto)
+        Assert.DoesNotContain("PULIDO", Texto)
+        Assert.DoesNotContain("MALLA", Texto)
+    End Sub
+
+    ''' <summary>Spare part CORONA of order OT-1 (assigned in February), sent to workshop 7; CRISTAL of OT-2, done, handed over on March 9th and billed.</summary>
+    Private Shared Sub Fornituras()
+        Sql("INSERT INTO entidad (id, apellido, nombre) VALUES (50, 'PEREZ', 'ANA'), (70, 'SUR', '')")
+        Sql("INSERT INTO cliente (entidad_id) VALUES (50)")
+        Sql("INSERT INTO proveedor (id, entidad_id, razon_social) VALUES (7, 70, 'TALLER SUR')")
+        Sql("INSERT INTO sector (id, nombre, sucursal_id) VALUES (1, 'TALLER', 1)")
+        Sql("INSERT INTO deposito (id, nombre, sector_id) VALUES (1, 'TALLER', 1)")
+        Sql("INSERT INTO movimiento_estado (id, nombre, efecto) VALUES (1, 'ASIGNADA', 'INGRESO'), (2, 'ENTREGADA', 'EGRESO')")
+        Sql("INSERT INTO producto (id, descripcion) VALUES (5, 'CORONA'), (6, 'CRISTAL')")
+        Sql("INSERT INTO producto_stk (id, producto_id, cantidad) VALUES (15, 5, 1), (16, 6, 1)")
+        Sql("INSERT INTO orden (id, numero, fecha_hora, cliente_id, sucursal_id, estado) VALUES (1, 'OT-1', '2024-02-05', 50, 1, 'INGRESADA'), (2, 'OT-2', '2024-03-06', 50, 1, 'INGRESADA')")
+        Sql("INSERT INTO orden_linea (id, orden_id, fechahora, estado, sucursal_id, proveedor_id) VALUES (11, 1, '2024-02-07', 'ENVIADA', 1, 7), (21, 2, '2024-03-08', 'TERMINADA', 1, 0)")
+        Sql("INSERT INTO orden_producto_stk (orden_id, producto_stk_id, tipo, q_enviada) VALUES (1, 15, 'FORNITURA', 1), (2, 16, 'FORNITURA', 1)")
+        Sql("INSERT INTO movimiento (fechahora, producto_stk_id, deposito_id, orden_linea_id, movimiento_estado_id, cantidad) VALUES ('2024-02-07', 15, 1, 11, 1, 1), ('2024-03-08', 16, 1, 21, 1, 1), ('2024-03-09', 16, 1, 21, 2, 1)")
+        Sql("INSERT INTO factura (id, tipo_factura, fecha, sucursal_id) VALUES (9, 'VENTA', '2024-03-09', 1)")
+        Sql("INSERT INTO factura_linea (factura_id, orden_id, cantidad, producto_unidad_mult) VALUES (9, 2, 1, 1)")
+    End Sub
+
+    <Fact>
+    Public Sub ForniturasEnOrdenes_LasDeTodasLasOrdenesSinPeriodo()
+        Fornituras()
+        Dim Texto = Listar("ForniturasEnOrdenes")
+        Assert.Contains("11 | OT-1 | 15 | CORONA |  | 15 |  | 1.000 | 1.000 | 1.000 | 3RO | 02/07/2024 00:00:00 | NO", Texto)
+        Assert.Contains("21 | OT-2 | 16 | CRISTAL |", Texto)
+    End Sub
+
+    <Fact>
+    Public Sub ForniturasEnTalleres_LasDeOrdenesEnviadas()
+        Fornituras()
+        Dim Texto = Listar("ForniturasEnTalleres")
+        Assert.Contains("11 | OT-1 | 15 | CORONA |", Texto)
+        Assert.DoesNotContain("CRISTAL", Texto)
+    End Sub
+
+    <Fact>
+    Public Sub ForniturasEntregadas_EntregasDelPeriodoFacturadas()
+        Fornituras()
+        Dim Texto = Listar("ForniturasEntregadas")
+        Assert.Contains("21 | OT-2 | 16 | CRISTAL |  | 16 |  | 1.000 | 1.000 | 1.000 | PROPIO | 03/09/2024 00:00:00 | SI", Texto)
+        Assert.DoesNotContain("CORONA", Texto)
+    End Sub
+
+    ''' <summary>Purchase order 15 of branch 1 (1000) billed at 1100 with no taxes, order 16 of branch 2 (50) billed as ordered.</summary>
+    Private Shared Sub OrdenesCompra()
+        Sql("INSERT INTO sucursal (id, empresa_id, nombre, nro) VALUES (2, 1, 'NORTE', 2)")
+        Sql("INSERT INTO entidad (id, apellido, nombre) VALUES (70, 'SUR', '')")
+        Sql("INSERT INTO proveedor (id, entidad_id, razon_social) VALUES (7, 70, 'TALLER SUR')")
+        Sql("INSERT INTO ordencompra (id, nro_orden, fecha, proveedor_id, sucursal_id, factura_id, estado, usuario_id) VALUES (1, '15', '2024-03-05', 7, 1, 1, 'RECIBIDA', 1), (2, '16', '2024-03-06', 7, 2, 2, 'RECIBIDA', 1)")
+        Sql("INSERT INTO ordencompra_linea (ordencompra_id, descripcion, cantidad, importe, sucursal_id) VALUES (1, 'TORNILLOS', 10, 100, 1), (2, 'TUERCAS', 5, 10, 2)")
+        Sql("INSERT INTO factura (id, entidad_id, sucursal_id, usuario_id, fecha, tipo_factura, tipo, nro_factura) VALUES (1, 70, 1, 1, '2024-03-07', 'COMPRA', 'A', '0001-00000045'), (2, 70, 2, 1, '2024-03-08', 'COMPRA', 'A', '0001-00000046')")
+        Sql("INSERT INTO factura_linea (factura_id, descripcion, cantidad, precio, sucursal_id) VALUES (1, 'TORNILLOS', 10, 110, 1), (2, 'TUERCAS', 5, 10, 2)")
+    End Sub
+
+    <Fact>
+    Public Sub DiferenciaOrdenCompra_OrdenesDeLaSucursalContraSuFactura()
+        OrdenesCompra()
+        Dim Texto = Listar("DiferenciaOrdenCompra")
+        Assert.Contains("1 | CASA CENTRAL | 1 | 0001-00000015 | 03/05/2024 00:00:00 | 01/01/0001 00:00:00 | RECIBIDA | TALLER SUR |  |  | admin |  | 1000.00 | 100.00 | 0.1 |", Texto)
+        Assert.Contains("| FCC A 0001-00000045 | A |", Texto)
+        Assert.DoesNotContain("NORTE", Texto)
+    End Sub
+
+    <Fact>
+    Public Sub DiferenciaOrdenCompraSuc_OrdenesDeTodasLasSucursales()
+        OrdenesCompra()
+        Dim Texto = Listar("DiferenciaOrdenCompraSuc")
+        Assert.Contains("CASA CENTRAL - NORTE", Texto)
+        Assert.Contains("1 | CASA CENTRAL | 1 | 0001-00000015 |", Texto)
+        Assert.Contains("2 | NORTE | 2 | 0002-00000016 |", Texto)
+    End Sub
+
 End Class
