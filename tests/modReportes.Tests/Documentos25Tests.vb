@@ -104,4 +104,132 @@ Public Class Documentos25Tests
         Assert.Contains("txtNota: URGENTE", Listado)
     End Sub
 
+    ' The letters of the bank agreement files: the debits of the entries given, their count and total in words, the addressee of their resx.
+    <Fact>
+    Public Sub ArchivoConvenioConBanco_CartaDeLosDebitos()
+        Sesion()
+        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, debe) VALUES (1, 1, 1500), (2, 1, 250.5)")
+        Dim Asientos = Mapeo.Consultar(Of libro_diario)(ClsVariablesSesion.Instancia.getConn, "SELECT * FROM libro_diario")
+        Dim Macro As New rptArchivoConvenioConBancoMACRO(ClsVariablesSesion.Instancia)
+        Macro.CargarDatos(Asientos, "C1", #3/1/2024#, 2, #3/10/2024#)
+        Dim Nacion As New rptArchivoConvenioConBancoNacionInteligente(ClsVariablesSesion.Instancia)
+        Nacion.CargarDatos(Asientos, "C1", #3/1/2024#, 2, #3/10/2024#)
+        For Each Texto In {ReportProcessor.Listar(Macro), ReportProcessor.Listar(Nacion)}
+            Assert.Contains("la cantidad de operaciones son dos (2), y la suma total es de mil setecientos cincuenta pesos con cincuenta centavos", Texto)
+            Assert.Contains("tbxCantidadClientesProcesados: 2" & vbLf, Texto)
+        Next
+        Assert.Contains("TextBox4: Señor Gerente del Banco MACRO", ReportProcessor.Listar(Macro))
+    End Sub
+
+    ' The debit requests: the kind of debit marked, the amount and its words, the letter with its closing from the resx.
+    <Fact>
+    Public Sub SolicitudesDebito_MarcaImporteYCarta()
+        Dim BcoCtes As New SubRptSolicitudBcoCtesDDyDA
+        BcoCtes.CargarDatos("dd", #3/1/2024#, 3, 1200D, #3/10/2024#)
+        Dim Listado = ReportProcessor.Listar(BcoCtes)
+        Assert.Contains("chkBoxDirecto: True", Listado)
+        Assert.DoesNotContain("chkBoxAutomatico", Listado)
+        Assert.Contains("txtImporeLetras: mil doscientos", Listado)
+        Assert.Contains("tbxCantidadRegistrosProcesados: 3", Listado)
+        Dim Nbch As New SubRptSolicitudNBCHDebitoAutomatico
+        Nbch.CargarDatos(#3/1/2024#, 3, 1200D)
+        Listado = ReportProcessor.Listar(Nbch)
+        Assert.Contains("la cantidad de operaciones son tres (3), y la suma total es de mil doscientos pesos", Listado)
+        Assert.Contains("TextBox3: Sin otro particular, lo saludo atte.", Listado)
+    End Sub
+
+    ' The help page shows the html it is given, and its resx text when given none.
+    <Fact>
+    Public Sub Html_AyudaDadaOLaDeSuRecurso()
+        Dim Rpt As New rptHtml
+        Rpt.CargarDatos("")
+        Assert.Contains("txtHtml: <p>Ayuda</p>", ReportProcessor.Listar(Rpt))
+        Rpt.CargarDatos("<b>Cierre de caja</b>")
+        Assert.Contains("txtHtml: <b>Cierre de caja</b>", ReportProcessor.Listar(Rpt))
+    End Sub
+
+    ' The groups test lists the branches; the stock documentation and the depot differences show their titles.
+    <Fact>
+    Public Sub PruebaGruposYPlanillasFijas_SucursalesYTitulos()
+        Sesion()
+        Sql("INSERT INTO sucursal (nombre, empresa_id) VALUES ('SUCURSAL NORTE', 1)")
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Grupos As New rptPruebaGrupos
+        Grupos.CargarDatos()
+        Assert.Contains("SUCURSAL NORTE", ReportProcessor.Listar(Grupos))
+        Assert.Contains("TextBox1: Conteos Diarios de Depósitos", ReportProcessor.Listar(New rptDocumentacionStock))
+        Assert.Contains("TextBox1: Informe de Novedades", ReportProcessor.Listar(New rptDiferenciasGrupoDep))
+    End Sub
+
+    ''' <summary>A unit of AGUA (779001, rubro BEBIDAS, utilidad 30) that came into a depot of branch 1, made of 2 of the material PET at 40 PESOS; returns the rubro.</summary>
+    Private Shared Function Stock() As rubro
+        Sesion()
+        Dim Rubro = Sql("INSERT INTO rubro (descripcion) VALUES ('BEBIDAS')")
+        Dim Prod = Sql("INSERT INTO producto (cod_bar, descripcion, rubro_id) VALUES ('779001', 'AGUA', @p0)", Rubro)
+        Dim Dep = Sql("INSERT INTO deposito (nombre, sector_id) VALUES ('DEP 1', @p0)", Sql("INSERT INTO sector (nombre, sucursal_id) VALUES ('S1', 1)"))
+        Dim Stk = Sql("INSERT INTO producto_stk (producto_id, utilidad, cantidad) VALUES (@p0, 30, 1)", Prod)
+        Dim Ingreso = Sql("INSERT INTO movimiento_estado (nombre, efecto) VALUES ('INGRESO', 'INGRESO')")
+        Sql("INSERT INTO movimiento (fechahora, producto_stk_id, deposito_id, usuario_id, movimiento_estado_id) VALUES ('2024-03-01', @p0, @p1, 1, @p2)", Stk, Dep, Ingreso)
+        Dim Material = Sql("INSERT INTO material (descripcion, moneda_id, costo) VALUES ('PET', @p0, 40)", Sql("INSERT INTO moneda (nombre) VALUES ('PESOS')"))
+        Sql("INSERT INTO costo_material (producto_stk_id, material_id, cantidad) VALUES (@p0, @p1, 2)", Stk, Material)
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Return Mapeo.PorId(Of rubro)(ClsVariablesSesion.Instancia.getConn, "rubro", Rubro)
+    End Function
+
+    ' The valued stock of a category: each unit with its material's cost; the stock by category before, its cost and public price by depot.
+    <Fact>
+    Public Sub StockValorizadoYProductosPorRubro_CostoDeLosMateriales()
+        Dim Bebidas = Stock()
+        Dim Valorizado As New rptStockValorizadoGarsania(ClsVariablesSesion.Instancia)
+        Valorizado.CargarDatos(New List(Of rubro) From {Bebidas})
+        Dim Listado = ReportProcessor.Listar(Valorizado)
+        Assert.Contains("txtEmpresa: EMPRESA CASA CENTRAL", Listado)
+        Assert.Contains("PESOS | ", Listado)
+        Assert.Contains("| 2.000 | 80.0000000 | ", Listado)
+        Assert.Contains("| BEBIDAS | AGUA | 0 | 30.00 | 779001 | 1.000", Listado)
+        Dim Anterior As New rptProductosXRubroGarsania_Anterior(ClsVariablesSesion.Instancia)
+        Anterior.CargarDatos(New List(Of rubro) From {Bebidas})
+        Listado = ReportProcessor.Listar(Anterior)
+        Assert.Contains("1.000 | 2.000 | 80.0000000 | 104.00 | 1.000 | AGUA |", Listado)
+        Assert.Contains("| BEBIDAS |", Listado)
+        Assert.Contains("| 104.00 | DEP 1", Listado)
+    End Sub
+
+    ''' <summary>A sale of 2024-03-05 by admin to PEREZ, ANA's branch CASA in zone Z1 NORTE: 2 AGUA (rubro BEBIDAS) at 50 and 1 JABON at 30 with 10 off; returns the zone.</summary>
+    Private Shared Function Venta() As zona
+        Dim Ana = Cliente(Sesion())
+        Dim Zona = Sql("INSERT INTO zona (codigo, nombre, descripcion) VALUES ('Z1', 'NORTE', 'ZONA NORTE')")
+        Dim Casa = Sql("INSERT INTO cliente_sucursal (cliente_id, nombre, zona_id) VALUES (@p0, 'CASA', @p1)", Ana.id, Zona)
+        Dim Bebidas = Sql("INSERT INTO rubro (descripcion) VALUES ('BEBIDAS')")
+        Dim Agua = Sql("INSERT INTO producto (cod_bar, descripcion, rubro_id) VALUES ('779001', 'AGUA', @p0)", Bebidas)
+        Dim Jabon = Sql("INSERT INTO producto (cod_bar, descripcion, rubro_id) VALUES ('779002', 'JABON', @p0)", Bebidas)
+        Dim Fc = Sql("INSERT INTO factura (entidad_id, usuario_id, sucursal_id, cliente_sucursal_id, fecha, tipo_factura, tipo, nro_factura, conciliado) VALUES (@p0, 1, 1, @p1, '2024-03-05', 'VENTA', 'B', '0001-00000001', 1)", Ana.id, Casa)
+        Sql("INSERT INTO factura_linea (factura_id, producto_id, cantidad, precio, bonificacion) VALUES (@p0, @p1, 2, 50, 0), (@p0, @p2, 1, 30, 10)", Fc, Agua, Jabon)
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Return Mapeo.PorId(Of zona)(ClsVariablesSesion.Instancia.getConn, "zona", Zona)
+    End Function
+
+    ' One salesperson's sales by product and category, highest first.
+    <Fact>
+    Public Sub VentasVendedorRubro_UnVendedor_VentasPorProducto()
+        Venta()
+        Dim Rpt As New rptVentasVendedorRubro_UnVendedor
+        Rpt.CargarDatos(#3/1/2024#, #3/31/2024#, ClsVariablesSesion.Instancia.Usuario)
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("txtVendedor: ADMINISTRADOR", Listado)
+        Assert.Contains("| BEBIDAS | AGUA | ADMINISTRADOR | 100.00" & vbLf & "    ", Listado)
+        Assert.Contains("| BEBIDAS | JABON | ADMINISTRADOR | 20.00", Listado)
+    End Sub
+
+    ' The sales of the salespeople and zones chosen, one row a line with the client's branch and zone.
+    <Fact>
+    Public Sub VentasClienteDetallado_LineasDeLaZona()
+        Dim Norte = Venta()
+        Dim Rpt As New rptVentasClienteDetallado
+        Rpt.CargarDatos(#3/1/2024#, #3/31/2024#, New List(Of usuario) From {ClsVariablesSesion.Instancia.Usuario}, New List(Of zona) From {Norte})
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("| Z1 - NORTE | ADMINISTRADOR | BEBIDAS | PEREZ, ANA | False | 0 | 100.00 | 2.0000 |", Listado)
+        Assert.Contains("| 20.00 | 1.0000 | 10 | 33.33 | VENTA | 30.0000", Listado)
+    End Sub
+
 End Class
