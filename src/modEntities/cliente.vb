@@ -167,6 +167,11 @@ Namespace Global.modEntities
 
         Private Const DESDE As String = " FROM cliente c JOIN entidad e ON e.id = c.entidad_id "
 
+        ''' <summary>The client of the entity Id with all the columns of its entidad and its cliente rows, or Nothing.</summary>
+        Public Shared Function GetByEntidadId(Id As Integer) As cliente
+            Return ConsultarUno(Of cliente)(ClsVariablesSesion.Instancia.getConn, "SELECT e.*, c.*" & DESDE & "WHERE c.entidad_id = @p0", Id)
+        End Function
+
         ''' <summary>The clients whose entity ids are Ids.</summary>
         Public Shared Function FillListByClienteIds(Ids As List(Of Integer), Conn As MySqlConnection) As List(Of cliente)
             Return Consultar(Of cliente)(Conn, "SELECT " & CAMPOS & DESDE & "WHERE c.entidad_id IN (@p0)", Ids)

@@ -30,7 +30,7 @@ Namespace Global.modEntities
         Private _Cliente As cliente
         Public Property Cliente As cliente
             Get
-                If _Cliente Is Nothing Then _Cliente = If(If(cliente_id > 0, ConsultarUno(Of cliente)(ClsVariablesSesion.Instancia.getConn, "SELECT e.*, c.* FROM cliente c JOIN entidad e ON e.id = c.entidad_id WHERE c.entidad_id = @p0", cliente_id), Nothing), New cliente)
+                If _Cliente Is Nothing Then _Cliente = If(If(cliente_id > 0, cliente.GetByEntidadId(cliente_id), Nothing), New cliente)
                 If _Cliente Is Nothing Then _Cliente = If(cliente.FillListByClienteIds(New List(Of Integer) From {cliente_id}, ClsVariablesSesion.Instancia.getConn).FirstOrDefault, New cliente)
                 Return _Cliente
             End Get

@@ -52,7 +52,7 @@ Namespace Global.modEntities
         ''' <summary>Its client: the row of cliente of entidad_id, with its entidad's columns.</summary>
         Public ReadOnly Property Cliente As cliente
             Get
-                If _Cliente Is Nothing AndAlso entidad_id > 0 Then _Cliente = ConsultarUno(Of cliente)(ClsVariablesSesion.Instancia.getConn, "SELECT e.*, c.* FROM cliente c JOIN entidad e ON e.id = c.entidad_id WHERE c.entidad_id = @p0", entidad_id)
+                If _Cliente Is Nothing AndAlso entidad_id > 0 Then _Cliente = cliente.GetByEntidadId(entidad_id)
                 Return _Cliente
             End Get
         End Property

@@ -34,7 +34,7 @@ Namespace Global.modEntities
         Private _Cliente As cliente
         Public Property Cliente As cliente
             Get
-                If _Cliente Is Nothing AndAlso entidad_id > 0 Then _Cliente = ConsultarUno(Of cliente)(ClsVariablesSesion.Instancia.getConn, "SELECT e.*, c.* FROM cliente c JOIN entidad e ON e.id = c.entidad_id WHERE c.entidad_id = @p0", entidad_id)
+                If _Cliente Is Nothing AndAlso entidad_id > 0 Then _Cliente = cliente.GetByEntidadId(entidad_id)
                 Return _Cliente
             End Get
             Set(value As cliente)
