@@ -156,7 +156,8 @@ Namespace Global.modEntities
         Private _Usuario As usuario
         Public Property Usuario As usuario
             Get
-                Return Relacion(_Usuario, "usuario", usuario_id)
+                If _Usuario Is Nothing AndAlso usuario_id > 0 Then _Usuario = usuario.GetById(usuario_id)
+                Return _Usuario
             End Get
             Set(value As usuario)
                 _Usuario = value
@@ -248,6 +249,24 @@ Namespace Global.modEntities
         Public ReadOnly Property activo As Boolean
             Get
                 Return anulado = 0
+            End Get
+        End Property
+
+        Public ReadOnly Property anulada As Boolean
+            Get
+                Return anulado <> 0
+            End Get
+        End Property
+
+        Public ReadOnly Property fecha_y_hora As Date
+            Get
+                Return fecha
+            End Get
+        End Property
+
+        Public ReadOnly Property confirmado As Boolean
+            Get
+                Return conciliado
             End Get
         End Property
 
@@ -713,6 +732,12 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        Public ReadOnly Property v_ComprobantePagoMPQR As String
+            Get
+                Return If(Adicional("comprobante_pago_mpqr"), "")
+            End Get
+        End Property
+
         Public ReadOnly Property vMedioPagoWeb As String
             Get
                 Return If(Adicional("medio_pago_web"), "")
@@ -833,7 +858,7 @@ Namespace Global.modEntities
             Return Consultar(Of factura)(Conn, Sql & " ORDER BY f.fecha, f.id", Valores.ToArray())
         End Function
 
-        Public Shared Function FillListByParametersListaUsuarios(ByVal Conn As MySqlConnection, ByVal desde As Date, ByVal hasta As Date, ByVal entidad_id As Integer?, ByVal tipos As List(Of String),
+        Public Shared Function FillListByParametersListaUsuarios(ByVal Conn As MySqlConnection, ByVal desde As Date, ByVal hasta As Date, Optional ByVal entidad_id As Integer? = Nothing, Optional ByVal tipos As List(Of String) = Nothing,
                                                     Optional ByVal sucursal_id As Integer? = Nothing, Optional ByVal p6 As Integer? = Nothing, Optional ByVal usuario_id As Integer? = Nothing, Optional ByVal p8 As Integer? = Nothing,
                                                     Optional ByVal p9 As Boolean? = Nothing, Optional ByVal p10 As Object = Nothing, Optional ByVal p11 As Object = Nothing, Optional ByVal p12 As Object = Nothing,
                                                     Optional ByVal conciliados As String = Nothing, Optional ByVal p14 As Object = Nothing, Optional ByVal p15 As Object = Nothing, Optional ByVal p16 As Object = Nothing,
@@ -841,12 +866,12 @@ Namespace Global.modEntities
             Return FillListByParameters(Conn, desde, hasta, entidad_id, tipos, sucursal_id, p6, usuario_id, p8, p9, p10, p11, p12, conciliados, p14, p15, p16, usuarios)
         End Function
 
-        ''' <summary>The purchases (COMPRA, NC COMPRA, ND COMPRA) between the dates, conciliated "SI" / "NO" / "AMBOS", of the session company's branches or all, of a supplier's entity (0: all) and real (Nothing: both).</summary>
-        Public Shared Function FillListByCompras(ByVal desde As Date, ByVal hasta As Date, ByVal conciliados As String, ByVal todasSucursales As Boolean, ByVal entidad_id As Integer, ByVal real As Boolean?) As List(Of factura)
+        ''' <summary>The purchases (COMPRA, NC COMPRA, ND COMPRA) between the dates, conciliated "SI" / "NO" / "AMBOS", of the session company's branches or all, of suppliers of a province (0: all) and real (Nothing: both).</summary>
+        Public Shared Function FillListByCompras(ByVal desde As Date, ByVal hasta As Date, ByVal conciliados As String, ByVal todasSucursales As Boolean, ByVal provincia_id As Integer, ByVal real As Boolean?) As List(Of factura)
             Dim Valores As New List(Of Object) From {desde.Date, hasta.Date.AddDays(1).AddSeconds(-1)}
             Dim Sql = "SELECT f.* FROM factura f WHERE f.fecha BETWEEN @p0 AND @p1"
             Sql &= Igual("f.tipo_factura", TiposProveedor.ToList(), True, Valores, " IN ")
-            Sql &= Igual("f.entidad_id", entidad_id, entidad_id > 0, Valores)
+            Sql &= Igual("(SELECT l.provincia_id FROM entidad e JOIN localidad l ON l.id = e.localidad_id WHERE e.id = f.entidad_id)", provincia_id, provincia_id > 0, Valores)
             If Not todasSucursales Then Sql &= Igual("f.sucursal_id", SucursalSesion(), True, Valores)
             Sql &= FiltroConciliado(conciliados, "f")
             If real.HasValue Then Sql &= If(real.Value, " AND f.`real`", " AND NOT f.`real`")
