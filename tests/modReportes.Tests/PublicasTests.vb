@@ -461,4 +461,150 @@ Public Class PublicasTests
         Assert.Equal({Producto}, oProductos.FillListByNorvera.Select(Function(p) p.id))
     End Sub
 
+    ' Monitoring's category box opens the log category tree; checking a category checks its children and Aceptar
+    ' hands back the checked leaves. Opened again, the tree comes back as it was left; cancelling clears the choice.
+    <Fact>
+    Public Sub ArbolSeleccionDevuelveLasCategoriasTildadas()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Dim Ventas = Sql("INSERT INTO log_categoria (descripcion, orden) VALUES ('VENTAS', 1)")
+        Dim Factura = Sql("INSERT INTO log_categoria (descripcion, orden, log_categoria_padre_id) VALUES ('FACTURA', 1, @p0)", Ventas)
+        Dim Nota = Sql("INSERT INTO log_categoria (descripcion, orden, log_categoria_padre_id) VALUES ('NOTA', 2, @p0)", Ventas)
+        Sql("INSERT INTO log_categoria (descripcion, orden) VALUES ('COMPRAS', 2)")
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Frm = Abrir("ReporteMonitoreoOperaciones", #2016-01-01#, #2016-01-31#)
+        Dim Casilla = CType(Control(Frm, "spcIzq"), SplitContainer).Panel1.Controls.OfType(Of CheckBox).Single(Function(c) c.Text = "Seleccionar Categorías")
+        Dim Elegidas = GetType(FrmReportes).GetProperty("lstLogCategorias", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Dim Textos As New List(Of String)
+        Mensajes(Sub() Casilla.Checked = True, Function(F)
+                                                   If TypeOf F IsNot DlgArbolSeleccion Then Return False
+                                                   CType(Control(F, "tvSeleccion"), TreeView).Nodes(0).Checked = True
+                                                   CType(Control(F, "btnAceptar"), Button).PerformClick()
+                                                   Return True
+                                               End Function)
+        Assert.False(Casilla.Checked)
+        Assert.Equal({Factura, Nota}, CType(Elegidas.GetValue(Frm), List(Of log_categoria)).Select(Function(c) c.id))
+        Mensajes(Sub() Casilla.Checked = True, Function(F)
+                                                   If TypeOf F IsNot DlgArbolSeleccion Then Return False
+                                                   Dim Nodo = CType(Control(F, "tvSeleccion"), TreeView).Nodes(0)
+                                                   Textos.Add(Nodo.Text & " " & Nodo.Nodes(1).Checked)
+                                                   F.Close()
+                                                   Return True
+                                               End Function)
+        Assert.Equal({"1 - VENTAS True"}, Textos)
+        Assert.Empty(CType(Elegidas.GetValue(Frm), List(Of log_categoria)))
+        Frm.Close()
+    End Sub
+
+    ' Stock minimum with properties: each product property of selection becomes a report parameter offering its values
+    ' and "SIN ESPECIFICAR", the crosstab keeps a row by the values chosen, and each row carries its product's values.
+    <Fact>
+    Public Sub PropiedadProductoParametrosDelStockMinimo()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Dim Rubro = Sql("INSERT INTO rubro (descripcion) VALUES ('BEBIDAS')")
+        Sql("INSERT INTO entidad (id, apellido) VALUES (992604, 'BEBIDAS SA')")
+        Dim Proveedor = Sql("INSERT INTO proveedor (entidad_id, razon_social) VALUES (992604, 'BEBIDAS SA')")
+        Dim Producto = Sql("INSERT INTO producto (descripcion, rubro_id, stock_minimo) VALUES ('GASEOSA', @p0, 10)", Rubro)
+        Sql("INSERT INTO producto_calculo (producto_id, proveedor_id) VALUES (@p0, @p1)", Producto, Proveedor)
+        Dim Color = Sql("INSERT INTO propiedad (nombre, pertenece, tipo) VALUES ('COLOR (BASE)', 'PRODUCTO', 'SELECCION')")
+        Dim Rojo = Sql("INSERT INTO propiedad_valor (propiedad_id, valor) VALUES (@p0, 'ROJO')", Color)
+        Sql("INSERT INTO propiedad_producto (producto_id, propiedad_id, propiedad_valor_id, valor) VALUES (@p0, @p1, @p2, 'ROJO')", Producto, Color, Rojo)
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Frm = Abrir("StockMinimoPropiedades", #2016-01-01#, #2016-01-31#)
+        For Each N As TreeNode In CType(Control(Frm, "tvRubros"), TreeView).Nodes
+            N.Checked = N.Text.Contains("BEBIDAS")
+        Next
+        CType(Control(Frm, "cbxRadProveedores"), Telerik.WinControls.UI.RadDropDownList).SelectedIndex = 0
+        CType(Control(Frm, "cbxPropiedades"), ComboBox).SelectedValue = True
+        Pulsar(Frm)
+        Dim Rpt = Reporte(Frm)
+        Dim Parametro = Rpt.ReportParameters("parCOLORBASE")
+        Assert.Equal({"COLOR (BASE),SIN ESPECIFICAR", "COLOR (BASE),ROJO"}, CType(Parametro.AvailableValues.DataSource, IEnumerable).Cast(Of Object).Select(Function(v) CStr(v.parametro)))
+        Dim Ctb = CType(Rpt.Items.Find("ctbStock", True).Single, Telerik.Reporting.Crosstab)
+        Assert.Contains("COLOR (BASE): SIN ESPECIFICAR, ROJO", Listado(Frm))
+        Assert.Equal("= modReportes.ClsPropiedadProducto.tienePropiedad(lstPV, Parameters.parCOLORBASE.Value)", Ctb.Filters.Single.Expression)
+        Dim Valores = CType(CType(Ctb.DataSource, IEnumerable).Cast(Of Object).Single(Function(f) f.descripcion = "GASEOSA").lstPV, List(Of String))
+        Assert.Equal({"COLOR (BASE),ROJO"}, Valores)
+        Assert.True(ClsPropiedadProducto.tienePropiedad(Valores, New Object() {"COLOR (BASE),ROJO"}))
+        Assert.False(ClsPropiedadProducto.tienePropiedad(Valores, New Object() {"COLOR (BASE),SIN ESPECIFICAR"}))
+        Frm.Close()
+    End Sub
+
+    ' The detailed purchase VAT book of a month: a supplier's invoice gives its VAT entry and its net expense entry,
+    ' named after the supplier and the invoice.
+    <Fact>
+    Public Sub LibroIvaCompraDetalladoNetoEIvaDeUnaFactura()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Sql("INSERT INTO entidad (id, apellido, cuil) VALUES (992605, 'MADERERA', '30-1')")
+        Sql("INSERT INTO proveedor (entidad_id, razon_social, condicioniva) VALUES (992605, 'MADERERA SA', 'RESPONSABLE INSCRIPTO')")
+        Dim Gasto = Sql("INSERT INTO cuenta (descripcion) VALUES ('MERCADERIA')")
+        Sql("INSERT INTO gasto_tipo (descripcion, cuenta_id) VALUES ('MERCADERIA', @p0)", Gasto)
+        Dim Iva = Sql("INSERT INTO cuenta (descripcion) VALUES ('IVA CREDITO FISCAL 21%')")
+        Sql("INSERT INTO impuesto (nombre, tipo, grupo, valor, cuenta_id, orden) VALUES ('IVA 21', 'CREDITO', 'IVA', 21, @p0, 1)", Iva)
+        Dim Proveedores = Sql("INSERT INTO cuenta (descripcion) VALUES ('PROVEEDORES')")
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Proceso = Sql("INSERT INTO proceso (sucursal_id, fechahora) VALUES (1, '2016-03-10')")
+        Sql("INSERT INTO factura (proceso_id, entidad_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura) VALUES (@p0, 992605, 1, '2016-03-10', 'COMPRA', 'A', '0002-00000311')", Proceso)
+        Dim Asiento = Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, entidad_id, debe, vencimiento) VALUES (@p0, @p1, 992605, 210, '2016-03-10')", Proceso, Iva)
+        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, entidad_id, debe, haber, vencimiento) VALUES (@p0, @p1, 992605, 1000, 0, '2016-03-10'), (@p0, @p2, 992605, 0, 1210, '2016-03-10')", Proceso, Gasto, Proveedores)
+        Dim Libro = Sql("INSERT INTO libro_iva (periodo, tipo, sucursal_id) VALUES ('2016-03-01', 'COMPRA', 1)")
+        Sql("INSERT INTO libro_iva_linea (libro_iva_id, libro_diario_id) VALUES (@p0, @p1)", Libro, Asiento)
+        Dim Frm = Abrir("LibroComprasDetallado", #2016-03-01#, #2016-03-31#)
+        Assert.Empty(Pulsar(Frm))
+        Dim Texto = Listado(Frm)
+        Assert.Contains("| IVA   21% |  | 03/10/2016 00:00:00 | FCC A 0002-00000311 | MADERERA SA | 30-1 | 0 | 0 | 210.0000 | 1", Texto)
+        Assert.Contains("| MERCADERIA |  | 03/10/2016 00:00:00 | FCC A 0002-00000311 | MADERERA SA | 30-1 | 1000.0000 | 0 | 0 | 0", Texto)
+        Frm.Close()
+    End Sub
+
+    ' The clients' current accounts in the journal (the sub-accounts of the CTA CTE form's parent): debtors of a period
+    ' with the balance before it, balances by account, the total before a date, the period by kind of operation, and a
+    ' client's statement, by due date or by the date of the receipt that paid it.
+    <Fact>
+    Public Sub LibroDiarioCuentasCorrientesDeClientes()
+        Preparar()
+        Sql("UPDATE entidad SET localidad_id = @p0 WHERE id = @p1", Sql("INSERT INTO localidad (nombre) VALUES ('SALTA')"), Cliente)
+        Sql("INSERT INTO moneda (id, nombre) VALUES (1, 'PESOS')")
+        Dim Madre = Sql("INSERT INTO cuenta (descripcion) VALUES ('DEUDORES')")
+        Dim Cuenta = Sql("INSERT INTO cuenta (descripcion, madre_id) VALUES ('DEUDORES POR VENTAS', @p0)", Madre)
+        Sql("INSERT INTO forma_pago (nombre, tipo, aplicable, cuenta_id) VALUES ('CTA CTE', 'CTA CTE', 'CLIENTE', @p0)", Cuenta)
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Antes = Sql("INSERT INTO proceso (sucursal_id, proceso_cat_id, fechahora) VALUES (1, 1, '2016-01-15')")
+        Dim Venta = Sql("INSERT INTO proceso (sucursal_id, proceso_cat_id, fechahora) VALUES (1, 1, '2016-02-10')")
+        Dim Cobro = Sql("INSERT INTO proceso (sucursal_id, proceso_cat_id, fechahora) VALUES (1, 2, '2016-02-20')")
+        Sql("INSERT INTO recibo (nro_recibo, proceso_id, cliente_id, sucursal_id, fechahora) VALUES (9, @p0, @p1, 1, '2016-03-02')", Cobro, Cliente)
+        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, entidad_id, sucursal_id, debe, haber, vencimiento) VALUES (@p0, @p3, @p4, 1, 100, 0, '2016-01-15'), (@p1, @p3, @p4, 1, 300, 0, '2016-02-10'), (@p2, @p3, @p4, 1, 0, 50, '2016-02-20')", Antes, Venta, Cobro, Cuenta, Cliente)
+        Dim Deudor = oLibroDiario.FillDeudores(#2016-02-01#, #2016-02-29#).Single
+        Assert.Equal({300D, 50D, 100D}, {Deudor.debe, Deudor.haber, Deudor.SaldoAnte})
+        Dim PorCuenta = oLibroDiario.FillDeudoresxCuenta(#2016-02-29#).Single
+        Assert.Equal({CDec(Cuenta), 400D, 50D}, {CDec(PorCuenta.cuenta_id), PorCuenta.debe, PorCuenta.haber})
+        Assert.Equal(100D, oLibroDiario.getSaldosCtaCte(#2016-02-01#).Single.debe)
+        Assert.Equal({"1 300 0", "2 0 50"}, oLibroDiario.getCtaCteXconcepto(#2016-02-01#, #2016-02-29#).OrderBy(Function(x) x.proceso_cat_id).Select(Function(x) x.proceso_cat_id & " " & x.debe.ToString("0") & " " & x.haber.ToString("0")))
+        Assert.Equal({Venta, Cobro}, oLibroDiario.FillEstadoCuentaCliente(#2016-02-01#, #2016-02-29#, Cliente).Select(Function(x) x.proceso_id).OrderBy(Function(x) x))
+        Assert.Equal({Venta}, oLibroDiario.FillByEstadoCuentaCliente(#2016-02-01#, #2016-02-29#, Cliente).Select(Function(x) x.proceso_id))
+        Assert.Equal(100D, oLibroDiario.FillSaldoEstadoCuentaCliente(#2016-02-01#, Cliente).Single.debe)
+    End Sub
+
+    ' A client's card coupon in the journal: to collect while it is due and unreconciled, pending settlement until a
+    ' settlement line takes it, and among the card's entries of the period.
+    <Fact>
+    Public Sub LibroDiarioCuponesDeTarjeta()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Sql("INSERT INTO moneda (id, nombre) VALUES (1, 'PESOS')")
+        Dim Tarjetas = Sql("INSERT INTO cuenta (descripcion) VALUES ('TARJETAS')")
+        Dim Visa = Sql("INSERT INTO cuenta (descripcion, madre_id) VALUES ('VISA', @p0)", Tarjetas)
+        Sql("INSERT INTO forma_pago (nombre, tipo, aplicable, cuenta_id) VALUES ('TARJETA', 'TARJETA', 'CLIENTE', @p0)", Tarjetas)
+        Dim Tarjeta = Sql("INSERT INTO tarjeta (nombre, cuenta_id) VALUES ('VISA', @p0)", Visa)
+        Dim Cobro = Sql("INSERT INTO tarjeta_cobro (tarjeta_id, nombre) VALUES (@p0, '1 PAGO')", Tarjeta)
+        Dim Proceso = Sql("INSERT INTO proceso (sucursal_id, fechahora) VALUES (1, '2016-04-05 11:00')")
+        Dim Pago = Sql("INSERT INTO pago (proceso_id, importe) VALUES (@p0, 500)", Proceso)
+        Dim Cupon = Sql("INSERT INTO pago_tarjeta (pago_id, pago_tarjeta_id, importe, cupon, lote) VALUES (@p0, @p1, 500, '4711', 12)", Pago, Cobro)
+        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, sucursal_id, debe, vencimiento) VALUES (@p0, @p1, 1, 500, '2016-05-05')", Proceso, Visa)
+        Assert.Equal({"4711 500"}, oLibroDiario.FillCuponesACobrar(#2016-05-01#, #2016-05-31#).Select(Function(c) c.cupon & " " & c.debe.ToString("0")))
+        Assert.Empty(oLibroDiario.FillCuponesACobrar(#2016-05-01#, #2016-05-31#, True))
+        Assert.Equal({"4711 12"}, oLibroDiario.FillCuponesPendientesLiq(#2016-04-01#, #2016-04-30#).Select(Function(c) c.cupon & " " & c.lote))
+        Assert.Equal({500D}, oLibroDiario.FillLiquidacionesTarjetas(#2016-05-01#, #2016-05-31#, Tarjeta).Select(Function(c) c.debe))
+        Sql("INSERT INTO tarjeta_liquidacion_linea (tarjeta_liquidacion_id, pago_tarjeta_id, importe) VALUES (1, @p0, 500)", Cupon)
+        Assert.Empty(oLibroDiario.FillCuponesPendientesLiq(#2016-04-01#, #2016-04-30#))
+    End Sub
+
 End Class
