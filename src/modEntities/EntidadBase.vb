@@ -113,8 +113,9 @@ Namespace Global.modEntities
             End Using
         End Function
 
-        ''' <summary>The row of a table whose key column equals Id, or Nothing.</summary>
+        ''' <summary>The row of a table whose key column equals Id, or Nothing; a user's row comes with its entity's (its name).</summary>
         Public Function PorId(Of T As New)(ByVal Conn As MySqlConnection, ByVal NombreTabla As String, ByVal Id As Integer, Optional ByVal Clave As String = "id") As T
+            If String.Equals(NombreTabla, "usuario", StringComparison.OrdinalIgnoreCase) Then Return ConsultarUno(Of T)(Conn, usuario.CONSULTA & " WHERE u." & Clave & " = @p0", Id)
             Return ConsultarUno(Of T)(Conn, "SELECT * FROM " & NombreTabla & " WHERE " & Clave & " = @p0", Id)
         End Function
 

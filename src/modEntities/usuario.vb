@@ -19,7 +19,7 @@ Namespace Global.modEntities
         Public Property adicional As String
 
         Public Shared Function GetById(ByVal id As Integer) As usuario
-            Return Mapeo.ConsultarUno(Of usuario)(ClsVariablesSesion.Instancia.getConn, CONSULTA & " WHERE u.id = @p0", id)
+            Return Mapeo.PorId(Of usuario)(ClsVariablesSesion.Instancia.getConn, "usuario", id)
         End Function
 
         Public Shared Function GetAll() As List(Of usuario)

@@ -78,6 +78,17 @@ Public Class VentasEntidadesTests
         Mapeo.Ejecutar(Conn, "DELETE FROM prefactura WHERE entidad_id = @p0", Entidad)
     End Sub
 
+    ' The receipts listing shows the collector's name, which the user keeps in its entity.
+    <Fact>
+    Public Sub ReciboMuestraElNombreDeSuUsuario()
+        Mapeo.Ejecutar(Conn, "INSERT INTO entidad (id, apellido, nombre) VALUES (@p0, 'PEREZ', 'ANA')", Entidad)
+        Mapeo.Ejecutar(Conn, "INSERT INTO usuario (id, entidad_id, usuario) VALUES (77, @p0, 'aperez')", Entidad)
+        Mapeo.Ejecutar(Conn, "INSERT INTO recibo (sucursal_id, usuario_id, fechahora) VALUES (7, 77, '2024-03-10')")
+
+        Dim r = recibo.FillListByFilter(Conn, #2024-03-01#, #2024-03-31#, sucursal_id:=7).Single()
+        Assert.Equal("ANA", r.vUsuarioNombre)
+    End Sub
+
     ' A report shows the properties its configuration names under a key, else its own default.
     <Fact>
     Public Sub FormularioConfiguracionMuestraLasPropiedadesConfiguradas()
