@@ -204,4 +204,164 @@ Public Class Reportes12Tests
         Frm.Close()
     End Sub
 
+    ''' <summary>The listing of the report Nombre run on Desde..Hasta (Filtrar sets its other filters), its form closed.</summary>
+    Private Shared Function Listar(ByVal Nombre As String, Optional ByVal Desde As Date = #2024-03-01#, Optional ByVal Hasta As Date = #2024-03-31#, Optional ByVal Filtrar As Action(Of FrmReportes) = Nothing) As String
+        Dim Frm = Formulario.Abrir(Nombre, Desde, Hasta)
+        Filtrar?.Invoke(Frm)
+        Formulario.Pulsar(Frm)
+        Dim Texto = Formulario.Listado(Frm)
+        Frm.Close()
+        Return Texto
+    End Function
+
+    ''' <summary>Seller 2 (ana, GOMEZ ANA) of the branch besides the session's admin, and client 50 (PEREZ JUAN).</summary>
+    Private Shared Sub Vendedora()
+        Sql("INSERT INTO entidad (id, apellido, nombre) VALUES (2, 'GOMEZ', 'ANA'), (50, 'PEREZ', 'JUAN')")
+        Sql("INSERT INTO usuario (id, entidad_id, usuario) VALUES (2, 2, 'ana')")
+        Sql("INSERT INTO usuario_sucursal (usuario_id, sucursal_id) VALUES (2, 1)")
+        Sql("INSERT INTO rol (id, nombre) VALUES (1, 'VENDEDOR')")
+        Sql("INSERT INTO usuario_rol (usuario_id, rol_id) VALUES (2, 1)")
+        ClsEnumerados.Instancia = New ClsEnumerados
+    End Sub
+
+    ''' <summary>The seller's visits of the day: a client's sales of that day in one row.</summary>
+    <Fact>
+    Public Sub VisitasVendedor_VentasDelDiaPorCliente()
+        Vendedora()
+        Sql("INSERT INTO factura (entidad_id, usuario_id, fecha, tipo_factura) VALUES (50, 2, '2024-03-05 10:00', 'VENTA'), (50, 2, '2024-03-05 12:00', 'VENTA'), (50, 2, '2024-03-06', 'VENTA')")
+        Assert.Contains("ana | PEREZ JUAN | 03/05/2024 10:00:00 | 03/05/2024 12:00:00 | 2", Listar("VisitasVendedor", #2024-03-05#))
+    End Sub
+
+    ''' <summary>The balance of the current accounts up to the day, of the clients of the provinces ticked (all at the start).</summary>
+    <Fact>
+    Public Sub CtaCteMayorista_SaldoHastaLaFecha()
+        Sql("INSERT INTO provincia (id, nombre) VALUES (5, 'CORDOBA')")
+        Sql("INSERT INTO localidad (id, nombre, provincia_id) VALUES (50, 'RIO CUARTO', 5)")
+        Sql("INSERT INTO entidad (id, apellido, nombre, localidad_id) VALUES (50, 'PEREZ', 'JUAN', 50)")
+        Sql("INSERT INTO forma_pago (id, nombre, tipo, cuenta_id) VALUES (1, 'CUENTA CORRIENTE', 'CTA CTE', 11310000)")
+        Sql("INSERT INTO proceso (id, sucursal_id, usuario_id, fechahora) VALUES (1, 1, 1, '2024-03-05'), (2, 1, 1, '2024-04-05')")
+        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, entidad_id, debe, haber) VALUES (1, 11310000, 50, 1000, 0), (2, 11310000, 50, 0, 400)")
+        Assert.Contains("PEREZ JUAN | RIO CUARTO | CORDOBA | 1000.0000 | 0.0000 | 1000.0000", Listar("CtaCteMayorista"))
+    End Sub
+
+    ''' <summary>The units marked in the period, by day and category.</summary>
+    <Fact>
+    Public Sub ReporteResumenMarcacion_UnidadesDelPeriodoPorDiaYRubro()
+        Datos()
+        Sql("INSERT INTO producto_stk (producto_id, cantidad, fecha_alta) VALUES (9700, 3, '2024-03-05 10:00'), (9700, 2, '2024-03-05 11:00'), (9700, 1, '2024-04-05')")
+        Assert.Contains("03/05/2024 00:00:00 | BEBIDAS | 2 | 5.000", Listar("ReporteResumenMarcacion"))
+    End Sub
+
+    ''' <summary>The flat price list opens with no filters: each product with its retail price.</summary>
+    <Fact>
+    Public Sub ListaPreciosProductosPlana_ProductosConSuPrecio()
+        Datos()
+        Sql("INSERT INTO tipo_producto_calculo (id, tipo) VALUES (9700, 'COSTO BRUTO'), (9701, 'UTILIDAD')")
+        Sql("INSERT INTO producto_calculo (producto_id, tipo_producto_calculo_id, importe) VALUES (9700, 9700, 100), (9700, 9701, 50)")
+        Assert.Contains("G1 | GASEOSA | 150.00", AlAbrir("ListaPreciosProductosPlana"))
+    End Sub
+
+    ''' <summary>The counts of the day up to the hour chosen, with their difference.</summary>
+    <Fact>
+    Public Sub ControlDiarioStock_ConteosDelDiaHastaLaHora()
+        Datos()
+        Sql("INSERT INTO control_deposito (id, fecha, confirmado, deposito_id, grupo_dep_id, usuario_id, sistema, fisico) VALUES (9700, '2024-03-05 10:00', '2024-03-05 10:30', 9700, 9700, 1, 5, 4), (9701, '2024-03-05 20:00', NULL, 9700, 9700, 1, 1, 1), (9702, '2024-03-04 10:00', NULL, 9700, 9700, 1, 1, 1)")
+        Dim Texto = Listar("ControlDiarioStock", #2024-03-05 12:00#)
+        Assert.Contains("G1 | D1 | 10:00 | admin | 5.000 | 4.000 | 0.000 | -1.000 | True", Texto)
+        Assert.Equal(1, Texto.Split(CChar(vbLf)).Count(Function(l) l.Contains("| D1 |")))
+    End Sub
+
+    ''' <summary>The inventory errors by day of the user responsible: the session's own, or the one picked among the branch's users.</summary>
+    <Fact>
+    Public Sub ReporteErroresInventarioUsuario_ErroresPorDiaDelResponsable()
+        Vendedora()
+        Sql("INSERT INTO error_stock (id, descripcion, tipo) VALUES (3, 'Falta (u.)', 'CONTEO'), (4, 'Sobra', 'CONTEO')")
+        Sql("INSERT INTO inventario_diferencia (fechahora, tipo, error_stock_id, usuario_diferencia_id) VALUES ('2024-03-05 10:00', 'INVENTARIO', 3, 1), ('2024-03-05 11:00', 'SERVICIO', 3, 1), ('2024-03-06', 'INVENTARIO', 4, 2), ('2024-04-06', 'INVENTARIO', 4, 1)")
+        Dim Propios = Listar("ReporteErroresInventarioUsuario")
+        Assert.Contains("03/05/2024 00:00:00 |  | 2", Propios)
+        Assert.DoesNotContain("Sobra", Propios)
+        Dim DeAna = Listar("ReporteErroresInventarioVendedores", Filtrar:=Sub(f) CType(Formulario.Control(f, "cbxUsuarios"), ComboBox).SelectedIndex = 1)
+        Assert.Contains("Responsable Error: GOMEZ, ANA", DeAna)
+        Assert.Contains("id | fecha_correccion | vNotificacionDiferencia | v_total_4Sobra", DeAna)
+        Assert.Contains("03/06/2024 00:00:00 |  | 1", DeAna)
+    End Sub
+
+    ''' <summary>The delivery notes of the period that moved goods out of or into the first deposit (D1).</summary>
+    <Fact>
+    Public Sub ResumenMovimientoReposicion_EgresosEIngresosDelDeposito()
+        Datos()
+        Sql("INSERT INTO remito (id, num_remito, fechahora) VALUES (1, 'R-1', '2024-03-05'), (2, 'R-2', '2024-03-06'), (3, 'R-3', '2024-04-06')")
+        Sql("INSERT INTO remito_linea (id, remito_id, producto_id, deposito_origen_id, deposito_destino_id, cantidad) VALUES (1, 1, 9700, 9700, 9701, 3), (2, 2, 9700, 9701, 9700, 2), (3, 3, 9700, 9700, 9701, 7)")
+        Dim Texto = Listar("ResumenMovimientoReposicion")
+        Assert.Contains("9700 | EGRESO | 1 | 1 | 9700 | 9700 | 9701 | D2 | D1 | R-1 | G1 | GASEOSA | 0 | 3.000", Texto)
+        Assert.Contains("9700 | INGRESO | 2 | 2 | 9700 |", Texto)
+        Assert.DoesNotContain("R-3", Texto)
+    End Sub
+
+    ''' <summary>The seller's units sold and returned (credit notes of a return) by product, in columns of seven days.</summary>
+    <Fact>
+    Public Sub ReporteCantidadDeProductosVendidosYDevueltos_VendidosYDevueltosDelVendedor()
+        Datos()
+        Vendedora()
+        Sql("INSERT INTO zona (id, codigo, nombre) VALUES (1, 'Z1', 'CENTRO')")
+        Sql("INSERT INTO cliente_sucursal (id, cliente_id, nombre, zona_id) VALUES (1, 50, 'LOCAL', 1)")
+        Sql("INSERT INTO factura (id, entidad_id, cliente_sucursal_id, usuario_id, fecha, tipo_factura) VALUES (1, 50, 1, 2, '2024-03-05', 'VENTA'), (2, 50, 1, 2, '2024-03-06', 'NOTA DE CREDITO'), (3, 50, 1, 2, '2024-04-06', 'VENTA')")
+        Sql("INSERT INTO factura_linea (factura_id, producto_id, cantidad) VALUES (1, 9700, 5), (2, 9700, 2), (3, 9700, 9)")
+        Sql("INSERT INTO cred_deb_origen (id, tipo, factura_id) VALUES (1, 'DEVOLUCION', 1)")
+        Sql("INSERT INTO cred_deb (factura_id, cred_deb_origen_id, vendedor_id) VALUES (2, 1, 2)")
+        Dim Texto = Listar("ReporteCantidadDeProductosVendidosYDevueltos")
+        Assert.Contains("Vendedor: ana - GOMEZ, ANA", Texto)
+        Assert.Contains("9700 | G1 - GASEOSA | 5 | 2 | 0 | 03/01/2024 - 03/08/2024", Texto)
+    End Sub
+
+    ''' <summary>The price list by brand opens with no filters: each product's price in each active list.</summary>
+    <Fact>
+    Public Sub ListaPreciosProductosDinamico_PrecioDeCadaListaActiva()
+        Datos()
+        Sql("INSERT INTO lista_precio (id, nombre, baja) VALUES (1, 'MINORISTA', 0), (2, 'VIEJA', 1)")
+        Sql("INSERT INTO tipo_producto_calculo (id, tipo) VALUES (9700, 'COSTO BRUTO'), (9701, 'UTILIDAD')")
+        Sql("INSERT INTO producto_calculo (producto_id, tipo_producto_calculo_id, importe) VALUES (9700, 9700, 100), (9700, 9701, 50)")
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Texto = AlAbrir("ListaPreciosProductosDinamico")
+        Assert.Contains("9700 | 0 |  | 1 | MINORISTA | 150.00 | G1 | GASEOSA", Texto)
+        Assert.DoesNotContain("VIEJA", Texto)
+    End Sub
+
+    ''' <summary>GASEOSA with 12 units in D1 (a wholesale deposit) and AGUA with 3.</summary>
+    Private Shared Sub Existencias()
+        Datos()
+        Sql("INSERT INTO producto (id, cod_bar, descripcion, rubro_id) VALUES (9701, 'A1', 'AGUA', 9701)")
+        Sql("UPDATE deposito SET adicional = '{""seleccionar_mayorista"": ""1""}' WHERE id = 9700")
+        Sql("INSERT INTO producto_cantidad (producto_id, deposito_id, cantidad) VALUES (9700, 9700, 12), (9701, 9700, 3)")
+        ClsEnumerados.Instancia = New ClsEnumerados
+    End Sub
+
+    ''' <summary>The listing a report with no filters opens with.</summary>
+    Private Shared Function AlAbrir(ByVal Nombre As String) As String
+        Dim Frm = Formulario.Abrir(Nombre, #2024-03-01#, #2024-03-01#)
+        Dim Texto = Formulario.Listado(Frm)
+        Frm.Close()
+        Return Texto
+    End Function
+
+    ''' <summary>Wholesale: the products with at least 10 units in the wholesale deposits, one row a deposit.</summary>
+    <Fact>
+    Public Sub PrecioPorRubroMayorista_ProductosConStockMayorista()
+        Existencias()
+        Dim Texto = AlAbrir("PrecioPorRubroMayorista")
+        Assert.Contains("9700 | 12.000 | 9700 | 0 | 0 | 0.0000 | 0.000 | GASEOSA |", Texto)
+        Assert.DoesNotContain("AGUA", Texto)
+    End Sub
+
+    ''' <summary>Retail, and retail with the wholesale column for the brand list: every product of the categories with its stock.</summary>
+    <Fact>
+    Public Sub PrecioPorRubroMinorista_TodosLosProductosDeLosRubros()
+        Existencias()
+        For Each Nombre In {"PrecioPorRubroMinorista", "PreciosProductosPorMarca"}
+            Dim Texto = AlAbrir(Nombre)
+            Assert.Contains("0 | 12.000 | 9700 | 0 | 0 | 0.0000 | 0.000 | GASEOSA |", Texto)
+            Assert.Contains("0 | 3.000 | 9701 | 0 | 0 | 0.0000 | 0.000 | AGUA |", Texto)
+        Next
+    End Sub
+
 End Class
