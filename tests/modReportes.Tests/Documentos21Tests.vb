@@ -261,4 +261,100 @@ Public Class Documentos21Tests
         Assert.Contains("txtImporteTotal: 292.00", Listado)
     End Sub
 
+    ' Each order fills the Pribe-Vex sheet twice, side by side: branch, seller, driver of the zone, client and its lines.
+    <Fact>
+    Public Sub PedidoDuplicado_CadaPedidoEnDosCopias()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Sql("UPDATE sucursal SET direccion = 'COLON 5', telefono = '3764-400000' WHERE id = 1")
+        Sql("INSERT INTO entidad (id, apellido) VALUES (992102, 'ROJAS')")
+        Sql("INSERT INTO usuario (id, entidad_id, usuario) VALUES (992102, 992102, 'rojas')")
+        Dim Zona = Sql("INSERT INTO zona (nombre, usuario_chofer_id) VALUES ('CENTRO', 992102)")
+        Sql("INSERT INTO entidad (id, apellido, nombre, domicilio, cuil) VALUES (@p0, 'PEREZ', 'JUAN', 'MITRE 55 ', '20123456786')", Cliente)
+        Sql("INSERT INTO cliente (entidad_id) VALUES (@p0)", Cliente)
+        Sql("INSERT INTO telefono (entidad_id, cod_area, numero) VALUES (@p0, '376', '4111111')", Cliente)
+        Dim Sucursal = Sql("INSERT INTO cliente_sucursal (cliente_id, nombre, zona_id) VALUES (@p0, 'CASA', @p1)", Cliente, Zona)
+        Dim Silla = Sql("INSERT INTO producto (cod_bar, descripcion) VALUES ('779001', 'SILLA')")
+        Dim Id = Sql("INSERT INTO pedido (nro, cliente_sucursal_id, sucursal_id, usuario_id, fechahora, observaciones) VALUES ('P-41', @p0, 1, 1, '2017-03-10 10:00:00', 'ENTREGAR TARDE')", Sucursal)
+        Sql("INSERT INTO pedido_linea (pedido_id, producto_id, descripcion, cantidad, precio, bonificacion) VALUES (@p0, @p1, 'SILLA', 3, 100, 30), (@p0, 0, 'FLETE', 0, 50, 0)", Id, Silla)
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim r As New rptPedidoDuplicado
+        r.CargarDatos(pedido.FillListByPedidoIdsIds(New List(Of Integer) From {Id}, ClsVariablesSesion.Instancia.getConn), Nothing)
+        Dim Listado = ReportProcessor.Listar(r)
+        Assert.StartsWith("Pedidos ", r.Name)
+        Assert.Equal(2, Listado.Split({vbLf}, StringSplitOptions.None).Count(Function(l) l.Trim = "txtNroPedido: P-41"))
+        Assert.Contains("3764-400000", Listado)
+        Assert.Contains("txtVendedorApeyNomb: admin", Listado)
+        Assert.Contains("txtChoferApeyNom: rojas", Listado)
+        Assert.Contains("txtTitDni: CUIT/CUIL:", Listado)
+        Assert.Contains("txtDomicilio: MITRE 55 | Tel: 376-4111111", Listado)
+        Assert.Contains("| 3 | SILLA | 100.0000 | 270.00000000 | 779001 | $ 30.00", Listado)
+        Assert.DoesNotContain("FLETE", Listado)
+        Assert.Contains("txtArticulos: Articulos: 1", Listado)
+    End Sub
+
+    ' Without orders, each invoice fills one sheet: a reprint with the copy legend, a local delivery sold directly, its payments and promotion legend.
+    <Fact>
+    Public Sub PedidoDuplicado_FacturaSinDuplicado()
+        Dim F = Factura("X")
+        Sql("UPDATE factura SET entrega_local = 1, json = '{""leyendaDescuentoReparto"":""5% OFF""}' WHERE id = @p0", F.id)
+        Sql("INSERT INTO parametro (nombre, valor) VALUES ('MOSTRAR LEYENDA COPIA EN REIMPRESION FACTURAS', '1')")
+        F = Mapeo.PorId(Of factura)(ClsVariablesSesion.Instancia.getConn, "factura", F.id)
+        Dim r As New rptPedidoDuplicado
+        r.CargarDatos(Nothing, New List(Of factura) From {F}, False, True)
+        Dim Listado = ReportProcessor.Listar(r)
+        Assert.StartsWith("Facturas ", r.Name)
+        Assert.Single(Listado.Split({vbLf}, StringSplitOptions.None).Where(Function(l) l.Trim = "txtNroPedido: X 0007-00000123"))
+        Assert.Contains("txtComprobante: Proforma Nro.", Listado)
+        Assert.Contains("txtEsCopia: ES COPIA", Listado)
+        Assert.Contains("txtChoferApeyNom: Venta Directa", Listado)
+        Assert.DoesNotContain("txtChofer:", Listado)
+        Assert.Contains("| 1 | MESA | 50.0000 | 50.00 |", Listado)
+        Assert.Contains("txtCantidad: Bultos: 3", Listado)
+        Assert.Contains("txtFormasPago: EFECTIVO PRUEBA", Listado)
+        Assert.Contains("txtDetallePromocion: 5% OFF", Listado)
+    End Sub
+
+    ' The contract's terms: the products of the invoice, its current-account instalments in figures and words, the company and the branch's town.
+    <Fact>
+    Public Sub SubTerminosContrato_FacturaEnCuotas()
+        Dim F = Factura("B")
+        Dim Tv = Sql("INSERT INTO producto (cod_bar, descripcion) VALUES ('779010', 'TV')")
+        Dim Garantia = Sql("INSERT INTO servicio (descripcion, tipo) VALUES ('GARANTIA EXTENDIDA', 'GARANTIA')")
+        Sql("INSERT INTO factura_linea (factura_id, producto_id, descripcion, cod_bar, cantidad, precio) VALUES (@p0, @p1, 'TV', '779010', 1, 600)", F.id, Tv)
+        Sql("INSERT INTO factura_linea (factura_id, servicio_id, descripcion, cantidad, precio) VALUES (@p0, @p1, 'GARANTIA', 1, 0)", F.id, Garantia)
+        Dim CtaCte = Sql("INSERT INTO forma_pago (nombre, tipo) VALUES ('CUENTA PRUEBA', 'CTA CTE')")
+        Dim Pago = Sql("INSERT INTO pago (factura_id, forma_pago_id, importe) VALUES (@p0, @p1, 600)", F.id, CtaCte)
+        Sql("INSERT INTO pago_ctacte (pago_id, cuotas, importe_cuota) VALUES (@p0, 6, 100)", Pago)
+        Dim r As New rptSubTerminosContrato
+        r.CargarDatos(Mapeo.PorId(Of factura)(ClsVariablesSesion.Instancia.getConn, "factura", F.id))
+        Dim Valor = Function(Nombre As String) CStr(r.ReportParameters(Nombre).Value)
+        Assert.Equal("1.0000 TV COD.779010 + GAREX + GAS AD", Valor("DESCRIPCION_FACTURA"))
+        Assert.Equal("6", Valor("CUOTAS"))
+        Assert.Equal("SEIS", Valor("CUOTAS_LETRAS"))
+        Assert.Equal("CIEN", Valor("IMPORTE_CUOTAS_LETRAS"))
+        Assert.Equal("SEISCIENTOS", Valor("IMPORTE_TOTAL_LETRAS"))
+        Assert.Equal("COMERCIAL NORTE SA", Valor("EMPRESA_RAZON_SOCIAL"))
+        Assert.Equal("71234567", Valor("EMPRESA_DNI"))
+        Assert.Equal("POSADAS", Valor("LOCALIDAD_SUCURSAL"))
+        Assert.Equal("CONTRATO DE ADHESION Y O APERTURA DE CREDITO JUAN", r.Name)
+    End Sub
+
+    ' The guarantors' section: the holder's block, one block for each guarantor, and blank ones up to two guarantors.
+    <Fact>
+    Public Sub SubGarantes_TitularGaranteYUnoEnBlanco()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Sql("INSERT INTO entidad (id, apellido, nombre, nro_documento, domicilio) VALUES (@p0, 'PEREZ', 'JUAN', 30111222, 'MITRE 55')", Cliente)
+        Sql("INSERT INTO cliente (entidad_id) VALUES (@p0)", Cliente)
+        Dim Garante = Sql("INSERT INTO entidad (apellido, nombre, nro_documento) VALUES ('GOMEZ', 'LUIS', 20333444)")
+        Sql("INSERT INTO telefono (entidad_id, cod_area, numero) VALUES (@p0, '376', '4222222')", Garante)
+        Dim r As New rptSubGarantes
+        r.CargarDatos(modEntities.cliente.GetByEntidadId(Cliente), New List(Of entidad) From {Mapeo.PorId(Of entidad)(ClsVariablesSesion.Instancia.getConn, "entidad", Garante)})
+        Dim Bloques = r.Items.Cast(Of Telerik.Reporting.ReportItemBase).SelectMany(Function(s) s.Items.OfType(Of Telerik.Reporting.SubReport)).Select(Function(s) DirectCast(DirectCast(s.ReportSource, Telerik.Reporting.InstanceReportSource).ReportDocument, Telerik.Reporting.Report)).ToList
+        Dim Fila = Function(b As Telerik.Reporting.Report) String.Join(" | ", {"TIPO_ENTIDAD", "CLIENTE_APEYNOM", "CLIENTE_DNI", "CLIENTE_DOMICILIO", "CLIENTE_TELEFONOS"}.Select(Function(n) CStr(b.ReportParameters(n).Value)))
+        Dim Puntos = "......................................"
+        Assert.Equal({"Titular | PEREZ, JUAN | 30111222 | MITRE 55 | " & Puntos,
+                      "Garante | GOMEZ, LUIS | 20333444 | " & Puntos & " | 376-4222222",
+                      "Garante | " & Puntos & " | .............. | " & Puntos & " | " & Puntos}, Bloques.Select(Fila))
+    End Sub
+
 End Class
