@@ -321,4 +321,39 @@ Public Class Documentos25Tests
         Assert.Equal("idVendedor", Rpt.ReportParameters("Agrupacion1").Value)
     End Sub
 
+    ' The reseller's commission: one row per invoiced product of the clients on commission, priced from the product's calculation; not the clients of the POS category.
+    <Fact>
+    Public Sub ComisionParaRevendedor_ClientesConComision()
+        Sesion()
+        Dim Vera = Sql("INSERT INTO entidad (apellido, nombre) VALUES ('VERA', 'ANA')")
+        Sql("INSERT INTO usuario (id, entidad_id, usuario) VALUES (@p0, @p0, 'avera')", Vera)
+        Dim Grupo = Sql("INSERT INTO usr_grupo (nombre, puede_ser_revendedor) VALUES ('REVENDEDORES', 1)")
+        Sql("INSERT INTO usr_grupo_xusuario (usuario_id, usr_grupo_id) VALUES (@p0, @p1)", Vera, Grupo)
+        Dim Prod = Sql("INSERT INTO producto (descripcion, cod_bar, marca) VALUES ('YERBA', '779050', 'ROSAMONTE')")
+        Dim Stk = Sql("INSERT INTO producto_stk (producto_id, cod_bar) VALUES (@p0, '779050')", Prod)
+        For Each c In {"COSTO BRUTO:100", "UTILIDAD:50", "UTILIDAD MAYORISTA:20"}
+            Dim Tipo = Sql("INSERT INTO tipo_producto_calculo (tipo) VALUES (@p0)", c.Split(":"c)(0))
+            Sql("INSERT INTO producto_calculo (producto_id, tipo_producto_calculo_id, importe) VALUES (@p0, @p1, @p2)", Prod, Tipo, c.Split(":"c)(1))
+        Next
+        Dim Pos = Sql("INSERT INTO cliente_categoria (categoria) VALUES ('Punto de Venta ')")
+        For Each Cli In {"PEREZ:1:0", "GOMEZ:0:0", "KIOSCO:1:1"}
+            Dim Ent = Sql("INSERT INTO entidad (apellido, nombre) VALUES (@p0, 'X')", Cli.Split(":"c)(0))
+            Sql("INSERT INTO cliente (entidad_id, comision) VALUES (@p0, @p1)", Ent, Cli.Split(":"c)(1))
+            If Cli.EndsWith(":1") Then Sql("INSERT INTO cliente_cliente_cat (entidad_id, cliente_categoria_id) VALUES (@p0, @p1)", Ent, Pos)
+            Dim Fc = Sql("INSERT INTO factura (entidad_id, usuario_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura) VALUES (@p0, @p1, 1, '2024-03-05 10:00:00', 'VENTA', 'B', @p2)", Ent, Vera, "0001-0000000" & Ent Mod 10)
+            Sql("INSERT INTO factura_linea (factura_id, producto_stk_id, producto_id, descripcion, cod_bar, cantidad, precio) VALUES (@p0, @p1, @p2, 'YERBA', '779050', 2, 150), (@p0, @p1, @p2, 'YERBA', '779050', 1, 150)", Fc, Stk, Prod)
+        Next
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Rpt As New rptComisionParaRevendedor
+        Rpt.CargarDatos(#3/1/2024#, #3/31/2024#, Nothing)
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Dim Filas = Listado.Split({vbLf}, StringSplitOptions.None).Where(Function(l) l.Contains("| 779050 |")).ToList
+        Assert.Single(Filas)
+        Assert.Contains("| ANA | ", Filas(0))
+        Assert.Contains("| PEREZ, X | ", Filas(0))
+        Assert.EndsWith("| 779050 | YERBA | 120.00 | 150.00 | -30.00 | -0.25 | 150.00", Filas(0).TrimEnd)
+        Assert.Equal({Vera}, CType(Rpt.ReportParameters("Revendedores").Value, IEnumerable).Cast(Of Integer))
+        Assert.Equal({"avera"}, CType(Rpt.ReportParameters("Revendedores").AvailableValues.DataSource, IEnumerable).Cast(Of usuario).Select(Function(u) u.usuario))
+    End Sub
+
 End Class
