@@ -7,6 +7,8 @@ Partial Public Class rptVentasPorRubros
 
     Public Sub New()
         InitializeComponent()
+        lstPS = New List(Of modEntities.producto_stk)
+        clsPP = New ClsPropiedadProducto
     End Sub
 
     ''' <summary>The header, the crosstab of sales by category, and the parameters CrearParametros fills.</summary>

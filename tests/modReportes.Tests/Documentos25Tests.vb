@@ -356,4 +356,29 @@ Public Class Documentos25Tests
         Assert.Equal({"avera"}, CType(Rpt.ReportParameters("Revendedores").AvailableValues.DataSource, IEnumerable).Cast(Of usuario).Select(Function(u) u.usuario))
     End Sub
 
+    ' Sales by category: the lines of the categories given whose product has a gross cost by amount, with margins on cost and on price.
+    <Fact>
+    Public Sub VentasPorRubros_LineasDelRubroConSuUtilidad()
+        Sesion()
+        Dim Costo = Sql("INSERT INTO tipo_producto_calculo (tipo, formacalculo) VALUES ('COSTO BRUTO', 'IMPORTE')")
+        Dim Rubros As New List(Of Integer)
+        For Each Prod In {"BEBIDAS:AGUA:779001", "LIMPIEZA:JABON:779002"}
+            Dim Rubro = Sql("INSERT INTO rubro (descripcion) VALUES (@p0)", Prod.Split(":"c)(0))
+            Rubros.Add(Rubro)
+            Dim Id = Sql("INSERT INTO producto (descripcion, cod_bar, rubro_id) VALUES (@p0, @p1, @p2)", Prod.Split(":"c)(1), Prod.Split(":"c)(2), Rubro)
+            Dim Stk = Sql("INSERT INTO producto_stk (producto_id, cod_bar) VALUES (@p0, 'PRV-1')", Id)
+            Sql("INSERT INTO producto_calculo (producto_id, tipo_producto_calculo_id, importe, empresa_id) VALUES (@p0, @p1, 80, 1)", Id, Costo)
+            Dim Fc = Sql("INSERT INTO factura (entidad_id, usuario_id, sucursal_id, fecha, tipo_factura, tipo) VALUES (900000, 1, 1, '2024-03-31 18:00:00', 'VENTA', 'B')")
+            Sql("INSERT INTO factura_linea (factura_id, producto_stk_id, producto_id, descripcion, cod_bar, cantidad, precio, iva, costo) VALUES (@p0, @p1, @p2, @p3, @p4, 2, 121, 21, 80)", Fc, Stk, Id, Prod.Split(":"c)(1), Prod.Split(":"c)(2))
+        Next
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Rpt As New rptVentasPorRubros
+        Rpt.CargarDatos(#3/1/2024#, #3/31/2024#, New List(Of rubro) From {Mapeo.PorId(Of rubro)(ClsVariablesSesion.Instancia.getConn, "rubro", Rubros(0))})
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("| 0.5125 | 41.0000 | 0.2500 | 20.00000000 | 2.0000 | 80.0000 | 121.0000 | 100.00000000 | AGUA | ", Listado)
+        Assert.Contains("| BEBIDAS | ", Listado)
+        Assert.DoesNotContain("JABON", Listado)
+        Assert.Contains("Todas las Operaciones", Listado)
+    End Sub
+
 End Class
