@@ -381,4 +381,39 @@ Public Class Documentos25Tests
         Assert.Contains("Todas las Operaciones", Listado)
     End Sub
 
+    ' The accounting commissions: the ledger entries of each invoice line, priced by the seller's plan for the line's category or its parent, on the profit of sale, cost and tax.
+    <Fact>
+    Public Sub ListadoComisionesContable_ComisionSobreLaUtilidad()
+        Sesion()
+        Dim Ventas = Sql("INSERT INTO cuenta (descripcion) VALUES ('VENTAS')")
+        Dim Costos = Sql("INSERT INTO cuenta (descripcion) VALUES ('COSTOS')")
+        Dim Iva = Sql("INSERT INTO cuenta (descripcion) VALUES ('IVA DEBITO')")
+        Dim Venta = Sql("INSERT INTO cuenta (madre_id, descripcion) VALUES (@p0, 'VENTA BEBIDAS')", Ventas)
+        Dim Costo = Sql("INSERT INTO cuenta (madre_id, descripcion) VALUES (@p0, 'COSTO BEBIDAS')", Costos)
+        Dim Stock = Sql("INSERT INTO cuenta (descripcion, ingreso, acobrar) VALUES ('STOCK BEBIDAS', @p0, @p1)", Venta, Costo)
+        Sql("INSERT INTO impuesto (nombre, tipo, cuenta_id) VALUES ('IVA 21', 'DEBITO', @p0)", Iva)
+        Dim Bebidas = Sql("INSERT INTO rubro (descripcion, cuenta_id) VALUES ('BEBIDAS', @p0)", Stock)
+        Dim Gaseosas = Sql("INSERT INTO rubro (descripcion, rubro_padre_id, cuenta_id) VALUES ('GASEOSAS', @p0, @p1)", Bebidas, Stock)
+        Dim Cola = Sql("INSERT INTO producto (descripcion, cod_bar, rubro_id) VALUES ('COLA', '779060', @p0)", Gaseosas)
+        Dim Vendedor = Sql("INSERT INTO entidad (apellido, nombre) VALUES ('SOSA', 'LUIS')")
+        Sql("INSERT INTO usuario (id, entidad_id, usuario) VALUES (@p0, @p0, 'lsosa')", Vendedor)
+        Dim Plan = Sql("INSERT INTO comision (descripcion, porcentaje) VALUES ('PLAN BEBIDAS', 10)")
+        Sql("INSERT INTO comision_rubro (comision_id, rubro_id) VALUES (@p0, @p1)", Plan, Bebidas)
+        Sql("INSERT INTO usuario_comision (usuario_id, comision_id) VALUES (@p0, @p1)", Vendedor, Plan)
+        Dim Socio = Cliente(Sql("SELECT localidad_id FROM sucursal WHERE id = 1"))
+        Dim Proceso = Sql("INSERT INTO proceso (usuario_id, sucursal_id, fechahora) VALUES (@p0, 1, '2024-03-05 10:00:00')", Vendedor)
+        Dim Fc = Sql("INSERT INTO factura (proceso_id, entidad_id, usuario_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura) VALUES (@p0, @p1, @p2, 1, '2024-03-05 10:00:00', 'VENTA', 'B', '0001-00000031')", Proceso, Socio.id, Vendedor)
+        Dim Linea = Sql("INSERT INTO factura_linea (factura_id, producto_id, descripcion, cantidad, precio, iva) VALUES (@p0, @p1, 'COLA', 1, 121, 21)", Fc, Cola)
+        Dim Adic = "{""factura_linea_id"":" & Linea & "}"
+        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, debe, haber, adicionales) VALUES (@p0, @p1, 0, 100, @p4), (@p0, @p2, 0, 21, @p4), (@p0, @p3, 60, 0, @p4)", Proceso, Venta, Iva, Costo, Adic)
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Rpt As New rptListadoComisiones_Contable(ClsVariablesSesion.Instancia)
+        Rpt.CargarDatos(#3/1/2024#, #3/31/2024#, Nothing)
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("| lsosa | 1 | ", Listado)
+        Assert.Contains("| RUBRO | 10.00 | BEBIDAS | 121.000000 | 0.00 | 4.00000000 | -60.0000 | 21.0000 | 0.00 | 0.0000 | 40.000000 |", Listado)
+        Assert.Contains("| FC B 0001-00000031 | PEREZ, ANA | 27-30111222-4 |", Listado)
+        Assert.Equal({Vendedor}, CType(Rpt.ReportParameters("parVendedor").Value, IEnumerable).Cast(Of Integer))
+    End Sub
+
 End Class
