@@ -119,6 +119,7 @@ Public Class Documentos25Tests
             Assert.Contains("tbxCantidadClientesProcesados: 2" & vbLf, Texto)
         Next
         Assert.Contains("TextBox4: Señor Gerente del Banco MACRO", ReportProcessor.Listar(Macro))
+        Assert.Contains("TextBox4: Señor Gerente del Banco Nación", ReportProcessor.Listar(Nacion))
     End Sub
 
     ' The debit requests: the kind of debit marked, the amount and its words, the letter with its closing from the resx.
@@ -414,6 +415,35 @@ Public Class Documentos25Tests
         Assert.Contains("| RUBRO | 10.00 | BEBIDAS | 121.000000 | 0.00 | 4.00000000 | -60.0000 | 21.0000 | 0.00 | 0.0000 | 40.000000 |", Listado)
         Assert.Contains("| FC B 0001-00000031 | PEREZ, ANA | 27-30111222-4 |", Listado)
         Assert.Equal({Vendedor}, CType(Rpt.ReportParameters("parVendedor").Value, IEnumerable).Cast(Of Integer))
+    End Sub
+
+    ' The trial statement of the client 3391 that the report names: its current account of the last 31 days with the invoice of each entry, the balance due later, and its credit in favour.
+    <Fact>
+    Public Sub Prueba2_CuentaCorrienteDelCliente3391()
+        Sesion()
+        Sql("INSERT INTO entidad (id, apellido, nombre) VALUES (3391, 'LOPEZ', 'EVA')")
+        Sql("INSERT INTO cliente (entidad_id) VALUES (3391)")
+        Sql("INSERT INTO moneda (id, nombre, simbolo) VALUES (1, 'PESOS', '$')")
+        Dim CtaCte = Sql("INSERT INTO cuenta (descripcion) VALUES ('DEUDORES POR VENTAS')")
+        Dim Anticipos = Sql("INSERT INTO cuenta (descripcion) VALUES ('ANTICIPOS DE CLIENTES')")
+        Sql("INSERT INTO forma_pago (nombre, tipo, aplicable, cuenta_id) VALUES ('CUENTA CORRIENTE', 'CTA CTE', 'CLIENTE', @p0), ('ANTICIPO', 'ANTICIPO', 'CLIENTE', @p1)", CtaCte, Anticipos)
+        Dim Venta = Sql("INSERT INTO proceso (usuario_id, sucursal_id, fechahora, fecha_operacion) VALUES (1, 1, CURDATE() - INTERVAL 10 DAY, CURDATE() - INTERVAL 10 DAY)")
+        Sql("INSERT INTO factura (proceso_id, entidad_id, usuario_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura) VALUES (@p0, 3391, 1, 1, CURDATE() - INTERVAL 10 DAY, 'VENTA', 'B', '0001-00000077')", Venta)
+        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, entidad_id, sucursal_id, debe, vencimiento, comprobante) VALUES (@p0, @p1, 3391, 1, 500, CURDATE() + INTERVAL 20 DAY, 'FC 77')", Venta, CtaCte)
+        Dim Pago = Sql("INSERT INTO proceso (usuario_id, sucursal_id, fechahora, fecha_operacion) VALUES (1, 1, CURDATE() - INTERVAL 3 DAY, CURDATE() - INTERVAL 3 DAY)")
+        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, entidad_id, sucursal_id, haber, vencimiento, comprobante) VALUES (@p0, @p1, 3391, 1, 80, CURDATE() - INTERVAL 3 DAY, 'AN 5')", Pago, Anticipos)
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Rpt As New rptPrueba2
+        Rpt.CargarDatos()
+        Dim Filas = ReportProcessor.Listar(Rpt).Split({vbLf}, StringSplitOptions.None).SkipWhile(Function(l) Not l.Contains("[Crosstab1]")).Skip(2).Take(3).ToList
+        Assert.Contains("| 500.0000 | 0.0000 | ", Filas(0))
+        Assert.Contains("| FC 77 | 1 | FC B 0001-00000077 | ", Filas(0))
+        Assert.EndsWith("| DEUDORES POR VENTAS | True | False | False | True | CTA CTE", Filas(0).TrimEnd)
+        Assert.Contains("| 500.0000 | 0 | ", Filas(1))
+        Assert.Contains("|  Posterior | 1 | Saldo al ", Filas(1))
+        Assert.EndsWith("| False | False | True | True | CTA CTE", Filas(1).TrimEnd)
+        Assert.Contains("| 0.0000 | 80.0000 | ", Filas(2))
+        Assert.EndsWith("| ANTICIPOS DE CLIENTES | False | False | False | False | CREDITO A FAVOR", Filas(2).TrimEnd)
     End Sub
 
 End Class
