@@ -111,4 +111,23 @@ Public Class Documentos25aTests
         Assert.Contains("[Remitos Pendientes]", Listado)
     End Sub
 
+    ' The new statement: the balance before May and the lines of May with their payment; the balance invoiced, and the advance left (500 received, 200 deducted) shown apart.
+    <Fact>
+    Public Sub NuevoEstadoCuentaCliente_SaldoFacturadoYAnticipo()
+        Dim Cli = Cliente()
+        CuentaCorriente(Cli)
+        Dim Servicio = Sql("INSERT INTO servicio (descripcion, tipo) VALUES ('ANTICIPO', 'ANTICIPO')")
+        For Each Precio In {500, -200}
+            Dim Fc = Sql("INSERT INTO factura (entidad_id, sucursal_id, fecha, tipo_factura, tipo) VALUES (@p0, 1, '2019-05-02', 'VENTA', 'B')", Cli.id)
+            Sql("INSERT INTO factura_linea (factura_id, servicio_id, cantidad, precio) VALUES (@p0, @p1, 1, @p2)", Fc, Servicio, Precio)
+        Next
+        Dim Rpt As New rptNuevoEstadoCuentaCliente(ClsVariablesSesion.Instancia)
+        Rpt.CargarDatos(#2019-05-01#, #2019-05-31#, Cli)
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("| Saldo al " & #2019-05-01#.ToShortDateString & " | 0 | " & #2019-05-01#.ToString & " | 300 | 0 | ", Listado)
+        Assert.Contains("| RE 77 | 1 | " & #2019-05-20#.ToString & " | 0 | 400.0000 | " & #2019-05-20#.ToString & " | " & #2019-05-20#.ToShortDateString & " | Rec 77", Listado)
+        Assert.Contains("tbxSaldoFacturadoResultado: " & String.Format("{0:c}", -100D), Listado)
+        Assert.Contains("tbxAnticipoResultado: " & String.Format("{0:c}", 300D), Listado)
+    End Sub
+
 End Class
