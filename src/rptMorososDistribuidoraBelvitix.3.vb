@@ -60,7 +60,7 @@ Partial Public Class rptMorososDistribuidoraBelvitix
             IncrementarBarraDeProgresoProcesando(3)
             ' Only debts with a process id above zero are looked up, so debts without one never
             ' reach the report.
-            Dim lstFacturas = CargarEnLotes(planchadores.Where(Function(d) d.procesoId_deLaFactura > 0).Select(Function(d) d.procesoId_deLaFactura).Distinct.ToList, Function(ids) FamiliaFacturas.FillListByProcesoIDS(ids, conn))
+            Dim lstFacturas = CargarEnLotes(planchadores.Where(Function(d) d.procesoId_deLaFactura > 0).Select(Function(d) d.procesoId_deLaFactura).Distinct.ToList, Function(ids) factura.FillListByProcesoIDS(ids, conn))
             Dim facturasPorProcesoId As New Dictionary(Of Integer, factura)
             For Each fac As factura In lstFacturas
                 If Not facturasPorProcesoId.ContainsKey(fac.proceso_id) Then

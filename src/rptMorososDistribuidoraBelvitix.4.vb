@@ -150,7 +150,7 @@ Partial Public Class rptMorososDistribuidoraBelvitix
             (fVendedor.Count = 0 OrElse fVendedor.Contains(f.idVendedor)) AndAlso
             (fConvenio.Count = 0 OrElse fConvenio.Contains(f.idConvenio)) AndAlso
             (fLocalidad.Count = 0 OrElse fLocalidad.Contains(f.idLocalidad)) AndAlso
-            (fPtoVta.Count = 0 OrElse fPtoVta.Contains(f.idPtoVta)))
+            (fPtoVta.Count = 0 OrElse fPtoVta.Contains(f.pto_vta_id)))
     End Function
 
 #End Region

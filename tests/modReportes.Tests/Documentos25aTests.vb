@@ -130,4 +130,28 @@ Public Class Documentos25aTests
         Assert.Contains("tbxAnticipoResultado: " & String.Format("{0:c}", 300D), Listado)
     End Sub
 
+    ' The debtors' list: a sale in three instalments of 300 with the first paid leaves two owed (600), with the seller's and the town's groups.
+    <Fact>
+    Public Sub MorososDistribuidoraBelvitix_CuotasImpagas()
+        Dim Cli = Cliente()
+        Sql("INSERT INTO cuenta (id, madre_id, descripcion) VALUES (11410000, 0, 'DEUDORES POR VENTAS')")
+        Sql("INSERT INTO forma_pago (nombre, tipo, aplicable, cuenta_id) VALUES ('CUENTA CORRIENTE', 'CTA CTE', 'CLIENTE', 11410000)")
+        Dim PtoVta = Sql("INSERT INTO pto_vta (sucursal_id, nro, descripcion) VALUES (1, 3, 'MOSTRADOR')")
+        Dim Venta = Proceso("VENTA", #2019-05-10#)
+        Sql("INSERT INTO factura (proceso_id, entidad_id, sucursal_id, pto_vta_id, usuario_id, fecha, tipo_factura, tipo, nro_factura, ticket_proforma) VALUES (@p0, @p1, 1, @p2, 1, '2019-05-10', 'VENTA', 'B', '0003-00000010', 'F-55')", Venta, Cli.id, PtoVta)
+        Dim Cobro = Proceso("COBRO", #2019-06-10#)
+        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, entidad_id, sucursal_id, debe, haber, cuota, cuotas, vencimiento, comprobante) VALUES " &
+            "(@p0, 11410000, @p2, 1, 300, 0, 1, 3, '2019-06-10', 'FC 10'), (@p0, 11410000, @p2, 1, 300, 0, 2, 3, '2019-07-10', 'FC 10'), (@p0, 11410000, @p2, 1, 300, 0, 3, 3, '2019-08-10', 'FC 10'), " &
+            "(@p1, 11410000, @p2, 1, 0, 300, 1, 3, '2019-06-10', 'FC 10')", Venta, Cobro, Cli.id)
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Rpt As New rptMorososDistribuidoraBelvitix(ClsVariablesSesion.Instancia)
+        Rpt.CargarDatos()
+        Assert.Equal(1, Rpt.CantidadFilas)
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("| 0003 - MOSTRADOR | 1 | admin | ADMINISTRADOR | CUENTA CORRIENTE | ", Listado)
+        Assert.Contains("| 3 | 1 | 300.0000 | F-55 | 600.0000 | 0 | PEREZ, ANA | ", Listado)
+        Assert.Contains("| Vendedor: admin | ", Listado)
+        Assert.Contains("| Localidad: ORAN | Convenio | CUENTA CORRIENTE | ", Listado)
+    End Sub
+
 End Class
