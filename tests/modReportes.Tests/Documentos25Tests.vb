@@ -232,4 +232,93 @@ Public Class Documentos25Tests
         Assert.Contains("| 20.00 | 1.0000 | 10 | 33.33 | VENTA | 30.0000", Listado)
     End Sub
 
+    ' Invoiced and collected: a cash sale of 100, a sale of 300 with 200 on account; what was collected leaves the account out.
+    <Fact>
+    Public Sub FacturadoRecaudado_ContadoCreditoYACobrar()
+        Dim Ana = Cliente(Sesion())
+        Sql("INSERT INTO moneda (id, nombre) VALUES (1, 'PESOS')")
+        Dim Efectivo = Sql("INSERT INTO forma_pago (nombre, tipo) VALUES ('EFECTIVO', 'EFECTIVO')")
+        Dim CtaCte = Sql("INSERT INTO forma_pago (nombre, tipo) VALUES ('CUENTA CORRIENTE', 'CTA CTE')")
+        Dim Contado = Sql("INSERT INTO factura (entidad_id, usuario_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura, conciliado) VALUES (@p0, 1, 1, '2024-03-05', 'VENTA', 'B', '0001-1', 1)", Ana.id)
+        Dim Credito = Sql("INSERT INTO factura (entidad_id, usuario_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura, conciliado) VALUES (@p0, 1, 1, '2024-03-06', 'VENTA', 'B', '0001-2', 1)", Ana.id)
+        Sql("INSERT INTO pago (factura_id, forma_pago_id, importe) VALUES (@p0, @p2, 100), (@p1, @p2, 100), (@p1, @p3, 200)", Contado, Credito, Efectivo, CtaCte)
+        Dim Rpt As New rptFacturadoRecaudado(ClsVariablesSesion.Instancia)
+        Rpt.CargarDatos(#3/1/2024#, #3/31/2024#)
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("txtFactContado: 100.0000000000", Listado)
+        Assert.Contains("txtFactCred: 300.0000000000", Listado)
+        Assert.Contains("txtRecTotal: 200.0000000000", Listado)
+        Assert.Contains("txtRecACobrar: 200.0000000000", Listado)
+        Assert.Contains("| CUENTA CORRIENTE | PESOS | 200.0000 | 200.0000000000 | 50", Listado)
+    End Sub
+
+    ' Coverage by month: the month's sales of each salesperson, its clients, orders a day and units.
+    <Fact>
+    Public Sub CoberturaDeVendedoresPorMes_VentasDelMes()
+        Venta()
+        Dim Rpt As New rptCoberturaDeVendedoresPorMes
+        Rpt.CargarDatos(#3/1/2024#, #3/31/2024#, 10)
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("1 | ADMINISTRADOR | 3 | 2024 | 1 |", Listado)
+        Assert.Contains("| 10 | MARCH | 120.00 | 1320.00", Listado)
+        Assert.Contains("| 30 | MARCH | 1 | 3.0000", Listado)
+    End Sub
+
+    ''' <summary>The user admin sells from the depot 7 (its entity's), and the fleet service at URL_API does not answer.</summary>
+    Private Shared Sub VendedorSinFlota()
+        Dim Dep = Sql("INSERT INTO deposito (nombre, nro_deposito) VALUES ('MOVIL 7', 7)")
+        Sql("INSERT INTO deposito_entidad (deposito_id, entidad_id) VALUES (@p0, 1)", Dep)
+        Sql("INSERT INTO parametro (nombre, valor) VALUES ('URL_API', 'http://127.0.0.1:9/ws')")
+    End Sub
+
+    ' Sales and km by salesperson: sales count and total of each one with a depot, and no vehicle when the service is down.
+    <Fact>
+    Public Sub VentasYKmsPorVendedores_VentasSinConexionAlServicio()
+        Venta()
+        VendedorSinFlota()
+        Dim Rpt As New rptVentasYKmsPorVendedores
+        Rpt.CargarDatos(#3/1/2024#, #3/31/2024#, Nothing)
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("1 | admin | 1 | 120.00 | 0 | 120.00 | * Sin conexión al SIUT | 0 | 0", Listado)
+    End Sub
+
+    ' Pre-sales and km by salesperson: the pre-invoices of the branch of each one with a depot.
+    <Fact>
+    Public Sub PreVentasYKmsPorVendedores_PreventasSinConexionAlServicio()
+        Dim Ana = Cliente(Sesion())
+        VendedorSinFlota()
+        Dim Pf = Sql("INSERT INTO prefactura (entidad_id, usuario_id, sucursal_id, fecha, tipo_factura) VALUES (@p0, 1, 1, '2024-03-05', 'VENTA')", Ana.id)
+        Sql("INSERT INTO prefactura_linea (prefactura_id, cantidad, precio) VALUES (@p0, 3, 40)", Pf)
+        Dim Rpt As New rptPreVentasYKmsPorVendedores
+        Rpt.CargarDatos(#3/1/2024#, #3/31/2024#, Nothing, 1)
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("1 | admin | 1 | 120.00 | 0 | 120.00 | * Sin conexión al SIUT | 0 | 0", Listado)
+    End Sub
+
+    ' The print of the characteristics by entity carries the session's stamp and no rows.
+    <Fact>
+    Public Sub EntidadCaracteristica_SoloCabecera()
+        Sesion()
+        Dim Rpt As New rptEntidadCaracteristica(ClsVariablesSesion.Instancia)
+        Rpt.CargarDatos(#3/1/2024#, #3/31/2024#, "PROFESION")
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("txtImpresion: Impresión: " & ClsVariablesSesion.Instancia.FechaHora.ToShortDateString, Listado)
+        Assert.Contains("[ctbCaracteristicas]" & vbLf & "  txtImpresion", Listado)
+    End Sub
+
+    ' The ranking of bad debts: what each client owes on account past the months of arrears, with its salesperson and agreement.
+    <Fact>
+    Public Sub RankingIncobrablesPorVendedor_DeudaVencidaPorVendedor()
+        Dim Ana = Cliente(Sesion())
+        Sql("INSERT INTO cuenta (id, madre_id, descripcion) VALUES (11300000, 0, 'CONVENIO NORTE')")
+        Sql("INSERT INTO forma_pago (nombre, tipo, cuenta_id) VALUES ('CUENTA CORRIENTE', 'CTA CTE', 11300000)")
+        Sql("INSERT INTO factura (proceso_id, entidad_id, usuario_id, sucursal_id, fecha, tipo_factura) VALUES (40, @p0, 1, 1, '2020-01-05', 'VENTA')", Ana.id)
+        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, entidad_id, debe, haber, vencimiento, comprobante) VALUES (40, 11300000, @p0, 500, 0, '2020-02-05', 'C1'), (41, 11300000, @p0, 0, 200, '2020-02-10', 'C1')", Ana.id)
+        Dim Rpt As New rptRankingIncobrablesPorVendedor(ClsVariablesSesion.Instancia)
+        Rpt.CargarDatos()
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("| 1 | ADMINISTRADOR | CONVENIO NORTE | CONVENIO NORTE | 40 | 300.0000 | ORANSALTA |", Listado)
+        Assert.Equal("idVendedor", Rpt.ReportParameters("Agrupacion1").Value)
+    End Sub
+
 End Class
