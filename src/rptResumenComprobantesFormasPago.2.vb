@@ -104,7 +104,7 @@ Partial Public Class rptResumenComprobantesFormasPago
                                      ' Text.
                                      Me.DataSource = (From t In lstfc2
                                                       Let pagos = GetPagos(t.f.lst_Pago)
-                                                      Let idFP = pagos.FirstOrDefault()?.Orden
+                                                      Let idFP = If(pagos.FirstOrDefault()?.Orden, 0)
                                                       Let nombreFP = pagos.FirstOrDefault()?.Nombre
                                                       Select New FilaComprobante() With
                                                     {.v_Comprobante = t.vTipoComprobante & " " & t.f.tipo,
@@ -133,7 +133,7 @@ Partial Public Class rptResumenComprobantesFormasPago
                                          ).Union(From t In
                                                      lstRec2
                                                  Let pagos = GetPagos(t.r.lst_Pago)
-                                                 Let idFP = pagos.FirstOrDefault()?.Orden
+                                                 Let idFP = If(pagos.FirstOrDefault()?.Orden, 0)
                                                  Let nombreFP = pagos.FirstOrDefault()?.Nombre
                                                  Select New FilaComprobante() With {.v_Comprobante = t.vTipoComprobante & " " & t.r.tipo,
                                                                                      .fecha = t.r.fechahora.Date,
@@ -161,7 +161,7 @@ Partial Public Class rptResumenComprobantesFormasPago
                                                      ).Union(From t In
                                                                  lstRem2
                                                              Let pagos = GetPagos(t.r.lst_Pago)
-                                                             Let idFP = pagos.FirstOrDefault()?.Orden
+                                                             Let idFP = If(pagos.FirstOrDefault()?.Orden, 0)
                                                              Let nombreFP = pagos.FirstOrDefault()?.Nombre
                                                              Select New FilaComprobante() With {.v_Comprobante = t.pertenece & " " & If(t?.r.v_NroRemito, t.r.tipo),
                                                                     .fecha = t.r.fecha.Date,

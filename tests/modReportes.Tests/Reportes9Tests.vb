@@ -205,14 +205,16 @@ Public Class Reportes9Tests
         Next
     End Sub
 
+    ''' <summary>A purchase without payments of its own gets the order 0 and no payment method.</summary>
     <Fact>
     Public Sub ResumenComprobantesFormasPago_ComprobantesConSuFormaDePago()
         Comprobantes()
+        Sql("INSERT INTO factura (id, entidad_id, usuario_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura, conciliado, anulado) VALUES (9611, 9600, 1, 1, '2024-03-05 12:00', 'COMPRA', 'A', '0005-00000099', 1, 0)")
         For Each Nombre In {"ResumenComprobantesFormasPago", "ResumenComprobantesFormasPagoSuc"}
             Dim Frm = Abrir(Nombre)
             Assert.Empty(Pulsar(Frm))
-            Assert.Equal({"VENTA/DEBITO B EFECTIVO 100", "RECIBO X EFECTIVO 40"},
-                         CType(Reporte(Frm).DataSource, IEnumerable).Cast(Of Object).Select(Function(f) f.v_Comprobante & " " & f.formaPago & " " & CDec(f.importePago).ToString("0")).ToArray)
+            Assert.Equal({"VENTA/DEBITO B EFECTIVO 1 100", "COMPRA/DEBITO A  0 0", "RECIBO X EFECTIVO 1 40"},
+                         CType(Reporte(Frm).DataSource, IEnumerable).Cast(Of Object).Select(Function(f) f.v_Comprobante & " " & f.formaPago & " " & f.ordenFormaPago & " " & CDec(f.importePago).ToString("0")).ToArray)
             Frm.Close()
         Next
     End Sub
