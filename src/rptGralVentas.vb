@@ -317,7 +317,7 @@ Partial Class rptGralVentas
             ' The journal reads take this value back as an array of branch ids.
             .Value = (From s In ClsVariablesSesion.Instancia.Empresa.Sucursales
                         Where s.id = ClsVariablesSesion.Instancia.Sucursal.id
-                        Select s.id).ToArray
+                        Select CObj(s.id)).ToArray
         End With
         If vendedor IsNot Nothing Then vendId = vendedor.id
         Me.desde = desde

@@ -219,6 +219,25 @@ Public Class Reportes9Tests
         Next
     End Sub
 
+    ''' <summary>The branches the report keeps in parSucursales reach the journal query as ids.</summary>
+    <Fact>
+    Public Sub ReporteGeneralVentas_AsientosDeLasVentasDeLaSucursal()
+        Datos()
+        Sql("DELETE FROM parametro WHERE nombre IN ('CUENTA INGRESOS VENTAS MERCADERIA', 'CUENTA COSTO MERCADERIA')")
+        Sql("INSERT INTO parametro (nombre, valor) VALUES ('CUENTA INGRESOS VENTAS MERCADERIA', '9663'), ('CUENTA COSTO MERCADERIA', '9664'), ('SERVICIO SENA', '9600')")
+        Sql("INSERT INTO cuenta (id, descripcion) VALUES (9662, 'CAJA'), (9663, 'VENTAS'), (9664, 'COSTO')")
+        Sql("INSERT INTO servicio (id, descripcion, cuenta_id) VALUES (9600, 'SEÑA', 9601)")
+        Sql("INSERT INTO forma_pago (id, nombre, tipo, aplicable, cuenta_id, orden) VALUES (9602, 'EFECTIVO', 'EFECTIVO', 'CLIENTE', 9662, 1)")
+        Sql("INSERT INTO factura (id, proceso_id, entidad_id, usuario_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura, conciliado, anulado) VALUES (9620, 9601, 9600, 1, 1, '2024-03-05', 'VENTA', 'B', '0001-00000020', 1, 0)")
+        Linea(9620, 9601, 9662, 9600, 121, 0, #2024-03-05#)
+        Linea(9621, 9601, 9663, 9600, 0, 121, #2024-03-05#)
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Frm = Abrir("ReporteGeneralVentas")
+        Pulsar(Frm)
+        Assert.Equal({"9662 EFECTIVO", "9663 "}, Filas(Frm, "Crosstab2").Select(Function(f) f.cuenta_id & " " & f.forma_pago_nombre).ToArray)
+        Frm.Close()
+    End Sub
+
     <Fact>
     Public Sub RetirosPersonales_RetirosDeLaCuentaDelParametro()
         Datos()
