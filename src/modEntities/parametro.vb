@@ -20,6 +20,13 @@ Namespace Global.modEntities
             Return GetValor(nombre, defecto, descripcion, 0, acceso, categoria)
         End Function
 
+        ''' <summary>The value stored under nombre ("" stored when missing); an obligatorio one left empty stops the caller with its name.</summary>
+        Public Shared Function GetValor(ByVal nombre As String, ByVal obligatorio As Boolean) As String
+            Dim valor = GetValor(nombre)
+            If obligatorio AndAlso valor = "" Then Throw New ApplicationException("Falta el parámetro " & nombre)
+            Return valor
+        End Function
+
         ''' <summary>The value of a branch's setting: its own row, else the row of every branch.</summary>
         Public Shared Function GetValor(ByVal nombre As String, ByVal defecto As String, ByVal descripcion As String, ByVal sucursal_id As Integer) As String
             Return GetValor(nombre, defecto, descripcion, sucursal_id, ClsEnumerados.Acceso.Usuario, "")

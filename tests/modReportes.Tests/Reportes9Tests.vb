@@ -233,4 +233,74 @@ Public Class Reportes9Tests
         Frm.Close()
     End Sub
 
+    ''' <summary>
+    ''' A cash sale of 100 + 21 VAT (cost 60) and a sale of 200 on the current account, with a receipt of 50 for it, in
+    ''' March, by user 1 at branch 1, on a chart of accounts and the parameters that name its sales, cost and credit accounts.
+    ''' </summary>
+    Private Shared Sub Ventas()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Sql("INSERT INTO entidad (id, apellido, nombre) VALUES (9600, 'PEREZ', 'ANA'), (9601, 'GOMEZ', 'LUIS')")
+        Sql("INSERT INTO cuenta (id, madre_id, descripcion) VALUES (9690, 0, 'ACTIVO'), (9691, 0, 'PASIVO'), (9692, 0, 'RESULTADOS'), (9693, 0, 'EGRESOS'), (9700, 9690, 'CAJA'), (9702, 9690, 'CREDITOS POR VENTAS'), " &
+            "(9701, 9702, 'DEUDORES POR VENTAS'), (9730, 9690, 'MERCADERIAS'), (9712, 9691, 'IVA DEBITO'), (9710, 9692, 'VENTAS'), (9711, 9710, 'ELECTRO'), (9720, 9693, 'COSTO MERCADERIA'), (9721, 9720, 'ELECTRO (COSTO)')")
+        Sql("UPDATE cuenta SET tipo_cuenta = 4 WHERE id = 9693")
+        Sql("INSERT INTO rubro (id, descripcion) VALUES (9700, 'ELECTRO')")
+        Sql("INSERT INTO parametro (nombre, valor) VALUES ('CUENTA INGRESOS VENTAS MERCADERIA', '9710'), ('CUENTA COSTO MERCADERIA', '9720'), ('CUENTA MADRE VENTA A CREDITO', '9702')")
+        Sql("INSERT INTO impuesto (id, nombre, tipo, valor, cuenta_id) VALUES (9700, 'IVA 21', 'DEBITO', 21, 9712)")
+        Sql("INSERT INTO forma_pago (id, nombre, tipo, aplicable, cuenta_id, orden) VALUES (9700, 'EFECTIVO', 'EFECTIVO', 'CLIENTE', 9700, 1), (9701, 'CTA CTE', 'CTA CTE', 'CLIENTE', 9701, 2)")
+        Sql("INSERT INTO proceso (id, fechahora, sucursal_id, usuario_id) VALUES (9700, '2024-03-05 10:00', 1, 1), (9701, '2024-03-06 10:00', 1, 1), (9702, '2024-03-10 10:00', 1, 1)")
+        Sql("INSERT INTO factura (id, proceso_id, entidad_id, usuario_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura, conciliado) VALUES " &
+            "(9700, 9700, 9600, 1, 1, '2024-03-05', 'VENTA', 'B', '0001-00000001', 1), (9701, 9701, 9601, 1, 1, '2024-03-06', 'VENTA', 'B', '0001-00000002', 1)")
+        Sql("INSERT INTO factura_linea (id, factura_id, producto_stk_id, cantidad, precio, iva, costo) VALUES (9700, 9700, 1, 1, 121, 21, 60), (9701, 9701, 1, 2, 100, 0, 60)")
+        Sql("INSERT INTO recibo (id, nro_recibo, tipo, proceso_id, cliente_id, sucursal_id, usuario_id, fechahora) VALUES (9702, 30, 'X', 9702, 9601, 1, 1, '2024-03-10 10:00')")
+        For Each L In {({9700, 9700, 9700, 121, 0}), ({9701, 9700, 9711, 0, 100}), ({9702, 9700, 9712, 0, 21}), ({9703, 9700, 9721, 60, 0}), ({9704, 9700, 9730, 0, 60}),
+                       ({9705, 9701, 9701, 200, 0}), ({9706, 9701, 9711, 0, 200}), ({9707, 9702, 9700, 50, 0}), ({9708, 9702, 9701, 0, 50})}
+            Linea(L(0), L(1), L(2), If(L(2) = 9701, 9601, 0), L(3), L(4), #2024-03-05#)
+        Next
+        Sql("UPDATE libro_diario SET adicionales = CONCAT('{""factura_linea_id"": ', proceso_id, '}') WHERE id IN (9701, 9706)")
+        Sql("UPDATE libro_diario SET adicionales = CONCAT('{""forma_pago_id"": ', cuenta_id, '}') WHERE id IN (9700, 9705, 9707)")
+        ClsEnumerados.Instancia = New ClsEnumerados
+    End Sub
+
+    Private Shared Function Texto(ByVal Frm As FrmReportes, ByVal Nombre As String) As String
+        Return CStr(CType(Reporte(Frm).Items.Find(Nombre, True).Single, Telerik.Reporting.TextBox).Value)
+    End Function
+
+    <Fact>
+    Public Sub ReporteGeneralVentas_VentasYCobranzasPorFormaDePago()
+        Ventas()
+        Dim Frm = Abrir("ReporteGeneralVentas")
+        Assert.Empty(Pulsar(Frm))
+        Assert.Equal({"VENTA CONTADO 121", "VENTA CREDITO 200"}, Filas(Frm, "ctbFacturacion").Where(Function(r) r.imputa = "PRODUCTO").Select(Function(r) r.registro_tipo & " " & CDec(r.v_ImporteAcreedor).ToString("0")).ToArray)
+        Assert.Equal({"CONTADO EFECTIVO 121", "COBRANZA EFECTIVO 50"}, Filas(Frm, "Crosstab3").Where(Function(r) r.imputa = "PAGO").Select(Function(r) r.registro_tipo & " " & r.forma_pago_nombre & " " & CDec(r.v_Importe).ToString("0")).ToArray)
+        Assert.EndsWith("150.00", Texto(Frm, "txtACobrar"))
+        Frm.Close()
+    End Sub
+
+    ''' <summary>Every user's sales, then (Vendedor) those of the session's user, the credit sale being user 2's.</summary>
+    <Fact>
+    Public Sub ReporteGeneralVentasDetalle_IngresosYCostoPorComprobanteYVendedor()
+        Ventas()
+        Sql("INSERT INTO usuario (id, entidad_id, usuario) VALUES (2, 9601, 'luis')")
+        Sql("UPDATE factura SET usuario_id = 2 WHERE id = 9701")
+        For Each Caso In {({"ReporteGeneralVentasDetalle", "VENTA CONTADO 100 60", "VENTA CREDITO 200 0"}), ({"ReporteGeneralVentasDetalleVendedor", "VENTA CONTADO 100 60"})}
+            Dim Frm = Abrir(Caso(0))
+            Assert.Empty(Pulsar(Frm))
+            Assert.Equal(Caso.Skip(1).ToArray, Filas(Frm, "ctbFacturacion").GroupBy(Function(r) CStr(r.registro_tipo)).Select(Function(g) g.Key & " " & g.Sum(Function(r) CDec(r.ingreso)).ToString("0") & " " & g.Sum(Function(r) CDec(r.costo)).ToString("0")).ToArray)
+            Frm.Close()
+        Next
+    End Sub
+
+    ''' <summary>The totals of the sales whose process reaches the current account's counterpart (its ingreso); without the sales account parameter, its name.</summary>
+    <Fact>
+    Public Sub FacturadoRecaudado_TotalesFacturadoCostoYCobranzas()
+        Ventas()
+        Sql("UPDATE cuenta SET ingreso = 9711 WHERE id = 9701")
+        Dim Frm = Abrir("FacturadoRecaudado")
+        Assert.Empty(Pulsar(Frm))
+        Assert.Equal({"121.00", "200.00", "321.00", "60.00", "50.00"}, {"txtFactContado", "txtFactCred", "txtFactTotal", "txtCosto", "txtCobr"}.Select(Function(t) Texto(Frm, t)))
+        Sql("DELETE FROM parametro WHERE nombre = 'CUENTA INGRESOS VENTAS MERCADERIA'")
+        Assert.Equal({"Falta el parámetro CUENTA INGRESOS VENTAS MERCADERIA"}, Pulsar(Frm))
+        Frm.Close()
+    End Sub
+
 End Class
