@@ -99,18 +99,18 @@ Partial Public Class RptLibroIVACompraDetallado
                                         .esImpuesto = lst_impuestos.Contains(l.cuenta_id)
                                         }).Select(Function(x) New With {
                                             x.totNeto,
-                                            x.l.id,
+                                            .id = x.l.libro_diario_id,
                                             .agrupador = If(x.agruparBanco, x.l.entidad_id, If(x.agruparTarjeta, x.l.tarjeta_id, x.l.proceso_id)),
                                             .cuenta_id = x.l.cuenta_id,
                                             .concepto = x.l.Cuenta_Descripcion.Replace("CREDITO", "").Replace("FISCAL", ""),
-                                            .CentroCosto = If(lst_centro_costos.Exists(Function(cc) cc.entidad_id = x.l.l.entidad_id), lst_centro_costos.Find(Function(cc) cc.entidad_id = x.l.l.entidad_id).nombre, ""),
+                                            .CentroCosto = If(lst_centro_costos.Exists(Function(cc) cc.entidad_id = x.l.Ld.entidad_id), lst_centro_costos.Find(Function(cc) cc.entidad_id = x.l.Ld.entidad_id).nombre, ""),
                                             .vencimiento = If(x.agruparBanco Or x.agruparTarjeta, hasta, x.l.vencimiento),
                                             .comprobante = If(x.agruparTarjeta, "", x.l.comprobante),
                                             x.l.vEntidad,
-                                            x.l.cuil,
-                                            .neto = If(x.esNeto And Not x.esExento, x.l.v_Importe, 0D),
-                                            .exento = If(x.esExento, x.l.v_Importe, 0D),
-                                            .impuesto = If(x.esImpuesto, x.l.v_Importe, 0D),
+                                            .cuil = x.l.vCuil,
+                                            .neto = If(x.esNeto And Not x.esExento, x.l.Importe, 0D),
+                                            .exento = If(x.esExento, x.l.Importe, 0D),
+                                            .impuesto = If(x.esImpuesto, x.l.Importe, 0D),
                                             x.l.orden
                                         }).ToList
 

@@ -303,4 +303,33 @@ Public Class Reportes9Tests
         Frm.Close()
     End Sub
 
+    ''' <summary>A purchase invoice of 100 + 21 VAT whose VAT line is in March's purchase book; April has none.</summary>
+    <Fact>
+    Public Sub LibroComprasDetallado_NetoEIvaDeCadaComprobanteDelLibro()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Sql("INSERT INTO entidad (id, apellido, nombre, cuil) VALUES (9800, 'DISTRIBUIDORA SUR', '', '30-11111111-1')")
+        Sql("INSERT INTO proveedor (id, entidad_id, razon_social, condicioniva) VALUES (9800, 9800, 'DISTRIBUIDORA SUR SA', 'RESPONSABLE INSCRIPTO')")
+        Sql("INSERT INTO cuenta (id, madre_id, descripcion) VALUES (9800, 0, 'MERCADERIA COMPRAS'), (9801, 0, 'IVA CREDITO FISCAL'), (9802, 0, 'PROVEEDORES')")
+        Sql("INSERT INTO gasto_tipo (id, descripcion, cuenta_id) VALUES (9800, 'MERCADERIA', 9800)")
+        Sql("INSERT INTO impuesto (id, nombre, tipo, valor, cuenta_id, orden) VALUES (9800, 'IVA 21', 'CREDITO', 21, 9801, 1)")
+        Sql("INSERT INTO proceso (id, fechahora, sucursal_id) VALUES (9800, '2024-03-05 10:00', 1)")
+        Sql("INSERT INTO factura (id, proceso_id, entidad_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura) VALUES (9800, 9800, 9800, 1, '2024-03-05', 'COMPRA', 'A', '0003-00000077')")
+        Sql("INSERT INTO factura_linea (id, factura_id, cantidad, precio, iva) VALUES (9800, 9800, 1, 121, 21)")
+        Linea(9800, 9800, 9800, 9800, 100, 0, #2024-03-05#)
+        Linea(9801, 9800, 9801, 9800, 21, 0, #2024-03-05#)
+        Linea(9802, 9800, 9802, 9800, 0, 121, #2024-03-05#)
+        Sql("INSERT INTO libro_iva (id, periodo, tipo, sucursal_id) VALUES (9800, '2024-03-01', 'COMPRA', 1)")
+        Sql("INSERT INTO libro_iva_linea (id, libro_iva_id, libro_diario_id) VALUES (9800, 9800, 9801)")
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Frm = Abrir("LibroComprasDetallado")
+        Assert.Empty(Pulsar(Frm))
+        Assert.Equal({"FCC A 0003-00000077 DISTRIBUIDORA SUR SA IVA 0 21", "FCC A 0003-00000077 DISTRIBUIDORA SUR SA MERCADERIA COMPRAS 100 0"},
+                     Filas(Frm, "ctbLibroIva").Select(Function(r) r.comprobante & " " & r.vEntidad & " " & CStr(r.concepto).Trim & " " & CDec(r.neto).ToString("0") & " " & CDec(r.impuesto).ToString("0")).ToArray)
+        Assert.Equal(100, Filas(Frm, "ctbLibroIva").First.totNeto)
+        Frm.Close()
+        Frm = Abrir("LibroComprasDetallado", #2024-04-01#, #2024-04-30#)
+        Assert.Equal({"No se han encontrado datos en este período de tiempo"}, Pulsar(Frm))
+        Frm.Close()
+    End Sub
+
 End Class
