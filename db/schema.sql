@@ -287,6 +287,7 @@ CREATE TABLE factura_linea (
   vencimiento DATE NULL,
   cambio TINYINT(1) NOT NULL DEFAULT 0,
   cant_bultos DECIMAL(18,4) NOT NULL DEFAULT 0,
+  producto_unidad_mult DECIMAL(18,4) NOT NULL DEFAULT 1,
   adicional TEXT NULL,
   KEY (factura_id)
 );
@@ -839,6 +840,7 @@ CREATE TABLE cheque_movimiento (
 );
 CREATE TABLE banco_sucursal (
   id INT NOT NULL PRIMARY KEY,
+  banco_id INT NOT NULL DEFAULT 0,
   nombre VARCHAR(100) NOT NULL DEFAULT ''
 );
 CREATE TABLE banco_sucursal_cuenta (
@@ -1183,7 +1185,7 @@ CREATE TABLE IF NOT EXISTS rubro (
 );
 CREATE TABLE IF NOT EXISTS deposito (
   id INT AUTO_INCREMENT PRIMARY KEY, nombre VARCHAR(100) NOT NULL DEFAULT '', descripcion VARCHAR(200) NOT NULL DEFAULT '', nro_deposito INT NOT NULL DEFAULT 0,
-  sector_id INT NOT NULL DEFAULT 0, tipo VARCHAR(30) NOT NULL DEFAULT '', usuario_id INT NOT NULL DEFAULT 0
+  sector_id INT NOT NULL DEFAULT 0, tipo VARCHAR(30) NOT NULL DEFAULT '', usuario_id INT NOT NULL DEFAULT 0, adicional TEXT NULL
 );
 CREATE TABLE IF NOT EXISTS deposito_entidad (id INT AUTO_INCREMENT PRIMARY KEY, deposito_id INT NOT NULL DEFAULT 0, entidad_id INT NOT NULL DEFAULT 0, es_logico TINYINT(1) NOT NULL DEFAULT 0, es_propietario TINYINT(1) NOT NULL DEFAULT 0, KEY (entidad_id));
 CREATE TABLE IF NOT EXISTS movimiento_estado (id INT AUTO_INCREMENT PRIMARY KEY, nombre VARCHAR(60) NOT NULL DEFAULT '', efecto VARCHAR(20) NOT NULL DEFAULT 'NEUTRO');
@@ -1191,7 +1193,7 @@ CREATE TABLE IF NOT EXISTS movimiento (
   id INT AUTO_INCREMENT PRIMARY KEY, fechahora DATETIME NOT NULL, estado VARCHAR(30) NOT NULL DEFAULT '', producto_stk_id INT NOT NULL DEFAULT 0,
   deposito_id INT NOT NULL DEFAULT 0, usuario_id INT NOT NULL DEFAULT 0, factura_id INT NOT NULL DEFAULT 0, orden_linea_id INT NOT NULL DEFAULT 0,
   remito_id INT NOT NULL DEFAULT 0, prefactura_id INT NOT NULL DEFAULT 0, orden_produccion_id INT NOT NULL DEFAULT 0, movimiento_estado_id INT NOT NULL DEFAULT 0,
-  propio TINYINT(1) NOT NULL DEFAULT 1, cantidad DECIMAL(14,3) NOT NULL DEFAULT 1, vendido TINYINT(1) NOT NULL DEFAULT 0, KEY (producto_stk_id, fechahora)
+  propio TINYINT(1) NOT NULL DEFAULT 1, cantidad DECIMAL(14,3) NOT NULL DEFAULT 1, KEY (producto_stk_id, fechahora)
 );
 CREATE TABLE IF NOT EXISTS movimiento_cantidad (
   id INT AUTO_INCREMENT PRIMARY KEY, fechahora DATETIME NOT NULL, producto_id INT NOT NULL DEFAULT 0, deposito_id INT NOT NULL DEFAULT 0,
@@ -1282,7 +1284,11 @@ CREATE TABLE IF NOT EXISTS remito_linea (
   id INT AUTO_INCREMENT PRIMARY KEY, remito_id INT NOT NULL DEFAULT 0, producto_id INT NOT NULL DEFAULT 0, producto_stk_id INT NOT NULL DEFAULT 0, servicio_id INT NOT NULL DEFAULT 0,
   deposito_origen_id INT NOT NULL DEFAULT 0, deposito_destino_id INT NOT NULL DEFAULT 0, orden_entrega_retiro_linea_id INT NOT NULL DEFAULT 0, factura_linea_id INT NOT NULL DEFAULT 0, gasto_tipo_id INT NOT NULL DEFAULT 0,
   cantidad DECIMAL(14,3) NOT NULL DEFAULT 0, costo DECIMAL(14,4) NOT NULL DEFAULT 0, precio DECIMAL(14,4) NOT NULL DEFAULT 0, descripcion VARCHAR(200) NOT NULL DEFAULT '',
-  tipo_bolsa VARCHAR(30) NOT NULL DEFAULT '', nro_bolsa INT NOT NULL DEFAULT 0, KEY (remito_id)
+  tipo_bolsa VARCHAR(30) NOT NULL DEFAULT '', nro_bolsa INT NOT NULL DEFAULT 0, adicional TEXT NULL, KEY (remito_id)
+);
+CREATE TABLE IF NOT EXISTS tramite (
+  id INT AUTO_INCREMENT PRIMARY KEY, numero VARCHAR(30) NOT NULL DEFAULT '', sucursal_id INT NOT NULL DEFAULT 0, cliente_id INT NOT NULL DEFAULT 0,
+  cliente_beneficiario_id INT NOT NULL DEFAULT 0
 );
 CREATE TABLE IF NOT EXISTS orden_entrega (
   id INT AUTO_INCREMENT PRIMARY KEY, nro_orden VARCHAR(30) NOT NULL DEFAULT '', fechahora DATETIME NOT NULL, fecha_entrega DATETIME NULL, entidad_id INT NOT NULL DEFAULT 0,
@@ -1545,6 +1551,8 @@ CREATE TABLE trabajo_categoria (
 CREATE TABLE fiscal_lote (
   id INT AUTO_INCREMENT PRIMARY KEY,
   nro_lote INT NOT NULL DEFAULT 0,
+  caja_id INT NOT NULL DEFAULT 0,
+  fecha_apertura DATETIME NULL,
   fecha_cierre DATETIME NULL
 );
 CREATE TABLE fiscal_lote_linea (
@@ -1555,7 +1563,8 @@ CREATE TABLE fiscal_lote_linea (
 -- rep16: the marks of the time clock (ANVIZ), which the clock's own software writes: one row a mark of a user.
 CREATE TABLE asistencia (id INT AUTO_INCREMENT PRIMARY KEY, usuario_id INT NOT NULL DEFAULT 0, fechahora DATETIME NOT NULL, KEY (usuario_id, fechahora));
 INSERT INTO empresa (id, razonsocial, marca) VALUES (1, 'EMPRESA', 'EMPRESA');
-INSERT INTO sucursal (id, empresa_id, nombre, nro, sucursal_sub_id) VALUES (1, 1, 'CASA CENTRAL', 1, 1);
+INSERT INTO sucursal (id, empresa_id, entidad_id, nombre, nro, sucursal_sub_id) VALUES (1, 1, 900000, 'CASA CENTRAL', 1, 1);
 INSERT INTO entidad (id, apellido, nombre) VALUES (1, 'ADMINISTRADOR', '');
+INSERT INTO entidad (id, apellido, nombre) VALUES (900000, 'CASA CENTRAL', '');
 INSERT INTO usuario (id, entidad_id, usuario, superusuario) VALUES (1, 1, 'admin', 1);
 INSERT INTO usuario_sucursal (usuario_id, sucursal_id) VALUES (1, 1);

@@ -150,7 +150,7 @@ Partial Public Class rptMorososDistribuidoraBelvitix
             (fVendedor.Count = 0 OrElse fVendedor.Contains(f.idVendedor)) AndAlso
             (fConvenio.Count = 0 OrElse fConvenio.Contains(f.idConvenio)) AndAlso
             (fLocalidad.Count = 0 OrElse fLocalidad.Contains(f.idLocalidad)) AndAlso
-            (fPtoVta.Count = 0 OrElse fPtoVta.Contains(f.idPtoVta)))
+            (fPtoVta.Count = 0 OrElse fPtoVta.Contains(f.pto_vta_id)))
     End Function
 
 #End Region
@@ -253,35 +253,6 @@ Partial Public Class rptMorososDistribuidoraBelvitix
 
     Private Sub Medir(sw As System.Diagnostics.Stopwatch, paso As String)
         sw.Restart()
-    End Sub
-
-    Private Sub IniciarBarraDeProgresoProcesando(maximoValor As Integer)
-        ' The other progress methods use Frm, Pro and lbl, so this one has to run first.
-        Frm = FuncUtiles.FormularioProgreso(Pro, lbl)
-        Pro.Value = 0
-        Pro.Maximum = 4
-        lbl.Text = "Procesando (Paso " & 1 & " de " & 4 & " )... " & Math.Round(Pro.Value * 100 / Pro.Maximum).ToString() & "%"
-        Frm.Show()
-        Frm.Refresh()
-    End Sub
-
-    Private Sub IniciarBarraDeProgresoCargando(maximoValor As Integer)
-        Pro.Value = 0
-        Pro.Maximum = maximoValor
-        lbl.Text = "Cargando... " & Math.Round(Pro.Value * 100 / Pro.Maximum).ToString() & "%"
-        Frm.Refresh()
-    End Sub
-
-    Private Sub IncrementarBarraDeProgresoProcesando(paso As Integer)
-        ' ProgressBar throws if Value goes above Maximum, so steps past 4 are held at 4.
-        If paso >= 4 Then
-            Pro.Value = 4
-        Else
-            Pro.Value = paso
-        End If
-        Pro.Refresh()
-        lbl.Text = "Procesando(Paso " & paso & " de " & 4 & " ).. "
-        Frm.Refresh()
     End Sub
 
     Private Sub IncrementarBarraDeProgresoCargando(cantidad As Integer)

@@ -274,7 +274,7 @@ Partial Public Class rptStockMinimoPropiedades
 
         Dim lstPropMostrar As New List(Of modEntities.propiedad_producto)
         If Me.ReportParameters("parPropiedadesMostrar").Value IsNot Nothing Then
-            lstPropMostrar = Me.lstPP.FindAll(Function(x) DirectCast(Me.ReportParameters("parPropiedadesMostrar").Value, Integer()).ToList.Exists(Function(y) y.ToString = x.Propiedad.nombre.Trim.ToUpper)).ToList
+            lstPropMostrar = Me.lstPP.FindAll(Function(x) DirectCast(Me.ReportParameters("parPropiedadesMostrar").Value, Object()).ToList.Exists(Function(y) y.ToString = x.Propiedad.nombre.Trim.ToUpper)).ToList
         End If
 
         Dim mostrarImg As Boolean = False
@@ -320,7 +320,7 @@ Partial Public Class rptStockMinimoPropiedades
                      Group Join ppAux In lstPropMostrar
                      On p.id Equals ppAux.producto_id Into grpPP = Group
                      From pp In grpPP.DefaultIfEmpty(New propiedad_producto)
-                     Select p, pp, cantidad = 0, stockminimo = p.vStockminimo(sucursal_id)).
+                     Select p, pp, cantidad = 0D, stockminimo = p.vStockminimo(sucursal_id)).
             Select(Function(a) New With {
                    .orden = a.p.Rubro.vOrden,
                    .producto_id = a.p.id,
@@ -334,7 +334,7 @@ Partial Public Class rptStockMinimoPropiedades
                    .cantidad = a.cantidad,
                    .stockminimo = a.stockminimo,
                    .faltante = a.stockminimo,
-                   .sobrante = 0,
+                   .sobrante = 0D,
                    .proveedor_id = 0,
                    .lstPV = clsPP.getLstPV(If(mostrarProp, a.p.lst_PropiedadProducto, New List(Of modEntities.propiedad_producto))),
                    .propiedad_id = a.pp.propiedad_id,

@@ -107,7 +107,7 @@ Namespace Global.modEntities
         Private _Servicio As servicio
         Public Property Servicio As servicio
             Get
-                Return Relacion(_Servicio, "servicio", servicio_id)
+                Return Referencia(_Servicio, "servicio", servicio_id)
             End Get
             Set(value As servicio)
                 _Servicio = value
@@ -148,7 +148,7 @@ Namespace Global.modEntities
         ''' <summary>The order line that this invoice line billed (pedido_linea.factura_linea_id).</summary>
         Public Property Pedido_linea As pedido_linea
             Get
-                If _Pedido_linea Is Nothing AndAlso id > 0 Then _Pedido_linea = ConsultarUno(Of pedido_linea)(ClsVariablesSesion.Instancia.getConn, "SELECT * FROM pedido_linea WHERE factura_linea_id = @p0", id)
+                If _Pedido_linea Is Nothing AndAlso id > 0 Then _Pedido_linea = If(ConsultarUno(Of pedido_linea)(ClsVariablesSesion.Instancia.getConn, "SELECT * FROM pedido_linea WHERE factura_linea_id = @p0", id), New pedido_linea)
                 Return _Pedido_linea
             End Get
             Set(value As pedido_linea)
@@ -307,6 +307,7 @@ Namespace Global.modEntities
         End Property
 
         Public Property cant_bultos As Decimal
+        Public Property producto_unidad_mult As Decimal = 1
         ''' <summary>The line's additional data, a JSON object (tipo_iva, orden, ...).</summary>
         Public Property adicional As String = ""
 
@@ -579,6 +580,13 @@ Namespace Global.modEntities
         Public ReadOnly Property ImporteNeto As Decimal
             Get
                 Return Math.Abs(v_PrecioBonificado / FactorImpuestos)
+            End Get
+        End Property
+
+        ''' <summary>The bundles the line fills, e.g. "2 bultos"; "" when none.</summary>
+        Public ReadOnly Property vStrEmpaque As String
+            Get
+                Return If(cant_bultos > 0, cant_bultos.ToString("G29") & " bultos", "")
             End Get
         End Property
 

@@ -34,7 +34,7 @@ Namespace Global.modEntities
         Private _Cliente As cliente
         Public Property Cliente As cliente
             Get
-                If _Cliente Is Nothing AndAlso entidad_id > 0 Then _Cliente = ConsultarUno(Of cliente)(ClsVariablesSesion.Instancia.getConn, "SELECT e.*, c.* FROM cliente c JOIN entidad e ON e.id = c.entidad_id WHERE c.entidad_id = @p0", entidad_id)
+                If _Cliente Is Nothing AndAlso entidad_id > 0 Then _Cliente = cliente.GetByEntidadId(entidad_id)
                 Return _Cliente
             End Get
             Set(value As cliente)
@@ -59,7 +59,8 @@ Namespace Global.modEntities
         Private _Usuario As usuario
         Public ReadOnly Property Usuario As usuario
             Get
-                Return Relacion(_Usuario, "usuario", usuario_id)
+                If _Usuario Is Nothing AndAlso usuario_id > 0 Then _Usuario = usuario.GetById(usuario_id)
+                Return _Usuario
             End Get
         End Property
 
@@ -73,7 +74,7 @@ Namespace Global.modEntities
         Private _Vehiculo As vehiculo
         Public ReadOnly Property Vehiculo As vehiculo
             Get
-                Return Relacion(_Vehiculo, "vehiculo", vehiculo_id)
+                Return Referencia(_Vehiculo, "vehiculo", vehiculo_id)
             End Get
         End Property
 
@@ -101,7 +102,7 @@ Namespace Global.modEntities
         Private _ListaPrecio As lista_precio
         Public ReadOnly Property vListaPrecio As lista_precio
             Get
-                Return Relacion(_ListaPrecio, "lista_precio", lista_precio_id)
+                Return Referencia(_ListaPrecio, "lista_precio", lista_precio_id)
             End Get
         End Property
 

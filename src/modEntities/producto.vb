@@ -186,7 +186,7 @@ Namespace Global.modEntities
 
         Public ReadOnly Property vNombreProveedorCatalogo As String
             Get
-                Return CObj(Proveedor).ApeyNom
+                Return Proveedor.v_ProveedorAyN
             End Get
         End Property
 
@@ -302,8 +302,8 @@ Namespace Global.modEntities
             Return ObtenerPrecioVta(lstCalculo, False, 0, If(Cliente Is Nothing, 0, CInt(CObj(Cliente).lista_precio_id)))
         End Function
 
-        Public Function ObtenerPrecioVtaByCategoriaCliente(ByVal Categoria As cliente_categoria) As Decimal
-            Return ObtenerPrecioVta(lstProductoCalculo, False, If(Categoria Is Nothing, 0, CInt(CObj(Categoria).id)), 0)
+        Public Function ObtenerPrecioVtaByCategoriaCliente(ByVal CategoriaClienteId As Integer) As Decimal
+            Return ObtenerPrecioVta(lstProductoCalculo, False, CategoriaClienteId, 0)
         End Function
 
         Public Shared Function FillListByIds(ByVal Ids As List(Of Integer), ByRef _Conexion As MySqlConnection, Optional ByVal Trans As MySqlTransaction = Nothing) As List(Of producto)
@@ -316,14 +316,15 @@ Namespace Global.modEntities
         End Function
 
         ''' <summary>
-        ''' Products of the given rubros (none: all) among the given ids (none: all), active unless baja, by code,
+        ''' Products of the given rubros (none: all) but the given ids (those already loaded with stock), active unless baja, by code,
         ''' description, brand name, brand ids and supplier, only stock products when soloStk, with a photo when
         ''' conFoto, sold at one of the branches (none: all), with a price calculation of the supplier
         ''' proveedor_calculo_id when &gt; 0, ordered by the column orden (default descripcion).
         ''' </summary>
         Public Shared Function FillListByFilter(ByRef _Conexion As MySqlConnection, ByVal lstRubroIds As List(Of Integer), ByVal lstProductoIds As List(Of Integer), ByVal cod_bar As String, ByVal descripcion As String, ByVal marca As String,
                                                 ByVal lstMarcaIds As List(Of Integer), ByVal proveedor_id As Integer, ByVal baja As Integer, ByVal soloStk As Boolean, ByVal orden As String, ByVal conFoto As Boolean, ByVal lstSucursalIds As List(Of Integer), ByVal proveedor_calculo_id As Integer) As List(Of producto)
-            Dim F = FiltroProductos(lstRubroIds, lstProductoIds, cod_bar, descripcion, marca, lstMarcaIds, proveedor_id, baja, soloStk, conFoto, lstSucursalIds)
+            Dim F = FiltroProductos(lstRubroIds, Nothing, cod_bar, descripcion, marca, lstMarcaIds, proveedor_id, baja, soloStk, conFoto, lstSucursalIds)
+            If lstProductoIds IsNot Nothing AndAlso lstProductoIds.Any Then F.Donde("p.id NOT IN (" & F.P(lstProductoIds) & ")")
             If proveedor_calculo_id > 0 Then F.Donde("EXISTS (SELECT 1 FROM producto_calculo pc WHERE pc.producto_id = p.id AND pc.proveedor_id = " & F.P(proveedor_calculo_id) & ")")
             Return F.Consultar(Of producto)("SELECT p.* FROM producto p", "ORDER BY " & If(orden = "", "p.descripcion", orden), _Conexion)
         End Function
@@ -391,6 +392,11 @@ Namespace Global.modEntities
                 Return If(PorBulto = 0, 0D, Cantidad / PorBulto)
             End Get
         End Property
+
+        ''' <summary>The wholesale sale price (UTILIDAD MAYORISTA margin) of the price list ListaPrecioId (0: any).</summary>
+        Public Function vPrecioMayoristaPc(Optional ByVal ListaPrecioId As Integer = 0) As Decimal
+            Return ObtenerPrecioMayorista(lstProductoCalculo, True, ListaPrecioId)
+        End Function
 
     End Class
 

@@ -315,4 +315,296 @@ Public Class PublicasTests
         End Try
     End Sub
 
+    ' The sorting a report's user picks: the first column registered until one is chosen, then the choice with the
+    ' others after it, ascending, as a tiebreaker; the parameters are added once.
+    <Fact>
+    Public Sub ParametroOrdenamientoOrdenaPorElCriterioElegido()
+        Dim Rpt As New Telerik.Reporting.Report
+        Dim Ctb As New Telerik.Reporting.Crosstab
+        Rpt.Items.Add(New Telerik.Reporting.DetailSection)
+        Rpt.Items(0).Items.Add(Ctb)
+        Dim Cls As New ClsParametroOrdenamiento
+        Cls.CargarParametroOrdenamiento("Cliente", "Cliente")
+        Cls.CargarParametroOrdenamiento("Total", "Total")
+        Cls.Ordenar(Ctb)
+        Assert.Equal({"=Cliente Asc", "= Total Asc"}, Ctb.Sortings.Select(Function(o) o.Expression & " " & o.Direction.ToString))
+        Rpt.ReportParameters("PARAMETRO_CRITERIO").Value = "Total"
+        Rpt.ReportParameters("PARAMETRO_ORDEN").Value = "2"
+        Cls.Ordenar(Ctb)
+        Assert.Equal({"=Total Desc", "= Cliente Asc"}, Ctb.Sortings.Select(Function(o) o.Expression & " " & o.Direction.ToString))
+        Assert.Equal(2, Rpt.ReportParameters.Count)
+    End Sub
+
+    ' The birthdays of the period: one row a client, phone and partner, with its locality and names.
+    <Fact>
+    Public Sub ClienteCumpleanosConTelefonoYPareja()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Dim Localidad = Sql("INSERT INTO localidad (nombre) VALUES ('SALTA')")
+        Dim Pareja = Sql("INSERT INTO entidad (apellido, nombre, mail) VALUES ('GOMEZ', 'ANA', 'ana@x')")
+        Sql("INSERT INTO entidad (id, apellido, nombre, fecha_nacimiento, localidad_id, domicilio) VALUES (@p0, 'PEREZ', 'JUAN', '1980-03-10', @p1, 'ITALIA 5')", Cliente, Localidad)
+        Sql("INSERT INTO cliente (entidad_id) VALUES (@p0)", Cliente)
+        Sql("INSERT INTO entidad (id, apellido, fecha_nacimiento) VALUES (992603, 'LOPEZ', '1980-04-10')")
+        Sql("INSERT INTO cliente (entidad_id) VALUES (992603)")
+        Sql("INSERT INTO telefono (entidad_id, tipo, cod_area, numero) VALUES (@p0, 'CELULAR', '387', '4123456')", Cliente)
+        Sql("INSERT INTO relacion (entidad_id_Origen, entidad_id_Destino, relacion) VALUES (@p0, @p1, 'PAREJA')", Cliente, Pareja)
+        Dim Fila = New oRptClienteCumpleanos().FillListByCumpleanos(#2023-03-01#, #2023-03-31#).Single
+        Assert.Equal({"PEREZ,JUAN", "387-4123456", "SALTA", "GOMEZ,ANA", "ana@x"}, {Fila.AyN, Fila.CodyNro, Fila.localidad, Fila.AyN2, Fila.mail2})
+        Assert.Equal(#1980-03-10#, Fila.fecha_nacimiento)
+    End Sub
+
+    ' The vouchers of the session's branch in a period: invoices with their discount and what was collected in cash,
+    ' receipts, and the transfer notes leaving or reaching the branch, valued by their materials.
+    <Fact>
+    Public Sub ComprobantesFacturasRecibosYRemitosDeLaSucursal()
+        Preparar()
+        Sql("INSERT INTO sucursal (id, empresa_id, nombre) VALUES (2, 1, 'NORTE')")
+        Dim Efectivo = Sql("INSERT INTO forma_pago (nombre, tipo) VALUES ('EFECTIVO', 'EFECTIVO')")
+        Dim Cheque = Sql("INSERT INTO forma_pago (nombre, tipo) VALUES ('CHEQUE', 'CHEQUE')")
+        Dim Fc = Sql("INSERT INTO factura (entidad_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura, ticket_proforma, conciliado) VALUES (@p0, 1, '2016-10-05', 'VENTA', 'B', '0001-00000009', '45', 1)", Cliente)
+        Sql("INSERT INTO factura_linea (factura_id, cantidad, precio, bonificacion) VALUES (@p0, 2, 100, 20), (@p0, 1, 50, 0)", Fc)
+        Sql("INSERT INTO pago (factura_id, forma_pago_id, importe) VALUES (@p0, @p1, 100), (@p0, @p2, 130)", Fc, Efectivo, Cheque)
+        Dim Otra = Sql("INSERT INTO factura (entidad_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura, conciliado) VALUES (@p0, 1, '2016-10-06', 'NOTA DE CREDITO', 'B', '0001-00000002', 0)", Cliente)
+        Sql("INSERT INTO factura_linea (factura_id, cantidad, precio) VALUES (@p0, 1, 10)", Otra)
+        Dim Rc = Sql("INSERT INTO recibo (nro_recibo, cliente_id, sucursal_id, fechahora, conciliado) VALUES (77, @p0, 1, '2016-10-07 10:00', 1)", Cliente)
+        Sql("INSERT INTO recibo_linea (recibo_id, importe) VALUES (@p0, 60), (@p0, 40)", Rc)
+        Dim Dolar = Sql("INSERT INTO moneda (nombre, cotizacion) VALUES ('DOLAR', 10)")
+        Dim Material = Sql("INSERT INTO material (descripcion, moneda_id) VALUES ('ORO', @p0)", Dolar)
+        Dim Stk = Sql("INSERT INTO producto_stk (producto_id) VALUES (0)")
+        Sql("INSERT INTO costo_material (producto_stk_id, material_id, cantidad) VALUES (@p0, @p1, 3)", Stk, Material)
+        Dim Rm = Sql("INSERT INTO remito (num_remito, fechahora, sucursal_origen_id, sucursal_destino_id) VALUES ('R-9', '2016-10-08', 1, 2)")
+        Sql("INSERT INTO remito_linea (remito_id, producto_stk_id) VALUES (@p0, @p1)", Rm, Stk)
+        Dim Filas = New oComprobantes().FillListComprobantes(#2016-10-01#, #2016-10-31#)
+        Assert.Equal({"NOTA DE CREDITO B 0001-00000002", "VENTA/DEBITO B 0001-00000009  (45)", "RECIBOS 77", "REMITOS DE EGRESO R-9"}, Filas.Select(Function(c) c.v_Comprobante & " " & c.comprobante))
+        Assert.Equal({"10 0 0", "230 20 100", "100 0 100", "30 0 0"}, Filas.Select(Function(c) c.total.ToString("0") & " " & c.descuento.ToString("0") & " " & c.recaudado.ToString("0")))
+        Assert.Equal("EMPRESA NORTE", Filas.Last.entidad)
+        Assert.Equal({"0001-00000009  (45)", "77", "R-9"}, New oComprobantes().FillListComprobantes(#2016-10-01#, #2016-10-31#, "SI").Select(Function(c) c.comprobante))
+        Assert.Equal(2, New oComprobantes().FillListVentas(#2016-10-01#, #2016-10-31#).Count)
+    End Sub
+
+    ' The collections of a period by salesperson: each receipt line with the user of the invoice it pays; annulled
+    ' receipts and other branches left out.
+    <Fact>
+    Public Sub ReciboLineaCobrosPorVendedor()
+        Preparar()
+        Dim Fc = Sql("INSERT INTO factura (entidad_id, usuario_id, sucursal_id, fecha, tipo_factura) VALUES (@p0, 1, 1, '2016-11-02', 'VENTA')", Cliente)
+        Dim Proceso = Sql("INSERT INTO proceso (sucursal_id, fechahora) VALUES (1, '2016-11-05 18:30')")
+        Dim Rc = Sql("INSERT INTO recibo (nro_recibo, proceso_id, cliente_id, sucursal_id) VALUES (5, @p0, @p1, 1)", Proceso, Cliente)
+        Dim Anulado = Sql("INSERT INTO recibo (nro_recibo, proceso_id, cliente_id, sucursal_id, anulado) VALUES (6, @p0, @p1, 1, 1)", Proceso, Cliente)
+        Sql("INSERT INTO recibo_linea (recibo_id, factura_id, importe) VALUES (@p0, @p2, 80), (@p1, @p2, 20)", Rc, Anulado, Fc)
+        Dim Linea = oReciboLinea.FillCobrosVendedor(#2016-11-01#, #2016-11-05#).Single
+        Assert.Equal({1D, 80D}, {CDec(Linea.vendedor_id), Linea.importe})
+        Assert.Empty(oReciboLinea.FillCobrosVendedor(#2016-11-01#, #2016-11-05#, , False))
+    End Sub
+
+    ' The branch's stock from the units' movements: by depot and category every entry of an unsold unit, by product
+    ' the units whose last movement is an entry, and valued at the price of the product's calculation.
+    <Fact>
+    Public Sub ProductosStockPorDepositoYValorizado()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Dim Rubro = Sql("INSERT INTO rubro (descripcion) VALUES ('MUEBLES')")
+        Dim Producto = Sql("INSERT INTO producto (descripcion, rubro_id, marca) VALUES ('MESA', @p0, 'ACME')", Rubro)
+        Dim Sector = Sql("INSERT INTO sector (nombre, sucursal_id) VALUES ('SALON', 1)")
+        Dim Deposito = Sql("INSERT INTO deposito (nombre, sector_id) VALUES ('FONDO', @p0)", Sector)
+        Dim Ingreso = Sql("INSERT INTO movimiento_estado (nombre, efecto) VALUES ('COMPRA', 'INGRESO')")
+        Dim Egreso = Sql("INSERT INTO movimiento_estado (nombre, efecto) VALUES ('TRASLADO', 'EGRESO')")
+        Dim Queda = Sql("INSERT INTO producto_stk (producto_id, proveedor_id) VALUES (@p0, 3)", Producto)
+        Dim Sale = Sql("INSERT INTO producto_stk (producto_id) VALUES (@p0)", Producto)
+        Sql("INSERT INTO movimiento (fechahora, producto_stk_id, deposito_id, movimiento_estado_id) VALUES ('2016-01-01', @p0, @p2, @p3), ('2016-01-01', @p1, @p2, @p3), ('2016-01-02', @p1, @p2, @p4)", Queda, Sale, Deposito, Ingreso, Egreso)
+        For Each c In {"COSTO BRUTO:100", "IVA:21", "UTILIDAD:30"}
+            Dim Tipo = Sql("INSERT INTO tipo_producto_calculo (tipo) VALUES (@p0)", c.Split(":"c)(0))
+            Sql("INSERT INTO producto_calculo (producto_id, tipo_producto_calculo_id, importe) VALUES (@p0, @p1, @p2)", Producto, Tipo, c.Split(":"c)(1))
+        Next
+        Dim Deposito1 = oProductos.FillStockDeposito.Single
+        Assert.Equal({"FONDO", "SALON", "MUEBLES", "2"}, {Deposito1.deposito, Deposito1.sector, Deposito1.rubro, CStr(Deposito1.cantidad)})
+        Dim Stock = oProductos.FillStock.Single
+        Assert.Equal({"MESA", "1", CStr(Rubro)}, {Stock.descripcion, CStr(Stock.cantidad), CStr(Stock.rubro_id)})
+        Dim Valorizado = oProductos.FillStockValorizado(0, "ACME").Single
+        Assert.Equal({"1", "CASA CENTRAL", "157.30"}, {CStr(Valorizado.cantidad), Valorizado.sucursal, Valorizado.precio.ToString("0.00", Globalization.CultureInfo.InvariantCulture)})
+        Assert.Empty(oProductos.FillStockValorizado(0, "OTRA"))
+        Assert.Equal({"MESA 157.30"}, oProductos.FillListaPrecios(0).Select(Function(p) p.descripcion & " " & p.precio.ToString(Globalization.CultureInfo.InvariantCulture)))
+    End Sub
+
+    ' The sales of a period by product: one row a sold line of the categories and brand asked for, and the
+    ' lines of a brand.
+    <Fact>
+    Public Sub ProductosVendidosPorRubroYMarca()
+        Preparar()
+        Dim Rubro = Sql("INSERT INTO rubro (descripcion) VALUES ('MUEBLES')")
+        Dim Mesa = Sql("INSERT INTO producto (descripcion, rubro_id, marca) VALUES ('MESA', @p0, 'ACME')", Rubro)
+        Dim Silla = Sql("INSERT INTO producto (descripcion, rubro_id, marca) VALUES ('SILLA', 0, 'OTRA')")
+        Dim StkMesa = Sql("INSERT INTO producto_stk (producto_id) VALUES (@p0)", Mesa)
+        Dim StkSilla = Sql("INSERT INTO producto_stk (producto_id) VALUES (@p0)", Silla)
+        Dim Fc = Sql("INSERT INTO factura (entidad_id, sucursal_id, fecha, tipo_factura) VALUES (@p0, 1, '2016-12-03', 'VENTA')", Cliente)
+        Dim Compra = Sql("INSERT INTO factura (entidad_id, sucursal_id, fecha, tipo_factura) VALUES (@p0, 1, '2016-12-03', 'COMPRA')", Cliente)
+        Sql("INSERT INTO factura_linea (factura_id, producto_stk_id, cantidad, descripcion) VALUES (@p0, @p1, 1, 'MESA'), (@p0, @p2, 1, 'SILLA'), (@p3, @p1, 1, 'MESA')", Fc, StkMesa, StkSilla, Compra)
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Vendido = oProductos.FillVendidos(#2016-12-01#, #2016-12-31#, New List(Of rubro) From {New rubro With {.id = Rubro}}, "AC").Single
+        Assert.Equal({"MESA", CStr(Cliente), "1"}, {Vendido.descripcion, CStr(Vendido.entidad_id), CStr(Vendido.sucursal_id)})
+        Assert.Equal(2, oProductos.FillVendidos(#2016-12-01#, #2016-12-31#).Count)
+        Assert.Equal({"SILLA"}, oFacturaLinea.FillListByFechaMarca(#2016-12-01#, #2016-12-31#, "OTR", ClsVariablesSesion.Instancia.getConn).Select(Function(l) l.descripcion))
+    End Sub
+
+    ' The units of a work order with their properties, one row a property, and a unit without any once; the
+    ' products of a price list once each.
+    <Fact>
+    Public Sub ProductosDeUnaOrdenConPropiedadesYDeLista()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Dim Producto = Sql("INSERT INTO producto (cod_bar, descripcion) VALUES ('779', 'TV')")
+        Dim Stk = Sql("INSERT INTO producto_stk (producto_id) VALUES (@p0)", Producto)
+        Dim Otro = Sql("INSERT INTO producto_stk (producto_id) VALUES (@p0)", Producto)
+        Sql("INSERT INTO orden_producto_stk (orden_id, producto_stk_id) VALUES (26, @p0), (26, @p1)", Stk, Otro)
+        Dim Serie = Sql("INSERT INTO propiedad (nombre, pertenece, visibilidad) VALUES ('SERIE', 'PRODUCTO_STK', 'PUBLICA')")
+        Sql("INSERT INTO propiedad_producto_stk (producto_stk_id, propiedad_id, valor, observaciones, fecha_hora) VALUES (@p0, @p1, 'SN-1', 'CAJA', '2016-05-05 10:00')", Stk, Serie)
+        Dim Filas = oProductos.FillList(26, ClsVariablesSesion.Instancia.getConn)
+        Assert.Equal({Stk & " 779 SERIE SN-1 CAJA P", Otro & " 779   "}, Filas.OrderBy(Function(p) p.id).Select(Function(p) p.id & " " & p.cod_bar & " " & p.propiedadnombre & " " & p.valor & " " & p.propiedadobserv & If(p.visibilidad = Nothing, "", " " & p.visibilidad)))
+        Sql("INSERT INTO lista_producto (producto_id) VALUES (@p0), (@p0)", Producto)
+        Assert.Equal({Producto}, oProductos.FillListByNorvera.Select(Function(p) p.id))
+    End Sub
+
+    ' Monitoring's category box opens the log category tree; checking a category checks its children and Aceptar
+    ' hands back the checked leaves. Opened again, the tree comes back as it was left; cancelling clears the choice.
+    <Fact>
+    Public Sub ArbolSeleccionDevuelveLasCategoriasTildadas()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Dim Ventas = Sql("INSERT INTO log_categoria (descripcion, orden) VALUES ('VENTAS', 1)")
+        Dim Factura = Sql("INSERT INTO log_categoria (descripcion, orden, log_categoria_padre_id) VALUES ('FACTURA', 1, @p0)", Ventas)
+        Dim Nota = Sql("INSERT INTO log_categoria (descripcion, orden, log_categoria_padre_id) VALUES ('NOTA', 2, @p0)", Ventas)
+        Sql("INSERT INTO log_categoria (descripcion, orden) VALUES ('COMPRAS', 2)")
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Frm = Abrir("ReporteMonitoreoOperaciones", #2016-01-01#, #2016-01-31#)
+        Dim Casilla = CType(Control(Frm, "spcIzq"), SplitContainer).Panel1.Controls.OfType(Of CheckBox).Single(Function(c) c.Text = "Seleccionar Categorías")
+        Dim Elegidas = GetType(FrmReportes).GetProperty("lstLogCategorias", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Dim Textos As New List(Of String)
+        Mensajes(Sub() Casilla.Checked = True, Function(F)
+                                                   If TypeOf F IsNot DlgArbolSeleccion Then Return False
+                                                   CType(Control(F, "tvSeleccion"), TreeView).Nodes(0).Checked = True
+                                                   CType(Control(F, "btnAceptar"), Button).PerformClick()
+                                                   Return True
+                                               End Function)
+        Assert.False(Casilla.Checked)
+        Assert.Equal({Factura, Nota}, CType(Elegidas.GetValue(Frm), List(Of log_categoria)).Select(Function(c) c.id))
+        Mensajes(Sub() Casilla.Checked = True, Function(F)
+                                                   If TypeOf F IsNot DlgArbolSeleccion Then Return False
+                                                   Dim Nodo = CType(Control(F, "tvSeleccion"), TreeView).Nodes(0)
+                                                   Textos.Add(Nodo.Text & " " & Nodo.Nodes(1).Checked)
+                                                   F.Close()
+                                                   Return True
+                                               End Function)
+        Assert.Equal({"1 - VENTAS True"}, Textos)
+        Assert.Empty(CType(Elegidas.GetValue(Frm), List(Of log_categoria)))
+        Frm.Close()
+    End Sub
+
+    ' Stock minimum with properties: each product property of selection becomes a report parameter offering its values
+    ' and "SIN ESPECIFICAR", the crosstab keeps a row by the values chosen, and each row carries its product's values.
+    <Fact>
+    Public Sub PropiedadProductoParametrosDelStockMinimo()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Dim Rubro = Sql("INSERT INTO rubro (descripcion) VALUES ('BEBIDAS')")
+        Sql("INSERT INTO entidad (id, apellido) VALUES (992604, 'BEBIDAS SA')")
+        Dim Proveedor = Sql("INSERT INTO proveedor (entidad_id, razon_social) VALUES (992604, 'BEBIDAS SA')")
+        Dim Producto = Sql("INSERT INTO producto (descripcion, rubro_id, stock_minimo) VALUES ('GASEOSA', @p0, 10)", Rubro)
+        Sql("INSERT INTO producto_calculo (producto_id, proveedor_id) VALUES (@p0, @p1)", Producto, Proveedor)
+        Dim Color = Sql("INSERT INTO propiedad (nombre, pertenece, tipo) VALUES ('COLOR (BASE)', 'PRODUCTO', 'SELECCION')")
+        Dim Rojo = Sql("INSERT INTO propiedad_valor (propiedad_id, valor) VALUES (@p0, 'ROJO')", Color)
+        Sql("INSERT INTO propiedad_producto (producto_id, propiedad_id, propiedad_valor_id, valor) VALUES (@p0, @p1, @p2, 'ROJO')", Producto, Color, Rojo)
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Frm = Abrir("StockMinimoPropiedades", #2016-01-01#, #2016-01-31#)
+        For Each N As TreeNode In CType(Control(Frm, "tvRubros"), TreeView).Nodes
+            N.Checked = N.Text.Contains("BEBIDAS")
+        Next
+        CType(Control(Frm, "cbxRadProveedores"), Telerik.WinControls.UI.RadDropDownList).SelectedIndex = 0
+        CType(Control(Frm, "cbxPropiedades"), ComboBox).SelectedValue = True
+        Pulsar(Frm)
+        Dim Rpt = Reporte(Frm)
+        Dim Parametro = Rpt.ReportParameters("parCOLORBASE")
+        Assert.Equal({"COLOR (BASE),SIN ESPECIFICAR", "COLOR (BASE),ROJO"}, CType(Parametro.AvailableValues.DataSource, IEnumerable).Cast(Of Object).Select(Function(v) CStr(v.parametro)))
+        Dim Ctb = CType(Rpt.Items.Find("ctbStock", True).Single, Telerik.Reporting.Crosstab)
+        Assert.Contains("COLOR (BASE): SIN ESPECIFICAR, ROJO", Listado(Frm))
+        Assert.Equal("= modReportes.ClsPropiedadProducto.tienePropiedad(lstPV, Parameters.parCOLORBASE.Value)", Ctb.Filters.Single.Expression)
+        Dim Valores = CType(CType(Ctb.DataSource, IEnumerable).Cast(Of Object).Single(Function(f) f.descripcion = "GASEOSA").lstPV, List(Of String))
+        Assert.Equal({"COLOR (BASE),ROJO"}, Valores)
+        Assert.True(ClsPropiedadProducto.tienePropiedad(Valores, New Object() {"COLOR (BASE),ROJO"}))
+        Assert.False(ClsPropiedadProducto.tienePropiedad(Valores, New Object() {"COLOR (BASE),SIN ESPECIFICAR"}))
+        Frm.Close()
+    End Sub
+
+    ' The detailed purchase VAT book of a month: a supplier's invoice gives its VAT entry and its net expense entry,
+    ' named after the supplier and the invoice.
+    <Fact>
+    Public Sub LibroIvaCompraDetalladoNetoEIvaDeUnaFactura()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Sql("INSERT INTO entidad (id, apellido, cuil) VALUES (992605, 'MADERERA', '30-1')")
+        Sql("INSERT INTO proveedor (entidad_id, razon_social, condicioniva) VALUES (992605, 'MADERERA SA', 'RESPONSABLE INSCRIPTO')")
+        Dim Gasto = Sql("INSERT INTO cuenta (descripcion) VALUES ('MERCADERIA')")
+        Sql("INSERT INTO gasto_tipo (descripcion, cuenta_id) VALUES ('MERCADERIA', @p0)", Gasto)
+        Dim Iva = Sql("INSERT INTO cuenta (descripcion) VALUES ('IVA CREDITO FISCAL 21%')")
+        Sql("INSERT INTO impuesto (nombre, tipo, grupo, valor, cuenta_id, orden) VALUES ('IVA 21', 'CREDITO', 'IVA', 21, @p0, 1)", Iva)
+        Dim Proveedores = Sql("INSERT INTO cuenta (descripcion) VALUES ('PROVEEDORES')")
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Proceso = Sql("INSERT INTO proceso (sucursal_id, fechahora) VALUES (1, '2016-03-10')")
+        Sql("INSERT INTO factura (proceso_id, entidad_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura) VALUES (@p0, 992605, 1, '2016-03-10', 'COMPRA', 'A', '0002-00000311')", Proceso)
+        Dim Asiento = Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, entidad_id, debe, vencimiento) VALUES (@p0, @p1, 992605, 210, '2016-03-10')", Proceso, Iva)
+        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, entidad_id, debe, haber, vencimiento) VALUES (@p0, @p1, 992605, 1000, 0, '2016-03-10'), (@p0, @p2, 992605, 0, 1210, '2016-03-10')", Proceso, Gasto, Proveedores)
+        Dim Libro = Sql("INSERT INTO libro_iva (periodo, tipo, sucursal_id) VALUES ('2016-03-01', 'COMPRA', 1)")
+        Sql("INSERT INTO libro_iva_linea (libro_iva_id, libro_diario_id) VALUES (@p0, @p1)", Libro, Asiento)
+        Dim Frm = Abrir("LibroComprasDetallado", #2016-03-01#, #2016-03-31#)
+        Assert.Empty(Pulsar(Frm))
+        Dim Texto = Listado(Frm)
+        Assert.Contains("| IVA   21% |  | 03/10/2016 00:00:00 | FCC A 0002-00000311 | MADERERA SA | 30-1 | 0 | 0 | 210.0000 | 1", Texto)
+        Assert.Contains("| MERCADERIA |  | 03/10/2016 00:00:00 | FCC A 0002-00000311 | MADERERA SA | 30-1 | 1000.0000 | 0 | 0 | 0", Texto)
+        Frm.Close()
+    End Sub
+
+    ' The clients' current accounts in the journal (the sub-accounts of the CTA CTE form's parent): debtors of a period
+    ' with the balance before it, balances by account, the total before a date, the period by kind of operation, and a
+    ' client's statement, by due date or by the date of the receipt that paid it.
+    <Fact>
+    Public Sub LibroDiarioCuentasCorrientesDeClientes()
+        Preparar()
+        Sql("UPDATE entidad SET localidad_id = @p0 WHERE id = @p1", Sql("INSERT INTO localidad (nombre) VALUES ('SALTA')"), Cliente)
+        Sql("INSERT INTO moneda (id, nombre) VALUES (1, 'PESOS')")
+        Dim Madre = Sql("INSERT INTO cuenta (descripcion) VALUES ('DEUDORES')")
+        Dim Cuenta = Sql("INSERT INTO cuenta (descripcion, madre_id) VALUES ('DEUDORES POR VENTAS', @p0)", Madre)
+        Sql("INSERT INTO forma_pago (nombre, tipo, aplicable, cuenta_id) VALUES ('CTA CTE', 'CTA CTE', 'CLIENTE', @p0)", Cuenta)
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Antes = Sql("INSERT INTO proceso (sucursal_id, proceso_cat_id, fechahora) VALUES (1, 1, '2016-01-15')")
+        Dim Venta = Sql("INSERT INTO proceso (sucursal_id, proceso_cat_id, fechahora) VALUES (1, 1, '2016-02-10')")
+        Dim Cobro = Sql("INSERT INTO proceso (sucursal_id, proceso_cat_id, fechahora) VALUES (1, 2, '2016-02-20')")
+        Sql("INSERT INTO recibo (nro_recibo, proceso_id, cliente_id, sucursal_id, fechahora) VALUES (9, @p0, @p1, 1, '2016-03-02')", Cobro, Cliente)
+        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, entidad_id, sucursal_id, debe, haber, vencimiento) VALUES (@p0, @p3, @p4, 1, 100, 0, '2016-01-15'), (@p1, @p3, @p4, 1, 300, 0, '2016-02-10'), (@p2, @p3, @p4, 1, 0, 50, '2016-02-20')", Antes, Venta, Cobro, Cuenta, Cliente)
+        Dim Deudor = oLibroDiario.FillDeudores(#2016-02-01#, #2016-02-29#).Single
+        Assert.Equal({300D, 50D, 100D}, {Deudor.debe, Deudor.haber, Deudor.SaldoAnte})
+        Dim PorCuenta = oLibroDiario.FillDeudoresxCuenta(#2016-02-29#).Single
+        Assert.Equal({CDec(Cuenta), 400D, 50D}, {CDec(PorCuenta.cuenta_id), PorCuenta.debe, PorCuenta.haber})
+        Assert.Equal(100D, oLibroDiario.getSaldosCtaCte(#2016-02-01#).Single.debe)
+        Assert.Equal({"1 300 0", "2 0 50"}, oLibroDiario.getCtaCteXconcepto(#2016-02-01#, #2016-02-29#).OrderBy(Function(x) x.proceso_cat_id).Select(Function(x) x.proceso_cat_id & " " & x.debe.ToString("0") & " " & x.haber.ToString("0")))
+        Assert.Equal({Venta, Cobro}, oLibroDiario.FillEstadoCuentaCliente(#2016-02-01#, #2016-02-29#, Cliente).Select(Function(x) x.proceso_id).OrderBy(Function(x) x))
+        Assert.Equal({Venta}, oLibroDiario.FillByEstadoCuentaCliente(#2016-02-01#, #2016-02-29#, Cliente).Select(Function(x) x.proceso_id))
+        Assert.Equal(100D, oLibroDiario.FillSaldoEstadoCuentaCliente(#2016-02-01#, Cliente).Single.debe)
+    End Sub
+
+    ' A client's card coupon in the journal: to collect while it is due and unreconciled, pending settlement until a
+    ' settlement line takes it, and among the card's entries of the period.
+    <Fact>
+    Public Sub LibroDiarioCuponesDeTarjeta()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Sql("INSERT INTO moneda (id, nombre) VALUES (1, 'PESOS')")
+        Dim Tarjetas = Sql("INSERT INTO cuenta (descripcion) VALUES ('TARJETAS')")
+        Dim Visa = Sql("INSERT INTO cuenta (descripcion, madre_id) VALUES ('VISA', @p0)", Tarjetas)
+        Sql("INSERT INTO forma_pago (nombre, tipo, aplicable, cuenta_id) VALUES ('TARJETA', 'TARJETA', 'CLIENTE', @p0)", Tarjetas)
+        Dim Tarjeta = Sql("INSERT INTO tarjeta (nombre, cuenta_id) VALUES ('VISA', @p0)", Visa)
+        Dim Cobro = Sql("INSERT INTO tarjeta_cobro (tarjeta_id, nombre) VALUES (@p0, '1 PAGO')", Tarjeta)
+        Dim Proceso = Sql("INSERT INTO proceso (sucursal_id, fechahora) VALUES (1, '2016-04-05 11:00')")
+        Dim Pago = Sql("INSERT INTO pago (proceso_id, importe) VALUES (@p0, 500)", Proceso)
+        Dim Cupon = Sql("INSERT INTO pago_tarjeta (pago_id, pago_tarjeta_id, importe, cupon, lote) VALUES (@p0, @p1, 500, '4711', 12)", Pago, Cobro)
+        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, sucursal_id, debe, vencimiento) VALUES (@p0, @p1, 1, 500, '2016-05-05')", Proceso, Visa)
+        Assert.Equal({"4711 500"}, oLibroDiario.FillCuponesACobrar(#2016-05-01#, #2016-05-31#).Select(Function(c) c.cupon & " " & c.debe.ToString("0")))
+        Assert.Empty(oLibroDiario.FillCuponesACobrar(#2016-05-01#, #2016-05-31#, True))
+        Assert.Equal({"4711 12"}, oLibroDiario.FillCuponesPendientesLiq(#2016-04-01#, #2016-04-30#).Select(Function(c) c.cupon & " " & c.lote))
+        Assert.Equal({500D}, oLibroDiario.FillLiquidacionesTarjetas(#2016-05-01#, #2016-05-31#, Tarjeta).Select(Function(c) c.debe))
+        Sql("INSERT INTO tarjeta_liquidacion_linea (tarjeta_liquidacion_id, pago_tarjeta_id, importe) VALUES (1, @p0, 500)", Cupon)
+        Assert.Empty(oLibroDiario.FillCuponesPendientesLiq(#2016-04-01#, #2016-04-30#))
+    End Sub
+
 End Class

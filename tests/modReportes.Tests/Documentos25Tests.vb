@@ -1,0 +1,324 @@
+Imports modEntities
+Imports modReportes
+Imports Telerik.Reporting.Processing
+
+''' <summary>The documents of account statements, members and analytic lists, as other modules print them: entities from rows in MariaDB, CargarDatos, the listing.</summary>
+Public Class Documentos25Tests
+
+    Private Shared Function Sql(Texto As String, ParamArray Valores() As Object) As Integer
+        Return CInt(Mapeo.Ejecutar(ClsVariablesSesion.Instancia.getConn, Texto, Valores))
+    End Function
+
+    ''' <summary>The session on branch 1, with its entity, in the town ORAN (SALTA); returns the town's id.</summary>
+    Private Shared Function Sesion() As Integer
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Dim Provincia = Sql("INSERT INTO provincia (nombre) VALUES ('SALTA')")
+        Dim Localidad = Sql("INSERT INTO localidad (nombre, provincia_id, cp) VALUES ('ORAN', @p0, '4530')", Provincia)
+        Dim Ent = Sql("INSERT INTO entidad (apellido) VALUES ('CASA CENTRAL')")
+        Sql("UPDATE sucursal SET entidad_id = @p0, localidad_id = @p1, direccion = 'BELGRANO 1' WHERE id = 1", Ent, Localidad)
+        ClsEnumerados.Instancia = New ClsEnumerados
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Return Localidad
+    End Function
+
+    ''' <summary>The client PEREZ, ANA (entity and cliente) in the town Localidad; returns it loaded.</summary>
+    Private Shared Function Cliente(Localidad As Integer) As cliente
+        Dim Id = Sql("INSERT INTO entidad (apellido, nombre, nro_documento, domicilio, localidad_id, cuil) VALUES ('PEREZ', 'ANA', 30111222, 'MITRE 10', @p0, '27-30111222-4')", Localidad)
+        Sql("INSERT INTO cliente (entidad_id, legajo, fecha_alta, sucursal_id) VALUES (@p0, 'L-15', '2024-03-01', 1)", Id)
+        Return cliente.FillListByClienteIds(New List(Of Integer) From {Id}, ClsVariablesSesion.Instancia.getConn).Single
+    End Function
+
+    ' The member's request carries the member's data, and dots where a datum is missing.
+    <Fact>
+    Public Sub SolicitudAltaSocio_DatosDelSocio()
+        Dim Socio = Cliente(Sesion())
+        Dim Rpt As New rptSolicitudAltaSocio
+        Rpt.CargarDatos(Socio)
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Equal("PEREZ, ANA", Rpt.ReportParameters("APEYNOM_SOCIO").Value)
+        Assert.Equal("30111222", Rpt.ReportParameters("DNI_SOCIO").Value)
+        Assert.Equal("ORAN", Rpt.ReportParameters("LOCALIDAD_SOCIO").Value)
+        Assert.Equal("...........", Rpt.ReportParameters("ESTADO_CIVIL").Value)
+        Assert.Equal("L-15", Rpt.ReportParameters("LEGAJO_CLIENTE").Value)
+        Assert.Contains("txtDatosCabecera: BELGRANO 1, ORAN - SALTA", Listado)
+    End Sub
+
+    ' The enrolment form: one row of the member with its document, town and the fee of its category.
+    <Fact>
+    Public Sub SolicitudInscripcion_FilaDelSocio()
+        Dim Socio = Cliente(Sesion())
+        Dim Rpt As New rptSolicitudInscripcion(ClsVariablesSesion.Instancia)
+        Rpt.CargarDatos(Socio)
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("| PEREZ, ANA |  30111222 |", Listado)
+        Assert.Contains("ORAN (CP: 4530)", Listado)
+        Assert.Contains("ORAN, 01 de ", Listado)
+    End Sub
+
+    ' The clients of a zone that are not withdrawn, in their pre-sale order.
+    <Fact>
+    Public Sub ClientesPorZona_ClientesActivosEnOrdenDePreventa()
+        Dim Loc = Sesion()
+        Dim Ana = Cliente(Loc)
+        Dim Luis = Sql("INSERT INTO entidad (apellido, nombre) VALUES ('GOMEZ', 'LUIS')")
+        Sql("INSERT INTO cliente (entidad_id) VALUES (@p0)", Luis)
+        Dim Zona = Sql("INSERT INTO zona (codigo, nombre, descripcion) VALUES ('Z1', 'NORTE', 'ZONA NORTE')")
+        Sql("INSERT INTO cliente_sucursal (cliente_id, nombre, zona_id, orden_preventa, baja) VALUES (@p0, 'CASA', @p2, 2, 0), (@p1, 'LOCAL', @p2, 1, 0), (@p1, 'VIEJO', @p2, 3, 1)", Ana.id, Luis, Zona)
+        Dim Rpt As New rptClientesPorZona(ClsVariablesSesion.Instancia)
+        Rpt.CargarDatos(Mapeo.PorId(Of zona)(ClsVariablesSesion.Instancia.getConn, "zona", Zona), "por preventa")
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("ZONA NORTE", Listado)
+        Assert.Contains("Ordenado por por preventa", Listado)
+        Dim Filas = Listado.Split({vbLf}, StringSplitOptions.None).Where(Function(l) l.Contains("PEREZ") OrElse l.Contains("GOMEZ")).ToList
+        Assert.Equal(2, Filas.Count)
+    End Sub
+
+
+    ' The product master of the categories given, with the stock of each product when asked.
+    <Fact>
+    Public Sub MaestroProducto_ProductosDeLosRubrosConSuStock()
+        Sesion()
+        Dim Bebidas = Sql("INSERT INTO rubro (descripcion) VALUES ('BEBIDAS')")
+        Dim Limpieza = Sql("INSERT INTO rubro (descripcion) VALUES ('LIMPIEZA')")
+        Dim Agua = Sql("INSERT INTO producto (cod_bar, descripcion, rubro_id) VALUES ('779001', 'AGUA', @p0)", Bebidas)
+        Sql("INSERT INTO producto (cod_bar, descripcion, rubro_id) VALUES ('779002', 'JABON', @p0)", Limpieza)
+        Sql("INSERT INTO producto_cantidad (producto_id, deposito_id, cantidad) VALUES (@p0, 1, 4), (@p0, 2, 6)", Agua)
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Rpt As New rptMaestroProducto(ClsVariablesSesion.Instancia)
+        Rpt.CargarDatos(New List(Of rubro) From {Mapeo.PorId(Of rubro)(ClsVariablesSesion.Instancia.getConn, "rubro", Bebidas)}, True)
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("Rubro: BEBIDAS | 779001 | AGUA | 10", Listado)
+        Assert.DoesNotContain("JABON", Listado)
+    End Sub
+
+    ' The envelope: the client's name and address, the branch's address, and the note of its parameter.
+    <Fact>
+    Public Sub SobreZentanix_ClienteYRemitente()
+        Dim Socio = Cliente(Sesion())
+        Dim Rpt As New rptSobreZentanix
+        Rpt.ReportParameters("nota").Value = "URGENTE"
+        Rpt.CargarDatos(Socio)
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("txtDomCliente: MITRE 10 - SALTA - ORAN", Listado)
+        Assert.Contains("txtDomicilio: Belgrano 1 Salta Oran", Listado)
+        Assert.Contains("txtNota: URGENTE", Listado)
+    End Sub
+
+    ' The letters of the bank agreement files: the debits of the entries given, their count and total in words, the addressee of their resx.
+    <Fact>
+    Public Sub ArchivoConvenioConBanco_CartaDeLosDebitos()
+        Sesion()
+        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, debe) VALUES (1, 1, 1500), (2, 1, 250.5)")
+        Dim Asientos = Mapeo.Consultar(Of libro_diario)(ClsVariablesSesion.Instancia.getConn, "SELECT * FROM libro_diario")
+        Dim Macro As New rptArchivoConvenioConBancoMACRO(ClsVariablesSesion.Instancia)
+        Macro.CargarDatos(Asientos, "C1", #3/1/2024#, 2, #3/10/2024#)
+        Dim Nacion As New rptArchivoConvenioConBancoNacionInteligente(ClsVariablesSesion.Instancia)
+        Nacion.CargarDatos(Asientos, "C1", #3/1/2024#, 2, #3/10/2024#)
+        For Each Texto In {ReportProcessor.Listar(Macro), ReportProcessor.Listar(Nacion)}
+            Assert.Contains("la cantidad de operaciones son dos (2), y la suma total es de mil setecientos cincuenta pesos con cincuenta centavos", Texto)
+            Assert.Contains("tbxCantidadClientesProcesados: 2" & vbLf, Texto)
+        Next
+        Assert.Contains("TextBox4: Señor Gerente del Banco MACRO", ReportProcessor.Listar(Macro))
+    End Sub
+
+    ' The debit requests: the kind of debit marked, the amount and its words, the letter with its closing from the resx.
+    <Fact>
+    Public Sub SolicitudesDebito_MarcaImporteYCarta()
+        Dim BcoCtes As New SubRptSolicitudBcoCtesDDyDA
+        BcoCtes.CargarDatos("dd", #3/1/2024#, 3, 1200D, #3/10/2024#)
+        Dim Listado = ReportProcessor.Listar(BcoCtes)
+        Assert.Contains("chkBoxDirecto: True", Listado)
+        Assert.DoesNotContain("chkBoxAutomatico", Listado)
+        Assert.Contains("txtImporeLetras: mil doscientos", Listado)
+        Assert.Contains("tbxCantidadRegistrosProcesados: 3", Listado)
+        Dim Nbch As New SubRptSolicitudNBCHDebitoAutomatico
+        Nbch.CargarDatos(#3/1/2024#, 3, 1200D)
+        Listado = ReportProcessor.Listar(Nbch)
+        Assert.Contains("la cantidad de operaciones son tres (3), y la suma total es de mil doscientos pesos", Listado)
+        Assert.Contains("TextBox3: Sin otro particular, lo saludo atte.", Listado)
+    End Sub
+
+    ' The help page shows the html it is given, and its resx text when given none.
+    <Fact>
+    Public Sub Html_AyudaDadaOLaDeSuRecurso()
+        Dim Rpt As New rptHtml
+        Rpt.CargarDatos("")
+        Assert.Contains("txtHtml: <p>Ayuda</p>", ReportProcessor.Listar(Rpt))
+        Rpt.CargarDatos("<b>Cierre de caja</b>")
+        Assert.Contains("txtHtml: <b>Cierre de caja</b>", ReportProcessor.Listar(Rpt))
+    End Sub
+
+    ' The groups test lists the branches; the stock documentation and the depot differences show their titles.
+    <Fact>
+    Public Sub PruebaGruposYPlanillasFijas_SucursalesYTitulos()
+        Sesion()
+        Sql("INSERT INTO sucursal (nombre, empresa_id) VALUES ('SUCURSAL NORTE', 1)")
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Grupos As New rptPruebaGrupos
+        Grupos.CargarDatos()
+        Assert.Contains("SUCURSAL NORTE", ReportProcessor.Listar(Grupos))
+        Assert.Contains("TextBox1: Conteos Diarios de Depósitos", ReportProcessor.Listar(New rptDocumentacionStock))
+        Assert.Contains("TextBox1: Informe de Novedades", ReportProcessor.Listar(New rptDiferenciasGrupoDep))
+    End Sub
+
+    ''' <summary>A unit of AGUA (779001, rubro BEBIDAS, utilidad 30) that came into a depot of branch 1, made of 2 of the material PET at 40 PESOS; returns the rubro.</summary>
+    Private Shared Function Stock() As rubro
+        Sesion()
+        Dim Rubro = Sql("INSERT INTO rubro (descripcion) VALUES ('BEBIDAS')")
+        Dim Prod = Sql("INSERT INTO producto (cod_bar, descripcion, rubro_id) VALUES ('779001', 'AGUA', @p0)", Rubro)
+        Dim Dep = Sql("INSERT INTO deposito (nombre, sector_id) VALUES ('DEP 1', @p0)", Sql("INSERT INTO sector (nombre, sucursal_id) VALUES ('S1', 1)"))
+        Dim Stk = Sql("INSERT INTO producto_stk (producto_id, utilidad, cantidad) VALUES (@p0, 30, 1)", Prod)
+        Dim Ingreso = Sql("INSERT INTO movimiento_estado (nombre, efecto) VALUES ('INGRESO', 'INGRESO')")
+        Sql("INSERT INTO movimiento (fechahora, producto_stk_id, deposito_id, usuario_id, movimiento_estado_id) VALUES ('2024-03-01', @p0, @p1, 1, @p2)", Stk, Dep, Ingreso)
+        Dim Material = Sql("INSERT INTO material (descripcion, moneda_id, costo) VALUES ('PET', @p0, 40)", Sql("INSERT INTO moneda (nombre) VALUES ('PESOS')"))
+        Sql("INSERT INTO costo_material (producto_stk_id, material_id, cantidad) VALUES (@p0, @p1, 2)", Stk, Material)
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Return Mapeo.PorId(Of rubro)(ClsVariablesSesion.Instancia.getConn, "rubro", Rubro)
+    End Function
+
+    ' The valued stock of a category: each unit with its material's cost; the stock by category before, its cost and public price by depot.
+    <Fact>
+    Public Sub StockValorizadoYProductosPorRubro_CostoDeLosMateriales()
+        Dim Bebidas = Stock()
+        Dim Valorizado As New rptStockValorizadoGarsania(ClsVariablesSesion.Instancia)
+        Valorizado.CargarDatos(New List(Of rubro) From {Bebidas})
+        Dim Listado = ReportProcessor.Listar(Valorizado)
+        Assert.Contains("txtEmpresa: EMPRESA CASA CENTRAL", Listado)
+        Assert.Contains("PESOS | ", Listado)
+        Assert.Contains("| 2.000 | 80.0000000 | ", Listado)
+        Assert.Contains("| BEBIDAS | AGUA | 0 | 30.00 | 779001 | 1.000", Listado)
+        Dim Anterior As New rptProductosXRubroGarsania_Anterior(ClsVariablesSesion.Instancia)
+        Anterior.CargarDatos(New List(Of rubro) From {Bebidas})
+        Listado = ReportProcessor.Listar(Anterior)
+        Assert.Contains("1.000 | 2.000 | 80.0000000 | 104.00 | 1.000 | AGUA |", Listado)
+        Assert.Contains("| BEBIDAS |", Listado)
+        Assert.Contains("| 104.00 | DEP 1", Listado)
+    End Sub
+
+    ''' <summary>A sale of 2024-03-05 by admin to PEREZ, ANA's branch CASA in zone Z1 NORTE: 2 AGUA (rubro BEBIDAS) at 50 and 1 JABON at 30 with 10 off; returns the zone.</summary>
+    Private Shared Function Venta() As zona
+        Dim Ana = Cliente(Sesion())
+        Dim Zona = Sql("INSERT INTO zona (codigo, nombre, descripcion) VALUES ('Z1', 'NORTE', 'ZONA NORTE')")
+        Dim Casa = Sql("INSERT INTO cliente_sucursal (cliente_id, nombre, zona_id) VALUES (@p0, 'CASA', @p1)", Ana.id, Zona)
+        Dim Bebidas = Sql("INSERT INTO rubro (descripcion) VALUES ('BEBIDAS')")
+        Dim Agua = Sql("INSERT INTO producto (cod_bar, descripcion, rubro_id) VALUES ('779001', 'AGUA', @p0)", Bebidas)
+        Dim Jabon = Sql("INSERT INTO producto (cod_bar, descripcion, rubro_id) VALUES ('779002', 'JABON', @p0)", Bebidas)
+        Dim Fc = Sql("INSERT INTO factura (entidad_id, usuario_id, sucursal_id, cliente_sucursal_id, fecha, tipo_factura, tipo, nro_factura, conciliado) VALUES (@p0, 1, 1, @p1, '2024-03-05', 'VENTA', 'B', '0001-00000001', 1)", Ana.id, Casa)
+        Sql("INSERT INTO factura_linea (factura_id, producto_id, cantidad, precio, bonificacion) VALUES (@p0, @p1, 2, 50, 0), (@p0, @p2, 1, 30, 10)", Fc, Agua, Jabon)
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Return Mapeo.PorId(Of zona)(ClsVariablesSesion.Instancia.getConn, "zona", Zona)
+    End Function
+
+    ' One salesperson's sales by product and category, highest first.
+    <Fact>
+    Public Sub VentasVendedorRubro_UnVendedor_VentasPorProducto()
+        Venta()
+        Dim Rpt As New rptVentasVendedorRubro_UnVendedor
+        Rpt.CargarDatos(#3/1/2024#, #3/31/2024#, ClsVariablesSesion.Instancia.Usuario)
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("txtVendedor: ADMINISTRADOR", Listado)
+        Assert.Contains("| BEBIDAS | AGUA | ADMINISTRADOR | 100.00" & vbLf & "    ", Listado)
+        Assert.Contains("| BEBIDAS | JABON | ADMINISTRADOR | 20.00", Listado)
+    End Sub
+
+    ' The sales of the salespeople and zones chosen, one row a line with the client's branch and zone.
+    <Fact>
+    Public Sub VentasClienteDetallado_LineasDeLaZona()
+        Dim Norte = Venta()
+        Dim Rpt As New rptVentasClienteDetallado
+        Rpt.CargarDatos(#3/1/2024#, #3/31/2024#, New List(Of usuario) From {ClsVariablesSesion.Instancia.Usuario}, New List(Of zona) From {Norte})
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("| Z1 - NORTE | ADMINISTRADOR | BEBIDAS | PEREZ, ANA | False | 0 | 100.00 | 2.0000 |", Listado)
+        Assert.Contains("| 20.00 | 1.0000 | 10 | 33.33 | VENTA | 30.0000", Listado)
+    End Sub
+
+    ' Invoiced and collected: a cash sale of 100, a sale of 300 with 200 on account; what was collected leaves the account out.
+    <Fact>
+    Public Sub FacturadoRecaudado_ContadoCreditoYACobrar()
+        Dim Ana = Cliente(Sesion())
+        Sql("INSERT INTO moneda (id, nombre) VALUES (1, 'PESOS')")
+        Dim Efectivo = Sql("INSERT INTO forma_pago (nombre, tipo) VALUES ('EFECTIVO', 'EFECTIVO')")
+        Dim CtaCte = Sql("INSERT INTO forma_pago (nombre, tipo) VALUES ('CUENTA CORRIENTE', 'CTA CTE')")
+        Dim Contado = Sql("INSERT INTO factura (entidad_id, usuario_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura, conciliado) VALUES (@p0, 1, 1, '2024-03-05', 'VENTA', 'B', '0001-1', 1)", Ana.id)
+        Dim Credito = Sql("INSERT INTO factura (entidad_id, usuario_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura, conciliado) VALUES (@p0, 1, 1, '2024-03-06', 'VENTA', 'B', '0001-2', 1)", Ana.id)
+        Sql("INSERT INTO pago (factura_id, forma_pago_id, importe) VALUES (@p0, @p2, 100), (@p1, @p2, 100), (@p1, @p3, 200)", Contado, Credito, Efectivo, CtaCte)
+        Dim Rpt As New rptFacturadoRecaudado(ClsVariablesSesion.Instancia)
+        Rpt.CargarDatos(#3/1/2024#, #3/31/2024#)
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("txtFactContado: 100.0000000000", Listado)
+        Assert.Contains("txtFactCred: 300.0000000000", Listado)
+        Assert.Contains("txtRecTotal: 200.0000000000", Listado)
+        Assert.Contains("txtRecACobrar: 200.0000000000", Listado)
+        Assert.Contains("| CUENTA CORRIENTE | PESOS | 200.0000 | 200.0000000000 | 50", Listado)
+    End Sub
+
+    ' Coverage by month: the month's sales of each salesperson, its clients, orders a day and units.
+    <Fact>
+    Public Sub CoberturaDeVendedoresPorMes_VentasDelMes()
+        Venta()
+        Dim Rpt As New rptCoberturaDeVendedoresPorMes
+        Rpt.CargarDatos(#3/1/2024#, #3/31/2024#, 10)
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("1 | ADMINISTRADOR | 3 | 2024 | 1 |", Listado)
+        Assert.Contains("| 10 | MARCH | 120.00 | 1320.00", Listado)
+        Assert.Contains("| 30 | MARCH | 1 | 3.0000", Listado)
+    End Sub
+
+    ''' <summary>The user admin sells from the depot 7 (its entity's), and the fleet service at URL_API does not answer.</summary>
+    Private Shared Sub VendedorSinFlota()
+        Dim Dep = Sql("INSERT INTO deposito (nombre, nro_deposito) VALUES ('MOVIL 7', 7)")
+        Sql("INSERT INTO deposito_entidad (deposito_id, entidad_id) VALUES (@p0, 1)", Dep)
+        Sql("INSERT INTO parametro (nombre, valor) VALUES ('URL_API', 'http://127.0.0.1:9/ws')")
+    End Sub
+
+    ' Sales and km by salesperson: sales count and total of each one with a depot, and no vehicle when the service is down.
+    <Fact>
+    Public Sub VentasYKmsPorVendedores_VentasSinConexionAlServicio()
+        Venta()
+        VendedorSinFlota()
+        Dim Rpt As New rptVentasYKmsPorVendedores
+        Rpt.CargarDatos(#3/1/2024#, #3/31/2024#, Nothing)
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("1 | admin | 1 | 120.00 | 0 | 120.00 | * Sin conexión al SIUT | 0 | 0", Listado)
+    End Sub
+
+    ' Pre-sales and km by salesperson: the pre-invoices of the branch of each one with a depot.
+    <Fact>
+    Public Sub PreVentasYKmsPorVendedores_PreventasSinConexionAlServicio()
+        Dim Ana = Cliente(Sesion())
+        VendedorSinFlota()
+        Dim Pf = Sql("INSERT INTO prefactura (entidad_id, usuario_id, sucursal_id, fecha, tipo_factura) VALUES (@p0, 1, 1, '2024-03-05', 'VENTA')", Ana.id)
+        Sql("INSERT INTO prefactura_linea (prefactura_id, cantidad, precio) VALUES (@p0, 3, 40)", Pf)
+        Dim Rpt As New rptPreVentasYKmsPorVendedores
+        Rpt.CargarDatos(#3/1/2024#, #3/31/2024#, Nothing, 1)
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("1 | admin | 1 | 120.00 | 0 | 120.00 | * Sin conexión al SIUT | 0 | 0", Listado)
+    End Sub
+
+    ' The print of the characteristics by entity carries the session's stamp and no rows.
+    <Fact>
+    Public Sub EntidadCaracteristica_SoloCabecera()
+        Sesion()
+        Dim Rpt As New rptEntidadCaracteristica(ClsVariablesSesion.Instancia)
+        Rpt.CargarDatos(#3/1/2024#, #3/31/2024#, "PROFESION")
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("txtImpresion: Impresión: " & ClsVariablesSesion.Instancia.FechaHora.ToShortDateString, Listado)
+        Assert.Contains("[ctbCaracteristicas]" & vbLf & "  txtImpresion", Listado)
+    End Sub
+
+    ' The ranking of bad debts: what each client owes on account past the months of arrears, with its salesperson and agreement.
+    <Fact>
+    Public Sub RankingIncobrablesPorVendedor_DeudaVencidaPorVendedor()
+        Dim Ana = Cliente(Sesion())
+        Sql("INSERT INTO cuenta (id, madre_id, descripcion) VALUES (11300000, 0, 'CONVENIO NORTE')")
+        Sql("INSERT INTO forma_pago (nombre, tipo, cuenta_id) VALUES ('CUENTA CORRIENTE', 'CTA CTE', 11300000)")
+        Sql("INSERT INTO factura (proceso_id, entidad_id, usuario_id, sucursal_id, fecha, tipo_factura) VALUES (40, @p0, 1, 1, '2020-01-05', 'VENTA')", Ana.id)
+        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, entidad_id, debe, haber, vencimiento, comprobante) VALUES (40, 11300000, @p0, 500, 0, '2020-02-05', 'C1'), (41, 11300000, @p0, 0, 200, '2020-02-10', 'C1')", Ana.id)
+        Dim Rpt As New rptRankingIncobrablesPorVendedor(ClsVariablesSesion.Instancia)
+        Rpt.CargarDatos()
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("| 1 | ADMINISTRADOR | CONVENIO NORTE | CONVENIO NORTE | 40 | 300.0000 | ORANSALTA |", Listado)
+        Assert.Equal("idVendedor", Rpt.ReportParameters("Agrupacion1").Value)
+    End Sub
+
+End Class
