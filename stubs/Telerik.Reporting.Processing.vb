@@ -52,7 +52,7 @@ Namespace Telerik.Reporting.Processing
 
     ''' <summary>
     ''' A report while it is processed, with its parameters' current values: a multivalue one's as an object array (on the
-    ''' definition too, unless the code set an array there and the parameter is typed), all its available values when none is set.
+    ''' definition too, unless the code set there an array of the parameter's type or of objects), all its available values when none is set.
     ''' </summary>
     Public Class Report
         Inherits DataItem
@@ -72,7 +72,7 @@ Namespace Telerik.Reporting.Processing
                     Else
                         v = New Object() {v}
                     End If
-                    If TypeOf p.Value IsNot Array OrElse p.Type = Telerik.Reporting.ReportParameterType.String Then p.Value = v
+                    If TypeOf p.Value IsNot Array OrElse (p.Type = Telerik.Reporting.ReportParameterType.String AndAlso TypeOf p.Value IsNot Object()) Then p.Value = v
                 End If
                 Parameters(p.Name) = New Parameter With {.Name = p.Name, .Value = v}
             Next

@@ -50,8 +50,7 @@ Namespace Global.modEntities
 
         Public ReadOnly Property Entidad As entidad
             Get
-                If _Entidad Is Nothing Then _Entidad = Mapeo.PorId(Of entidad)(ClsVariablesSesion.Instancia.getConn, "entidad", entidad_id)
-                Return _Entidad
+                Return Referencia(_Entidad, "entidad", entidad_id)
             End Get
         End Property
 

@@ -332,4 +332,36 @@ Public Class Reportes9Tests
         Frm.Close()
     End Sub
 
+    ''' <summary>Two sales of branch 1 at its point of sale 3 (121 and 242 with their VAT) and one of branch 2, in March: the company's book, branch 1's, and that of "(TODAS)", a branch of its own.</summary>
+    <Fact>
+    Public Sub LibroIvaVentaEmpresaYSuc_VentasConSuIvaPorSucursal()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Sql("INSERT INTO sucursal (id, empresa_id, nombre, nro) VALUES (2, 1, 'NORTE', 2)")
+        Sql("INSERT INTO entidad (id, apellido, nombre) VALUES (9600, 'PEREZ', 'ANA'), (9601, 'GOMEZ', 'LUIS')")
+        Sql("INSERT INTO cuenta (id, descripcion) VALUES (9700, 'CAJA'), (9711, 'VENTAS'), (9712, 'IVA DEBITO')")
+        Sql("INSERT INTO impuesto (id, nombre, tipo, valor, cuenta_id, orden) VALUES (9700, 'IVA 21', 'DEBITO', 21, 9712, 1)")
+        Sql("INSERT INTO forma_pago (id, nombre, tipo, aplicable, cuenta_id) VALUES (9700, 'EFECTIVO', 'EFECTIVO', 'CLIENTE', 9700)")
+        Sql("INSERT INTO pto_vta (id, sucursal_id, nro, descripcion) VALUES (9700, 1, 3, 'MOSTRADOR'), (9701, 2, 4, 'NORTE')")
+        Sql("INSERT INTO proceso (id, fechahora, sucursal_id) VALUES (9700, '2024-03-05', 1), (9701, '2024-03-06', 1), (9702, '2024-03-07', 2)")
+        Sql("INSERT INTO factura (id, proceso_id, entidad_id, sucursal_id, pto_vta_id, fecha, tipo_factura, tipo, nro_factura, conciliado) VALUES " &
+            "(9700, 9700, 9600, 1, 9700, '2024-03-05', 'VENTA', 'B', '0003-00000001', 1), (9701, 9701, 9601, 1, 9700, '2024-03-06', 'VENTA', 'B', '0003-00000002', 1), (9702, 9702, 9601, 2, 9701, '2024-03-07', 'VENTA', 'B', '0004-00000001', 1)")
+        Sql("INSERT INTO factura_linea (id, factura_id, cantidad, precio, iva) VALUES (9700, 9700, 1, 121, 21), (9701, 9701, 2, 121, 21), (9702, 9702, 5, 121, 21)")
+        For Each L In {({9700, 9700, 9700, 121, 0}), ({9701, 9700, 9711, 0, 100}), ({9702, 9700, 9712, 0, 21}), ({9703, 9701, 9700, 242, 0}), ({9704, 9701, 9711, 0, 200}), ({9705, 9701, 9712, 0, 42}),
+                       ({9706, 9702, 9700, 605, 0}), ({9707, 9702, 9711, 0, 500}), ({9708, 9702, 9712, 0, 105})}
+            Linea(L(0), L(1), L(2), 0, L(3), L(4), #2024-03-05#, True, If(L(1) = 9702, 2, 1))
+        Next
+        ClsEnumerados.Instancia = New ClsEnumerados
+        For Each Caso In {({"LibroIvaVentaEmpresa", "800.00", "0003-00000001 100 21", "0003-00000002 200 42", "0004-00000001 500 105"}), ({"LibroIvaVentaSuc", "300.00", "0003-00000001 100 21", "0003-00000002 200 42"})}
+            Dim Frm = Abrir(Caso(0))
+            Assert.Empty(Pulsar(Frm))
+            Assert.Equal(Caso.Skip(2).ToArray, Filas(Frm, "Crosstab2").Where(Function(r) r.cuenta_id = 9712).Select(Function(r) r.nro_factura & " " & CDec(r.neto).ToString("0") & " " & CDec(r.impuesto).ToString("0")).ToArray)
+            Assert.EndsWith(Caso(1), Texto(Frm, "txtTotalNeto"))
+            Frm.Close()
+        Next
+        Dim FrmSuc = Abrir("LibroIvaVentaSuc")
+        CType(Control(FrmSuc, "spcIzq"), SplitContainer).Panel1.Controls.OfType(Of ComboBox).Single(Function(c) TypeOf c.SelectedItem Is sucursal).SelectedIndex = 0
+        Assert.Equal({"No se han encontrado ventas en este período de tiempo"}, Pulsar(FrmSuc))
+        FrmSuc.Close()
+    End Sub
+
 End Class
