@@ -68,7 +68,7 @@ Public Class Reportes9Tests
         Frm.Close()
     End Sub
 
-    ''' <summary>The balances of current accounts, deposits and credit, of the session's branch or the checked ones, of the checked client categories.</summary>
+    ''' <summary>The balances of current accounts, deposits and credit, of the session's branch or the checked ones (none when none is checked), of the checked client categories (all when none is).</summary>
     <Fact>
     Public Sub SaldoCtaCtes_SaldoAnteriorYMovimientosPorSucursalYCategoria()
         Datos()
@@ -89,6 +89,10 @@ Public Class Reportes9Tests
         Pulsar(Frm)
         Assert.Equal("-80", CDec(CType(Filas(Frm).Single, DataRow)("Saldo")).ToString("0"))
         Tildar(CType(Control(Frm, "clbClienteCat1"), CheckedListBox), Function(c) CType(c, cliente_categoria).id = 9600)
+        Pulsar(Frm)
+        Assert.Empty(Filas(Frm))
+        Tildar(CType(Control(Frm, "clbClienteCat1"), CheckedListBox), Function(c) False)
+        Tildar(CType(Control(Frm, "clbSucuraless"), CheckedListBox), Function(s) False)
         Pulsar(Frm)
         Assert.Empty(Filas(Frm))
         Frm.Close()
