@@ -119,6 +119,7 @@ Public Class Documentos25Tests
             Assert.Contains("tbxCantidadClientesProcesados: 2" & vbLf, Texto)
         Next
         Assert.Contains("TextBox4: Señor Gerente del Banco MACRO", ReportProcessor.Listar(Macro))
+        Assert.Contains("TextBox4: Señor Gerente del Banco Nación", ReportProcessor.Listar(Nacion))
     End Sub
 
     ' The debit requests: the kind of debit marked, the amount and its words, the letter with its closing from the resx.
@@ -319,6 +320,130 @@ Public Class Documentos25Tests
         Dim Listado = ReportProcessor.Listar(Rpt)
         Assert.Contains("| 1 | ADMINISTRADOR | CONVENIO NORTE | CONVENIO NORTE | 40 | 300.0000 | ORANSALTA |", Listado)
         Assert.Equal("idVendedor", Rpt.ReportParameters("Agrupacion1").Value)
+    End Sub
+
+    ' The reseller's commission: one row per invoiced product of the clients on commission, priced from the product's calculation; not the clients of the POS category.
+    <Fact>
+    Public Sub ComisionParaRevendedor_ClientesConComision()
+        Sesion()
+        Dim Vera = Sql("INSERT INTO entidad (apellido, nombre) VALUES ('VERA', 'ANA')")
+        Sql("INSERT INTO usuario (id, entidad_id, usuario) VALUES (@p0, @p0, 'avera')", Vera)
+        Dim Grupo = Sql("INSERT INTO usr_grupo (nombre, puede_ser_revendedor) VALUES ('REVENDEDORES', 1)")
+        Sql("INSERT INTO usr_grupo_xusuario (usuario_id, usr_grupo_id) VALUES (@p0, @p1)", Vera, Grupo)
+        Dim Prod = Sql("INSERT INTO producto (descripcion, cod_bar, marca) VALUES ('YERBA', '779050', 'ROSAMONTE')")
+        Dim Stk = Sql("INSERT INTO producto_stk (producto_id, cod_bar) VALUES (@p0, '779050')", Prod)
+        For Each c In {"COSTO BRUTO:100", "UTILIDAD:50", "UTILIDAD MAYORISTA:20"}
+            Dim Tipo = Sql("INSERT INTO tipo_producto_calculo (tipo) VALUES (@p0)", c.Split(":"c)(0))
+            Sql("INSERT INTO producto_calculo (producto_id, tipo_producto_calculo_id, importe) VALUES (@p0, @p1, @p2)", Prod, Tipo, c.Split(":"c)(1))
+        Next
+        Dim Pos = Sql("INSERT INTO cliente_categoria (categoria) VALUES ('Punto de Venta ')")
+        For Each Cli In {"PEREZ:1:0", "GOMEZ:0:0", "KIOSCO:1:1"}
+            Dim Ent = Sql("INSERT INTO entidad (apellido, nombre) VALUES (@p0, 'X')", Cli.Split(":"c)(0))
+            Sql("INSERT INTO cliente (entidad_id, comision) VALUES (@p0, @p1)", Ent, Cli.Split(":"c)(1))
+            If Cli.EndsWith(":1") Then Sql("INSERT INTO cliente_cliente_cat (entidad_id, cliente_categoria_id) VALUES (@p0, @p1)", Ent, Pos)
+            Dim Fc = Sql("INSERT INTO factura (entidad_id, usuario_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura) VALUES (@p0, @p1, 1, '2024-03-05 10:00:00', 'VENTA', 'B', @p2)", Ent, Vera, "0001-0000000" & Ent Mod 10)
+            Sql("INSERT INTO factura_linea (factura_id, producto_stk_id, producto_id, descripcion, cod_bar, cantidad, precio) VALUES (@p0, @p1, @p2, 'YERBA', '779050', 2, 150), (@p0, @p1, @p2, 'YERBA', '779050', 1, 150)", Fc, Stk, Prod)
+        Next
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Rpt As New rptComisionParaRevendedor
+        Rpt.CargarDatos(#3/1/2024#, #3/31/2024#, Nothing)
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Dim Filas = Listado.Split({vbLf}, StringSplitOptions.None).Where(Function(l) l.Contains("| 779050 |")).ToList
+        Assert.Single(Filas)
+        Assert.Contains("| ANA | ", Filas(0))
+        Assert.Contains("| PEREZ, X | ", Filas(0))
+        Assert.EndsWith("| 779050 | YERBA | 120.00 | 150.00 | -30.00 | -0.25 | 150.00", Filas(0).TrimEnd)
+        Assert.Equal({Vera}, CType(Rpt.ReportParameters("Revendedores").Value, IEnumerable).Cast(Of Integer))
+        Assert.Equal({"avera"}, CType(Rpt.ReportParameters("Revendedores").AvailableValues.DataSource, IEnumerable).Cast(Of usuario).Select(Function(u) u.usuario))
+    End Sub
+
+    ' Sales by category: the lines of the categories given whose product has a gross cost by amount, with margins on cost and on price.
+    <Fact>
+    Public Sub VentasPorRubros_LineasDelRubroConSuUtilidad()
+        Sesion()
+        Dim Costo = Sql("INSERT INTO tipo_producto_calculo (tipo, formacalculo) VALUES ('COSTO BRUTO', 'IMPORTE')")
+        Dim Rubros As New List(Of Integer)
+        For Each Prod In {"BEBIDAS:AGUA:779001", "LIMPIEZA:JABON:779002"}
+            Dim Rubro = Sql("INSERT INTO rubro (descripcion) VALUES (@p0)", Prod.Split(":"c)(0))
+            Rubros.Add(Rubro)
+            Dim Id = Sql("INSERT INTO producto (descripcion, cod_bar, rubro_id) VALUES (@p0, @p1, @p2)", Prod.Split(":"c)(1), Prod.Split(":"c)(2), Rubro)
+            Dim Stk = Sql("INSERT INTO producto_stk (producto_id, cod_bar) VALUES (@p0, 'PRV-1')", Id)
+            Sql("INSERT INTO producto_calculo (producto_id, tipo_producto_calculo_id, importe, empresa_id) VALUES (@p0, @p1, 80, 1)", Id, Costo)
+            Dim Fc = Sql("INSERT INTO factura (entidad_id, usuario_id, sucursal_id, fecha, tipo_factura, tipo) VALUES (900000, 1, 1, '2024-03-31 18:00:00', 'VENTA', 'B')")
+            Sql("INSERT INTO factura_linea (factura_id, producto_stk_id, producto_id, descripcion, cod_bar, cantidad, precio, iva, costo) VALUES (@p0, @p1, @p2, @p3, @p4, 2, 121, 21, 80)", Fc, Stk, Id, Prod.Split(":"c)(1), Prod.Split(":"c)(2))
+        Next
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Rpt As New rptVentasPorRubros
+        Rpt.CargarDatos(#3/1/2024#, #3/31/2024#, New List(Of rubro) From {Mapeo.PorId(Of rubro)(ClsVariablesSesion.Instancia.getConn, "rubro", Rubros(0))})
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("| 0.5125 | 41.0000 | 0.2500 | 20.00000000 | 2.0000 | 80.0000 | 121.0000 | 100.00000000 | AGUA | ", Listado)
+        Assert.Contains("| BEBIDAS | ", Listado)
+        Assert.DoesNotContain("JABON", Listado)
+        Assert.Contains("Todas las Operaciones", Listado)
+    End Sub
+
+    ' The accounting commissions: the ledger entries of each invoice line, priced by the seller's plan for the line's category or its parent, on the profit of sale, cost and tax.
+    <Fact>
+    Public Sub ListadoComisionesContable_ComisionSobreLaUtilidad()
+        Sesion()
+        Dim Ventas = Sql("INSERT INTO cuenta (descripcion) VALUES ('VENTAS')")
+        Dim Costos = Sql("INSERT INTO cuenta (descripcion) VALUES ('COSTOS')")
+        Dim Iva = Sql("INSERT INTO cuenta (descripcion) VALUES ('IVA DEBITO')")
+        Dim Venta = Sql("INSERT INTO cuenta (madre_id, descripcion) VALUES (@p0, 'VENTA BEBIDAS')", Ventas)
+        Dim Costo = Sql("INSERT INTO cuenta (madre_id, descripcion) VALUES (@p0, 'COSTO BEBIDAS')", Costos)
+        Dim Stock = Sql("INSERT INTO cuenta (descripcion, ingreso, acobrar) VALUES ('STOCK BEBIDAS', @p0, @p1)", Venta, Costo)
+        Sql("INSERT INTO impuesto (nombre, tipo, cuenta_id) VALUES ('IVA 21', 'DEBITO', @p0)", Iva)
+        Dim Bebidas = Sql("INSERT INTO rubro (descripcion, cuenta_id) VALUES ('BEBIDAS', @p0)", Stock)
+        Dim Gaseosas = Sql("INSERT INTO rubro (descripcion, rubro_padre_id, cuenta_id) VALUES ('GASEOSAS', @p0, @p1)", Bebidas, Stock)
+        Dim Cola = Sql("INSERT INTO producto (descripcion, cod_bar, rubro_id) VALUES ('COLA', '779060', @p0)", Gaseosas)
+        Dim Vendedor = Sql("INSERT INTO entidad (apellido, nombre) VALUES ('SOSA', 'LUIS')")
+        Sql("INSERT INTO usuario (id, entidad_id, usuario) VALUES (@p0, @p0, 'lsosa')", Vendedor)
+        Dim Plan = Sql("INSERT INTO comision (descripcion, porcentaje) VALUES ('PLAN BEBIDAS', 10)")
+        Sql("INSERT INTO comision_rubro (comision_id, rubro_id) VALUES (@p0, @p1)", Plan, Bebidas)
+        Sql("INSERT INTO usuario_comision (usuario_id, comision_id) VALUES (@p0, @p1)", Vendedor, Plan)
+        Dim Socio = Cliente(Sql("SELECT localidad_id FROM sucursal WHERE id = 1"))
+        Dim Proceso = Sql("INSERT INTO proceso (usuario_id, sucursal_id, fechahora) VALUES (@p0, 1, '2024-03-05 10:00:00')", Vendedor)
+        Dim Fc = Sql("INSERT INTO factura (proceso_id, entidad_id, usuario_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura) VALUES (@p0, @p1, @p2, 1, '2024-03-05 10:00:00', 'VENTA', 'B', '0001-00000031')", Proceso, Socio.id, Vendedor)
+        Dim Linea = Sql("INSERT INTO factura_linea (factura_id, producto_id, descripcion, cantidad, precio, iva) VALUES (@p0, @p1, 'COLA', 1, 121, 21)", Fc, Cola)
+        Dim Adic = "{""factura_linea_id"":" & Linea & "}"
+        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, debe, haber, adicionales) VALUES (@p0, @p1, 0, 100, @p4), (@p0, @p2, 0, 21, @p4), (@p0, @p3, 60, 0, @p4)", Proceso, Venta, Iva, Costo, Adic)
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Rpt As New rptListadoComisiones_Contable(ClsVariablesSesion.Instancia)
+        Rpt.CargarDatos(#3/1/2024#, #3/31/2024#, Nothing)
+        Dim Listado = ReportProcessor.Listar(Rpt)
+        Assert.Contains("| lsosa | 1 | ", Listado)
+        Assert.Contains("| RUBRO | 10.00 | BEBIDAS | 121.000000 | 0.00 | 4.00000000 | -60.0000 | 21.0000 | 0.00 | 0.0000 | 40.000000 |", Listado)
+        Assert.Contains("| FC B 0001-00000031 | PEREZ, ANA | 27-30111222-4 |", Listado)
+        Assert.Equal({Vendedor}, CType(Rpt.ReportParameters("parVendedor").Value, IEnumerable).Cast(Of Integer))
+    End Sub
+
+    ' The trial statement of the client 3391 that the report names: its current account of the last 31 days with the invoice of each entry, the balance due later, and its credit in favour.
+    <Fact>
+    Public Sub Prueba2_CuentaCorrienteDelCliente3391()
+        Sesion()
+        Sql("INSERT INTO entidad (id, apellido, nombre) VALUES (3391, 'LOPEZ', 'EVA')")
+        Sql("INSERT INTO cliente (entidad_id) VALUES (3391)")
+        Sql("INSERT INTO moneda (id, nombre, simbolo) VALUES (1, 'PESOS', '$')")
+        Dim CtaCte = Sql("INSERT INTO cuenta (descripcion) VALUES ('DEUDORES POR VENTAS')")
+        Dim Anticipos = Sql("INSERT INTO cuenta (descripcion) VALUES ('ANTICIPOS DE CLIENTES')")
+        Sql("INSERT INTO forma_pago (nombre, tipo, aplicable, cuenta_id) VALUES ('CUENTA CORRIENTE', 'CTA CTE', 'CLIENTE', @p0), ('ANTICIPO', 'ANTICIPO', 'CLIENTE', @p1)", CtaCte, Anticipos)
+        Dim Venta = Sql("INSERT INTO proceso (usuario_id, sucursal_id, fechahora, fecha_operacion) VALUES (1, 1, CURDATE() - INTERVAL 10 DAY, CURDATE() - INTERVAL 10 DAY)")
+        Sql("INSERT INTO factura (proceso_id, entidad_id, usuario_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura) VALUES (@p0, 3391, 1, 1, CURDATE() - INTERVAL 10 DAY, 'VENTA', 'B', '0001-00000077')", Venta)
+        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, entidad_id, sucursal_id, debe, vencimiento, comprobante) VALUES (@p0, @p1, 3391, 1, 500, CURDATE() + INTERVAL 20 DAY, 'FC 77')", Venta, CtaCte)
+        Dim Pago = Sql("INSERT INTO proceso (usuario_id, sucursal_id, fechahora, fecha_operacion) VALUES (1, 1, CURDATE() - INTERVAL 3 DAY, CURDATE() - INTERVAL 3 DAY)")
+        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, entidad_id, sucursal_id, haber, vencimiento, comprobante) VALUES (@p0, @p1, 3391, 1, 80, CURDATE() - INTERVAL 3 DAY, 'AN 5')", Pago, Anticipos)
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Rpt As New rptPrueba2
+        Rpt.CargarDatos()
+        Dim Filas = ReportProcessor.Listar(Rpt).Split({vbLf}, StringSplitOptions.None).SkipWhile(Function(l) Not l.Contains("[Crosstab1]")).Skip(2).Take(3).ToList
+        Assert.Contains("| 500.0000 | 0.0000 | ", Filas(0))
+        Assert.Contains("| FC 77 | 1 | FC B 0001-00000077 | ", Filas(0))
+        Assert.EndsWith("| DEUDORES POR VENTAS | True | False | False | True | CTA CTE", Filas(0).TrimEnd)
+        Assert.Contains("| 500.0000 | 0 | ", Filas(1))
+        Assert.Contains("|  Posterior | 1 | Saldo al ", Filas(1))
+        Assert.EndsWith("| False | False | True | True | CTA CTE", Filas(1).TrimEnd)
+        Assert.Contains("| 0.0000 | 80.0000 | ", Filas(2))
+        Assert.EndsWith("| ANTICIPOS DE CLIENTES | False | False | False | False | CREDITO A FAVOR", Filas(2).TrimEnd)
     End Sub
 
 End Class
