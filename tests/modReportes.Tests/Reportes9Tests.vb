@@ -68,7 +68,7 @@ Public Class Reportes9Tests
         Frm.Close()
     End Sub
 
-    ''' <summary>The balances of current accounts, deposits and credit, of the session's branch or the checked ones, of the checked client categories.</summary>
+    ''' <summary>The balances of current accounts, deposits and credit, of the session's branch or the checked ones (none when none is checked), of the checked client categories (all when none is).</summary>
     <Fact>
     Public Sub SaldoCtaCtes_SaldoAnteriorYMovimientosPorSucursalYCategoria()
         Datos()
@@ -89,6 +89,10 @@ Public Class Reportes9Tests
         Pulsar(Frm)
         Assert.Equal("-80", CDec(CType(Filas(Frm).Single, DataRow)("Saldo")).ToString("0"))
         Tildar(CType(Control(Frm, "clbClienteCat1"), CheckedListBox), Function(c) CType(c, cliente_categoria).id = 9600)
+        Pulsar(Frm)
+        Assert.Empty(Filas(Frm))
+        Tildar(CType(Control(Frm, "clbClienteCat1"), CheckedListBox), Function(c) False)
+        Tildar(CType(Control(Frm, "clbSucuraless"), CheckedListBox), Function(s) False)
         Pulsar(Frm)
         Assert.Empty(Filas(Frm))
         Frm.Close()
@@ -252,6 +256,137 @@ Public Class Reportes9Tests
         Frm = Abrir("RetirosPersonales", #2024-01-01#, #2024-01-31#)
         Assert.Equal({"No se encontraron resultados para la fecha indicada."}, Pulsar(Frm))
         Frm.Close()
+    End Sub
+
+    ''' <summary>
+    ''' A cash sale of 100 + 21 VAT (cost 60) and a sale of 200 on the current account, with a receipt of 50 for it, in
+    ''' March, by user 1 at branch 1, on a chart of accounts and the parameters that name its sales, cost and credit accounts.
+    ''' </summary>
+    Private Shared Sub Ventas()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Sql("INSERT INTO entidad (id, apellido, nombre) VALUES (9600, 'PEREZ', 'ANA'), (9601, 'GOMEZ', 'LUIS')")
+        Sql("INSERT INTO cuenta (id, madre_id, descripcion) VALUES (9690, 0, 'ACTIVO'), (9691, 0, 'PASIVO'), (9692, 0, 'RESULTADOS'), (9693, 0, 'EGRESOS'), (9700, 9690, 'CAJA'), (9702, 9690, 'CREDITOS POR VENTAS'), " &
+            "(9701, 9702, 'DEUDORES POR VENTAS'), (9730, 9690, 'MERCADERIAS'), (9712, 9691, 'IVA DEBITO'), (9710, 9692, 'VENTAS'), (9711, 9710, 'ELECTRO'), (9720, 9693, 'COSTO MERCADERIA'), (9721, 9720, 'ELECTRO (COSTO)')")
+        Sql("UPDATE cuenta SET tipo_cuenta = 4 WHERE id = 9693")
+        Sql("INSERT INTO rubro (id, descripcion) VALUES (9700, 'ELECTRO')")
+        Sql("INSERT INTO parametro (nombre, valor) VALUES ('CUENTA INGRESOS VENTAS MERCADERIA', '9710'), ('CUENTA COSTO MERCADERIA', '9720'), ('CUENTA MADRE VENTA A CREDITO', '9702')")
+        Sql("INSERT INTO impuesto (id, nombre, tipo, valor, cuenta_id) VALUES (9700, 'IVA 21', 'DEBITO', 21, 9712)")
+        Sql("INSERT INTO forma_pago (id, nombre, tipo, aplicable, cuenta_id, orden) VALUES (9700, 'EFECTIVO', 'EFECTIVO', 'CLIENTE', 9700, 1), (9701, 'CTA CTE', 'CTA CTE', 'CLIENTE', 9701, 2)")
+        Sql("INSERT INTO proceso (id, fechahora, sucursal_id, usuario_id) VALUES (9700, '2024-03-05 10:00', 1, 1), (9701, '2024-03-06 10:00', 1, 1), (9702, '2024-03-10 10:00', 1, 1)")
+        Sql("INSERT INTO factura (id, proceso_id, entidad_id, usuario_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura, conciliado) VALUES " &
+            "(9700, 9700, 9600, 1, 1, '2024-03-05', 'VENTA', 'B', '0001-00000001', 1), (9701, 9701, 9601, 1, 1, '2024-03-06', 'VENTA', 'B', '0001-00000002', 1)")
+        Sql("INSERT INTO factura_linea (id, factura_id, producto_stk_id, cantidad, precio, iva, costo) VALUES (9700, 9700, 1, 1, 121, 21, 60), (9701, 9701, 1, 2, 100, 0, 60)")
+        Sql("INSERT INTO recibo (id, nro_recibo, tipo, proceso_id, cliente_id, sucursal_id, usuario_id, fechahora) VALUES (9702, 30, 'X', 9702, 9601, 1, 1, '2024-03-10 10:00')")
+        For Each L In {({9700, 9700, 9700, 121, 0}), ({9701, 9700, 9711, 0, 100}), ({9702, 9700, 9712, 0, 21}), ({9703, 9700, 9721, 60, 0}), ({9704, 9700, 9730, 0, 60}),
+                       ({9705, 9701, 9701, 200, 0}), ({9706, 9701, 9711, 0, 200}), ({9707, 9702, 9700, 50, 0}), ({9708, 9702, 9701, 0, 50})}
+            Linea(L(0), L(1), L(2), If(L(2) = 9701, 9601, 0), L(3), L(4), #2024-03-05#)
+        Next
+        Sql("UPDATE libro_diario SET adicionales = CONCAT('{""factura_linea_id"": ', proceso_id, '}') WHERE id IN (9701, 9706)")
+        Sql("UPDATE libro_diario SET adicionales = CONCAT('{""forma_pago_id"": ', cuenta_id, '}') WHERE id IN (9700, 9705, 9707)")
+        ClsEnumerados.Instancia = New ClsEnumerados
+    End Sub
+
+    Private Shared Function Texto(ByVal Frm As FrmReportes, ByVal Nombre As String) As String
+        Return CStr(CType(Reporte(Frm).Items.Find(Nombre, True).Single, Telerik.Reporting.TextBox).Value)
+    End Function
+
+    <Fact>
+    Public Sub ReporteGeneralVentas_VentasYCobranzasPorFormaDePago()
+        Ventas()
+        Dim Frm = Abrir("ReporteGeneralVentas")
+        Assert.Empty(Pulsar(Frm))
+        Assert.Equal({"VENTA CONTADO 121", "VENTA CREDITO 200"}, Filas(Frm, "ctbFacturacion").Where(Function(r) r.imputa = "PRODUCTO").Select(Function(r) r.registro_tipo & " " & CDec(r.v_ImporteAcreedor).ToString("0")).ToArray)
+        Assert.Equal({"CONTADO EFECTIVO 121", "COBRANZA EFECTIVO 50"}, Filas(Frm, "Crosstab3").Where(Function(r) r.imputa = "PAGO").Select(Function(r) r.registro_tipo & " " & r.forma_pago_nombre & " " & CDec(r.v_Importe).ToString("0")).ToArray)
+        Assert.EndsWith("150.00", Texto(Frm, "txtACobrar"))
+        Frm.Close()
+    End Sub
+
+    ''' <summary>Every user's sales, then (Vendedor) those of the session's user, the credit sale being user 2's.</summary>
+    <Fact>
+    Public Sub ReporteGeneralVentasDetalle_IngresosYCostoPorComprobanteYVendedor()
+        Ventas()
+        Sql("INSERT INTO usuario (id, entidad_id, usuario) VALUES (2, 9601, 'luis')")
+        Sql("UPDATE factura SET usuario_id = 2 WHERE id = 9701")
+        For Each Caso In {({"ReporteGeneralVentasDetalle", "VENTA CONTADO 100 60", "VENTA CREDITO 200 0"}), ({"ReporteGeneralVentasDetalleVendedor", "VENTA CONTADO 100 60"})}
+            Dim Frm = Abrir(Caso(0))
+            Assert.Empty(Pulsar(Frm))
+            Assert.Equal(Caso.Skip(1).ToArray, Filas(Frm, "ctbFacturacion").GroupBy(Function(r) CStr(r.registro_tipo)).Select(Function(g) g.Key & " " & g.Sum(Function(r) CDec(r.ingreso)).ToString("0") & " " & g.Sum(Function(r) CDec(r.costo)).ToString("0")).ToArray)
+            Frm.Close()
+        Next
+    End Sub
+
+    ''' <summary>The totals of the sales whose process reaches the current account's counterpart (its ingreso); without the sales account parameter, its name.</summary>
+    <Fact>
+    Public Sub FacturadoRecaudado_TotalesFacturadoCostoYCobranzas()
+        Ventas()
+        Sql("UPDATE cuenta SET ingreso = 9711 WHERE id = 9701")
+        Dim Frm = Abrir("FacturadoRecaudado")
+        Assert.Empty(Pulsar(Frm))
+        Assert.Equal({"121.00", "200.00", "321.00", "60.00", "50.00"}, {"txtFactContado", "txtFactCred", "txtFactTotal", "txtCosto", "txtCobr"}.Select(Function(t) Texto(Frm, t)))
+        Sql("DELETE FROM parametro WHERE nombre = 'CUENTA INGRESOS VENTAS MERCADERIA'")
+        Assert.Equal({"Falta el parámetro CUENTA INGRESOS VENTAS MERCADERIA"}, Pulsar(Frm))
+        Frm.Close()
+    End Sub
+
+    ''' <summary>A purchase invoice of 100 + 21 VAT whose VAT line is in March's purchase book; April has none.</summary>
+    <Fact>
+    Public Sub LibroComprasDetallado_NetoEIvaDeCadaComprobanteDelLibro()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Sql("INSERT INTO entidad (id, apellido, nombre, cuil) VALUES (9800, 'DISTRIBUIDORA SUR', '', '30-11111111-1')")
+        Sql("INSERT INTO proveedor (id, entidad_id, razon_social, condicioniva) VALUES (9800, 9800, 'DISTRIBUIDORA SUR SA', 'RESPONSABLE INSCRIPTO')")
+        Sql("INSERT INTO cuenta (id, madre_id, descripcion) VALUES (9800, 0, 'MERCADERIA COMPRAS'), (9801, 0, 'IVA CREDITO FISCAL'), (9802, 0, 'PROVEEDORES')")
+        Sql("INSERT INTO gasto_tipo (id, descripcion, cuenta_id) VALUES (9800, 'MERCADERIA', 9800)")
+        Sql("INSERT INTO impuesto (id, nombre, tipo, valor, cuenta_id, orden) VALUES (9800, 'IVA 21', 'CREDITO', 21, 9801, 1)")
+        Sql("INSERT INTO proceso (id, fechahora, sucursal_id) VALUES (9800, '2024-03-05 10:00', 1)")
+        Sql("INSERT INTO factura (id, proceso_id, entidad_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura) VALUES (9800, 9800, 9800, 1, '2024-03-05', 'COMPRA', 'A', '0003-00000077')")
+        Sql("INSERT INTO factura_linea (id, factura_id, cantidad, precio, iva) VALUES (9800, 9800, 1, 121, 21)")
+        Linea(9800, 9800, 9800, 9800, 100, 0, #2024-03-05#)
+        Linea(9801, 9800, 9801, 9800, 21, 0, #2024-03-05#)
+        Linea(9802, 9800, 9802, 9800, 0, 121, #2024-03-05#)
+        Sql("INSERT INTO libro_iva (id, periodo, tipo, sucursal_id) VALUES (9800, '2024-03-01', 'COMPRA', 1)")
+        Sql("INSERT INTO libro_iva_linea (id, libro_iva_id, libro_diario_id) VALUES (9800, 9800, 9801)")
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Frm = Abrir("LibroComprasDetallado")
+        Assert.Empty(Pulsar(Frm))
+        Assert.Equal({"FCC A 0003-00000077 DISTRIBUIDORA SUR SA IVA 0 21", "FCC A 0003-00000077 DISTRIBUIDORA SUR SA MERCADERIA COMPRAS 100 0"},
+                     Filas(Frm, "ctbLibroIva").Select(Function(r) r.comprobante & " " & r.vEntidad & " " & CStr(r.concepto).Trim & " " & CDec(r.neto).ToString("0") & " " & CDec(r.impuesto).ToString("0")).ToArray)
+        Assert.Equal(100, Filas(Frm, "ctbLibroIva").First.totNeto)
+        Frm.Close()
+        Frm = Abrir("LibroComprasDetallado", #2024-04-01#, #2024-04-30#)
+        Assert.Equal({"No se han encontrado datos en este período de tiempo"}, Pulsar(Frm))
+        Frm.Close()
+    End Sub
+
+    ''' <summary>Two sales of branch 1 at its point of sale 3 (121 and 242 with their VAT) and one of branch 2, in March: the company's book, branch 1's, and that of "(TODAS)", a branch of its own.</summary>
+    <Fact>
+    Public Sub LibroIvaVentaEmpresaYSuc_VentasConSuIvaPorSucursal()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Sql("INSERT INTO sucursal (id, empresa_id, nombre, nro) VALUES (2, 1, 'NORTE', 2)")
+        Sql("INSERT INTO entidad (id, apellido, nombre) VALUES (9600, 'PEREZ', 'ANA'), (9601, 'GOMEZ', 'LUIS')")
+        Sql("INSERT INTO cuenta (id, descripcion) VALUES (9700, 'CAJA'), (9711, 'VENTAS'), (9712, 'IVA DEBITO')")
+        Sql("INSERT INTO impuesto (id, nombre, tipo, valor, cuenta_id, orden) VALUES (9700, 'IVA 21', 'DEBITO', 21, 9712, 1)")
+        Sql("INSERT INTO forma_pago (id, nombre, tipo, aplicable, cuenta_id) VALUES (9700, 'EFECTIVO', 'EFECTIVO', 'CLIENTE', 9700)")
+        Sql("INSERT INTO pto_vta (id, sucursal_id, nro, descripcion) VALUES (9700, 1, 3, 'MOSTRADOR'), (9701, 2, 4, 'NORTE')")
+        Sql("INSERT INTO proceso (id, fechahora, sucursal_id) VALUES (9700, '2024-03-05', 1), (9701, '2024-03-06', 1), (9702, '2024-03-07', 2)")
+        Sql("INSERT INTO factura (id, proceso_id, entidad_id, sucursal_id, pto_vta_id, fecha, tipo_factura, tipo, nro_factura, conciliado) VALUES " &
+            "(9700, 9700, 9600, 1, 9700, '2024-03-05', 'VENTA', 'B', '0003-00000001', 1), (9701, 9701, 9601, 1, 9700, '2024-03-06', 'VENTA', 'B', '0003-00000002', 1), (9702, 9702, 9601, 2, 9701, '2024-03-07', 'VENTA', 'B', '0004-00000001', 1)")
+        Sql("INSERT INTO factura_linea (id, factura_id, cantidad, precio, iva) VALUES (9700, 9700, 1, 121, 21), (9701, 9701, 2, 121, 21), (9702, 9702, 5, 121, 21)")
+        For Each L In {({9700, 9700, 9700, 121, 0}), ({9701, 9700, 9711, 0, 100}), ({9702, 9700, 9712, 0, 21}), ({9703, 9701, 9700, 242, 0}), ({9704, 9701, 9711, 0, 200}), ({9705, 9701, 9712, 0, 42}),
+                       ({9706, 9702, 9700, 605, 0}), ({9707, 9702, 9711, 0, 500}), ({9708, 9702, 9712, 0, 105})}
+            Linea(L(0), L(1), L(2), 0, L(3), L(4), #2024-03-05#, True, If(L(1) = 9702, 2, 1))
+        Next
+        ClsEnumerados.Instancia = New ClsEnumerados
+        For Each Caso In {({"LibroIvaVentaEmpresa", "800.00", "0003-00000001 100 21", "0003-00000002 200 42", "0004-00000001 500 105"}), ({"LibroIvaVentaSuc", "300.00", "0003-00000001 100 21", "0003-00000002 200 42"})}
+            Dim Frm = Abrir(Caso(0))
+            Assert.Empty(Pulsar(Frm))
+            Assert.Equal(Caso.Skip(2).ToArray, Filas(Frm, "Crosstab2").Where(Function(r) r.cuenta_id = 9712).Select(Function(r) r.nro_factura & " " & CDec(r.neto).ToString("0") & " " & CDec(r.impuesto).ToString("0")).ToArray)
+            Assert.EndsWith(Caso(1), Texto(Frm, "txtTotalNeto"))
+            Frm.Close()
+        Next
+        Dim FrmSuc = Abrir("LibroIvaVentaSuc")
+        CType(Control(FrmSuc, "spcIzq"), SplitContainer).Panel1.Controls.OfType(Of ComboBox).Single(Function(c) TypeOf c.SelectedItem Is sucursal).SelectedIndex = 0
+        Assert.Equal({"No se han encontrado ventas en este período de tiempo"}, Pulsar(FrmSuc))
+        FrmSuc.Close()
     End Sub
 
 End Class
