@@ -61,7 +61,7 @@ Public Class Documentos21Tests
         Assert.Contains("txtFacTipo: A", Listado)
         Assert.Contains("txtFacNro: 123", Listado)
         Assert.Contains("| SILLA |  | 200.00 |", Listado)
-        Assert.Contains("21.00% | 42.00 | 200.00", Listado)
+        Assert.Contains("21,00% | 42.00 | 200.00", Listado)
         Assert.Contains("txtPieCAE: 69123456789012", Listado)
         Dim Codigo = DirectCast(r.GetType.GetProperty("codigoBarra", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(r), Telerik.Reporting.Barcode)
         Dim Qr = Text.Encoding.ASCII.GetString(Convert.FromBase64String(Codigo.Value.Substring(Codigo.Value.IndexOf("?p=") + 3)))
@@ -76,7 +76,7 @@ Public Class Documentos21Tests
         Dim r As New rptFacturaElectronicaConTalonRetiro
         r.CargarDatos(F)
         Dim Listado = ReportProcessor.Listar(r)
-        Assert.Contains("| 779001 | SILLA | 2.0000 | 121.00 |", Listado)
+        Assert.Contains("| 779001 | SILLA | 2,0000 | 121,00 |", Listado)
         Assert.Contains("txtNroComprobante: 7-123", Listado)
         Assert.Contains("txtNombreClienteTalon: PEREZ, JUAN", Listado)
     End Sub
@@ -110,7 +110,7 @@ Public Class Documentos21Tests
         r.CargarDatos(F)
         Dim Listado = ReportProcessor.Listar(r)
         Assert.Contains("txtNroTicket: 123", Listado)
-        Assert.Contains("txtTotalFactura: 292.00", Listado)
+        Assert.Contains("txtTotalFactura: 292,00", Listado)
     End Sub
 
     ' The point of sale attaches the discount authorization after the invoice, in one book.
@@ -184,7 +184,7 @@ Public Class Documentos21Tests
         r.CargarDatos(ClsVariablesSesion.Instancia, Factura("X"))
         Dim Listado = ReportProcessor.Listar(r)
         Assert.True(Listado.IndexOf("| MESA |") < Listado.IndexOf("| SILLA | 121 | 242.00"))
-        Assert.Contains("tbxTotal: 292.00", Listado)
+        Assert.Contains("tbxTotal: 292,00", Listado)
     End Sub
 
     <Fact>
@@ -200,7 +200,21 @@ Public Class Documentos21Tests
         r.CargarDatos(Factura("B"))
         Dim Listado = ReportProcessor.Listar(r)
         Assert.Contains("txtRuc: 20123456789", Listado)
-        Assert.Contains("txtImporteTotal: 292.00", Listado)
+        Assert.Contains("txtImporteTotal: 292,00", Listado)
+    End Sub
+
+    ' A line at 10 % VAT fills the 10 % column with its subtotal, one at 5 % the 5 % column (the rate read in the users' culture).
+    <Fact>
+    Public Sub FacturaPreImpreso_ColumnasIva5Y10()
+        Dim F = Factura("B")
+        Sql("INSERT INTO factura_linea (factura_id, descripcion, cod_bar, cantidad, precio, iva) VALUES (@p0, 'TE', '779003', 1, 110, 10), (@p0, 'PAN', '779004', 2, 105, 5)", F.id)
+        Dim r As New rptFacturaPreImpreso
+        r.CargarDatos(Mapeo.PorId(Of factura)(ClsVariablesSesion.Instancia.getConn, "factura", F.id))
+        Dim Listado = ReportProcessor.Listar(r)
+        Assert.Contains("1 | TE | 110.0000 | 0 | 10.00 | 0 | 0 | 110.00 | ", Listado)
+        Assert.Contains("2 | PAN | 105.0000 | 0 | 5.00 | 0 | 210.00 | 0 | ", Listado)
+        Assert.Contains("txtIVA5: 10,00", Listado)
+        Assert.Contains("txtIVA10: 10,00", Listado)
     End Sub
 
     <Fact>
@@ -216,7 +230,7 @@ Public Class Documentos21Tests
         r.CargarDatos(Factura("B"))
         Dim Listado = ReportProcessor.Listar(r)
         Assert.Contains("779001 | 2 | 2 | SILLA | 100 | 242 |", Listado)
-        Assert.Contains("txtFormaPago: EFECTIVO PRUEBA 292.00", Listado)
+        Assert.Contains("txtFormaPago: EFECTIVO PRUEBA 292,00", Listado)
     End Sub
 
     ' The book holds the Belvitix pre-printed invoice; its line shows the net price 100 of 121 with 21% VAT.
@@ -257,8 +271,8 @@ Public Class Documentos21Tests
         Dim r As New rptFacturaVentaCopia
         r.CargarDatos(Factura("B"))
         Dim Listado = ReportProcessor.Listar(r)
-        Assert.Contains("779001 | SILLA | 2 | 121.00 | 242 | PEREZ, JUAN |", Listado)
-        Assert.Contains("txtImporteTotal: 292.00", Listado)
+        Assert.Contains("779001 | SILLA | 2 | 121,00 | 242 | PEREZ, JUAN |", Listado)
+        Assert.Contains("txtImporteTotal: 292,00", Listado)
     End Sub
 
     ' Each order fills the Pribe-Vex sheet twice, side by side: branch, seller, driver of the zone, client and its lines.
@@ -287,7 +301,7 @@ Public Class Documentos21Tests
         Assert.Contains("txtChoferApeyNom: rojas", Listado)
         Assert.Contains("txtTitDni: CUIT/CUIL:", Listado)
         Assert.Contains("txtDomicilio: MITRE 55 | Tel: 376-4111111", Listado)
-        Assert.Contains("| 3 | SILLA | 100.0000 | 270.00000000 | 779001 | $ 30.00", Listado)
+        Assert.Contains("| 3 | SILLA | 100.0000 | 270.00000000 | 779001 | $ 30,00", Listado)
         Assert.DoesNotContain("FLETE", Listado)
         Assert.Contains("txtArticulos: Articulos: 1", Listado)
     End Sub
@@ -328,7 +342,7 @@ Public Class Documentos21Tests
         Dim r As New rptSubTerminosContrato
         r.CargarDatos(Mapeo.PorId(Of factura)(ClsVariablesSesion.Instancia.getConn, "factura", F.id))
         Dim Valor = Function(Nombre As String) CStr(r.ReportParameters(Nombre).Value)
-        Assert.Equal("1.0000 TV COD.779010 + GAREX + GAS AD", Valor("DESCRIPCION_FACTURA"))
+        Assert.Equal("1,0000 TV COD.779010 + GAREX + GAS AD", Valor("DESCRIPCION_FACTURA"))
         Assert.Equal("6", Valor("CUOTAS"))
         Assert.Equal("SEIS", Valor("CUOTAS_LETRAS"))
         Assert.Equal("CIEN", Valor("IMPORTE_CUOTAS_LETRAS"))

@@ -241,7 +241,7 @@ Public Class Documentos22Tests
         Assert.Contains("txtTitulo: INGRESO", Listado)
         Assert.Contains("txtUsuarioRegistro: Registró el usuario: ", Listado)
         Assert.Contains("APORTE DE SOCIO | 2500.456", Listado)
-        Assert.Contains("txtTotal: 2500.46", Listado)
+        Assert.Contains("txtTotal: 2500,46", Listado)
     End Sub
 
     ' The ticket receipt: the client, the lines it pays, one total a payment and the amount in words.
@@ -314,7 +314,7 @@ Public Class Documentos22Tests
         Dim Listado = Listar(Rpt)
         Assert.Contains("SOSA, ANA" & vbNewLine & "ROCA 5", Listado)
         Assert.Contains("| NORTE | C-9 | 31 | ", Listado)
-        Assert.Contains("| 1000.00 |", Listado)
+        Assert.Contains("| 1000,00 |", Listado)
         Assert.Equal(2, Listado.Split({vbLf}, StringSplitOptions.None).Count(Function(l) l.Trim.StartsWith("|  |  |")))
     End Sub
 

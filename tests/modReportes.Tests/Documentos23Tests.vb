@@ -85,12 +85,12 @@ Public Class Documentos23Tests
         Assert.Contains("txtDepositoOrigen: CENTRAL", Listado)
         Assert.Contains("txtDepositoDestino: NORTE", Listado)
         Assert.Contains("txtSucursal: Sucursal: CASA CENTRAL", Listado)
-        Assert.Contains("tbxTotalProductos: Total de productos  5.000", Listado)
+        Assert.Contains("tbxTotalProductos: Total de productos  5,000", Listado)
         Dim Comanda As New rptRemitoReposicionComanda
         Comanda.CargarDatos(Nota)
         Listado = ReportProcessor.Listar(Comanda)
         Assert.Contains("txtDepositoOrigen: CENTRAL", Listado)
-        Assert.Contains("tbxTotalProductos: Total de productos  5.000", Listado)
+        Assert.Contains("tbxTotalProductos: Total de productos  5,000", Listado)
     End Sub
 
     ' A note received from a supplier: the supplier, the person who loaded it and the total of products.
@@ -107,7 +107,7 @@ Public Class Documentos23Tests
         Assert.Contains("txtTitularProv: GOMEZ, LUIS", Listado)
         Assert.Contains("txtLegajo: C-31", Listado)
         Assert.Contains("txtUsuarioCarga: ADMINISTRADOR", Listado)
-        Assert.Contains("txtTotalProductos: Total de productos:  5.000", Listado)
+        Assert.Contains("txtTotalProductos: Total de productos:  5,000", Listado)
     End Sub
 
     ' Notes to a client: the client's note with its quantities, the supplier's copy with its unit, and the summary of pending notes.

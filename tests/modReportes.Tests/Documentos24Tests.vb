@@ -206,7 +206,7 @@ Public Class Documentos24Tests
         Assert.Contains("341.00 | 289.59 | 51.41", Listado)
         Assert.Contains("| TERMICA | 89.59276018099547511312217195 | 99.000000 | 89.59 | 10.50 | 9.41 | 99.00 |", Listado)
         Assert.Contains("[rptVueltaAuto]", Listado)
-        Assert.Contains("txtKmActual: 85000.0", Listado)
+        Assert.Contains("txtKmActual: 85000,0", Listado)
     End Sub
 
     <Fact>

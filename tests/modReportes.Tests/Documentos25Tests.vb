@@ -246,10 +246,10 @@ Public Class Documentos25Tests
         Dim Rpt As New rptFacturadoRecaudado(ClsVariablesSesion.Instancia)
         Rpt.CargarDatos(#3/1/2024#, #3/31/2024#)
         Dim Listado = ReportProcessor.Listar(Rpt)
-        Assert.Contains("txtFactContado: 100.0000000000", Listado)
-        Assert.Contains("txtFactCred: 300.0000000000", Listado)
-        Assert.Contains("txtRecTotal: 200.0000000000", Listado)
-        Assert.Contains("txtRecACobrar: 200.0000000000", Listado)
+        Assert.Contains("txtFactContado: 100,0000000000", Listado)
+        Assert.Contains("txtFactCred: 300,0000000000", Listado)
+        Assert.Contains("txtRecTotal: 200,0000000000", Listado)
+        Assert.Contains("txtRecACobrar: 200,0000000000", Listado)
         Assert.Contains("| CUENTA CORRIENTE | PESOS | 200.0000 | 200.0000000000 | 50", Listado)
     End Sub
 
@@ -261,8 +261,8 @@ Public Class Documentos25Tests
         Rpt.CargarDatos(#3/1/2024#, #3/31/2024#, 10)
         Dim Listado = ReportProcessor.Listar(Rpt)
         Assert.Contains("1 | ADMINISTRADOR | 3 | 2024 | 1 |", Listado)
-        Assert.Contains("| 10 | MARCH | 120.00 | 1320.00", Listado)
-        Assert.Contains("| 30 | MARCH | 1 | 3.0000", Listado)
+        Assert.Contains("| 10 | MARZO | 120.00 | 1320.00", Listado)
+        Assert.Contains("| 30 | MARZO | 1 | 3.0000", Listado)
     End Sub
 
     ''' <summary>The user admin sells from the depot 7 (its entity's), and the fleet service at URL_API does not answer.</summary>

@@ -57,7 +57,7 @@ Public Class Documentos25aTests
                 CallByName(Rpt, "CargarDatos", CallType.Method, #2019-05-01#, #2019-05-31#, Cli)
             End If
             Dim Listado = ReportProcessor.Listar(Rpt)
-            Assert.Contains("| 1000.0000 | 0.0000 | 1000.0000000000 | 0.0000000000 | 1 | PESOS | 0 | " & #2019-06-10#.ToString, Listado)
+            Assert.Contains("| 1000.0000 | 0.0000 | 1000.0000000000 | 0.0000000000 | 1 | PESOS | 0 | " & #2019-06-10#.ToString(Globalization.CultureInfo.InvariantCulture), Listado)
             Assert.Contains("| FC B 0001-00000010 | ", Listado)
             Assert.Contains("| RE 77 | 1 | RE X 77 | ", Listado)
             Assert.Contains("0 | 0 | 300.0000 | 0 | 300.0000000000 |", Listado)
@@ -87,7 +87,7 @@ Public Class Documentos25aTests
         Dim Rpt As New rptEstCtaAsoc(ClsVariablesSesion.Instancia)
         Rpt.CargarDatos(#2019-05-01#, #2019-05-31#, Cli)
         Dim Listado = ReportProcessor.Listar(Rpt)
-        Assert.Contains("| 0.0000 | 400.0000 | " & #2019-05-20#.ToString & " | 1 |  | RE X 77 | ", Listado)
+        Assert.Contains("| 0.0000 | 400.0000 | " & #2019-05-20#.ToString(Globalization.CultureInfo.InvariantCulture) & " | 1 |  | RE X 77 | ", Listado)
         Assert.DoesNotContain("FC B 0001-00000010", Listado)
     End Sub
 
@@ -106,7 +106,7 @@ Public Class Documentos25aTests
         Dim Rpt As New rptEstCtaProvGarsania(ClsVariablesSesion.Instancia)
         Rpt.CargarDatos(#2019-05-01#, #2019-05-31#, proveedor.FillListByIDS(New List(Of Integer) From {Prov}, ClsVariablesSesion.Instancia.getConn).Single)
         Dim Listado = ReportProcessor.Listar(Rpt)
-        Assert.Contains("| FC 42 | Fc A 0003-00000042 | " & #2019-05-12#.ToString, Listado)
+        Assert.Contains("| FC 42 | Fc A 0003-00000042 | " & #2019-05-12#.ToString(Globalization.CultureInfo.InvariantCulture), Listado)
         Assert.Contains("| 0.0000 | 2500.0000 | ", Listado)
         Assert.Contains("[Remitos Pendientes]", Listado)
     End Sub
@@ -124,8 +124,8 @@ Public Class Documentos25aTests
         Dim Rpt As New rptNuevoEstadoCuentaCliente(ClsVariablesSesion.Instancia)
         Rpt.CargarDatos(#2019-05-01#, #2019-05-31#, Cli)
         Dim Listado = ReportProcessor.Listar(Rpt)
-        Assert.Contains("| Saldo al " & #2019-05-01#.ToShortDateString & " | 0 | " & #2019-05-01#.ToString & " | 300 | 0 | ", Listado)
-        Assert.Contains("| RE 77 | 1 | " & #2019-05-20#.ToString & " | 0 | 400.0000 | " & #2019-05-20#.ToString & " | " & #2019-05-20#.ToShortDateString & " | Rec 77", Listado)
+        Assert.Contains("| Saldo al " & #2019-05-01#.ToShortDateString & " | 0 | " & #2019-05-01#.ToString(Globalization.CultureInfo.InvariantCulture) & " | 300 | 0 | ", Listado)
+        Assert.Contains("| RE 77 | 1 | " & #2019-05-20#.ToString(Globalization.CultureInfo.InvariantCulture) & " | 0 | 400.0000 | " & #2019-05-20#.ToString(Globalization.CultureInfo.InvariantCulture) & " | " & #2019-05-20#.ToShortDateString & " | Rec 77", Listado)
         Assert.Contains("tbxSaldoFacturadoResultado: " & String.Format("{0:c}", -100D), Listado)
         Assert.Contains("tbxAnticipoResultado: " & String.Format("{0:c}", 300D), Listado)
     End Sub

@@ -107,7 +107,7 @@ Public Class FrmReportes10Tests
         For Each Nombre In {"ReporteVentasResUsu", "ReporteVentasResUsuSucursal"}
             Dim Listado = Listar(Nombre, #2019-05-01#, #2019-05-31#)
             Assert.Contains("admin | 2 | 150.00", Listado)
-            Assert.Contains("txtTotal: Total: 150.00", Listado)
+            Assert.Contains("txtTotal: Total: 150,00", Listado)
         Next
     End Sub
 
@@ -118,7 +118,7 @@ Public Class FrmReportes10Tests
         Factura(#2019-05-10 10:00:00#, "VENTA", "SILLA", 1, 80)
         Factura(#2019-05-12 10:00:00#, "VENTA", "SILLA", 1, 30, conciliado:=False)
         Dim Listado = Listar("ReporteVentas", #2019-05-01#, #2019-05-31#)
-        Assert.Contains("FC B 0001-1010 | PEREZ, JUAN | admin | EFECTIVO PRUEBA: 80.00 | 80.00", Listado)
+        Assert.Contains("FC B 0001-1010 | PEREZ, JUAN | admin | EFECTIVO PRUEBA: 80,00 | 80.00", Listado)
         Assert.DoesNotContain("0001-1210", Listado)
     End Sub
 
@@ -130,7 +130,7 @@ Public Class FrmReportes10Tests
         Factura(#2019-05-10 11:00:00#, "VENTA", "MESA", 1, 30, usuario:=2)
         Dim Listado = Listar("ReporteVentasPorHorario", #2019-05-01#, #2019-05-31#, Sub(f) CType(Control(f, "cbxRadUsuarios"), Telerik.WinControls.UI.RadDropDownList).SelectedValue = 2)
         Assert.Contains("Usuario: clerk", Listado)
-        Assert.Contains("| clerk | EFECTIVO PRUEBA: 30.00 | 30.00", Listado)
+        Assert.Contains("| clerk | EFECTIVO PRUEBA: 30,00 | 30.00", Listado)
         Assert.DoesNotContain("80.00", Listado)
         Dim Frm = Abrir("ReporteVentasPorHorario", #2019-05-01#, #2019-05-31#)
         CType(Control(Frm, "cbxRadUsuarios"), ComboBox).SelectedIndex = -1
@@ -154,7 +154,7 @@ Public Class FrmReportes10Tests
         Dim Listado = Listar("ReporteControlReservas", #2019-05-01#, #2019-05-31#)
         Assert.Contains("00000042 |", Listado)
         Assert.DoesNotContain("00000043", Listado)
-        Assert.Contains("txtTotal: Reservas: 1  Total: 30.00", Listado)
+        Assert.Contains("txtTotal: Reservas: 1  Total: 30,00", Listado)
     End Sub
 
     ' Products and services grouped by kind and description; a period that ends before it starts is refused.
@@ -211,10 +211,10 @@ Public Class FrmReportes10Tests
         For Each Nombre In {"ResumenVentaDetallado", "ResumenVentaDetalladoSelSuc"}
             Dim Listado = Listar(Nombre, #2019-05-10#, #2019-05-10#)
             Assert.Contains("EFECTIVO PRUEBA | 165.00", Listado)
-            Assert.Contains("txtTotal: Comprobantes: 3  Total: 165.00", Listado)
+            Assert.Contains("txtTotal: Comprobantes: 3  Total: 165,00", Listado)
         Next
         For Each Nombre In {"ResumenVentaDetalladoUsuarios", "ResumenVentaDetalladoSelSucUsuarios"}
-            Assert.Contains("txtTotal: Comprobantes: 2  Total: 160.00", Listar(Nombre, #2019-05-10#, #2019-05-10#))
+            Assert.Contains("txtTotal: Comprobantes: 2  Total: 160,00", Listar(Nombre, #2019-05-10#, #2019-05-10#))
         Next
     End Sub
 

@@ -267,7 +267,7 @@ Public Class Reportes12Tests
         Datos()
         Sql("INSERT INTO control_deposito (id, fecha, confirmado, deposito_id, grupo_dep_id, usuario_id, sistema, fisico) VALUES (9700, '2024-03-05 10:00', '2024-03-05 10:30', 9700, 9700, 1, 5, 4), (9701, '2024-03-05 20:00', NULL, 9700, 9700, 1, 1, 1), (9702, '2024-03-04 10:00', NULL, 9700, 9700, 1, 1, 1)")
         Dim Texto = Listar("ControlDiarioStock", #2024-03-05 12:00#)
-        Assert.Contains("G1 | D1 | 10:00 | admin | 5.000 | 4.000 | 0.000 | -1.000 | True", Texto)
+        Assert.Contains("G1 | D1 | 10:00 a. m. | admin | 5.000 | 4.000 | 0.000 | -1.000 | True", Texto)
         Assert.Equal(1, Texto.Split(CChar(vbLf)).Count(Function(l) l.Contains("| D1 |")))
     End Sub
 
@@ -311,7 +311,7 @@ Public Class Reportes12Tests
         Sql("INSERT INTO cred_deb (factura_id, cred_deb_origen_id, vendedor_id) VALUES (2, 1, 2)")
         Dim Texto = Listar("ReporteCantidadDeProductosVendidosYDevueltos")
         Assert.Contains("Vendedor: ana - GOMEZ, ANA", Texto)
-        Assert.Contains("9700 | G1 - GASEOSA | 5 | 2 | 0 | 03/01/2024 - 03/08/2024", Texto)
+        Assert.Contains("9700 | G1 - GASEOSA | 5 | 2 | 0 | 1/3/2024 - 8/3/2024", Texto)
     End Sub
 
     ''' <summary>The price list by brand opens with no filters: each product's price in each active list.</summary>

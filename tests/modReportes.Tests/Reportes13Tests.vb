@@ -175,7 +175,7 @@ Public Class Reportes13Tests
         Sql("INSERT INTO pago_prov_proceso (pago_prov_id, orden_pago_id, proc_id, apagar, monto_pagado) VALUES (9701, 9701, 9701, 1000, 600)")
         Dim Listado = Listar("ReportePagosPendientes")
         Assert.Contains("9701 | PROVEEDOR SA | 03/05/2024", Listado)
-        Assert.Contains("| $600.0000 | A 0001-7 | TRANSFERENCIA | 600.0000 | 1000.0000 |", Listado)
+        Assert.Contains("| $600,0000 | A 0001-7 | TRANSFERENCIA | 600.0000 | 1000.0000 |", Listado)
     End Sub
 
     Private Shared Sub Ventas()

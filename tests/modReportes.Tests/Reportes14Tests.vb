@@ -247,7 +247,7 @@ Public Class Reportes14Tests
         Sql("INSERT INTO orden_entrega_retiro_linea (orden_entrega_linea_id, cantidad) VALUES (9700, 1)")
         Dim Frm = Abrir("RemitosPendientesARemitirCliente")
         Aceptar(Frm)
-        Assert.Equal({"PEREZ, ANA 1"}, Columna(Frm, "NombreCliente", "ctbFacturas").Zip(Columna(Frm, "Pendientes", "ctbFacturas"), Function(c, p) c & " " & CDec(p).ToString("0")))
+        Assert.Equal({"PEREZ, ANA 1"}, Columna(Frm, "NombreCliente", "ctbFacturas").Zip(Columna(Frm, "Pendientes", "ctbFacturas"), Function(c, p) c & " " & Decimal.Parse(p, Globalization.CultureInfo.InvariantCulture).ToString("0")))
         Frm.Close()
     End Sub
 
@@ -261,7 +261,7 @@ Public Class Reportes14Tests
         Factura(9700, 9704, #2024-03-05#, "COMPRA", 500, 9700, 5)
         Dim Frm = Abrir("RemitosPendientesARemitirProveedores")
         Aceptar(Frm)
-        Assert.Equal({"DISTRIBUIDORA, SUR 5"}, Columna(Frm, "ApeyNom", "ctbFacturas").Zip(Columna(Frm, "vCantPendiente", "ctbFacturas"), Function(c, p) c & " " & CDec(p).ToString("0")))
+        Assert.Equal({"DISTRIBUIDORA, SUR 5"}, Columna(Frm, "ApeyNom", "ctbFacturas").Zip(Columna(Frm, "vCantPendiente", "ctbFacturas"), Function(c, p) c & " " & Decimal.Parse(p, Globalization.CultureInfo.InvariantCulture).ToString("0")))
         Frm.Close()
     End Sub
 
@@ -273,7 +273,7 @@ Public Class Reportes14Tests
         Sql("INSERT INTO remito_linea (remito_id, cantidad, costo) VALUES (9700, 2, 10), (9700, 1, 5), (9701, 4, 10)")
         Dim Frm = Abrir("RemitosProveedoresConFacturasPendientes")
         Aceptar(Frm)
-        Assert.Equal({"R-1 25"}, Columna(Frm, "Remito").Zip(Columna(Frm, "Costo"), Function(r, c) r & " " & CDec(c).ToString("0")))
+        Assert.Equal({"R-1 25"}, Columna(Frm, "Remito").Zip(Columna(Frm, "Costo"), Function(r, c) r & " " & Decimal.Parse(c, Globalization.CultureInfo.InvariantCulture).ToString("0")))
         Frm.Close()
     End Sub
 

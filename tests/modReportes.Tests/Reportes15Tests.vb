@@ -327,7 +327,7 @@ Public Class Reportes15Tests
         frm.Close()
         Assert.Contains("[ctbLog]", Texto)
         Assert.Contains("Usuarios: admin", Texto)
-        Assert.Contains("| 4 | ANULACION | 2.00 | 2024 March", Texto)
+        Assert.Contains("| 4 | ANULACION | 2.00 | marzo-2024", Texto)
     End Sub
 
     <Fact>
@@ -411,7 +411,7 @@ Public Class Reportes15Tests
     Public Sub ForniturasEnOrdenes_LasDeTodasLasOrdenesSinPeriodo()
         Fornituras()
         Dim Texto = Listar("ForniturasEnOrdenes")
-        Assert.Contains("11 | OT-1 | 15 | CORONA |  | 15 |  | 1.000 | 1.000 | 1.000 | 3RO | 02/07/2024 00:00:00 | NO", Texto)
+        Assert.Contains("11 | OT-1 | 15 | CORONA |  | 15 |  | 1,000 | 1.000 | 1.000 | 3RO | 02/07/2024 00:00:00 | NO", Texto)
         Assert.Contains("21 | OT-2 | 16 | CRISTAL |", Texto)
     End Sub
 
@@ -427,7 +427,7 @@ Public Class Reportes15Tests
     Public Sub ForniturasEntregadas_EntregasDelPeriodoFacturadas()
         Fornituras()
         Dim Texto = Listar("ForniturasEntregadas")
-        Assert.Contains("21 | OT-2 | 16 | CRISTAL |  | 16 |  | 1.000 | 1.000 | 1.000 | PROPIO | 03/09/2024 00:00:00 | SI", Texto)
+        Assert.Contains("21 | OT-2 | 16 | CRISTAL |  | 16 |  | 1,000 | 1.000 | 1.000 | PROPIO | 03/09/2024 00:00:00 | SI", Texto)
         Assert.DoesNotContain("CORONA", Texto)
     End Sub
 

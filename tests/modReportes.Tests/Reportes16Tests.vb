@@ -114,7 +114,7 @@ Public Class Reportes16Tests
         Sql("INSERT INTO producto_calculo (producto_id, tipo_producto_calculo_id, importe) VALUES (9600, 9600, 1.5), (9600, 9601, 30), (9601, 9600, 10)")
         Dim Frm = Abrir("StockValorizadoCombinacion")
         Aceptar(Frm)
-        Assert.Equal({"AGUA | BEBIDAS | 10 | 1.5 | 15", "JABON | LIMPIEZA | 2 | 10 | 20"}, Filas(Frm))
+        Assert.Equal({"AGUA | BEBIDAS | 10 | 1,5 | 15", "JABON | LIMPIEZA | 2 | 10 | 20"}, Filas(Frm))
         Dim Arbol = CType(Filtros(Frm)("tvRubros"), TreeView)
         Arbol.Nodes.Cast(Of TreeNode).Single(Function(n) n.Text.Contains("LIMPIEZA")).Checked = True
         Dim Combos = Filtros(Frm).OfType(Of ComboBox).ToList

@@ -297,7 +297,7 @@ Public Class Reportes9Tests
         Assert.Empty(Pulsar(Frm))
         Assert.Equal({"VENTA CONTADO 121", "VENTA CREDITO 200"}, Filas(Frm, "ctbFacturacion").Where(Function(r) r.imputa = "PRODUCTO").Select(Function(r) r.registro_tipo & " " & CDec(r.v_ImporteAcreedor).ToString("0")).ToArray)
         Assert.Equal({"CONTADO EFECTIVO 121", "COBRANZA EFECTIVO 50"}, Filas(Frm, "Crosstab3").Where(Function(r) r.imputa = "PAGO").Select(Function(r) r.registro_tipo & " " & r.forma_pago_nombre & " " & CDec(r.v_Importe).ToString("0")).ToArray)
-        Assert.EndsWith("150.00", Texto(Frm, "txtACobrar"))
+        Assert.EndsWith("150,00", Texto(Frm, "txtACobrar"))
         Frm.Close()
     End Sub
 
@@ -322,7 +322,7 @@ Public Class Reportes9Tests
         Sql("UPDATE cuenta SET ingreso = 9711 WHERE id = 9701")
         Dim Frm = Abrir("FacturadoRecaudado")
         Assert.Empty(Pulsar(Frm))
-        Assert.Equal({"121.00", "200.00", "321.00", "60.00", "50.00"}, {"txtFactContado", "txtFactCred", "txtFactTotal", "txtCosto", "txtCobr"}.Select(Function(t) Texto(Frm, t)))
+        Assert.Equal({"121,00", "200,00", "321,00", "60,00", "50,00"}, {"txtFactContado", "txtFactCred", "txtFactTotal", "txtCosto", "txtCobr"}.Select(Function(t) Texto(Frm, t)))
         Sql("DELETE FROM parametro WHERE nombre = 'CUENTA INGRESOS VENTAS MERCADERIA'")
         Assert.Equal({"Falta el parámetro CUENTA INGRESOS VENTAS MERCADERIA"}, Pulsar(Frm))
         Frm.Close()
@@ -376,7 +376,7 @@ Public Class Reportes9Tests
             Linea(L(0), L(1), L(2), 0, L(3), L(4), #2024-03-05#, True, If(L(1) = 9702, 2, 1))
         Next
         ClsEnumerados.Instancia = New ClsEnumerados
-        For Each Caso In {({"LibroIvaVentaEmpresa", "800.00", "0003-00000001 100 21", "0003-00000002 200 42", "0004-00000001 500 105"}), ({"LibroIvaVentaSuc", "300.00", "0003-00000001 100 21", "0003-00000002 200 42"})}
+        For Each Caso In {({"LibroIvaVentaEmpresa", "800,00", "0003-00000001 100 21", "0003-00000002 200 42", "0004-00000001 500 105"}), ({"LibroIvaVentaSuc", "300,00", "0003-00000001 100 21", "0003-00000002 200 42"})}
             Dim Frm = Abrir(Caso(0))
             Assert.Empty(Pulsar(Frm))
             Assert.Equal(Caso.Skip(2).ToArray, Filas(Frm, "Crosstab2").Where(Function(r) r.cuenta_id = 9712).Select(Function(r) r.nro_factura & " " & CDec(r.neto).ToString("0") & " " & CDec(r.impuesto).ToString("0")).ToArray)
