@@ -23,10 +23,10 @@ Namespace Global.modFunciones.Cybele.Thinfinity
             DownloadFile(fileName)
         End Sub
 
-        ''' <summary>The browser downloads the file: it is copied into the folder as remoteName (its own name if none).</summary>
+        ''' <summary>The browser downloads the file: it is copied into the folder as the file name of remoteName (its own name if none).</summary>
         Public Sub DownloadFile(ByVal fileName As String, Optional ByVal remoteName As String = "")
             If Not Active Then Throw New InvalidOperationException("No VirtualUI session is active.")
-            IO.File.Copy(fileName, IO.Path.Combine(Carpeta, If(remoteName = "", IO.Path.GetFileName(fileName), remoteName)), True)
+            IO.File.Copy(fileName, IO.Path.Combine(Carpeta, IO.Path.GetFileName(If(remoteName = "", fileName, remoteName))), True)
         End Sub
 
     End Class
