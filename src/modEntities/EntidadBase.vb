@@ -169,6 +169,7 @@ Namespace Global.modEntities
                     F.SetValue(O, Convertir(Fila(Col), F.FieldType))
                 End If
             Next
+            If O.GetType() Is GetType(factura) Then factura.Cargada(DirectCast(O, factura))
         End Sub
 
         Private Function MiembrosDe(ByVal Tipo As Type) As Dictionary(Of String, MemberInfo)

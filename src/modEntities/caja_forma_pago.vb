@@ -32,10 +32,10 @@ Namespace Global.modEntities
         End Property
 
         Private _TransferenciaLinea As transferencia_linea
-        ''' <summary>The transfer line (Nothing when there is none).</summary>
+        ''' <summary>The transfer line (an empty one when there is none).</summary>
         Public ReadOnly Property TransferenciaLinea As transferencia_linea
             Get
-                Return Relacion(_TransferenciaLinea, "transferencia_linea", transferencia_linea_id)
+                Return Referencia(_TransferenciaLinea, "transferencia_linea", transferencia_linea_id)
             End Get
         End Property
 

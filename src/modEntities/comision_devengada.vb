@@ -15,7 +15,7 @@ Namespace Global.modEntities
         Private _Comision As comision
         Public ReadOnly Property Comision As comision
             Get
-                Return Relacion(_Comision, "comision", comision_id)
+                Return Referencia(_Comision, "comision", comision_id)
             End Get
         End Property
 

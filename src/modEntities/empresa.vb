@@ -10,7 +10,7 @@ Namespace Global.modEntities
         Public Property cuit As String
         Public Property ingreso_bruto As String
         Public Property condicion_iva As String
-        Public Property inicio_actividades As Date
+        Public Property inicio_actividades As Date = #1/1/1900#
 
         Public ReadOnly Property Sucursales As List(Of sucursal)
             Get

@@ -38,6 +38,23 @@ Namespace Global.modEntities
         ''' <summary>A mark the reports set on the invoices they pick.</summary>
         Public Property marcado As Boolean
 
+        ''' <summary>The invoices loaded, by id, while in use: a line read after its invoice points at that same object.</summary>
+        Private Shared ReadOnly Cargadas As New Dictionary(Of Integer, WeakReference(Of factura))
+
+        Friend Shared Sub Cargada(ByVal f As factura)
+            SyncLock Cargadas
+                Cargadas(f.id) = New WeakReference(Of factura)(f)
+            End SyncLock
+        End Sub
+
+        Friend Shared Function Cargada(ByVal id As Integer) As factura
+            Dim R As WeakReference(Of factura) = Nothing, F As factura = Nothing
+            SyncLock Cargadas
+                If Cargadas.TryGetValue(id, R) Then R.TryGetTarget(F)
+            End SyncLock
+            Return F
+        End Function
+
         Private _lst_FacturaLinea As List(Of factura_linea)
         Public Property lst_FacturaLinea As List(Of factura_linea)
             Get
@@ -112,7 +129,7 @@ Namespace Global.modEntities
         Private _Sucursal As sucursal
         Public Property Sucursal As sucursal
             Get
-                Return Relacion(_Sucursal, "sucursal", sucursal_id)
+                Return Referencia(_Sucursal, "sucursal", sucursal_id)
             End Get
             Set(value As sucursal)
                 _Sucursal = value
@@ -167,7 +184,7 @@ Namespace Global.modEntities
         Private _Pto_vta As pto_vta
         Public Property Pto_vta As pto_vta
             Get
-                Return Relacion(_Pto_vta, "pto_vta", pto_vta_id)
+                Return Referencia(_Pto_vta, "pto_vta", pto_vta_id)
             End Get
             Set(value As pto_vta)
                 _Pto_vta = value
@@ -177,7 +194,7 @@ Namespace Global.modEntities
         Private _ClienteSucursal As cliente_sucursal
         Public Property ClienteSucursal As cliente_sucursal
             Get
-                Return Relacion(_ClienteSucursal, "cliente_sucursal", cliente_sucursal_id)
+                Return Referencia(_ClienteSucursal, "cliente_sucursal", cliente_sucursal_id)
             End Get
             Set(value As cliente_sucursal)
                 _ClienteSucursal = value
@@ -187,7 +204,7 @@ Namespace Global.modEntities
         Private _Proceso As proceso
         Public Property Proceso As proceso
             Get
-                Return Relacion(_Proceso, "proceso", proceso_id)
+                Return Referencia(_Proceso, "proceso", proceso_id)
             End Get
             Set(value As proceso)
                 _Proceso = value
@@ -197,7 +214,7 @@ Namespace Global.modEntities
         Private _ListaPrecio As lista_precio
         Public ReadOnly Property vListaPrecio As lista_precio
             Get
-                Return Relacion(_ListaPrecio, "lista_precio", lista_precio_id)
+                Return Referencia(_ListaPrecio, "lista_precio", lista_precio_id)
             End Get
         End Property
 

@@ -15,7 +15,7 @@ Namespace Global.modEntities
         Private _Moneda As moneda
         Public ReadOnly Property Moneda As moneda
             Get
-                Return Relacion(_Moneda, "moneda", moneda_id)
+                Return Referencia(_Moneda, "moneda", moneda_id)
             End Get
         End Property
 

@@ -77,7 +77,8 @@ Namespace Global.modEntities
         Private _Factura As factura
         Public Property Factura As factura
             Get
-                Return Relacion(_Factura, "factura", factura_id)
+                If _Factura Is Nothing Then _Factura = factura.Cargada(factura_id)
+                Return Referencia(_Factura, "factura", factura_id)
             End Get
             Set(value As factura)
                 _Factura = value
@@ -117,7 +118,7 @@ Namespace Global.modEntities
         Private _Gasto_tipo As gasto_tipo
         Public Property Gasto_tipo As gasto_tipo
             Get
-                Return Relacion(_Gasto_tipo, "gasto_tipo", gasto_tipo_id)
+                Return Referencia(_Gasto_tipo, "gasto_tipo", gasto_tipo_id)
             End Get
             Set(value As gasto_tipo)
                 _Gasto_tipo = value
@@ -137,7 +138,7 @@ Namespace Global.modEntities
         Private _Promocion_linea As promocion_linea
         Public Property Promocion_linea As promocion_linea
             Get
-                Return Relacion(_Promocion_linea, "promocion_linea", promocion_linea_id)
+                Return Referencia(_Promocion_linea, "promocion_linea", promocion_linea_id)
             End Get
             Set(value As promocion_linea)
                 _Promocion_linea = value
@@ -169,14 +170,14 @@ Namespace Global.modEntities
         Private _Sucursal As sucursal
         Public ReadOnly Property Sucursal As sucursal
             Get
-                Return Relacion(_Sucursal, "sucursal", sucursal_id)
+                Return Referencia(_Sucursal, "sucursal", sucursal_id)
             End Get
         End Property
 
         Private _Moneda As moneda
         Public Property Moneda As moneda
             Get
-                Return Relacion(_Moneda, "moneda", moneda_id)
+                Return Referencia(_Moneda, "moneda", moneda_id)
             End Get
             Set(value As moneda)
                 _Moneda = value
@@ -193,7 +194,7 @@ Namespace Global.modEntities
         Private _Contrato As contrato
         Public ReadOnly Property Contrato As contrato
             Get
-                Return Relacion(_Contrato, "contrato", contrato_id)
+                Return Referencia(_Contrato, "contrato", contrato_id)
             End Get
         End Property
 

@@ -44,7 +44,7 @@ Namespace Global.modEntities
         Private _Vehiculo As vehiculo
         Public ReadOnly Property Vehiculo As vehiculo
             Get
-                Return Relacion(_Vehiculo, "vehiculo", vehiculo_id)
+                Return Referencia(_Vehiculo, "vehiculo", vehiculo_id)
             End Get
         End Property
 

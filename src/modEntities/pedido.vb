@@ -28,21 +28,21 @@ Namespace Global.modEntities
         Private _ClienteSucursal As cliente_sucursal
         Public ReadOnly Property ClienteSucursal As cliente_sucursal
             Get
-                Return Relacion(_ClienteSucursal, "cliente_sucursal", cliente_sucursal_id)
+                Return Referencia(_ClienteSucursal, "cliente_sucursal", cliente_sucursal_id)
             End Get
         End Property
 
         Private _Sucursal As sucursal
         Public ReadOnly Property Sucursal As sucursal
             Get
-                Return Relacion(_Sucursal, "sucursal", sucursal_id)
+                Return Referencia(_Sucursal, "sucursal", sucursal_id)
             End Get
         End Property
 
         Private _Usuario As usuario
         Public ReadOnly Property Usuario As usuario
             Get
-                Return Relacion(_Usuario, "usuario", usuario_id)
+                Return Referencia(_Usuario, "usuario", usuario_id)
             End Get
         End Property
 

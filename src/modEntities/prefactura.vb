@@ -44,7 +44,7 @@ Namespace Global.modEntities
         Private _Entidad As entidad
         Public ReadOnly Property Entidad As entidad
             Get
-                Return Relacion(_Entidad, "entidad", entidad_id)
+                Return Referencia(_Entidad, "entidad", entidad_id)
             End Get
         End Property
 
@@ -60,21 +60,21 @@ Namespace Global.modEntities
         Private _Sucursal As sucursal
         Public ReadOnly Property Sucursal As sucursal
             Get
-                Return Relacion(_Sucursal, "sucursal", sucursal_id)
+                Return Referencia(_Sucursal, "sucursal", sucursal_id)
             End Get
         End Property
 
         Private _Usuario As usuario
         Public ReadOnly Property Usuario As usuario
             Get
-                Return Relacion(_Usuario, "usuario", usuario_id)
+                Return Referencia(_Usuario, "usuario", usuario_id)
             End Get
         End Property
 
         Private _Pto_vta As pto_vta
         Public ReadOnly Property Pto_vta As pto_vta
             Get
-                Return Relacion(_Pto_vta, "pto_vta", pto_vta_id)
+                Return Referencia(_Pto_vta, "pto_vta", pto_vta_id)
             End Get
         End Property
 

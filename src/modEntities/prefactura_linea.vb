@@ -22,7 +22,7 @@ Namespace Global.modEntities
         Private _Prefactura As prefactura
         Public Property Prefactura As prefactura
             Get
-                Return Relacion(_Prefactura, "prefactura", prefactura_id)
+                Return Referencia(_Prefactura, "prefactura", prefactura_id)
             End Get
             Set(value As prefactura)
                 _Prefactura = value

@@ -45,14 +45,14 @@ Namespace Global.modEntities
         Private _ClienteSucursal As cliente_sucursal
         Public ReadOnly Property ClienteSucursal As cliente_sucursal
             Get
-                Return Relacion(_ClienteSucursal, "cliente_sucursal", cliente_sucursal_id)
+                Return Referencia(_ClienteSucursal, "cliente_sucursal", cliente_sucursal_id)
             End Get
         End Property
 
         Private _Sucursal As sucursal
         Public ReadOnly Property Sucursal As sucursal
             Get
-                Return Relacion(_Sucursal, "sucursal", sucursal_id)
+                Return Referencia(_Sucursal, "sucursal", sucursal_id)
             End Get
         End Property
 
@@ -67,7 +67,7 @@ Namespace Global.modEntities
         Private _Forma_pago As forma_pago
         Public ReadOnly Property Forma_pago As forma_pago
             Get
-                Return Relacion(_Forma_pago, "forma_pago", forma_pago_id)
+                Return Referencia(_Forma_pago, "forma_pago", forma_pago_id)
             End Get
         End Property
 

@@ -46,7 +46,7 @@ Namespace Global.modEntities
         End Property
 
         Private _Rubro As rubro
-        Public Property Rubro As rubro
+        Public Overridable Property Rubro As rubro
             Get
                 Return Referencia(_Rubro, "rubro", rubro_id)
             End Get

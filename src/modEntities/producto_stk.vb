@@ -29,6 +29,16 @@ Namespace Global.modEntities
             End Set
         End Property
 
+        ''' <summary>The category of its product.</summary>
+        Public Overrides Property Rubro As rubro
+            Get
+                Return Producto.Rubro
+            End Get
+            Set(value As rubro)
+                Producto.Rubro = value
+            End Set
+        End Property
+
         Private _lst_Movimiento As List(Of movimiento)
         Public Property lst_Movimiento As List(Of movimiento)
             Get

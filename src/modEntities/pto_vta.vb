@@ -16,7 +16,7 @@ Namespace Global.modEntities
         Private _Sucursal As sucursal
         Public Property Sucursal As sucursal
             Get
-                Return Relacion(_Sucursal, "sucursal", sucursal_id)
+                Return Referencia(_Sucursal, "sucursal", sucursal_id)
             End Get
             Set(value As sucursal)
                 _Sucursal = value
