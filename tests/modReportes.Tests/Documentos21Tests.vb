@@ -292,7 +292,8 @@ Public Class Documentos21Tests
         Assert.Contains("txtArticulos: Articulos: 1", Listado)
     End Sub
 
-    ' Without orders, each invoice fills one sheet: a reprint with the copy legend, a local delivery sold directly, its payments and promotion legend.
+    ' Without orders, each invoice fills one sheet: a reprint with the copy legend, a local delivery sold directly, its payments and promotion legend;
+    ' delivered by a driver without client branch, no driver shown.
     <Fact>
     Public Sub PedidoDuplicado_FacturaSinDuplicado()
         Dim F = Factura("X")
@@ -312,6 +313,14 @@ Public Class Documentos21Tests
         Assert.Contains("txtCantidad: Bultos: 3", Listado)
         Assert.Contains("txtFormasPago: EFECTIVO PRUEBA", Listado)
         Assert.Contains("txtDetallePromocion: 5% OFF", Listado)
+        ' Delivered by a driver, but the invoice has no client branch: no zone, so no driver.
+        Sql("UPDATE factura SET entrega_local = 0 WHERE id = @p0", F.id)
+        r = New rptPedidoDuplicado
+        r.CargarDatos(Nothing, New List(Of factura) From {Mapeo.PorId(Of factura)(ClsVariablesSesion.Instancia.getConn, "factura", F.id)}, False, True)
+        Listado = ReportProcessor.Listar(r)
+        Assert.Contains("txtCliente: PEREZ, JUAN", Listado)
+        Assert.DoesNotContain("txtChofer:", Listado)
+        Assert.DoesNotContain("Venta Directa", Listado)
     End Sub
 
     ' The contract's terms: the products of the invoice, its current-account instalments in figures and words, the company and the branch's town.

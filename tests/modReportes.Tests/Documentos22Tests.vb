@@ -358,7 +358,8 @@ Public Class Documentos22Tests
     End Sub
 
     ' The closing voucher of a cash session: the declaration with the closing transfer, the summary, the fiscal batch,
-    ' the transferred cash and the till float, and the invoices paid by QR with their payment's voucher.
+    ' the transferred cash and the till float, and the invoices paid by QR with their payment's voucher; then the opening
+    ' voucher of the next session.
     <Fact>
     Public Sub ComprobanteCajaCierre()
         Sesion()
@@ -389,6 +390,15 @@ Public Class Documentos22Tests
         Assert.Contains("| TRANSFERENCIA | 0 | 1500.0000 |", Listado)
         Assert.Contains("| 12 | " & Caja & " |", Listado)
         Assert.Contains("| MERCADOPAGO | FC B 0001-00000321 | MP-998877 | 300.0000", Listado)
+        ' The opening voucher of the next session, still open: its row has no transfer line.
+        Dim Op2 = Sql("INSERT INTO caja_operacion (caja_id, nro_caja_operacion, usuario_id, apertura) VALUES (@p0, 8, 1, '2024-05-21 08:00')", Caja)
+        Dim Apertura = Sql("INSERT INTO caja_forma_pago (caja_operacion_id, forma_pago_id, tipo, importe) VALUES (@p0, @p1, 'APERTURA', 5000)", Op2, Efectivo)
+        Rpt = New rptComprobanteCaja(ClsVariablesSesion.Instancia)
+        Rpt.CargarDatos(Cargar(Of caja_forma_pago)("caja_forma_pago", Apertura))
+        Listado = Listar(Rpt)
+        Assert.Contains("txtNumero: Nro: 8", Listado)
+        Assert.Contains("realizo la APERTURA de la Caja CAJA 1.", Listado)
+        Assert.Contains("0 | APERTURA | APERTURA | 0 | 5000.0000 |", Listado)
     End Sub
 
 End Class

@@ -253,16 +253,20 @@ Public Class Documentos25Tests
         Assert.Contains("| CUENTA CORRIENTE | PESOS | 200.0000 | 200.0000000000 | 50", Listado)
     End Sub
 
-    ' Coverage by month: the month's sales of each salesperson, its clients, orders a day and units.
+    ' Coverage by month: a salesperson's two sales of the month, its two clients, orders a day and units.
     <Fact>
     Public Sub CoberturaDeVendedoresPorMes_VentasDelMes()
         Venta()
+        Dim Fc = Sql("INSERT INTO factura (entidad_id, usuario_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura, conciliado) VALUES (1, 1, 1, '2024-03-06', 'VENTA', 'B', '0001-00000002', 1)")
+        Sql("INSERT INTO factura_linea (factura_id, cantidad, precio) VALUES (@p0, 1, 80)", Fc)
         Dim Rpt As New rptCoberturaDeVendedoresPorMes
         Rpt.CargarDatos(#3/1/2024#, #3/31/2024#, 10)
         Dim Listado = ReportProcessor.Listar(Rpt)
-        Assert.Contains("1 | ADMINISTRADOR | 3 | 2024 | 1 |", Listado)
-        Assert.Contains("| 10 | MARCH | 120.00 | 1320.00", Listado)
-        Assert.Contains("| 30 | MARCH | 1 | 3.0000", Listado)
+        Assert.Contains("1 | ADMINISTRADOR | 3 | 2024 | 2 |", Listado)
+        Assert.Contains("| 10 | MARZO | 200.00 | 1200.00", Listado)
+        Assert.Equal(2, Listado.Split({vbLf}, StringSplitOptions.None).Count(Function(l) l.EndsWith("| 3 | 2024 | MARZO")))
+        Assert.Contains("| MARZO | 2 | 2 | 10", Listado)
+        Assert.Contains("| 30 | MARZO | 2 | 4.0000", Listado)
     End Sub
 
     ''' <summary>The user admin sells from the depot 7 (its entity's), and the fleet service at URL_API does not answer.</summary>
@@ -382,7 +386,8 @@ Public Class Documentos25Tests
         Assert.Contains("Todas las Operaciones", Listado)
     End Sub
 
-    ' The accounting commissions: the ledger entries of each invoice line, priced by the seller's plan for the line's category or its parent, on the profit of sale, cost and tax.
+    ' The accounting commissions: the ledger entries of each invoice line, priced by the seller's plan for the line's category or its parent, on the profit of sale, cost and tax;
+    ' a line of a stock unit takes its product's category.
     <Fact>
     Public Sub ListadoComisionesContable_ComisionSobreLaUtilidad()
         Sesion()
@@ -407,12 +412,18 @@ Public Class Documentos25Tests
         Dim Linea = Sql("INSERT INTO factura_linea (factura_id, producto_id, descripcion, cantidad, precio, iva) VALUES (@p0, @p1, 'COLA', 1, 121, 21)", Fc, Cola)
         Dim Adic = "{""factura_linea_id"":" & Linea & "}"
         Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, debe, haber, adicionales) VALUES (@p0, @p1, 0, 100, @p4), (@p0, @p2, 0, 21, @p4), (@p0, @p3, 60, 0, @p4)", Proceso, Venta, Iva, Costo, Adic)
+        ' A second line sells a stock unit of the same product: its category is the product's.
+        Dim Unidad = Sql("INSERT INTO producto_stk (producto_id, cantidad) VALUES (@p0, 1)", Cola)
+        Linea = Sql("INSERT INTO factura_linea (factura_id, producto_stk_id, descripcion, cantidad, precio, iva) VALUES (@p0, @p1, 'COLA', 1, 242, 21)", Fc, Unidad)
+        Adic = "{""factura_linea_id"":" & Linea & "}"
+        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, debe, haber, adicionales) VALUES (@p0, @p1, 0, 200, @p4), (@p0, @p2, 0, 42, @p4), (@p0, @p3, 120, 0, @p4)", Proceso, Venta, Iva, Costo, Adic)
         ClsEnumerados.Instancia = New ClsEnumerados
         Dim Rpt As New rptListadoComisiones_Contable(ClsVariablesSesion.Instancia)
         Rpt.CargarDatos(#3/1/2024#, #3/31/2024#, Nothing)
         Dim Listado = ReportProcessor.Listar(Rpt)
         Assert.Contains("| lsosa | 1 | ", Listado)
         Assert.Contains("| RUBRO | 10.00 | BEBIDAS | 121.000000 | 0.00 | 4.00000000 | -60.0000 | 21.0000 | 0.00 | 0.0000 | 40.000000 |", Listado)
+        Assert.Contains("| RUBRO | 10.00 | BEBIDAS | 242.000000 | 0.00 | 8.00000000 | -120.0000 | 42.0000 | 0.00 | 0.0000 | 80.000000 |", Listado)
         Assert.Contains("| FC B 0001-00000031 | PEREZ, ANA | 27-30111222-4 |", Listado)
         Assert.Equal({Vendedor}, CType(Rpt.ReportParameters("parVendedor").Value, IEnumerable).Cast(Of Integer))
     End Sub

@@ -130,7 +130,8 @@ Public Class Documentos25aTests
         Assert.Contains("tbxAnticipoResultado: " & String.Format("{0:c}", 300D), Listado)
     End Sub
 
-    ' The debtors' list: a sale in three instalments of 300 with the first paid leaves two owed (600), with the seller's and the town's groups.
+    ' The debtors' list: a sale in three instalments of 300 with the first paid leaves two owed (600), with the seller's and the town's groups;
+    ' a sale without point of sale owes two of 200 (400).
     <Fact>
     Public Sub MorososDistribuidoraBelvitix_CuotasImpagas()
         Dim Cli = Cliente()
@@ -143,15 +144,21 @@ Public Class Documentos25aTests
         Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, entidad_id, sucursal_id, debe, haber, cuota, cuotas, vencimiento, comprobante) VALUES " &
             "(@p0, 11410000, @p2, 1, 300, 0, 1, 3, '2019-06-10', 'FC 10'), (@p0, 11410000, @p2, 1, 300, 0, 2, 3, '2019-07-10', 'FC 10'), (@p0, 11410000, @p2, 1, 300, 0, 3, 3, '2019-08-10', 'FC 10'), " &
             "(@p1, 11410000, @p2, 1, 0, 300, 1, 3, '2019-06-10', 'FC 10')", Venta, Cobro, Cli.id)
+        ' A second sale, without point of sale: two instalments of 200 owed.
+        Dim Venta2 = Proceso("VENTA", #2019-05-12#)
+        Sql("INSERT INTO factura (proceso_id, entidad_id, sucursal_id, usuario_id, fecha, tipo_factura, tipo, nro_factura, ticket_proforma) VALUES (@p0, @p1, 1, 1, '2019-05-12', 'VENTA', 'B', '0003-00000011', 'F-56')", Venta2, Cli.id)
+        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, entidad_id, sucursal_id, debe, haber, cuota, cuotas, vencimiento, comprobante) VALUES " &
+            "(@p0, 11410000, @p1, 1, 200, 0, 1, 2, '2019-06-12', 'FC 11'), (@p0, 11410000, @p1, 1, 200, 0, 2, 2, '2019-07-12', 'FC 11')", Venta2, Cli.id)
         ClsEnumerados.Instancia = New ClsEnumerados
         Dim Rpt As New rptMorososDistribuidoraBelvitix(ClsVariablesSesion.Instancia)
         Rpt.CargarDatos()
-        Assert.Equal(1, Rpt.CantidadFilas)
+        Assert.Equal(2, Rpt.CantidadFilas)
         Dim Listado = ReportProcessor.Listar(Rpt)
         Assert.Contains("| 0003 - MOSTRADOR | 1 | admin | ADMINISTRADOR | CUENTA CORRIENTE | ", Listado)
         Assert.Contains("| 3 | 1 | 300.0000 | F-55 | 600.0000 | 0 | PEREZ, ANA | ", Listado)
         Assert.Contains("| Vendedor: admin | ", Listado)
         Assert.Contains("| Localidad: ORAN | Convenio | CUENTA CORRIENTE | ", Listado)
+        Assert.Contains("| 2 | 0 | 200.0000 | F-56 | 400.0000 | 0 | PEREZ, ANA | ", Listado)
     End Sub
 
 End Class

@@ -228,7 +228,8 @@ Public Class FrmReportes10Tests
         Assert.DoesNotContain("999", Listado)
     End Sub
 
-    ' The invoices a route sheet delivered, by their zone's driver, and the ones delivered at the counter; an undelivered one is out.
+    ' The invoices a route sheet delivered, by their zone's driver, and the ones delivered at the counter, one without client
+    ' branch; an undelivered one is out.
     <Fact>
     Public Sub ReporteVentasRepartidorFacturasEntregadasYDirectas()
         Clientes()
@@ -238,13 +239,15 @@ Public Class FrmReportes10Tests
         Dim Directa = Factura(#2019-05-10 11:00:00#, "VENTA", "SILLA", 1, 40)
         Dim NoEntregada = Factura(#2019-05-10 12:00:00#, "VENTA", "BANCO", 1, 7)
         Sql("UPDATE factura SET cliente_sucursal_id = 1")
-        Sql("UPDATE factura SET entrega_local = 1 WHERE id = @p0", Directa)
+        Dim SinSucursal = Factura(#2019-05-10 13:00:00#, "VENTA", "SOFA", 1, 60)
+        Sql("UPDATE factura SET entrega_local = 1 WHERE id IN (@p0, @p1)", Directa, SinSucursal)
         Sql("INSERT INTO hoja_ruta (id, nro) VALUES (1, 'HR 1')")
         Sql("INSERT INTO hoja_ruta_comprobante (hoja_ruta_id, factura_id, estado) VALUES (1, @p0, 'ENTREGADO'), (1, @p1, 'NO ENTREGADO')", Entregada, NoEntregada)
         Dim Listado = Listar("ReporteVentasRepartidor", #2019-05-10#, #2019-05-10#)
         Assert.Contains("| ENTREGADO | ACTIVO | PEREZ, JUAN | PEREZ, JUAN | 100.00 | 1 | NORTE | clerk | False |", Listado)
         Assert.Contains("| VENTA | 0000-1011 | 40.00 |", Listado)
         Assert.DoesNotContain("7.00", Listado)
+        Assert.Contains("| VENTA | 0000-1013 | 60.00 |", Listado)
     End Sub
 
     ''' <summary>A table of recipe 3 x WOOD, a chair without one, and a job (assembly), all of category FURNITURE, each sold once; the chair by the clerk.</summary>

@@ -296,7 +296,8 @@ Public Class FrmReportes11Tests
         frm.Close()
     End Sub
 
-    ' The client promotions' lines of the checked branches' sales, a discounted one marked; with no branch checked, none.
+    ' The lines of the checked branches' sales with a client promotion, a discounted one marked and one without promotion
+    ' outside the filter; with no branch checked, none.
     <Fact>
     Public Sub PromocionesVentasLineasConPromocionDeCliente()
         Preparar()
@@ -305,6 +306,7 @@ Public Class FrmReportes11Tests
         Dim Linea = Sql("INSERT INTO promocion_linea (promocion_id, descripcion) VALUES (@p0, 'CLIENTE NUEVO 11')", Promo)
         Dim F = Factura(#2018-03-05#, "VENTA", "MESA", 2, 50)
         Sql("UPDATE factura_linea SET promocion_linea_id = @p0, bonificacion = 10 WHERE factura_id = @p1", Linea, F)
+        Sql("INSERT INTO factura_linea (factura_id, descripcion, cantidad, precio) VALUES (@p0, 'SILLA', 1, 30)", F)
         ClsEnumerados.Instancia = New ClsEnumerados
         Dim frm = Abrir("PromocionesVentas")
         Dim Sucursales = Filtro(Of CheckedListBox)(frm, "clbSucuraless")
@@ -317,8 +319,9 @@ Public Class FrmReportes11Tests
         Dim Texto = Listado(frm)
         Assert.Contains("Promociones: CLIENTE NUEVO 11", Texto)
         Assert.Contains("| GOMEZ, ANA | admin | CASA CENTRAL | 1 | 03/05/2018 00:00:00 |", Texto)
-        Assert.Contains("| 50.0000 | 10.0000 | True | False | 100.00000000 |", Texto)
+        Assert.Contains("| 120.00 | 130.00000000 | 2.0000 |  | MESA | 50.0000 | 10.0000 | True | False | 130.00000000 |", Texto)
         Assert.Contains("| CLIENTE NUEVO 11 | BON |", Texto)
+        Assert.Contains("| SILLA | 30.0000 | 0.0000 | False | True | 130.00000000 |", Texto)
         frm.Close()
     End Sub
 

@@ -32,7 +32,8 @@ Public Class PublicasTests
         Sql("INSERT INTO billete_movimiento (billete_id, proceso_id, tipo) VALUES (@p0, @p1, @p2)", id, Proceso, Tipo)
     End Sub
 
-    ' The notes received for an invoice: the client, the amount in words per currency and one cell per note.
+    ' The notes received for an invoice: the client, the amount in words per currency and one cell per note; the company
+    ' without start of activities prints it blank.
     <Fact>
     Public Sub ConsultaReportsBilletesDeUnaFactura()
         Preparar()
@@ -48,6 +49,7 @@ Public Class PublicasTests
         Assert.Contains("txtDetalle: Recibí de PEREZ, JUAN la suma de: PESOS ciento veinte.", Listado)
         Assert.Contains("| A002 | 20.00 |", Listado)
         Assert.DoesNotContain("A003", Listado)
+        Assert.Matches("Inicio Act: \r?\n", Listado)
         frm.Close()
     End Sub
 
