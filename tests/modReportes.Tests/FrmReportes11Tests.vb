@@ -325,8 +325,8 @@ Public Class FrmReportes11Tests
         frm.Close()
     End Sub
 
-    ' A conciliated sale of a product of a rubro with an accrued commission: the rubro's row sums the sale's
-    ' entries under the rubro's income account and the commission accrued.
+    ' A conciliated sale of a stock unit of a product of a rubro with an accrued commission: the rubro's row sums the
+    ' sale's entries under the rubro's income account and the commission accrued.
     <Fact>
     Public Sub ListadoDeComisionesPorRubro()
         Preparar()
@@ -344,6 +344,8 @@ Public Class FrmReportes11Tests
         Dim F = Factura(#2018-03-05#, "VENTA", "MESA", 1, 200)
         Sql("UPDATE factura SET condicion_iva_id = @p0, tipo_comprobante_id = @p1, pto_vta_id = @p2, proceso_id = 99110 WHERE id = @p3", Iva, Tipo, Pv, F)
         Sql("UPDATE factura_linea SET producto_id = @p0 WHERE factura_id = @p1", Prod, F)
+        ' The line sells a stock unit of the product: the unit's category is the product's.
+        Sql("UPDATE factura_linea SET producto_stk_id = @p0 WHERE factura_id = @p1", Sql("INSERT INTO producto_stk (producto_id, cantidad) VALUES (@p0, 1)", Prod), F)
         Sql("INSERT IGNORE INTO proceso (id, sucursal_id, usuario_id, fechahora) VALUES (99110, 1, 1, '2018-03-05')")
         Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, haber) VALUES (99110, 99111000, 200)")
         Sql("INSERT INTO comision_devengada (comision_id, factura_id, usuario_id, proceso_id, importe, total_calculo) VALUES (@p0, @p1, 1, 99110, 200, 10)", Comision, F)
