@@ -446,6 +446,11 @@ Partial Public Class FrmReportes
         For Each ri As Telerik.WinControls.UI.RadCheckedListDataItem In radCheckedUsuarios.CheckedItems
             Usuarios.Add(ri.DataBoundItem)
         Next
+        ' No category chosen lists every category.
+        Dim rpt As New rptMonitoreoOperacion
+        rpt.CargarDatos(fecha1, fecha2, cbxTipoFecha.SelectedValue, Usuarios, If(lstLogCategorias, New List(Of log_categoria)))
+        ReportViewer1.Report = rpt
+        ReportViewer1.RefreshReport()
     End Sub
 
     Public Sub ReporteListadoRecibosPendientes()

@@ -284,15 +284,27 @@ Public Class FrmReportes11Tests
         frm.Close()
     End Sub
 
-    ' Monitoring builds its filters and asks for a user, and loads no report.
+    ' Monitoring, in cajero's session (not a superuser, so no layout file is written on the desktop), asks for a
+    ' user, then lists the operations of March of the checked users (admin and cajero) in every category: two sales of 1 point and a collection of 2; the unchecked seller's and April's are left out.
     <Fact>
-    Public Sub MonitoreoOperacionesPideUsuarioYNoCargaReporte()
+    Public Sub MonitoreoOperacionesDeLosUsuariosTildados()
         Preparar()
+        Sql("INSERT INTO entidad (id, apellido, nombre) VALUES (2, 'CAJERO', 'LUIS'), (3, 'VENDEDOR', 'EVA')")
+        Sql("INSERT INTO usuario (id, entidad_id, usuario) VALUES (2, 2, 'cajero'), (3, 3, 'vendedor')")
+        Sql("INSERT INTO usuario_sucursal (usuario_id, sucursal_id) VALUES (2, 1), (3, 1)")
+        Sql("INSERT INTO log_categoria (id, descripcion, puntos) VALUES (3, 'VENTAS', 1), (4, 'COBROS', 2)")
+        Sql("INSERT INTO log (fechahora, log, log_categoria_id, usuario_id) VALUES ('2018-03-05', 'VENTA', 3, 1), ('2018-03-06', 'COBRO', 4, 2), ('2018-03-07', 'VENTA', 3, 2), ('2018-03-08', 'VENTA', 3, 3), ('2018-04-02', 'COBRO', 4, 1)")
+        ClsVariablesSesion.Instancia.Iniciar(2, 1)
+        ClsEnumerados.Instancia = New ClsEnumerados
         Dim frm = Abrir("ReporteMonitoreoOperaciones")
         Assert.Equal({"Debe seleccionar un usuario."}, Pulsar(frm))
         Marcar(Filtro(Of CheckedListBox)(frm, "cbxRadUsuarios"), "ADMINISTRADOR")
+        Marcar(Filtro(Of CheckedListBox)(frm, "cbxRadUsuarios"), "CAJERO, LUIS")
         Assert.Empty(Pulsar(frm))
-        Assert.Equal("", Listado(frm))
+        Dim Filas = Listado(frm).Split({vbLf}, StringSplitOptions.None)
+        Assert.Contains(Filas, Function(l) l.Contains("Usuarios: admin, cajero"))
+        Assert.Equal(2, Filas.Count(Function(l) l.Contains("| 3 | VENTAS | 1.00 |")))
+        Assert.Equal(1, Filas.Count(Function(l) l.Contains("| 4 | COBROS | 2.00 |")))
         frm.Close()
     End Sub
 
