@@ -34,6 +34,20 @@ Partial Class rptEntidadCaracteristica
         Me.picLogoEmpresa = New Telerik.Reporting.PictureBox With {.Name = "picLogoEmpresa"}
         Me.ctbCaracteristicas = New Telerik.Reporting.Crosstab With {.Name = "ctbCaracteristicas"}
         Me.txtImpresion = New Telerik.Reporting.TextBox With {.Name = "txtImpresion"}
+        ' Entity by characteristic: a row an entity, a column a type, the entity's characteristic of that type in the cell.
+        Me.TextBox1 = New Telerik.Reporting.TextBox With {.Name = "TextBox1", .Value = "Entidad"}
+        Me.TextBox2 = New Telerik.Reporting.TextBox With {.Name = "TextBox2", .Value = "=Fields.Entidad"}
+        Me.TextBox3 = New Telerik.Reporting.TextBox With {.Name = "TextBox3", .Value = "=Fields.Tipo"}
+        Me.TextBox4 = New Telerik.Reporting.TextBox With {.Name = "TextBox4", .Value = "=Fields.Caracteristica"}
+        Dim Filas As New Telerik.Reporting.TableGroup With {.Name = "Entidad", .ReportItem = Me.TextBox2}
+        Filas.Groupings.Add(New Telerik.Reporting.Grouping("=Fields.Entidad"))
+        Dim Columnas As New Telerik.Reporting.TableGroup With {.Name = "Tipo", .ReportItem = Me.TextBox3}
+        Columnas.Groupings.Add(New Telerik.Reporting.Grouping("=Fields.Tipo"))
+        Me.ctbCaracteristicas.RowGroups.Add(Filas)
+        Me.ctbCaracteristicas.ColumnGroups.Add(Columnas)
+        Me.ctbCaracteristicas.Corner.SetCellContent(0, 0, Me.TextBox1)
+        Me.ctbCaracteristicas.Body.SetCellContent(0, 0, Me.TextBox4)
+        Me.ctbCaracteristicas.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox1, Me.TextBox2, Me.TextBox3, Me.TextBox4})
         Me.pageHeaderSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.picLogoEmpresa})
         Me.detail.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.ctbCaracteristicas})
         Me.pageFooterSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.txtImpresion})

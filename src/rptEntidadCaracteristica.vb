@@ -43,8 +43,9 @@ Partial Public Class rptEntidadCaracteristica
     End Sub
 
     Private Sub MostrarDatos()
-        ' Runs on every ItemDataBinding, so the crosstab starts each binding without data.
-        ctbCaracteristicas.DataSource = Nothing
+        ' The characteristics of the chosen types that the entities carry, one row each.
+        ctbCaracteristicas.DataSource = Mapeo.Tabla(ClsVariablesSesion.Instancia.getConn, "SELECT CONCAT_WS(', ', e.apellido, NULLIF(e.nombre, '')) AS Entidad, c.tipo AS Tipo, c.descripcion AS Caracteristica" &
+            " FROM entidad_caracteristica ec JOIN entidad e ON e.id = ec.entidad_id JOIN caracteristica c ON c.id = ec.caracteristica_id WHERE c.tipo IN (@p0) ORDER BY Entidad, e.id, c.tipo, c.descripcion", If(lstTipoCaracteristica, New List(Of String)))
     End Sub
 
 #Region "Internal Classes"

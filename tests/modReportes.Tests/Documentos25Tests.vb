@@ -296,15 +296,19 @@ Public Class Documentos25Tests
         Assert.Contains("1 | admin | 1 | 120.00 | 0 | 120.00 | * Sin conexión al SIUT | 0 | 0", Listado)
     End Sub
 
-    ' The print of the characteristics by entity carries the session's stamp and no rows.
+    ' The characteristics by entity: the two entities' characteristics of the chosen types, one row each, with the session's stamp.
     <Fact>
-    Public Sub EntidadCaracteristica_SoloCabecera()
+    Public Sub EntidadCaracteristica_CaracteristicasDeLasEntidades()
         Sesion()
+        Sql("INSERT INTO entidad (id, apellido, nombre) VALUES (992501, 'ARIAS', 'ANA'), (992502, 'BRAVO', 'LUIS')")
+        Sql("INSERT INTO caracteristica (id, tipo, descripcion) VALUES (1, 'PROFESION', 'DOCENTE'), (2, 'PROFESION', 'ABOGADO'), (3, 'ESTADO CIVIL', 'CASADO'), (4, 'DEPORTE', 'PESCA')")
+        Sql("INSERT INTO entidad_caracteristica (entidad_id, caracteristica_id) VALUES (992501, 1), (992501, 3), (992502, 2), (992502, 4)")
         Dim Rpt As New rptEntidadCaracteristica(ClsVariablesSesion.Instancia)
-        Rpt.CargarDatos(#3/1/2024#, #3/31/2024#, "PROFESION")
+        Rpt.CargarDatos(#3/1/2024#, #3/31/2024#, New List(Of String) From {"PROFESION", "ESTADO CIVIL"})
         Dim Listado = ReportProcessor.Listar(Rpt)
         Assert.Contains("txtImpresion: Impresión: " & ClsVariablesSesion.Instancia.FechaHora.ToShortDateString, Listado)
-        Assert.Contains("[ctbCaracteristicas]" & vbLf & "  txtImpresion", Listado)
+        Assert.Contains("[ctbCaracteristicas]" & vbLf & "    Entidad | Tipo | Caracteristica" & vbLf & "    ARIAS, ANA | ESTADO CIVIL | CASADO" & vbLf &
+                        "    ARIAS, ANA | PROFESION | DOCENTE" & vbLf & "    BRAVO, LUIS | PROFESION | ABOGADO" & vbLf & "  txtImpresion", Listado)
     End Sub
 
     ' The ranking of bad debts: what each client owes on account past the months of arrears, with its salesperson and agreement.
