@@ -81,14 +81,20 @@ Public Class Documentos21Tests
         Assert.Contains("txtNombreClienteTalon: PEREZ, JUAN", Listado)
     End Sub
 
+    ' The A invoice's two lines net of VAT (2 SILLA at 121 with 21%: 100 each, 200, 242 with VAT; 1 MESA exempt at 50) and the service period.
     <Fact>
     Public Sub FacturaElectronicaWsmtxa()
         Dim F = Factura("A") : Electronica(F, 1)
+        Sql("UPDATE factura_electronica SET fe_FechaServicioDesde = '2017-03-01', fe_FechaServicioHasta = '2017-03-31' WHERE factura_id = @p0", F.id)
         Dim r As New rptFacturaElectronicaWsmtxa
         r.CargarDatos(F)
         Dim Listado = ReportProcessor.Listar(r)
         Assert.Contains("txtCliApeYNom: PEREZ, JUAN", Listado)
         Assert.Contains("txtPieCAE: 69123456789012", Listado)
+        Assert.Contains("txtFacDesde: " & CStr(#3/1/2017#), Listado)
+        Assert.Contains("txtFacHasta: " & CStr(#3/31/2017#), Listado)
+        Assert.Contains("[crtLineasFacA]" & vbLf & "    codigo | descripcion | cantidad | precio | bonificacion | subtotal | iva | subtotal_con_iva" & vbLf &
+                        "    779001 | SILLA | 2.0000 | 100.00 | 0.0000 | 200.00 | 21.00 | 242.00" & vbLf & "    779002 | MESA | 1.0000 | 50.00 | 0.0000 | 50.00 | 0.00 | 50.00", Listado)
     End Sub
 
     ' The parent takes the point of sale's default copies and embeds the electronic invoice once.
@@ -261,7 +267,7 @@ Public Class Documentos21Tests
         Assert.Contains("txtImporteTotal: 292.00", Listado)
     End Sub
 
-    ' Each order fills the Pribe-Vex sheet twice, side by side: branch, seller, driver of the zone, client and its lines.
+    ' Each order fills the Pribe-Vex sheet twice, side by side: branch, seller, driver of the zone, client and its lines; a first print is no copy.
     <Fact>
     Public Sub PedidoDuplicado_CadaPedidoEnDosCopias()
         ClsVariablesSesion.Instancia.Iniciar(1, 1)
@@ -281,6 +287,7 @@ Public Class Documentos21Tests
         r.CargarDatos(pedido.FillListByPedidoIdsIds(New List(Of Integer) From {Id}, ClsVariablesSesion.Instancia.getConn), Nothing)
         Dim Listado = ReportProcessor.Listar(r)
         Assert.StartsWith("Pedidos ", r.Name)
+        Assert.DoesNotContain("ES COPIA", Listado)
         Assert.Equal(2, Listado.Split({vbLf}, StringSplitOptions.None).Count(Function(l) l.Trim = "txtNroPedido: P-41"))
         Assert.Contains("3764-400000", Listado)
         Assert.Contains("txtVendedorApeyNomb: admin", Listado)
