@@ -79,6 +79,7 @@ Partial Public Class subReportePedidoPribeVex
             End If
 
             Me.txtDatosEmpresa.Value = DatosEmpresa
+            Me.txtEsCopia.Visible = (Reimprimiendo AndAlso cfg_Configuracion.Param_MOSTRAR_LEYENDA_COPIA_EN_REIMPRESION_FACTURAS)
 
             With Pedido
                 Me.txtFechaImpresion.Value = "Impreso: " & modEntities.ClsVariablesSesion.Instancia.FechaHora
