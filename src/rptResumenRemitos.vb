@@ -278,7 +278,7 @@ Public Class rptResumenRemitos
         Me.txtFechas.Value = "Desde: " & desde.ToShortDateString & " Hasta: " & hasta.ToShortDateString & vbNewLine
         If Entidad IsNot Nothing Then
             ' Only the first linked supplier name is shown, and only when the entity has one.
-            Me.txtFechas.Value &= Entidad.AyN & IIf(Entidad.lst_Proveedor.Count > 0, " - " & Entidad.lst_Proveedor.First.fnombre, "") & vbNewLine
+            Me.txtFechas.Value &= Entidad.AyN & If(Entidad.lst_Proveedor.Count > 0, " - " & Entidad.lst_Proveedor.First.fnombre, "") & vbNewLine
         End If
         If tipoRemito <> "AMBOS" Then
             Me.txtFechas.Value &= "(" & tipoRemito & IIf(pendientes.GetValueOrDefault, " - Pendientes", " - Todos") & ")"
@@ -306,7 +306,7 @@ Public Class rptResumenRemitos
         Dim prmIdSucReceptor As Integer = IIf(tipoRemito.ToUpper = "RECIBIDOS" Or tipoRemito.ToUpper = "AMBOS", Instancia.Sucursal.id, 0)
         Dim prmIdRem As Integer = 0
         Dim prmEstado As String = _pendientes 'no, si , ambos
-        Dim prmF1 As Date = Nothing, prmF2 As Date = Nothing
+        Dim prmF1 As Date = desde, prmF2 As Date = hasta
         Dim prmFactEstado? As Boolean = False
         Dim prmRetParcial As Boolean = True
         Dim prmCargarEntidades As Boolean = (Entidad IsNot Nothing)

@@ -110,7 +110,8 @@ Public Class Documentos23Tests
         Assert.Contains("txtTotalProductos: Total de productos:  5.000", Listado)
     End Sub
 
-    ' Notes to a client: the client's note with its quantities, the supplier's copy with its unit, and the summary of pending notes.
+    ' Notes to a client: the client's note with its quantities, the supplier's copy with its unit, and the summary of the client's
+    ' pending notes of May (the client is no supplier; June's note is left out).
     <Fact>
     Public Sub RemitosACliente()
         Sesion()
@@ -130,11 +131,13 @@ Public Class Documentos23Tests
         Assert.Contains("txtEntidad: SOSA, ANA", Listado)
         Assert.Contains("txtDestino: ROCA 5", Listado)
         Assert.Contains(" | M-1 | MESA | 5.000 | u | ", Listado)
+        Sql("INSERT INTO remito (num_remito, fechahora, sucursal_origen_id, entidad_destino_id) VALUES ('0001-00000046', '2024-06-03', 1, @p0)", Cli)
         Dim Resumen As New rptResumenRemitos
-        Resumen.CargarDatos(#5/1/2024#, #5/31/2024#)
+        Resumen.CargarDatos(#5/1/2024#, #5/31/2024#, Cargar(Of entidad)("entidad", Cli))
         Listado = ReportProcessor.Listar(Resumen)
-        Assert.Contains("Pendientes", Listado)
+        Assert.Contains("SOSA, ANA" & vbCrLf & "Pendientes", Listado)
         Assert.Contains("0001-00000045", Listado)
+        Assert.DoesNotContain("0001-00000046", Listado)
     End Sub
 
     ' A delivery order of invoice FC A 0001-00000077 for 4 MESA: the quote-like order with its lines and total, and the
