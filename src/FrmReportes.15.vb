@@ -456,19 +456,15 @@ Partial Public Class FrmReportes
 
 #Region "Reporte Compras"
     Public Sub ReporteCompras()
-        Dim fchDesde As Date
-        Dim fchHasta As Date
-
-        ' Only direct children of the form are searched, so pickers placed inside a panel are not
-        ' found. Under Option Compare Text the name match ignores case. If a picker is missing,
-        ' its date stays at Date.MinValue and still passes the order check.
-        For Each ctl As Control In Me.Controls
-            If ctl.Name = "Fecha1" Then
-                fchDesde = CType(ctl, DateTimePicker).Value
-            ElseIf ctl.Name = "Fecha2" Then
-                fchHasta = CType(ctl, DateTimePicker).Value
-            End If
-        Next
+        If inicializar Then
+            AgrFecha(1, "Desde:")
+            AgrFecha(2, "Hasta:")
+            inicializar = False
+            Exit Sub
+        End If
+        CargarFecha1Fecha2(True)
+        Dim fchDesde As Date = fecha1
+        Dim fchHasta As Date = fecha2
 
         If fchDesde > fchHasta Then
             MessageBox.Show("La fecha 'Desde' debe ser anterior a la fecha 'Hasta'", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Warning)

@@ -209,13 +209,17 @@ Public Class Reportes15Tests
         Assert.DoesNotContain("1200", Texto)
     End Sub
 
+    ''' <summary>The purchases of 2024 from supplier SUR with their totals (2 x 121 and 1 x 500); one of December 2023 is left out.</summary>
     <Fact>
-    Public Sub ReporteCompras_SinFechasEnElFormularioNoListaCompras()
+    Public Sub ReporteCompras_ComprasDelAnio()
         Sql("INSERT INTO entidad (id, apellido, nombre) VALUES (70, 'SUR', '')")
-        Sql("INSERT INTO factura (entidad_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura) VALUES (70, 1, '2024-03-05', 'COMPRA', 'A', '0001-1')")
-        Dim Texto = Listar("ReporteCompras")
-        Assert.Contains("[Compras]", Texto)
-        Assert.DoesNotContain("0001-1", Texto)
+        Sql("INSERT INTO factura (id, entidad_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura) VALUES (1, 70, 1, '2024-03-05', 'COMPRA', 'A', '0001-1'), (2, 70, 1, '2024-08-20', 'COMPRA', 'A', '0001-2'), (3, 70, 1, '2023-12-30', 'COMPRA', 'A', '0001-3')")
+        Sql("INSERT INTO factura_linea (factura_id, descripcion, cantidad, precio) VALUES (1, 'PINTURA', 2, 121), (2, 'LIJA', 1, 500), (3, 'CLAVOS', 1, 80)")
+        Dim frm = Abrir("ReporteCompras", #2024-01-01#, #2024-12-31#)
+        Aceptar(frm)
+        Dim Filas = Listado(frm).Split({vbCrLf}, StringSplitOptions.None).Where(Function(l) l.Contains("COMPRA A 0001-")).Select(Function(l) l.Substring(l.IndexOf("COMPRA")))
+        frm.Close()
+        Assert.Equal({"COMPRA A 0001-1 | SUR | 242.00", "COMPRA A 0001-2 | SUR | 500.00"}, Filas)
     End Sub
 
     ''' <summary>An expense of supplier 7 (TALLER SUR) at branch 1 in March: 2 x 121 with 21% VAT of type ALQUILERES (account 42100000), its entry reconciled.</summary>
