@@ -410,6 +410,14 @@ Partial Public Class FrmReportes
         lblRemito.Text = If(remito Is Nothing, "Remito No Seleccionado", "Remito " & remito.num_remito)
     End Sub
 
+    ''' <summary>Asks for the business name of a supplier and keeps the first that holds it in the button's Tag.</summary>
+    Private Sub btnBuscaProveedor_Click(sender As Object, e As EventArgs) Handles btnBuscaProveedor.Click
+        Dim Nombre = InputBox("Razón social del proveedor:", "Buscar Proveedor").Trim
+        If Nombre = "" Then Exit Sub
+        btnBuscaProveedor.Tag = Mapeo.ConsultarUno(Of proveedor)(ClsVariablesSesion.Instancia.getConn, "SELECT * FROM proveedor WHERE razon_social LIKE CONCAT('%', @p0, '%') ORDER BY razon_social, id", Nombre)
+        lblProveedor.Text = If(btnBuscaProveedor.Tag Is Nothing, "", CType(btnBuscaProveedor.Tag, proveedor).razon_social)
+    End Sub
+
     ''' <summary>
     ''' This adds a checkbox, a label and a search button, moving Y down 65 in total. The label and
     ''' button stay hidden until the checkbox is checked.

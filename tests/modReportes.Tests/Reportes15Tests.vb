@@ -138,13 +138,30 @@ Public Class Reportes15Tests
         Sql("INSERT INTO cheque_movimiento (cheque_id, libro_diario_id, pago_prov_id, pago_id) VALUES (1, 1, 1, 0), (2, 2, 0, 1)")
     End Sub
 
+    ''' <summary>With own cheque 300 given to supplier 8 (NORTE SRL) on March 12th, the supplier filter keeps the cheques of the supplier found by its name.</summary>
     <Fact>
     Public Sub ChequesEmitidos_PropiosPorFechaDeEmisionOCobro()
         Cheques()
+        Sql("INSERT INTO proveedor (id, entidad_id, razon_social) VALUES (8, 80, 'NORTE SRL')")
+        Sql("INSERT INTO orden_pago (id, nro_orden, entidad_id, sucursal_id) VALUES (2, 2, 80, 1)")
+        Sql("INSERT INTO pago_prov (id, orden_pago_id, fecha, importe) VALUES (2, 2, '2024-03-12', 300)")
+        Sql("INSERT INTO cheque (id, nro_cheque, banco, pertenece, importe, vencimiento) VALUES (3, '300', 'MACRO', 'PROPIO', 300, '2024-03-25')")
+        Sql("INSERT INTO cheque_movimiento (cheque_id, pago_prov_id) VALUES (3, 2)")
         Dim Texto = Listar("ChequesEmitidos")
         Assert.Contains("| 100 | NACION | TALLER SUR | 1000.0000", Texto)
+        Assert.Contains("| 300 | MACRO | NORTE SRL | 300.0000", Texto)
         Assert.DoesNotContain("GALICIA", Texto)
         Assert.DoesNotContain("| 100 |", Listar("ChequesEmitidos", Sub(f) CType(Filtros(f).OfType(Of ComboBox).First(Function(c) c.Items.Contains("Fecha Cobro")), ComboBox).SelectedItem = "Fecha Cobro"))
+        Texto = Listar("ChequesEmitidos", Sub(f)
+                                              CType(Filtros(f)("chkProveedor"), CheckBox).Checked = True
+                                              Dialogos.Mensajes(AddressOf CType(Filtros(f)("btnBuscaProveedor"), Button).PerformClick, Function(d)
+                                                                                                                                       d.Controls.OfType(Of TextBox).Single.Text = "sur"
+                                                                                                                                       d.DialogResult = DialogResult.OK
+                                                                                                                                       Return True
+                                                                                                                                   End Function)
+                                          End Sub)
+        Assert.Contains("| 100 | NACION | TALLER SUR | 1000.0000", Texto)
+        Assert.DoesNotContain("| 300 |", Texto)
     End Sub
 
     <Fact>
