@@ -74,7 +74,9 @@ Partial Public Class rptListadoComisiones
                                   'Traemos las facturas con su condicion iva y su tipo de comprobante para que figuren las notas de credito y debito
                                   Dim lstFcActivo As List(Of factura)
                                   If lstFactura Is Nothing Then
-                                      lstFcActivo = modEntities.factura.GetWhere(Function(fc) fc.condicion_iva_id <> 0 And fc.tipo_comprobante_id <> 0)
+                                      ' The invoices of the period, and of the branch and seller when one is given.
+                                      lstFcActivo = modEntities.factura.GetWhere(Function(fc) fc.condicion_iva_id <> 0 And fc.tipo_comprobante_id <> 0 AndAlso fc.fecha.Date >= desde.Date AndAlso fc.fecha.Date <= hasta.Date AndAlso
+                                                                                     (SucursalID = 0 OrElse fc.sucursal_id = SucursalID) AndAlso (UsuarioID = 0 OrElse fc.usuario_id = UsuarioID))
                                   Else
                                       lstFcActivo = lstFactura
                                   End If

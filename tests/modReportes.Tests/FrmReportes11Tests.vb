@@ -335,7 +335,8 @@ Public Class FrmReportes11Tests
     End Sub
 
     ' A conciliated sale of a product of a rubro with an accrued commission: the rubro's row sums the sale's
-    ' entries under the rubro's income account and the commission accrued.
+    ' entries under the rubro's income account and the commission accrued. The chosen seller's sale of February
+    ' and another seller's sale of March are left out.
     <Fact>
     Public Sub ListadoDeComisionesPorRubro()
         Preparar()
@@ -350,15 +351,22 @@ Public Class FrmReportes11Tests
         Dim Iva = Sql("INSERT INTO condicion_iva (descripcion, afip_id) VALUES ('RESPONSABLE INSCRIPTO', 1)")
         Dim Tipo = Sql("INSERT INTO tipo_comprobante (descripcion, letra) VALUES ('FACTURA B', 'B')")
         Dim Pv = Sql("INSERT INTO pto_vta (sucursal_id, nro, factura_electronica_tipo_id) VALUES (1, 11, 2)")
-        Dim F = Factura(#2018-03-05#, "VENTA", "MESA", 1, 200)
-        Sql("UPDATE factura SET condicion_iva_id = @p0, tipo_comprobante_id = @p1, pto_vta_id = @p2, proceso_id = 99110 WHERE id = @p3", Iva, Tipo, Pv, F)
-        Sql("UPDATE factura_linea SET producto_id = @p0 WHERE factura_id = @p1", Prod, F)
-        Sql("INSERT IGNORE INTO proceso (id, sucursal_id, usuario_id, fechahora) VALUES (99110, 1, 1, '2018-03-05')")
-        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, haber) VALUES (99110, 99111000, 200)")
-        Sql("INSERT INTO comision_devengada (comision_id, factura_id, usuario_id, proceso_id, importe, total_calculo) VALUES (@p0, @p1, 1, 99110, 200, 10)", Comision, F)
+        Sql("INSERT INTO entidad (id, apellido) VALUES (2, 'CAJERO')")
+        Sql("INSERT INTO usuario (id, entidad_id, usuario) VALUES (2, 2, 'cajero')")
+        For Each Venta In {(#2018-03-05#, 1, 99110, 200), (#2018-02-20#, 1, 99111, 300), (#2018-03-06#, 2, 99112, 400)}
+            Dim F = Factura(Venta.Item1, "VENTA", "MESA", 1, Venta.Item4)
+            Sql("UPDATE factura SET condicion_iva_id = @p0, tipo_comprobante_id = @p1, pto_vta_id = @p2, proceso_id = @p3, usuario_id = @p4 WHERE id = @p5", Iva, Tipo, Pv, Venta.Item3, Venta.Item2, F)
+            Sql("UPDATE factura_linea SET producto_id = @p0 WHERE factura_id = @p1", Prod, F)
+            Sql("INSERT IGNORE INTO proceso (id, sucursal_id, usuario_id, fechahora) VALUES (@p0, 1, @p1, @p2)", Venta.Item3, Venta.Item2, Venta.Item1)
+            Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, haber) VALUES (@p0, 99111000, @p1)", Venta.Item3, Venta.Item4)
+            Sql("INSERT INTO comision_devengada (comision_id, factura_id, usuario_id, proceso_id, importe, total_calculo) VALUES (@p0, @p1, @p2, @p3, @p4, @p4 / 20)", Comision, F, Venta.Item2, Venta.Item3, Venta.Item4)
+        Next
         Dim frm = Abrir("ListadoDeComisiones")
         Assert.Empty(Pulsar(frm))
-        Assert.Contains("| MUEBLES 11 | 5.00 | 03/05/2018 00:00:00 |  | 200 | 10.0000", Listado(frm))
+        Dim Texto = Listado(frm)
+        Assert.Contains("| MUEBLES 11 | 5.00 | 03/05/2018 00:00:00 |  | 200 | 10.0000", Texto)
+        Assert.DoesNotContain("02/20/2018", Texto)
+        Assert.DoesNotContain("03/06/2018", Texto)
         frm.Close()
     End Sub
 
