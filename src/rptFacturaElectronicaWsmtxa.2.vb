@@ -74,8 +74,8 @@ Partial Public Class rptFacturaElectronicaWsmtxa
             Me.txtIngresosBrutos.Value = empre.Empresa.ingreso_bruto
             Me.txtInicioActiv.Value = CStr(empre.Empresa.inicio_actividades)
             Me.txtFacCondicionIva.Value = ClsVariablesSesion.Instancia.Empresa.condicion_iva.ToUpper()
-            Me.txtFacHasta.Value = CStr(.fe_FechaServicioDesde)
-            Me.txtFacDesde.Value = CStr(.fe_FechaServicioHasta)
+            Me.txtFacHasta.Value = CStr(.fe_FechaServicioHasta)
+            Me.txtFacDesde.Value = CStr(.fe_FechaServicioDesde)
             Me.txtFacRazonSocial.Value = empre.Empresa.razonsocial
 
             Me.txtCliApeYNom.Value = .Factura.vEntidadApeYNom
@@ -92,6 +92,14 @@ Partial Public Class rptFacturaElectronicaWsmtxa
             Else
                 Me.crtTotalesFac.DataSource = fe
             End If
+
+            ' Both line tables take the invoice's lines; type A shows them net of VAT.
+            Dim Neto = (FacturaTipo = "A")
+            Dim Lineas = (From l In .Factura.lst_FacturaLinea
+                          Select codigo = l.cod_bar, l.descripcion, l.cantidad, precio = Redon(If(Neto, l.v_PrecioSinIva, l.precio)), l.bonificacion,
+                                 subtotal = Redon(If(Neto, l.v_Subtotal - l.v_montoIva + l.v_iva_bonificacion, l.v_Subtotal)), l.iva, subtotal_con_iva = l.v_Subtotal).ToList
+            Me.crtLineasFacA.DataSource = Lineas
+            Me.crtLineasFac.DataSource = Lineas
 
             Me.txtPieCAE.Value = .fe_CAE
             Me.txtPieVtoCAE.Value = CStr(.fe_CAEVto)

@@ -321,7 +321,7 @@ Public Class Documentos21Tests
         Assert.Contains("txtDetallePromocion: 5% OFF", Listado)
     End Sub
 
-    ' The contract's terms: the products of the invoice, its current-account instalments in figures and words, the company and the branch's town.
+    ' The contract's terms: the products of the invoice, its current-account instalments in figures and words, the company and the branch's town, in its text.
     <Fact>
     Public Sub SubTerminosContrato_FacturaEnCuotas()
         Dim F = Factura("B")
@@ -335,6 +335,9 @@ Public Class Documentos21Tests
         Dim r As New rptSubTerminosContrato
         r.CargarDatos(Mapeo.PorId(Of factura)(ClsVariablesSesion.Instancia.getConn, "factura", F.id))
         Dim Valor = Function(Nombre As String) CStr(r.ReportParameters(Nombre).Value)
+        Dim Texto = Pagina(r, "HtmlPage1")
+        Assert.Contains("la suma de pesos SEISCIENTOS ($ ", Texto)
+        Assert.Contains("en SEIS (6) cuotas mensuales y consecutivas de pesos CIEN ($ ", Texto)
         Assert.Equal("1.0000 TV COD.779010 + GAREX + GAS AD", Valor("DESCRIPCION_FACTURA"))
         Assert.Equal("6", Valor("CUOTAS"))
         Assert.Equal("SEIS", Valor("CUOTAS_LETRAS"))
@@ -346,7 +349,12 @@ Public Class Documentos21Tests
         Assert.Equal("CONTRATO DE ADHESION Y O APERTURA DE CREDITO JUAN", r.Name)
     End Sub
 
-    ' The guarantors' section: the holder's block, one block for each guarantor, and blank ones up to two guarantors.
+    ''' <summary>The text of the report's page item Nombre with each {Parameters.X.Value} replaced by the parameter's value.</summary>
+    Private Shared Function Pagina(r As Telerik.Reporting.Report, Nombre As String) As String
+        Return Text.RegularExpressions.Regex.Replace(CType(r.Items.Find(Nombre, True).Single, Telerik.Reporting.HtmlTextBox).Value, "\{Parameters\.(\w+)\.Value\}", Function(m) CStr(r.ReportParameters(m.Groups(1).Value).Value))
+    End Function
+
+    ' The guarantors' section: the holder's block, one block for each guarantor, and blank ones up to two guarantors; a block's text shows the guarantor's name and DNI.
     <Fact>
     Public Sub SubGarantes_TitularGaranteYUnoEnBlanco()
         ClsVariablesSesion.Instancia.Iniciar(1, 1)
@@ -362,6 +370,7 @@ Public Class Documentos21Tests
         Assert.Equal({"Titular | PEREZ, JUAN | 30111222 | MITRE 55 | " & Puntos,
                       "Garante | GOMEZ, LUIS | 20333444 | " & Puntos & " | 376-4222222",
                       "Garante | " & Puntos & " | .............. | " & Puntos & " | " & Puntos}, Bloques.Select(Fila))
+        Assert.Contains("<strong>Garante</strong></p><p>Apellido y nombre: GOMEZ, LUIS DNI: 20333444</p>", Pagina(Bloques(1), "HtmlPage2"))
     End Sub
 
 End Class
