@@ -81,14 +81,20 @@ Public Class Documentos21Tests
         Assert.Contains("txtNombreClienteTalon: PEREZ, JUAN", Listado)
     End Sub
 
+    ' The A invoice's two lines net of VAT (2 SILLA at 121 with 21%: 100 each, 200, 242 with VAT; 1 MESA exempt at 50) and the service period.
     <Fact>
     Public Sub FacturaElectronicaWsmtxa()
         Dim F = Factura("A") : Electronica(F, 1)
+        Sql("UPDATE factura_electronica SET fe_FechaServicioDesde = '2017-03-01', fe_FechaServicioHasta = '2017-03-31' WHERE factura_id = @p0", F.id)
         Dim r As New rptFacturaElectronicaWsmtxa
         r.CargarDatos(F)
         Dim Listado = ReportProcessor.Listar(r)
         Assert.Contains("txtCliApeYNom: PEREZ, JUAN", Listado)
         Assert.Contains("txtPieCAE: 69123456789012", Listado)
+        Assert.Contains("txtFacDesde: " & CStr(#3/1/2017#), Listado)
+        Assert.Contains("txtFacHasta: " & CStr(#3/31/2017#), Listado)
+        Assert.Contains("[crtLineasFacA]" & vbLf & "    codigo | descripcion | cantidad | precio | bonificacion | subtotal | iva | subtotal_con_iva" & vbLf &
+                        "    779001 | SILLA | 2.0000 | 100.00 | 0.0000 | 200.00 | 21.00 | 242.00" & vbLf & "    779002 | MESA | 1.0000 | 50.00 | 0.0000 | 50.00 | 0.00 | 50.00", Listado)
     End Sub
 
     ' The parent takes the point of sale's default copies and embeds the electronic invoice once.
@@ -275,7 +281,7 @@ Public Class Documentos21Tests
         Assert.Contains("txtImporteTotal: 292,00", Listado)
     End Sub
 
-    ' Each order fills the Pribe-Vex sheet twice, side by side: branch, seller, driver of the zone, client and its lines.
+    ' Each order fills the Pribe-Vex sheet twice, side by side: branch, seller, driver of the zone, client and its lines; a first print is no copy.
     <Fact>
     Public Sub PedidoDuplicado_CadaPedidoEnDosCopias()
         ClsVariablesSesion.Instancia.Iniciar(1, 1)
@@ -295,6 +301,7 @@ Public Class Documentos21Tests
         r.CargarDatos(pedido.FillListByPedidoIdsIds(New List(Of Integer) From {Id}, ClsVariablesSesion.Instancia.getConn), Nothing)
         Dim Listado = ReportProcessor.Listar(r)
         Assert.StartsWith("Pedidos ", r.Name)
+        Assert.DoesNotContain("ES COPIA", Listado)
         Assert.Equal(2, Listado.Split({vbLf}, StringSplitOptions.None).Count(Function(l) l.Trim = "txtNroPedido: P-41"))
         Assert.Contains("3764-400000", Listado)
         Assert.Contains("txtVendedorApeyNomb: admin", Listado)
@@ -337,7 +344,7 @@ Public Class Documentos21Tests
         Assert.DoesNotContain("Venta Directa", Listado)
     End Sub
 
-    ' The contract's terms: the products of the invoice, its current-account instalments in figures and words, the company and the branch's town.
+    ' The contract's terms: the products of the invoice, its current-account instalments in figures and words, the company and the branch's town, in its text.
     <Fact>
     Public Sub SubTerminosContrato_FacturaEnCuotas()
         Dim F = Factura("B")
@@ -351,6 +358,9 @@ Public Class Documentos21Tests
         Dim r As New rptSubTerminosContrato
         r.CargarDatos(Mapeo.PorId(Of factura)(ClsVariablesSesion.Instancia.getConn, "factura", F.id))
         Dim Valor = Function(Nombre As String) CStr(r.ReportParameters(Nombre).Value)
+        Dim Texto = Pagina(r, "HtmlPage1")
+        Assert.Contains("la suma de pesos SEISCIENTOS ($ ", Texto)
+        Assert.Contains("en SEIS (6) cuotas mensuales y consecutivas de pesos CIEN ($ ", Texto)
         Assert.Equal("1,0000 TV COD.779010 + GAREX + GAS AD", Valor("DESCRIPCION_FACTURA"))
         Assert.Equal("6", Valor("CUOTAS"))
         Assert.Equal("SEIS", Valor("CUOTAS_LETRAS"))
@@ -362,7 +372,12 @@ Public Class Documentos21Tests
         Assert.Equal("CONTRATO DE ADHESION Y O APERTURA DE CREDITO JUAN", r.Name)
     End Sub
 
-    ' The guarantors' section: the holder's block, one block for each guarantor, and blank ones up to two guarantors.
+    ''' <summary>The text of the report's page item Nombre with each {Parameters.X.Value} replaced by the parameter's value.</summary>
+    Private Shared Function Pagina(r As Telerik.Reporting.Report, Nombre As String) As String
+        Return Text.RegularExpressions.Regex.Replace(CType(r.Items.Find(Nombre, True).Single, Telerik.Reporting.HtmlTextBox).Value, "\{Parameters\.(\w+)\.Value\}", Function(m) CStr(r.ReportParameters(m.Groups(1).Value).Value))
+    End Function
+
+    ' The guarantors' section: the holder's block, one block for each guarantor, and blank ones up to two guarantors; a block's text shows the guarantor's name and DNI.
     <Fact>
     Public Sub SubGarantes_TitularGaranteYUnoEnBlanco()
         ClsVariablesSesion.Instancia.Iniciar(1, 1)
@@ -378,6 +393,7 @@ Public Class Documentos21Tests
         Assert.Equal({"Titular | PEREZ, JUAN | 30111222 | MITRE 55 | " & Puntos,
                       "Garante | GOMEZ, LUIS | 20333444 | " & Puntos & " | 376-4222222",
                       "Garante | " & Puntos & " | .............. | " & Puntos & " | " & Puntos}, Bloques.Select(Fila))
+        Assert.Contains("<strong>Garante</strong></p><p>Apellido y nombre: GOMEZ, LUIS DNI: 20333444</p>", Pagina(Bloques(1), "HtmlPage2"))
     End Sub
 
 End Class

@@ -284,15 +284,27 @@ Public Class FrmReportes11Tests
         frm.Close()
     End Sub
 
-    ' Monitoring builds its filters and asks for a user, and loads no report.
+    ' Monitoring, in cajero's session (not a superuser, so no layout file is written on the desktop), asks for a
+    ' user, then lists the operations of March of the checked users (admin and cajero) in every category: two sales of 1 point and a collection of 2; the unchecked seller's and April's are left out.
     <Fact>
-    Public Sub MonitoreoOperacionesPideUsuarioYNoCargaReporte()
+    Public Sub MonitoreoOperacionesDeLosUsuariosTildados()
         Preparar()
+        Sql("INSERT INTO entidad (id, apellido, nombre) VALUES (2, 'CAJERO', 'LUIS'), (3, 'VENDEDOR', 'EVA')")
+        Sql("INSERT INTO usuario (id, entidad_id, usuario) VALUES (2, 2, 'cajero'), (3, 3, 'vendedor')")
+        Sql("INSERT INTO usuario_sucursal (usuario_id, sucursal_id) VALUES (2, 1), (3, 1)")
+        Sql("INSERT INTO log_categoria (id, descripcion, puntos) VALUES (3, 'VENTAS', 1), (4, 'COBROS', 2)")
+        Sql("INSERT INTO log (fechahora, log, log_categoria_id, usuario_id) VALUES ('2018-03-05', 'VENTA', 3, 1), ('2018-03-06', 'COBRO', 4, 2), ('2018-03-07', 'VENTA', 3, 2), ('2018-03-08', 'VENTA', 3, 3), ('2018-04-02', 'COBRO', 4, 1)")
+        ClsVariablesSesion.Instancia.Iniciar(2, 1)
+        ClsEnumerados.Instancia = New ClsEnumerados
         Dim frm = Abrir("ReporteMonitoreoOperaciones")
         Assert.Equal({"Debe seleccionar un usuario."}, Pulsar(frm))
         Marcar(Filtro(Of CheckedListBox)(frm, "cbxRadUsuarios"), "ADMINISTRADOR")
+        Marcar(Filtro(Of CheckedListBox)(frm, "cbxRadUsuarios"), "CAJERO, LUIS")
         Assert.Empty(Pulsar(frm))
-        Assert.Equal("", Listado(frm))
+        Dim Filas = Listado(frm).Split({vbLf}, StringSplitOptions.None)
+        Assert.Contains(Filas, Function(l) l.Contains("Usuarios: admin, cajero"))
+        Assert.Equal(2, Filas.Count(Function(l) l.Contains("| 3 | VENTAS | 1.00 |")))
+        Assert.Equal(1, Filas.Count(Function(l) l.Contains("| 4 | COBROS | 2.00 |")))
         frm.Close()
     End Sub
 
@@ -326,7 +338,8 @@ Public Class FrmReportes11Tests
     End Sub
 
     ' A conciliated sale of a stock unit of a product of a rubro with an accrued commission: the rubro's row sums the
-    ' sale's entries under the rubro's income account and the commission accrued.
+    ' sale's entries under the rubro's income account and the commission accrued. The chosen seller's sale of February
+    ' and another seller's sale of March are left out.
     <Fact>
     Public Sub ListadoDeComisionesPorRubro()
         Preparar()
@@ -341,17 +354,24 @@ Public Class FrmReportes11Tests
         Dim Iva = Sql("INSERT INTO condicion_iva (descripcion, afip_id) VALUES ('RESPONSABLE INSCRIPTO', 1)")
         Dim Tipo = Sql("INSERT INTO tipo_comprobante (descripcion, letra) VALUES ('FACTURA B', 'B')")
         Dim Pv = Sql("INSERT INTO pto_vta (sucursal_id, nro, factura_electronica_tipo_id) VALUES (1, 11, 2)")
-        Dim F = Factura(#2018-03-05#, "VENTA", "MESA", 1, 200)
-        Sql("UPDATE factura SET condicion_iva_id = @p0, tipo_comprobante_id = @p1, pto_vta_id = @p2, proceso_id = 99110 WHERE id = @p3", Iva, Tipo, Pv, F)
-        Sql("UPDATE factura_linea SET producto_id = @p0 WHERE factura_id = @p1", Prod, F)
-        ' The line sells a stock unit of the product: the unit's category is the product's.
-        Sql("UPDATE factura_linea SET producto_stk_id = @p0 WHERE factura_id = @p1", Sql("INSERT INTO producto_stk (producto_id, cantidad) VALUES (@p0, 1)", Prod), F)
-        Sql("INSERT IGNORE INTO proceso (id, sucursal_id, usuario_id, fechahora) VALUES (99110, 1, 1, '2018-03-05')")
-        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, haber) VALUES (99110, 99111000, 200)")
-        Sql("INSERT INTO comision_devengada (comision_id, factura_id, usuario_id, proceso_id, importe, total_calculo) VALUES (@p0, @p1, 1, 99110, 200, 10)", Comision, F)
+        Sql("INSERT INTO entidad (id, apellido) VALUES (2, 'CAJERO')")
+        Sql("INSERT INTO usuario (id, entidad_id, usuario) VALUES (2, 2, 'cajero')")
+        For Each Venta In {(#2018-03-05#, 1, 99110, 200), (#2018-02-20#, 1, 99111, 300), (#2018-03-06#, 2, 99112, 400)}
+            Dim F = Factura(Venta.Item1, "VENTA", "MESA", 1, Venta.Item4)
+            Sql("UPDATE factura SET condicion_iva_id = @p0, tipo_comprobante_id = @p1, pto_vta_id = @p2, proceso_id = @p3, usuario_id = @p4 WHERE id = @p5", Iva, Tipo, Pv, Venta.Item3, Venta.Item2, F)
+            Sql("UPDATE factura_linea SET producto_id = @p0 WHERE factura_id = @p1", Prod, F)
+            ' The first sells a stock unit of the product: the unit's category is the product's.
+            If Venta.Item3 = 99110 Then Sql("UPDATE factura_linea SET producto_stk_id = @p0 WHERE factura_id = @p1", Sql("INSERT INTO producto_stk (producto_id, cantidad) VALUES (@p0, 1)", Prod), F)
+            Sql("INSERT IGNORE INTO proceso (id, sucursal_id, usuario_id, fechahora) VALUES (@p0, 1, @p1, @p2)", Venta.Item3, Venta.Item2, Venta.Item1)
+            Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, haber) VALUES (@p0, 99111000, @p1)", Venta.Item3, Venta.Item4)
+            Sql("INSERT INTO comision_devengada (comision_id, factura_id, usuario_id, proceso_id, importe, total_calculo) VALUES (@p0, @p1, @p2, @p3, @p4, @p4 / 20)", Comision, F, Venta.Item2, Venta.Item3, Venta.Item4)
+        Next
         Dim frm = Abrir("ListadoDeComisiones")
         Assert.Empty(Pulsar(frm))
-        Assert.Contains("| MUEBLES 11 | 5.00 | 03/05/2018 00:00:00 |  | 200 | 10.0000", Listado(frm))
+        Dim Texto = Listado(frm)
+        Assert.Contains("| MUEBLES 11 | 5.00 | 03/05/2018 00:00:00 |  | 200 | 10.0000", Texto)
+        Assert.DoesNotContain("02/20/2018", Texto)
+        Assert.DoesNotContain("03/06/2018", Texto)
         frm.Close()
     End Sub
 

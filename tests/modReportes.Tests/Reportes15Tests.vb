@@ -138,13 +138,30 @@ Public Class Reportes15Tests
         Sql("INSERT INTO cheque_movimiento (cheque_id, libro_diario_id, pago_prov_id, pago_id) VALUES (1, 1, 1, 0), (2, 2, 0, 1)")
     End Sub
 
+    ''' <summary>With own cheque 300 given to supplier 8 (NORTE SRL) on March 12th, the supplier filter keeps the cheques of the supplier found by its name.</summary>
     <Fact>
     Public Sub ChequesEmitidos_PropiosPorFechaDeEmisionOCobro()
         Cheques()
+        Sql("INSERT INTO proveedor (id, entidad_id, razon_social) VALUES (8, 80, 'NORTE SRL')")
+        Sql("INSERT INTO orden_pago (id, nro_orden, entidad_id, sucursal_id) VALUES (2, 2, 80, 1)")
+        Sql("INSERT INTO pago_prov (id, orden_pago_id, fecha, importe) VALUES (2, 2, '2024-03-12', 300)")
+        Sql("INSERT INTO cheque (id, nro_cheque, banco, pertenece, importe, vencimiento) VALUES (3, '300', 'MACRO', 'PROPIO', 300, '2024-03-25')")
+        Sql("INSERT INTO cheque_movimiento (cheque_id, pago_prov_id) VALUES (3, 2)")
         Dim Texto = Listar("ChequesEmitidos")
         Assert.Contains("| 100 | NACION | TALLER SUR | 1000.0000", Texto)
+        Assert.Contains("| 300 | MACRO | NORTE SRL | 300.0000", Texto)
         Assert.DoesNotContain("GALICIA", Texto)
         Assert.DoesNotContain("| 100 |", Listar("ChequesEmitidos", Sub(f) CType(Filtros(f).OfType(Of ComboBox).First(Function(c) c.Items.Contains("Fecha Cobro")), ComboBox).SelectedItem = "Fecha Cobro"))
+        Texto = Listar("ChequesEmitidos", Sub(f)
+                                              CType(Filtros(f)("chkProveedor"), CheckBox).Checked = True
+                                              Dialogos.Mensajes(AddressOf CType(Filtros(f)("btnBuscaProveedor"), Button).PerformClick, Function(d)
+                                                                                                                                       d.Controls.OfType(Of TextBox).Single.Text = "sur"
+                                                                                                                                       d.DialogResult = DialogResult.OK
+                                                                                                                                       Return True
+                                                                                                                                   End Function)
+                                          End Sub)
+        Assert.Contains("| 100 | NACION | TALLER SUR | 1000.0000", Texto)
+        Assert.DoesNotContain("| 300 |", Texto)
     End Sub
 
     <Fact>
@@ -209,13 +226,17 @@ Public Class Reportes15Tests
         Assert.DoesNotContain("1200", Texto)
     End Sub
 
+    ''' <summary>The purchases of 2024 from supplier SUR with their totals (2 x 121 and 1 x 500); one of December 2023 is left out.</summary>
     <Fact>
-    Public Sub ReporteCompras_SinFechasEnElFormularioNoListaCompras()
+    Public Sub ReporteCompras_ComprasDelAnio()
         Sql("INSERT INTO entidad (id, apellido, nombre) VALUES (70, 'SUR', '')")
-        Sql("INSERT INTO factura (entidad_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura) VALUES (70, 1, '2024-03-05', 'COMPRA', 'A', '0001-1')")
-        Dim Texto = Listar("ReporteCompras")
-        Assert.Contains("[Compras]", Texto)
-        Assert.DoesNotContain("0001-1", Texto)
+        Sql("INSERT INTO factura (id, entidad_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura) VALUES (1, 70, 1, '2024-03-05', 'COMPRA', 'A', '0001-1'), (2, 70, 1, '2024-08-20', 'COMPRA', 'A', '0001-2'), (3, 70, 1, '2023-12-30', 'COMPRA', 'A', '0001-3')")
+        Sql("INSERT INTO factura_linea (factura_id, descripcion, cantidad, precio) VALUES (1, 'PINTURA', 2, 121), (2, 'LIJA', 1, 500), (3, 'CLAVOS', 1, 80)")
+        Dim frm = Abrir("ReporteCompras", #2024-01-01#, #2024-12-31#)
+        Aceptar(frm)
+        Dim Filas = Listado(frm).Split({vbCrLf}, StringSplitOptions.None).Where(Function(l) l.Contains("COMPRA A 0001-")).Select(Function(l) l.Substring(l.IndexOf("COMPRA")))
+        frm.Close()
+        Assert.Equal({"COMPRA A 0001-1 | SUR | 242.00", "COMPRA A 0001-2 | SUR | 500.00"}, Filas)
     End Sub
 
     ''' <summary>An expense of supplier 7 (TALLER SUR) at branch 1 in March: 2 x 121 with 21% VAT of type ALQUILERES (account 42100000), its entry reconciled.</summary>
