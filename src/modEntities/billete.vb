@@ -17,6 +17,12 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        Public ReadOnly Property v_monedaNombre As String
+            Get
+                Return Moneda.nombre
+            End Get
+        End Property
+
         ''' <summary>The denomination in pesos.</summary>
         Public ReadOnly Property Monto As Decimal
             Get

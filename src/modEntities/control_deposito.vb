@@ -92,6 +92,12 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        Public ReadOnly Property v_deposito_nombre As String
+            Get
+                Return Referencia(_Deposito, "deposito", deposito_id).nombre
+            End Get
+        End Property
+
         Public ReadOnly Property v_deposito_NombreDesc As String
             Get
                 Return Referencia(_Deposito, "deposito", deposito_id).v_NombreDesc

@@ -104,6 +104,13 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        ''' <summary>The total before the other taxes.</summary>
+        Public ReadOnly Property ImporteSubtotal As Decimal
+            Get
+                Return fe_ImporteTotal - fe_ImporteOtrosTributos
+            End Get
+        End Property
+
         ''' <summary>The VAT of the invoice's lines at the rate Alicuota.</summary>
         Public ReadOnly Property fe_TotalIva(Alicuota As Decimal) As Decimal
             Get
@@ -126,7 +133,8 @@ Namespace Global.modEntities
                              .monto_iva = If(Gravado, Lineas.Sum(Function(l) Math.Round(l.subtotal * l.iva / 100, 2)), 0D),
                              .fe_ImporteGravado = If(Gravado, Lineas.Sum(Function(l) l.subtotal), 0D),
                              .fe_ImporteExento = If(CStr(Grupo.tipo_iva) = "E", Lineas.Sum(Function(l) l.subtotal), 0D),
-                             .fe_ImporteNoGravado = If(CStr(Grupo.tipo_iva) = "N", Lineas.Sum(Function(l) l.subtotal), 0D)}
+                             .fe_ImporteNoGravado = If(CStr(Grupo.tipo_iva) = "N", Lineas.Sum(Function(l) l.subtotal), 0D),
+                             fe_ImporteOtrosTributos, fe_ImporteTotal}
         End Function
 
     End Class

@@ -25,6 +25,7 @@ Namespace Global.modEntities
         Public Property garantia As Boolean
         Public Property anticipo As Decimal
         Public Property observaciones As String = ""
+        Public Property observacion_proveedor As String = ""
         Public Property lst_FacturaLinea As New List(Of factura_linea)
 
         Private _Cliente As cliente
@@ -193,6 +194,34 @@ Namespace Global.modEntities
         Public ReadOnly Property vAnticipo As Decimal
             Get
                 Return anticipo
+            End Get
+        End Property
+
+        ''' <summary>What the client pays: the order's fornituras (its FORNITURA units and loose ones), materials and jobs.</summary>
+        Public ReadOnly Property v_precioTotal As Decimal
+            Get
+                Return lst_OrdenProducto_stk.Where(Function(x) x.tipo.ToUpper = "FORNITURA").Sum(Function(x) x.vSubTotal) + lst_OrdenFornitura.Sum(Function(x) x.vSubTotal) +
+                    lst_OrdenMaterial.Sum(Function(x) x.vSubTotal) + lst_OrdenTrabajo.Sum(Function(x) x.vSubTotal)
+            End Get
+        End Property
+
+        ''' <summary>The total less the advance.</summary>
+        Public ReadOnly Property vSaldo As Decimal
+            Get
+                Return v_precioTotal - vAnticipo
+            End Get
+        End Property
+
+        Public ReadOnly Property v_ClienteDNI As String
+            Get
+                Return If(Cliente.nro_documento > 0, Cliente.nro_documento.ToString, "")
+            End Get
+        End Property
+
+        ''' <summary>The name of the user who registered the order.</summary>
+        Public ReadOnly Property v_UsuarioRegistro As String
+            Get
+                Return Usuario.ApeyNom
             End Get
         End Property
 

@@ -31,6 +31,35 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        Public ReadOnly Property v_TarjetaNombre As String
+            Get
+                Return Tarjeta_Cobro.Tarjeta.nombre
+            End Get
+        End Property
+
+        ''' <summary>The charge plan's name.</summary>
+        Public ReadOnly Property v_plan As String
+            Get
+                Return Tarjeta_Cobro.nombre
+            End Get
+        End Property
+
+        ''' <summary>Batch and coupon as "lote/cupon".</summary>
+        Public ReadOnly Property v_cuponLote As String
+            Get
+                Return lote & "/" & cupon
+            End Get
+        End Property
+
+        Private _fecha As Date?
+        ''' <summary>The date of the payment's process.</summary>
+        Public ReadOnly Property fecha As Date
+            Get
+                If _fecha Is Nothing Then _fecha = CDate(If(Escalar(ClsVariablesSesion.Instancia.getConn, "SELECT pr.fechahora FROM pago pg JOIN proceso pr ON pr.id = pg.proceso_id WHERE pg.id = @p0", pago_id), Date.MinValue))
+                Return _fecha.Value
+            End Get
+        End Property
+
         Private _Lote_ As lote
         Public ReadOnly Property Lote_ As lote
             Get

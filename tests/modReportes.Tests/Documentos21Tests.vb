@@ -62,6 +62,7 @@ Public Class Documentos21Tests
         Assert.Contains("txtFacNro: 123", Listado)
         Assert.Contains("| SILLA |  | 200.00 |", Listado)
         Assert.Contains("21.00% | 42.00 | 200.00", Listado)
+        Assert.Contains("| 200.00 | 0 | 0 | 0 | 292.00", Listado)
         Assert.Contains("txtPieCAE: 69123456789012", Listado)
         Dim Codigo = DirectCast(r.GetType.GetProperty("codigoBarra", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(r), Telerik.Reporting.Barcode)
         Dim Qr = Text.Encoding.ASCII.GetString(Convert.FromBase64String(Codigo.Value.Substring(Codigo.Value.IndexOf("?p=") + 3)))
@@ -100,6 +101,7 @@ Public Class Documentos21Tests
         Dim Listado = ReportProcessor.Listar(r)
         Assert.Equal({"ORIGINAL", "DUPLICADO"}, CType(r.ReportParameters("parCopias").Value, IEnumerable).Cast(Of Object).Select(Function(x) CStr(x)))
         Assert.Contains("txtFacTipoCod: 001", Listado)
+        Assert.Contains("| 200.00 | 0 | 0 | 0 | 292.00", Listado)
         Assert.Single(Listado.Split({vbLf}, StringSplitOptions.None).Where(Function(l) l.Trim = "txtPieCAE: 69123456789012"))
     End Sub
 

@@ -119,7 +119,7 @@ Public Class Documentos22Tests
         Assert.Contains("[rptLstResumen]", Listado)
         Assert.Contains("[rptLstPagos]", Listado)
         Assert.Contains("4455 | BANCO NACION", Listado)
-        Assert.Contains("B0099", Listado)
+        Assert.Contains("B0099 | 0 | PESOS", Listado)
         Assert.Contains("R-1 | 200", Listado)
         Assert.Contains("txtFecha: Fecha de Pago: " & CStr(#2024-05-10#), Listado)
     End Sub
@@ -132,7 +132,7 @@ Public Class Documentos22Tests
         Rpt.CargarDatos(Op.v_lst_Billete, PagoProv:=Op.lst_PagoProv.First)
         Dim Listado = Listar(Rpt)
         Assert.Contains("txtDetalle: Entregué a DISTRIBUIDORA SUR SA en concepto de la orden de pago Nro 15:", Listado)
-        Assert.Contains("B0099", Listado)
+        Assert.Contains("B0099 | 0 | PESOS", Listado)
     End Sub
 
     ' The receipt of an expense paid by a payment order: the amount in words, the concept and the order's number.

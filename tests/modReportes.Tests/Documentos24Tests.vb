@@ -83,13 +83,16 @@ Public Class Documentos24Tests
     <Fact>
     Public Sub ComprobanteCompostura()
         Dim Rpt As New rptComprobCompostura(ClsVariablesSesion.Instancia)
-        Rpt.CargarDatos(Orden(), True, True)
+        Dim Ot = Orden()
+        Ot.anticipo = 500
+        Rpt.CargarDatos(Ot, True, True)
         Dim Listado = Listar(Rpt)
         Assert.Contains("OT-55 |", Listado)
         Assert.Contains("CAMBIO DE CARBONES | COMPLETO | 1500.00", Listado)
         Assert.Contains("EMPRESA | GRASA | 2.000 | 200.00000", Listado)
         Assert.Contains("CAMBIO DE CARBONES | COMPLETO | 600.00 |", Listado)
         Assert.Contains("txtCosto: " & modFunciones.FuncUtiles.codJulioCesar(680D), Listado)
+        Assert.Equal({1700D, 1200D}, {CType(Rpt.DataSource, orden).v_precioTotal, CType(Rpt.DataSource, orden).vSaldo})
     End Sub
 
     <Fact>

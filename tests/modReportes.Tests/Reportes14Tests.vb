@@ -283,11 +283,15 @@ Public Class Reportes14Tests
         Clientes()
         Sql("INSERT INTO proceso (id, fechahora, sucursal_id) VALUES (9700, '2024-03-05', 1), (9701, '2024-03-06', 1)")
         Sql("INSERT INTO pago (id, proceso_id, importe) VALUES (9700, 9700, 500), (9701, 9701, 200)")
-        Sql("INSERT INTO pago_tarjeta (id, pago_id, importe, cupon, lote) VALUES (9700, 9700, 500, '123', 7), (9701, 9701, 200, '124', 7)")
+        Sql("INSERT INTO tarjeta (id, nombre) VALUES (9700, 'VISA')")
+        Sql("INSERT INTO tarjeta_cobro (id, tarjeta_id, nombre, cuota) VALUES (9700, 9700, 'VISA 3 CUOTAS', 3)")
+        Sql("INSERT INTO pago_tarjeta (id, pago_id, pago_tarjeta_id, importe, cupon, lote) VALUES (9700, 9700, 9700, 500, '123', 7), (9701, 9701, 9700, 200, '124', 7)")
         Sql("INSERT INTO tarjeta_liquidacion_linea (tarjeta_liquidacion_id, pago_tarjeta_id, importe) VALUES (1, 9701, 200)")
         Dim Frm = Abrir("CuponesPendientesLiq")
         Aceptar(Frm)
         Assert.Equal({"123"}, Columna(Frm, "cupon", Nothing))
+        Dim Cupon = CType(CType(Viewer(Frm).Report, Telerik.Reporting.Report).DataSource, List(Of pago_tarjeta)).Single
+        Assert.Equal({"VISA", "VISA 3 CUOTAS", "7/123", "05/03/2024"}, {Cupon.v_TarjetaNombre, Cupon.v_plan, Cupon.v_cuponLote, Cupon.fecha.ToString("dd/MM/yyyy", Globalization.CultureInfo.InvariantCulture)})
         Frm.Close()
     End Sub
 

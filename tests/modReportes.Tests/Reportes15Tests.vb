@@ -286,9 +286,11 @@ Public Class Reportes15Tests
         Dim frm = Abrir("ClaveCredencial")
         Aceptar(frm)
         Dim Rpt = CType(CType(frm.Controls.Find("ReportViewer1", True).Single, Telerik.ReportViewer.WinForms.ReportViewer).Report, rptCredencialClave)
+        Dim Texto = Listado(frm)
         frm.Close()
         Assert.Equal("prueba", Rpt.ReportParameters("parClave").Value)
-        Assert.All({"Barcode1", "Barcode2"}, Sub(b) Assert.Equal("= Parameters.parClave.Value", CType(Rpt.Items.Find(b, True).Single, Telerik.Reporting.Barcode).Value))
+        Assert.Contains("Barcode1: prueba", Texto)
+        Assert.Contains("Barcode2: prueba", Texto)
     End Sub
 
     ''' <summary>Users 1 (admin) and 2 (cajero, not a superuser, so no layout file is written on the desktop); category 3 with its child 4; a log of each user in March.</summary>
