@@ -12,6 +12,26 @@ Namespace Global.modEntities
         Public Property fecha_apertura As Date
         Public Property fecha_cierre As Date
 
+        Public ReadOnly Property v_Fecha_cierre As Date
+            Get
+                Return fecha_cierre
+            End Get
+        End Property
+
+        ''' <summary>The number of fiscal documents (invoices) of the batch.</summary>
+        Public ReadOnly Property vDocumentosFiscales As Integer
+            Get
+                Return CInt(Escalar(ClsVariablesSesion.Instancia.getConn, "SELECT COUNT(*) FROM fiscal_lote_linea WHERE fiscal_lote_id = @p0", id))
+            End Get
+        End Property
+
+        ''' <summary>The total of the batch's invoices.</summary>
+        Public ReadOnly Property v_Total As Decimal
+            Get
+                Return Consultar(Of factura)(ClsVariablesSesion.Instancia.getConn, "SELECT * FROM factura WHERE id IN (SELECT factura_id FROM fiscal_lote_linea WHERE fiscal_lote_id = @p0)", id).Sum(Function(f) f.v_TotalFactura)
+            End Get
+        End Property
+
         ''' <summary>
         ''' The batches of a cash register (0: all) closed desde..hasta (hasta unset: up to now);
         ''' soloConComprobantes keeps those that hold vouchers.

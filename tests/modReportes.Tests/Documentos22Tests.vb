@@ -375,10 +375,11 @@ Public Class Documentos22Tests
         Sql("INSERT INTO caja_forma_pago (caja_operacion_id, forma_pago_id, tipo, importe) VALUES (@p0, @p1, 'APERTURA', 1000)", Op, Efectivo)
         Dim Cierre = Sql("INSERT INTO caja_forma_pago (caja_operacion_id, forma_pago_id, transferencia_linea_id, tipo, importe, adicional) VALUES (@p0, @p1, @p2, 'TRANSFERENCIA', 1500, '{""cierre"": 1}')", Op, Efectivo, Linea)
         Dim Proceso = Sql("INSERT INTO proceso (usuario_id, sucursal_id, caja_operacion_id, fechahora) VALUES (1, 1, @p0, '2024-05-20 11:00')", Op)
-        Sql("INSERT INTO factura (proceso_id, entidad_id, sucursal_id, usuario_id, fecha, tipo_factura, tipo, nro_factura, json) VALUES (@p0, 1, 1, 1, '2024-05-20', 'VENTA', 'B', '0001-00000321', '{""comprobante_pago_mpqr"": ""MP-998877""}')", Proceso)
+        Dim Fc = Sql("INSERT INTO factura (proceso_id, entidad_id, sucursal_id, usuario_id, fecha, tipo_factura, tipo, nro_factura, json) VALUES (@p0, 1, 1, 1, '2024-05-20', 'VENTA', 'B', '0001-00000321', '{""comprobante_pago_mpqr"": ""MP-998877""}')", Proceso)
         Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, sucursal_id, debe) VALUES (@p0, @p1, 1, 300)", Proceso, CtaQR)
         Dim Lote = Sql("INSERT INTO fiscal_lote (nro_lote, caja_id, fecha_apertura, fecha_cierre) VALUES (12, @p0, '2024-05-20 08:00', '2024-05-20 19:00')", Caja)
-        Sql("INSERT INTO fiscal_lote_linea (fiscal_lote_id, factura_id) VALUES (@p0, 1)", Lote)
+        Sql("INSERT INTO fiscal_lote_linea (fiscal_lote_id, factura_id) VALUES (@p0, @p1)", Lote, Fc)
+        Sql("INSERT INTO factura_linea (factura_id, descripcion, cantidad, precio, iva) VALUES (@p0, 'SILLA', 2, 121, 21)", Fc)
         Dim Rpt As New rptComprobanteCaja(ClsVariablesSesion.Instancia)
         Rpt.CargarDatos(Cargar(Of caja_forma_pago)("caja_forma_pago", Cierre))
         Dim Listado = Listar(Rpt)
@@ -388,6 +389,7 @@ Public Class Documentos22Tests
         Assert.Contains("| PESOS | 0 | APERTURA | 1 | Apertura | 1000.0000", Listado)
         Assert.Contains("| TRANSFERENCIA | 0 | 1500.0000 |", Listado)
         Assert.Contains("| 12 | " & Caja & " |", Listado)
+        Assert.Contains("| 05/20/2024 19:00:00 | 1 | 242.00", Listado)
         Assert.Contains("| MERCADOPAGO | FC B 0001-00000321 | MP-998877 | 300.0000", Listado)
     End Sub
 

@@ -82,7 +82,7 @@ Public Class Reportes12Tests
         Aceptar(Frm)
         Dim Controles = Datos(Frm, "Crosstab1").Cast(Of control_deposito).ToList
         Assert.Equal({#2024-03-01#, #2024-03-02#, #2024-03-03#}, Controles.Select(Function(c) c.fecha))
-        Assert.True(Controles.All(Function(c) c.deposito_id = 9700))
+        Assert.True(Controles.All(Function(c) c.deposito_id = 9700 AndAlso c.v_deposito_nombre = "D1"))
         Frm.Close()
     End Sub
 
