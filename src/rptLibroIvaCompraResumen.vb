@@ -12,7 +12,7 @@ Public Class rptLibroIvaCompraResumen
     Public Sub CargarDatos(ByVal desde As Date, ByVal hasta As Date)
         Cargar(Periodo(desde, hasta),
                "SELECT x.iva AS Alicuota, SUM(x.neto) AS Neto, SUM(x.neto * x.iva / 100) AS Iva, SUM(x.neto * (1 + x.iva / 100)) AS Total" &
-               " FROM (SELECT fl.iva, (fl.cantidad * fl.precio - fl.bonificacion) * IF(f.tipo_factura = @p2, -1, 1) AS neto" &
+               " FROM (SELECT fl.iva, (fl.cantidad * fl.precio - fl.bonificacion) / (1 + (fl.iva + fl.suntuario) / 100) * IF(f.tipo_factura = @p2, -1, 1) AS neto" &
                " FROM factura f JOIN factura_linea fl ON fl.factura_id = f.id" &
                " WHERE f.tipo_factura IN (@p3) AND f.anulado = 0 AND DATE(f.fecha) BETWEEN @p0 AND @p1) x" &
                " GROUP BY x.iva ORDER BY x.iva",

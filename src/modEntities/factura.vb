@@ -550,10 +550,10 @@ Namespace Global.modEntities
             End Get
         End Property
 
-        ''' <summary>The net amount of the lines with IVA.</summary>
+        ''' <summary>The net amount of the lines with IVA, negative on a credit note as the journal's tax and total.</summary>
         Public ReadOnly Property vTotalNetoFactura As Decimal
             Get
-                Return lst_FacturaLinea.Where(Function(x) x.iva <> 0).Sum(Function(x) x.v_Subtotal - x.v_montoIva - x.v_montoSuntuario + x.v_iva_bonificacion + x.v_suntuario_bonificacion)
+                Return If(vEsDevolucion, -1, 1) * lst_FacturaLinea.Where(Function(x) x.iva <> 0).Sum(Function(x) x.v_Subtotal - x.v_montoIva - x.v_montoSuntuario + x.v_iva_bonificacion + x.v_suntuario_bonificacion)
             End Get
         End Property
 

@@ -82,7 +82,7 @@ Namespace Global.modEntities
 
         Public ReadOnly Property fe_ImporteGravado As Decimal
             Get
-                Return Factura.vTotalNetoFactura
+                Return Math.Abs(Factura.vTotalNetoFactura)
             End Get
         End Property
 

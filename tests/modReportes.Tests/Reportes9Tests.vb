@@ -172,18 +172,18 @@ Public Class Reportes9Tests
             "(9600, 9600, 1, '2024-03-05', 'COMPRA', 'A', '1', 0), (9601, 9600, 1, '2024-03-06', 'NC COMPRA', 'A', '2', 0), " &
             "(9602, 9601, 1, '2024-03-07', 'VENTA', 'B', '3', 0), (9603, 9601, 1, '2024-03-08', 'NOTA DE CREDITO', 'B', '4', 0), (9604, 9601, 2, '2024-03-08', 'VENTA', 'B', '5', 0)")
         Sql("INSERT INTO factura_linea (id, factura_id, cantidad, precio, bonificacion, iva) VALUES " &
-            "(9600, 9600, 2, 100, 0, 21), (9601, 9600, 1, 50, 0, 10.5), (9602, 9601, 1, 40, 0, 21), (9603, 9602, 1, 200, 0, 21), (9604, 9603, 1, 100, 0, 21), (9605, 9604, 1, 999, 0, 21)")
+            "(9600, 9600, 2, 121, 0, 21), (9601, 9600, 1, 110.5, 0, 10.5), (9602, 9601, 1, 48.4, 0, 21), (9603, 9602, 1, 242, 0, 21), (9604, 9603, 1, 121, 0, 21), (9605, 9604, 1, 999, 0, 21)")
         Dim Frm = Abrir("LibroComprasResumido")
         Pulsar(Frm)
-        Assert.Equal({"50 5", "160 34"}, Filas(Frm).Cast(Of DataRow).Select(Function(r) CDec(r("Neto")).ToString("0") & " " & CDec(r("Iva")).ToString("0")).ToArray)
+        Assert.Equal({100D, 10.5D, 110.5D, 160D, 33.6D, 193.6D}, Filas(Frm).Cast(Of DataRow).SelectMany(Function(r) {"Neto", "Iva", "Total"}.Select(Function(c) Math.Round(CDec(r(c)), 2))).ToArray)
         Frm.Close()
         Frm = Abrir("LibroIvaVentaGenerico")
         Pulsar(Frm)
-        Assert.Equal({242D, -121D}, Filas(Frm).Cast(Of DataRow).Select(Function(r) CDec(r("Total"))).ToArray)
+        Assert.Equal({200D, 42D, 242D, -100D, -21D, -121D}, Filas(Frm).Cast(Of DataRow).SelectMany(Function(r) {"Neto", "Iva", "Total"}.Select(Function(c) Math.Round(CDec(r(c)), 2))).ToArray)
         Frm.Close()
     End Sub
 
-    ''' <summary>An invoice of 100 paid in cash, a receipt of 40 and a delivery note of 3 x 10 to a client, of branch 1 in March.</summary>
+    ''' <summary>An invoice of 100 paid in cash, a receipt of 40 and a delivery note of 3 x 10 to a client, of branch 1 in March; an invoice of 50 and a receipt of 20 of branch 2.</summary>
     Private Shared Sub Comprobantes()
         Datos()
         Sql("INSERT INTO forma_pago (id, nombre, tipo, aplicable, cuenta_id, orden) VALUES (9602, 'EFECTIVO', 'EFECTIVO', 'CLIENTE', 9662, 1)")
@@ -357,7 +357,7 @@ Public Class Reportes9Tests
         Frm.Close()
     End Sub
 
-    ''' <summary>Two sales of branch 1 at its point of sale 3 (121 and 242 with their VAT) and one of branch 2, in March: the company's book, branch 1's, and that of "(TODAS)", a branch of its own.</summary>
+    ''' <summary>Two sales of branch 1 at its point of sale 3 (121 and 242 with their VAT), a credit note of 121 and a sale of branch 2, in March: the company's book, branch 1's, and that of "(TODAS)", a branch of its own.</summary>
     <Fact>
     Public Sub LibroIvaVentaEmpresaYSuc_VentasConSuIvaPorSucursal()
         ClsVariablesSesion.Instancia.Iniciar(1, 1)
@@ -367,16 +367,18 @@ Public Class Reportes9Tests
         Sql("INSERT INTO impuesto (id, nombre, tipo, valor, cuenta_id, orden) VALUES (9700, 'IVA 21', 'DEBITO', 21, 9712, 1)")
         Sql("INSERT INTO forma_pago (id, nombre, tipo, aplicable, cuenta_id) VALUES (9700, 'EFECTIVO', 'EFECTIVO', 'CLIENTE', 9700)")
         Sql("INSERT INTO pto_vta (id, sucursal_id, nro, descripcion) VALUES (9700, 1, 3, 'MOSTRADOR'), (9701, 2, 4, 'NORTE')")
-        Sql("INSERT INTO proceso (id, fechahora, sucursal_id) VALUES (9700, '2024-03-05', 1), (9701, '2024-03-06', 1), (9702, '2024-03-07', 2)")
+        Sql("INSERT INTO proceso (id, fechahora, sucursal_id) VALUES (9700, '2024-03-05', 1), (9701, '2024-03-06', 1), (9702, '2024-03-07', 2), (9703, '2024-03-08', 1)")
         Sql("INSERT INTO factura (id, proceso_id, entidad_id, sucursal_id, pto_vta_id, fecha, tipo_factura, tipo, nro_factura, conciliado) VALUES " &
-            "(9700, 9700, 9600, 1, 9700, '2024-03-05', 'VENTA', 'B', '0003-00000001', 1), (9701, 9701, 9601, 1, 9700, '2024-03-06', 'VENTA', 'B', '0003-00000002', 1), (9702, 9702, 9601, 2, 9701, '2024-03-07', 'VENTA', 'B', '0004-00000001', 1)")
-        Sql("INSERT INTO factura_linea (id, factura_id, cantidad, precio, iva) VALUES (9700, 9700, 1, 121, 21), (9701, 9701, 2, 121, 21), (9702, 9702, 5, 121, 21)")
+            "(9700, 9700, 9600, 1, 9700, '2024-03-05', 'VENTA', 'B', '0003-00000001', 1), (9701, 9701, 9601, 1, 9700, '2024-03-06', 'VENTA', 'B', '0003-00000002', 1), (9702, 9702, 9601, 2, 9701, '2024-03-07', 'VENTA', 'B', '0004-00000001', 1), " &
+            "(9703, 9703, 9600, 1, 9700, '2024-03-08', 'NOTA DE CREDITO', 'B', '0003-00000003', 1)")
+        Sql("INSERT INTO factura_linea (id, factura_id, cantidad, precio, iva) VALUES (9700, 9700, 1, 121, 21), (9701, 9701, 2, 121, 21), (9702, 9702, 5, 121, 21), (9703, 9703, 1, 121, 21)")
         For Each L In {({9700, 9700, 9700, 121, 0}), ({9701, 9700, 9711, 0, 100}), ({9702, 9700, 9712, 0, 21}), ({9703, 9701, 9700, 242, 0}), ({9704, 9701, 9711, 0, 200}), ({9705, 9701, 9712, 0, 42}),
-                       ({9706, 9702, 9700, 605, 0}), ({9707, 9702, 9711, 0, 500}), ({9708, 9702, 9712, 0, 105})}
+                       ({9706, 9702, 9700, 605, 0}), ({9707, 9702, 9711, 0, 500}), ({9708, 9702, 9712, 0, 105}), ({9709, 9703, 9700, 0, 121}), ({9710, 9703, 9711, 100, 0}), ({9711, 9703, 9712, 21, 0})}
             Linea(L(0), L(1), L(2), 0, L(3), L(4), #2024-03-05#, True, If(L(1) = 9702, 2, 1))
         Next
         ClsEnumerados.Instancia = New ClsEnumerados
-        For Each Caso In {({"LibroIvaVentaEmpresa", "800.00", "0003-00000001 100 21", "0003-00000002 200 42", "0004-00000001 500 105"}), ({"LibroIvaVentaSuc", "300.00", "0003-00000001 100 21", "0003-00000002 200 42"})}
+        For Each Caso In {({"LibroIvaVentaEmpresa", "$700,00", "0003-00000001 100 21", "0003-00000002 200 42", "0004-00000001 500 105", "0003-00000003 -100 -21"}),
+                          ({"LibroIvaVentaSuc", "$200,00", "0003-00000001 100 21", "0003-00000002 200 42", "0003-00000003 -100 -21"})}
             Dim Frm = Abrir(Caso(0))
             Assert.Empty(Pulsar(Frm))
             Assert.Equal(Caso.Skip(2).ToArray, Filas(Frm, "Crosstab2").Where(Function(r) r.cuenta_id = 9712).Select(Function(r) r.nro_factura & " " & CDec(r.neto).ToString("0") & " " & CDec(r.impuesto).ToString("0")).ToArray)
