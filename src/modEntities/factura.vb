@@ -473,12 +473,13 @@ Namespace Global.modEntities
             Return Consultar(Of entidad)(ClsVariablesSesion.Instancia.getConn, "SELECT e.* FROM relacion r JOIN entidad e ON e.id = r.entidad_id_Destino WHERE r.entidad_id_Origen = @p0 AND r.relacion = 'GARANTE' ORDER BY r.id", entidad_id)
         End Function
 
+        ''' <summary>The lines grouped by product, price and rate; cant is the quantity without trailing zeros (2, not 2.0000).</summary>
         Public Function getSourceLineas() As IList
             Return (From x In lst_FacturaLinea.OrderBy(Function(l) l.vOrdenAdic)
                     Group By x.producto_stk_id, x.producto_id, x.servicio_id, x.gasto_tipo_id, x.descripcion, x.cod_bar, x.precio, x.iva Into Group
                     Let cantidad = Group.Sum(Function(l) l.cantidad), bonificacion = Group.Sum(Function(l) l.bonificacion)
                     Select New With {.factura_linea_id = Group.First.id, .factura_id = id, producto_stk_id, producto_id, servicio_id, gasto_tipo_id,
-                                     descripcion, .vDescLinea = descripcion, cod_bar, precio, iva, cantidad, .cant = cantidad.ToString("G29"), bonificacion,
+                                     descripcion, .vDescLinea = descripcion, cod_bar, precio, iva, cantidad, .cant = cantidad / 1.0000000000000000000000000000D, bonificacion,
                                      .interes = Group.Sum(Function(l) l.interes), .v_Subtotal = Group.Sum(Function(l) l.v_Subtotal),
                                      .vCantBultos = Group.Sum(Function(l) l.cant_bultos),
                                      .vAdicPorcPromocion = If(cantidad * precio = 0, 0D, Math.Round(bonificacion * 100 / (cantidad * precio), 2)),

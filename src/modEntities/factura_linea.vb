@@ -534,9 +534,9 @@ Namespace Global.modEntities
 
         ''' <summary>
         ''' The expense lines (gasto_tipo_id) of the purchases of a branch (0: all) between the dates, with
-        ''' conciliados "SI", "NO" or "AMBOS" and real (Nothing: both).
+        ''' conciliados "SI" or True, "NO" or False, "AMBOS" or Nothing and real (Nothing: both).
         ''' </summary>
-        Public Shared Function FillListGastos(ByVal Conn As MySqlConnection, ByVal Desde As Date, ByVal Hasta As Date, ByVal sucursal_id As Integer, ByVal conciliados As String, ByVal real As Boolean?, ByVal p6 As Boolean, ByVal p7 As Boolean, ByVal p8 As Boolean) As List(Of factura_linea)
+        Public Shared Function FillListGastos(ByVal Conn As MySqlConnection, ByVal Desde As Date, ByVal Hasta As Date, ByVal sucursal_id As Integer, ByVal conciliados As Object, ByVal real As Boolean?, ByVal p6 As Boolean, ByVal p7 As Boolean, ByVal p8 As Boolean) As List(Of factura_linea)
             Dim Valores As New List(Of Object) From {Desde.Date, Hasta.Date.AddDays(1).AddSeconds(-1)}
             Dim Sql = "SELECT fl.*, f.proceso_id, f.fecha FROM factura_linea fl JOIN factura f ON f.id = fl.factura_id WHERE f.tipo_factura IN ('COMPRA','ND COMPRA','NC COMPRA') AND fl.gasto_tipo_id > 0 AND f.fecha BETWEEN @p0 AND @p1"
             If sucursal_id > 0 Then

@@ -170,7 +170,7 @@ Public Class Documentos23Tests
     End Sub
 
     ' A note of an invoice to a client: the picking's note with the client's invoice count and the bags of its lines,
-    ' and the note with prices, one row a line at the invoice line's price.
+    ' and the note with prices, one row a line at the invoice line's price; the invoice with prices, its line's quantity.
     <Fact>
     Public Sub RemitosDeFactura()
         Sesion()
@@ -194,6 +194,11 @@ Public Class Documentos23Tests
         Assert.Contains("txtNroPresupuesto: 0001-00000045", Listado)
         Assert.Contains("txtCliente: SOSA, ANA", Listado)
         Assert.Contains(Linea & " | MESA | 2 | M-1 | 150", Listado)
+        Sql("UPDATE factura SET pto_vta_id = @p0, lista_precio_id = @p1", Sql("INSERT INTO pto_vta (sucursal_id, nro, descripcion) VALUES (1, 1, 'MOSTRADOR')"), Sql("INSERT INTO lista_precio (nombre) VALUES ('MINORISTA')"))
+        Sql("INSERT INTO cliente (entidad_id) VALUES (@p0)", Cli)
+        Precios = New rptFacturaRemitoPrecios(ClsVariablesSesion.Instancia)
+        Precios.CargarDatos(Cargar(Of factura)("factura", Fc))
+        Assert.Contains(Linea & " | MESA | 5 | 150", ReportProcessor.Listar(Precios))
     End Sub
 
     ' The bag ticket of a note's line: the client, the bag's type and number, and its code in the barcode.

@@ -241,12 +241,17 @@ Public Class Reportes15Tests
         Assert.Contains("| 200.0000 | 42100000 | MARZO | 0001-7 | A | 70 | 0 | SIN DEFINIR", Texto)
     End Sub
 
+    ''' <summary>Conciliated or not (REPORTE_DEFECTO Nothing): the expense and a purchase's expense line of 242 with its VAT, 200 net.</summary>
     <Fact>
     Public Sub ResumenGastos_GastosDelPeriodoPorCuenta()
         Gastos()
+        Sql("INSERT INTO parametro (nombre, valor) VALUES ('REPORTE_DEFECTO', 'Nothing')")
+        Sql("INSERT INTO factura (id, entidad_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura, conciliado) VALUES (5, 70, 1, '2024-03-08', 'COMPRA', 'A', '0003-9', 0)")
+        Sql("INSERT INTO factura_linea (factura_id, gasto_tipo_id, descripcion, cantidad, precio, iva) VALUES (5, 1, 'LUZ', 1, 242, 21)")
         Dim Texto = Listar("ResumenGastos")
         Assert.Contains("TextBox16: Informe de Gastos", Texto)
         Assert.Contains("| ALQUILERES | TALLER SUR | 03/05/2024 00:00:00 | 200.0000 | 42100000 | MARZO | 0001-7 | A | 70", Texto)
+        Assert.Contains("| ALQUILERES | SUR | 03/08/2024 00:00:00 | 200", Texto)
     End Sub
 
     <Fact>
