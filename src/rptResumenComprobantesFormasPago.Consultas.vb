@@ -2,7 +2,7 @@ Imports MySql.Data.MySqlClient
 Imports modEntities
 
 ''' <summary>
-''' The queries of rptResumenComprobantesFormasPago's CargarDatos: the branch's invoices and notes, receipts and
+''' The queries of rptResumenComprobantesFormasPago's CargarDatos: the branch's ("(TODAS)", id 0: every branch's) invoices and notes, receipts and
 ''' delivery notes of the period (by the hour when filtrarPorHora, else by whole days), of one cash register
 ''' when cajaId is not 0.
 ''' </summary>
@@ -18,7 +18,7 @@ Partial Public Class rptResumenComprobantesFormasPago
     Private Shared Function mcVentaGlobal(ByVal sucursal_id As Integer, ByVal desde As Date, ByVal hasta As Date, ByVal filtrarPorHora As Boolean, ByVal cajaId As Integer) As MySqlCommand
         Dim P = Periodo(desde, hasta, filtrarPorHora)
         Return Mapeo.Comando(ClsVariablesSesion.Instancia.getConn,
-                             "SELECT f.* FROM factura f WHERE f.sucursal_id = @p0 AND f.fecha BETWEEN @p1 AND @p2 AND (@p3 = 0 OR f.caja_id = @p3) ORDER BY f.fecha, f.id",
+                             "SELECT f.* FROM factura f WHERE (@p0 = 0 OR f.sucursal_id = @p0) AND f.fecha BETWEEN @p1 AND @p2 AND (@p3 = 0 OR f.caja_id = @p3) ORDER BY f.fecha, f.id",
                              {sucursal_id, P(0), P(1), cajaId})
     End Function
 
@@ -26,7 +26,7 @@ Partial Public Class rptResumenComprobantesFormasPago
         Dim P = Periodo(desde, hasta, filtrarPorHora)
         Return Mapeo.Comando(ClsVariablesSesion.Instancia.getConn,
                              "SELECT r.* FROM recibo r LEFT JOIN proceso p ON p.id = r.proceso_id LEFT JOIN caja_operacion co ON co.id = p.caja_operacion_id" &
-                             " WHERE r.sucursal_id = @p0 AND r.fechahora BETWEEN @p1 AND @p2 AND (@p3 = 0 OR co.caja_id = @p3) ORDER BY r.fechahora, r.id",
+                             " WHERE (@p0 = 0 OR r.sucursal_id = @p0) AND r.fechahora BETWEEN @p1 AND @p2 AND (@p3 = 0 OR co.caja_id = @p3) ORDER BY r.fechahora, r.id",
                              {sucursal_id, P(0), P(1), cajaId})
     End Function
 

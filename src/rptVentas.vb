@@ -38,14 +38,14 @@ Partial Public Class rptVentas
         Me.Name = "rptVentas"
     End Sub
 
-    ''' <summary>SucursalID 0 is the session's branch; CajaID 0 every register (a register keeps the hours given).</summary>
+    ''' <summary>SucursalID 0 ("(TODAS)") is every branch; CajaID 0 every register (a register keeps the hours given).</summary>
     Public Sub CargarDatos(desde As Date, hasta As Date, conciliado As Boolean?, Optional SucursalID As Integer = 0, Optional CajaID As Integer = 0, Optional filtrarPorHora As Boolean = False)
         filtrarPorHora = filtrarPorHora Or CajaID > 0
-        Dim suc = If(SucursalID > 0, ClsEnumerados.Instancia.lst_Sucursal.Find(Function(s) s.id = SucursalID), ClsVariablesSesion.Instancia.Sucursal)
-        txtFechas.Value = suc.nombre & vbNewLine & "Desde: " & desde.ToString(If(filtrarPorHora, "g", "d")) & " Hasta: " & hasta.ToString(If(filtrarPorHora, "g", "d"))
+        Dim suc = ClsEnumerados.Instancia.lst_Sucursal.Find(Function(s) s.id = SucursalID)
+        txtFechas.Value = If(suc Is Nothing, "(TODAS)", suc.nombre) & vbNewLine & "Desde: " & desde.ToString(If(filtrarPorHora, "g", "d")) & " Hasta: " & hasta.ToString(If(filtrarPorHora, "g", "d"))
         txtImpresion.Value = "Impresión: " & ClsVariablesSesion.Instancia.FechaHora.ToString("g")
 
-        Dim facturas = factura.FillListByParameters(ClsVariablesSesion.Instancia.getConn, "", desde, hasta, 0, False, "CLIENTE", 0, If(conciliado Is Nothing, "AMBOS", If(conciliado, "SI", "NO")), True, suc.id, 0, Nothing, 0, 0, filtrarPorHora, 0, 0, Nothing, CajaID)
+        Dim facturas = factura.FillListByParameters(ClsVariablesSesion.Instancia.getConn, "", desde, hasta, 0, False, "CLIENTE", 0, If(conciliado Is Nothing, "AMBOS", If(conciliado, "SI", "NO")), True, SucursalID, 0, Nothing, 0, 0, filtrarPorHora, 0, 0, Nothing, CajaID)
         factura.CargarRelaciones(facturas)
 
         Dim filas = facturas.GroupBy(Function(f) f.usuario_id).Select(Function(g) New With {

@@ -19,6 +19,7 @@ Namespace Global.UC_FechaAmigable
             AddHandler Combo.SelectedIndexChanged, AddressOf Combo_SelectedIndexChanged
             Controls.AddRange(New Control() {Combo, dtpDesde, dtpHasta})
             AutoSize = True
+            AutoSizeMode = AutoSizeMode.GrowAndShrink
             setOrientacion(False)
             SetDefecto("Hoy")
         End Sub

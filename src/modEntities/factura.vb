@@ -806,14 +806,14 @@ Namespace Global.modEntities
 
         ''' <summary>
         ''' The invoices between the dates (whole days unless filtrarPorHora) of a kind (tipo_factura, ""
-        ''' all), of an entity (0: all), of the branch sucursal_id (0: the session's) unless
+        ''' all), of an entity (0: all), of the branch sucursal_id (left out: the session's; 0, "(TODAS)": all) unless
         ''' todasSucursales, of clients ("CLIENTE") or suppliers ("PROVEEDOR") or both (""), of a seller (0:
         ''' all), conciliated "SI" / "NO" / "AMBOS", credit notes unless Not conNotasCredito, real (Nothing:
         ''' both), and of a cash register (0: all). The other arguments are taken and not used.
         ''' </summary>
         Public Shared Function FillListByParameters(ByVal Conn As MySqlConnection, Optional ByVal tipo_factura As String = "", Optional ByVal desde As Date = Nothing, Optional ByVal hasta As Date = Nothing, Optional ByVal entidad_id As Integer = 0,
                                                     Optional ByVal todasSucursales As Boolean = False, Optional ByVal tipoEntidad As String = "", Optional ByVal usuario_id As Integer = 0, Optional ByVal conciliados As String = "AMBOS",
-                                                    Optional ByVal conNotasCredito As Boolean = True, Optional ByVal sucursal_id As Integer = 0, Optional ByVal p11 As Integer = 0, Optional ByVal real As Boolean? = Nothing,
+                                                    Optional ByVal conNotasCredito As Boolean = True, Optional ByVal sucursal_id As Integer = -1, Optional ByVal p11 As Integer = 0, Optional ByVal real As Boolean? = Nothing,
                                                     Optional ByVal p13 As Integer = 0, Optional ByVal p14 As Integer = 0, Optional ByVal filtrarPorHora As Boolean = False, Optional ByVal p16 As Integer = 0, Optional ByVal p17 As Integer = 0,
                                                     Optional ByVal p18 As Object = Nothing, Optional ByVal caja_id As Integer = 0, Optional ByVal p20 As Boolean = False, Optional ByVal p21 As Boolean = False, Optional ByVal p22 As Object = Nothing,
                                                     Optional ByVal p23 As Object = Nothing, Optional ByVal p24 As Object = Nothing, Optional ByVal p25 As Object = Nothing, Optional ByVal p26 As Object = Nothing, Optional ByVal p27 As Object = Nothing) As List(Of factura)
@@ -825,7 +825,7 @@ Namespace Global.modEntities
             Dim Sql = "SELECT f.* FROM factura f WHERE f.fecha BETWEEN @p0 AND @p1"
             Sql &= Igual("f.tipo_factura", tipo_factura, tipo_factura <> "", Valores)
             Sql &= Igual("f.entidad_id", entidad_id, entidad_id > 0, Valores)
-            If Not todasSucursales Then Sql &= Igual("f.sucursal_id", If(sucursal_id > 0, sucursal_id, SucursalSesion()), True, Valores)
+            If Not todasSucursales AndAlso sucursal_id <> 0 Then Sql &= Igual("f.sucursal_id", If(sucursal_id > 0, sucursal_id, SucursalSesion()), True, Valores)
             Select Case If(tipoEntidad, "").ToUpper()
                 Case "CLIENTE" : Sql &= Igual("f.tipo_factura", TiposCliente.ToList(), True, Valores, " IN ")
                 Case "PROVEEDOR" : Sql &= Igual("f.tipo_factura", TiposProveedor.ToList(), True, Valores, " IN ")

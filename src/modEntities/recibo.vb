@@ -162,13 +162,13 @@ Namespace Global.modEntities
 
         ''' <summary>
         ''' The receipts dated desde..hasta (whole days, or to the minute with filtrarPorHora) of a client
-        ''' (entidad_id) and a collector (usuario_id) (0: all); of a branch (sucursal_id, 0: the session's),
+        ''' (entidad_id) and a collector (usuario_id) (0: all); of a branch (sucursal_id, left out: the session's; 0, "(TODAS)": all),
         ''' of every branch (todasSucursales) or of every company's branch (todasEmpresas); conciliated
         ''' "SI" / "NO" (else both); with the annulled ones (conAnulados); of a cash register (caja_id, 0: all).
         ''' </summary>
         Public Shared Function FillListByFilter(ByVal Conn As MySqlConnection, ByVal desde As Date, ByVal hasta As Date, Optional ByVal entidad_id As Integer = 0,
                                                 Optional ByVal todasSucursales As Boolean = False, Optional ByVal usuario_id As Integer = 0, Optional ByVal conciliados As String = "AMBOS",
-                                                Optional ByVal conAnulados As Boolean = False, Optional ByVal sucursal_id As Integer = 0, Optional ByVal filtrarPorHora As Boolean = False,
+                                                Optional ByVal conAnulados As Boolean = False, Optional ByVal sucursal_id As Integer = -1, Optional ByVal filtrarPorHora As Boolean = False,
                                                 Optional ByVal caja_id As Integer = 0, Optional ByVal todasEmpresas As Boolean = False) As List(Of recibo)
             Dim F As New Filtro
             If filtrarPorHora Then
@@ -178,7 +178,7 @@ Namespace Global.modEntities
                 F.Donde("r.fechahora>=" & F.P(desde.Date))
                 F.Donde("r.fechahora<" & F.P(hasta.Date.AddDays(1)))
             End If
-            If Not todasSucursales AndAlso Not todasEmpresas Then F.Donde("r.sucursal_id=" & F.P(If(sucursal_id > 0, sucursal_id, factura.SucursalSesion())))
+            If Not todasSucursales AndAlso Not todasEmpresas AndAlso sucursal_id <> 0 Then F.Donde("r.sucursal_id=" & F.P(If(sucursal_id > 0, sucursal_id, factura.SucursalSesion())))
             If todasSucursales AndAlso Not todasEmpresas Then F.Donde("r.sucursal_id IN (SELECT s.id FROM sucursal s JOIN sucursal ss ON ss.empresa_id=s.empresa_id WHERE ss.id=" & F.P(factura.SucursalSesion()) & ")")
             If entidad_id > 0 Then F.Donde("r.cliente_id=" & F.P(entidad_id))
             If usuario_id > 0 Then F.Donde("r.usuario_id=" & F.P(usuario_id))

@@ -97,7 +97,7 @@ Public Class FrmReportes10Tests
         Assert.Contains("700.0000 | 0.0000 |", Listado)
     End Sub
 
-    ' A credit note subtracts from its user's total; another month is out. The branch variant takes the chosen branch.
+    ' A credit note subtracts from its user's total; another month is out. The branch variant takes the chosen branch, "(TODAS)" every branch.
     <Fact>
     Public Sub VentasResUsuSumaPorUsuarioConNotasDeCreditoRestando()
         Clientes()
@@ -107,8 +107,14 @@ Public Class FrmReportes10Tests
         For Each Nombre In {"ReporteVentasResUsu", "ReporteVentasResUsuSucursal"}
             Dim Listado = Listar(Nombre, #2019-05-01#, #2019-05-31#)
             Assert.Contains("admin | 2 | 150.00", Listado)
-            Assert.Contains("txtTotal: Total: 150.00", Listado)
+            Assert.Contains("txtTotal: Total: 150,00", Listado)
         Next
+        Sql("INSERT INTO sucursal (id, empresa_id, nombre, nro) VALUES (2, 1, 'NORTE', 2)")
+        Sql("UPDATE factura SET sucursal_id = 2 WHERE id = @p0", Factura(#2019-05-12 10:00:00#, "VENTA", "SILLA", 1, 30))
+        Assert.Contains("admin | 2 | 150.00", Listar("ReporteVentasResUsuSucursal", #2019-05-01#, #2019-05-31#))
+        Dim Todas = Listar("ReporteVentasResUsuSucursal", #2019-05-01#, #2019-05-31#, Sub(f) CType(Control(f, "spcIzq"), SplitContainer).Panel1.Controls.OfType(Of ComboBox).Single(Function(c) TypeOf c.SelectedItem Is sucursal).SelectedIndex = 0)
+        Assert.Contains("txtFechas: (TODAS)", Todas)
+        Assert.Contains("admin | 3 | 180.00", Todas)
     End Sub
 
     ' The conciliated filter (hidden: REPORTE_DEFECTO) drops the unconciliated sale; each sale shows its client and payments.

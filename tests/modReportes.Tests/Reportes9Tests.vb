@@ -35,6 +35,11 @@ Public Class Reportes9Tests
         Return Formulario.Abrir(Nombre, Desde, Hasta)
     End Function
 
+    ''' <summary>Chooses "(TODAS)", the first item of the form's branch combo.</summary>
+    Private Shared Sub Todas(ByVal Frm As FrmReportes)
+        CType(Control(Frm, "spcIzq"), SplitContainer).Panel1.Controls.OfType(Of ComboBox).Single(Function(c) TypeOf c.SelectedItem Is sucursal).SelectedIndex = 0
+    End Sub
+
     Private Shared Sub Tildar(ByVal Lista As CheckedListBox, ByVal Condicion As Func(Of Object, Boolean))
         For i = 0 To Lista.Items.Count - 1
             Lista.SetItemChecked(i, Condicion(Lista.Items(i)))
@@ -143,13 +148,17 @@ Public Class Reportes9Tests
         Linea(9600, 9601, 9600, 9600, 100, 0, #2024-03-05#)
         Linea(9601, 9601, 9601, 9600, 0, 30, #2024-03-05#)
         Linea(9602, 9602, 9600, 9600, 5, 0, #2024-03-20#)
+        Linea(9603, 9601, 9600, 9600, 7, 0, #2024-03-05#, True, 2)
         Dim Frm = Abrir("ReportePlanillaCaja", #2024-03-05#, #2024-03-05#)
         Pulsar(Frm)
         Assert.Equal({"CUENTA CORRIENTE 100", "SEÑA -30"}, Filas(Frm).Cast(Of DataRow).Select(Function(r) r("FormaPago") & " " & CDec(r("Saldo")).ToString("0")).ToArray)
+        Todas(Frm)
+        Pulsar(Frm)
+        Assert.Equal({"CUENTA CORRIENTE 107", "SEÑA -30"}, Filas(Frm).Cast(Of DataRow).Select(Function(r) r("FormaPago") & " " & CDec(r("Saldo")).ToString("0")).ToArray)
         Frm.Close()
     End Sub
 
-    ''' <summary>The collapsible cash sheet of the session's branch, of the chosen branch, and of the cash register.</summary>
+    ''' <summary>The collapsible cash sheet of the session's branch, of the chosen branch, of "(TODAS)", and of the cash register.</summary>
     <Fact>
     Public Sub ReportePlanillaCajaColapsable_MovimientosDelPeriodoPorComprobante()
         Datos()
@@ -161,10 +170,14 @@ Public Class Reportes9Tests
             Dim Frm = Abrir(Nombre, #2024-03-05#, #2024-03-20#)
             Pulsar(Frm)
             Assert.Equal({"FC 2", "RC 1", "FC 2"}, Filas(Frm).Cast(Of DataRow).Select(Function(r) CStr(r("Comprobante"))).ToArray)
+            Todas(Frm)
+            Pulsar(Frm)
+            Assert.Equal({"FC 2 100", "FC 2 7", "RC 1 5", "FC 2 0"}, Filas(Frm).Cast(Of DataRow).Select(Function(r) r("Comprobante") & " " & CDec(r("Ingreso")).ToString("0")).ToArray)
             Frm.Close()
         Next
     End Sub
 
+    ''' <summary>Prices include VAT: a purchase of 2 x 121 (21%) and 110.5 (10.5%) with a credit note of 48.4, a sale of 242 with a credit note of 121, and a sale of branch 2.</summary>
     <Fact>
     Public Sub LibrosIva_NetoEIvaPorAlicuotaYPorComprobante()
         Datos()
@@ -194,30 +207,40 @@ Public Class Reportes9Tests
         Sql("INSERT INTO pago (id, recibo_id, forma_pago_id, importe) VALUES (9611, 9610, 9602, 40)")
         Sql("INSERT INTO remito (id, num_remito, fechahora, sucursal_origen_id, entidad_destino_id, usuario_id) VALUES (9610, 'R-7', '2024-03-07 09:00', 1, 9601, 1)")
         Sql("INSERT INTO remito_linea (id, remito_id, cantidad, precio, costo) VALUES (9610, 9610, 3, 10, 4)")
+        Sql("INSERT INTO sucursal (id, empresa_id, nombre, nro) VALUES (2, 1, 'NORTE', 2)")
+        Sql("INSERT INTO factura (id, entidad_id, usuario_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura, conciliado, anulado) VALUES (9612, 9601, 1, 2, '2024-03-06', 'VENTA', 'B', '0002-00000011', 1, 0)")
+        Sql("INSERT INTO factura_linea (id, factura_id, cantidad, precio, bonificacion, iva) VALUES (9612, 9612, 1, 50, 0, 21)")
+        Sql("INSERT INTO recibo (id, nro_recibo, tipo, cliente_id, sucursal_id, fechahora, conciliado, anulado) VALUES (9611, 16, 'X', 9600, 2, '2024-03-07 10:00', 1, 0)")
+        Sql("INSERT INTO pago (id, factura_id, recibo_id, forma_pago_id, importe) VALUES (9612, 9612, 0, 9602, 50), (9613, 0, 9611, 9602, 20)")
+        ClsEnumerados.Instancia = New ClsEnumerados
     End Sub
 
-    ''' <summary>The summaries of the session's branch or of the chosen one, with the delivery notes' costs or not.</summary>
+    ''' <summary>The summaries of the session's branch or of the chosen one ("(TODAS)": every branch), with the delivery notes' costs or not.</summary>
     <Fact>
     Public Sub ResumenComprobantes_FacturasRecibosYRemitosDelPeriodo()
         Comprobantes()
         For Each Nombre In {"ResumenComprobantes", "ResumenComprobantesSuc", "ResumenComprobantesCostosCaja", "ResumenComprobantesSucCostosCaja", "ResumenComprobantesAgrupado", "ResumenComprobantesAgrupadoSuc"}
             Dim Frm = Abrir(Nombre)
+            If Nombre.Contains("Suc") Then Todas(Frm)
             Assert.Empty(Pulsar(Frm))
-            Assert.Equal({"VENTA/DEBITO B 0001-00000010 PEREZ, ANA 100", "RECIBO X 15  40", "REMITO CLIENTE R-7 GOMEZ, LUIS 30"},
+            Assert.Equal(If(Nombre.Contains("Suc"), {"VENTA/DEBITO B 0001-00000010 PEREZ, ANA 100", "VENTA/DEBITO B 0002-00000011 GOMEZ, LUIS 50", "RECIBO X 15  40", "RECIBO X 16  20", "REMITO CLIENTE R-7 GOMEZ, LUIS 30"},
+                                                     {"VENTA/DEBITO B 0001-00000010 PEREZ, ANA 100", "RECIBO X 15  40", "REMITO CLIENTE R-7 GOMEZ, LUIS 30"}),
                          Filas(Frm, "ctbComprobantes").Select(Function(f) f.Comprobante & " " & f.Numero & " " & f.Nombre & " " & CDec(f.TotalPagos).ToString("0")).ToArray)
             Frm.Close()
         Next
     End Sub
 
-    ''' <summary>A purchase without payments of its own gets the order 0 and no payment method.</summary>
+    ''' <summary>A purchase without payments of its own gets the order 0 and no payment method; "(TODAS)" takes branch 2's invoice and receipt.</summary>
     <Fact>
     Public Sub ResumenComprobantesFormasPago_ComprobantesConSuFormaDePago()
         Comprobantes()
         Sql("INSERT INTO factura (id, entidad_id, usuario_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura, conciliado, anulado) VALUES (9611, 9600, 1, 1, '2024-03-05 12:00', 'COMPRA', 'A', '0005-00000099', 1, 0)")
         For Each Nombre In {"ResumenComprobantesFormasPago", "ResumenComprobantesFormasPagoSuc"}
             Dim Frm = Abrir(Nombre)
+            If Nombre.EndsWith("Suc") Then Todas(Frm)
             Assert.Empty(Pulsar(Frm))
-            Assert.Equal({"VENTA/DEBITO B EFECTIVO 1 100", "COMPRA/DEBITO A  0 0", "RECIBO X EFECTIVO 1 40"},
+            Assert.Equal(If(Nombre.EndsWith("Suc"), {"VENTA/DEBITO B EFECTIVO 1 100", "COMPRA/DEBITO A  0 0", "VENTA/DEBITO B EFECTIVO 1 50", "RECIBO X EFECTIVO 1 40", "RECIBO X EFECTIVO 1 20"},
+                                                     {"VENTA/DEBITO B EFECTIVO 1 100", "COMPRA/DEBITO A  0 0", "RECIBO X EFECTIVO 1 40"}),
                          CType(Reporte(Frm).DataSource, IEnumerable).Cast(Of Object).Select(Function(f) f.v_Comprobante & " " & f.formaPago & " " & f.ordenFormaPago & " " & CDec(f.importePago).ToString("0")).ToArray)
             Frm.Close()
         Next
