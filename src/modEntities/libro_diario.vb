@@ -616,19 +616,18 @@ Namespace Global.modEntities
         End Function
 
         ''' <summary>
-        ''' The lines of the bank accounts (banco_sucursal_cuenta) due within desde..hasta, reconciled
-        ''' or not; agruparSaldo gives one balance row per account and currency.
+        ''' The lines of the bank accounts (banco_sucursal_cuenta) due within desde..hasta, reconciled with
+        ''' the bank (banco_conciliacion) or not; agruparSaldo gives one balance row per account and currency.
         ''' </summary>
         Public Shared Function FillListBancos(ByVal Conn As MySqlConnection, ByVal desde As Date, ByVal hasta As Date, ByVal conciliados As Boolean?, Optional ByVal agruparSaldo As Boolean = False) As List(Of libro_diario)
             Dim F As New Filtro
             F.Donde("(l.cuenta_id IN (SELECT cuenta_id FROM banco_sucursal_cuenta) OR c.madre_id IN (SELECT cuenta_id FROM banco_sucursal_cuenta))")
+            If conciliados.HasValue Then F.Donde("l.id " & If(conciliados.Value, "", "NOT ") & "IN (SELECT libro_diario_id FROM banco_conciliacion)")
             If agruparSaldo Then
                 F.Donde("l.vencimiento<" & F.P(hasta.Date))
-                Comunes(F, 0, 0, conciliados, Nothing)
                 Return F.Consultar(Of libro_diario)(SELECT_SALDO, GROUP_SALDO, Conn)
             End If
             Fechas(F, "l.vencimiento", desde, hasta)
-            Comunes(F, 0, 0, conciliados, Nothing)
             Return F.Consultar(Of libro_diario)(SELECT_LD, "ORDER BY l.vencimiento, l.id", Conn)
         End Function
 

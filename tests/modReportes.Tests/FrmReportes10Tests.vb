@@ -301,12 +301,19 @@ Public Class FrmReportes10Tests
         ClsEnumerados.Instancia = New ClsEnumerados
     End Sub
 
+    ' "SI" lists the deposit the bank reconciled (banco_conciliacion), "NO" the one it has not.
     <Fact>
     Public Sub BancosMovimientosDeLasCuentasBancarias()
         Fondos()
+        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, sucursal_id, debe, haber, vencimiento) VALUES (9920, 11120001, 1, 120, 0, '2019-05-20')")
+        Sql("INSERT INTO banco_conciliacion (libro_diario_id, banco_conciliado) SELECT id, '2019-05-15' FROM libro_diario WHERE debe = 300")
         Dim Listado = Listar("Bancos", #2019-05-01#, #2019-06-30#)
         Assert.Contains("| 11120001 | 11120001 | 1 | 0 | 05/10/2019 00:00:00 | 0 | 1 | NACION CENTRO CUENTA 123 | VENTA | 300.0000 | 0.0000 |", Listado)
         Assert.DoesNotContain("250", Listado)
+        Assert.DoesNotContain("120.0000", Listado)
+        Listado = Listar("Bancos", #2019-05-01#, #2019-06-30#, Sub(f) CType(Control(f, "spcIzq"), SplitContainer).Panel1.Controls.OfType(Of ComboBox).Single(Function(c) c.Items.Contains("SI")).SelectedIndex = 1)
+        Assert.Contains("| VENTA | 120.0000 | 0.0000 |", Listado)
+        Assert.DoesNotContain("300.0000", Listado)
     End Sub
 
     <Fact>
