@@ -1159,7 +1159,7 @@ CREATE TABLE relacion (
 -- stock: products, stock units, deposits, movements (issue 18)
 CREATE TABLE IF NOT EXISTS producto (
   id INT AUTO_INCREMENT PRIMARY KEY, cod_bar VARCHAR(60) NOT NULL DEFAULT '', descripcion VARCHAR(200) NOT NULL DEFAULT '',
-  marca VARCHAR(100) NOT NULL DEFAULT '', marca_id INT NOT NULL DEFAULT 0, rubro_id INT NOT NULL DEFAULT 0, proveedor_id INT NOT NULL DEFAULT 0,
+  marca VARCHAR(100) NOT NULL DEFAULT '', marca_id INT NOT NULL DEFAULT 0, rubro_id INT NOT NULL DEFAULT 0,
   padre_producto_id INT NOT NULL DEFAULT 0, baja TINYINT(1) NOT NULL DEFAULT 0, es_producto_stk TINYINT(1) NOT NULL DEFAULT 0,
   control_lote TINYINT(1) NOT NULL DEFAULT 0, stock_minimo DECIMAL(14,2) NOT NULL DEFAULT 0, stock_maximo DECIMAL(14,2) NOT NULL DEFAULT 0,
   producto_servicio_id INT NOT NULL DEFAULT 0, modelo_id INT NOT NULL DEFAULT 0, precio DECIMAL(14,4) NOT NULL DEFAULT 0, cant_bulto_cerrado DECIMAL(14,3) NOT NULL DEFAULT 0,

@@ -6,7 +6,7 @@ Namespace Global.modEntities
     Public Class producto
         Inherits EntidadBase
 
-        Public Const CAMPOS As String = "p.id, p.cod_bar, p.descripcion, p.marca_id, p.rubro_id, p.proveedor_id, p.padre_producto_id, p.baja, p.es_producto_stk, p.control_lote, p.stock_minimo, p.stock_maximo"
+        Public Const CAMPOS As String = "p.id, p.cod_bar, p.descripcion, p.marca_id, p.rubro_id, p.padre_producto_id, p.baja, p.es_producto_stk, p.control_lote, p.stock_minimo, p.stock_maximo"
 
         Public Property id As Integer
         Public Property cod_bar As String = ""
@@ -339,7 +339,7 @@ Namespace Global.modEntities
             If descripcion <> "" Then F.Donde("p.descripcion LIKE CONCAT('%', " & F.P(descripcion) & ", '%')")
             If marca <> "" Then F.Donde("p.marca_id IN (SELECT id FROM marca WHERE descripcion LIKE CONCAT('%', " & F.P(marca) & ", '%'))")
             If lstMarcaIds IsNot Nothing AndAlso lstMarcaIds.Any Then F.Donde("p.marca_id IN (" & F.P(lstMarcaIds) & ")")
-            If proveedor_id > 0 Then F.Donde("p.proveedor_id = " & F.P(proveedor_id))
+            If proveedor_id > 0 Then F.Donde("p.id IN (SELECT producto_id FROM producto_calculo WHERE proveedor_id = " & F.P(proveedor_id) & ")")
             If soloStk Then F.Donde("p.es_producto_stk")
             If conFoto Then F.Donde("EXISTS (SELECT 1 FROM foto WHERE foto.producto_id = p.id)")
             If lstSucursalIds IsNot Nothing AndAlso lstSucursalIds.Any Then F.Donde("EXISTS (SELECT 1 FROM producto_sucursal s WHERE s.producto_id = p.id AND s.sucursal_id IN (" & F.P(lstSucursalIds) & "))")
@@ -365,7 +365,7 @@ Namespace Global.modEntities
             If cod_bar_proveedor <> "" Then F.Donde("EXISTS (SELECT 1 FROM producto_calculo pc WHERE pc.producto_id = p.id AND pc.cod_bar_proveedor = " & F.P(cod_bar_proveedor) & ")")
             If sinFoto Then F.Donde("NOT EXISTS (SELECT 1 FROM foto WHERE foto.producto_id = p.id)")
             If texto <> "" Then F.Donde("(p.cod_bar = " & F.P(texto) & " OR p.descripcion LIKE CONCAT('%', @p" & (F.Valores.Count - 1) & ", '%'))")
-            If lstProveedorIds IsNot Nothing AndAlso lstProveedorIds.Any Then F.Donde("p.proveedor_id IN (" & F.P(lstProveedorIds) & ")")
+            If lstProveedorIds IsNot Nothing AndAlso lstProveedorIds.Any Then F.Donde("p.id IN (SELECT producto_id FROM producto_calculo WHERE proveedor_id IN (" & F.P(lstProveedorIds) & "))")
             If conStock Then F.Donde("EXISTS (SELECT 1 FROM producto_cantidad c WHERE c.producto_id = p.id AND c.cantidad > 0" &
                                      If(lstDepositoIds IsNot Nothing AndAlso lstDepositoIds.Any, " AND c.deposito_id IN (" & F.P(lstDepositoIds) & ")", "") & ")")
             Dim Lista = F.Consultar(Of producto)("SELECT p.* FROM producto p", "ORDER BY " & If(orden = "", "p.descripcion", orden) & If(limite > 0, " LIMIT " & limite, ""), _Conexion)

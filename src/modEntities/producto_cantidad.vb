@@ -56,7 +56,7 @@ Namespace Global.modEntities
             Dim Sql = POR_SUCURSAL
             If cod_bar <> "" Then Sql &= " AND p.cod_bar = @p0"
             If descripcion <> "" Then Sql &= " AND p.descripcion LIKE CONCAT('%', @p1, '%')"
-            If proveedor_id > 0 Then Sql &= " AND p.proveedor_id = @p2"
+            If proveedor_id > 0 Then Sql &= " AND p.id IN (SELECT producto_id FROM producto_calculo WHERE proveedor_id = @p2)"
             Dim lstRubros = If(Rubros, "").Split(","c).Where(Function(t) t.Trim <> "").Select(Function(t) CInt(t)).ToList
             If lstRubros.Any Then Sql &= " AND p.rubro_id IN (@p3)"
             If Not conBaja Then Sql &= " AND NOT p.baja"

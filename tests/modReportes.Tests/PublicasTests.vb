@@ -412,7 +412,7 @@ Public Class PublicasTests
         Sql("INSERT INTO movimiento (fechahora, producto_stk_id, deposito_id, movimiento_estado_id) VALUES ('2016-01-01', @p0, @p2, @p3), ('2016-01-01', @p1, @p2, @p3), ('2016-01-02', @p1, @p2, @p4)", Queda, Sale, Deposito, Ingreso, Egreso)
         For Each c In {"COSTO BRUTO:100", "IVA:21", "UTILIDAD:30"}
             Dim Tipo = Sql("INSERT INTO tipo_producto_calculo (tipo) VALUES (@p0)", c.Split(":"c)(0))
-            Sql("INSERT INTO producto_calculo (producto_id, tipo_producto_calculo_id, importe) VALUES (@p0, @p1, @p2)", Producto, Tipo, c.Split(":"c)(1))
+            Sql("INSERT INTO producto_calculo (producto_id, tipo_producto_calculo_id, importe, proveedor_id) VALUES (@p0, @p1, @p2, 3)", Producto, Tipo, c.Split(":"c)(1))
         Next
         Dim Deposito1 = oProductos.FillStockDeposito.Single
         Assert.Equal({"FONDO", "SALON", "MUEBLES", "2"}, {Deposito1.deposito, Deposito1.sector, Deposito1.rubro, CStr(Deposito1.cantidad)})
@@ -421,7 +421,7 @@ Public Class PublicasTests
         Dim Valorizado = oProductos.FillStockValorizado(0, "ACME").Single
         Assert.Equal({"1", "CASA CENTRAL", "157.30"}, {CStr(Valorizado.cantidad), Valorizado.sucursal, Valorizado.precio.ToString("0.00", Globalization.CultureInfo.InvariantCulture)})
         Assert.Empty(oProductos.FillStockValorizado(0, "OTRA"))
-        Assert.Equal({"MESA 157.30"}, oProductos.FillListaPrecios(0).Select(Function(p) p.descripcion & " " & p.precio.ToString(Globalization.CultureInfo.InvariantCulture)))
+        Assert.Equal({"MESA 157.30"}, oProductos.FillListaPrecios(3).Select(Function(p) p.descripcion & " " & p.precio.ToString(Globalization.CultureInfo.InvariantCulture)))
     End Sub
 
     ' The sales of a period by product: one row a sold line of the categories and brand asked for, and the
