@@ -490,12 +490,13 @@ Namespace Global.modEntities
             Return Consultar(Of entidad)(ClsVariablesSesion.Instancia.getConn, "SELECT e.* FROM relacion r JOIN entidad e ON e.id = r.entidad_id_Destino WHERE r.entidad_id_Origen = @p0 AND r.relacion = 'GARANTE' ORDER BY r.id", entidad_id)
         End Function
 
+        ''' <summary>The lines grouped by product, price and rate; cant is the quantity without trailing zeros (2, not 2.0000).</summary>
         Public Function getSourceLineas() As IList
             Return (From x In lst_FacturaLinea.OrderBy(Function(l) l.vOrdenAdic)
                     Group By x.producto_stk_id, x.producto_id, x.servicio_id, x.gasto_tipo_id, x.descripcion, x.cod_bar, x.precio, x.iva Into Group
                     Let cantidad = Group.Sum(Function(l) l.cantidad), bonificacion = Group.Sum(Function(l) l.bonificacion)
                     Select New With {.factura_linea_id = Group.First.id, .factura_id = id, producto_stk_id, producto_id, servicio_id, gasto_tipo_id,
-                                     descripcion, .vDescLinea = descripcion, cod_bar, precio, iva, cantidad, .cant = cantidad.ToString("G29"), bonificacion,
+                                     descripcion, .vDescLinea = descripcion, cod_bar, precio, iva, cantidad, .cant = cantidad / 1.0000000000000000000000000000D, bonificacion,
                                      .interes = Group.Sum(Function(l) l.interes), .v_Subtotal = Group.Sum(Function(l) l.v_Subtotal),
                                      .vCantBultos = Group.Sum(Function(l) l.cant_bultos),
                                      .vAdicPorcPromocion = If(cantidad * precio = 0, 0D, Math.Round(bonificacion * 100 / (cantidad * precio), 2)),
@@ -567,10 +568,10 @@ Namespace Global.modEntities
             End Get
         End Property
 
-        ''' <summary>The net amount of the lines with IVA.</summary>
+        ''' <summary>The net amount of the lines with IVA, negative on a credit note as the journal's tax and total.</summary>
         Public ReadOnly Property vTotalNetoFactura As Decimal
             Get
-                Return lst_FacturaLinea.Where(Function(x) x.iva <> 0).Sum(Function(x) x.v_Subtotal - x.v_montoIva - x.v_montoSuntuario + x.v_iva_bonificacion + x.v_suntuario_bonificacion)
+                Return If(vEsDevolucion, -1, 1) * lst_FacturaLinea.Where(Function(x) x.iva <> 0).Sum(Function(x) x.v_Subtotal - x.v_montoIva - x.v_montoSuntuario + x.v_iva_bonificacion + x.v_suntuario_bonificacion)
             End Get
         End Property
 
@@ -822,14 +823,14 @@ Namespace Global.modEntities
 
         ''' <summary>
         ''' The invoices between the dates (whole days unless filtrarPorHora) of a kind (tipo_factura, ""
-        ''' all), of an entity (0: all), of the branch sucursal_id (0: the session's) unless
+        ''' all), of an entity (0: all), of the branch sucursal_id (left out: the session's; 0, "(TODAS)": all) unless
         ''' todasSucursales, of clients ("CLIENTE") or suppliers ("PROVEEDOR") or both (""), of a seller (0:
         ''' all), conciliated "SI" / "NO" / "AMBOS", credit notes unless Not conNotasCredito, real (Nothing:
         ''' both), and of a cash register (0: all). The other arguments are taken and not used.
         ''' </summary>
         Public Shared Function FillListByParameters(ByVal Conn As MySqlConnection, Optional ByVal tipo_factura As String = "", Optional ByVal desde As Date = Nothing, Optional ByVal hasta As Date = Nothing, Optional ByVal entidad_id As Integer = 0,
                                                     Optional ByVal todasSucursales As Boolean = False, Optional ByVal tipoEntidad As String = "", Optional ByVal usuario_id As Integer = 0, Optional ByVal conciliados As String = "AMBOS",
-                                                    Optional ByVal conNotasCredito As Boolean = True, Optional ByVal sucursal_id As Integer = 0, Optional ByVal p11 As Integer = 0, Optional ByVal real As Boolean? = Nothing,
+                                                    Optional ByVal conNotasCredito As Boolean = True, Optional ByVal sucursal_id As Integer = -1, Optional ByVal p11 As Integer = 0, Optional ByVal real As Boolean? = Nothing,
                                                     Optional ByVal p13 As Integer = 0, Optional ByVal p14 As Integer = 0, Optional ByVal filtrarPorHora As Boolean = False, Optional ByVal p16 As Integer = 0, Optional ByVal p17 As Integer = 0,
                                                     Optional ByVal p18 As Object = Nothing, Optional ByVal caja_id As Integer = 0, Optional ByVal p20 As Boolean = False, Optional ByVal p21 As Boolean = False, Optional ByVal p22 As Object = Nothing,
                                                     Optional ByVal p23 As Object = Nothing, Optional ByVal p24 As Object = Nothing, Optional ByVal p25 As Object = Nothing, Optional ByVal p26 As Object = Nothing, Optional ByVal p27 As Object = Nothing) As List(Of factura)
@@ -841,7 +842,7 @@ Namespace Global.modEntities
             Dim Sql = "SELECT f.* FROM factura f WHERE f.fecha BETWEEN @p0 AND @p1"
             Sql &= Igual("f.tipo_factura", tipo_factura, tipo_factura <> "", Valores)
             Sql &= Igual("f.entidad_id", entidad_id, entidad_id > 0, Valores)
-            If Not todasSucursales Then Sql &= Igual("f.sucursal_id", If(sucursal_id > 0, sucursal_id, SucursalSesion()), True, Valores)
+            If Not todasSucursales AndAlso sucursal_id <> 0 Then Sql &= Igual("f.sucursal_id", If(sucursal_id > 0, sucursal_id, SucursalSesion()), True, Valores)
             Select Case If(tipoEntidad, "").ToUpper()
                 Case "CLIENTE" : Sql &= Igual("f.tipo_factura", TiposCliente.ToList(), True, Valores, " IN ")
                 Case "PROVEEDOR" : Sql &= Igual("f.tipo_factura", TiposProveedor.ToList(), True, Valores, " IN ")

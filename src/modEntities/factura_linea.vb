@@ -476,7 +476,7 @@ Namespace Global.modEntities
         ''' <summary>The sold lines of stock products of the given rubros (none: every rubro) from the day Desde to the day Hasta, reconciled or not (Nothing: both), with the product's rubro, brand, supplier and the invoice's date.</summary>
         Public Shared Function FillListVentasByFechasRubros(ByVal Conn As MySqlConnection, ByVal Desde As Date, ByVal Hasta As Date, ByVal lstRubro As IEnumerable, ByVal sucursal_id As Integer, Optional ByVal conciliados As Boolean? = Nothing) As List(Of factura_linea)
             Dim Valores As New List(Of Object)
-            Dim Sql = "SELECT fl.*, f.proceso_id, f.fecha, fl.cantidad AS cant, p.rubro_id, r.descripcion AS StringRubro, p.marca_id, p.proveedor_id, ps.cod_bar AS cod_bar_proveedor, fl.precio / (1 + (fl.iva + fl.suntuario) / 100) AS precioSinImp" &
+            Dim Sql = "SELECT fl.*, f.proceso_id, f.fecha, fl.cantidad AS cant, p.rubro_id, r.descripcion AS StringRubro, p.marca_id, ps.proveedor_id, ps.cod_bar AS cod_bar_proveedor, fl.precio / (1 + (fl.iva + fl.suntuario) / 100) AS precioSinImp" &
                 " FROM factura_linea fl JOIN factura f ON f.id = fl.factura_id JOIN producto_stk ps ON ps.id = fl.producto_stk_id JOIN producto p ON p.id = ps.producto_id LEFT JOIN rubro r ON r.id = p.rubro_id" &
                 FiltroVentas(Desde.Date, Hasta.Date.AddDays(1).AddSeconds(-1), sucursal_id, If(conciliados.HasValue, conciliados.ToString, "AMBOS"), Valores)
             Dim Rubros = IdsDe(lstRubro)
@@ -535,9 +535,9 @@ Namespace Global.modEntities
 
         ''' <summary>
         ''' The expense lines (gasto_tipo_id) of the purchases of a branch (0: all) between the dates, with
-        ''' conciliados "SI", "NO" or "AMBOS" and real (Nothing: both).
+        ''' conciliados "SI" or True, "NO" or False, "AMBOS" or Nothing and real (Nothing: both).
         ''' </summary>
-        Public Shared Function FillListGastos(ByVal Conn As MySqlConnection, ByVal Desde As Date, ByVal Hasta As Date, ByVal sucursal_id As Integer, ByVal conciliados As String, ByVal real As Boolean?, ByVal p6 As Boolean, ByVal p7 As Boolean, ByVal p8 As Boolean) As List(Of factura_linea)
+        Public Shared Function FillListGastos(ByVal Conn As MySqlConnection, ByVal Desde As Date, ByVal Hasta As Date, ByVal sucursal_id As Integer, ByVal conciliados As Object, ByVal real As Boolean?, ByVal p6 As Boolean, ByVal p7 As Boolean, ByVal p8 As Boolean) As List(Of factura_linea)
             Dim Valores As New List(Of Object) From {Desde.Date, Hasta.Date.AddDays(1).AddSeconds(-1)}
             Dim Sql = "SELECT fl.*, f.proceso_id, f.fecha FROM factura_linea fl JOIN factura f ON f.id = fl.factura_id WHERE f.tipo_factura IN ('COMPRA','ND COMPRA','NC COMPRA') AND fl.gasto_tipo_id > 0 AND f.fecha BETWEEN @p0 AND @p1"
             If sucursal_id > 0 Then

@@ -97,7 +97,7 @@ Public Class FrmReportes10Tests
         Assert.Contains("700.0000 | 0.0000 |", Listado)
     End Sub
 
-    ' A credit note subtracts from its user's total; another month is out. The branch variant takes the chosen branch.
+    ' A credit note subtracts from its user's total; another month is out. The branch variant takes the chosen branch, "(TODAS)" every branch.
     <Fact>
     Public Sub VentasResUsuSumaPorUsuarioConNotasDeCreditoRestando()
         Clientes()
@@ -109,6 +109,12 @@ Public Class FrmReportes10Tests
             Assert.Contains("admin | 2 | 150.00", Listado)
             Assert.Contains("txtTotal: Total: 150,00", Listado)
         Next
+        Sql("INSERT INTO sucursal (id, empresa_id, nombre, nro) VALUES (2, 1, 'NORTE', 2)")
+        Sql("UPDATE factura SET sucursal_id = 2 WHERE id = @p0", Factura(#2019-05-12 10:00:00#, "VENTA", "SILLA", 1, 30))
+        Assert.Contains("admin | 2 | 150.00", Listar("ReporteVentasResUsuSucursal", #2019-05-01#, #2019-05-31#))
+        Dim Todas = Listar("ReporteVentasResUsuSucursal", #2019-05-01#, #2019-05-31#, Sub(f) CType(Control(f, "spcIzq"), SplitContainer).Panel1.Controls.OfType(Of ComboBox).Single(Function(c) TypeOf c.SelectedItem Is sucursal).SelectedIndex = 0)
+        Assert.Contains("txtFechas: (TODAS)", Todas)
+        Assert.Contains("admin | 3 | 180.00", Todas)
     End Sub
 
     ' The conciliated filter (hidden: REPORTE_DEFECTO) drops the unconciliated sale; each sale shows its client and payments.
@@ -298,12 +304,19 @@ Public Class FrmReportes10Tests
         ClsEnumerados.Instancia = New ClsEnumerados
     End Sub
 
+    ' "SI" lists the deposit the bank reconciled (banco_conciliacion), "NO" the one it has not.
     <Fact>
     Public Sub BancosMovimientosDeLasCuentasBancarias()
         Fondos()
+        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, sucursal_id, debe, haber, vencimiento) VALUES (9920, 11120001, 1, 120, 0, '2019-05-20')")
+        Sql("INSERT INTO banco_conciliacion (libro_diario_id, banco_conciliado) SELECT id, '2019-05-15' FROM libro_diario WHERE debe = 300")
         Dim Listado = Listar("Bancos", #2019-05-01#, #2019-06-30#)
         Assert.Contains("| 11120001 | 11120001 | 1 | 0 | 05/10/2019 00:00:00 | 0 | 1 | NACION CENTRO CUENTA 123 | VENTA | 300.0000 | 0.0000 |", Listado)
         Assert.DoesNotContain("250", Listado)
+        Assert.DoesNotContain("120.0000", Listado)
+        Listado = Listar("Bancos", #2019-05-01#, #2019-06-30#, Sub(f) CType(Control(f, "spcIzq"), SplitContainer).Panel1.Controls.OfType(Of ComboBox).Single(Function(c) c.Items.Contains("SI")).SelectedIndex = 1)
+        Assert.Contains("| VENTA | 120.0000 | 0.0000 |", Listado)
+        Assert.DoesNotContain("300.0000", Listado)
     End Sub
 
     <Fact>
