@@ -1,8 +1,9 @@
 ' Stands in for Telerik Reporting (Telerik.Reporting.Processing): processes a report and renders it as a plain
 ' text listing. Processing raises NeedDataSource where a handler exists and no data source is set, then
 ' ItemDataBinding and ItemDataBound on the report and on each data item, with the processing objects below as
-' senders. The listing holds each text item's value in section order and the rows of every data source.
-' No layout, no expression language, no PDF: every format gets the same text.
+' senders. The listing holds each text item's and barcode's value in section order (a plain parameter reference as the
+' parameter's value) and the rows of every data source, with each plain field reference of the data item's or detail
+' section's text items that no row has, as the real renderer flags that cell. No layout, no other expression, no PDF.
 Imports System.Reflection
 Imports System.Text
 
@@ -141,7 +142,7 @@ Namespace Telerik.Reporting.Processing
                     Dim ps As New ReportItemBase(s, pr)
                     s.OnItemDataBinding(ps)
                     If t Is GetType(Telerik.Reporting.DetailSection) Then
-                        ListarFilas(If(pr.DataSource, def.DataSource), sb, sangria & "  ")
+                        ListarFilas(If(pr.DataSource, def.DataSource), s, sb, sangria & "  ")
                     End If
                     ListarItems(s, pr, sb, sangria & "  ")
                     s.OnItemDataBound(ps)
@@ -153,8 +154,11 @@ Namespace Telerik.Reporting.Processing
         Private Shared Sub ListarItems(contenedor As Telerik.Reporting.ReportItemBase, pr As Report, sb As StringBuilder, sangria As String)
             For Each item In contenedor.Items
                 If Not item.Visible OrElse Not item.Style.Visible Then Continue For
-                If TypeOf item Is Telerik.Reporting.TextItemBase Then
-                    sb.AppendLine(sangria & item.Name & ": " & DirectCast(item, Telerik.Reporting.TextItemBase).Value)
+                If TypeOf item Is Telerik.Reporting.TextItemBase OrElse TypeOf item Is Telerik.Reporting.Barcode Then
+                    Dim valor = If(TypeOf item Is Telerik.Reporting.Barcode, DirectCast(item, Telerik.Reporting.Barcode).Value, DirectCast(item, Telerik.Reporting.TextItemBase).Value)
+                    Dim m = System.Text.RegularExpressions.Regex.Match(If(valor, ""), "^=\s*Parameters\.(\w+)\.Value\s*$")
+                    If m.Success AndAlso pr.Parameters.ContainsKey(m.Groups(1).Value) Then valor = Texto(pr.Parameters(m.Groups(1).Value).Value)
+                    sb.AppendLine(sangria & item.Name & ": " & valor)
                 ElseIf TypeOf item Is Telerik.Reporting.DataItem Then
                     ProcesarDataItem(DirectCast(item, Telerik.Reporting.DataItem), pr, sb, sangria)
                 ElseIf TypeOf item Is Telerik.Reporting.SubReport Then
@@ -172,7 +176,7 @@ Namespace Telerik.Reporting.Processing
             If def.DataSource Is Nothing AndAlso def.TieneNeedDataSource Then def.OnNeedDataSource(proc)
             def.OnItemDataBinding(proc)
             sb.AppendLine(sangria & "[" & def.Name & "]")
-            ListarFilas(If(proc.DataSource, def.DataSource), sb, sangria & "  ")
+            ListarFilas(If(proc.DataSource, def.DataSource), def, sb, sangria & "  ")
             Dim grafico = TryCast(def, Telerik.Reporting.Chart)
             If grafico IsNot Nothing Then
                 For Each serie In grafico.Series
@@ -183,8 +187,8 @@ Namespace Telerik.Reporting.Processing
             def.OnItemDataBound(proc)
         End Sub
 
-        ''' <summary>One line of column names, then one line a row.</summary>
-        Private Shared Sub ListarFilas(fuente As Object, sb As StringBuilder, sangria As String)
+        ''' <summary>One line of column names, then one line a row, then each field the container's text items read that no row has.</summary>
+        Private Shared Sub ListarFilas(fuente As Object, contenedor As Telerik.Reporting.ReportItemBase, sb As StringBuilder, sangria As String)
             Dim ods = TryCast(fuente, Telerik.Reporting.ObjectDataSource)
             If ods IsNot Nothing Then fuente = LeerObjectDataSource(ods)
             If TypeOf fuente Is DataSet AndAlso DirectCast(fuente, DataSet).Tables.Count > 0 Then fuente = DirectCast(fuente, DataSet).Tables(0)
@@ -192,7 +196,9 @@ Namespace Telerik.Reporting.Processing
             If fuente Is Nothing Then Return
             Dim filas As IEnumerable = If(TypeOf fuente Is IEnumerable AndAlso TypeOf fuente IsNot String, DirectCast(fuente, IEnumerable), New Object() {fuente})
             Dim columnas As List(Of String) = Nothing
+            Dim lista As New List(Of Object)
             For Each fila In filas
+                lista.Add(fila)
                 Dim celdas = Valores(fila)
                 If columnas Is Nothing Then
                     columnas = celdas.Keys.ToList()
@@ -200,7 +206,51 @@ Namespace Telerik.Reporting.Processing
                 End If
                 sb.AppendLine(sangria & String.Join(" | ", celdas.Values))
             Next
+            If columnas Is Nothing Then Return
+            For Each campo In Campos(contenedor).Distinct(StringComparer.OrdinalIgnoreCase)
+                If Not lista.Any(Function(f) TieneCampo(f, campo)) Then sb.AppendLine(sangria & "campo sin definir: " & campo)
+            Next
         End Sub
+
+        ''' <summary>The plain field references (=Fields.A.B, =Name) of the visible text items in the container, not in its data items or subreports.</summary>
+        Private Shared Iterator Function Campos(contenedor As Telerik.Reporting.ReportItemBase) As IEnumerable(Of String)
+            For Each item In contenedor.Items
+                If Not item.Visible OrElse TypeOf item Is Telerik.Reporting.DataItem OrElse TypeOf item Is Telerik.Reporting.SubReport Then Continue For
+                If TypeOf item Is Telerik.Reporting.TextItemBase Then
+                    Dim m = System.Text.RegularExpressions.Regex.Match(If(DirectCast(item, Telerik.Reporting.TextItemBase).Value, ""), "^=\s*(?:Fields\.([A-Za-z_]\w*(?:\.[A-Za-z_]\w*)*)|([A-Za-z_]\w*))\s*$")
+                    If m.Success Then Yield m.Groups(1).Value & m.Groups(2).Value
+                End If
+                For Each c In Campos(item)
+                    Yield c
+                Next
+            Next
+        End Function
+
+        ''' <summary>Whether the row has the field: a DataRow's column or a public property, each part of A.B on the one before (by its type where that is empty).</summary>
+        Private Shared Function TieneCampo(fila As Object, campo As String) As Boolean
+            Dim v = fila
+            Dim t As Type = Nothing
+            For Each parte In campo.Split("."c)
+                If TypeOf v Is DataRowView Then v = DirectCast(v, DataRowView).Row
+                If TypeOf v Is DataRow Then
+                    If Not DirectCast(v, DataRow).Table.Columns.Contains(parte) Then Return False
+                    v = DirectCast(v, DataRow)(parte)
+                    t = Nothing
+                    Continue For
+                End If
+                If v IsNot Nothing Then t = v.GetType()
+                If t Is Nothing Then Return False
+                Dim p = t.GetProperties(BindingFlags.Public Or BindingFlags.Instance).FirstOrDefault(Function(x) String.Equals(x.Name, parte, StringComparison.OrdinalIgnoreCase) AndAlso x.GetIndexParameters().Length = 0)
+                If p Is Nothing Then Return False
+                t = p.PropertyType
+                Try
+                    v = If(v Is Nothing, Nothing, p.GetValue(v))
+                Catch ex As Exception
+                    v = Nothing
+                End Try
+            Next
+            Return True
+        End Function
 
         Private Shared Function LeerObjectDataSource(ods As Telerik.Reporting.ObjectDataSource) As Object
             If String.IsNullOrEmpty(ods.DataMember) OrElse ods.DataSource Is Nothing Then Return ods.DataSource
