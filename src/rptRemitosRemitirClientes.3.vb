@@ -42,28 +42,28 @@ Partial Public Class rptRemitosRemitirClientes
             ' entidad_id. f.Entidad, f.Usuario and lst_OrdenEntregaLinea come from the
             ' CargarRelaciones call above. Delivered and pending values add up all delivery-order
             ' lines and give 0 when there are none. For example, pending quantities of 3 and 2
-            ' give Pendientes = 5.
+            ' give vCantPendiente = 5.
             ctbFacturas.DataSource = (From f In lstFactPendientes
                 Join fl In lstFactLinea On f.id Equals fl.factura_id
                 Join en In lstEntidad On f.entidad_id Equals en.id
                 Join cl In lstClientes On en.id Equals cl.entidad_id
                 Join v In lstVendedores On f.usuario_id Equals v.entidad_id
-                Select EntidadID = f.entidad_id,
-                       NombreCliente = f.Entidad.ApeyNom,
-                       ClienteID = cl.entidad_id,
-                       VendedorID = v.entidad_id,
-                       FacturaID = fl.factura_id,
-                       FacturaNro = f.tipo & " " & f.nro_factura,
+                Select entidad_id = f.entidad_id,
+                       ApeyNom = f.Entidad.ApeyNom,
+                       cliente_id = cl.entidad_id,
+                       vendedor_id = v.entidad_id,
+                       factura_id = fl.factura_id,
+                       nroYTipoFactura = f.tipo & " " & f.nro_factura,
                        fecha = f.fecha.ToShortDateString,
                        FacturaLineaID = fl.id,
                        CodigoDeBarra = fl.v_CodigoBarra,
                        Descripcion = fl.descripcion,
-                       Total = fl.v_Subtotal,
+                       vSubTotal = fl.v_Subtotal,
                        Entregada = fl.lst_OrdenEntregaLinea.Sum(Function(x) x.v_SubTotalParcial),
                        NroOE = f.vNroOE,
-                       Pendientes = fl.lst_OrdenEntregaLinea.Sum(Function(x) x.v_CantidadPendienteEntrega),
-                       Cantidad = fl.cantidad,
-                       nombreVendedor = f.Usuario.ApeyNom).OrderBy(Function(a) a.fecha).ToList
+                       vCantPendiente = fl.lst_OrdenEntregaLinea.Sum(Function(x) x.v_CantidadPendienteEntrega),
+                       vCantTotal = fl.cantidad,
+                       vVendedor = f.Usuario.ApeyNom).OrderBy(Function(a) a.fecha).ToList
         Else
             ctbFacturas.DataSource = Nothing
             MessageBox.Show("No se encontró resultados con los criterios de búsqueda seleccionados.", "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Information)

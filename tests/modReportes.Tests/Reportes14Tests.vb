@@ -247,7 +247,8 @@ Public Class Reportes14Tests
         Sql("INSERT INTO orden_entrega_retiro_linea (orden_entrega_linea_id, cantidad) VALUES (9700, 1)")
         Dim Frm = Abrir("RemitosPendientesARemitirCliente")
         Aceptar(Frm)
-        Assert.Equal({"PEREZ, ANA 1"}, Columna(Frm, "NombreCliente", "ctbFacturas").Zip(Columna(Frm, "Pendientes", "ctbFacturas"), Function(c, p) c & " " & CDec(p).ToString("0")))
+        Assert.Equal({"PEREZ, ANA"}, Columna(Frm, "ApeyNom", "ctbFacturas"))
+        Assert.Equal({1D}, Importes(Columna(Frm, "vCantPendiente", "ctbFacturas")))
         Frm.Close()
     End Sub
 
