@@ -92,7 +92,7 @@ Partial Public Class rptComprobCompostura
         If Orden.lst_OrdenTrabajo.Count = 0 Then
             Me.ctbCliTrabajos.Visible = False
         Else
-            Me.ctbCliTrabajos.DataSource = (From m In Orden.lst_OrdenTrabajo Select New With {m.id, m.trabajo_id, m.trabajo, m.variacion, m.vSubTotal}).ToList()
+            Me.ctbCliTrabajos.DataSource = (From m In Orden.lst_OrdenTrabajo Select New With {m.id, .codigo = m.trabajo_id, .vTrabajo = m.trabajo, m.variacion, m.vSubTotal}).ToList()
         End If
 
         ' With no jobs, the footer moves up to fill the space the jobs crosstab would use.
@@ -102,7 +102,7 @@ Partial Public Class rptComprobCompostura
             ctbProvTrabajos.Visible = False
             pnlProvPie.Top -= ctbProvTrabajos.Height
         Else
-            ctbProvTrabajos.DataSource = (From m In lstOrdTrabTaller Select New With {m.id, m.trabajo_id, m.trabajo, m.variacion, m.v_costo, m.v_costoJC, .v_costoTotalJC = FuncUtiles.codJulioCesar(Math.Round(lstOrdTrabTaller.Sum(Function(x) x.v_costo), 2))}).ToList()
+            ctbProvTrabajos.DataSource = (From m In lstOrdTrabTaller Select New With {m.id, .codigo = m.trabajo_id, .vTrabajo = m.trabajo, m.variacion, m.v_costo, .vSubTotalCostoJC = m.v_costoJC, .v_costoTotalJC = FuncUtiles.codJulioCesar(Math.Round(lstOrdTrabTaller.Sum(Function(x) x.v_costo), 2))}).ToList()
         End If
 
         txtLeyendaCli.Value = "Las reparaciones son abonadas en efectivo." & vbCrLf _

@@ -53,17 +53,17 @@ Partial Public Class rptComprobanteCaja
                                      ' float.
                                      Return New With {
                                          .transferencia_id = a.Group.First.transferencia_id,
-                                         .proceso = If(a.Group.First.transferencia_id > 0, $"Transf.{vbCrLf}Nº {a.Group.First.Transferencia.v_nro_transferencia}", If(a.tipo = "CIERRE", "FONDO DE CAJA", a.tipo)),
+                                         .vTransferencia = If(a.Group.First.transferencia_id > 0, $"Transf.{vbCrLf}Nº {a.Group.First.Transferencia.v_nro_transferencia}", If(a.tipo = "CIERRE", "FONDO DE CAJA", a.tipo)),
                                          .tipo = a.tipo,
-                                         .transferencia_linea_id = If({"CHEQUES", "CUPONES", "CONVENIOS"}.Contains(a.tipo), a.Group.First.cuenta_id, 0),
+                                         .cuenta_id = If({"CHEQUES", "CUPONES", "CONVENIOS"}.Contains(a.tipo), a.Group.First.cuenta_id, 0),
                                          .importe = a.Group.Sum(Function(x) x.importe),
                                          .v_comprobante = a.Group.First.v_comprobante,
                                          .v_importePeso = a.Group.Sum(Function(x) x.v_importePeso),
                                          .simbolo = If({"CHEQUES", "CUPONES", "CONVENIOS"}.Contains(a.tipo), "$", a.Group.First.Cuenta.Moneda.v_Base_o_Moneda.simbolo),
-                                         .v_cuentaDescripcion = If({"CHEQUES", "CUPONES", "CONVENIOS"}.Contains(a.tipo), a.Group.First.v_cuentaDescripcion, ""),
+                                         .vCuenta = If({"CHEQUES", "CUPONES", "CONVENIOS"}.Contains(a.tipo), a.Group.First.v_cuentaDescripcion, ""),
                                          .columna = getColumna(a.Group.First),
                                          .fila = getFila(a.Group.First),
-                                         .v_cp_denominacion = caja_forma_pago.UnirDenominaciones(a.Group.Select(Function(x) x.CajaFormaPago).ToList),
+                                         .denominaciones = caja_forma_pago.UnirDenominaciones(a.Group.Select(Function(x) x.CajaFormaPago).ToList),
                                          .banco_id = a.Group.First.Pago_Cuenta.Banco_sucursal_cuenta.Banco_sucursal.banco_id
                                      }
                                  End Function).ToList
@@ -156,20 +156,20 @@ Partial Public Class rptComprobanteCaja
         End If
 
 
-        Dim lstRes = Me.lstCajaFormaPagoResumen.Select(Function(cp) New Tuple(Of Integer, String, Integer, String, Integer, String, Decimal)(
-                                                       cp.FormaPago.Moneda.v_Base_o_Moneda.id,
-                                                       cp.FormaPago.Moneda.v_Base_o_Moneda.nombre,
-                                                       cp.FormaPago.Moneda.v_Base_o_Moneda.orden,
-                                                           cp.tipo, getOrdenTipo(cp.tipo), getTextoTipo(cp.tipo), cp.importe)).ToList
+        Dim lstRes = Me.lstCajaFormaPagoResumen.Select(Function(cp) New With {
+                                                       .moneda_id = cp.FormaPago.Moneda.v_Base_o_Moneda.id,
+                                                       .moneda = cp.FormaPago.Moneda.v_Base_o_Moneda.nombre,
+                                                       .orden_moneda = cp.FormaPago.Moneda.v_Base_o_Moneda.orden,
+                                                           .tipo = cp.tipo, .orden_tipo = getOrdenTipo(cp.tipo), .texto_tipo = getTextoTipo(cp.tipo), .importe = cp.importe}).ToList
         ' An entry is INGRESO when v_Importe > 0 and EGRESO otherwise. Its amount is v_Importe
         ' when debe > 0, else v_ImporteAcreedor. For example, debe 0 and v_ImporteAcreedor 150
         ' gives EGRESO 150.
-        Dim lstResLD = Me.lstLD.Select(Function(ld) New With {.ld = ld, .tipo = If(ld.v_Importe > 0, "INGRESO", "EGRESO")}).Select(Function(a) New Tuple(Of Integer, String, Integer, String, Integer, String, Decimal)(
-                                                       a.ld.Moneda.v_Base_o_Moneda.id,
-                                                       a.ld.Moneda.v_Base_o_Moneda.nombre,
-                                                       a.ld.Moneda.v_Base_o_Moneda.orden,
-                                                           a.tipo, getOrdenTipo(a.tipo), getTextoTipo(a.tipo),
-                                                                            If(a.ld.debe > 0, a.ld.v_Importe, a.ld.v_ImporteAcreedor))).ToList
+        Dim lstResLD = Me.lstLD.Select(Function(ld) New With {.ld = ld, .tipo = If(ld.v_Importe > 0, "INGRESO", "EGRESO")}).Select(Function(a) New With {
+                                                       .moneda_id = a.ld.Moneda.v_Base_o_Moneda.id,
+                                                       .moneda = a.ld.Moneda.v_Base_o_Moneda.nombre,
+                                                       .orden_moneda = a.ld.Moneda.v_Base_o_Moneda.orden,
+                                                           a.tipo, .orden_tipo = getOrdenTipo(a.tipo), .texto_tipo = getTextoTipo(a.tipo),
+                                                                            .importe = If(a.ld.debe > 0, a.ld.v_Importe, a.ld.v_ImporteAcreedor)}).ToList
         lstRes.AddRange(lstResLD)
         ctbRes.DataSource = lstRes
 

@@ -46,7 +46,7 @@ Partial Public Class rptComprobanteCaja
 
 
             '' modificar importes para incorporar
-            Dim ldSorted = lstLD.Select(Function(ld) New With {ld, .tipo = If(ld.v_Importe > 0, "INGRESO", "EGRESO")}).Select(Function(a) New With {.id = a.ld.id, .cuenta = a.ld.Cuenta_Descripcion, .comprobante = a.ld.Proceso.vComprobante, .comprobante_pago = a.ld.Proceso.Factura.v_ComprobantePagoMPQR, .importe = If(a.ld.debe > 0, a.ld.v_Importe, a.ld.v_ImporteAcreedor)}).ToList
+            Dim ldSorted = lstLD.Select(Function(ld) New With {ld, .tipo = If(ld.v_Importe > 0, "INGRESO", "EGRESO")}).Select(Function(a) New With {.ld_id = a.ld.id, .vFormaPagoTipo = a.ld.Cuenta_Descripcion, .vNroComprobante = a.ld.Proceso.vComprobante, .vNroReferencia = a.ld.Proceso.Factura.v_ComprobantePagoMPQR, .vImporte = If(a.ld.debe > 0, a.ld.v_Importe, a.ld.v_ImporteAcreedor)}).ToList
             If ldSorted IsNot Nothing Then
                 ctbMercadoPagoQR.DataSource = ldSorted
             Else
@@ -82,7 +82,7 @@ Partial Public Class rptComprobanteCaja
             lstLD.RemoveAll(Function(ld) lst_procesos_tf.Contains(ld.proceso_id))
 
             '' modificar importes para incorporar
-            Dim ldSorted2 = lstLD.Select(Function(ld) New With {ld, .tipo = If(ld.v_Importe > 0, "INGRESO", "EGRESO")}).Select(Function(a) New With {.id = a.ld.id, .cuenta = a.ld.Cuenta_Descripcion, .comprobante = a.ld.Proceso.vComprobante, .importe = If(a.ld.debe > 0, a.ld.v_Importe, a.ld.v_ImporteAcreedor)}).ToList
+            Dim ldSorted2 = lstLD.Select(Function(ld) New With {ld, .tipo = If(ld.v_Importe > 0, "INGRESO", "EGRESO")}).Select(Function(a) New With {.ldid = a.ld.id, .vFormaPagoTipo = a.ld.Cuenta_Descripcion, .vNroComprobante = a.ld.Proceso.vComprobante, .vImporte = If(a.ld.debe > 0, a.ld.v_Importe, a.ld.v_ImporteAcreedor)}).ToList
             If ldSorted2 IsNot Nothing Then
                 ctbCtaCte.DataSource = ldSorted2
             Else
@@ -98,7 +98,7 @@ Partial Public Class rptComprobanteCaja
     Private Sub cargarBilletes()
         ' de lstBilleteMovimiento hago la lista con transferencia
         ctbBilletes.DataSource = lstBilleteMovimiento.Select(Function(bm) New With {bm, .b = bm.Billete, .t = getTransferencia(bm.proceso_id)}) _
-                                    .Select(Function(a) New With {.transferencia_id = a.t.id, .transferencia = $"Transf.{vbCrLf}Nº {a.t.v_nro_transferencia}", .billete_id = a.b.id, .nro_serie = a.b.nro_serie, .denominacion = a.b.denominacion, .moneda_id = a.b.v_BaseOmonedaId, .moneda_nombre = a.b.v_monedaBaseNombre, .moneda_simbolo = a.b.v_monedaBaseSimbolo, .columna = getColumnaB(a.b), .fila = getFilaB(a.b)}).ToList
+                                    .Select(Function(a) New With {.transferencia_id = a.t.id, .textoTransf = $"Transf.{vbCrLf}Nº {a.t.v_nro_transferencia}", .billete_id = a.b.id, .nro_serie = a.b.nro_serie, .denominacion = a.b.denominacion, .v_BaseOmonedaId = a.b.v_BaseOmonedaId, .v_monedaBaseNombre = a.b.v_monedaBaseNombre, .v_monedaBaseSimbolo = a.b.v_monedaBaseSimbolo, .columna = getColumnaB(a.b), .fila = getFilaB(a.b)}).ToList
     End Sub
 
 

@@ -40,7 +40,7 @@ Partial Public Class rptPagareAsociado
             Dim dataSource = lstAyuda.Select(Function(a) New With {
                                          a.id,
                                          a.nro_ayuda_economica,
-                                         .v_TotalConInteres = Math.Round(a.v_TotalConInteres, 2),
+                                         .Monto = Math.Round(a.v_TotalConInteres, 2),
                                          a.tasa_interes,
                                          .Fecha = a.fecha.ToString("dd \de MMMM \de yyyy"),
                                          .LocalidadSuc = a.Sucursal.Localidad.nombre,

@@ -123,7 +123,7 @@ Partial Public Class rptPresupuestoSimpleClimaA4
             ' then rounds again, e.g. 10.005 × 3 becomes 10.01 × 3 = 30.03. Lines with quantity
             ' zero or less are dropped.
             Dim listares = (From pl In Presupuesto.lstPresupuestoLinea
-                            Select New With {.id = pl.id, .cantidad = pl.cantidad, .descripcion = pl.descripcion, .PrecioNeto = pl.vPrecioBonificadoSinIva, .precio = pl.vPrecioBonificado, .TotalLineaNeto = Math.Round(Math.Round(pl.vPrecioBonificadoSinIva, 2, MidpointRounding.AwayFromZero) * pl.cantidad, 2, MidpointRounding.AwayFromZero), .TipoIVA = pl.vTipoIvaLinea, .TotalIVALinea = pl.vTotalIvaLinea, .TotalLinea = pl.vTotalLinea, .PrecioTotal = Presupuesto.vPrecioTotal, .TotalNeto = Presupuesto.vTotalNeto, .TotalIVA = Presupuesto.vTotalIva, .ConIVA = Not SinIVA}).Where(Function(a) a.cantidad > 0).ToList
+                            Select New With {.pl_id = pl.id, .cantidad = pl.cantidad, .descripcion = pl.descripcion, .PrecioNeto = pl.vPrecioBonificadoSinIva, .precio = pl.vPrecioBonificado, .TotalLineaNeto = Math.Round(Math.Round(pl.vPrecioBonificadoSinIva, 2, MidpointRounding.AwayFromZero) * pl.cantidad, 2, MidpointRounding.AwayFromZero), .ivaTipo = pl.vTipoIvaLinea, .TotalIVALinea = pl.vTotalIvaLinea, .TotalLinea = pl.vTotalLinea, .TotalPresupuesto = Presupuesto.vPrecioTotal, .TotalNeto = Presupuesto.vTotalNeto, .TotalIVA = Presupuesto.vTotalIva, .mostrarIVA = Not SinIVA}).Where(Function(a) a.cantidad > 0).ToList
             ' The adjustment is only computed when VAT is shown separately. It is the quote total
             ' minus the rounded sum of line nets plus line VAT, e.g. 121.00 − 120.99 = 0.01.
             Dim Diferencia As Decimal = 0
@@ -135,7 +135,7 @@ Partial Public Class rptPresupuestoSimpleClimaA4
                 ' This must keep the same property names, order and types as the query projection,
                 ' or it is not the same anonymous type and cannot be added to the list. Quantity 1
                 ' and zero VAT make the difference appear exactly once in the totals.
-                listares.Add(New With {.id = 0, .cantidad = 1D, .descripcion = "Ajuste", .PrecioNeto = Diferencia, .precio = Diferencia, .TotalLineaNeto = Diferencia, .TipoIVA = 0D, .TotalIVALinea = 0D, .TotalLinea = Diferencia, .PrecioTotal = Presupuesto.vPrecioTotal, .TotalNeto = Presupuesto.vTotalNeto, .TotalIVA = Presupuesto.vTotalIva, .ConIVA = Not SinIVA})
+                listares.Add(New With {.pl_id = 0, .cantidad = 1D, .descripcion = "Ajuste", .PrecioNeto = Diferencia, .precio = Diferencia, .TotalLineaNeto = Diferencia, .ivaTipo = 0D, .TotalIVALinea = 0D, .TotalLinea = Diferencia, .TotalPresupuesto = Presupuesto.vPrecioTotal, .TotalNeto = Presupuesto.vTotalNeto, .TotalIVA = Presupuesto.vTotalIva, .mostrarIVA = Not SinIVA})
             End If
 
             ' ctSinIVA is moved to a fixed spot so it takes the place of ctPresupuesto when that

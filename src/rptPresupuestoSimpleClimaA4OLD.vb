@@ -100,7 +100,7 @@ Partial Public Class rptPresupuestoSimpleClimaA4OLD
 
 
                     ' Rows with cantidad of zero or less are left out in every case.
-                    lstItems = (From pl In Presupuesto.lstPresupuestoLinea Select New With {pl.cantidad, pl.descripcion, .precio = pl.vPrecioBonificadoSinIva, .subtotalLinea = pl.vTotalLineaSinIva, .ivaLinea = pl.vTipoIvaLinea}).Where(Function(a) a.cantidad > 0).ToList
+                    lstItems = (From pl In Presupuesto.lstPresupuestoLinea Select New With {pl.cantidad, pl.descripcion, .precio = pl.vPrecioBonificadoSinIva, .TotalLinea = pl.vTotalLineaSinIva, .iva = pl.vTipoIvaLinea}).Where(Function(a) a.cantidad > 0).ToList
 
                     Me.txtNeto.Value = .vTotalNeto.ToString("C2")
                     Me.txtTotalIva.Value = .vTotalIva.ToString("C2")
@@ -109,7 +109,7 @@ Partial Public Class rptPresupuestoSimpleClimaA4OLD
                 Case TIPO_IVA.INCLUIDO
                     ReportParameters("ObsIVA").Value = "Los Precios INCLUYEN IVA"
 
-                    lstItems = (From pl In Presupuesto.lstPresupuestoLinea Select New With {pl.cantidad, pl.descripcion, .precio = pl.vPrecioBonificado, .subtotalLinea = pl.vTotalLinea, .ivaLinea = pl.vTipoIvaLinea}).Where(Function(a) a.cantidad > 0).ToList
+                    lstItems = (From pl In Presupuesto.lstPresupuestoLinea Select New With {pl.cantidad, pl.descripcion, .precio = pl.vPrecioBonificado, .TotalLinea = pl.vTotalLinea, .iva = pl.vTipoIvaLinea}).Where(Function(a) a.cantidad > 0).ToList
 
                     Me.txtTotalFinal.Value = .vPrecioTotal.ToString("C2")
 
@@ -119,7 +119,7 @@ Partial Public Class rptPresupuestoSimpleClimaA4OLD
                 Case TIPO_IVA.SIN
                     'No Muestra IVA
                     ReportParameters("ObsIVA").Value = "Precios SIN IVA"
-                    lstItems = (From pl In Presupuesto.lstPresupuestoLinea Select New With {pl.cantidad, pl.descripcion, .precio = pl.vPrecioBonificadoSinIva, .subtotalLinea = pl.vTotalLineaSinIva, .ivaLinea = pl.vTipoIvaLinea}).Where(Function(a) a.cantidad > 0).ToList
+                    lstItems = (From pl In Presupuesto.lstPresupuestoLinea Select New With {pl.cantidad, pl.descripcion, .precio = pl.vPrecioBonificadoSinIva, .TotalLinea = pl.vTotalLineaSinIva, .iva = pl.vTipoIvaLinea}).Where(Function(a) a.cantidad > 0).ToList
 
                     ' With no tax shown, the total is the net amount, not vPrecioTotal.
                     Me.txtTotalFinal.Value = .vTotalNeto.ToString("C2")

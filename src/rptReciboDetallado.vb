@@ -131,13 +131,13 @@ Partial Public Class rptReciboDetallado
                 ' The grouped format shows the invoice name instead of its id and swaps the user
                 ' fields for the "Confeccionó" and stamp boxes.
                 If formatoAgrupado Then 'Versión AGRUPADA
-                    ' sumaVlrBon is the line amount minus the change returned for this receipt's
+                    ' vSubtotal is the line amount minus the change returned for this receipt's
                     ' process.
                     Dim lstLinCtbLineas = (From l In Recibo.lst_ReciboLinea
-                                           Select Num = l.Factura.nombre.Trim, Suc = l.factura_sucursal_id, em = l.Factura.emision,
+                                           Select descripcion = l.Factura.nombre.Trim, Suc = l.factura_sucursal_id, v_FacturaFecha = l.Factura.emision,
                                                   Usu = l.Proceso.Usuario.AyN, Cli = $"{l.Cliente.ApeyNom.Trim}{IIf(Param_USA_LEGAJO_CLIENTE, $" ({l.Cliente.legajo})", "")}",
                                                   Proc = l.Proceso.id, fecha = Recibo.fechahora,
-                                                  sumaVlrBon = l.Monto - l.Vuelto(Recibo.Proceso.id)).ToList
+                                                  vSubtotal = l.Monto - l.Vuelto(Recibo.Proceso.id)).ToList
 
                     Me.ctbLineas.DataSource = lstLinCtbLineas
 
@@ -151,10 +151,10 @@ Partial Public Class rptReciboDetallado
                     Me.txtSello1.Visible = True
                 Else 'Versión ANTERIOR
                     Dim lstLinCtbLineas = (From l In Recibo.lst_ReciboLinea
-                                           Select Num = l.factura_id, Suc = l.factura_sucursal_id, em = l.Factura.emision,
+                                           Select descripcion = l.factura_id, Suc = l.factura_sucursal_id, v_FacturaFecha = l.Factura.emision,
                                                   Usu = l.Proceso.Usuario.AyN, Cli = $"{l.Cliente.ApeyNom.Trim}{IIf(Param_USA_LEGAJO_CLIENTE, $" ({l.Cliente.legajo})", "")}",
                                                   Proc = l.Proceso.id, fecha = Recibo.fechahora,
-                                                  sumaVlrBon = l.Monto - l.Vuelto(Recibo.Proceso.id)).ToList
+                                                  vSubtotal = l.Monto - l.Vuelto(Recibo.Proceso.id)).ToList
 
 
                     Me.ctbLineas.DataSource = lstLinCtbLineas
@@ -187,7 +187,7 @@ Partial Public Class rptReciboDetallado
                     Me.ctbFacturas.DataSource = (From f In ListaFacturas
                                                  Join fl In ListaFacturasLineas On f.id Equals fl.factura_id
                                                  Let rl3 = Recibo.lst_ReciboLinea.Find(Function(x) x.factura_id = f.id)
-                                         Select f.id, f.nombre, Sucursal = f.Sucursal.nombre, rl3.factura_sucursal_id, rl3.Monto, f.emision).ToList
+                                         Select factura_id = f.id, vNroFactura = f.nombre, Sucursal = f.Sucursal.nombre, rl3.factura_sucursal_id, rl3.Monto, f.emision).ToList
                 Else
                     ' The hidden section's height is taken off the separator and detail so no
                     ' blank gap is printed.
@@ -229,22 +229,22 @@ Partial Public Class rptReciboDetallado
                 ' Every payment must reference a method in Formas_Pago, or First throws.
                 Me.ctbPagos.DataSource = (From p1 In (From p As pago In recReporte.lst_Pago
                                                       Select p, fp = ClsEnumerados.Instancia.Formas_Pago.Where(Function(f) f.id = p.forma_pago_id).First)
-                                          Select p1.p.id, p1.p.vuelto, p1.fp.tipo,
-                                          import_cobrado = p1.p.Monto,
-                                          monto = p1.p.Monto, cupon = p1.p.nro_cupon).ToList
+                                          Select p1.p.id, p1.p.vuelto, NombreFormaPago = p1.fp.tipo,
+                                          importe = p1.p.Monto,
+                                          v_importe = p1.p.Monto, v_Detalle = p1.p.nro_cupon).ToList
 
 
-                ' Cash notes are added as extra rows with an empty cupon and vuelto False. Their
-                ' import_cobrado adds the note amount to payments whose forma_pago_id is 1 and
+                ' Cash notes are added as extra rows with an empty v_Detalle and vuelto False. Their
+                ' importe adds the note amount to payments whose forma_pago_id is 1 and
                 ' equals the note's nro_cupon. A note of 1000 with matching payments of 500 and
                 ' 200 gives 1700, and with no match it gives 1000.
                 Me.ctbPagos2.DataSource = (From p As pago In recReporte.lst_Pago
-                                           Select p.id, p.vuelto, ClsEnumerados.Instancia.Formas_Pago.Where(Function(f) f.id = p.forma_pago_id).First.tipo,
-                                          import_cobrado = p.Monto,
-                                          monto = p.Monto, cupon = p.nro_cupon).ToList.Union(From bt In lstBilletes
-                                                                                             Select id = bt.id, vuelto = False, fp_EfectivoPesos.tipo,
-                                                                                             import_cobrado = (From pag In recReporte.lst_Pago Where pag.forma_pago_id = bt.nro_cupon And pag.forma_pago_id = 1 Select pag.Monto).Sum + bt.Monto,
-                                                                                             monto = bt.Monto, cupon = "").ToList
+                                           Select p.id, p.vuelto, NombreFormaPago = ClsEnumerados.Instancia.Formas_Pago.Where(Function(f) f.id = p.forma_pago_id).First.tipo,
+                                          importe = p.Monto,
+                                          v_importe = p.Monto, v_Detalle = p.nro_cupon).ToList.Union(From bt In lstBilletes
+                                                                                             Select id = bt.id, vuelto = False, NombreFormaPago = fp_EfectivoPesos.tipo,
+                                                                                             importe = (From pag In recReporte.lst_Pago Where pag.forma_pago_id = bt.nro_cupon And pag.forma_pago_id = 1 Select pag.Monto).Sum + bt.Monto,
+                                                                                             v_importe = bt.Monto, v_Detalle = "").ToList
 
             End With
 
@@ -288,7 +288,7 @@ Partial Public Class rptReciboDetallado
                     Dim HayEntidadesSinTitular As Boolean = lstContratos.Exists(Function(x) Not String.IsNullOrWhiteSpace(x.vEntidadesSinTitularStr))
 
                     Me.ctbContratos.DataSource = (From c In lstContratos
-                                                        Select c.contrato_id, c.vEntidadTitularAdic.AyN, c.descripcion, c.vEntidadesSinTitularStr, c.vEsTitularAdh, c.vFechaInicioSegunTipo).ToList
+                                                        Select c.contrato_id, c.vEntidadTitularAdic.AyN, c.descripcion, c.vEntidadesSinTitularStr, c.vEsTitularAdh, fecha_inicio = c.vFechaInicioSegunTipo).ToList
 
                     ' When no contract lists entities without a holder, that column's width is
                     ' added to the neighbouring columns.

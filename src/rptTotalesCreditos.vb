@@ -38,13 +38,13 @@ Public Class rptTotalesCreditos
 
         ctbTotales.DataSource = lstLD.GroupBy(Function(ld) New With {Key ld.cuenta_id, Key ld.comprobante, Key .vencimiento = ld.vencimiento, Key ld.cuota}, Function(a, b) New With {a.cuenta_id, a.comprobante, a.vencimiento, a.cuota, .l = b}) _
         .Select(Function(a) New With {a.cuenta_id _
-                                      , .cuenta_desc = getCuentaDesc(a.cuenta_id) _
+                                      , .vCuenta = getCuentaDesc(a.cuenta_id) _
                                       , a.comprobante _
                                       , a.cuota _
                                       , a.vencimiento _
                                       , .pagado = If(a.l.Sum(Function(x) x.v_Importe) < 0, 0, a.l.Sum(Function(x) x.debe)) _
                                       , .abierto = If(a.l.Sum(Function(x) x.v_ImporteAcreedor) <= 0, 0, a.l.Sum(Function(x) x.haber)) _
-                                      , .estado = If(a.l.Sum(Function(x) x.v_Importe) = 0, "Pagado", If(a.vencimiento < fecha, "Vencido", "A Vencer"))
+                                      , .tipo = If(a.l.Sum(Function(x) x.v_Importe) = 0, "Pagado", If(a.vencimiento < fecha, "Vencido", "A Vencer"))
                                   }).ToList
     End Sub
 

@@ -163,6 +163,7 @@ Public Class Documentos22Tests
         Rpt.CargarDatos(Cargar(Of ayuda_economica)("ayuda_economica", Ayuda))
         Dim Listado = Listar(Rpt)
         Assert.Contains("| 77 | 1100.00 |", Listado)
+        Assert.Equal(New Object() {1100D}, Campo(Rpt, Nothing, "Monto"))
         Assert.Contains("| 300.00 |", Listado)
         Assert.Contains("SOSA", Listado)
         Assert.Contains("PAGARÉ", Listado)
@@ -195,10 +196,9 @@ Public Class Documentos22Tests
         Rpt.CargarDatos(Lineas, #2024-05-01#)
         Dim Listado = Listar(Rpt)
         Assert.Contains("992201 | Capital | AE 77 | 1 |", Listado)
-        Assert.Contains("| Pagado", Listado)
         Assert.Contains("992202 | Interés | AE 77 | 1 |", Listado)
-        Assert.Contains("| Vencido", Listado)
-        Assert.Contains("| A Vencer", Listado)
+        Assert.Equal(New Object() {"Capital", "Interés", "Capital"}, Campo(Rpt, "ctbTotales", "vCuenta"))
+        Assert.Equal(New Object() {"Pagado", "Vencido", "A Vencer"}, Campo(Rpt, "ctbTotales", "tipo"))
     End Sub
 
     ' The purchase invoice: supplier, number, its lines and the total.
@@ -289,6 +289,10 @@ Public Class Documentos22Tests
         Assert.Contains("Recibí de SOSA, ANA", Listado)
         Assert.Contains("| 400.0000", Listado)
         Assert.Contains("| SOSA, ANA | PLAN FAMILIAR | PAZ, JUAN | TITULAR | ", Listado)
+        Assert.Equal(New Object() {600D, 400D}, Campo(Rpt, "ctbLineas", "vSubtotal"))
+        Assert.Equal(#2024-05-01#, Campo(Rpt, "ctbLineas", "v_FacturaFecha")(0))
+        Assert.Equal(New Object() {"EFECTIVO"}, Campo(Rpt, "ctbPagos", "NombreFormaPago"))
+        Assert.Equal(New Object() {1000D}, Campo(Rpt, "ctbPagos", "v_importe"))
     End Sub
 
     ' The collection receipt: the client, the amount in words, the concept and what the invoices paid hold.
@@ -389,6 +393,9 @@ Public Class Documentos22Tests
         Assert.Contains("| TRANSFERENCIA | 0 | 1500.0000 |", Listado)
         Assert.Contains("| 12 | " & Caja & " |", Listado)
         Assert.Contains("| MERCADOPAGO | FC B 0001-00000321 | MP-998877 | 300.0000", Listado)
+        Assert.Equal(New Object() {"MP-998877"}, Campo(Rpt, "ctbMercadoPagoQR", "vNroReferencia"))
+        Assert.Equal(New Object() {"Apertura", "Transferencias", "Ingresos", "Egresos", "Fondo de Caja", "Diferencia"}, Campo(Rpt, "ctbRes", "texto_tipo"))
+        Assert.Equal(New Object() {"Transf." & vbCrLf & "Nº 00000055"}, Campo(Rpt, "ctbCuentas", "vTransferencia"))
     End Sub
 
 End Class

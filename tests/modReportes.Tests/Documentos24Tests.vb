@@ -89,6 +89,8 @@ Public Class Documentos24Tests
         Assert.Contains("CAMBIO DE CARBONES | COMPLETO | 1500.00", Listado)
         Assert.Contains("EMPRESA | GRASA | 2.000 | 200.00000", Listado)
         Assert.Contains("CAMBIO DE CARBONES | COMPLETO | 600.00 |", Listado)
+        Assert.Equal(New Object() {"CAMBIO DE CARBONES"}, Campo(Rpt, "ctbCliTrabajos", "vTrabajo"))
+        Assert.Equal(New Object() {modFunciones.FuncUtiles.codJulioCesar(600D)}, Campo(Rpt, "ctbProvTrabajos", "vSubTotalCostoJC"))
         Assert.Contains("txtCosto: " & modFunciones.FuncUtiles.codJulioCesar(680D), Listado)
     End Sub
 
@@ -242,6 +244,8 @@ Public Class Documentos24Tests
         Assert.Contains("txtCliente: Sr. PEREZ, JUAN", Listado)
         Assert.Contains("txtCUITEmpresa: CUIT: 30-71234567-8", Listado)
         Assert.Contains("| CABLE 2MM | 100.0000 | 121.000000 | 200.00 | 21.00 | 42.00 | 242.00 | 341.00 | 289.59 | 51.41 | True", Listado)
+        Assert.Equal(New Object() {21D, 10.5D}, Campo(Rpt, "ctPresupuesto", "ivaTipo"))
+        Assert.Equal(New Object() {341D, 341D}, Campo(Rpt, "ctPresupuesto", "TotalPresupuesto"))
     End Sub
 
     <Fact>
@@ -250,6 +254,8 @@ Public Class Documentos24Tests
         Rpt.CargarDatos(Presupuesto(), rptPresupuestoSimpleClimaA4OLD.TIPO_IVA.DISCRIMINADO)
         Dim Listado = Listar(Rpt)
         Assert.Contains("2.0000 | CABLE 2MM | 100.0000 | 200.00 | 21.00", Listado)
+        Assert.Equal(New Object() {200D, 89.59D}, Campo(Rpt, Nothing, "TotalLinea"))
+        Assert.Equal(New Object() {21D, 10.5D}, Campo(Rpt, Nothing, "iva"))
         Assert.Contains("txtNeto: " & String.Format("{0:C2}", 289.59D), Listado)
         Assert.Contains("txtTotalIva: " & String.Format("{0:C2}", 51.41D), Listado)
     End Sub

@@ -444,6 +444,8 @@ Public Class Documentos25Tests
         Assert.EndsWith("| False | False | True | True | CTA CTE", Filas(1).TrimEnd)
         Assert.Contains("| 0.0000 | 80.0000 | ", Filas(2))
         Assert.EndsWith("| ANTICIPOS DE CLIENTES | False | False | False | False | CREDITO A FAVOR", Filas(2).TrimEnd)
+        Assert.Equal("FC B 0001-00000077", Campo(Rpt, "ctbTodo", "vDetalle")(0))
+        Assert.Equal(New Object() {False, True, False}, Campo(Rpt, "ctbTodo", "posterior"))
     End Sub
 
 End Class

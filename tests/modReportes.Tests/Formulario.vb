@@ -50,4 +50,10 @@ Friend Module Formulario
         Return CType(Origen, IEnumerable).Cast(Of Object).ToList
     End Function
 
+    ''' <summary>The field Nombre of each row of the report's data item Item, or of the report's own rows when Item is Nothing.</summary>
+    Friend Function Campo(Rpt As Telerik.Reporting.Report, Item As String, Nombre As String) As Object()
+        Dim Origen = If(Item Is Nothing, Rpt.DataSource, CType(Rpt.Items.Find(Item, True)(0), Telerik.Reporting.DataItem).DataSource)
+        Return CType(Origen, IEnumerable).Cast(Of Object).Select(Function(o) o.GetType.GetProperty(Nombre).GetValue(o)).ToArray
+    End Function
+
 End Module
