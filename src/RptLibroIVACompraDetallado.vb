@@ -88,7 +88,7 @@ Partial Public Class RptLibroIVACompraDetallado
 
         ' A row goes to the neto column only when its entity is not exempt, so each amount lands
         ' in neto or exento. The impuesto column is checked on its own. Grouped rows take the end
-        ' date and an agrupador other than proceso_id.
+        ' date and, as proceso_id, their entity or card instead of the process.
         ctbLibroIva.DataSource = lst.Cast(Of Object).Select(Function(l) New With {
                                         .totNeto = TotalNeto,
                                         l,
@@ -100,10 +100,10 @@ Partial Public Class RptLibroIVACompraDetallado
                                         }).Select(Function(x) New With {
                                             x.totNeto,
                                             .id = x.l.libro_diario_id,
-                                            .agrupador = If(x.agruparBanco, x.l.entidad_id, If(x.agruparTarjeta, x.l.tarjeta_id, x.l.proceso_id)),
+                                            .proceso_id = If(x.agruparBanco, x.l.entidad_id, If(x.agruparTarjeta, x.l.tarjeta_id, x.l.proceso_id)),
                                             .cuenta_id = x.l.cuenta_id,
-                                            .concepto = x.l.Cuenta_Descripcion.Replace("CREDITO", "").Replace("FISCAL", ""),
-                                            .CentroCosto = If(lst_centro_costos.Exists(Function(cc) cc.entidad_id = x.l.Ld.entidad_id), lst_centro_costos.Find(Function(cc) cc.entidad_id = x.l.Ld.entidad_id).nombre, ""),
+                                            .Cuenta_Descripcion = x.l.Cuenta_Descripcion.Replace("CREDITO", "").Replace("FISCAL", ""),
+                                            .vCentroCostos = If(lst_centro_costos.Exists(Function(cc) cc.entidad_id = x.l.Ld.entidad_id), lst_centro_costos.Find(Function(cc) cc.entidad_id = x.l.Ld.entidad_id).nombre, ""),
                                             .vencimiento = If(x.agruparBanco Or x.agruparTarjeta, hasta, x.l.vencimiento),
                                             .comprobante = If(x.agruparTarjeta, "", x.l.comprobante),
                                             x.l.vEntidad,

@@ -69,9 +69,9 @@ Partial Class rptDiferenciasEntreCompraEfectivaYOrdenCompra
 
         ' All joins are inner joins. An order whose invoice id matches no loaded invoice yields no
         ' rows. Each row is one order line × invoice line × invoice tax, so order and invoice
-        ' totals repeat on every combination. porcentajeDiferencia is a fraction, not a
-        ' percentage: invoice 1100 and order 1000 give a diferencia of 100 and a
-        ' porcentajeDiferencia of 0.1. An order total of 0 makes the Decimal division throw
+        ' totals repeat on every combination. difPorcentaje is a fraction, not a
+        ' percentage: invoice 1100 and order 1000 give a dif of 100 and a
+        ' difPorcentaje of 0.1. An order total of 0 makes the Decimal division throw
         ' DivideByZeroException.
         Dim l = (From oc In Me.lstOC
                  Join ocl In Me.lstOCL On oc.id Equals ocl.ordencompra_id
@@ -81,49 +81,49 @@ Partial Class rptDiferenciasEntreCompraEfectivaYOrdenCompra
                  Where sucursales.Contains(oc.sucursal_id)
                  Select sucursal_id = oc.sucursal_id,
                         sucursal = oc.Sucursal.nombre,
-                        ordencompra_id = oc.id,
-                        vPrefNro = oc.vPrefNro,
+                        idOC = oc.id,
+                        nroOrden = oc.vPrefNro,
                         fecha = oc.fecha,
-                        fechahora_auth = oc.fechahora_auth,
+                        fechaAutorizacion = oc.fechahora_auth,
                         estado = oc.estado,
                         proveedor = fconf.GetString(oc.Proveedor, "Ver Proveedor", oc.Proveedor.v_ProveedorAyN),
                         usuarioCompra = oc.UsuarioCompra.usuario,
-                        usuarioAuth = oc.UsuarioAuth.usuario,
+                        usuarioAutorizacion = oc.UsuarioAuth.usuario,
                         usuarioSolicita = oc.UsuarioSolicita.usuario,
                         usuarioRecibe = oc.UsuarioRecibe.usuario,
-                        v_total = oc.v_total,
-                        diferencia = CDec(CDec(oc.Factura.v_TotalFactura) - CDec(oc.v_total)),
-                        porcentajeDiferencia = CDec((CDec(f.v_TotalFactura) - CDec(oc.v_total))) / CDec(oc.v_total),
-                        ocl_id = ocl.id,
-                        ocl_cantidad = ocl.cantidad,
-                        ocl_descripcion = ocl.vDescripcion,
-                        ocl_totallinea = ocl.v_totallinea,
-                        ocl_gastoOServicio = ocl.vGastoOServicio,
-                        ocl_impuesto_id = ocl.impuesto_id,
-                        ocl_entidad = ocl.vEntidad,
+                        totalOC = oc.v_total,
+                        dif = CDec(CDec(oc.Factura.v_TotalFactura) - CDec(oc.v_total)),
+                        difPorcentaje = CDec((CDec(f.v_TotalFactura) - CDec(oc.v_total))) / CDec(oc.v_total),
+                        idOCL = ocl.id,
+                        cantidadLineaOC = ocl.cantidad,
+                        desLineaOC = ocl.vDescripcion,
+                        precioOCL = ocl.v_totallinea,
+                        vGastoLineaOC = ocl.vGastoOServicio,
+                        oclImpuestoId = ocl.impuesto_id,
+                        vCentroCostosLineaOC = ocl.vEntidad,
                         ocl_vencimiento = ocl.vencimiento,
-                        ocl_sucursal = ocl.vSucursal,
+                        vSucursalLineaOC = ocl.vSucursal,
                         f_ordencompra_id = oc.id,
-                        f_prefijoTipoNro = oc.Factura.v_PrefijoTipoNro,
+                        nroFactura = oc.Factura.v_PrefijoTipoNro,
                         f_tipo = f.tipo,
-                        f_fecha = f.fecha,
-                        f_usuario = f.Usuario.usuario,
-                        f_total = oc.Factura.v_TotalFactura,
-                        fl_id = fl.id,
-                        fl_cantidad = fl.cantidad,
-                        fl_descripcion = fl.descripcion,
-                        fl_subtotal = fl.v_Subtotal,
-                        fl_gastoOServicio = fl.vGastoOServicio,
-                        fl_entidad = fl.vEntidad,
+                        fechaFactura = f.fecha,
+                        usuarioFactura = f.Usuario.usuario,
+                        totalFactura = oc.Factura.v_TotalFactura,
+                        idFL = fl.id,
+                        cantidadLineaF = fl.cantidad,
+                        desLineaF = fl.descripcion,
+                        precioFL = fl.v_Subtotal,
+                        vGastoLineaF = fl.vGastoOServicio,
+                        vCentroCostosLineaF = fl.vEntidad,
                         fl_vencimiento = fl.vencimiento,
-                        fl_sucursal = fl.Sucursal.nombre,
-                        fi_id = fi.id,
+                        vSucursalLineaF = fl.Sucursal.nombre,
+                        idFI = fi.id,
                         fi_impuesto_id = fi.impuesto_id,
-                        fi_impuesto = fi.Impuesto.v_nombre,
+                        nombreImpuesto = fi.Impuesto.v_nombre,
                         fi_cuenta = fi.Impuesto.v_cuenta,
-                        fi_importe = fi.importe,
-                        f_join = Me.getJoin(f.v_TotalFactura, f),
-                        oc_join = getJoin(oc.v_total, oc)).ToList
+                        importeImpuesto = fi.importe,
+                        fJoin = Me.getJoin(f.v_TotalFactura, f),
+                        ocJoin = getJoin(oc.v_total, oc)).ToList
 
         ' ToList runs the query once here, so the crosstab binds to fixed rows.
         Me.crossTabConsulta.DataSource = l

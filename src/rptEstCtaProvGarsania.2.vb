@@ -27,19 +27,19 @@ Partial Public Class rptEstCtaProvGarsania
                                 .cuenta_id = l.cuenta_id,
                                 .libro_diario_id = l.id,
                                 .comprobante = l.comprobante,
-                                .comprobante_desc = getComprobante(l),
+                                .v_comprobante = getComprobante(l),
                                 .vencimiento = If(l.vencimiento < desde, desde.AddDays(-1), l.vencimiento),
-                                .fecha_compro = getFechaCompro(l),
+                                .fecha = getFechaCompro(l),
                                 .debe = l.debe, .haber = l.haber,
                                 .proceso_id = l.proceso_id,
                                 .moneda_id = l.Moneda.v_Base_o_Moneda.id,
                                 .cuota = l.cuota,
                                 .cuota_cuotas = l.cuota_cuotas,
-                                .debe_cotizado = l.Moneda.Cotizar(l.debe),
-                                .haber_cotizado = l.Moneda.Cotizar(l.haber),
-                                .moneda = If(l.moneda_id = 1, l.Moneda.v_Base_o_Moneda.nombre, l.Moneda.v_BaseYCotizacion),
-                                .cantidad = getCantidad(l),
-                                .saldo = l.saldo, .anulado = getPagoAnulado(l)
+                                .vDebePeso = l.Moneda.Cotizar(l.debe),
+                                .vHaberPeso = l.Moneda.Cotizar(l.haber),
+                                .v_Moneda = If(l.moneda_id = 1, l.Moneda.v_Base_o_Moneda.nombre, l.Moneda.v_BaseYCotizacion),
+                                .cant = getCantidad(l),
+                                .saldo = l.saldo, .pagoAnulado = getPagoAnulado(l)
                             }).ToList
 
         If modoAvanzado Then
@@ -49,12 +49,12 @@ Partial Public Class rptEstCtaProvGarsania
             (From p In lstPend
              Select New With {
                  .nro_orden = getOrdenPago(p).nro_orden,
-                 .orden = If(getOrdenPago(p).nro_orden = 0, "Pagos al " & desde.Date, "O.Pago " & CerosAIzq(getOrdenPago(p).nro_orden, 8, "0", True)),
-                 .fechahora = getOrdenPago(p).fechahora,
+                 .v_comprobante = If(getOrdenPago(p).nro_orden = 0, "Pagos al " & desde.Date, "O.Pago " & CerosAIzq(getOrdenPago(p).nro_orden, 8, "0", True)),
+                 .vencimiento = getOrdenPago(p).fechahora,
                  .id = p.id, .apagar = p.apagar,
                  .pagado = 0, .apagar_peso = p.v_APagarPeso,
                  .pagado_peso = 0, .orden_pago_id = getOrdenPago(p).id, .moneda_id = p.apagar_moneda_id,
-                 .moneda = If(p.apagar_moneda_id = 1, p.APagarMoneda.v_Base_o_Moneda.nombre, p.APagarMoneda.v_BaseYCotizacion),
+                 .v_Moneda = If(p.apagar_moneda_id = 1, p.APagarMoneda.v_Base_o_Moneda.nombre, p.APagarMoneda.v_BaseYCotizacion),
                  .saldo = p.v_saldo
              }).ToList
 
@@ -68,21 +68,21 @@ Partial Public Class rptEstCtaProvGarsania
              On l.proceso_id Equals p.id
              Select New With {
                 .comprobante = l.comprobante,
-                .comprobante_desc = getComprobante(l),
-                .vencimiento = l.vencimiento, .fecha_compro = getFechaCompro(l),
-                .debe = l.debe, .haber = l.haber, .debe_cotizado = l.Moneda.Cotizar(l.debe), .haber_cotizado = l.Moneda.Cotizar(l.haber),
+                .v_comprobante = getComprobante(l),
+                .vencimiento = l.vencimiento, .fecha = getFechaCompro(l),
+                .debe = l.debe, .haber = l.haber, .vDebePeso = l.Moneda.Cotizar(l.debe), .vHaberPeso = l.Moneda.Cotizar(l.haber),
                 .proceso_id = l.proceso_id, .moneda_id = l.moneda_id,
-                .moneda = If(l.moneda_id = 1, l.Moneda.v_Base_o_Moneda.nombre, l.Moneda.v_BaseYCotizacion),
+                .v_Moneda = If(l.moneda_id = 1, l.Moneda.v_Base_o_Moneda.nombre, l.Moneda.v_BaseYCotizacion),
                 .saldo = l.saldo
                          }).ToList
 
             DirectCast(Me.ctbSaldo, Telerik.Reporting.DataItem).DataSource =
             (From l In lstSaldoFinal
              Select New With {
-                 .descripcion = "SALDO FINAL ESTIMADO al " & hasta.Date,
+                 .v_comprobante = "SALDO FINAL ESTIMADO al " & hasta.Date,
                 .moneda_id = l.moneda_id,
-                .moneda = If(l.moneda_id = 1, l.Moneda.v_Base_o_Moneda.nombre, l.Moneda.v_BaseYCotizacion),
-                .saldo = l.saldo, .saldo_cotizado = l.Moneda.Cotizar(l.saldo)
+                .v_Moneda = If(l.moneda_id = 1, l.Moneda.v_Base_o_Moneda.nombre, l.Moneda.v_BaseYCotizacion),
+                .saldo = l.saldo, .vSaldoPesos = l.Moneda.Cotizar(l.saldo)
              }).ToList
 
             Dim srp As New rptRemitosPendientes(ClsVariablesSesion.Instancia)

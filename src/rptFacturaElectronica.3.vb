@@ -232,11 +232,11 @@ Partial Public Class rptFacturaElectronica
                                     l.descripcion,
                                     l.detalle,
                                     l.subtotal,
-                                    l.codigo_barra,
+                                    codigo = l.codigo_barra,
                                     l.total_con_iva,
                                     l.total_sin_iva,
                                     l.unidad_medida,
-                                    l.cantidad_bultos,
+                                    cant_bultos = l.cantidad_bultos,
                                     l.tipo_iva,
                                     l.pos,
                                     l.subtotal_neto,
@@ -244,7 +244,7 @@ Partial Public Class rptFacturaElectronica
                                     l.cantidad_unxbulto,
                                     l.bonifica_en_precio,
                                     l.precio_bruto_unitario,
-                                    l.iva).ToList
+                                    vIva = l.iva).ToList
 
             ' First throws InvalidOperationException when the invoice has no lines, so at least
             ' one line is required here.

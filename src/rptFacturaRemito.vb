@@ -251,8 +251,8 @@ Partial Public Class rptFacturaRemito
 
                 ' Appended lines have no product, so their own description is shown. The bag text
                 ' stays empty unless both type and code are set.
-                Dim dsB As Object = .lst_RemitoLinea.Select(Function(rl) New With {.remito_id = rl.remito_id, .factura_id = rl.Factura_Linea.factura_id, .nroBolsas = If(rl.vTipoBolsa <> "" AndAlso rl.vNroCodBolsa <> "", $"{rl.vTipoBolsa} - {rl.vNroCodBolsa}", ""),
-                                .vNroBolsa = rl.vNroBolsa, .producto_id = rl.producto_id, .servicio_id = rl.servicio_id, .vTipoBolsa = rl.vTipoBolsa, .descripcion = If(rl.producto_id > 0, rl.Producto.descripcion, rl.descripcion), .cantidad = rl.cantidad, .factura_linea_id = rl.factura_linea_id, .vSubTotal = rl.vSubTotal}).ToList
+                Dim dsB As Object = .lst_RemitoLinea.Select(Function(rl) New With {.remito_id = rl.remito_id, .factura_id = rl.Factura_Linea.factura_id, .vTipoNroCodBulto = If(rl.vTipoBolsa <> "" AndAlso rl.vNroCodBolsa <> "", $"{rl.vTipoBolsa} - {rl.vNroCodBolsa}", ""),
+                                .vNroBolsa = rl.vNroBolsa, .producto_id = rl.producto_id, .servicio_id = rl.servicio_id, .vTipoBolsa = rl.vTipoBolsa, .descripcion = If(rl.producto_id > 0, rl.Producto.descripcion, rl.descripcion), .cantidad = rl.cantidad, .factura_linea_id = rl.factura_linea_id, .totalLinea = rl.vSubTotal}).ToList
                 ctbDetalleRemito.DataSource = dsB
             End With
         ElseIf Not objFactura Is Nothing AndAlso objFactura.id > 0 Then

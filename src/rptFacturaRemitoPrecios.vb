@@ -170,9 +170,9 @@ Public Class rptFacturaRemitoPrecios
                               Let id = linea.factura_linea_id,
                                descripcion = linea.descripcion,
                                cantidad = cantConSinDecimales(linea.cant),
-                               precio = linea.precio,
-                               subtotal = linea.v_Subtotal,
-                               vCantBultos = linea.vCantBultos, cod_bar = linea.cod_bar, strBonifica = getImporteOrPorcentaje(linea), vUnidad = linea.vUnidad,
+                               vPrecioVta = linea.precio,
+                               v_subtotal = linea.v_Subtotal,
+                               vCantBultos = linea.vCantBultos, codigo = linea.cod_bar, bonificacion = getImporteOrPorcentaje(linea), vUnidad = linea.vUnidad,
                                mostrarBonificacion = bln_MostrarBonificacionEnComprobante,
                                mostrarPrecios = Not ocultarPrecios
 
@@ -362,10 +362,10 @@ Public Class rptFacturaRemitoPrecios
                               Let id = linea.factura_linea_id,
                                descripcion = linea.descripcion,
                                cantidad = cantConSinDecimales(linea.v_cantidad),
-                               cod_bar = linea.cod_bar,
-                               precio = linea.vPrecioVta,
-                               subtotal = linea.RemitoLinea.Factura_Linea.v_Subtotal,
-                               strBonifica = getImporteOrPorcentaje(linea.RemitoLinea.Factura_Linea),
+                               codigo = linea.cod_bar,
+                               vPrecioVta = linea.vPrecioVta,
+                               v_subtotal = linea.RemitoLinea.Factura_Linea.v_Subtotal,
+                               bonificacion = getImporteOrPorcentaje(linea.RemitoLinea.Factura_Linea),
                                mostrarBonificacion = bln_MostrarBonificacionEnComprobante,
                                mostrarPrecios = Not ocultarPrecios
 

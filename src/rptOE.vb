@@ -44,7 +44,7 @@ Partial Public Class rptOE
 
             'llenamos las lineas
             Dim lstLineas = (From oel In oe.lstOrdenEntregaLinea
-        Select id = oel.id, cantidad = oel.cantidad, descripcion = oel.descripcion, precio = oel.v_PrecioVenta, subTotalLinea = oel.v_PrecioVenta * oel.cantidad, codigo = oel.Producto.cod_bar, unidad = IIf(String.IsNullOrEmpty(oel.Producto.vMagnitudAbreviada), "u", oel.Producto.vMagnitudAbreviada)).Where(Function(a) a.cantidad > 0).ToList
+        Select id = oel.id, cantidad = oel.cantidad, descripcion = oel.descripcion, precio = oel.v_PrecioVenta, subTotalLinea = oel.v_PrecioVenta * oel.cantidad, codigo = oel.Producto.cod_bar, v_unidad = IIf(String.IsNullOrEmpty(oel.Producto.vMagnitudAbreviada), "u", oel.Producto.vMagnitudAbreviada)).Where(Function(a) a.cantidad > 0).ToList
             ' Only lines with cantidad above zero are listed; a missing unit shows as "u".
             Me.crtLineasPresup.DataSource = lstLineas
             'ingresamos datos del total

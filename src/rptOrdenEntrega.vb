@@ -35,27 +35,27 @@ Partial Public Class rptOrdenEntrega
         ' One row per product, warehouse, delivery type and delivery date, taken only from lines
         ' with pending quantity above zero. If no line is pending, the report gets an empty list.
         ' Order, customer, invoice and address fields come from the first line of each group.
-        ' TotalCantidad sums cantidad, so lines with 2 and 3 give 5. IIf evaluates both branches,
+        ' Cantidad sums cantidad, so lines with 2 and 3 give 5. IIf evaluates both branches,
         ' so both must be readable even when the other one is chosen. The user is the invoice user
         ' when that name is non-empty, otherwise v_Usuario. Rows are sorted by description.
         Dim ListaDatos = (From oel In OrdenEntrega.lstOrdenEntregaLinea Where oel.v_CantidadPendienteEntrega > 0
                    Group By oel.producto_id, oel.deposito_id, oel.tipo_entrega, oel.fecha_entrega
                    Into Group
                    Select deposito_id = Group.First.deposito_id, sucursal_id = Group.First.Deposito.Sector.sucursal_id,
-                    nro_orden = Group.First.Orden_entrega.nro_orden,
+                    orden = Group.First.Orden_entrega.nro_orden,
                     fecha_entrega = Group.First.Orden_entrega.fecha_entrega.Date,
-                    fechahora = Group.First.Orden_entrega.fechahora.Date,
-                        domicilio_cliente = IIf(Group.First.Orden_entrega.Cliente_sucursal.v_NombreDireccion.Length > 0, Group.First.Orden_entrega.Cliente_sucursal.v_NombreDireccion & " (" & Group.First.Orden_entrega.Cliente_sucursal.observaciones & ")", Group.First.Orden_entrega.Entidad.domicilio),
-                        observacion = Group.First.Orden_entrega.observacion,
-                        horario = Group.First.Orden_entrega.horario, nro_factura = Group.First.Orden_entrega.nro_factura,
+                    fecha = Group.First.Orden_entrega.fechahora.Date,
+                        clientesuc = IIf(Group.First.Orden_entrega.Cliente_sucursal.v_NombreDireccion.Length > 0, Group.First.Orden_entrega.Cliente_sucursal.v_NombreDireccion & " (" & Group.First.Orden_entrega.Cliente_sucursal.observaciones & ")", Group.First.Orden_entrega.Entidad.domicilio),
+                        observaciones = Group.First.Orden_entrega.observacion,
+                        horario = Group.First.Orden_entrega.horario, factura = Group.First.Orden_entrega.nro_factura,
                         cliente = Group.First.Orden_entrega.Entidad.AyN, dni = Group.First.Orden_entrega.Entidad.nro_documento,
-                        observacion2 = Group.First.Orden_entrega.Entidad.domicilio & " (" & Group.First.Orden_entrega.Entidad.v_telefonos & " )",
-                    usuario = IIf(CType(Group.First.Factura_linea.Factura.Usuario, entidad).ApeyNom.Length > 0, CType(Group.First.Factura_linea.Factura.Usuario, entidad).ApeyNom, Group.First.Orden_entrega.v_Usuario),
-                    NombreSucursal = Group.First.Deposito.Sector.Sucursal.nombre,
-                     TotalCantidad = Group.Sum(Function(x) x.cantidad),
-                     cod_bar = Group.First.cod_bar, Descripcion = Group.First.descripcion, DescripcionDeposito = Group.First.v_Deposito,
+                        domicilioTelefono = Group.First.Orden_entrega.Entidad.domicilio & " (" & Group.First.Orden_entrega.Entidad.v_telefonos & " )",
+                    vendedor = IIf(CType(Group.First.Factura_linea.Factura.Usuario, entidad).ApeyNom.Length > 0, CType(Group.First.Factura_linea.Factura.Usuario, entidad).ApeyNom, Group.First.Orden_entrega.v_Usuario),
+                    Suc = Group.First.Deposito.Sector.Sucursal.nombre,
+                     Cantidad = Group.Sum(Function(x) x.cantidad),
+                     CodBarra = Group.First.cod_bar, Descripcion = Group.First.descripcion, Entrega = Group.First.v_Deposito,
                      v_TipoComprobante = Group.First.Factura_linea.Factura.v_TipoComprobante,
-                     TicketProforma = IIf(Group.First.Factura_linea.Factura.ticket_proforma.Length > 0, "Exp.N°: " & Group.First.Factura_linea.Factura.ticket_proforma, "")).OrderBy(Function(a) a.Descripcion).ToList
+                     NroExpediente = IIf(Group.First.Factura_linea.Factura.ticket_proforma.Length > 0, "Exp.N°: " & Group.First.Factura_linea.Factura.ticket_proforma, "")).OrderBy(Function(a) a.Descripcion).ToList
 
         Me.DataSource = ListaDatos
 

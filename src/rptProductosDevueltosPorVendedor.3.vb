@@ -361,7 +361,7 @@ Partial Public Class rptProductosDevueltosPorVendedor
                                                                  .producto = x.ItemDetalle.First.Producto.cod_bar + " - " + x.ItemDetalle.First.Producto.DescMarc,
                                                                  .vendido = x.ItemDetalle.Sum(Function(z) IIf(z.Factura.tipo_factura.Equals("VENTA"), z.cantidad, 0)),
                                                                  .devuelto = x.ItemDetalle.Sum(Function(z) IIf(z.Factura.tipo_factura.Equals("NOTA DE CREDITO"), z.cantidad, 0)),
-                                                                 .colId = x.colId, .ColText = String.Format("{0} - {1}", desde.AddDays(x.colId * p).ToShortDateString, desde.AddDays(p + (x.colId * p)).ToShortDateString)}).ToList
+                                                                 .colId = x.colId, .rangoCol = String.Format("{0} - {1}", desde.AddDays(x.colId * p).ToShortDateString, desde.AddDays(p + (x.colId * p)).ToShortDateString)}).ToList
 
 
         Me.Crosstab1.DataSource = lstFiltro

@@ -483,7 +483,7 @@ Public Class rptRemitoInternoComanda
                                 .producto_id = If(rl.producto_stk_id > 0, rl.Producto_Stk.producto_id, rl.producto_id),
                                 .cantidad = rl.cantidad,
                                 .descripcion = rl.descripcion,
-                                .cod_bar = If(rl.producto_stk_id > 0, rl.Producto_Stk.Producto.cod_bar, rl.Producto.cod_bar)
+                                .codBar = If(rl.producto_stk_id > 0, rl.Producto_Stk.Producto.cod_bar, rl.Producto.cod_bar)
                                 }).ToList
 
         ' The crosstab groups rows by producto_id. Several lines for the same product print as one

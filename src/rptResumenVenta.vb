@@ -46,7 +46,7 @@ Partial Public Class rptResumenVenta
         Crosstab1.DataSource = (From f As factura In facturas
                                 Join p As pago In pagos
                                     On f.id Equals p.factura_id
-                                Select New With {Key .sucursal_id = f.sucursal_id, Key .forma_pago_id = p.forma_pago_id, Key .sucursal = f.Sucursal.descripcion, Key .forma_pago = p.Forma_pago.nombre, Key .importe = p.importe}).ToList
+                                Select New With {Key .sucursal_id = f.sucursal_id, Key .forma_pago_id = p.forma_pago_id, Key .sucursal = f.Sucursal.descripcion, Key .pago_nombre = p.Forma_pago.nombre, Key .importe = p.importe}).ToList
 
         'Orden por Sucursal, Plan de Tarjeta y Forma de pago
         Crosstab3.DataSource = (From ff As factura In facturas
@@ -77,7 +77,7 @@ Partial Public Class rptResumenVenta
         Crosstab2.DataSource = (From r As recibo In recibos
                                 Join p As pago In pagos
                                     On r.id Equals p.recibo_id
-                                Select New With {Key .sucursal_id = r.sucursal_id, Key .forma_pago_id = p.forma_pago_id, Key .sucursal = r.Sucursal.descripcion, Key .forma_pago = p.Forma_pago.nombre, Key .importe = p.importe}).ToList
+                                Select New With {Key .sucursal_id = r.sucursal_id, Key .forma_pago_id = p.forma_pago_id, Key .sucursal = r.Sucursal.descripcion, Key .pago_nombre = p.Forma_pago.nombre, Key .importe = p.importe}).ToList
 
 
         If Crosstab2.ColumnGroups.Count > 2 Then
