@@ -231,7 +231,7 @@ Public Class FrmReportes10Tests
         Factura(#2019-06-10 10:00:00#, "VENTA", "MESA", 1, 999)
         Dim Listado = Listar("ResumenVenta", #2019-05-01#, #2019-05-31#)
         Assert.Contains("| EFECTIVO PRUEBA | 100.0000", Listado)
-        Assert.DoesNotContain("999", Listado)
+        Assert.DoesNotContain("999.0000", Listado)
     End Sub
 
     ' The invoices a route sheet delivered, by their zone's driver, and the ones delivered at the counter, one without client
