@@ -16,7 +16,7 @@ Public Class rptStockMinimoCompras
         Cargar(Suc.nombre & " - " & Periodo(desde, hasta),
                "SELECT Rubro, Codigo, Producto, Stock, StockMinimo, Comprado, GREATEST(StockMinimo - Stock, 0) AS Faltante FROM (" &
                "SELECT r.descripcion AS Rubro, p.cod_bar AS Codigo, p.descripcion AS Producto," &
-               " IFNULL((SELECT SUM(pc.cantidad) FROM producto_cantidad pc JOIN deposito d ON d.id = pc.deposito_id JOIN sector s ON s.id = d.sector_id" &
+               " IFNULL((SELECT SUM(pc.cantidad) FROM " & producto_stk.EXISTENCIAS & " pc JOIN deposito d ON d.id = pc.deposito_id JOIN sector s ON s.id = d.sector_id" &
                " WHERE pc.producto_id = p.id AND s.sucursal_id = @p1), 0) AS Stock," &
                " IFNULL((SELECT ps.stock_minimo FROM producto_sucursal ps WHERE ps.producto_id = p.id AND ps.sucursal_id = @p1 LIMIT 1), p.stock_minimo) AS StockMinimo," &
                " IFNULL((SELECT SUM(fl.cantidad) FROM factura_linea fl JOIN factura f ON f.id = fl.factura_id WHERE fl.producto_id = p.id AND f.tipo_factura = 'COMPRA'" &

@@ -209,14 +209,18 @@ Namespace Global.modEntities
  JOIN deposito d ON d.id = m.deposito_id JOIN sector se ON se.id = d.sector_id
  WHERE me.efecto = 'INGRESO' AND NOT ps.vendido"
 
+        ''' <summary>The stock by product and deposit (producto_id, deposito_id, cantidad): the quantities and the units in stock.</summary>
+        Public Const EXISTENCIAS As String = "(SELECT producto_id, deposito_id, cantidad FROM producto_cantidad UNION ALL SELECT ps.producto_id, m.deposito_id, ps.cantidad" & EN_STOCK & ")"
+
         ''' <summary>
         ''' The unsold units whose latest movement is an INGRESO into a deposit of the branch (0: any),
         ''' of the rubros "3,7" ("" all), of the supplier and deposit when &gt; 0; propios leaves out the
-        ''' consigned units, tipoDeposito ("VENTA", ...) keeps the deposits of that kind ("" any).
+        ''' consigned units and sums the units of a product in one row (the stock-minimum reports read it
+        ''' so), tipoDeposito ("VENTA", ...) keeps the deposits of that kind ("" any).
         ''' </summary>
         Public Shared Function FillStockListByLstRubro(ByVal Rubros As String, ByVal sucursal_id As Integer, Optional ByVal propios As Boolean = False, Optional ByVal conBaja As Boolean = False,
                                                        Optional ByVal tipoDeposito As String = "", Optional ByVal proveedor_id As Integer = 0, Optional ByVal deposito_id As Integer = 0) As List(Of producto_stk)
-            Dim Sql = "SELECT ps.*" & EN_STOCK
+            Dim Sql = "SELECT " & If(propios, "MIN(ps.id) AS id, ps.producto_id, SUM(ps.cantidad) AS cantidad", "ps.*") & EN_STOCK
             If Not String.IsNullOrWhiteSpace(Rubros) Then Sql &= " AND p.rubro_id IN (@p0)"
             If sucursal_id > 0 Then Sql &= " AND se.sucursal_id = @p1"
             If propios Then Sql &= " AND m.propio"
@@ -224,6 +228,7 @@ Namespace Global.modEntities
             If tipoDeposito <> "" Then Sql &= " AND d.tipo = @p2"
             If proveedor_id > 0 Then Sql &= " AND ps.proveedor_id = @p3"
             If deposito_id > 0 Then Sql &= " AND d.id = @p4"
+            If propios Then Sql &= " GROUP BY ps.producto_id"
             Return Completar(Consultar(Of producto_stk)(ClsVariablesSesion.Instancia.getConn, Sql, Ids(Rubros), sucursal_id, tipoDeposito, proveedor_id, deposito_id))
         End Function
 
@@ -235,12 +240,12 @@ Namespace Global.modEntities
         End Function
 
         ''' <summary>
-        ''' Units in stock (with incluirVendidos or sinStock, also the sold ones and those that left) by description,
+        ''' Units in stock (with sinStock, also the sold ones and those that left) by description,
         ''' brand name, product code or supplier's code, rubros "3,7", branch, supplier, deposit, product, lot and
-        ''' the whole days of their entry (Date.MinValue: any); propios leaves out the consigned units. The pNN
-        ''' arguments are the screens' other options, passed neutral by every caller.
+        ''' the whole days of their entry (Date.MinValue: any); propios leaves out the consigned units. The first
+        ''' and the pNN arguments are the screens' other options, which the query leaves aside.
         ''' </summary>
-        Public Shared Function FillListByParameters(ByVal incluirVendidos As Boolean, Optional ByVal descripcion As String = "", Optional ByVal marca As String = "", Optional ByVal cod_bar As String = "", Optional ByVal Rubros As String = "",
+        Public Shared Function FillListByParameters(ByVal p1 As Boolean, Optional ByVal descripcion As String = "", Optional ByVal marca As String = "", Optional ByVal cod_bar As String = "", Optional ByVal Rubros As String = "",
                                                     Optional ByVal cod_bar_proveedor As String = "", Optional ByVal sucursal_id As Integer = 0, Optional ByVal proveedor_id As Integer = 0, Optional ByVal deposito_id As Integer = 0,
                                                     Optional ByVal propios As Boolean = True, Optional ByVal producto_id As Integer = 0, Optional ByVal lote As String = "", Optional ByVal sinStock As Boolean = False,
                                                     Optional ByVal p14 As Boolean = False, Optional ByVal p15 As Object = Nothing, Optional ByVal p16 As String = "", Optional ByVal p17 As Integer = 0, Optional ByVal p18 As Integer = 0,
@@ -248,7 +253,7 @@ Namespace Global.modEntities
                                                     Optional ByVal fechaDesde As Date = Nothing, Optional ByVal fechaHasta As Date = Nothing, Optional ByVal p26 As Boolean = False, Optional ByVal p27 As Integer = 0, Optional ByVal p28 As Boolean = False,
                                                     Optional ByVal p29 As Decimal = 0, Optional ByVal p30 As Object = Nothing, Optional ByVal p31 As Object = Nothing) As List(Of producto_stk)
             Dim F As New Filtro
-            If Not (incluirVendidos OrElse sinStock) Then F.Donde("me.efecto = 'INGRESO' AND NOT ps.vendido")
+            If Not sinStock Then F.Donde("me.efecto = 'INGRESO' AND NOT ps.vendido")
             If descripcion <> "" Then F.Donde("p.descripcion LIKE CONCAT('%', " & F.P(descripcion) & ", '%')")
             If marca <> "" Then F.Donde("p.marca = " & F.P(marca))
             Dim Codigos As New List(Of String)

@@ -179,11 +179,15 @@ Public Class FrmReportes11Tests
         Return (Dep, Prod)
     End Function
 
-    ' Per category, the units in and out of the deposit in the period and its stock at the end; with no deposit chosen, none.
+    ' Per category, the units and quantities in and out of the deposit in the period and its stock at the end; with no deposit chosen, none.
     <Fact>
     Public Sub MovimientosDepositoAgrPorCategoria()
         Preparar()
-        Deposito((#2018-02-01#, "INGRESO"), (#2018-03-05#, "INGRESO"), (#2018-03-06#, "INGRESO"), (#2018-03-07#, "EGRESO"), (#2018-04-01#, "EGRESO"))
+        Dim D = Deposito((#2018-02-01#, "INGRESO"), (#2018-03-05#, "INGRESO"), (#2018-03-06#, "INGRESO"), (#2018-03-07#, "EGRESO"), (#2018-04-01#, "EGRESO"))
+        Dim Pintura = Sql("INSERT INTO producto (descripcion, rubro_id) SELECT 'PINTURA', rubro_id FROM producto WHERE id = @p0", D.Prod)
+        For Each Mov In {(#2018-02-10#, "INGRESO", 5D, D.Dep), (#2018-03-10#, "INGRESO", 20D, D.Dep), (#2018-03-12#, "EGRESO", 6D, D.Dep), (#2018-03-12#, "INGRESO", 9D, 0)}
+            Sql("INSERT INTO movimiento_cantidad (fechahora, producto_id, deposito_id, cantidad, movimiento_estado_id) SELECT @p0, @p1, @p2, @p3, id FROM movimiento_estado WHERE nombre = @p4", Mov.Item1, Pintura, Mov.Item4, Mov.Item3, Mov.Item2)
+        Next
         Dim frm = Abrir("MovimientosDepositoAgr")
         Dim Combo = Filtro(Of ComboBox)(frm)
         Combo.SelectedIndex = -1
@@ -191,7 +195,7 @@ Public Class FrmReportes11Tests
         Combo.SelectedIndex = Combo.FindStringExact("DEP PRUEBA 11")
         Pulsar(frm)
         Dim Texto = Listado(frm)
-        Assert.Contains("MUEBLES 11 | 2.000 | 1.000 | 2.000", Texto)
+        Assert.Contains("MUEBLES 11 | 22.000 | 7.000 | 21.000", Texto)
         frm.Close()
     End Sub
 

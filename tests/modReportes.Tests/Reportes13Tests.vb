@@ -248,18 +248,18 @@ Public Class Reportes13Tests
         Assert.DoesNotContain("BAZAR", Texto)
     End Sub
 
-    ''' <summary>Deposit 9701 of branch 1 in charge of the user 1, its owner, with two units in stock.</summary>
+    ''' <summary>Deposit 9701 of branch 1 in charge of the user 1, its owner, with two units in stock and one sold; deposit 9702 with one unit.</summary>
     Private Shared Sub Deposito()
         Datos()
         Sql("UPDATE entidad SET nro_documento = 20123456, cuil = '20-20123456-3' WHERE id = 1")
         Sql("INSERT INTO sector (id, nombre, sucursal_id) VALUES (9701, 'VENTAS', 1)")
-        Sql("INSERT INTO deposito (id, nombre, sector_id, usuario_id) VALUES (9701, 'MOVIL 1', 9701, 1)")
+        Sql("INSERT INTO deposito (id, nombre, sector_id, usuario_id) VALUES (9701, 'MOVIL 1', 9701, 1), (9702, 'MOVIL 2', 9701, 0)")
         Sql("INSERT INTO deposito_entidad (deposito_id, entidad_id, es_propietario) VALUES (9701, 1, 1)")
         Sql("INSERT INTO rubro (id, descripcion) VALUES (9701, 'ALMACEN')")
         Sql("INSERT INTO producto (id, cod_bar, descripcion, rubro_id) VALUES (9701, '779001', 'YERBA', 9701)")
-        Sql("INSERT INTO producto_stk (id, producto_id, cantidad) VALUES (9701, 9701, 1), (9702, 9701, 1)")
-        Sql("INSERT INTO movimiento_estado (id, nombre, efecto) VALUES (9701, 'COMPRA', 'INGRESO')")
-        Sql("INSERT INTO movimiento (fechahora, producto_stk_id, deposito_id, movimiento_estado_id) VALUES ('2024-03-01', 9701, 9701, 9701), ('2024-03-01', 9702, 9701, 9701)")
+        Sql("INSERT INTO producto_stk (id, producto_id, cantidad, vendido) VALUES (9701, 9701, 1, 0), (9702, 9701, 1, 0), (9703, 9701, 1, 0), (9704, 9701, 1, 1)")
+        Sql("INSERT INTO movimiento_estado (id, nombre, efecto) VALUES (9701, 'COMPRA', 'INGRESO'), (9702, 'VENTA', 'EGRESO')")
+        Sql("INSERT INTO movimiento (fechahora, producto_stk_id, deposito_id, movimiento_estado_id) VALUES ('2024-03-01', 9701, 9701, 9701), ('2024-03-01', 9702, 9701, 9701), ('2024-03-01', 9703, 9702, 9701), ('2024-03-01', 9704, 9701, 9701), ('2024-03-02', 9704, 9701, 9702)")
         ClsEnumerados.Instancia = New ClsEnumerados
     End Sub
 
@@ -278,7 +278,7 @@ Public Class Reportes13Tests
         Frm.Close()
     End Sub
 
-    ' Asked for grouped or detailed, Detallado lists each unit; Cancel gives no report.
+    ' Asked for grouped or detailed, Detallado lists each unit in stock, Agrupado their sum by product; Cancel gives no report.
     <Fact>
     Public Sub RemitoDepositoAgrupadoDetallado_PreguntaComoImprimir()
         Deposito()
@@ -296,6 +296,9 @@ Public Class Reportes13Tests
         Dim Texto = Listado(Frm)
         Assert.Contains("9701 | 0 | 0 | 1.000 | 779001 | 9701 | YERBA | True | True |", Texto)
         Assert.Contains("9702 | 0 | 0 | 1.000 | 779001 | 9702 | YERBA | True | True |", Texto)
+        Respuesta = DialogResult.Yes
+        Pulsar(Frm, Atender:=Responder)
+        Assert.Contains("9701 | 0 | 0 | 2.000 | 779001 | 9701 | YERBA | True | False |", Listado(Frm))
         Frm.Close()
     End Sub
 

@@ -100,7 +100,7 @@ Public Class Reportes16Tests
         Frm.Close()
     End Sub
 
-    ' With no category checked every product counts; the deposits are those of the branch, or the one chosen.
+    ' With no category checked every product counts; the deposits are those of the branch, or the one chosen; their quantities and units in stock.
     <Fact>
     Public Sub StockValorizadoCombinacion_StockDeLaSucursalOElDepositoPorSuCosto()
         ClsVariablesSesion.Instancia.Iniciar(1, 1)
@@ -108,19 +108,22 @@ Public Class Reportes16Tests
         Sql("INSERT INTO sector (id, nombre, sucursal_id) VALUES (9600, 'LOCAL', 1), (9601, 'NORTE', 2)")
         Sql("INSERT INTO deposito (id, nombre, sector_id) VALUES (9600, 'SALON', 9600), (9601, 'FONDO', 9600), (9602, 'NORTE', 9601)")
         Sql("INSERT INTO rubro (id, descripcion) VALUES (9600, 'BEBIDAS'), (9601, 'LIMPIEZA')")
-        Sql("INSERT INTO producto (id, descripcion, rubro_id) VALUES (9600, 'AGUA', 9600), (9601, 'JABON', 9601), (9602, 'SODA', 9600)")
+        Sql("INSERT INTO producto (id, descripcion, rubro_id) VALUES (9600, 'AGUA', 9600), (9601, 'JABON', 9601), (9602, 'SODA', 9600), (9603, 'BALDE', 9601)")
+        Sql("INSERT INTO producto_stk (id, producto_id, cantidad, vendido) VALUES (9600, 9603, 4, 0), (9601, 9603, 3, 0), (9602, 9603, 2, 1), (9603, 9603, 5, 0)")
+        Sql("INSERT INTO movimiento_estado (id, nombre, efecto) VALUES (9600, 'COMPRA', 'INGRESO'), (9601, 'VENTA', 'EGRESO')")
+        Sql("INSERT INTO movimiento (fechahora, producto_stk_id, deposito_id, movimiento_estado_id) VALUES ('2024-03-01', 9600, 9600, 9600), ('2024-03-01', 9601, 9601, 9600), ('2024-03-01', 9602, 9600, 9600), ('2024-03-02', 9602, 9600, 9601), ('2024-03-01', 9603, 9602, 9600)")
         Sql("INSERT INTO producto_cantidad (producto_id, deposito_id, cantidad) VALUES (9600, 9600, 4), (9600, 9601, 6), (9600, 9602, 50), (9601, 9600, 2), (9602, 9602, 7)")
         Sql("INSERT INTO tipo_producto_calculo (id, tipo) VALUES (9600, 'COSTO BRUTO'), (9601, 'UTILIDAD')")
-        Sql("INSERT INTO producto_calculo (producto_id, tipo_producto_calculo_id, importe) VALUES (9600, 9600, 1.5), (9600, 9601, 30), (9601, 9600, 10)")
+        Sql("INSERT INTO producto_calculo (producto_id, tipo_producto_calculo_id, importe) VALUES (9600, 9600, 1.5), (9600, 9601, 30), (9601, 9600, 10), (9603, 9600, 100)")
         Dim Frm = Abrir("StockValorizadoCombinacion")
         Aceptar(Frm)
-        Assert.Equal({"AGUA | BEBIDAS | 10 | 1.5 | 15", "JABON | LIMPIEZA | 2 | 10 | 20"}, Filas(Frm))
+        Assert.Equal({"AGUA | BEBIDAS | 10 | 1,5 | 15", "BALDE | LIMPIEZA | 7 | 100 | 700", "JABON | LIMPIEZA | 2 | 10 | 20"}, Filas(Frm))
         Dim Arbol = CType(Filtros(Frm)("tvRubros"), TreeView)
         Arbol.Nodes.Cast(Of TreeNode).Single(Function(n) n.Text.Contains("LIMPIEZA")).Checked = True
         Dim Combos = Filtros(Frm).OfType(Of ComboBox).ToList
         Combos(1).SelectedValue = 9600
         Aceptar(Frm)
-        Assert.Equal({"JABON | LIMPIEZA | 2 | 10 | 20"}, Filas(Frm))
+        Assert.Equal({"BALDE | LIMPIEZA | 4 | 100 | 400", "JABON | LIMPIEZA | 2 | 10 | 20"}, Filas(Frm))
         Frm.Close()
     End Sub
 
