@@ -674,7 +674,16 @@ Namespace Telerik.Reporting
         Public Property Name As String = ""
         Public Property Text As String = ""
         Public Property Type As ReportParameterType
+        Private _Value As Object
+        ''' <summary>The value; a single-valued parameter keeps the first of an array set on it.</summary>
         Public Property Value As Object
+            Get
+                Return _Value
+            End Get
+            Set(value As Object)
+                _Value = If(Not MultiValue AndAlso TypeOf value Is Array, CType(value, Array).Cast(Of Object).FirstOrDefault, value)
+            End Set
+        End Property
         Public Property Visible As Boolean
         Public Property MultiValue As Boolean
         Public Property AllowNull As Boolean

@@ -23,7 +23,12 @@ Namespace Global.modEntities
         Public Property listaPrecioId As Integer
         Public Property producto_servicio_id As Integer
         Public Property modelo_id As Integer
-        Public Property precio As Decimal
+        ''' <summary>The sale price of the calculations loaded (a price list's with its general ones).</summary>
+        Public ReadOnly Property precio As Decimal
+            Get
+                Return vPrecioVta
+            End Get
+        End Property
         Public Property cant_bulto_cerrado As Decimal
         Public Property descripcion_proveedor As String = ""
         Public Property cod_barra As String = ""

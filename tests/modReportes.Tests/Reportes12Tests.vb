@@ -21,6 +21,14 @@ Public Class Reportes12Tests
         ClsEnumerados.Instancia = New ClsEnumerados
     End Sub
 
+    ''' <summary>AGUA (minimum 10) in units: 4 in D1, 3 in D2, and 2 sold out of D1.</summary>
+    Private Shared Sub Unidades()
+        Sql("INSERT INTO producto (id, cod_bar, descripcion, rubro_id, stock_minimo, es_producto_stk) VALUES (9701, 'A1', 'AGUA', 9701, 10, 1)")
+        Sql("INSERT INTO producto_stk (id, producto_id, cantidad, vendido) VALUES (9700, 9701, 4, 0), (9701, 9701, 3, 0), (9702, 9701, 2, 1)")
+        Sql("INSERT INTO movimiento_estado (id, nombre, efecto) VALUES (9700, 'COMPRA', 'INGRESO'), (9701, 'VENTA', 'EGRESO')")
+        Sql("INSERT INTO movimiento (fechahora, producto_stk_id, deposito_id, movimiento_estado_id) VALUES ('2024-03-01', 9700, 9700, 9700), ('2024-03-01', 9701, 9701, 9700), ('2024-03-01', 9702, 9700, 9700), ('2024-03-02', 9702, 9700, 9701)")
+    End Sub
+
     ''' <summary>Opens the form as the start does (its Load adds the filters) and sets the period in its date filters.</summary>
     Private Shared Function Abrir(ByVal Nombre As String, Optional ByVal Desde As Date = #2024-03-01#, Optional ByVal Hasta As Date = #2024-03-31#) As FrmReportes
         Dim Frm As New FrmReportes With {.NombreFuncion = Nombre}
@@ -159,10 +167,11 @@ Public Class Reportes12Tests
         Frm.Close()
     End Sub
 
-    ''' <summary>Stock and minimum and purchases: the units bought in the period and what is missing to the minimum, for the categories ticked; none ticked, no report.</summary>
+    ''' <summary>Stock and minimum and purchases: the stock (quantities and units in stock), the units bought in the period and what is missing to the minimum, for the categories ticked; none ticked, no report.</summary>
     <Fact>
     Public Sub StockMinimoCompras_StockMinimoCompradoYFaltante()
         Datos()
+        Unidades()
         Sql("INSERT INTO producto_cantidad (producto_id, deposito_id, cantidad) VALUES (9700, 9700, 4)")
         Sql("INSERT INTO factura (id, tipo_factura, fecha, sucursal_id) VALUES (9700, 'COMPRA', '2024-03-05', 1), (9701, 'COMPRA', '2024-05-05', 1)")
         Sql("INSERT INTO factura_linea (factura_id, producto_id, cantidad) VALUES (9700, 9700, 6), (9701, 9700, 1)")
@@ -171,8 +180,7 @@ Public Class Reportes12Tests
         Assert.Null(Reporte(Frm))
         TildarRubro(Frm, "BEBIDAS")
         Aceptar(Frm)
-        Dim Fila = Datos(Frm, "tblDatos").Cast(Of DataRow).Single
-        Assert.Equal({"4", "10", "6", "6"}, {"Stock", "StockMinimo", "Comprado", "Faltante"}.Select(Function(c) CDec(Fila(c)).ToString("0")))
+        Assert.Equal({"AGUA 7 10 0 3", "GASEOSA 4 10 6 6"}, Datos(Frm, "tblDatos").Cast(Of DataRow).Select(Function(f) f("Producto") & " " & String.Join(" ", {"Stock", "StockMinimo", "Comprado", "Faltante"}.Select(Function(c) CDec(f(c)).ToString("0")))))
         Frm.Close()
     End Sub
 
@@ -189,18 +197,15 @@ Public Class Reportes12Tests
         Frm.Close()
     End Sub
 
-    ''' <summary>Stock minimum of the session's branch: a stock unit and a product without units (its whole minimum missing) in one list.</summary>
+    ''' <summary>Stock minimum of the session's branch: a product's units in stock in one row, and a product without units (its whole minimum missing) in one list.</summary>
     <Fact>
     Public Sub StockMinimo_UnidadesYProductosSinStock()
         Datos()
-        Sql("INSERT INTO producto (id, cod_bar, descripcion, rubro_id, stock_minimo, es_producto_stk) VALUES (9701, 'A1', 'AGUA', 9701, 5, 1)")
-        Sql("INSERT INTO producto_stk (id, producto_id, cantidad) VALUES (9700, 9701, 2)")
-        Sql("INSERT INTO movimiento_estado (id, nombre, efecto) VALUES (9700, 'COMPRA', 'INGRESO')")
-        Sql("INSERT INTO movimiento (fechahora, producto_stk_id, deposito_id, movimiento_estado_id) VALUES ('2024-03-01', 9700, 9700, 9700)")
+        Unidades()
         Dim Frm = Abrir("StockMinimo")
         TildarRubro(Frm, "BEBIDAS")
         Aceptar(Frm)
-        Assert.Equal({"AGUA 2 3", "GASEOSA 0 10"}, Datos(Frm, "ctbStock").Select(Function(f) f.descripcion & " " & CDec(f.cantidad).ToString("0") & " " & CDec(f.faltante).ToString("0")).OrderBy(Function(x) x))
+        Assert.Equal({"AGUA 7 3", "GASEOSA 0 10"}, Datos(Frm, "ctbStock").Select(Function(f) f.descripcion & " " & CDec(f.cantidad).ToString("0") & " " & CDec(f.faltante).ToString("0")).OrderBy(Function(x) x))
         Frm.Close()
     End Sub
 
@@ -333,8 +338,20 @@ Public Class Reportes12Tests
         Sql("INSERT INTO producto (id, cod_bar, descripcion, rubro_id) VALUES (9701, 'A1', 'AGUA', 9701)")
         Sql("UPDATE deposito SET adicional = '{""seleccionar_mayorista"": ""1""}' WHERE id = 9700")
         Sql("INSERT INTO producto_cantidad (producto_id, deposito_id, cantidad) VALUES (9700, 9700, 12), (9701, 9700, 3)")
+        Sql("INSERT INTO lista_precio (id, nombre) VALUES (1, 'MINORISTA'), (2, 'OTRA')")
+        Sql("INSERT INTO tipo_producto_calculo (id, tipo) VALUES (9700, 'COSTO BRUTO'), (9701, 'UTILIDAD')")
+        Sql("INSERT INTO producto_calculo (producto_id, tipo_producto_calculo_id, importe, lista_precio_id) VALUES (9700, 9700, 100, 0), (9700, 9701, 50, 1), (9700, 9701, 20, 2), (9701, 9700, 10, 0), (9701, 9701, 100, 1)")
         ClsEnumerados.Instancia = New ClsEnumerados
     End Sub
+
+    ''' <summary>The listing of a price report rendered again with no price list chosen (the first one stands).</summary>
+    Private Shared Function DeNuevo(ByVal Nombre As String) As String
+        Dim Frm = Formulario.Abrir(Nombre, #2024-03-01#, #2024-03-01#)
+        CType(Frm.Controls.Find("ReportViewer1", True).Single, Telerik.ReportViewer.WinForms.ReportViewer).RefreshReport()
+        Dim Texto = Formulario.Listado(Frm)
+        Frm.Close()
+        Return Texto
+    End Function
 
     ''' <summary>The listing a report with no filters opens with.</summary>
     Private Shared Function AlAbrir(ByVal Nombre As String) As String
@@ -344,23 +361,23 @@ Public Class Reportes12Tests
         Return Texto
     End Function
 
-    ''' <summary>Wholesale: the products with at least 10 units in the wholesale deposits, one row a deposit.</summary>
+    ''' <summary>Wholesale: the products with at least 10 units in the wholesale deposits, one row a deposit, with the sale price of the list.</summary>
     <Fact>
     Public Sub PrecioPorRubroMayorista_ProductosConStockMayorista()
         Existencias()
-        Dim Texto = AlAbrir("PrecioPorRubroMayorista")
-        Assert.Contains("9700 | 12.000 | 9700 | 0 | 0 | 0.0000 | 0.000 | GASEOSA |", Texto)
+        Dim Texto = DeNuevo("PrecioPorRubroMayorista")
+        Assert.Contains("9700 | 12.000 | 9700 | 0 | 0 | 150.00 | 0.000 | GASEOSA |", Texto)
         Assert.DoesNotContain("AGUA", Texto)
     End Sub
 
-    ''' <summary>Retail, and retail with the wholesale column for the brand list: every product of the categories with its stock.</summary>
+    ''' <summary>Retail, and retail with the wholesale column for the brand list: every product of the categories with its stock and the sale price of the list.</summary>
     <Fact>
     Public Sub PrecioPorRubroMinorista_TodosLosProductosDeLosRubros()
         Existencias()
         For Each Nombre In {"PrecioPorRubroMinorista", "PreciosProductosPorMarca"}
-            Dim Texto = AlAbrir(Nombre)
-            Assert.Contains("0 | 12.000 | 9700 | 0 | 0 | 0.0000 | 0.000 | GASEOSA |", Texto)
-            Assert.Contains("0 | 3.000 | 9701 | 0 | 0 | 0.0000 | 0.000 | AGUA |", Texto)
+            Dim Texto = DeNuevo(Nombre)
+            Assert.Contains("0 | 12.000 | 9700 | 0 | 0 | 150.00 | 0.000 | GASEOSA |", Texto)
+            Assert.Contains("0 | 3.000 | 9701 | 0 | 0 | 20.00 | 0.000 | AGUA |", Texto)
         Next
     End Sub
 
