@@ -53,7 +53,8 @@ Namespace Telerik.Reporting.Processing
 
     ''' <summary>
     ''' A report while it is processed, with its parameters' current values: a multivalue one's as an object array (on the
-    ''' definition too, unless the code set there an array of the parameter's type or of objects), all its available values when none is set.
+    ''' definition too, unless the code set there an array of the parameter's type or of objects), all its available values when none is set;
+    ''' a single-valued one's as the first of an array the code set on it.
     ''' </summary>
     Public Class Report
         Inherits DataItem
@@ -75,6 +76,7 @@ Namespace Telerik.Reporting.Processing
                     End If
                     If TypeOf p.Value IsNot Array OrElse (p.Type = Telerik.Reporting.ReportParameterType.String AndAlso TypeOf p.Value IsNot Object()) Then p.Value = v
                 End If
+                If Not p.MultiValue AndAlso TypeOf v Is Array Then v = CType(v, Array).Cast(Of Object)().FirstOrDefault()
                 Parameters(p.Name) = New Parameter With {.Name = p.Name, .Value = v}
             Next
         End Sub
