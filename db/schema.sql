@@ -1560,7 +1560,13 @@ CREATE TABLE fiscal_lote (
   nro_lote INT NOT NULL DEFAULT 0,
   caja_id INT NOT NULL DEFAULT 0,
   fecha_apertura DATETIME NULL,
-  fecha_cierre DATETIME NULL
+  fecha_cierre DATETIME NULL,
+  fiscal_id INT NOT NULL DEFAULT 0,
+  usuario_id INT NOT NULL DEFAULT 0
+);
+CREATE TABLE fiscal (
+  id INT AUTO_INCREMENT PRIMARY KEY,
+  numero INT NOT NULL DEFAULT 0
 );
 CREATE TABLE fiscal_lote_linea (
   id INT AUTO_INCREMENT PRIMARY KEY,

@@ -96,7 +96,7 @@ Partial Public Class rptFacturaElectronicaWsmtxa
             ' Both line tables take the invoice's lines; type A shows them net of VAT.
             Dim Neto = (FacturaTipo = "A")
             Dim Lineas = (From l In .Factura.lst_FacturaLinea
-                          Select codigo = l.cod_bar, l.descripcion, l.cantidad, precio = Redon(If(Neto, l.v_PrecioSinIva, l.precio)), l.bonificacion,
+                          Select codigo = l.cod_bar, l.descripcion, l.cantidad, unidad_medida = New factura_electronica_linea().GetUnidadMedida("07"), precio = Redon(If(Neto, l.v_PrecioSinIva, l.precio)), l.bonificacion,
                                  subtotal = Redon(If(Neto, l.v_Subtotal - l.v_montoIva + l.v_iva_bonificacion, l.v_Subtotal)), l.iva, subtotal_con_iva = l.v_Subtotal).ToList
             Me.crtLineasFacA.DataSource = Lineas
             Me.crtLineasFac.DataSource = Lineas

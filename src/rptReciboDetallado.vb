@@ -288,7 +288,7 @@ Partial Public Class rptReciboDetallado
                     Dim HayEntidadesSinTitular As Boolean = lstContratos.Exists(Function(x) Not String.IsNullOrWhiteSpace(x.vEntidadesSinTitularStr))
 
                     Me.ctbContratos.DataSource = (From c In lstContratos
-                                                        Select c.contrato_id, c.vEntidadTitularAdic.AyN, c.descripcion, c.vEntidadesSinTitularStr, c.vEsTitularAdh, fecha_inicio = c.vFechaInicioSegunTipo).ToList
+                                                        Select c.contrato_id, c.numero, c.vServiciosStr, c.vEntidadTitularAdic.AyN, c.descripcion, c.vEntidadesSinTitularStr, c.vEsTitularAdh, fecha_inicio = c.vFechaInicioSegunTipo).ToList
 
                     ' When no contract lists entities without a holder, that column's width is
                     ' added to the neighbouring columns.

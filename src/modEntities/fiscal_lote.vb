@@ -11,10 +11,27 @@ Namespace Global.modEntities
         Public Property caja_id As Integer
         Public Property fecha_apertura As Date
         Public Property fecha_cierre As Date
+        Public Property fiscal_id As Integer
+        Public Property usuario_id As Integer
 
         Public ReadOnly Property v_Fecha_cierre As Date
             Get
                 Return fecha_cierre
+            End Get
+        End Property
+
+        ''' <summary>The number of the batch's fiscal printer (table fiscal).</summary>
+        Public ReadOnly Property v_fiscal As Integer
+            Get
+                Return CInt(If(Escalar(ClsVariablesSesion.Instancia.getConn, "SELECT numero FROM fiscal WHERE id = @p0", fiscal_id), 0))
+            End Get
+        End Property
+
+        Private _Usuario As usuario
+        ''' <summary>The surname and name of the user of the batch.</summary>
+        Public ReadOnly Property v_Usuario_AyN As String
+            Get
+                Return Referencia(_Usuario, "usuario", usuario_id).ApeyNom
             End Get
         End Property
 

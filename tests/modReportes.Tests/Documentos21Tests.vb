@@ -94,8 +94,8 @@ Public Class Documentos21Tests
         Assert.Contains("txtPieCAE: 69123456789012", Listado)
         Assert.Contains("txtFacDesde: " & CStr(#3/1/2017#), Listado)
         Assert.Contains("txtFacHasta: " & CStr(#3/31/2017#), Listado)
-        Assert.Contains("[crtLineasFacA]" & vbLf & "    codigo | descripcion | cantidad | precio | bonificacion | subtotal | iva | subtotal_con_iva" & vbLf &
-                        "    779001 | SILLA | 2.0000 | 100.00 | 0.0000 | 200.00 | 21.00 | 242.00" & vbLf & "    779002 | MESA | 1.0000 | 50.00 | 0.0000 | 50.00 | 0.00 | 50.00", Listado)
+        Assert.Contains("[crtLineasFacA]" & vbLf & "    codigo | descripcion | cantidad | unidad_medida | precio | bonificacion | subtotal | iva | subtotal_con_iva" & vbLf &
+                        "    779001 | SILLA | 2.0000 | 07 | 100.00 | 0.0000 | 200.00 | 21.00 | 242.00" & vbLf & "    779002 | MESA | 1.0000 | 07 | 50.00 | 0.0000 | 50.00 | 0.00 | 50.00", Listado)
     End Sub
 
     ' The parent takes the point of sale's default copies and embeds the electronic invoice once.
