@@ -138,6 +138,7 @@ Partial Public Class rptClienteAFIP
                                                           x.Estado,
                                                           x.estado_detalle,
                                                           x.expediente,
+                                                          x.convenio,
                                                           x.deudor,
                                                           x.proceso_id,
                                                           x.proceso,

@@ -62,8 +62,8 @@ Partial Public Class rptEstCtaGarsania_AntesDeT2019
                         .haber = a.ld.haber,
                         .vDebePeso = a.ld.vDebePeso,
                         .vHaberPeso = a.ld.vHaberPeso,
-                        .moneda_id = a.ld.Moneda.v_Base_o_Moneda.id,
-                        .moneda_nombre = a.ld.Moneda.v_Base_o_Moneda.nombre,
+                        .moneda_base_id = a.ld.Moneda.v_Base_o_Moneda.id,
+                        .vMonedaBase = a.ld.Moneda.v_Base_o_Moneda.nombre,
                         .moneda_orden = a.ld.Moneda.v_Base_o_Moneda.orden,
                         .vencimiento = a.ld.vencimiento,
                         .cuota = a.ld.cuota,
@@ -71,13 +71,13 @@ Partial Public Class rptEstCtaGarsania_AntesDeT2019
                         .cuota_cuotas = a.ld.cuota_cuotas,
                         .comprobante = a.ld.comprobante,
                         .sucursal_id = a.ld.sucursal_id,
-                        .proceso_categoria_nombre = If(a.ld.proceso_id = 0,
+                        .vDetalle = If(a.ld.proceso_id = 0,
                                                        "Saldo al " & desde.ToShortDateString,
                                                        If(a.f.id > 0,
                                                           a.f.v_PrefijoTipoNro,
                                                           If(a.r.id > 0,
                                                              a.r.v_PrefijoTipoNro, a.p.v_CategoriaNombre & " " & a.ld.comprobante))),
-                        .fechahora = If(a.ld.proceso_id = 0,
+                        .fecha_operacion = If(a.ld.proceso_id = 0,
                                         a.ld.vencimiento,
                                         If(a.f.id > 0,
                                            a.f.fecha,
@@ -85,13 +85,13 @@ Partial Public Class rptEstCtaGarsania_AntesDeT2019
                                               a.r.fechahora, a.p.fechahora))),
                         .Anulado = If(a.f.anulado > 0 Or a.r.anulado > 0, "A", ""),
                         .desde = desde,
-                        .hasta = hasta,
+                        .fHasta = hasta,
                         .Cuenta_Descripcion = a.ld.Cuenta_Descripcion,
                         .marcado = a.marcado,
                         .vencido = a.marcado And a.ld.vencimiento < ClsMain.FechaHoy,
-                        .esSaldoPosterior = a.ld.proceso_id = 0 And a.ld.vencimiento.Date > hasta.Date,
+                        .posterior = a.ld.proceso_id = 0 And a.ld.vencimiento.Date > hasta.Date,
                         .tieneSaldoAnterior = tieneSaldoAnterior,
-                        .C_F = "CTA CTE"
+                        .tipo = "CTA CTE"
                     }).ToList
 
         ' Members must keep the same names, types and order as above, so this is the same
@@ -104,8 +104,8 @@ Partial Public Class rptEstCtaGarsania_AntesDeT2019
                         .haber = ld.haber,
                         .vDebePeso = ld.vDebePeso,
                         .vHaberPeso = ld.vHaberPeso,
-                        .moneda_id = ld.Moneda.v_Base_o_Moneda.id,
-                        .moneda_nombre = ld.Moneda.v_Base_o_Moneda.nombre,
+                        .moneda_base_id = ld.Moneda.v_Base_o_Moneda.id,
+                        .vMonedaBase = ld.Moneda.v_Base_o_Moneda.nombre,
                         .moneda_orden = ld.Moneda.v_Base_o_Moneda.orden,
                         .vencimiento = ld.vencimiento,
                         .cuota = ld.cuota,
@@ -113,17 +113,17 @@ Partial Public Class rptEstCtaGarsania_AntesDeT2019
                         .cuota_cuotas = ld.cuota_cuotas,
                         .comprobante = ld.comprobante,
                         .sucursal_id = ld.sucursal_id,
-                        .proceso_categoria_nombre = "CREDITO A FAVOR",
-                        .fechahora = ld.vencimiento,
+                        .vDetalle = "CREDITO A FAVOR",
+                        .fecha_operacion = ld.vencimiento,
                         .Anulado = "",
                         .desde = desde,
-                        .hasta = hasta,
+                        .fHasta = hasta,
                         .Cuenta_Descripcion = ld.Cuenta_Descripcion,
                         .marcado = False,
                         .vencido = False,
-                        .esSaldoPosterior = False,
+                        .posterior = False,
                         .tieneSaldoAnterior = False,
-                        .C_F = "CREDITO A FAVOR"
+                        .tipo = "CREDITO A FAVOR"
                     }).ToList)
 
         ' Same shape rule as the credit rows.
@@ -135,8 +135,8 @@ Partial Public Class rptEstCtaGarsania_AntesDeT2019
                         .haber = ld.haber,
                         .vDebePeso = ld.vDebePeso,
                         .vHaberPeso = ld.vHaberPeso,
-                        .moneda_id = ld.Moneda.v_Base_o_Moneda.id,
-                        .moneda_nombre = ld.Moneda.v_Base_o_Moneda.nombre,
+                        .moneda_base_id = ld.Moneda.v_Base_o_Moneda.id,
+                        .vMonedaBase = ld.Moneda.v_Base_o_Moneda.nombre,
                         .moneda_orden = ld.Moneda.v_Base_o_Moneda.orden,
                         .vencimiento = ld.vencimiento,
                         .cuota = ld.cuota,
@@ -144,17 +144,17 @@ Partial Public Class rptEstCtaGarsania_AntesDeT2019
                         .cuota_cuotas = ld.cuota_cuotas,
                         .comprobante = ld.comprobante,
                         .sucursal_id = ld.sucursal_id,
-                        .proceso_categoria_nombre = "SEÑAS",
-                        .fechahora = ld.vencimiento,
+                        .vDetalle = "SEÑAS",
+                        .fecha_operacion = ld.vencimiento,
                         .Anulado = "",
                         .desde = desde,
-                        .hasta = hasta,
+                        .fHasta = hasta,
                         .Cuenta_Descripcion = ld.Cuenta_Descripcion,
                         .marcado = False,
                         .vencido = False,
-                        .esSaldoPosterior = False,
+                        .posterior = False,
                         .tieneSaldoAnterior = False,
-                        .C_F = "SENIA"
+                        .tipo = "SENIA"
                     }).ToList)
 
         ctbTodo.DataSource = lstCC
@@ -192,7 +192,7 @@ Partial Public Class rptEstCtaGarsania_AntesDeT2019
                     .debe = 0
                 End If
                 If posterior Then
-                    ' Placed one day past hasta; esSaldoPosterior later tests for a date after
+                    ' Placed one day past hasta; posterior later tests for a date after
                     ' hasta.
                     .vencimiento = hasta.Date.AddDays(1)
 

@@ -340,12 +340,12 @@ Partial Public Class rptListadoComisiones
 
                                   ' Rows with the same commission, invoice, id, formatted number,
                                   ' name and percentage are merged into one. Example: two rows
-                                  ' with vVenta 100 and 50 give vVenta 150. The date and payment
-                                  ' title come from the first row of the group.
+                                  ' with vVenta 100 and 50 give vVenta 150. The date, payment
+                                  ' title, seller and price list come from the first row of the group.
                                   consulta = (From pc As ClsComisiones In ListaRenglones
                                               Group By pc.ComisionDev.comision_id, f = pc.Factura.id,
                                           Id = pc.id, NF = (pc.Factura.tipo_comprobante.letra & pc.Factura.punto_venta.v_punto_venta & pc.Factura.numero), RubNom = pc.nombre, porc = pc.porcentaje Into Group
-                                              Select comision_id, factura_id = f, Id, nro_factura = NF, nombre = RubNom, vComisionStr = porc, fecha_factura = Group(0).Factura.fecha_comision, ComisionCTA = Group(0).Factura.v_ViaPago.v_titulo, vVenta = Group.Sum(Function(mp) mp.vVenta), vComision = Group.Sum(Function(g) g.vComisionDev))
+                                              Select comision_id, factura_id = f, Id, nro_factura = NF, nombre = RubNom, vComisionStr = porc, fecha_factura = Group(0).Factura.fecha_comision, ComisionCTA = Group(0).Factura.v_ViaPago.v_titulo, Group(0).Factura.usuario_id, Group(0).Factura.UsuarioNombre, Group(0).Factura.lista_precio_id, ListaPrecio = Group(0).Factura.vListaPrecio.nombre, vVenta = Group.Sum(Function(mp) mp.vVenta), vComision = Group.Sum(Function(g) g.vComisionDev))
 
 
                               End Sub)

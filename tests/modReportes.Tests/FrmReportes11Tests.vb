@@ -356,9 +356,10 @@ Public Class FrmReportes11Tests
         Dim Pv = Sql("INSERT INTO pto_vta (sucursal_id, nro, factura_electronica_tipo_id) VALUES (1, 11, 2)")
         Sql("INSERT INTO entidad (id, apellido) VALUES (2, 'CAJERO')")
         Sql("INSERT INTO usuario (id, entidad_id, usuario) VALUES (2, 2, 'cajero')")
+        Dim Lista = Sql("INSERT INTO lista_precio (nombre) VALUES ('MINORISTA')")
         For Each Venta In {(#2018-03-05#, 1, 99110, 200), (#2018-02-20#, 1, 99111, 300), (#2018-03-06#, 2, 99112, 400)}
             Dim F = Factura(Venta.Item1, "VENTA", "MESA", 1, Venta.Item4)
-            Sql("UPDATE factura SET condicion_iva_id = @p0, tipo_comprobante_id = @p1, pto_vta_id = @p2, proceso_id = @p3, usuario_id = @p4 WHERE id = @p5", Iva, Tipo, Pv, Venta.Item3, Venta.Item2, F)
+            Sql("UPDATE factura SET condicion_iva_id = @p0, tipo_comprobante_id = @p1, pto_vta_id = @p2, proceso_id = @p3, usuario_id = @p4, lista_precio_id = @p6 WHERE id = @p5", Iva, Tipo, Pv, Venta.Item3, Venta.Item2, F, Lista)
             Sql("UPDATE factura_linea SET producto_id = @p0 WHERE factura_id = @p1", Prod, F)
             ' The first sells a stock unit of the product: the unit's category is the product's.
             If Venta.Item3 = 99110 Then Sql("UPDATE factura_linea SET producto_stk_id = @p0 WHERE factura_id = @p1", Sql("INSERT INTO producto_stk (producto_id, cantidad) VALUES (@p0, 1)", Prod), F)
@@ -369,7 +370,7 @@ Public Class FrmReportes11Tests
         Dim frm = Abrir("ListadoDeComisiones")
         Assert.Empty(Pulsar(frm))
         Dim Texto = Listado(frm)
-        Assert.Contains("| MUEBLES 11 | 5.00 | 03/05/2018 00:00:00 |  | 200 | 10.0000", Texto)
+        Assert.Contains("| MUEBLES 11 | 5.00 | 03/05/2018 00:00:00 |  | 1 | admin | " & Lista & " | MINORISTA | 200 | 10.0000", Texto)
         Assert.DoesNotContain("02/20/2018", Texto)
         Assert.DoesNotContain("03/06/2018", Texto)
         frm.Close()

@@ -178,7 +178,7 @@ Public Class Reportes8Tests
         Puntos.SetItemChecked(Puntos.Items.Cast(Of pto_vta).ToList.FindIndex(Function(p) p.id = 9830), True)
         Pulsar(Frm)
         Dim Fila = Filas(Frm, "Crosstab1").Cast(Of Object).Single
-        Assert.Equal({"PEREZ, ANA", "0005-00000030", "300", "90"}, {Fila.cliente, Fila.Nro_Factura, CDec(Fila.total_deuda).ToString("0"), CDec(Fila.interes).ToString("0")})
+        Assert.Equal({"PEREZ, ANA", "0005-00000030", "300", "90", "CUENTA CORRIENTE"}, {Fila.cliente, Fila.Nro_Factura, CDec(Fila.total_deuda).ToString("0"), CDec(Fila.interes).ToString("0"), Fila.convenio})
         Frm.Close()
     End Sub
 
