@@ -272,7 +272,7 @@ Namespace Telerik.Reporting.Processing
 
         Private Shared Function Texto(v As Object) As String
             If v Is Nothing OrElse TypeOf v Is DBNull Then Return ""
-            Return Convert.ToString(v, Globalization.CultureInfo.InvariantCulture)
+            Return Convert.ToString(v, Globalization.CultureInfo.CurrentCulture)
         End Function
 
         ''' <summary>The row's values by column: a DataRow's columns or an object's public simple properties.</summary>

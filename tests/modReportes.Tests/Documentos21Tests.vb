@@ -60,9 +60,9 @@ Public Class Documentos21Tests
         Dim Listado = ReportProcessor.Listar(r)
         Assert.Contains("txtFacTipo: A", Listado)
         Assert.Contains("txtFacNro: 123", Listado)
-        Assert.Contains("| SILLA |  | 200.00 |", Listado)
-        Assert.Contains("21,00% | 42.00 | 200.00", Listado)
-        Assert.Contains("| 200.00 | 0 | 0 | 0 | 292.00", Listado)
+        Assert.Contains("| SILLA |  | 200,00 |", Listado)
+        Assert.Contains("21,00% | 42,00 | 200,00", Listado)
+        Assert.Contains("| 200,00 | 0 | 0 | 0 | 292,00", Listado)
         Assert.Contains("txtPieCAE: 69123456789012", Listado)
         Dim Codigo = DirectCast(r.GetType.GetProperty("codigoBarra", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(r), Telerik.Reporting.Barcode)
         Dim Qr = Text.Encoding.ASCII.GetString(Convert.FromBase64String(Codigo.Value.Substring(Codigo.Value.IndexOf("?p=") + 3)))
@@ -95,7 +95,7 @@ Public Class Documentos21Tests
         Assert.Contains("txtFacDesde: " & CStr(#3/1/2017#), Listado)
         Assert.Contains("txtFacHasta: " & CStr(#3/31/2017#), Listado)
         Assert.Contains("[crtLineasFacA]" & vbLf & "    codigo | descripcion | cantidad | unidad_medida | precio | bonificacion | subtotal | iva | subtotal_con_iva" & vbLf &
-                        "    779001 | SILLA | 2.0000 | 07 | 100.00 | 0.0000 | 200.00 | 21.00 | 242.00" & vbLf & "    779002 | MESA | 1.0000 | 07 | 50.00 | 0.0000 | 50.00 | 0.00 | 50.00", Listado)
+                        "    779001 | SILLA | 2,0000 | 07 | 100,00 | 0,0000 | 200,00 | 21,00 | 242,00" & vbLf & "    779002 | MESA | 1,0000 | 07 | 50,00 | 0,0000 | 50,00 | 0,00 | 50,00", Listado)
     End Sub
 
     ' The parent takes the point of sale's default copies and embeds the electronic invoice once.
@@ -107,7 +107,7 @@ Public Class Documentos21Tests
         Dim Listado = ReportProcessor.Listar(r)
         Assert.Equal({"ORIGINAL", "DUPLICADO"}, CType(r.ReportParameters("parCopias").Value, IEnumerable).Cast(Of Object).Select(Function(x) CStr(x)))
         Assert.Contains("txtFacTipoCod: 001", Listado)
-        Assert.Contains("| 200.00 | 0 | 0 | 0 | 292.00", Listado)
+        Assert.Contains("| 200,00 | 0 | 0 | 0 | 292,00", Listado)
         Assert.Single(Listado.Split({vbLf}, StringSplitOptions.None).Where(Function(l) l.Trim = "txtPieCAE: 69123456789012"))
     End Sub
 
@@ -182,7 +182,7 @@ Public Class Documentos21Tests
         Dim r As New rptComprobanteVenta(ClsVariablesSesion.Instancia)
         r.CargarDatos(Factura("B"))
         Dim Listado = ReportProcessor.Listar(r)
-        Assert.Contains("2.0000 | 2 | SILLA | 779001 | 121 | 242 | 0", Listado)
+        Assert.Contains("2,0000 | 2 | SILLA | 779001 | 121 | 242 | 0", Listado)
     End Sub
 
     ' The lines are sorted by description, the total includes every line.
@@ -191,7 +191,7 @@ Public Class Documentos21Tests
         Dim r As New rptFacturaNoConciliada
         r.CargarDatos(ClsVariablesSesion.Instancia, Factura("X"))
         Dim Listado = ReportProcessor.Listar(r)
-        Assert.True(Listado.IndexOf("| MESA |") < Listado.IndexOf("| SILLA | 121 | 242.00"))
+        Assert.True(Listado.IndexOf("| MESA |") < Listado.IndexOf("| SILLA | 121 | 242,00"))
         Assert.Contains("tbxTotal: 292,00", Listado)
     End Sub
 
@@ -199,7 +199,7 @@ Public Class Documentos21Tests
     Public Sub FacturaNoConciliadaSrJalravio()
         Dim r As New rptFacturaNoConciliadaSrJalravio
         r.CargarDatos(ClsVariablesSesion.Instancia, Factura("X"))
-        Assert.Contains("| SILLA | 121 | 242.00", ReportProcessor.Listar(r))
+        Assert.Contains("| SILLA | 121 | 242,00", ReportProcessor.Listar(r))
     End Sub
 
     <Fact>
@@ -219,8 +219,8 @@ Public Class Documentos21Tests
         Dim r As New rptFacturaPreImpreso
         r.CargarDatos(Mapeo.PorId(Of factura)(ClsVariablesSesion.Instancia.getConn, "factura", F.id))
         Dim Listado = ReportProcessor.Listar(r)
-        Assert.Contains("1 | TE | 110.0000 | 0 | 10.00 | 0 | 0 | 110.00 | ", Listado)
-        Assert.Contains("2 | PAN | 105.0000 | 0 | 5.00 | 0 | 210.00 | 0 | ", Listado)
+        Assert.Contains("1 | TE | 110,0000 | 0 | 10,00 | 0 | 0 | 110,00 | ", Listado)
+        Assert.Contains("2 | PAN | 105,0000 | 0 | 5,00 | 0 | 210,00 | 0 | ", Listado)
         Assert.Contains("txtIVA5: 10,00", Listado)
         Assert.Contains("txtIVA10: 10,00", Listado)
     End Sub
@@ -248,7 +248,7 @@ Public Class Documentos21Tests
         r.CargarDatos(Factura("B"))
         Dim Listado = ReportProcessor.Listar(r)
         Assert.Contains("[rptFacturaPreImpresoBelvitix]", Listado)
-        Assert.Contains("779001 | 2 | SILLA | 100 | 0 | 21.00 |", Listado)
+        Assert.Contains("779001 | 2 | SILLA | 100 | 0 | 21,00 |", Listado)
     End Sub
 
     <Fact>
@@ -310,7 +310,7 @@ Public Class Documentos21Tests
         Assert.Contains("txtChoferApeyNom: rojas", Listado)
         Assert.Contains("txtTitDni: CUIT/CUIL:", Listado)
         Assert.Contains("txtDomicilio: MITRE 55 | Tel: 376-4111111", Listado)
-        Assert.Contains("| 3 | SILLA | 100.0000 | 270.00000000 | 779001 | $ 30,00", Listado)
+        Assert.Contains("| 3 | SILLA | 100,0000 | 270,00000000 | 779001 | $ 30,00", Listado)
         Assert.DoesNotContain("FLETE", Listado)
         Assert.Contains("txtArticulos: Articulos: 1", Listado)
     End Sub
@@ -332,7 +332,7 @@ Public Class Documentos21Tests
         Assert.Contains("txtEsCopia: ES COPIA", Listado)
         Assert.Contains("txtChoferApeyNom: Venta Directa", Listado)
         Assert.DoesNotContain("txtChofer:", Listado)
-        Assert.Contains("| 1 | MESA | 50.0000 | 50.00 |", Listado)
+        Assert.Contains("| 1 | MESA | 50,0000 | 50,00 |", Listado)
         Assert.Contains("txtCantidad: Bultos: 3", Listado)
         Assert.Contains("txtFormasPago: EFECTIVO PRUEBA", Listado)
         Assert.Contains("txtDetallePromocion: 5% OFF", Listado)

@@ -162,9 +162,9 @@ Public Class Documentos22Tests
         Dim Rpt As New rptPagareAsociado(ClsVariablesSesion.Instancia)
         Rpt.CargarDatos(Cargar(Of ayuda_economica)("ayuda_economica", Ayuda))
         Dim Listado = Listar(Rpt)
-        Assert.Contains("| 77 | 1100.00 |", Listado)
+        Assert.Contains("| 77 | 1100,00 |", Listado)
         Assert.Equal(New Object() {1100D}, Campo(Rpt, Nothing, "Monto"))
-        Assert.Contains("| 300.00 |", Listado)
+        Assert.Contains("| 300,00 |", Listado)
         Assert.Contains("SOSA", Listado)
         Assert.Contains("PAGARÉ", Listado)
     End Sub
@@ -225,9 +225,9 @@ Public Class Documentos22Tests
         Dim Listado = Listar(Rpt)
         Assert.Contains("[rptOrdenPagoProvCopia]", Listado)
         Assert.Equal(2, Listado.Split({vbLf}, StringSplitOptions.None).Count(Function(l) l.Contains("txtRazonSocial: Proveedor: DISTRIBUIDORA SUR SA - Legajo: P-7")))
-        Assert.Contains("PAGO | EFECTIVO | $ | 1000.0000 |", Listado)
-        Assert.Contains("RETENCION | GANANCIAS | $ | 200.0000 |", Listado)
-        Assert.Contains("B0099 | 100.00 |", Listado)
+        Assert.Contains("PAGO | EFECTIVO | $ | 1000,0000 |", Listado)
+        Assert.Contains("RETENCION | GANANCIAS | $ | 200,0000 |", Listado)
+        Assert.Contains("B0099 | 100,00 |", Listado)
         Assert.Contains("txtTotal: " & String.Format("{0:c}", 1500D), Listado)
     End Sub
 
@@ -240,7 +240,7 @@ Public Class Documentos22Tests
         Dim Listado = Listar(Rpt)
         Assert.Contains("txtTitulo: INGRESO", Listado)
         Assert.Contains("txtUsuarioRegistro: Registró el usuario: ", Listado)
-        Assert.Contains("APORTE DE SOCIO | 2500.456", Listado)
+        Assert.Contains("APORTE DE SOCIO | 2500,456", Listado)
         Assert.Contains("txtTotal: 2500,46", Listado)
     End Sub
 
@@ -288,7 +288,7 @@ Public Class Documentos22Tests
         Rpt.CargarDatos(Cargar(Of recibo)("recibo", Rc.id))
         Dim Listado = Listar(Rpt)
         Assert.Contains("Recibí de SOSA, ANA", Listado)
-        Assert.Contains("| 400.0000", Listado)
+        Assert.Contains("| 400,0000", Listado)
         Assert.Contains("| SOSA, ANA | PLAN FAMILIAR | PAZ, JUAN | TITULAR | ", Listado)
         Assert.Equal(New Object() {"C-100"}, Campo(Rpt, "ctbContratos", "numero"))
         Assert.Equal(New Object() {"SEPELIO"}, Campo(Rpt, "ctbContratos", "vServiciosStr"))
@@ -345,8 +345,8 @@ Public Class Documentos22Tests
         Dim Listado = Listar(Rpt)
         Assert.Contains("txtComprobante: 0042", Listado)
         Assert.Contains("txtProveedor: Proveedor: GOMEZ, LUIS (INSUMOS DEL PLATA SRL)", Listado)
-        Assert.Contains("| TORNILLOS | 3.000 | 50.0000 |", Listado)
-        Assert.Contains("| 150.00 |", Listado)
+        Assert.Contains("| TORNILLOS | 3,000 | 50,0000 |", Listado)
+        Assert.Contains("| 150,00 |", Listado)
         Assert.Contains("txtResponsableAutorizo: ROJAS, PEDRO", Listado)
         Assert.Contains("txtObservaciones: URGENTE", Listado)
     End Sub
@@ -358,8 +358,8 @@ Public Class Documentos22Tests
         Rpt.CargarDatos(OrdenCompra("{""tipo_operacion"": ""CONCURSO DE PRECIOS"", ""nro_concurso"": ""12/2024"", ""alicuotas_sellado"": [10]}"))
         Dim Listado = Listar(Rpt)
         Assert.Contains("Concurso N°: 12/2024", Listado)
-        Assert.Contains("1 | 3.000 | TORNILLOS | 50.0000 | 150.00", Listado)
-        Assert.Contains("2 | 2.000 | CLAVOS | 12.5000 | 25.00", Listado)
+        Assert.Contains("1 | 3,000 | TORNILLOS | 50,0000 | 150,00", Listado)
+        Assert.Contains("2 | 2,000 | CLAVOS | 12,5000 | 25,00", Listado)
         Assert.Contains("txtTotalLetras: Son pesos: CIENTO SETENTA Y CINCO CON 00/100", Listado)
         Assert.Contains("Sellado del 10 por mil: $ " & String.Format("{0:N2}", 1.75D), Listado)
     End Sub
@@ -395,11 +395,11 @@ Public Class Documentos22Tests
         Assert.Contains("txtNumero: Nro: 7", Listado)
         Assert.Contains("txtDeclaracion: Yo ADMINISTRADOR realizo el cierre de la caja CAJA 1 - Sucursal CASA CENTRAL.Transfiero en concepto de TRANSFERENCIA DE CAJA dirigido a SUCURSAL NORTE.", Listado)
         Assert.Contains("txtTransfNro: 00000055", Listado)
-        Assert.Contains("| PESOS | 0 | APERTURA | 1 | Apertura | 1000.0000", Listado)
-        Assert.Contains("| TRANSFERENCIA | 0 | 1500.0000 |", Listado)
+        Assert.Contains("| PESOS | 0 | APERTURA | 1 | Apertura | 1000,0000", Listado)
+        Assert.Contains("| TRANSFERENCIA | 0 | 1500,0000 |", Listado)
         Assert.Contains("| 12 | " & Caja & " |", Listado)
-        Assert.Contains("| 05/20/2024 19:00:00 | 3 | ADMINISTRADOR | 1 | 242.00", Listado)
-        Assert.Contains("| MERCADOPAGO | FC B 0001-00000321 | MP-998877 | 300.0000", Listado)
+        Assert.Contains("| 20/5/2024 7:00:00 p. m. | 3 | ADMINISTRADOR | 1 | 242,00", Listado)
+        Assert.Contains("| MERCADOPAGO | FC B 0001-00000321 | MP-998877 | 300,0000", Listado)
         Assert.Equal(New Object() {"MP-998877"}, Campo(Rpt, "ctbMercadoPagoQR", "vNroReferencia"))
         Assert.Equal(New Object() {"Apertura", "Transferencias", "Ingresos", "Egresos", "Fondo de Caja", "Diferencia"}, Campo(Rpt, "ctbRes", "texto_tipo"))
         Assert.Equal(New Object() {"Transf." & vbCrLf & "Nº 00000055"}, Campo(Rpt, "ctbCuentas", "vTransferencia"))
@@ -411,7 +411,7 @@ Public Class Documentos22Tests
         Listado = Listar(Rpt)
         Assert.Contains("txtNumero: Nro: 8", Listado)
         Assert.Contains("realizo la APERTURA de la Caja CAJA 1.", Listado)
-        Assert.Contains("0 | APERTURA | APERTURA | 0 | 5000.0000 |", Listado)
+        Assert.Contains("0 | APERTURA | APERTURA | 0 | 5000,0000 |", Listado)
     End Sub
 
 End Class

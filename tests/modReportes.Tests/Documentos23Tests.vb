@@ -61,13 +61,13 @@ Public Class Documentos23Tests
         Assert.Contains("txtSucOrigenDireccion: Dir.: SAN MARTIN 100", Listado)
         Assert.Contains("txtSucDestinoDescripcion: EMPRESA NORTE", Listado)
         Assert.Contains("txtObservaciones: Obs.: FRAGIL", Listado)
-        Assert.Contains("5.000 | M-1 | MESA", Listado)
+        Assert.Contains("5,000 | M-1 | MESA", Listado)
         Dim Cantidad As New rptRemitoCantidadInterno
         Cantidad.CargarDatos(Nota, ClsVariablesSesion.Instancia)
         Listado = ReportProcessor.Listar(Cantidad)
         Assert.Contains("txtNroRemito: 0001-00000045", Listado)
-        Assert.Contains("2.000 | M-1 | MESA", Listado)
-        Assert.Contains("3.000 | M-1 | MESA", Listado)
+        Assert.Contains("2,000 | M-1 | MESA", Listado)
+        Assert.Contains("3,000 | M-1 | MESA", Listado)
         Dim Comanda As New rptRemitoInternoComanda
         Comanda.CargarDatos(Nota)
         Listado = ReportProcessor.Listar(Comanda)
@@ -124,13 +124,13 @@ Public Class Documentos23Tests
         Assert.Contains("tbxSucursal: CASA CENTRAL", Listado)
         Assert.Contains(" | 0001-00000045 | ", Listado)
         Assert.Contains(" | SOSA, ANA | ROCA 5 | ", Listado)
-        Assert.Contains(" | 5.000 | MESA | M-1", Listado)
+        Assert.Contains(" | 5,000 | MESA | M-1", Listado)
         Dim Proveedor As New rptRemitoProveedorBrivilix
         Proveedor.CargarDatos(Nota)
         Listado = ReportProcessor.Listar(Proveedor)
         Assert.Contains("txtEntidad: SOSA, ANA", Listado)
         Assert.Contains("txtDestino: ROCA 5", Listado)
-        Assert.Contains(" | M-1 | MESA | 5.000 | u | ", Listado)
+        Assert.Contains(" | M-1 | MESA | 5,000 | u | ", Listado)
         Sql("INSERT INTO remito (num_remito, fechahora, sucursal_origen_id, entidad_destino_id) VALUES ('0001-00000046', '2024-06-03', 1, @p0)", Cli)
         Dim Resumen As New rptResumenRemitos
         Resumen.CargarDatos(#5/1/2024#, #5/31/2024#, Cargar(Of entidad)("entidad", Cli))
@@ -161,7 +161,7 @@ Public Class Documentos23Tests
         Dim Listado = ReportProcessor.Listar(Rpt)
         Assert.Contains("txtNroPresupuesto: OE-12", Listado)
         Assert.Contains("txtCliente: SOSA, ANA", Listado)
-        Assert.Contains(" | 4.000 | MESA | ", Listado)
+        Assert.Contains(" | 4,000 | MESA | ", Listado)
         Assert.Contains("txtTotal: " & String.Format("{0:C2}", 600D), Listado)
         Dim Deposito_ As New rptOrdenEntrega(ClsVariablesSesion.Instancia)
         Deposito_.CargarDatos(Orden)
@@ -169,7 +169,7 @@ Public Class Documentos23Tests
         Assert.Contains("txtDatos: EMPRESA", Listado)
         Assert.Contains(" | OE-12 | ", Listado)
         Assert.Contains(" | SOSA, ANA | ", Listado)
-        Assert.Contains(" | CASA CENTRAL | 4.000 | M-1 | MESA | CENTRAL | FC A | ", Listado)
+        Assert.Contains(" | CASA CENTRAL | 4,000 | M-1 | MESA | CENTRAL | FC A | ", Listado)
     End Sub
 
     ' A note of an invoice to a client: the picking's note with the client's invoice count and the bags of its lines,

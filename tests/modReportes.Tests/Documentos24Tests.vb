@@ -88,9 +88,9 @@ Public Class Documentos24Tests
         Rpt.CargarDatos(Ot, True, True)
         Dim Listado = Listar(Rpt)
         Assert.Contains("OT-55 |", Listado)
-        Assert.Contains("CAMBIO DE CARBONES | COMPLETO | 1500.00", Listado)
-        Assert.Contains("EMPRESA | GRASA | 2.000 | 200.00000", Listado)
-        Assert.Contains("CAMBIO DE CARBONES | COMPLETO | 600.00 |", Listado)
+        Assert.Contains("CAMBIO DE CARBONES | COMPLETO | 1500,00", Listado)
+        Assert.Contains("EMPRESA | GRASA | 2,000 | 200,00000", Listado)
+        Assert.Contains("CAMBIO DE CARBONES | COMPLETO | 600,00 |", Listado)
         Assert.Equal(New Object() {"CAMBIO DE CARBONES"}, Campo(Rpt, "ctbCliTrabajos", "vTrabajo"))
         Assert.Equal(New Object() {modFunciones.FuncUtiles.codJulioCesar(600D)}, Campo(Rpt, "ctbProvTrabajos", "vSubTotalCostoJC"))
         Assert.Contains("txtCosto: " & modFunciones.FuncUtiles.codJulioCesar(680D), Listado)
@@ -138,7 +138,7 @@ Public Class Documentos24Tests
         Dim Listado = Listar(Rpt)
         Assert.Contains("txtNroOrdenTrabajo: OT-55", Listado)
         Assert.Contains("txtChapa: AB123CD", Listado)
-        Assert.Contains("2.000 | GRASA | 3", Listado)
+        Assert.Contains("2,000 | GRASA | 3", Listado)
         Assert.Contains("[rptVueltaAuto]", Listado)
         Assert.Contains("txtDIPresionActual: 28", Listado)
         Assert.Contains("chkDIReemplazar: True", Listado)
@@ -169,7 +169,7 @@ Public Class Documentos24Tests
         Dim Listado = Listar(Rpt)
         Assert.Contains("txtCliente: PEREZ, JUAN" & vbCrLf & "20123456789" & vbCrLf & "MITRE 55", Listado)
         Assert.Contains("txtEquipo: TALADRO", Listado)
-        Assert.Contains("2.000 | GRASA", Listado)
+        Assert.Contains("2,000 | GRASA", Listado)
     End Sub
 
     <Fact>
@@ -191,11 +191,11 @@ Public Class Documentos24Tests
         Assert.Contains("[subReportePresupuesto]", Listado)
         Assert.Contains("txtNroPresupuesto: P-0012", Listado)
         Assert.Contains("tbxVendedor: ADMINISTRADOR", Listado)
-        Assert.Contains("1.0000 | TERMICA | 99.000000 | 99.00" & Environment.NewLine & "    2.0000 | CABLE 2MM | 121.000000 | 242.00", Listado)
+        Assert.Contains("1,0000 | TERMICA | 99,000000 | 99,00" & Environment.NewLine & "    2,0000 | CABLE 2MM | 121,000000 | 242,00", Listado)
         Dim Rpt2 As New rptPresupuesto(ClsVariablesSesion.Instancia)
         Rpt2.CargarDatos(P, True)
         Listado = Listar(Rpt2)
-        Assert.Contains("| 2.0000 | CABLE 2MM | 121.000000 | 242.00 | 0 | CB2 | m | False", Listado)
+        Assert.Contains("| 2,0000 | CABLE 2MM | 121,000000 | 242,00 | 0 | CB2 | m | False", Listado)
         Assert.Contains("txtTotal: " & String.Format("{0:C2}", 341D), Listado)
     End Sub
 
@@ -208,8 +208,8 @@ Public Class Documentos24Tests
         Dim Rpt As New rptPresupuestoNORTARIO(ClsVariablesSesion.Instancia)
         Rpt.CargarDatos(P, True, "IVA DISCRIMINADO")
         Dim Listado = Listar(Rpt)
-        Assert.Contains("341.00 | 289.59 | 51.41", Listado)
-        Assert.Contains("| TERMICA | 89.59276018099547511312217195 | 99.000000 | 89.59 | 10.50 | 9.41 | 99.00 |", Listado)
+        Assert.Contains("341,00 | 289,59 | 51,41", Listado)
+        Assert.Contains("| TERMICA | 89,59276018099547511312217195 | 99,000000 | 89,59 | 10,50 | 9,41 | 99,00 |", Listado)
         Assert.Contains("[rptVueltaAuto]", Listado)
         Assert.Contains("txtKmActual: 85000,0", Listado)
     End Sub
@@ -222,7 +222,7 @@ Public Class Documentos24Tests
         Rpt.CargarDatos(Presupuesto(Vehiculo:=Vehiculo))
         Dim Listado = Listar(Rpt)
         Assert.Contains("txtMarca: FORD KA", Listado)
-        Assert.Contains("2.0000 | CABLE 2MM | 121.000000 | 242.00 | ", Listado)
+        Assert.Contains("2,0000 | CABLE 2MM | 121,000000 | 242,00 | ", Listado)
     End Sub
 
     <Fact>
@@ -235,7 +235,7 @@ Public Class Documentos24Tests
         Rpt.CargarDatos(P, True)
         Dim Listado = Listar(Rpt)
         Assert.Contains("txtMarca: SURREY PRIME", Listado)
-        Assert.Contains("1.0000 | TERMICA | 99.000000 | 99.00", Listado)
+        Assert.Contains("1,0000 | TERMICA | 99,000000 | 99,00", Listado)
         Assert.Contains("txtNroSerie: SN-123", Listado)
     End Sub
 
@@ -246,7 +246,7 @@ Public Class Documentos24Tests
         Dim Listado = Listar(Rpt)
         Assert.Contains("txtCliente: Sr. PEREZ, JUAN", Listado)
         Assert.Contains("txtCUITEmpresa: CUIT: 30-71234567-8", Listado)
-        Assert.Contains("| CABLE 2MM | 100.0000 | 121.000000 | 200.00 | 21.00 | 42.00 | 242.00 | 341.00 | 289.59 | 51.41 | True", Listado)
+        Assert.Contains("| CABLE 2MM | 100,0000 | 121,000000 | 200,00 | 21,00 | 42,00 | 242,00 | 341,00 | 289,59 | 51,41 | True", Listado)
         Assert.Equal(New Object() {21D, 10.5D}, Campo(Rpt, "ctPresupuesto", "ivaTipo"))
         Assert.Equal(New Object() {341D, 341D}, Campo(Rpt, "ctPresupuesto", "TotalPresupuesto"))
     End Sub
@@ -256,7 +256,7 @@ Public Class Documentos24Tests
         Dim Rpt As New rptPresupuestoSimpleClimaA4OLD
         Rpt.CargarDatos(Presupuesto(), rptPresupuestoSimpleClimaA4OLD.TIPO_IVA.DISCRIMINADO)
         Dim Listado = Listar(Rpt)
-        Assert.Contains("2.0000 | CABLE 2MM | 100.0000 | 200.00 | 21.00", Listado)
+        Assert.Contains("2,0000 | CABLE 2MM | 100,0000 | 200,00 | 21,00", Listado)
         Assert.Equal(New Object() {200D, 89.59D}, Campo(Rpt, Nothing, "TotalLinea"))
         Assert.Equal(New Object() {21D, 10.5D}, Campo(Rpt, Nothing, "iva"))
         Assert.Contains("txtNeto: " & String.Format("{0:C2}", 289.59D), Listado)
@@ -270,7 +270,7 @@ Public Class Documentos24Tests
         Dim Listado = Listar(Rpt)
         Assert.Contains("txtTotal: " & String.Format("{0:C2}", 0.341D).Replace("$", "U$S"), Listado)
         Assert.Contains("txtTotalNeto: " & String.Format("{0:C2}", 0.29D).Replace("$", "U$S"), Listado)
-        Assert.Contains("| 2.0000 | CABLE 2MM | " & String.Format("{0:C2}", 0.121D).Replace("$", "U$S") & " |", Listado)
+        Assert.Contains("| 2,0000 | CABLE 2MM | " & String.Format("{0:C2}", 0.121D).Replace("$", "U$S") & " |", Listado)
     End Sub
 
     <Fact>
@@ -278,7 +278,7 @@ Public Class Documentos24Tests
         Dim Rpt As New rptPresupuestoTORVAVEL(ClsVariablesSesion.Instancia)
         Rpt.CargarDatos(Presupuesto(), "IVA DISCRIMINADO")
         Dim Listado = Listar(Rpt)
-        Assert.Contains("| 1.0000 | TERMICA | 110.0000 | 11.000000 | 10.50 |", Listado)
+        Assert.Contains("| 1,0000 | TERMICA | 110,0000 | 11,000000 | 10,50 |", Listado)
         Assert.Contains("txtTotalNeto: " & String.Format("{0:C2}", 289.59D), Listado)
     End Sub
 
@@ -289,7 +289,7 @@ Public Class Documentos24Tests
         Dim Listado = Listar(Rpt)
         Assert.Contains("txtObsIVA: Precios Netos - No Incluyen IVA", Listado)
         Assert.Contains("txtTotal: " & String.Format("{0:C2}", 289.59D), Listado)
-        Assert.Contains("| 2.0000 | CABLE 2MM | 121.0000 | 0.00 | 21.00 | 100.00 |", Listado)
+        Assert.Contains("| 2,0000 | CABLE 2MM | 121,0000 | 0,00 | 21,00 | 100,00 |", Listado)
     End Sub
 
     <Fact>
@@ -297,8 +297,8 @@ Public Class Documentos24Tests
         Dim Rpt As New rptPresupuestoZentanix(ClsVariablesSesion.Instancia)
         Rpt.CargarDatos(Presupuesto())
         Dim Listado = Listar(Rpt)
-        Assert.Contains("CB2 | 2.0000 | CABLE 2MM | 121.000000 | 242.00", Listado)
-        Assert.Contains("TM1 | 1.0000 | TERMICA | 99.000000 | 99.00", Listado)
+        Assert.Contains("CB2 | 2,0000 | CABLE 2MM | 121,000000 | 242,00", Listado)
+        Assert.Contains("TM1 | 1,0000 | TERMICA | 99,000000 | 99,00", Listado)
     End Sub
 
     ''' <summary>

@@ -186,14 +186,14 @@ Public Class Documentos25Tests
         Dim Listado = ReportProcessor.Listar(Valorizado)
         Assert.Contains("txtEmpresa: EMPRESA CASA CENTRAL", Listado)
         Assert.Contains("PESOS | ", Listado)
-        Assert.Contains("| 2.000 | 80.0000000 | ", Listado)
-        Assert.Contains("| BEBIDAS | AGUA | 0 | 30.00 | 779001 | 1.000", Listado)
+        Assert.Contains("| 2,000 | 80,0000000 | ", Listado)
+        Assert.Contains("| BEBIDAS | AGUA | 0 | 30,00 | 779001 | 1,000", Listado)
         Dim Anterior As New rptProductosXRubroGarsania_Anterior(ClsVariablesSesion.Instancia)
         Anterior.CargarDatos(New List(Of rubro) From {Bebidas})
         Listado = ReportProcessor.Listar(Anterior)
-        Assert.Contains("1.000 | 2.000 | 80.0000000 | 104.00 | 1.000 | AGUA |", Listado)
+        Assert.Contains("1,000 | 2,000 | 80,0000000 | 104,00 | 1,000 | AGUA |", Listado)
         Assert.Contains("| BEBIDAS |", Listado)
-        Assert.Contains("| 104.00 | DEP 1", Listado)
+        Assert.Contains("| 104,00 | DEP 1", Listado)
     End Sub
 
     ''' <summary>A sale of 2024-03-05 by admin to PEREZ, ANA's branch CASA in zone Z1 NORTE: 2 AGUA (rubro BEBIDAS) at 50 and 1 JABON at 30 with 10 off; returns the zone.</summary>
@@ -218,8 +218,8 @@ Public Class Documentos25Tests
         Rpt.CargarDatos(#3/1/2024#, #3/31/2024#, ClsVariablesSesion.Instancia.Usuario)
         Dim Listado = ReportProcessor.Listar(Rpt)
         Assert.Contains("txtVendedor: ADMINISTRADOR", Listado)
-        Assert.Contains("| BEBIDAS | AGUA | ADMINISTRADOR | 100.00" & vbLf & "    ", Listado)
-        Assert.Contains("| BEBIDAS | JABON | ADMINISTRADOR | 20.00", Listado)
+        Assert.Contains("| BEBIDAS | AGUA | ADMINISTRADOR | 100,00" & vbLf & "    ", Listado)
+        Assert.Contains("| BEBIDAS | JABON | ADMINISTRADOR | 20,00", Listado)
     End Sub
 
     ' The sales of the salespeople and zones chosen, one row a line with the client's branch and zone.
@@ -229,8 +229,8 @@ Public Class Documentos25Tests
         Dim Rpt As New rptVentasClienteDetallado
         Rpt.CargarDatos(#3/1/2024#, #3/31/2024#, New List(Of usuario) From {ClsVariablesSesion.Instancia.Usuario}, New List(Of zona) From {Norte})
         Dim Listado = ReportProcessor.Listar(Rpt)
-        Assert.Contains("| Z1 - NORTE | ADMINISTRADOR | BEBIDAS | PEREZ, ANA | False | 0 | 100.00 | 2.0000 |", Listado)
-        Assert.Contains("| 20.00 | 1.0000 | 10 | 33.33 | VENTA | 30.0000", Listado)
+        Assert.Contains("| Z1 - NORTE | ADMINISTRADOR | BEBIDAS | PEREZ, ANA | False | 0 | 100,00 | 2,0000 |", Listado)
+        Assert.Contains("| 20,00 | 1,0000 | 10 | 33,33 | VENTA | 30,0000", Listado)
     End Sub
 
     ' Invoiced and collected: a cash sale of 100, a sale of 300 with 200 on account; what was collected leaves the account out.
@@ -250,7 +250,7 @@ Public Class Documentos25Tests
         Assert.Contains("txtFactCred: 300,0000000000", Listado)
         Assert.Contains("txtRecTotal: 200,0000000000", Listado)
         Assert.Contains("txtRecACobrar: 200,0000000000", Listado)
-        Assert.Contains("| CUENTA CORRIENTE | PESOS | 200.0000 | 200.0000000000 | 50", Listado)
+        Assert.Contains("| CUENTA CORRIENTE | PESOS | 200,0000 | 200,0000000000 | 50", Listado)
     End Sub
 
     ' Coverage by month: a salesperson's two sales of the month, its two clients, orders a day and units.
@@ -263,10 +263,10 @@ Public Class Documentos25Tests
         Rpt.CargarDatos(#3/1/2024#, #3/31/2024#, 10)
         Dim Listado = ReportProcessor.Listar(Rpt)
         Assert.Contains("1 | ADMINISTRADOR | 3 | 2024 | 2 |", Listado)
-        Assert.Contains("| 10 | MARZO | 200.00 | 1200.00", Listado)
+        Assert.Contains("| 10 | MARZO | 200,00 | 1200,00", Listado)
         Assert.Equal(2, Listado.Split({vbLf}, StringSplitOptions.None).Count(Function(l) l.EndsWith("| 3 | 2024 | MARZO")))
         Assert.Contains("| MARZO | 2 | 2 | 10", Listado)
-        Assert.Contains("| 30 | MARZO | 2 | 4.0000", Listado)
+        Assert.Contains("| 30 | MARZO | 2 | 4,0000", Listado)
     End Sub
 
     ''' <summary>The user admin sells from the depot 7 (its entity's), and the fleet service at URL_API does not answer.</summary>
@@ -284,7 +284,7 @@ Public Class Documentos25Tests
         Dim Rpt As New rptVentasYKmsPorVendedores
         Rpt.CargarDatos(#3/1/2024#, #3/31/2024#, Nothing)
         Dim Listado = ReportProcessor.Listar(Rpt)
-        Assert.Contains("1 | admin | 1 | 120.00 | 0 | 120.00 | * Sin conexión al SIUT | 0 | 0", Listado)
+        Assert.Contains("1 | admin | 1 | 120,00 | 0 | 120,00 | * Sin conexión al SIUT | 0 | 0", Listado)
     End Sub
 
     ' Pre-sales and km by salesperson: the pre-invoices of the branch of each one with a depot.
@@ -297,7 +297,7 @@ Public Class Documentos25Tests
         Dim Rpt As New rptPreVentasYKmsPorVendedores
         Rpt.CargarDatos(#3/1/2024#, #3/31/2024#, Nothing, 1)
         Dim Listado = ReportProcessor.Listar(Rpt)
-        Assert.Contains("1 | admin | 1 | 120.00 | 0 | 120.00 | * Sin conexión al SIUT | 0 | 0", Listado)
+        Assert.Contains("1 | admin | 1 | 120,00 | 0 | 120,00 | * Sin conexión al SIUT | 0 | 0", Listado)
     End Sub
 
     ' The characteristics by entity: the two entities' characteristics of the chosen types, one row each, with the session's stamp.
@@ -326,7 +326,7 @@ Public Class Documentos25Tests
         Dim Rpt As New rptRankingIncobrablesPorVendedor(ClsVariablesSesion.Instancia)
         Rpt.CargarDatos()
         Dim Listado = ReportProcessor.Listar(Rpt)
-        Assert.Contains("| 1 | ADMINISTRADOR | CONVENIO NORTE | CONVENIO NORTE | 40 | 300.0000 | ORANSALTA |", Listado)
+        Assert.Contains("| 1 | ADMINISTRADOR | CONVENIO NORTE | CONVENIO NORTE | 40 | 300,0000 | ORANSALTA |", Listado)
         Assert.Equal("idVendedor", Rpt.ReportParameters("Agrupacion1").Value)
     End Sub
 
@@ -360,7 +360,7 @@ Public Class Documentos25Tests
         Assert.Single(Filas)
         Assert.Contains("| ANA | ", Filas(0))
         Assert.Contains("| PEREZ, X | ", Filas(0))
-        Assert.EndsWith("| 779050 | YERBA | 120.00 | 150.00 | -30.00 | -0.25 | 150.00", Filas(0).TrimEnd)
+        Assert.EndsWith("| 779050 | YERBA | 120,00 | 150,00 | -30,00 | -0,25 | 150,00", Filas(0).TrimEnd)
         Assert.Equal({Vera}, CType(Rpt.ReportParameters("Revendedores").Value, IEnumerable).Cast(Of Integer))
         Assert.Equal({"avera"}, CType(Rpt.ReportParameters("Revendedores").AvailableValues.DataSource, IEnumerable).Cast(Of usuario).Select(Function(u) u.usuario))
     End Sub
@@ -384,7 +384,7 @@ Public Class Documentos25Tests
         Dim Rpt As New rptVentasPorRubros
         Rpt.CargarDatos(#3/1/2024#, #3/31/2024#, New List(Of rubro) From {Mapeo.PorId(Of rubro)(ClsVariablesSesion.Instancia.getConn, "rubro", Rubros(0))})
         Dim Listado = ReportProcessor.Listar(Rpt)
-        Assert.Contains("| 0.5125 | 41.0000 | 0.2500 | 20.00000000 | 2.0000 | 80.0000 | 121.0000 | 100.00000000 | AGUA | ", Listado)
+        Assert.Contains("| 0,5125 | 41,0000 | 0,2500 | 20,00000000 | 2,0000 | 80,0000 | 121,0000 | 100,00000000 | AGUA | ", Listado)
         Assert.Contains("| BEBIDAS | ", Listado)
         Assert.DoesNotContain("JABON", Listado)
         Assert.Contains("Todas las Operaciones", Listado)
@@ -426,8 +426,8 @@ Public Class Documentos25Tests
         Rpt.CargarDatos(#3/1/2024#, #3/31/2024#, Nothing)
         Dim Listado = ReportProcessor.Listar(Rpt)
         Assert.Contains("| lsosa | 1 | ", Listado)
-        Assert.Contains("| RUBRO | 10.00 | BEBIDAS | 121.000000 | 0.00 | 4.00000000 | -60.0000 | 21.0000 | 0.00 | 0.0000 | 40.000000 |", Listado)
-        Assert.Contains("| RUBRO | 10.00 | BEBIDAS | 242.000000 | 0.00 | 8.00000000 | -120.0000 | 42.0000 | 0.00 | 0.0000 | 80.000000 |", Listado)
+        Assert.Contains("| RUBRO | 10,00 | BEBIDAS | 121,000000 | 0,00 | 4,00000000 | -60,0000 | 21,0000 | 0,00 | 0,0000 | 40,000000 |", Listado)
+        Assert.Contains("| RUBRO | 10,00 | BEBIDAS | 242,000000 | 0,00 | 8,00000000 | -120,0000 | 42,0000 | 0,00 | 0,0000 | 80,000000 |", Listado)
         Assert.Contains("| FC B 0001-00000031 | PEREZ, ANA | 27-30111222-4 |", Listado)
         Assert.Equal({Vendedor}, CType(Rpt.ReportParameters("parVendedor").Value, IEnumerable).Cast(Of Integer))
     End Sub
@@ -451,13 +451,13 @@ Public Class Documentos25Tests
         Dim Rpt As New rptPrueba2
         Rpt.CargarDatos()
         Dim Filas = ReportProcessor.Listar(Rpt).Split({vbLf}, StringSplitOptions.None).SkipWhile(Function(l) Not l.Contains("[Crosstab1]")).Skip(2).Take(3).ToList
-        Assert.Contains("| 500.0000 | 0.0000 | ", Filas(0))
+        Assert.Contains("| 500,0000 | 0,0000 | ", Filas(0))
         Assert.Contains("| FC 77 | 1 | FC B 0001-00000077 | ", Filas(0))
         Assert.EndsWith("| DEUDORES POR VENTAS | True | False | False | True | CTA CTE", Filas(0).TrimEnd)
-        Assert.Contains("| 500.0000 | 0 | ", Filas(1))
+        Assert.Contains("| 500,0000 | 0 | ", Filas(1))
         Assert.Contains("|  Posterior | 1 | Saldo al ", Filas(1))
         Assert.EndsWith("| False | False | True | True | CTA CTE", Filas(1).TrimEnd)
-        Assert.Contains("| 0.0000 | 80.0000 | ", Filas(2))
+        Assert.Contains("| 0,0000 | 80,0000 | ", Filas(2))
         Assert.EndsWith("| ANTICIPOS DE CLIENTES | False | False | False | False | CREDITO A FAVOR", Filas(2).TrimEnd)
         Assert.Equal("FC B 0001-00000077", Campo(Rpt, "ctbTodo", "vDetalle")(0))
         Assert.Equal(New Object() {False, True, False}, Campo(Rpt, "ctbTodo", "posterior"))

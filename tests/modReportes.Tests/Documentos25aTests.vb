@@ -57,10 +57,10 @@ Public Class Documentos25aTests
                 CallByName(Rpt, "CargarDatos", CallType.Method, #2019-05-01#, #2019-05-31#, Cli)
             End If
             Dim Listado = ReportProcessor.Listar(Rpt)
-            Assert.Contains("| 1000.0000 | 0.0000 | 1000.0000000000 | 0.0000000000 | 1 | PESOS | 0 | " & #2019-06-10#.ToString(Globalization.CultureInfo.InvariantCulture), Listado)
+            Assert.Contains("| 1000,0000 | 0,0000 | 1000,0000000000 | 0,0000000000 | 1 | PESOS | 0 | " & #2019-06-10#.ToString, Listado)
             Assert.Contains("| FC B 0001-00000010 | ", Listado)
             Assert.Contains("| RE 77 | 1 | RE X 77 | ", Listado)
-            Assert.Contains("0 | 0 | 300.0000 | 0 | 300.0000000000 |", Listado)
+            Assert.Contains("0 | 0 | 300,0000 | 0 | 300,0000000000 |", Listado)
             Assert.Contains(" Saldo Anterior | 1 | Saldo al " & #2019-05-01#.ToShortDateString & " | ", Listado)
             If TypeOf Rpt IsNot rptEstCtaZentanix Then Assert.Equal(New Object() {"PESOS", "FC B 0001-00000010", #2019-05-10#}, {Campo(Rpt, "ctbTodo", "vMonedaBase")(0), Campo(Rpt, "ctbTodo", "vDetalle")(0), Campo(Rpt, "ctbTodo", "fecha_operacion")(0)})
         Next
@@ -76,7 +76,7 @@ Public Class Documentos25aTests
         Dim Listado = ReportProcessor.Listar(Rpt)
         Assert.Contains("txtSaldo: " & String.Format("{0:C2}", 300D), Listado)
         Assert.Equal(300D, CDec(Rpt.ReportParameters("saldoAnterior").Value))
-        Assert.Contains("| Re-X | 77 |  | -400.0000 | ", Listado)
+        Assert.Contains("| Re-X | 77 |  | -400,0000 | ", Listado)
         Assert.DoesNotContain("0001-00000009", Listado)
     End Sub
 
@@ -88,7 +88,7 @@ Public Class Documentos25aTests
         Dim Rpt As New rptEstCtaAsoc(ClsVariablesSesion.Instancia)
         Rpt.CargarDatos(#2019-05-01#, #2019-05-31#, Cli)
         Dim Listado = ReportProcessor.Listar(Rpt)
-        Assert.Contains("| 0.0000 | 400.0000 | " & #2019-05-20#.ToString(Globalization.CultureInfo.InvariantCulture) & " | 1 |  | RE X 77 | ", Listado)
+        Assert.Contains("| 0,0000 | 400,0000 | " & #2019-05-20#.ToString & " | 1 |  | RE X 77 | ", Listado)
         Assert.DoesNotContain("FC B 0001-00000010", Listado)
     End Sub
 
@@ -107,8 +107,8 @@ Public Class Documentos25aTests
         Dim Rpt As New rptEstCtaProvGarsania(ClsVariablesSesion.Instancia)
         Rpt.CargarDatos(#2019-05-01#, #2019-05-31#, proveedor.FillListByIDS(New List(Of Integer) From {Prov}, ClsVariablesSesion.Instancia.getConn).Single)
         Dim Listado = ReportProcessor.Listar(Rpt)
-        Assert.Contains("| FC 42 | Fc A 0003-00000042 | " & #2019-05-12#.ToString(Globalization.CultureInfo.InvariantCulture), Listado)
-        Assert.Contains("| 0.0000 | 2500.0000 | ", Listado)
+        Assert.Contains("| FC 42 | Fc A 0003-00000042 | " & #2019-05-12#.ToString, Listado)
+        Assert.Contains("| 0,0000 | 2500,0000 | ", Listado)
         Assert.Contains("[Remitos Pendientes]", Listado)
     End Sub
 
@@ -125,8 +125,8 @@ Public Class Documentos25aTests
         Dim Rpt As New rptNuevoEstadoCuentaCliente(ClsVariablesSesion.Instancia)
         Rpt.CargarDatos(#2019-05-01#, #2019-05-31#, Cli)
         Dim Listado = ReportProcessor.Listar(Rpt)
-        Assert.Contains("| Saldo al " & #2019-05-01#.ToShortDateString & " | 0 | " & #2019-05-01#.ToString(Globalization.CultureInfo.InvariantCulture) & " | 300 | 0 | ", Listado)
-        Assert.Contains("| RE 77 | 1 | " & #2019-05-20#.ToString(Globalization.CultureInfo.InvariantCulture) & " | 0 | 400.0000 | " & #2019-05-20#.ToString(Globalization.CultureInfo.InvariantCulture) & " | " & #2019-05-20#.ToShortDateString & " | Rec 77", Listado)
+        Assert.Contains("| Saldo al " & #2019-05-01#.ToShortDateString & " | 0 | " & #2019-05-01#.ToString & " | 300 | 0 | ", Listado)
+        Assert.Contains("| RE 77 | 1 | " & #2019-05-20#.ToString & " | 0 | 400,0000 | " & #2019-05-20#.ToString & " | " & #2019-05-20#.ToShortDateString & " | Rec 77", Listado)
         Assert.Contains("tbxSaldoFacturadoResultado: " & String.Format("{0:c}", -100D), Listado)
         Assert.Contains("tbxAnticipoResultado: " & String.Format("{0:c}", 300D), Listado)
     End Sub
@@ -156,10 +156,10 @@ Public Class Documentos25aTests
         Assert.Equal(2, Rpt.CantidadFilas)
         Dim Listado = ReportProcessor.Listar(Rpt)
         Assert.Contains("| 0003 - MOSTRADOR | 1 | admin | ADMINISTRADOR | CUENTA CORRIENTE | ", Listado)
-        Assert.Contains("| 3 | 1 | 300.0000 | F-55 | 600.0000 | 0 | PEREZ, ANA | ", Listado)
+        Assert.Contains("| 3 | 1 | 300,0000 | F-55 | 600,0000 | 0 | PEREZ, ANA | ", Listado)
         Assert.Contains("| Vendedor: admin | ", Listado)
         Assert.Contains("| Localidad: ORAN | Convenio | CUENTA CORRIENTE | ", Listado)
-        Assert.Contains("| 2 | 0 | 200.0000 | F-56 | 400.0000 | 0 | PEREZ, ANA | ", Listado)
+        Assert.Contains("| 2 | 0 | 200,0000 | F-56 | 400,0000 | 0 | PEREZ, ANA | ", Listado)
     End Sub
 
 End Class

@@ -73,9 +73,9 @@ Public Class FrmReportes10Tests
         Cuentas()
         Dim Listado = Listar("EstadoResultados", #2019-05-01#, #2019-05-31#)
         Assert.Contains("PRODUCTOS | 1 | ", Listado)
-        Assert.Contains("| 51110000 | 51100000 | 1 | VENTAS MOSTRADOR | INGRESOS VENTAS MERCADERIA | 0 | 0 | 0 | CASA CENTRAL | 0.0000 | 1500.0000 |", Listado)
-        Assert.Contains("| 42100000 | 42000000 | 1 | ALQUILERES | GASTOS GENERALES | 0 | 0 | 0 | CASA CENTRAL | 400.0000 | 0.0000 |", Listado)
-        Assert.DoesNotContain("99.0000", Listado)
+        Assert.Contains("| 51110000 | 51100000 | 1 | VENTAS MOSTRADOR | INGRESOS VENTAS MERCADERIA | 0 | 0 | 0 | CASA CENTRAL | 0,0000 | 1500,0000 |", Listado)
+        Assert.Contains("| 42100000 | 42000000 | 1 | ALQUILERES | GASTOS GENERALES | 0 | 0 | 0 | CASA CENTRAL | 400,0000 | 0,0000 |", Listado)
+        Assert.DoesNotContain("99,0000", Listado)
     End Sub
 
     ' The semester report takes the entries not real (it passes Real = False) and the clients' current
@@ -94,7 +94,7 @@ Public Class FrmReportes10Tests
         Assert.Contains("| 51110000 | 51100000 | 1 | VENTAS MOSTRADOR |", Listado)
         Assert.Contains("EGRESOS | 3 | ", Listado)
         Assert.Contains("CUENTAS | 4 | ", Listado)
-        Assert.Contains("700.0000 | 0.0000 |", Listado)
+        Assert.Contains("700,0000 | 0,0000 |", Listado)
     End Sub
 
     ' A credit note subtracts from its user's total; another month is out. The branch variant takes the chosen branch, "(TODAS)" every branch.
@@ -106,15 +106,15 @@ Public Class FrmReportes10Tests
         Factura(#2019-06-01 10:00:00#, "VENTA", "MESA", 1, 999)
         For Each Nombre In {"ReporteVentasResUsu", "ReporteVentasResUsuSucursal"}
             Dim Listado = Listar(Nombre, #2019-05-01#, #2019-05-31#)
-            Assert.Contains("admin | 2 | 150.00", Listado)
+            Assert.Contains("admin | 2 | 150,00", Listado)
             Assert.Contains("txtTotal: Total: 150,00", Listado)
         Next
         Sql("INSERT INTO sucursal (id, empresa_id, nombre, nro) VALUES (2, 1, 'NORTE', 2)")
         Sql("UPDATE factura SET sucursal_id = 2 WHERE id = @p0", Factura(#2019-05-12 10:00:00#, "VENTA", "SILLA", 1, 30))
-        Assert.Contains("admin | 2 | 150.00", Listar("ReporteVentasResUsuSucursal", #2019-05-01#, #2019-05-31#))
+        Assert.Contains("admin | 2 | 150,00", Listar("ReporteVentasResUsuSucursal", #2019-05-01#, #2019-05-31#))
         Dim Todas = Listar("ReporteVentasResUsuSucursal", #2019-05-01#, #2019-05-31#, Sub(f) CType(Control(f, "spcIzq"), SplitContainer).Panel1.Controls.OfType(Of ComboBox).Single(Function(c) TypeOf c.SelectedItem Is sucursal).SelectedIndex = 0)
         Assert.Contains("txtFechas: (TODAS)", Todas)
-        Assert.Contains("admin | 3 | 180.00", Todas)
+        Assert.Contains("admin | 3 | 180,00", Todas)
     End Sub
 
     ' The conciliated filter (hidden: REPORTE_DEFECTO) drops the unconciliated sale; each sale shows its client and payments.
@@ -124,7 +124,7 @@ Public Class FrmReportes10Tests
         Factura(#2019-05-10 10:00:00#, "VENTA", "SILLA", 1, 80)
         Factura(#2019-05-12 10:00:00#, "VENTA", "SILLA", 1, 30, conciliado:=False)
         Dim Listado = Listar("ReporteVentas", #2019-05-01#, #2019-05-31#)
-        Assert.Contains("FC B 0001-1010 | PEREZ, JUAN | admin | EFECTIVO PRUEBA: 80,00 | 80.00", Listado)
+        Assert.Contains("FC B 0001-1010 | PEREZ, JUAN | admin | EFECTIVO PRUEBA: 80,00 | 80,00", Listado)
         Assert.DoesNotContain("0001-1210", Listado)
     End Sub
 
@@ -136,8 +136,8 @@ Public Class FrmReportes10Tests
         Factura(#2019-05-10 11:00:00#, "VENTA", "MESA", 1, 30, usuario:=2)
         Dim Listado = Listar("ReporteVentasPorHorario", #2019-05-01#, #2019-05-31#, Sub(f) CType(Control(f, "cbxRadUsuarios"), Telerik.WinControls.UI.RadDropDownList).SelectedValue = 2)
         Assert.Contains("Usuario: clerk", Listado)
-        Assert.Contains("| clerk | EFECTIVO PRUEBA: 30,00 | 30.00", Listado)
-        Assert.DoesNotContain("80.00", Listado)
+        Assert.Contains("| clerk | EFECTIVO PRUEBA: 30,00 | 30,00", Listado)
+        Assert.DoesNotContain("80,00", Listado)
         Dim Frm = Abrir("ReporteVentasPorHorario", #2019-05-01#, #2019-05-31#)
         CType(Control(Frm, "cbxRadUsuarios"), ComboBox).SelectedIndex = -1
         Assert.IsType(Of NullReferenceException)(Assert.Throws(Of Reflection.TargetInvocationException)(Sub() Pulsar(Frm)).InnerException)
@@ -148,7 +148,7 @@ Public Class FrmReportes10Tests
     Public Sub ReporteVentasProductosListaLasLineas()
         Clientes()
         Factura(#2019-05-10 10:00:00#, "VENTA", "LAMPARA", 3, 20)
-        Assert.Contains("| PEREZ, JUAN | LAMPARA | 3.0000 | 20.0000 | 60.00", Listar("ReporteVentasProductos", #2019-05-01#, #2019-05-31#))
+        Assert.Contains("| PEREZ, JUAN | LAMPARA | 3,0000 | 20,0000 | 60,00", Listar("ReporteVentasProductos", #2019-05-01#, #2019-05-31#))
     End Sub
 
     ' Only the sales whose ticket is a reservation ("R nnn") are listed.
@@ -171,8 +171,8 @@ Public Class FrmReportes10Tests
         Factura(#2019-05-11 10:00:00#, "VENTA", "MESA", 1, 100)
         Factura(#2019-05-12 10:00:00#, "VENTA", "INSTALACION", 1, 40, servicio:=5)
         Dim Listado = Listar("VentasProductoServicios", #2019-05-01#, #2019-05-31#)
-        Assert.Contains("PRODUCTO | MESA | 3.0000 | 300.00", Listado)
-        Assert.Contains("SERVICIO | INSTALACION | 1.0000 | 40.00", Listado)
+        Assert.Contains("PRODUCTO | MESA | 3,0000 | 300,00", Listado)
+        Assert.Contains("SERVICIO | INSTALACION | 1,0000 | 40,00", Listado)
         Assert.Equal({"La fecha 'Desde' debe ser anterior a la fecha 'Hasta'"}, Avisos("VentasProductoServicios", #2019-05-31#, #2019-05-01#))
     End Sub
 
@@ -190,7 +190,7 @@ Public Class FrmReportes10Tests
         Sql("UPDATE factura_linea SET producto_id = @p0 WHERE factura_id = @p1", P2, F2)
         Dim Texto = Function(Valor As String) New Action(Of FrmReportes)(Sub(f) CType(Control(f, "spcIzq"), SplitContainer).Panel1.Controls.OfType(Of TextBox).Single.Text = Valor)
         Dim Listado = Listar("ResumenProductosVendidos", #2019-05-01#, #2019-05-31#, Texto("acme"))
-        Assert.Contains("ACME PRUEBA10 | TALADRO | 2.0000 | 100.00", Listado)
+        Assert.Contains("ACME PRUEBA10 | TALADRO | 2,0000 | 100,00", Listado)
         Assert.DoesNotContain("SIERRA", Listado)
         Assert.Equal({"Debe indicar una marca."}, Avisos("ResumenProductosVendidos", #2019-05-01#, #2019-05-31#, Texto("  ")))
     End Sub
@@ -201,7 +201,7 @@ Public Class FrmReportes10Tests
         Factura(#2019-05-10 10:00:00#, "VENTA", "ABONO MENSUAL", 1, 25, servicio:=3)
         Factura(#2019-05-10 11:00:00#, "VENTA", "MESA", 1, 10)
         Dim Listado = Listar("ServiciosVendidos", #2019-05-01#, #2019-05-31#)
-        Assert.Contains("| PEREZ, JUAN | ABONO MENSUAL | 0 | 25.00", Listado)
+        Assert.Contains("| PEREZ, JUAN | ABONO MENSUAL | 0 | 25,00", Listado)
         Assert.DoesNotContain("| MESA |", Listado)
     End Sub
 
@@ -216,7 +216,7 @@ Public Class FrmReportes10Tests
         Factura(#2019-05-10 14:00:00#, "VENTA", "MESA", 1, 5, usuario:=2)
         For Each Nombre In {"ResumenVentaDetallado", "ResumenVentaDetalladoSelSuc"}
             Dim Listado = Listar(Nombre, #2019-05-10#, #2019-05-10#)
-            Assert.Contains("EFECTIVO PRUEBA | 165.00", Listado)
+            Assert.Contains("EFECTIVO PRUEBA | 165,00", Listado)
             Assert.Contains("txtTotal: Comprobantes: 3  Total: 165,00", Listado)
         Next
         For Each Nombre In {"ResumenVentaDetalladoUsuarios", "ResumenVentaDetalladoSelSucUsuarios"}
@@ -230,8 +230,8 @@ Public Class FrmReportes10Tests
         Factura(#2019-05-10 10:00:00#, "VENTA", "MESA", 1, 100)
         Factura(#2019-06-10 10:00:00#, "VENTA", "MESA", 1, 999)
         Dim Listado = Listar("ResumenVenta", #2019-05-01#, #2019-05-31#)
-        Assert.Contains("| EFECTIVO PRUEBA | 100.0000", Listado)
-        Assert.DoesNotContain("999.0000", Listado)
+        Assert.Contains("| EFECTIVO PRUEBA | 100,0000", Listado)
+        Assert.DoesNotContain("999,0000", Listado)
     End Sub
 
     ' The invoices a route sheet delivered, by their zone's driver, and the ones delivered at the counter, one without client
@@ -250,10 +250,10 @@ Public Class FrmReportes10Tests
         Sql("INSERT INTO hoja_ruta (id, nro) VALUES (1, 'HR 1')")
         Sql("INSERT INTO hoja_ruta_comprobante (hoja_ruta_id, factura_id, estado) VALUES (1, @p0, 'ENTREGADO'), (1, @p1, 'NO ENTREGADO')", Entregada, NoEntregada)
         Dim Listado = Listar("ReporteVentasRepartidor", #2019-05-10#, #2019-05-10#)
-        Assert.Contains("| ENTREGADO | ACTIVO | PEREZ, JUAN | PEREZ, JUAN | 100.00 | 1 | NORTE | clerk | False |", Listado)
-        Assert.Contains("| VENTA | 0000-1011 | 40.00 |", Listado)
-        Assert.DoesNotContain("7.00", Listado)
-        Assert.Contains("| VENTA | 0000-1013 | 60.00 |", Listado)
+        Assert.Contains("| ENTREGADO | ACTIVO | PEREZ, JUAN | PEREZ, JUAN | 100,00 | 1 | NORTE | clerk | False |", Listado)
+        Assert.Contains("| VENTA | 0000-1011 | 40,00 |", Listado)
+        Assert.DoesNotContain("7,00", Listado)
+        Assert.Contains("| VENTA | 0000-1013 | 60,00 |", Listado)
     End Sub
 
     ''' <summary>A table of recipe 3 x WOOD, a chair without one, and a job (assembly), all of category FURNITURE, each sold once; the chair by the clerk.</summary>
@@ -276,8 +276,8 @@ Public Class FrmReportes10Tests
     Public Sub VentasProductoTrabajosProductosYTrabajosDelPeriodo()
         Productos()
         Dim Listado = Listar("VentasProductoTrabajos", #2019-05-01#, #2019-05-31#)
-        Assert.Contains("Productos | 1 | CASA CENTRAL | 1 | P1 |  | MESA | 2.0000 | 100.0000 | 200", Listado)
-        Assert.Contains("Trabajos | 1 | CASA CENTRAL | 1 | T1 |  | ARMADO DE MESA | 1.0000 | 30.0000 | 30", Listado)
+        Assert.Contains("Productos | 1 | CASA CENTRAL | 1 | P1 |  | MESA | 2,0000 | 100,0000 | 200", Listado)
+        Assert.Contains("Trabajos | 1 | CASA CENTRAL | 1 | T1 |  | ARMADO DE MESA | 1,0000 | 30,0000 | 30", Listado)
         Assert.Contains("| SILLA |", Listado)
         Assert.DoesNotContain("| SILLA |", Listar("VentasProductoTrabajosUsu", #2019-05-01#, #2019-05-31#))
     End Sub
@@ -287,7 +287,7 @@ Public Class FrmReportes10Tests
     Public Sub VentasProductosFabricadosListaLosIngredientes()
         Productos()
         Dim Listado = Listar("VentasProductosFabricados", #2019-05-01#, #2019-05-31#)
-        Assert.Contains(" - MESA | 2.0000 |  - MADERA | 6", Listado)
+        Assert.Contains(" - MESA | 2,0000 |  - MADERA | 6", Listado)
         Assert.DoesNotContain("SILLA", Listado)
     End Sub
 
@@ -311,12 +311,12 @@ Public Class FrmReportes10Tests
         Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, sucursal_id, debe, haber, vencimiento) VALUES (9920, 11120001, 1, 120, 0, '2019-05-20')")
         Sql("INSERT INTO banco_conciliacion (libro_diario_id, banco_conciliado) SELECT id, '2019-05-15' FROM libro_diario WHERE debe = 300")
         Dim Listado = Listar("Bancos", #2019-05-01#, #2019-06-30#)
-        Assert.Contains("| 11120001 | 11120001 | 1 | 0 | 05/10/2019 00:00:00 | 0 | 1 | NACION CENTRO CUENTA 123 | VENTA | 300.0000 | 0.0000 |", Listado)
+        Assert.Contains("| 11120001 | 11120001 | 1 | 0 | 10/5/2019 12:00:00 a. m. | 0 | 1 | NACION CENTRO CUENTA 123 | VENTA | 300,0000 | 0,0000 |", Listado)
         Assert.DoesNotContain("250", Listado)
-        Assert.DoesNotContain("120.0000", Listado)
+        Assert.DoesNotContain("120,0000", Listado)
         Listado = Listar("Bancos", #2019-05-01#, #2019-06-30#, Sub(f) CType(Control(f, "spcIzq"), SplitContainer).Panel1.Controls.OfType(Of ComboBox).Single(Function(c) c.Items.Contains("SI")).SelectedIndex = 1)
-        Assert.Contains("| VENTA | 120.0000 | 0.0000 |", Listado)
-        Assert.DoesNotContain("300.0000", Listado)
+        Assert.Contains("| VENTA | 120,0000 | 0,0000 |", Listado)
+        Assert.DoesNotContain("300,0000", Listado)
     End Sub
 
     <Fact>
@@ -324,16 +324,16 @@ Public Class FrmReportes10Tests
         Fondos()
         Dim Listado = Listar("FlujoFondos", #2019-05-01#, #2019-06-30#)
         Assert.Contains("INGRESOS | ", Listado)
-        Assert.Contains("| 11110000 | 250.0000 | 0.0000 | 9920 | 1 | False | 0 | 0 |  | CAJA | VENTA", Listado)
-        Assert.Contains("| 11110000 | 0.0000 | 40.0000 | 9921 | 1 | False | 0 | 0 |  | CAJA | VENTA", Listado)
+        Assert.Contains("| 11110000 | 250,0000 | 0,0000 | 9920 | 1 | False | 0 | 0 |  | CAJA | VENTA", Listado)
+        Assert.Contains("| 11110000 | 0,0000 | 40,0000 | 9921 | 1 | False | 0 | 0 |  | CAJA | VENTA", Listado)
     End Sub
 
     <Fact>
     Public Sub PresupuestoProyectadoSaldoPorMesAcumulado()
         Fondos()
         Dim Listado = Listar("PresupuestoProyectado", #2019-05-01#, #2019-06-30#)
-        Assert.Contains("2019-05 | 250.0000000000 | 0.0000000000 | 250.0000000000 | 250.0000000000", Listado)
-        Assert.Contains("2019-06 | 0.0000000000 | 40.0000000000 | -40.0000000000 | 210.0000000000", Listado)
+        Assert.Contains("2019-05 | 250,0000000000 | 0,0000000000 | 250,0000000000 | 250,0000000000", Listado)
+        Assert.Contains("2019-06 | 0,0000000000 | 40,0000000000 | -40,0000000000 | 210,0000000000", Listado)
     End Sub
 
 End Class

@@ -83,7 +83,7 @@ Public Class FrmReportes11Tests
         Factura(#2018-03-06#, "VENTA", "SILLA", 1, 99, observacion:="ROTURA")
         Dim frm = Abrir("ReporteInformeMotivosNCporVendedor")
         Pulsar(frm)
-        Assert.Contains("admin | ROTURA | 2 | 60.0000", Listado(frm))
+        Assert.Contains("admin | ROTURA | 2 | 60,0000", Listado(frm))
         frm.Close()
     End Sub
 
@@ -124,7 +124,7 @@ Public Class FrmReportes11Tests
         Filtro(Of CheckBox)(frm, "chkBuscarCliente").Checked = False
         Pulsar(frm)
         Dim Texto = Listado(frm)
-        Assert.Contains(" | 2018 | 0.00 | 0.00 | 100.00 |", Texto)
+        Assert.Contains(" | 2018 | 0,00 | 0,00 | 100,00 |", Texto)
         Assert.DoesNotContain("2016", Texto)
         frm.Close()
     End Sub
@@ -141,7 +141,7 @@ Public Class FrmReportes11Tests
         Marcar(Filtro(Of CheckedListBox)(frm, "cbxRadUsuarios"), "ADMINISTRADOR")
         Pulsar(frm)
         Dim Texto = Listado(frm)
-        Assert.Contains("| 71 | GOMEZ ANA | admin | 35.0000", Texto)
+        Assert.Contains("| 71 | GOMEZ ANA | admin | 35,0000", Texto)
         Assert.DoesNotContain("| 72 |", Texto)
         frm.Close()
     End Sub
@@ -155,7 +155,7 @@ Public Class FrmReportes11Tests
         Dim frm = Abrir("ReporteVentasDetallada")
         Pulsar(frm)
         Dim Texto = Listado(frm)
-        Assert.Contains("| GOMEZ ANA | admin |  | LAMPARA | 3.0000 | 20.0000 | 0.0000 | 60.0000", Texto)
+        Assert.Contains("| GOMEZ ANA | admin |  | LAMPARA | 3,0000 | 20,0000 | 0,0000 | 60,0000", Texto)
         Assert.DoesNotContain("ESPEJO", Texto)
         Assert.Equal({"¿Exportar a Excel?"}, Pulsar(frm, "btnExcel"))
         frm.Close()
@@ -195,7 +195,7 @@ Public Class FrmReportes11Tests
         Combo.SelectedIndex = Combo.FindStringExact("DEP PRUEBA 11")
         Pulsar(frm)
         Dim Texto = Listado(frm)
-        Assert.Contains("MUEBLES 11 | 22.000 | 7.000 | 21.000", Texto)
+        Assert.Contains("MUEBLES 11 | 22,000 | 7,000 | 21,000", Texto)
         frm.Close()
     End Sub
 
@@ -212,9 +212,9 @@ Public Class FrmReportes11Tests
         Combo.SelectedIndex = Combo.FindStringExact("DEP PRUEBA 11")
         Assert.Empty(Pulsar(frm))
         Dim Texto = Listado(frm)
-        Assert.Matches("1 \| EGRESO \| \d+ \| admin \| DEP PRUEBA 11 \|  \| 03/07/2018 10:00:00 \| EGRESO \| M11 \| MESA \|  \| \d+ \| \d+ \|  \| DEP PRUEBA 11 \| Ninguno", Texto)
-        Assert.Matches("5.000 \| INGRESO \| \d+ \| admin \|  \| DEP PRUEBA 11 \| 03/06/2018 10:00:00 \| INGRESO \| M11 \| MESA \| DEP PRUEBA 11 \| \d+ \| 0 \|  \|  \| Ninguno", Texto)
-        Assert.DoesNotContain("02/01/2018", Texto)
+        Assert.Matches("1 \| EGRESO \| \d+ \| admin \| DEP PRUEBA 11 \|  \| 7/3/2018 10:00:00 a. m. \| EGRESO \| M11 \| MESA \|  \| \d+ \| \d+ \|  \| DEP PRUEBA 11 \| Ninguno", Texto)
+        Assert.Matches("5,000 \| INGRESO \| \d+ \| admin \|  \| DEP PRUEBA 11 \| 6/3/2018 10:00:00 a. m. \| INGRESO \| M11 \| MESA \| DEP PRUEBA 11 \| \d+ \| 0 \|  \|  \| Ninguno", Texto)
+        Assert.DoesNotContain("| 1/2/2018 ", Texto)
         frm.Close()
     End Sub
 
@@ -227,7 +227,7 @@ Public Class FrmReportes11Tests
         Dim frm = Abrir("ReporteVentasProductosSinRefinanciacion")
         Pulsar(frm)
         Dim Texto = Listado(frm)
-        Assert.Contains("| 03/05/2018 00:00:00 | 0 |  | 0 | 1 | 1 | 70.0000", Texto)
+        Assert.Contains("| 5/3/2018 12:00:00 a. m. | 0 |  | 0 | 1 | 1 | 70,0000", Texto)
         frm.Close()
     End Sub
 
@@ -242,7 +242,7 @@ Public Class FrmReportes11Tests
         Assert.Empty(Pulsar(frm))
         Dim Texto = Listado(frm)
         Assert.Contains("txtFechas: EMPRESA CASA CENTRAL", Texto)
-        Assert.Contains("| 0001-00000071 |  | GOMEZ, ANA () |  |  | 60.00000000 | admin | 71", Texto)
+        Assert.Contains("| 0001-00000071 |  | GOMEZ, ANA () |  |  | 60,00000000 | admin | 71", Texto)
         frm.Close()
     End Sub
 
@@ -262,7 +262,7 @@ Public Class FrmReportes11Tests
         Pulsar(frm)
         Dim Texto = Listado(frm)
         Assert.Contains("txtE2MALUBICADO: MAL UBICADO".Replace("2", E.ToString), Texto)
-        Assert.Contains("| 03/05/2018 00:00:00 |  | 2", Texto)
+        Assert.Contains("| 5/3/2018 12:00:00 a. m. |  | 2", Texto)
         frm.Close()
     End Sub
 
@@ -283,7 +283,7 @@ Public Class FrmReportes11Tests
         Dim Texto = Listado(frm)
         Assert.Equal("Remito R-0071", Filtro(Of Label)(frm, "lblremito").Text)
         Assert.Contains("Destino: GOMEZ, ANA", Texto)
-        Assert.Contains("| 2.000 | 0.0000 | 0.0000 | MESA |", Texto)
+        Assert.Contains("| 2,000 | 0,0000 | 0,0000 | MESA |", Texto)
         Assert.Contains("Total de líneas: 2", Texto)
         frm.Close()
     End Sub
@@ -307,8 +307,8 @@ Public Class FrmReportes11Tests
         Assert.Empty(Pulsar(frm))
         Dim Filas = Listado(frm).Split({vbLf}, StringSplitOptions.None)
         Assert.Contains(Filas, Function(l) l.Contains("Usuarios: admin, cajero"))
-        Assert.Equal(2, Filas.Count(Function(l) l.Contains("| 3 | VENTAS | 1.00 |")))
-        Assert.Equal(1, Filas.Count(Function(l) l.Contains("| 4 | COBROS | 2.00 |")))
+        Assert.Equal(2, Filas.Count(Function(l) l.Contains("| 3 | VENTAS | 1,00 |")))
+        Assert.Equal(1, Filas.Count(Function(l) l.Contains("| 4 | COBROS | 2,00 |")))
         frm.Close()
     End Sub
 
@@ -334,10 +334,10 @@ Public Class FrmReportes11Tests
         Assert.Empty(Pulsar(frm))
         Dim Texto = Listado(frm)
         Assert.Contains("Promociones: CLIENTE NUEVO 11", Texto)
-        Assert.Contains("| GOMEZ, ANA | admin | CASA CENTRAL | 1 | 03/05/2018 00:00:00 |", Texto)
-        Assert.Contains("| 120.00 | 130.00000000 | 2.0000 |  | MESA | 50.0000 | 10.0000 | True | False | 130.00000000 |", Texto)
+        Assert.Contains("| GOMEZ, ANA | admin | CASA CENTRAL | 1 | 5/3/2018 12:00:00 a. m. |", Texto)
+        Assert.Contains("| 120,00 | 130,00000000 | 2,0000 |  | MESA | 50,0000 | 10,0000 | True | False | 130,00000000 |", Texto)
         Assert.Contains("| CLIENTE NUEVO 11 | BON |", Texto)
-        Assert.Contains("| SILLA | 30.0000 | 0.0000 | False | True | 130.00000000 |", Texto)
+        Assert.Contains("| SILLA | 30,0000 | 0,0000 | False | True | 130,00000000 |", Texto)
         frm.Close()
     End Sub
 
@@ -374,9 +374,9 @@ Public Class FrmReportes11Tests
         Dim frm = Abrir("ListadoDeComisiones")
         Assert.Empty(Pulsar(frm))
         Dim Texto = Listado(frm)
-        Assert.Contains("| MUEBLES 11 | 5.00 | 03/05/2018 00:00:00 |  | 1 | admin | " & Lista & " | MINORISTA | 200 | 10.0000", Texto)
-        Assert.DoesNotContain("02/20/2018", Texto)
-        Assert.DoesNotContain("03/06/2018", Texto)
+        Assert.Contains("| MUEBLES 11 | 5,00 | 5/3/2018 12:00:00 a. m. |  | 1 | admin | " & Lista & " | MINORISTA | 200 | 10,0000", Texto)
+        Assert.DoesNotContain("| 20/2/2018 ", Texto)
+        Assert.DoesNotContain("| 6/3/2018 ", Texto)
         frm.Close()
     End Sub
 

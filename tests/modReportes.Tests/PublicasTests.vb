@@ -47,7 +47,7 @@ Public Class PublicasTests
         frm.ReporteBilletes(BilletesDe(Proceso))
         Dim Listado = frm.ReportViewer1.Listado
         Assert.Contains("txtDetalle: Recibí de PEREZ, JUAN la suma de: PESOS ciento veinte.", Listado)
-        Assert.Contains("| A002 | 20.00 |", Listado)
+        Assert.Contains("| A002 | 20,00 |", Listado)
         Assert.DoesNotContain("A003", Listado)
         Assert.Matches("Inicio Act: \r?\n", Listado)
         frm.Close()
@@ -82,9 +82,9 @@ Public Class PublicasTests
         Dim Listado = frm.ReportViewer1.Listado
         Assert.True(frm.Visible)
         Assert.Contains("txtObservacion: Observaciones: URGENTE", Listado)
-        Assert.Contains("CAJA | 0 | 50.0000 |", Listado)
-        Assert.Contains("CHEQUES | " & Cuenta & " | 70.0000 | CH 123 |", Listado)
-        Assert.Contains("D001 | 50.00 |", Listado)
+        Assert.Contains("CAJA | 0 | 50,0000 |", Listado)
+        Assert.Contains("CHEQUES | " & Cuenta & " | 70,0000 | CH 123 |", Listado)
+        Assert.Contains("D001 | 50,00 |", Listado)
         frm.Close()
     End Sub
 
@@ -183,7 +183,7 @@ Public Class PublicasTests
         Dim Fc = Sql("INSERT INTO factura (entidad_id, usuario_id, sucursal_id, fecha, tipo_factura) VALUES (@p0, 1, 1, '2016-04-04', 'VENTA')", Cliente)
         Sql("INSERT INTO factura_linea (factura_id, orden_id, trabajo_precio_id, cantidad, precio) VALUES (@p0, @p1, @p2, 1, 120)", Fc, Orden, Precio)
         Dim Listado = ReportProcessor.Listar(New ClsReportBook().getRptTrabajosGarantiaMecanicos(#2016-04-01#, #2016-04-30#))
-        Assert.Contains("admin | OT-26 | 04/03/2016 10:00:00 | CAMBIO DE ACEITE | GARANTIA VENTA | 500.0000 | 120", Listado)
+        Assert.Contains("admin | OT-26 | 3/4/2016 10:00:00 a. m. | CAMBIO DE ACEITE | GARANTIA VENTA | 500,0000 | 120", Listado)
         Assert.DoesNotContain("LAVADO", Listado)
         Assert.DoesNotContain("FRENOS", Listado)
         Assert.Contains("Trabajos realizados: Trabajos=1 | GarantiaVenta=1 | GarantiaTaller=0", Listado)
@@ -553,8 +553,8 @@ Public Class PublicasTests
         Dim Frm = Abrir("LibroComprasDetallado", #2016-03-01#, #2016-03-31#)
         Assert.Empty(Pulsar(Frm))
         Dim Texto = Listado(Frm)
-        Assert.Contains("| IVA   21% |  | 03/10/2016 00:00:00 | FCC A 0002-00000311 | MADERERA SA | 30-1 | 0 | 0 | 210.0000 | 1", Texto)
-        Assert.Contains("| MERCADERIA |  | 03/10/2016 00:00:00 | FCC A 0002-00000311 | MADERERA SA | 30-1 | 1000.0000 | 0 | 0 | 0", Texto)
+        Assert.Contains("| IVA   21% |  | 10/3/2016 12:00:00 a. m. | FCC A 0002-00000311 | MADERERA SA | 30-1 | 0 | 0 | 210,0000 | 1", Texto)
+        Assert.Contains("| MERCADERIA |  | 10/3/2016 12:00:00 a. m. | FCC A 0002-00000311 | MADERERA SA | 30-1 | 1000,0000 | 0 | 0 | 0", Texto)
         Frm.Close()
     End Sub
 

@@ -103,7 +103,7 @@ Public Class Reportes12Tests
         Dim Frm = Abrir("ResumenErroresStock")
         Aceptar(Frm)
         Assert.Contains("c_id | c_fecha | c_confir | c_grupo | c_nombre_grupo | c_orden | b_error", Listado(Frm))
-        Assert.Contains("9700 | 03/05/2024 10:00:00 | 01/01/0001 00:00:00 | 9700 | G1 | 1 | 3", Listado(Frm))
+        Assert.Contains("9700 | 5/3/2024 10:00:00 a. m. | 1/1/0001 12:00:00 a. m. | 9700 | G1 | 1 | 3", Listado(Frm))
         Assert.DoesNotContain("| 4" & vbCrLf, Listado(Frm))
         Frm.Close()
     End Sub
@@ -234,7 +234,7 @@ Public Class Reportes12Tests
     Public Sub VisitasVendedor_VentasDelDiaPorCliente()
         Vendedora()
         Sql("INSERT INTO factura (entidad_id, usuario_id, fecha, tipo_factura) VALUES (50, 2, '2024-03-05 10:00', 'VENTA'), (50, 2, '2024-03-05 12:00', 'VENTA'), (50, 2, '2024-03-06', 'VENTA')")
-        Assert.Contains("ana | PEREZ JUAN | 03/05/2024 10:00:00 | 03/05/2024 12:00:00 | 2", Listar("VisitasVendedor", #2024-03-05#))
+        Assert.Contains("ana | PEREZ JUAN | 5/3/2024 10:00:00 a. m. | 5/3/2024 12:00:00 p. m. | 2", Listar("VisitasVendedor", #2024-03-05#))
     End Sub
 
     ''' <summary>The balance of the current accounts up to the day, of the clients of the provinces ticked (all at the start).</summary>
@@ -246,7 +246,7 @@ Public Class Reportes12Tests
         Sql("INSERT INTO forma_pago (id, nombre, tipo, cuenta_id) VALUES (1, 'CUENTA CORRIENTE', 'CTA CTE', 11310000)")
         Sql("INSERT INTO proceso (id, sucursal_id, usuario_id, fechahora) VALUES (1, 1, 1, '2024-03-05'), (2, 1, 1, '2024-04-05')")
         Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, entidad_id, debe, haber) VALUES (1, 11310000, 50, 1000, 0), (2, 11310000, 50, 0, 400)")
-        Assert.Contains("PEREZ JUAN | RIO CUARTO | CORDOBA | 1000.0000 | 0.0000 | 1000.0000", Listar("CtaCteMayorista"))
+        Assert.Contains("PEREZ JUAN | RIO CUARTO | CORDOBA | 1000,0000 | 0,0000 | 1000,0000", Listar("CtaCteMayorista"))
     End Sub
 
     ''' <summary>The units marked in the period, by day and category.</summary>
@@ -254,7 +254,7 @@ Public Class Reportes12Tests
     Public Sub ReporteResumenMarcacion_UnidadesDelPeriodoPorDiaYRubro()
         Datos()
         Sql("INSERT INTO producto_stk (producto_id, cantidad, fecha_alta) VALUES (9700, 3, '2024-03-05 10:00'), (9700, 2, '2024-03-05 11:00'), (9700, 1, '2024-04-05')")
-        Assert.Contains("03/05/2024 00:00:00 | BEBIDAS | 2 | 5.000", Listar("ReporteResumenMarcacion"))
+        Assert.Contains("5/3/2024 12:00:00 a. m. | BEBIDAS | 2 | 5,000", Listar("ReporteResumenMarcacion"))
     End Sub
 
     ''' <summary>The flat price list opens with no filters: each product with its retail price.</summary>
@@ -263,7 +263,7 @@ Public Class Reportes12Tests
         Datos()
         Sql("INSERT INTO tipo_producto_calculo (id, tipo) VALUES (9700, 'COSTO BRUTO'), (9701, 'UTILIDAD')")
         Sql("INSERT INTO producto_calculo (producto_id, tipo_producto_calculo_id, importe) VALUES (9700, 9700, 100), (9700, 9701, 50)")
-        Assert.Contains("G1 | GASEOSA | 150.00", AlAbrir("ListaPreciosProductosPlana"))
+        Assert.Contains("G1 | GASEOSA | 150,00", AlAbrir("ListaPreciosProductosPlana"))
     End Sub
 
     ''' <summary>The counts of the day up to the hour chosen, with their difference.</summary>
@@ -272,7 +272,7 @@ Public Class Reportes12Tests
         Datos()
         Sql("INSERT INTO control_deposito (id, fecha, confirmado, deposito_id, grupo_dep_id, usuario_id, sistema, fisico) VALUES (9700, '2024-03-05 10:00', '2024-03-05 10:30', 9700, 9700, 1, 5, 4), (9701, '2024-03-05 20:00', NULL, 9700, 9700, 1, 1, 1), (9702, '2024-03-04 10:00', NULL, 9700, 9700, 1, 1, 1)")
         Dim Texto = Listar("ControlDiarioStock", #2024-03-05 12:00#)
-        Assert.Contains("G1 | D1 | 10:00 a. m. | admin | 5.000 | 4.000 | 0.000 | -1.000 | True", Texto)
+        Assert.Contains("G1 | D1 | 10:00 a. m. | admin | 5,000 | 4,000 | 0,000 | -1,000 | True", Texto)
         Assert.Equal(1, Texto.Split(CChar(vbLf)).Count(Function(l) l.Contains("| D1 |")))
     End Sub
 
@@ -283,12 +283,12 @@ Public Class Reportes12Tests
         Sql("INSERT INTO error_stock (id, descripcion, tipo) VALUES (3, 'Falta (u.)', 'CONTEO'), (4, 'Sobra', 'CONTEO')")
         Sql("INSERT INTO inventario_diferencia (fechahora, tipo, error_stock_id, usuario_diferencia_id) VALUES ('2024-03-05 10:00', 'INVENTARIO', 3, 1), ('2024-03-05 11:00', 'SERVICIO', 3, 1), ('2024-03-06', 'INVENTARIO', 4, 2), ('2024-04-06', 'INVENTARIO', 4, 1)")
         Dim Propios = Listar("ReporteErroresInventarioUsuario")
-        Assert.Contains("03/05/2024 00:00:00 |  | 2", Propios)
+        Assert.Contains("5/3/2024 12:00:00 a. m. |  | 2", Propios)
         Assert.DoesNotContain("Sobra", Propios)
         Dim DeAna = Listar("ReporteErroresInventarioVendedores", Filtrar:=Sub(f) CType(Formulario.Control(f, "cbxUsuarios"), ComboBox).SelectedIndex = 1)
         Assert.Contains("Responsable Error: GOMEZ, ANA", DeAna)
         Assert.Contains("id | fecha_correccion | vNotificacionDiferencia | v_total_4Sobra", DeAna)
-        Assert.Contains("03/06/2024 00:00:00 |  | 1", DeAna)
+        Assert.Contains("6/3/2024 12:00:00 a. m. |  | 1", DeAna)
     End Sub
 
     ''' <summary>The delivery notes of the period that moved goods out of or into the first deposit (D1).</summary>
@@ -298,7 +298,7 @@ Public Class Reportes12Tests
         Sql("INSERT INTO remito (id, num_remito, fechahora) VALUES (1, 'R-1', '2024-03-05'), (2, 'R-2', '2024-03-06'), (3, 'R-3', '2024-04-06')")
         Sql("INSERT INTO remito_linea (id, remito_id, producto_id, deposito_origen_id, deposito_destino_id, cantidad) VALUES (1, 1, 9700, 9700, 9701, 3), (2, 2, 9700, 9701, 9700, 2), (3, 3, 9700, 9700, 9701, 7)")
         Dim Texto = Listar("ResumenMovimientoReposicion")
-        Assert.Contains("9700 | EGRESO | 1 | 1 | 9700 | 9700 | 9701 | D2 | D1 | R-1 | G1 | GASEOSA | 0 | 3.000", Texto)
+        Assert.Contains("9700 | EGRESO | 1 | 1 | 9700 | 9700 | 9701 | D2 | D1 | R-1 | G1 | GASEOSA | 0 | 3,000", Texto)
         Assert.Contains("9700 | INGRESO | 2 | 2 | 9700 |", Texto)
         Assert.DoesNotContain("R-3", Texto)
     End Sub
@@ -328,7 +328,7 @@ Public Class Reportes12Tests
         Sql("INSERT INTO producto_calculo (producto_id, tipo_producto_calculo_id, importe) VALUES (9700, 9700, 100), (9700, 9701, 50)")
         ClsEnumerados.Instancia = New ClsEnumerados
         Dim Texto = AlAbrir("ListaPreciosProductosDinamico")
-        Assert.Contains("9700 | 0 |  | 1 | MINORISTA | 150.00 | G1 | GASEOSA", Texto)
+        Assert.Contains("9700 | 0 |  | 1 | MINORISTA | 150,00 | G1 | GASEOSA", Texto)
         Assert.DoesNotContain("VIEJA", Texto)
     End Sub
 
@@ -366,7 +366,7 @@ Public Class Reportes12Tests
     Public Sub PrecioPorRubroMayorista_ProductosConStockMayorista()
         Existencias()
         Dim Texto = DeNuevo("PrecioPorRubroMayorista")
-        Assert.Contains("9700 | 12.000 | 9700 | 0 | 0 | 150.00 | 0.000 | GASEOSA |", Texto)
+        Assert.Contains("9700 | 12,000 | 9700 | 0 | 0 | 150,00 | 0,000 | GASEOSA |", Texto)
         Assert.DoesNotContain("AGUA", Texto)
     End Sub
 
@@ -376,8 +376,8 @@ Public Class Reportes12Tests
         Existencias()
         For Each Nombre In {"PrecioPorRubroMinorista", "PreciosProductosPorMarca"}
             Dim Texto = DeNuevo(Nombre)
-            Assert.Contains("0 | 12.000 | 9700 | 0 | 0 | 150.00 | 0.000 | GASEOSA |", Texto)
-            Assert.Contains("0 | 3.000 | 9701 | 0 | 0 | 20.00 | 0.000 | AGUA |", Texto)
+            Assert.Contains("0 | 12,000 | 9700 | 0 | 0 | 150,00 | 0,000 | GASEOSA |", Texto)
+            Assert.Contains("0 | 3,000 | 9701 | 0 | 0 | 20,00 | 0,000 | AGUA |", Texto)
         Next
     End Sub
 

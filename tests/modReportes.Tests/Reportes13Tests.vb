@@ -73,7 +73,7 @@ Public Class Reportes13Tests
         Asiento(9701, 21110000, 9702, 200, 0, #2024-03-20#)
         Dim Listado = Listar("Acreedores")
         Assert.Contains("| PROVEEDOR SA |", Listado)
-        Assert.Matches("\| 200\.0+ \| 500\.0+ \|", Listado)
+        Assert.Matches("\| 200,0+ \| 500,0+ \|", Listado)
     End Sub
 
     <Fact>
@@ -82,7 +82,7 @@ Public Class Reportes13Tests
         Asiento(9701, 21110000, 9701, 0, 800, #2024-03-05#)
         Asiento(9701, 21110000, 9702, 300, 0, #2024-03-20#)
         Asiento(9701, 21110000, 9702, 0, 99, #2024-04-20#)
-        Assert.Contains("PROVEEDOR SA | 800.0000 | 300.0000 | 500.0000", Listar("CuentasAPagarProveedor"))
+        Assert.Contains("PROVEEDOR SA | 800,0000 | 300,0000 | 500,0000", Listar("CuentasAPagarProveedor"))
     End Sub
 
     <Fact>
@@ -91,7 +91,7 @@ Public Class Reportes13Tests
         Asiento(9701, 21110000, 9701, 0, 800, #2024-03-05#)
         Dim Listado = Listar("CuentasAPagar")
         Assert.Contains("[ctbPresupuesto]", Listado)
-        Assert.Matches("1 \| 1 \| 9701 \| 9701 \| \d+ \|  \| -800\.0000 \|", Listado)
+        Assert.Matches("1 \| 1 \| 9701 \| 9701 \| \d+ \|  \| -800,0000 \|", Listado)
     End Sub
 
     ' The supplier of a benefit order is paid the haber; the partner what that is of the order's capital.
@@ -102,7 +102,7 @@ Public Class Reportes13Tests
         Factura(9702, #2024-03-05#, "ORDEN BENEFICIO", "1", 1, 1000, 9701, 9701)
         Asiento(9701, 21110001, 9701, 0, 800, #2024-03-15#)
         Dim Listado = Listar("CuentasAPagarComisiones")
-        Assert.Contains("| PROVEEDOR SA | 1 | 1000.00 | 800.00 |", Listado)
+        Assert.Contains("| PROVEEDOR SA | 1 | 1000,00 | 800,00 |", Listado)
     End Sub
 
     <Fact>
@@ -126,7 +126,7 @@ Public Class Reportes13Tests
                                      n.Checked = CStr(n.Tag) = "COMPRA"
                                  Next
                              End Sub)
-        Assert.Contains("| COMPRA | A 0001-1 | PROVEEDOR SA | 300.00", Listado)
+        Assert.Contains("| COMPRA | A 0001-1 | PROVEEDOR SA | 300,00", Listado)
         Assert.DoesNotContain("0001-2", Listado)
         Assert.DoesNotContain("0001-3", Listado)
     End Sub
@@ -139,7 +139,7 @@ Public Class Reportes13Tests
         Sql("INSERT INTO orden_pago (id, nro_orden, entidad_id, fechahora) VALUES (9701, 11, 9701, '2024-03-10'), (9702, 12, 9703, '2024-03-11')")
         Sql("INSERT INTO orden_pago_retencion (orden_pago_id, retencion_id, nro_retencion, importe_retenido) VALUES (9701, 9701, 'R-1', 25), (9702, 9701, 'R-2', 30)")
         Dim Listado = Listar("ReporteRetenciones")
-        Assert.Contains("| 11 | PROVEEDOR SA | BUENOS AIRES | IIBB | R-1 | 25.0000", Listado)
+        Assert.Contains("| 11 | PROVEEDOR SA | BUENOS AIRES | IIBB | R-1 | 25,0000", Listado)
         Assert.DoesNotContain("R-2", Listado)
     End Sub
 
@@ -162,7 +162,7 @@ Public Class Reportes13Tests
         Sql("INSERT INTO remito (id, num_remito, fechahora, entidad_origen_id, factura_id) VALUES (9701, 'R-0001', '2024-03-02', 9701, 0), (9702, 'R-0002', '2024-03-03', 9701, 5)")
         Sql("INSERT INTO remito_linea (remito_id, cantidad) VALUES (9701, 4), (9701, 6)")
         Dim Listado = Listar("ReporteRemitosPendientes")
-        Assert.Contains("| R-0001 | PROVEEDOR SA | 10.000", Listado)
+        Assert.Contains("| R-0001 | PROVEEDOR SA | 10,000", Listado)
         Assert.DoesNotContain("R-0002", Listado)
     End Sub
 
@@ -174,8 +174,8 @@ Public Class Reportes13Tests
         Sql("INSERT INTO pago_prov (id, orden_pago_id, importe, detalle) VALUES (9701, 9701, 600, 'TRANSFERENCIA')")
         Sql("INSERT INTO pago_prov_proceso (pago_prov_id, orden_pago_id, proc_id, apagar, monto_pagado) VALUES (9701, 9701, 9701, 1000, 600)")
         Dim Listado = Listar("ReportePagosPendientes")
-        Assert.Contains("9701 | PROVEEDOR SA | 03/05/2024", Listado)
-        Assert.Contains("| $600,0000 | A 0001-7 | TRANSFERENCIA | 600.0000 | 1000.0000 |", Listado)
+        Assert.Contains("9701 | PROVEEDOR SA | 5/3/2024", Listado)
+        Assert.Contains("| $600,0000 | A 0001-7 | TRANSFERENCIA | 600,0000 | 1000,0000 |", Listado)
     End Sub
 
     Private Shared Sub Ventas()
@@ -194,13 +194,13 @@ Public Class Reportes13Tests
     Public Sub RankingVtaCliente_ClientesPorLoQueCompraronNotasDeCreditoRestando()
         Ventas()
         Dim Listado = Listar("RankingVtaCliente")
-        Assert.Contains("PEREZ ANA | 3 | 250.00" & vbCrLf & "    GOMEZ LUIS | 1 | 120.00", Listado.Replace(vbLf, vbCrLf).Replace(vbCr & vbCr, vbCr))
+        Assert.Contains("PEREZ ANA | 3 | 250,00" & vbCrLf & "    GOMEZ LUIS | 1 | 120,00", Listado.Replace(vbLf, vbCrLf).Replace(vbCr & vbCr, vbCr))
     End Sub
 
     <Fact>
     Public Sub EstadisticasCompraClientes_ComprasFrecuenciaYCategoria()
         Ventas()
-        Assert.Contains("PEREZ ANA | MAYORISTA | 2 | 300.00 | 150.000000 | 03/12/2024 00:00:00 | 15.5000", Listar("EstadisticasCompraClientes"))
+        Assert.Contains("PEREZ ANA | MAYORISTA | 2 | 300,00 | 150,000000 | 12/3/2024 12:00:00 a. m. | 15,5000", Listar("EstadisticasCompraClientes"))
     End Sub
 
     <Fact>
@@ -209,7 +209,7 @@ Public Class Reportes13Tests
         Asiento(9702, 11300000, 9701, 700, 0, #2024-03-10#)
         Asiento(9702, 11300000, 9702, 0, 200, #2024-03-20#)
         Asiento(9702, 11300000, 9702, 900, 0, #2024-04-20#)
-        Assert.Contains("PEREZ ANA | 700.0000 | 200.0000 | 500.0000", Listar("ClientesDeudores"))
+        Assert.Contains("PEREZ ANA | 700,0000 | 200,0000 | 500,0000", Listar("ClientesDeudores"))
     End Sub
 
     ' A branch of a client that bought before the period and not in it.
@@ -220,7 +220,7 @@ Public Class Reportes13Tests
         Sql("INSERT INTO cliente_sucursal (id, cliente_id, nombre, zona_id) VALUES (9701, 9702, 'LOCAL', 9701)")
         Dim id = Sql("INSERT INTO factura (entidad_id, cliente_sucursal_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura) VALUES (9702, 9701, 1, @p0, 'VENTA', 'B', '9')", ClsMain.FechaHoy.AddMonths(-6))
         Dim Listado = Listar("ClientesQueNoCompraron", Nothing)
-        Assert.Contains("1 | ADMINISTRADOR | 9701 | NORTE | 9701 | 0 | 0 | PEREZ, ANA | LOCAL | " & ClsMain.FechaHoy.AddMonths(-6).ToString("MM/dd/yyyy"), Listado)
+        Assert.Contains("1 | ADMINISTRADOR | 9701 | NORTE | 9701 | 0 | 0 | PEREZ, ANA | LOCAL | " & ClsMain.FechaHoy.AddMonths(-6).ToString("d/M/yyyy"), Listado)
     End Sub
 
     ' The client ranking by rubro: the checked rubro's lines of the period, from any amount up.
@@ -244,7 +244,7 @@ Public Class Reportes13Tests
                                    Rubros.SetItemChecked(i, CType(Rubros.Items(i), modFunciones.FuncUtiles.datoCadena).valor = "ALMACEN")
                                Next
                            End Sub)
-        Assert.Contains("9701 | RUBRO | 300.00", Texto)
+        Assert.Contains("9701 | RUBRO | 300,00", Texto)
         Assert.DoesNotContain("BAZAR", Texto)
     End Sub
 
@@ -273,7 +273,7 @@ Public Class Reportes13Tests
         Assert.Contains("DNI: 20123456", Destinatario.Text)
         Pulsar(Frm)
         Dim Texto = Listado(Frm)
-        Assert.Contains("9701 | 0 | 0 | 2.000 | 779001 | 9701 | ALMACEN |", Texto)
+        Assert.Contains("9701 | 0 | 0 | 2,000 | 779001 | 9701 | ALMACEN |", Texto)
         Assert.Contains("Vendedor: ADMINISTRADOR", Texto)
         Frm.Close()
     End Sub
@@ -294,11 +294,11 @@ Public Class Reportes13Tests
         Respuesta = DialogResult.No
         Pulsar(Frm, Atender:=Responder)
         Dim Texto = Listado(Frm)
-        Assert.Contains("9701 | 0 | 0 | 1.000 | 779001 | 9701 | YERBA | True | True |", Texto)
-        Assert.Contains("9702 | 0 | 0 | 1.000 | 779001 | 9702 | YERBA | True | True |", Texto)
+        Assert.Contains("9701 | 0 | 0 | 1,000 | 779001 | 9701 | YERBA | True | True |", Texto)
+        Assert.Contains("9702 | 0 | 0 | 1,000 | 779001 | 9702 | YERBA | True | True |", Texto)
         Respuesta = DialogResult.Yes
         Pulsar(Frm, Atender:=Responder)
-        Assert.Contains("9701 | 0 | 0 | 2.000 | 779001 | 9701 | YERBA | True | False |", Listado(Frm))
+        Assert.Contains("9701 | 0 | 0 | 2,000 | 779001 | 9701 | YERBA | True | False |", Listado(Frm))
         Frm.Close()
     End Sub
 

@@ -308,9 +308,9 @@ Public Class Reportes14Tests
         Dim Listado = Viewer(Frm).Listado
         Assert.Contains("txtTitulo: Fórmulas de VISA", Listado)
         Assert.Contains("[rptFormulasCupones]", Listado)
-        Assert.Contains("1.100000", Listado)
+        Assert.Contains("1,100000", Listado)
         Assert.Contains("[rptFormulasLiquidacion]", Listado)
-        Assert.Contains("0.970000", Listado)
+        Assert.Contains("0,970000", Listado)
         Frm.Close()
     End Sub
 

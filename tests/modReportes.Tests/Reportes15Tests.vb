@@ -59,14 +59,14 @@ Public Class Reportes15Tests
     Public Sub ReporteTrabajos_TrabajosBajoSuRubro()
         Trabajos()
         Dim Texto = Listar("ReporteTrabajos")
-        Assert.Contains("RELOJERIA | CAMBIO DE PILA | STANDARD | 500.0000", Texto)
-        Assert.Contains(" | LIMPIEZA | GENERAL | 900.0000", Texto)
+        Assert.Contains("RELOJERIA | CAMBIO DE PILA | STANDARD | 500,0000", Texto)
+        Assert.Contains(" | LIMPIEZA | GENERAL | 900,0000", Texto)
     End Sub
 
     <Fact>
     Public Sub ReporteTrabajosGrupos_TrabajosConSusPrecios()
         Trabajos()
-        Assert.Contains("CAMBIO DE PILA | STANDARD | $ | 500.0000", Listar("ReporteTrabajosGrupos"))
+        Assert.Contains("CAMBIO DE PILA | STANDARD | $ | 500,0000", Listar("ReporteTrabajosGrupos"))
     End Sub
 
     ''' <summary>Client 50 (PEREZ ANA), workshop 7 (TALLER SUR); orders 1 (sent to the workshop), 2 (sent and back), 3 (April).</summary>
@@ -83,7 +83,7 @@ Public Class Reportes15Tests
     Public Sub ResumenComposturas_OrdenesDelPeriodoPorEstado()
         Ordenes()
         Dim Texto = Listar("ResumenComposturas")
-        Assert.Contains("ENVIADA | 1 | 1 | 300.00", Texto)
+        Assert.Contains("ENVIADA | 1 | 1 | 300,00", Texto)
         Assert.Contains("RECIBIDA | 1 | 0 | 0", Texto)
         Assert.DoesNotContain("900", Texto)
     End Sub
@@ -148,8 +148,8 @@ Public Class Reportes15Tests
         Sql("INSERT INTO cheque (id, nro_cheque, banco, pertenece, importe, vencimiento) VALUES (3, '300', 'MACRO', 'PROPIO', 300, '2024-03-25')")
         Sql("INSERT INTO cheque_movimiento (cheque_id, pago_prov_id) VALUES (3, 2)")
         Dim Texto = Listar("ChequesEmitidos")
-        Assert.Contains("| 100 | NACION | TALLER SUR | 1000.0000", Texto)
-        Assert.Contains("| 300 | MACRO | NORTE SRL | 300.0000", Texto)
+        Assert.Contains("| 100 | NACION | TALLER SUR | 1000,0000", Texto)
+        Assert.Contains("| 300 | MACRO | NORTE SRL | 300,0000", Texto)
         Assert.DoesNotContain("GALICIA", Texto)
         Assert.DoesNotContain("| 100 |", Listar("ChequesEmitidos", Sub(f) CType(Filtros(f).OfType(Of ComboBox).First(Function(c) c.Items.Contains("Fecha Cobro")), ComboBox).SelectedItem = "Fecha Cobro"))
         Texto = Listar("ChequesEmitidos", Sub(f)
@@ -160,7 +160,7 @@ Public Class Reportes15Tests
                                                                                                                                        Return True
                                                                                                                                    End Function)
                                           End Sub)
-        Assert.Contains("| 100 | NACION | TALLER SUR | 1000.0000", Texto)
+        Assert.Contains("| 100 | NACION | TALLER SUR | 1000,0000", Texto)
         Assert.DoesNotContain("| 300 |", Texto)
     End Sub
 
@@ -168,8 +168,8 @@ Public Class Reportes15Tests
     Public Sub MovimientosCheques_EntregadosYRecibidos()
         Cheques()
         Dim Texto = Listar("MovimientosCheques")
-        Assert.Contains("| 100 | NACION | PROPIO | ENTREGADO | VALORES A DEPOSITAR | 0.0000 | 1000.0000 | 1000.0000", Texto)
-        Assert.Contains("| 200 | GALICIA | TERCERO | RECIBIDO | VALORES A DEPOSITAR | 2500.0000 | 0.0000 | 2500.0000", Texto)
+        Assert.Contains("| 100 | NACION | PROPIO | ENTREGADO | VALORES A DEPOSITAR | 0,0000 | 1000,0000 | 1000,0000", Texto)
+        Assert.Contains("| 200 | GALICIA | TERCERO | RECIBIDO | VALORES A DEPOSITAR | 2500,0000 | 0,0000 | 2500,0000", Texto)
     End Sub
 
     ''' <summary>Dollars bought (operation 1) and sold (2) at branch 1, one bought at branch 2 (3) and one annulled (4).</summary>
@@ -193,8 +193,8 @@ Public Class Reportes15Tests
                                                                    Lista.SetItemChecked(i, True)
                                                                Next
                                                            End Sub)
-        Assert.Contains("| 11 | COMPRA | PEREZ ANA | DOLAR | 100.0000 | 900.000000 | 90000.0000000000 | CASA CENTRAL", Texto)
-        Assert.Contains("| 13 | COMPRA | PEREZ ANA | DOLAR | 10.0000 | ", Texto)
+        Assert.Contains("| 11 | COMPRA | PEREZ ANA | DOLAR | 100,0000 | 900,000000 | 90000,0000000000 | CASA CENTRAL", Texto)
+        Assert.Contains("| 13 | COMPRA | PEREZ ANA | DOLAR | 10,0000 | ", Texto)
         Assert.DoesNotContain("| 12 |", Texto)
         Assert.DoesNotContain("| 14 |", Texto)
     End Sub
@@ -212,7 +212,7 @@ Public Class Reportes15Tests
         Monedas()
         Dim Texto = Listar("OperacionesMonedas")
         Assert.Contains("| 11 | COMPRA |", Texto)
-        Assert.Contains("| 12 | VENTA | PEREZ ANA | DOLAR | 50.0000 |", Texto)
+        Assert.Contains("| 12 | VENTA | PEREZ ANA | DOLAR | 50,0000 |", Texto)
         Assert.DoesNotContain("| 13 |", Texto)
     End Sub
 
@@ -222,7 +222,7 @@ Public Class Reportes15Tests
         Sql("INSERT INTO tipo_producto_calculo (id, tipo, define_precio) VALUES (1, 'PRECIO VENTA', 1)")
         Sql("INSERT INTO producto_calculo (producto_id, tipo_producto_calculo_id, importe, fecha) VALUES (5, 1, 1500, '2024-03-10'), (5, 1, 1200, '2024-02-10')")
         Dim Texto = Listar("ReporteActualizacionPrecios")
-        Assert.Contains("| 5 | RELOJ PULSERA | PRECIO VENTA | 1500.0000", Texto)
+        Assert.Contains("| 5 | RELOJ PULSERA | PRECIO VENTA | 1500,0000", Texto)
         Assert.DoesNotContain("1200", Texto)
     End Sub
 
@@ -236,7 +236,7 @@ Public Class Reportes15Tests
         Aceptar(frm)
         Dim Filas = Listado(frm).Split({vbCrLf}, StringSplitOptions.None).Where(Function(l) l.Contains("COMPRA A 0001-")).Select(Function(l) l.Substring(l.IndexOf("COMPRA")))
         frm.Close()
-        Assert.Equal({"COMPRA A 0001-1 | SUR | 242.00", "COMPRA A 0001-2 | SUR | 500.00"}, Filas)
+        Assert.Equal({"COMPRA A 0001-1 | SUR | 242,00", "COMPRA A 0001-2 | SUR | 500,00"}, Filas)
     End Sub
 
     ''' <summary>An expense of supplier 7 (TALLER SUR) at branch 1 in March: 2 x 121 with 21% VAT of type ALQUILERES (account 42100000), its entry reconciled.</summary>
@@ -259,7 +259,7 @@ Public Class Reportes15Tests
         Assert.Contains("[ctbGastos]", Texto)
         Assert.Contains("| 1 | CASA CENTRAL | ", Texto)
         Assert.Contains("| ALQUILERES | TALLER SUR | ", Texto)
-        Assert.Contains("| 200.0000 | 42100000 | MARZO | 0001-7 | A | 70 | 0 | SIN DEFINIR", Texto)
+        Assert.Contains("| 200,0000 | 42100000 | MARZO | 0001-7 | A | 70 | 0 | SIN DEFINIR", Texto)
     End Sub
 
     ''' <summary>Conciliated or not (REPORTE_DEFECTO Nothing): the expense and a purchase's expense line of 242 with its VAT, 200 net.</summary>
@@ -271,14 +271,14 @@ Public Class Reportes15Tests
         Sql("INSERT INTO factura_linea (factura_id, gasto_tipo_id, descripcion, cantidad, precio, iva) VALUES (5, 1, 'LUZ', 1, 242, 21)")
         Dim Texto = Listar("ResumenGastos")
         Assert.Contains("TextBox16: Informe de Gastos", Texto)
-        Assert.Contains("| ALQUILERES | TALLER SUR | 03/05/2024 00:00:00 | 200.0000 | 42100000 | MARZO | 0001-7 | A | 70", Texto)
-        Assert.Contains("| ALQUILERES | SUR | 03/08/2024 00:00:00 | 200", Texto)
+        Assert.Contains("| ALQUILERES | TALLER SUR | 5/3/2024 12:00:00 a. m. | 200,0000 | 42100000 | MARZO | 0001-7 | A | 70", Texto)
+        Assert.Contains("| ALQUILERES | SUR | 8/3/2024 12:00:00 a. m. | 200", Texto)
     End Sub
 
     <Fact>
     Public Sub ResumenGastosCentroCosto_TotalPorCentroYCuenta()
         Gastos()
-        Assert.Contains("ADMINISTRACION | ALQUILERES | 200.0000", Listar("ResumenGastosCentroCosto"))
+        Assert.Contains("ADMINISTRACION | ALQUILERES | 200,0000", Listar("ResumenGastosCentroCosto"))
     End Sub
 
     ''' <summary>Loans 1 (paid in March) and 2 (annulled), quote 3, all of March.</summary>
@@ -302,8 +302,8 @@ Public Class Reportes15Tests
     Public Sub ControlAyudasEconomicas_PrestamosConSuEstado()
         Ayudas()
         Dim Texto = Listar("ControlAyudasEconomicas")
-        Assert.Contains("AE 101 | PEREZ, ANA | admin | 1000.0000 | 10 | 1000.00000000 | NO | NO", Texto)
-        Assert.Contains("AE 102 | PEREZ, ANA | admin | 2000.0000 | 5 | 2000.00000000 | NO | SI", Texto)
+        Assert.Contains("AE 101 | PEREZ, ANA | admin | 1000,0000 | 10 | 1000,00000000 | NO | NO", Texto)
+        Assert.Contains("AE 102 | PEREZ, ANA | admin | 2000,0000 | 5 | 2000,00000000 | NO | SI", Texto)
         Assert.DoesNotContain("AE 103", Texto)
     End Sub
 
@@ -355,7 +355,7 @@ Public Class Reportes15Tests
         frm.Close()
         Assert.Contains("[ctbLog]", Texto)
         Assert.Contains("Usuarios: admin", Texto)
-        Assert.Contains("| 4 | ANULACION | 2.00 | marzo-2024", Texto)
+        Assert.Contains("| 4 | ANULACION | 2,00 | marzo-2024", Texto)
     End Sub
 
     <Fact>
@@ -379,8 +379,8 @@ Public Class Reportes15Tests
         Sql("INSERT INTO factura (id, proceso_id, entidad_id, sucursal_id, usuario_id, fecha, tipo_factura, tipo, nro_factura, conciliado) VALUES (1, 1, 70, 1, 1, '2024-03-05', 'COMPRA', 'A', '0001-00000045', 1), (2, 2, 80, 1, 1, '2024-03-06', 'COMPRA', 'A', '0009-00000001', 1)")
         Sql("INSERT INTO factura_linea (factura_id, servicio_id, sucursal_id, descripcion, cantidad, precio, iva) VALUES (1, 1, 1, 'TORNILLOS', 2, 100, 21), (2, 1, 1, 'TUERCAS', 1, 50, 21)")
         Dim Texto = Listar("ReporteFacturasCompras")
-        Assert.Contains("| FCC A 0001-00000045 | False |  SUR | admin | 200.00 | 1 | CASA CENTRAL | 2.0000 |  | TORNILLOS |  | 21.00 | 0.00 | 200.00 | True", Texto)
-        Assert.Contains("11410000 |  | 34.71", Texto)
+        Assert.Contains("| FCC A 0001-00000045 | False |  SUR | admin | 200,00 | 1 | CASA CENTRAL | 2,0000 |  | TORNILLOS |  | 21,00 | 0,00 | 200,00 | True", Texto)
+        Assert.Contains("11410000 |  | 34,71", Texto)
         Assert.DoesNotContain("TUERCAS", Texto)
     End Sub
 
@@ -394,8 +394,8 @@ Public Class Reportes15Tests
         Sql("INSERT INTO tarjeta_liquidacion (id, tarjeta_id, proceso_id, nro_liquidacion, fecha, fechapago) VALUES (1, 1, 1, 'L-1', '2024-03-10', '2024-03-12'), (2, 1, 2, 'L-2', '2024-04-10', '2024-04-12')")
         Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, sucursal_id, debe, haber) VALUES (1, 11150000, 1, 0, 1000), (1, 52100000, 1, 30, 0), (1, 11210000, 1, 970, 0), (2, 11150000, 1, 0, 500)")
         Dim Texto = Listar("ReporteResumenLiquidaciones")
-        Assert.Contains("| L-1 | 03/12/2024 00:00:00 | 1 | VISA | 11150000 | TARJETAS A COBRAR | 0.0000 | 1000.0000 | 1000.0000 | False", Texto)
-        Assert.Contains("| VISA | 52100000 | COMISIONES TARJETA | 30.0000 | 0.0000 | 0 | True", Texto)
+        Assert.Contains("| L-1 | 12/3/2024 12:00:00 a. m. | 1 | VISA | 11150000 | TARJETAS A COBRAR | 0,0000 | 1000,0000 | 1000,0000 | False", Texto)
+        Assert.Contains("| VISA | 52100000 | COMISIONES TARJETA | 30,0000 | 0,0000 | 0 | True", Texto)
         Assert.DoesNotContain("L-2", Texto)
     End Sub
 
@@ -410,8 +410,8 @@ Public Class Reportes15Tests
         Sql("INSERT INTO factura (id, tipo_factura, fecha, sucursal_id) VALUES (9, 'VENTA', '2024-03-09', 1)")
         Sql("INSERT INTO factura_linea (factura_id, orden_id, trabajo_precio_id, cantidad, precio) VALUES (9, 1, 3, 1, 450)")
         Dim Texto = Listar("ReporteTrabajosMecanicos")
-        Assert.Contains("admin | OT-1 | 03/05/2024 00:00:00 | CAMBIO DE PILA | GARANTIA VENTA | 500.0000 | 450.00", Texto)
-        Assert.Contains("admin | OT-2 | 03/06/2024 00:00:00 | LIMPIEZA | GARANTIA TALLER | 500.0000 | 0", Texto)
+        Assert.Contains("admin | OT-1 | 5/3/2024 12:00:00 a. m. | CAMBIO DE PILA | GARANTIA VENTA | 500,0000 | 450,00", Texto)
+        Assert.Contains("admin | OT-2 | 6/3/2024 12:00:00 a. m. | LIMPIEZA | GARANTIA TALLER | 500,0000 | 0", Texto)
         Assert.Contains("Trabajos realizados: Trabajos=2 | GarantiaVenta=1 | GarantiaTaller=1", Texto)
         Assert.DoesNotContain("PULIDO", Texto)
         Assert.DoesNotContain("MALLA", Texto)
@@ -439,7 +439,7 @@ Public Class Reportes15Tests
     Public Sub ForniturasEnOrdenes_LasDeTodasLasOrdenesSinPeriodo()
         Fornituras()
         Dim Texto = Listar("ForniturasEnOrdenes")
-        Assert.Contains("11 | OT-1 | 15 | CORONA |  | 15 |  | 1,000 | 1.000 | 1.000 | 3RO | 02/07/2024 00:00:00 | NO", Texto)
+        Assert.Contains("11 | OT-1 | 15 | CORONA |  | 15 |  | 1,000 | 1,000 | 1,000 | 3RO | 7/2/2024 12:00:00 a. m. | NO", Texto)
         Assert.Contains("21 | OT-2 | 16 | CRISTAL |", Texto)
     End Sub
 
@@ -455,7 +455,7 @@ Public Class Reportes15Tests
     Public Sub ForniturasEntregadas_EntregasDelPeriodoFacturadas()
         Fornituras()
         Dim Texto = Listar("ForniturasEntregadas")
-        Assert.Contains("21 | OT-2 | 16 | CRISTAL |  | 16 |  | 1,000 | 1.000 | 1.000 | PROPIO | 03/09/2024 00:00:00 | SI", Texto)
+        Assert.Contains("21 | OT-2 | 16 | CRISTAL |  | 16 |  | 1,000 | 1,000 | 1,000 | PROPIO | 9/3/2024 12:00:00 a. m. | SI", Texto)
         Assert.DoesNotContain("CORONA", Texto)
     End Sub
 
@@ -474,7 +474,7 @@ Public Class Reportes15Tests
     Public Sub DiferenciaOrdenCompra_OrdenesDeLaSucursalContraSuFactura()
         OrdenesCompra()
         Dim Texto = Listar("DiferenciaOrdenCompra")
-        Assert.Contains("1 | CASA CENTRAL | 1 | 0001-00000015 | 03/05/2024 00:00:00 | 01/01/0001 00:00:00 | RECIBIDA | TALLER SUR |  |  | admin |  | 1000.00 | 100.00 | 0.1 |", Texto)
+        Assert.Contains("1 | CASA CENTRAL | 1 | 0001-00000015 | 5/3/2024 12:00:00 a. m. | 1/1/0001 12:00:00 a. m. | RECIBIDA | TALLER SUR |  |  | admin |  | 1000,00 | 100,00 | 0,1 |", Texto)
         Assert.Contains("| FCC A 0001-00000045 | A |", Texto)
         Assert.DoesNotContain("NORTE", Texto)
     End Sub
