@@ -24,6 +24,10 @@ Namespace Global.modEntities
         ''' <summary>Every column of the row it was loaded from, by name (case-insensitive).</summary>
         Friend Valores As New Dictionary(Of String, Object)(StringComparer.OrdinalIgnoreCase)
 
+        ''' <summary>Called by the mapper once a row is copied in.</summary>
+        Protected Friend Overridable Sub AlCargar()
+        End Sub
+
         ''' <summary>
         ''' A column of the loaded row that has no property of its own (a joined column), else the value
         ''' under that key of the JSON object in the row's adicional column, else Nothing.
@@ -169,7 +173,7 @@ Namespace Global.modEntities
                     F.SetValue(O, Convertir(Fila(Col), F.FieldType))
                 End If
             Next
-            If O.GetType() Is GetType(factura) Then factura.Cargada(DirectCast(O, factura))
+            If Entidad IsNot Nothing Then Entidad.AlCargar()
         End Sub
 
         Private Function MiembrosDe(ByVal Tipo As Type) As Dictionary(Of String, MemberInfo)

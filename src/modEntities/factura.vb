@@ -41,9 +41,9 @@ Namespace Global.modEntities
         ''' <summary>The invoices loaded, by id, while in use: a line read after its invoice points at that same object.</summary>
         Private Shared ReadOnly Cargadas As New Dictionary(Of Integer, WeakReference(Of factura))
 
-        Friend Shared Sub Cargada(ByVal f As factura)
+        Protected Friend Overrides Sub AlCargar()
             SyncLock Cargadas
-                Cargadas(f.id) = New WeakReference(Of factura)(f)
+                Cargadas(id) = New WeakReference(Of factura)(Me)
             End SyncLock
         End Sub
 
