@@ -95,8 +95,8 @@ Partial Class RptLibroIVAVentaCross
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.detail, Me.ReportFooterSection1, Me.PageHeaderSection1, Me.pageFooterSection1})
         Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parAgrupar"})
         Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parNroHoja"})
-        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parProvincia"})
-        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parPtoVta"})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parProvincia", .MultiValue = True})
+        Me.ReportParameters.Add(New Telerik.Reporting.ReportParameter With {.Name = "parPtoVta", .MultiValue = True})
     End Sub
 End Class
 

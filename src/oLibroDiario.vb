@@ -917,7 +917,7 @@ Public Class oLibroDiario
                 Dim l As New List(Of oLibroDiario)
                 Dim strSucIds As String
                 Dim strPvIds = ""
-                If suc IsNot Nothing Then
+                If suc IsNot Nothing AndAlso suc.id <> 0 Then
                     strSucIds = CStr(suc.id)
                 Else
                     strSucIds = ClsVariablesSesion.Instancia.Empresa.StringIdsSucursalesConciliadas

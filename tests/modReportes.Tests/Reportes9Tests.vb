@@ -406,11 +406,15 @@ Public Class Reportes9Tests
             Assert.Empty(Pulsar(Frm))
             Assert.Equal(Caso.Skip(2).ToArray, Filas(Frm, "Crosstab2").Where(Function(r) r.cuenta_id = 9712).Select(Function(r) r.nro_factura & " " & CDec(r.neto).ToString("0") & " " & CDec(r.impuesto).ToString("0")).ToArray)
             Assert.EndsWith(Caso(1), Texto(Frm, "txtTotalNeto"))
+            Assert.DoesNotContain("Error al procesar", Listado(Frm))
+            Assert.All(Caso.Skip(2), Sub(F) Assert.Contains(F.Substring(0, 13), Listado(Frm)))
             Frm.Close()
         Next
         Dim FrmSuc = Abrir("LibroIvaVentaSuc")
         CType(Control(FrmSuc, "spcIzq"), SplitContainer).Panel1.Controls.OfType(Of ComboBox).Single(Function(c) TypeOf c.SelectedItem Is sucursal).SelectedIndex = 0
-        Assert.Equal({"No se han encontrado ventas en este período de tiempo"}, Pulsar(FrmSuc))
+        Assert.Empty(Pulsar(FrmSuc))
+        Assert.EndsWith("$700,00", Texto(FrmSuc, "txtTotalNeto"))
+        Assert.Contains("0004-00000001", Listado(FrmSuc))
         FrmSuc.Close()
     End Sub
 
