@@ -52,7 +52,7 @@ Partial Public Class rptEstCtaGarsania_AntesDeT2019
                     })
 
         ' Label priority: balance text, then invoice, then receipt, then category plus
-        ' comprobante. Only marcado rows can be vencido, and only when their due date is before
+        ' comprobante. Only marcado rows (marca1) can be overdue (marca2), and only when their due date is before
         ' today.
         Dim lstCC = detalle.Select(
             Function(a) New With {
@@ -87,10 +87,10 @@ Partial Public Class rptEstCtaGarsania_AntesDeT2019
                         .desde = desde,
                         .fHasta = hasta,
                         .Cuenta_Descripcion = a.ld.Cuenta_Descripcion,
-                        .marcado = a.marcado,
-                        .vencido = a.marcado And a.ld.vencimiento < ClsMain.FechaHoy,
+                        .marca1 = a.marcado,
+                        .marca2 = a.marcado And a.ld.vencimiento < ClsMain.FechaHoy,
                         .posterior = a.ld.proceso_id = 0 And a.ld.vencimiento.Date > hasta.Date,
-                        .tieneSaldoAnterior = tieneSaldoAnterior,
+                        .filaTotal = tieneSaldoAnterior,
                         .tipo = "CTA CTE"
                     }).ToList
 
@@ -119,10 +119,10 @@ Partial Public Class rptEstCtaGarsania_AntesDeT2019
                         .desde = desde,
                         .fHasta = hasta,
                         .Cuenta_Descripcion = ld.Cuenta_Descripcion,
-                        .marcado = False,
-                        .vencido = False,
+                        .marca1 = False,
+                        .marca2 = False,
                         .posterior = False,
-                        .tieneSaldoAnterior = False,
+                        .filaTotal = False,
                         .tipo = "CREDITO A FAVOR"
                     }).ToList)
 
@@ -150,10 +150,10 @@ Partial Public Class rptEstCtaGarsania_AntesDeT2019
                         .desde = desde,
                         .fHasta = hasta,
                         .Cuenta_Descripcion = ld.Cuenta_Descripcion,
-                        .marcado = False,
-                        .vencido = False,
+                        .marca1 = False,
+                        .marca2 = False,
                         .posterior = False,
-                        .tieneSaldoAnterior = False,
+                        .filaTotal = False,
                         .tipo = "SENIA"
                     }).ToList)
 

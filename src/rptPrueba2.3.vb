@@ -103,10 +103,10 @@ Partial Public Class rptPrueba2
                             fechaDesde = dtFechaDesde,
                             fHasta = dtFechaHasta,
                             Cuenta_Descripcion = ld.Cuenta_Descripcion,
-                            marcado,
-                            vencido = marcado And ld.vencimiento < ClsMain.FechaHoy,
+                            marca1 = marcado,
+                            marca2 = marcado And ld.vencimiento < ClsMain.FechaHoy,
                             posterior = ld.proceso_id = 0 And ld.vencimiento.Date > dtFechaHasta.Date,
-                            hayMovimientos = bHayMovimientos,
+                            filaTotal = bHayMovimientos,
                             tipo = "CTA CTE").ToList()
 
         ' This Select must match the first one's field names, order and types exactly. Otherwise
@@ -133,10 +133,10 @@ Partial Public Class rptPrueba2
                                fechaDesde = dtFechaDesde,
                                fHasta = dtFechaHasta,
                                Cuenta_Descripcion = ld.Cuenta_Descripcion,
-                               marcado = False,
-                               vencido = False,
+                               marca1 = False,
+                               marca2 = False,
                                posterior = False,
-                               hayMovimientos = False,
+                               filaTotal = False,
                                tipo = "CREDITO A FAVOR").ToList())
 
         lstDatos.AddRange((From ld In lstSenias
@@ -161,10 +161,10 @@ Partial Public Class rptPrueba2
                                fechaDesde = dtFechaDesde,
                                fHasta = dtFechaHasta,
                                Cuenta_Descripcion = ld.Cuenta_Descripcion,
-                               marcado = False,
-                               vencido = False,
+                               marca1 = False,
+                               marca2 = False,
                                posterior = False,
-                               hayMovimientos = False,
+                               filaTotal = False,
                                tipo = "SENIA").ToList())
 
         ' Both crosstabs share the same list instance.

@@ -62,6 +62,7 @@ Partial Public Class rptRemitosRemitirClientes
                        Entregada = fl.lst_OrdenEntregaLinea.Sum(Function(x) x.v_SubTotalParcial),
                        NroOE = f.vNroOE,
                        vCantPendiente = fl.lst_OrdenEntregaLinea.Sum(Function(x) x.v_CantidadPendienteEntrega),
+                       vSubTotalP = fl.lst_OrdenEntregaLinea.Sum(Function(x) Math.Round(x.v_CantidadPendienteEntrega * x.v_PrecioVenta, 2)),
                        vCantTotal = fl.cantidad,
                        vVendedor = f.Usuario.ApeyNom).OrderBy(Function(a) a.fecha).ToList
         Else

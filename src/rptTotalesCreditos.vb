@@ -44,6 +44,8 @@ Public Class rptTotalesCreditos
                                       , a.vencimiento _
                                       , .pagado = If(a.l.Sum(Function(x) x.v_Importe) < 0, 0, a.l.Sum(Function(x) x.debe)) _
                                       , .abierto = If(a.l.Sum(Function(x) x.v_ImporteAcreedor) <= 0, 0, a.l.Sum(Function(x) x.haber)) _
+                                      , .debe = a.l.Sum(Function(x) x.debe) _
+                                      , .haber = a.l.Sum(Function(x) x.haber) _
                                       , .tipo = If(a.l.Sum(Function(x) x.v_Importe) = 0, "Pagado", If(a.vencimiento < fecha, "Vencido", "A Vencer"))
                                   }).ToList
     End Sub

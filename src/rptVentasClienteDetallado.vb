@@ -144,7 +144,7 @@ Partial Public Class rptVentasClienteDetallado
                        Key .v_Zona = cs.Zona.v_CodNombre,
                        Key .v_Vendedor = fl.Factura.Usuario.AyN,
                        Key .v_Rubro = fl.Producto.Rubro.descripcion,
-                       Key .v_Cliente_sucursal = cs.vClienteAyN,
+                       Key .Cliente = cs.vClienteAyN,
                        Key .esCambio = fl.vEsCambio,
                        Key .porc_bonificado = fl.Pedido_linea.bonificacion,
                        Key .subTotal = fl.v_Subtotal,

@@ -100,7 +100,7 @@ Partial Public Class rptVentasVendedorRubro_UnVendedor
                                                        On CInt(fl.Factura.getAdicional("cliente_sucursal_id")) Equals cs.id)
                                              Group By Producto = x.fl.Producto Into Group
                                              Select New With {
-                                                 .rubroid = Producto.Rubro.id, .productoid = Producto.id, .rubrodesc = Producto.Rubro.descripcion, .prodDesc = Producto.descripcion, .vendedor = Group.First.fl.Factura.Usuario.AyN,
+                                                 .rubroid = Producto.Rubro.id, .productoid = Producto.id, .rubrodesc = Producto.Rubro.descripcion, .vProducto = Producto.descripcion, .vendedor = Group.First.fl.Factura.Usuario.AyN,
                                                  .totalVendido = Group.Sum(Function(x) CDec(IIf(Not x.fl.vEsCambio AndAlso x.fl.vAdicPorcPromocion < 100, x.fl.v_Subtotal, CDec(IIf(Not x.fl.vEsCambio, (x.fl.vBonificacionUnitaria * x.fl.cantidad) * -1, 0)))))
                                                  }).OrderByDescending(Function(a) a.totalVendido).ToList
                                   ctbVentas.DataSource = v_Ordenado

@@ -199,6 +199,7 @@ Public Class Documentos22Tests
         Assert.Contains("992202 | Interés | AE 77 | 1 |", Listado)
         Assert.Equal(New Object() {"Capital", "Interés", "Capital"}, Campo(Rpt, "ctbTotales", "vCuenta"))
         Assert.Equal(New Object() {"Pagado", "Vencido", "A Vencer"}, Campo(Rpt, "ctbTotales", "tipo"))
+        Assert.Equal(New Object() {100D, 20D, 100D, 100D, 0D, 0D}, Campo(Rpt, "ctbTotales", "debe").Concat(Campo(Rpt, "ctbTotales", "haber")))
     End Sub
 
     ' The purchase invoice: supplier, number, its lines and the total.

@@ -220,6 +220,7 @@ Public Class Documentos25Tests
         Assert.Contains("txtVendedor: ADMINISTRADOR", Listado)
         Assert.Contains("| BEBIDAS | AGUA | ADMINISTRADOR | 100,00" & vbLf & "    ", Listado)
         Assert.Contains("| BEBIDAS | JABON | ADMINISTRADOR | 20,00", Listado)
+        Assert.Equal(New Object() {"AGUA", "JABON"}, Campo(Rpt, "ctbVentas", "vProducto"))
     End Sub
 
     ' The sales of the salespeople and zones chosen, one row a line with the client's branch and zone.
@@ -231,6 +232,7 @@ Public Class Documentos25Tests
         Dim Listado = ReportProcessor.Listar(Rpt)
         Assert.Contains("| Z1 - NORTE | ADMINISTRADOR | BEBIDAS | PEREZ, ANA | False | 0 | 100,00 | 2,0000 |", Listado)
         Assert.Contains("| 20,00 | 1,0000 | 10 | 33,33 | VENTA | 30,0000", Listado)
+        Assert.Equal(New Object() {"PEREZ, ANA", "PEREZ, ANA"}, Campo(Rpt, "ctbVentasVendedorRubro", "Cliente"))
     End Sub
 
     ' Invoiced and collected: a cash sale of 100, a sale of 300 with 200 on account; what was collected leaves the account out.
@@ -461,6 +463,7 @@ Public Class Documentos25Tests
         Assert.EndsWith("| ANTICIPOS DE CLIENTES | False | False | False | False | CREDITO A FAVOR", Filas(2).TrimEnd)
         Assert.Equal("FC B 0001-00000077", Campo(Rpt, "ctbTodo", "vDetalle")(0))
         Assert.Equal(New Object() {False, True, False}, Campo(Rpt, "ctbTodo", "posterior"))
+        Assert.Equal(New Object() {True, False, False, False, False, False, True, True, False}, Campo(Rpt, "ctbTodo", "marca1").Concat(Campo(Rpt, "ctbTodo", "marca2")).Concat(Campo(Rpt, "ctbTodo", "filaTotal")))
     End Sub
 
 End Class

@@ -63,6 +63,8 @@ Public Class Documentos25aTests
             Assert.Contains("0 | 0 | 300,0000 | 0 | 300,0000000000 |", Listado)
             Assert.Contains(" Saldo Anterior | 1 | Saldo al " & #2019-05-01#.ToShortDateString & " | ", Listado)
             If TypeOf Rpt IsNot rptEstCtaZentanix Then Assert.Equal(New Object() {"PESOS", "FC B 0001-00000010", #2019-05-10#}, {Campo(Rpt, "ctbTodo", "vMonedaBase")(0), Campo(Rpt, "ctbTodo", "vDetalle")(0), Campo(Rpt, "ctbTodo", "fecha_operacion")(0)})
+            If TypeOf Rpt IsNot rptEstCtaZentanix Then Assert.Equal(New Object() {True, True}, {Campo(Rpt, "ctbTodo", "marca1")(0), Campo(Rpt, "ctbTodo", "marca2")(0)})
+            If TypeOf Rpt Is rptEstCtaGarsania_AntesDeT2019 OrElse TypeOf Rpt Is rptMovimientosCtaCte Then Assert.Equal(New Object() {True, True, True, True}, Campo(Rpt, "ctbTodo", "filaTotal"))
         Next
     End Sub
 

@@ -249,6 +249,7 @@ Public Class Reportes14Tests
         Aceptar(Frm)
         Assert.Equal({"PEREZ, ANA"}, Columna(Frm, "ApeyNom", "ctbFacturas"))
         Assert.Equal({1D}, Importes(Columna(Frm, "vCantPendiente", "ctbFacturas")))
+        Assert.Equal({100D}, Importes(Columna(Frm, "vSubTotalP", "ctbFacturas")))
         Frm.Close()
     End Sub
 

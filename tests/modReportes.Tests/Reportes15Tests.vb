@@ -464,10 +464,10 @@ Public Class Reportes15Tests
         Sql("INSERT INTO sucursal (id, empresa_id, nombre, nro) VALUES (2, 1, 'NORTE', 2)")
         Sql("INSERT INTO entidad (id, apellido, nombre) VALUES (70, 'SUR', '')")
         Sql("INSERT INTO proveedor (id, entidad_id, razon_social) VALUES (7, 70, 'TALLER SUR')")
-        Sql("INSERT INTO ordencompra (id, nro_orden, fecha, proveedor_id, sucursal_id, factura_id, estado, usuario_id) VALUES (1, '15', '2024-03-05', 7, 1, 1, 'RECIBIDA', 1), (2, '16', '2024-03-06', 7, 2, 2, 'RECIBIDA', 1)")
+        Sql("INSERT INTO ordencompra (id, nro_orden, fecha, proveedor_id, sucursal_id, factura_id, estado, usuario_id) VALUES (1, '15', '2024-03-05', 7, 1, 45, 'RECIBIDA', 1), (2, '16', '2024-03-06', 7, 2, 46, 'RECIBIDA', 1)")
         Sql("INSERT INTO ordencompra_linea (ordencompra_id, descripcion, cantidad, importe, sucursal_id) VALUES (1, 'TORNILLOS', 10, 100, 1), (2, 'TUERCAS', 5, 10, 2)")
-        Sql("INSERT INTO factura (id, entidad_id, sucursal_id, usuario_id, fecha, tipo_factura, tipo, nro_factura) VALUES (1, 70, 1, 1, '2024-03-07', 'COMPRA', 'A', '0001-00000045'), (2, 70, 2, 1, '2024-03-08', 'COMPRA', 'A', '0001-00000046')")
-        Sql("INSERT INTO factura_linea (factura_id, descripcion, cantidad, precio, sucursal_id) VALUES (1, 'TORNILLOS', 10, 110, 1), (2, 'TUERCAS', 5, 10, 2)")
+        Sql("INSERT INTO factura (id, entidad_id, sucursal_id, usuario_id, fecha, tipo_factura, tipo, nro_factura) VALUES (45, 70, 1, 1, '2024-03-07', 'COMPRA', 'A', '0001-00000045'), (46, 70, 2, 1, '2024-03-08', 'COMPRA', 'A', '0001-00000046')")
+        Sql("INSERT INTO factura_linea (factura_id, descripcion, cantidad, precio, sucursal_id) VALUES (45, 'TORNILLOS', 10, 110, 1), (46, 'TUERCAS', 5, 10, 2)")
     End Sub
 
     <Fact>
@@ -475,7 +475,7 @@ Public Class Reportes15Tests
         OrdenesCompra()
         Dim Texto = Listar("DiferenciaOrdenCompra")
         Assert.Contains("1 | CASA CENTRAL | 1 | 0001-00000015 | 5/3/2024 12:00:00 a. m. | 1/1/0001 12:00:00 a. m. | RECIBIDA | TALLER SUR |  |  | admin |  | 1000,00 | 100,00 | 0,1 |", Texto)
-        Assert.Contains("| FCC A 0001-00000045 | A |", Texto)
+        Assert.Contains("| 1 | 45 | FCC A 0001-00000045 | A |", Texto)
         Assert.DoesNotContain("NORTE", Texto)
     End Sub
 

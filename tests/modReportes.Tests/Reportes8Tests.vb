@@ -172,13 +172,14 @@ Public Class Reportes8Tests
         For Cuota = 1 To 3
             Linea(9829 + Cuota, 9830, 9830, 100, 0, "2024-0" & (3 + Cuota) & "-05", Cuota, "FC B 30")
         Next
+        Sql("INSERT INTO localidad (id, nombre) VALUES (9830, 'ORAN'); UPDATE entidad SET localidad_id = 9830 WHERE id = 9800")
         Dim Frm = Abrir("clientesAFIP")
         Assert.Equal({"La fecha 'Desde' debe ser anterior a la fecha 'Hasta' o NO tiene Puntos de Venta seleccionados para filtrar."}, Pulsar(Frm))
         Dim Puntos = CType(Control(Frm, "clbPuntosVenta"), CheckedListBox)
         Puntos.SetItemChecked(Puntos.Items.Cast(Of pto_vta).ToList.FindIndex(Function(p) p.id = 9830), True)
         Pulsar(Frm)
         Dim Fila = Filas(Frm, "Crosstab1").Cast(Of Object).Single
-        Assert.Equal({"PEREZ, ANA", "0005-00000030", "300", "90", "CUENTA CORRIENTE"}, {Fila.cliente, Fila.Nro_Factura, CDec(Fila.total_deuda).ToString("0"), CDec(Fila.interes).ToString("0"), Fila.convenio})
+        Assert.Equal({"PEREZ, ANA", "0005-00000030", "300", "90", "CUENTA CORRIENTE", "ADMINISTRADOR", "ORAN", "01/01/1900"}, {Fila.cliente, Fila.Nro_Factura, CDec(Fila.total_deuda).ToString("0"), CDec(Fila.interes).ToString("0"), Fila.convenio, Fila.vendedor, Fila.localidad, CDate(Fila.fechaVencimiento).ToString("dd/MM/yyyy")})
         Frm.Close()
     End Sub
 

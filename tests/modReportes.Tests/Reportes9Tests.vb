@@ -225,7 +225,7 @@ Public Class Reportes9Tests
             Assert.Empty(Pulsar(Frm))
             Assert.Equal(If(Nombre.Contains("Suc"), {"VENTA/DEBITO B 0001-00000010 PEREZ, ANA 100", "VENTA/DEBITO B 0002-00000011 GOMEZ, LUIS 50", "RECIBO X 15  40", "RECIBO X 16  20", "REMITO CLIENTE R-7 GOMEZ, LUIS 30"},
                                                      {"VENTA/DEBITO B 0001-00000010 PEREZ, ANA 100", "RECIBO X 15  40", "REMITO CLIENTE R-7 GOMEZ, LUIS 30"}),
-                         Filas(Frm, "ctbComprobantes").Select(Function(f) f.Comprobante & " " & f.Numero & " " & f.Nombre & " " & CDec(f.TotalPagos).ToString("0")).ToArray)
+                         Filas(Frm, "ctbComprobantes").Select(Function(f) f.Comprobante & " " & f.Numero & " " & f.Nombre & " " & CDec(f.recaudado).ToString("0")).ToArray)
             Frm.Close()
         Next
     End Sub
