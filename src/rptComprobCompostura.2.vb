@@ -81,7 +81,7 @@ Partial Public Class rptComprobCompostura
             ctbCliMateriales.DataSource = (From m In Orden.lst_OrdenMaterial Select New With {m.id, m.material_id, m.pertenece, m.v_material, m.cantidad, m.vSubTotal}).ToList()
             ' Every row carries the same coded total, the sum of all workshop costs. It is rounded
             ' to two decimals before coding, e.g. 10.50 + 4.256 = 14.756, coded as 14.76.
-            ctbProvMateriales.DataSource = (From m In lstOrdMatTaller Select New With {m.id, m.material_id, m.pertenece, m.v_material, m.cantidad, m.v_costo, m.v_costoJC, .v_costoTotalJC = FuncUtiles.codJulioCesar(Math.Round(lstOrdMatTaller.Sum(Function(x) x.v_costo), 2))}).ToList()
+            ctbProvMateriales.DataSource = (From m In lstOrdMatTaller Select New With {m.id, m.material_id, m.pertenece, .vMaterial = m.v_material, m.cantidad, m.v_costo, m.v_costoJC, .v_costoTotalJC = FuncUtiles.codJulioCesar(Math.Round(lstOrdMatTaller.Sum(Function(x) x.v_costo), 2))}).ToList()
         End If
 
         ' The trabajos crosstab moves up by the fornituras height only when both fornituras and

@@ -25,7 +25,7 @@ Partial Public Class rptFacturaElectronica
         If esSubReporte Then copiasACrear = 1
         ' Each copy in lstCopias becomes one data row, so the report body repeats once per copy.
         ' As a subreport, only the first copy is used.
-        Me.DataSource = lstCopias.Select(Function(c) New With {Key .original = c.valor, Key .id = c.id}).Take(copiasACrear).ToList
+        Me.DataSource = lstCopias.Select(Function(c) New With {Key .tipoCopia = c.valor, Key .idCopia = c.id}).Take(copiasACrear).ToList
 
         Dim phm As factura_electronica = New factura_electronica(Factura)
         Dim Sucursal As sucursal = Factura.Pto_vta.Sucursal
@@ -232,19 +232,25 @@ Partial Public Class rptFacturaElectronica
                                     l.descripcion,
                                     l.detalle,
                                     l.subtotal,
-                                    codigo = l.codigo_barra,
+                                    l.codigo,
                                     l.total_con_iva,
                                     l.total_sin_iva,
                                     l.unidad_medida,
-                                    cant_bultos = l.cantidad_bultos,
+                                    l.cant_bultos,
                                     l.tipo_iva,
-                                    l.pos,
+                                    ix = l.pos,
                                     l.subtotal_neto,
                                     l.subtotal_iva,
                                     l.cantidad_unxbulto,
                                     l.bonifica_en_precio,
                                     l.precio_bruto_unitario,
-                                    vIva = l.iva).ToList
+                                    vIva = l.iva,
+                                    l.precio,
+                                    l.interes,
+                                    mostrarCantBultos = tieneBultos,
+                                    mostrarBonificacion = tieneBonificacion,
+                                    soloIvaGravado = tieneIvaMixto,
+                                    vSubtotalIvaGravado = l.subtotal_con_iva).ToList
 
             ' First throws InvalidOperationException when the invoice has no lines, so at least
             ' one line is required here.
@@ -310,7 +316,7 @@ Partial Public Class rptFacturaElectronica
                 ' 10 and 5 give one row of 15.
                 Me.crtOtrosTributos.DataSource = (From g In .fe_Tributos
                                                      Group By g.Id Into a = Group
-                                            Select (New With {.id = getDescAfipTablas(a.First.Id, a.First.Desc), .desc = a.First.Desc, .alic = a.First.Alic, .importe = a.Sum(Function(g) g.Importe)})).ToList()
+                                            Select (New With {.detalleIIBB = getDescAfipTablas(a.First.Id, a.First.Desc), .descripcionIIBB = a.First.Desc, .porcentajeIIBB = a.First.Alic, .importeIIBB = a.Sum(Function(g) g.Importe)})).ToList()
 
             End If
 

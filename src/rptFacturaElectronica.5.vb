@@ -92,6 +92,7 @@ Partial Public Class rptFacturaElectronica
                 linea.cant_bultos = facLin.cant_bultos
 
             End If
+            linea.pos = funcFacElectr.Count + 1
             funcFacElectr.Add(linea)
         Next
 

@@ -22,7 +22,7 @@ Partial Public Class rptFacturaElectronicaConTalonRetiro
         End If
 
         Me.DataSource = (From c As FuncUtiles.datoCadena In lstCopias
-                        Select New With {c.valor, c.id}).Take(cantCopiasGenerar).ToList
+                        Select New With {.tipoCopia = c.valor, .idCopia = c.id}).Take(cantCopiasGenerar).ToList
 
         Dim facElec As New factura_electronica(Factura)
 
@@ -273,10 +273,10 @@ Partial Public Class rptFacturaElectronicaConTalonRetiro
                 crtOtrosTributos.DataSource = (From t In .fe_Tributos
                                                Group By id = t.Id
                                                    Into Group
-                                               Select New With {.tributo_id = getDescAfipTablas(CStr(Group.First.Id), Group.First.Desc),
-                                                                .tributo_descripcion = Group.First.Desc,
-                                                                .tributo_alicuota = Group.First.Alic,
-                                                                .tributo_importe = Group.Sum(Function(g) g.Importe)}).ToList
+                                               Select New With {.detalleIIBB = getDescAfipTablas(CStr(Group.First.Id), Group.First.Desc),
+                                                                .descripcionIIBB = Group.First.Desc,
+                                                                .porcentajeIIBB = Group.First.Alic,
+                                                                .importeIIBB = Group.Sum(Function(g) g.Importe)}).ToList
             End If
 
             '****************************************************

@@ -78,6 +78,7 @@ Partial Public Class rptFacturaElectronicaConTalonRetiro
                 fel.subtotal_con_iva = fel.subtotal
                 fel.cant_bultos = l.cant_bultos
             End If
+            fel.pos = lstResult.Count + 1
             lstResult.Add(fel)
         Next
 

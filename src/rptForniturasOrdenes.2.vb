@@ -173,7 +173,8 @@ Partial Public Class rptForniturasOrdenes
                                                         .v_cantidad_entregada = m.cantidad,
                                                         .v_tipo_asoc_gts = ol.v_TipoAsociadoGTS(sps.producto_stk_origen_id),
                                                         .fecha_entrega = m.fecha,
-                                                        .v_facturado = If(fl.cantidad * fl.producto_unidad_mult >= m.cantidad, "SI", "NO")}).ToList
+                                                        .v_facturado = If(fl.cantidad * fl.producto_unidad_mult >= m.cantidad, "SI", "NO"),
+                                                        .proveedor_id = o.v_Taller.id}).ToList
     End Sub
 
 End Class

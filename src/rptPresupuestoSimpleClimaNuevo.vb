@@ -287,7 +287,7 @@ Public Class rptPresupuestoSimpleClimaNuevo
                                                                        .cant_bultos = pl.cant_bultos,
                                                                        .v_Codigo = pl.v_Codigo,
                                                                        .vMagnitud = pl.vMagnitud,
-                                                                       .mostrarBultos = mostrarBultos
+                                                                       .mostrarCantBultos = mostrarBultos
                                                                        }
                                                                End Function).ToList
         Else
@@ -307,7 +307,7 @@ Public Class rptPresupuestoSimpleClimaNuevo
                                                                        .cant_bultos = pl.cant_bultos,
                                                                        .v_Codigo = pl.v_Codigo,
                                                                        .vMagnitud = pl.vMagnitud,
-                                                                       .mostrarBultos = mostrarBultos
+                                                                       .mostrarCantBultos = mostrarBultos
                                                                        }
                                                                End Function).ToList
         End If

@@ -137,7 +137,7 @@ Partial Public Class rptReciboDetallado
                                            Select descripcion = l.Factura.nombre.Trim, Suc = l.factura_sucursal_id, v_FacturaFecha = l.Factura.emision,
                                                   Usu = l.Proceso.Usuario.AyN, Cli = $"{l.Cliente.ApeyNom.Trim}{IIf(Param_USA_LEGAJO_CLIENTE, $" ({l.Cliente.legajo})", "")}",
                                                   Proc = l.Proceso.id, fecha = Recibo.fechahora,
-                                                  vSubtotal = l.Monto - l.Vuelto(Recibo.Proceso.id)).ToList
+                                                  vSubtotal = l.Monto - l.Vuelto(Recibo.Proceso.id), l.id, remito_linea_id = l.id).ToList
 
                     Me.ctbLineas.DataSource = lstLinCtbLineas
 
@@ -154,7 +154,7 @@ Partial Public Class rptReciboDetallado
                                            Select descripcion = l.factura_id, Suc = l.factura_sucursal_id, v_FacturaFecha = l.Factura.emision,
                                                   Usu = l.Proceso.Usuario.AyN, Cli = $"{l.Cliente.ApeyNom.Trim}{IIf(Param_USA_LEGAJO_CLIENTE, $" ({l.Cliente.legajo})", "")}",
                                                   Proc = l.Proceso.id, fecha = Recibo.fechahora,
-                                                  vSubtotal = l.Monto - l.Vuelto(Recibo.Proceso.id)).ToList
+                                                  vSubtotal = l.Monto - l.Vuelto(Recibo.Proceso.id), l.id, remito_linea_id = l.id).ToList
 
 
                     Me.ctbLineas.DataSource = lstLinCtbLineas
@@ -187,7 +187,9 @@ Partial Public Class rptReciboDetallado
                     Me.ctbFacturas.DataSource = (From f In ListaFacturas
                                                  Join fl In ListaFacturasLineas On f.id Equals fl.factura_id
                                                  Let rl3 = Recibo.lst_ReciboLinea.Find(Function(x) x.factura_id = f.id)
-                                         Select factura_id = f.id, vNroFactura = f.nombre, Sucursal = f.Sucursal.nombre, rl3.factura_sucursal_id, rl3.Monto, f.emision).ToList
+                                         Select factura_id = f.id, vNroFactura = f.nombre, Sucursal = f.Sucursal.nombre, rl3.factura_sucursal_id, rl3.Monto, f.emision,
+                                                        factura_linea_descripcion = fl.descripcion, factura_linea_cant = fl.cantidad,
+                                                        strSaldoFactura = If(rl3.vTieneSaldoFactura, String.Format("{0:N2}", moneda_reporte.CotizarDePeso(rl3.vSaldoFacturaAdic)), "")).ToList
                 Else
                     ' The hidden section's height is taken off the separator and detail so no
                     ' blank gap is printed.
@@ -229,7 +231,7 @@ Partial Public Class rptReciboDetallado
                 ' Every payment must reference a method in Formas_Pago, or First throws.
                 Me.ctbPagos.DataSource = (From p1 In (From p As pago In recReporte.lst_Pago
                                                       Select p, fp = ClsEnumerados.Instancia.Formas_Pago.Where(Function(f) f.id = p.forma_pago_id).First)
-                                          Select p1.p.id, p1.p.vuelto, NombreFormaPago = p1.fp.tipo,
+                                          Select p1.p.id, p1.p.vuelto, NombreFormaPago = p1.fp.tipo, p1.p.forma_pago_id,
                                           importe = p1.p.Monto,
                                           v_importe = p1.p.Monto, v_Detalle = p1.p.nro_cupon).ToList
 
@@ -288,7 +290,7 @@ Partial Public Class rptReciboDetallado
                     Dim HayEntidadesSinTitular As Boolean = lstContratos.Exists(Function(x) Not String.IsNullOrWhiteSpace(x.vEntidadesSinTitularStr))
 
                     Me.ctbContratos.DataSource = (From c In lstContratos
-                                                        Select c.contrato_id, c.numero, c.vServiciosStr, c.vEntidadTitularAdic.AyN, c.descripcion, c.vEntidadesSinTitularStr, c.vEsTitularAdh, fecha_inicio = c.vFechaInicioSegunTipo).ToList
+                                                        Select c.id, c.contrato_id, c.numero, c.vServiciosStr, c.vEntidadTitularAdic.AyN, c.descripcion, c.vEntidadesSinTitularStr, c.vEsTitularAdh, fecha_inicio = c.vFechaInicioSegunTipo, tieneEntidades = HayEntidadesSinTitular).ToList
 
                     ' When no contract lists entities without a holder, that column's width is
                     ' added to the neighbouring columns.

@@ -44,8 +44,8 @@ Public Class rptRemitoReposicionComanda
 
         Dim lstRcReposicionDatasource = From rl As remito_linea In Remito.lst_RemitoLinea
                                   Select stk_id = rl.producto_stk_id,
-                                  prod_id = If(rl.producto_stk_id > 0, rl.Producto_Stk.producto_id, rl.producto_id),
-                                  cant = rl.cantidad,
+                                  producto_id = If(rl.producto_stk_id > 0, rl.Producto_Stk.producto_id, rl.producto_id),
+                                  cantidad = rl.cantidad,
                                   descripcion = rl.descripcion,
                                   cod_bar = If(rl.producto_stk_id > 0, rl.Producto_Stk.Producto.cod_bar, rl.Producto.cod_bar),
                                   precio = If(rl.producto_stk_id > 0, rl.Producto_Stk.vPrecioVta, rl.vPrecioVta),

@@ -493,9 +493,9 @@ Namespace Global.modEntities
         ''' <summary>The lines grouped by product, price and rate; cant is the quantity without trailing zeros (2, not 2.0000).</summary>
         Public Function getSourceLineas() As IList
             Return (From x In lst_FacturaLinea.OrderBy(Function(l) l.vOrdenAdic)
-                    Group By x.producto_stk_id, x.producto_id, x.servicio_id, x.gasto_tipo_id, x.descripcion, x.cod_bar, x.precio, x.iva Into Group
+                    Group By x.producto_stk_id, x.producto_id, x.servicio_id, x.gasto_tipo_id, x.promocion_linea_id, x.descripcion, x.cod_bar, x.precio, x.iva Into Group
                     Let cantidad = Group.Sum(Function(l) l.cantidad), bonificacion = Group.Sum(Function(l) l.bonificacion)
-                    Select New With {.factura_linea_id = Group.First.id, .factura_id = id, producto_stk_id, producto_id, servicio_id, gasto_tipo_id,
+                    Select New With {.factura_linea_id = Group.First.id, .factura_id = id, producto_stk_id, producto_id, servicio_id, gasto_tipo_id, promocion_linea_id,
                                      descripcion, .vDescLinea = descripcion, cod_bar, precio, iva, cantidad, .cant = cantidad / 1.0000000000000000000000000000D, bonificacion,
                                      .interes = Group.Sum(Function(l) l.interes), .v_Subtotal = Group.Sum(Function(l) l.v_Subtotal),
                                      .vCantBultos = Group.Sum(Function(l) l.cant_bultos),

@@ -44,6 +44,20 @@ Namespace Global.modEntities
             If Dt.Rows.Count > 0 Then Cargar(Dt.Rows(0), Me)
         End Sub
 
+        ''' <summary>The voucher's date of issue.</summary>
+        Public ReadOnly Property fe_FechaEmision As Date
+            Get
+                Return fe_FechaCbte
+            End Get
+        End Property
+
+        ''' <summary>The due date of the payment.</summary>
+        Public ReadOnly Property fe_FechaVencimientoPago As Date
+            Get
+                Return fe_FchVtoPago
+            End Get
+        End Property
+
         Public ReadOnly Property fe_TieneFechaDesde As Boolean
             Get
                 Return fe_FechaServicioDesde <> Nothing

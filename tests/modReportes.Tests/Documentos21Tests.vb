@@ -51,18 +51,22 @@ Public Class Documentos21Tests
         Sql("INSERT INTO factura_electronica (factura_id, fe_CodigoTipoComprobante, fe_NumeroPuntoVenta, fe_NumeroComprobante, DocTipoCodigo, fe_NumeroDocumento, fe_FechaCbte, fe_CAE, fe_CAEVto) VALUES (@p0, @p1, 7, 123, 80, '20123456789', '2017-03-10', '69123456789012', '2017-03-20')", F.id, Codigo)
     End Sub
 
-    ' The A invoice shows the net lines, the VAT breakdown by rate, the CAE and the AFIP QR of its voucher data.
+    ' The A invoice shows the net lines, the VAT breakdown by rate, its other tax (IIBB 3 %, 6), the CAE and the AFIP QR of its voucher data.
     <Fact>
     Public Sub FacturaElectronicaA()
         Dim F = Factura("A") : Electronica(F, 1)
+        Sql("INSERT INTO factura_impuesto (factura_id, impuesto_id, importe) VALUES (@p0, @p1, 6)", F.id, Sql("INSERT INTO impuesto (nombre, valor) VALUES ('IIBB MISIONES', 3)"))
         Dim r As New rptFacturaElectronica
         r.CargarDatos(F)
         Dim Listado = ReportProcessor.Listar(r)
         Assert.Contains("txtFacTipo: A", Listado)
         Assert.Contains("txtFacNro: 123", Listado)
-        Assert.Contains("| SILLA |  | 200,00 |", Listado)
+        Assert.Contains("tipoCopia | idCopia" & vbLf & "  ORIGINAL | ORIGINAL", Listado)
+        Assert.Contains("| SILLA |  | 200,00 | 779001 |", Listado)
+        Assert.Contains("| G | 1 | 0 | 0 | 0 | False | 0 | 21,00 | 100,00 | 0,00 | False | True | False | 242,00", Listado)
         Assert.Contains("21,00% | 42,00 | 200,00", Listado)
-        Assert.Contains("| 200,00 | 0 | 0 | 0 | 292,00", Listado)
+        Assert.Contains("| 200,00 | 0 | 0 | 6,0000 | 298,0000", Listado)
+        Assert.Contains("detalleIIBB | descripcionIIBB | porcentajeIIBB | importeIIBB" & vbLf & "     | IIBB MISIONES | 3,0000 | 6,0000", Listado)
         Assert.Contains("txtPieCAE: 69123456789012", Listado)
         Dim Codigo = DirectCast(r.GetType.GetProperty("codigoBarra", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(r), Telerik.Reporting.Barcode)
         Dim Qr = Text.Encoding.ASCII.GetString(Convert.FromBase64String(Codigo.Value.Substring(Codigo.Value.IndexOf("?p=") + 3)))
@@ -77,7 +81,8 @@ Public Class Documentos21Tests
         Dim r As New rptFacturaElectronicaConTalonRetiro
         r.CargarDatos(F)
         Dim Listado = ReportProcessor.Listar(r)
-        Assert.Contains("| 779001 | SILLA | 2,0000 | 121,00 |", Listado)
+        Assert.Contains("tipoCopia | idCopia" & vbLf & "  ORIGINAL | ORIGINAL", Listado)
+        Assert.Contains("1 | 0 | False | 779001 | SILLA | 2,0000 | 121,00 |", Listado)
         Assert.Contains("txtNroComprobante: 7-123", Listado)
         Assert.Contains("txtNombreClienteTalon: PEREZ, JUAN", Listado)
     End Sub
@@ -86,10 +91,11 @@ Public Class Documentos21Tests
     <Fact>
     Public Sub FacturaElectronicaWsmtxa()
         Dim F = Factura("A") : Electronica(F, 1)
-        Sql("UPDATE factura_electronica SET fe_FechaServicioDesde = '2017-03-01', fe_FechaServicioHasta = '2017-03-31' WHERE factura_id = @p0", F.id)
+        Sql("UPDATE factura_electronica SET fe_FechaServicioDesde = '2017-03-01', fe_FechaServicioHasta = '2017-03-31', fe_FchVtoPago = '2017-04-10' WHERE factura_id = @p0", F.id)
         Dim r As New rptFacturaElectronicaWsmtxa
         r.CargarDatos(F)
         Dim Listado = ReportProcessor.Listar(r)
+        Assert.Equal({#3/10/2017#, #4/10/2017#}, {CType(r.DataSource, factura_electronica).fe_FechaEmision, CType(r.DataSource, factura_electronica).fe_FechaVencimientoPago})
         Assert.Contains("txtCliApeYNom: PEREZ, JUAN", Listado)
         Assert.Contains("txtPieCAE: 69123456789012", Listado)
         Assert.Contains("txtFacDesde: " & CStr(#3/1/2017#), Listado)
@@ -154,10 +160,12 @@ Public Class Documentos21Tests
     <Fact>
     Public Sub Comanda()
         Dim r As New rptComanda
-        r.CargarDatos(Factura("B"))
+        Dim F = Factura("B")
+        Sql("UPDATE factura_linea SET promocion_linea_id = 4 WHERE factura_id = @p0 AND descripcion = 'SILLA'", F.id)
+        r.CargarDatos(F)
         Dim Listado = ReportProcessor.Listar(r)
         Assert.Contains("txtCliente: PEREZ, JUAN", Listado)
-        Assert.Contains("| SILLA | SILLA | 779001 |", Listado)
+        Assert.Contains("| 4 | SILLA | SILLA | 779001 |", Listado)
     End Sub
 
     <Fact>

@@ -281,9 +281,9 @@ Public Class Documentos22Tests
     <Fact>
     Public Sub ReciboDetallado()
         Dim Rc = Recibo()
-        Sql("UPDATE recibo_linea SET factura_id = @p0 WHERE recibo_id = @p1 AND comprobante = 'FC 1'", FacturaConContrato(Rc.cliente_id), Rc.id)
+        Sql("UPDATE recibo_linea SET factura_id = @p0, adicional = '{""saldo_factura"": 150}' WHERE recibo_id = @p1 AND comprobante = 'FC 1'", FacturaConContrato(Rc.cliente_id), Rc.id)
         Sql("UPDATE factura_linea SET servicio_id = @p0 WHERE contrato_id > 0", Sql("INSERT INTO servicio (descripcion) VALUES ('SEPELIO')"))
-        Sql("INSERT INTO parametro (nombre, valor) VALUES ('DETALLE CONTRATOS EN RECIBO', '1')")
+        Sql("INSERT INTO parametro (nombre, valor) VALUES ('DETALLE CONTRATOS EN RECIBO', '1'), ('DETALLE FACTURAS EN RECIBO', '1')")
         Dim Rpt As New rptReciboDetallado(ClsVariablesSesion.Instancia)
         Rpt.CargarDatos(Cargar(Of recibo)("recibo", Rc.id))
         Dim Listado = Listar(Rpt)
@@ -296,6 +296,11 @@ Public Class Documentos22Tests
         Assert.Equal(#2024-05-01#, Campo(Rpt, "ctbLineas", "v_FacturaFecha")(0))
         Assert.Equal(New Object() {"EFECTIVO"}, Campo(Rpt, "ctbPagos", "NombreFormaPago"))
         Assert.Equal(New Object() {1000D}, Campo(Rpt, "ctbPagos", "v_importe"))
+        Assert.Equal(Rc.lst_Pago.Select(Function(p) CObj(p.forma_pago_id)), Campo(Rpt, "ctbPagos", "forma_pago_id"))
+        Assert.Equal(Rc.lst_ReciboLinea.Select(Function(l) CObj(l.id)), Campo(Rpt, "ctbLineas", "remito_linea_id"))
+        Assert.Equal(Campo(Rpt, "ctbLineas", "remito_linea_id"), Campo(Rpt, "ctbLineas", "id"))
+        Assert.Equal({Mapeo.Escalar(ClsVariablesSesion.Instancia.getConn, "SELECT id FROM contrato"), True}, {Campo(Rpt, "ctbContratos", "id")(0), Campo(Rpt, "ctbContratos", "tieneEntidades")(0)})
+        Assert.Contains("| CUOTA SERVICIO | 1,0000 | 150,00", Listado)
     End Sub
 
     ' The collection receipt: the client, the amount in words, the concept and what the invoices paid hold.

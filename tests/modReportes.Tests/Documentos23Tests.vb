@@ -90,6 +90,8 @@ Public Class Documentos23Tests
         Comanda.CargarDatos(Nota)
         Listado = ReportProcessor.Listar(Comanda)
         Assert.Contains("txtDepositoOrigen: CENTRAL", Listado)
+        Assert.Equal(New Object() {2D, 3D}, Campo(Comanda, "ctbProductos", "cantidad"))
+        Assert.Equal(Nota.lst_RemitoLinea.Select(Function(l) CObj(l.producto_id)), Campo(Comanda, "ctbProductos", "producto_id"))
         Assert.Contains("tbxTotalProductos: Total de productos  5,000", Listado)
     End Sub
 

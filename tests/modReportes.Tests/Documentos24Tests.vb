@@ -92,9 +92,15 @@ Public Class Documentos24Tests
         Assert.Contains("EMPRESA | GRASA | 2,000 | 200,00000", Listado)
         Assert.Contains("CAMBIO DE CARBONES | COMPLETO | 600,00 |", Listado)
         Assert.Equal(New Object() {"CAMBIO DE CARBONES"}, Campo(Rpt, "ctbCliTrabajos", "vTrabajo"))
+        Assert.Equal(New Object() {"GRASA"}, Campo(Rpt, "ctbProvMateriales", "vMaterial"))
         Assert.Equal(New Object() {modFunciones.FuncUtiles.codJulioCesar(600D)}, Campo(Rpt, "ctbProvTrabajos", "vSubTotalCostoJC"))
         Assert.Contains("txtCosto: " & modFunciones.FuncUtiles.codJulioCesar(680D), Listado)
         Assert.Equal({1700D, 1200D}, {CType(Rpt.DataSource, orden).v_precioTotal, CType(Rpt.DataSource, orden).vSaldo})
+        Sql("UPDATE parametro SET valor = '1' WHERE nombre = 'COMPROBANTE COMPOSTURA REDUCIDO'")
+        Dim Reducido As New rptComprobCompostura(ClsVariablesSesion.Instancia)
+        Reducido.CargarDatos(Ot, True, True)
+        Assert.Equal(New Object() {77, "CARACTERÍSTICAS"}, {Campo(Reducido, "ctbCliProp", "producto_stk_id")(0), Campo(Reducido, "ctbCliProp", "vTipoProp")(0)})
+        Assert.StartsWith("TB-77", CStr(Campo(Reducido, "ctbCliProp", "vProducto")(0)))
     End Sub
 
     <Fact>
@@ -266,8 +272,11 @@ Public Class Documentos24Tests
     <Fact>
     Public Sub PresupuestoSimpleClimaNuevo()
         Dim Rpt As New rptPresupuestoSimpleClimaNuevo(ClsVariablesSesion.Instancia)
-        Rpt.CargarDatos(Presupuesto(), "IVA DISCRIMINADO", "DOLAR")
+        Dim P = Presupuesto()
+        Sql("INSERT INTO propiedad (nombre) VALUES ('UNIDAD POR CAJA')")
+        Rpt.CargarDatos(P, "IVA DISCRIMINADO", "DOLAR")
         Dim Listado = Listar(Rpt)
+        Assert.Equal(New Object() {True, True}, Campo(Rpt, "crtLineasPresup", "mostrarCantBultos"))
         Assert.Contains("txtTotal: " & String.Format("{0:C2}", 0.341D).Replace("$", "U$S"), Listado)
         Assert.Contains("txtTotalNeto: " & String.Format("{0:C2}", 0.29D).Replace("$", "U$S"), Listado)
         Assert.Contains("| 2,0000 | CABLE 2MM | " & String.Format("{0:C2}", 0.121D).Replace("$", "U$S") & " |", Listado)

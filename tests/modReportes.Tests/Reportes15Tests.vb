@@ -448,6 +448,7 @@ Public Class Reportes15Tests
         Fornituras()
         Dim Texto = Listar("ForniturasEnTalleres")
         Assert.Contains("11 | OT-1 | 15 | CORONA |", Texto)
+        Assert.Contains("| 7/2/2024 12:00:00 a. m. | NO | 7", Texto)
         Assert.DoesNotContain("CRISTAL", Texto)
     End Sub
 
