@@ -149,7 +149,7 @@ Partial Public Class rptPrecioProductos
                                pd.impuesto,
                                pd.forzado,
                                pd.requerido,
-                               pd.Prioridad).ToList
+                               pd.Prioridad, precioActual = pd.precio, codigoBarra = pd.cod_barra, marca = pd.v_Marca).ToList
 
 
                 ' Yields one row per product, warehouse row and matching property, feeding the
@@ -162,7 +162,8 @@ Partial Public Class rptPrecioProductos
                                                   pd.id, ap.propiedad_id, ap.propiedad_valor_id,
                                                   ap.dep1, ap.dep2, ap.dep3, ap.dep4, ap.dep5, ap.dep6,
                                                   ap.dep7, ap.dep8, ap.dep9, ap.dep10, ap.dep11, ap.dep12,
-                                                  ap.filtro1cant, ap.filtro2cant, ap.Propiedad_valor.valor_propiedad).ToList()
+                                                  ap.filtro1cant, ap.filtro2cant, ap.Propiedad_valor.valor_propiedad,
+                                                  pd.descripcion, propiedad_orden = ap.Propiedad.orden, precioActual = pd.precio, codigoBarra = pd.cod_barra, marca = pd.v_Marca).ToList()
 
 
             ElseIf mayorista = False OrElse minorista Then
@@ -191,7 +192,7 @@ Partial Public Class rptPrecioProductos
                                s.impuesto,
                                s.forzado,
                                s.requerido,
-                               s.Prioridad).ToList()
+                               s.Prioridad, precioActual = s.precio, codigoBarra = s.cod_barra, marca = s.v_Marca, precioMayorista = s.vPrecioMayoristaPc()).ToList()
                 ' This branch has no property rows, so the properties crosstab is hidden.
                 ctbPropriedades.Visible = False
             End If

@@ -332,15 +332,20 @@ Public Class Reportes12Tests
         Assert.DoesNotContain("VIEJA", Texto)
     End Sub
 
-    ''' <summary>GASEOSA with 12 units in D1 (a wholesale deposit) and AGUA with 3.</summary>
+    ''' <summary>GASEOSA of brand COLA (bar code 7790, flavour LIMA) with 12 units in D1 (a wholesale deposit) and AGUA with 3.</summary>
     Private Shared Sub Existencias()
         Datos()
         Sql("INSERT INTO producto (id, cod_bar, descripcion, rubro_id) VALUES (9701, 'A1', 'AGUA', 9701)")
+        Sql("INSERT INTO marca (id, descripcion) VALUES (9700, 'COLA')")
+        Sql("UPDATE producto SET marca_id = 9700, cod_barra = '7790' WHERE id = 9700")
+        Sql("INSERT INTO propiedad (id, nombre, orden, muestra_masivo) VALUES (9700, 'SABOR', 2, 1)")
+        Sql("INSERT INTO propiedad_valor (id, propiedad_id, valor) VALUES (9700, 9700, 'LIMA')")
+        Sql("INSERT INTO propiedad_producto (producto_id, propiedad_id, propiedad_valor_id, valor) VALUES (9700, 9700, 9700, 'LIMA')")
         Sql("UPDATE deposito SET adicional = '{""seleccionar_mayorista"": ""1""}' WHERE id = 9700")
         Sql("INSERT INTO producto_cantidad (producto_id, deposito_id, cantidad) VALUES (9700, 9700, 12), (9701, 9700, 3)")
         Sql("INSERT INTO lista_precio (id, nombre) VALUES (1, 'MINORISTA'), (2, 'OTRA')")
-        Sql("INSERT INTO tipo_producto_calculo (id, tipo) VALUES (9700, 'COSTO BRUTO'), (9701, 'UTILIDAD')")
-        Sql("INSERT INTO producto_calculo (producto_id, tipo_producto_calculo_id, importe, lista_precio_id) VALUES (9700, 9700, 100, 0), (9700, 9701, 50, 1), (9700, 9701, 20, 2), (9701, 9700, 10, 0), (9701, 9701, 100, 1)")
+        Sql("INSERT INTO tipo_producto_calculo (id, tipo) VALUES (9700, 'COSTO BRUTO'), (9701, 'UTILIDAD'), (9702, 'UTILIDAD MAYORISTA')")
+        Sql("INSERT INTO producto_calculo (producto_id, tipo_producto_calculo_id, importe, lista_precio_id) VALUES (9700, 9700, 100, 0), (9700, 9701, 50, 1), (9700, 9701, 20, 2), (9701, 9700, 10, 0), (9701, 9701, 100, 1), (9700, 9702, 10, 2)")
         ClsEnumerados.Instancia = New ClsEnumerados
     End Sub
 
@@ -361,24 +366,40 @@ Public Class Reportes12Tests
         Return Texto
     End Function
 
-    ''' <summary>Wholesale: the products with at least 10 units in the wholesale deposits, one row a deposit, with the sale price of the list.</summary>
+    ''' <summary>Wholesale: the products with at least 10 units in the wholesale deposits, one row a deposit, with the sale price of the list, brand and bar code, and their properties.</summary>
     <Fact>
     Public Sub PrecioPorRubroMayorista_ProductosConStockMayorista()
         Existencias()
         Dim Texto = DeNuevo("PrecioPorRubroMayorista")
-        Assert.Contains("9700 | 12,000 | 9700 | 0 | 0 | 150,00 | 0,000 | GASEOSA |", Texto)
+        Assert.Contains("9700 | 12,000 | 9700 | 9700 | 0 | 150,00 | 0,000 | GASEOSA |  | 7790 |  | 0 | 0,0000 | False | False | 0 | 150,00 | 7790 | COLA", Texto)
+        Assert.Contains("| LIMA | GASEOSA | 2 | 150,00 | 7790 | COLA", Texto)
         Assert.DoesNotContain("AGUA", Texto)
     End Sub
 
-    ''' <summary>Retail, and retail with the wholesale column for the brand list: every product of the categories with its stock and the sale price of the list.</summary>
+    ''' <summary>
+    ''' Retail, and retail with the wholesale column for the brand list: the first listing has no prices; with the list OTRA
+    ''' chosen in the viewer's parameter area, Vista previa lists every product of the categories with its stock, OTRA's
+    ''' sale and wholesale prices, brand and bar code. A text that is no number in a parameter of the promotions' report gives a message.
+    ''' </summary>
     <Fact>
     Public Sub PrecioPorRubroMinorista_TodosLosProductosDeLosRubros()
         Existencias()
         For Each Nombre In {"PrecioPorRubroMinorista", "PreciosProductosPorMarca"}
-            Dim Texto = DeNuevo(Nombre)
-            Assert.Contains("0 | 12,000 | 9700 | 0 | 0 | 150,00 | 0,000 | GASEOSA |", Texto)
-            Assert.Contains("0 | 3,000 | 9701 | 0 | 0 | 20,00 | 0,000 | AGUA |", Texto)
+            Dim Frm = Formulario.Abrir(Nombre, #2024-03-01#, #2024-03-01#)
+            Assert.DoesNotContain("GASEOSA", Formulario.Listado(Frm))
+            CType(Formulario.Control(Frm, "ListaDePrecio"), ComboBox).SelectedItem = "OTRA"
+            Assert.Empty(Formulario.Pulsar(Frm, "btnVistaPrevia"))
+            Dim Texto = Formulario.Listado(Frm)
+            Assert.Contains("0 | 12,000 | 9700 | 9700 | 0 | 120,00 | 0,000 | GASEOSA |  | 7790 |  | 0 | 0,0000 | False | False | 0 | 120,00 | 7790 | COLA | 110,00", Texto)
+            Assert.Contains("0 | 3,000 | 9701 | 0 | 0 | 10,00 | 0,000 | AGUA |  |  |  | 0 | 0,0000 | False | False | 0 | 10,00 |  |  | 10,00", Texto)
+            Frm.Close()
         Next
+        Dim Promociones = Formulario.Abrir("PromocionesVentas", #2024-03-01#, #2024-03-31#)
+        CType(Formulario.Control(Promociones, "clbSucuraless"), CheckedListBox).SetItemChecked(0, True)
+        Assert.Empty(Formulario.Pulsar(Promociones))
+        Formulario.Control(Promociones, "parValor").Text = "abc"
+        Assert.Equal({"'abc' no es un valor válido para Bonificación mínima (%)."}, Formulario.Pulsar(Promociones, "btnVistaPrevia"))
+        Promociones.Close()
     End Sub
 
 End Class
