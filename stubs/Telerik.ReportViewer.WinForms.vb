@@ -132,19 +132,19 @@ Namespace Telerik.ReportViewer.WinForms
                     If lista IsNot Nothing Then
                         Dim items = lista.Cast(Of Object)().ToList()
                         Dim valores = items.Select(Function(o) Miembro(o, p.AvailableValues.ValueMember)).ToList()
-                        Dim textos = items.Select(Function(o) Texto(Miembro(o, p.AvailableValues.DisplayMember))).ToArray()
+                        Dim textos = items.Select(Function(o) ReportProcessor.Texto(Miembro(o, p.AvailableValues.DisplayMember))).ToArray()
                         If p.MultiValue Then
-                            Dim elegidos = If(TryCast(valor, IEnumerable), New Object() {}).Cast(Of Object)().Select(AddressOf Texto).ToList()
+                            Dim elegidos = If(TryCast(valor, IEnumerable), New Object() {}).Cast(Of Object)().Select(AddressOf ReportProcessor.Texto).ToList()
                             Dim clb As New CheckedListBox With {.CheckOnClick = True, .Height = 64, .Tag = valores}
                             clb.Items.AddRange(textos)
                             For i = 0 To valores.Count - 1
-                                clb.SetItemChecked(i, elegidos.Contains(Texto(valores(i))))
+                                clb.SetItemChecked(i, elegidos.Contains(ReportProcessor.Texto(valores(i))))
                             Next
                             editor = clb
                         Else
                             Dim cbo As New ComboBox With {.DropDownStyle = ComboBoxStyle.DropDownList, .Tag = valores}
                             cbo.Items.AddRange(textos)
-                            cbo.SelectedIndex = valores.FindIndex(Function(v) Texto(v) = Texto(valor))
+                            cbo.SelectedIndex = valores.FindIndex(Function(v) ReportProcessor.Texto(v) = ReportProcessor.Texto(valor))
                             editor = cbo
                         End If
                     ElseIf p.Type = ReportParameterType.Boolean Then
@@ -152,7 +152,7 @@ Namespace Telerik.ReportViewer.WinForms
                     ElseIf p.Type = ReportParameterType.DateTime Then
                         editor = New DateTimePicker With {.Value = If(TypeOf valor Is Date, CDate(valor), Date.Today)}
                     Else
-                        editor = New System.Windows.Forms.TextBox With {.Text = Texto(valor)}
+                        editor = New System.Windows.Forms.TextBox With {.Text = ReportProcessor.Texto(valor)}
                     End If
                     editor.Name = p.Name
                     Dim par As New FlowLayoutPanel With {.AutoSize = True, .WrapContents = False}
@@ -209,10 +209,6 @@ Namespace Telerik.ReportViewer.WinForms
             If String.IsNullOrEmpty(nombre) OrElse item Is Nothing Then Return item
             Dim t = item.GetType()
             Return If(t.GetProperty(nombre), t.GetProperty(nombre, Reflection.BindingFlags.Public Or Reflection.BindingFlags.Instance Or Reflection.BindingFlags.IgnoreCase)).GetValue(item)
-        End Function
-
-        Private Shared Function Texto(v As Object) As String
-            Return Convert.ToString(v, CultureInfo.CurrentCulture)
         End Function
 
         ''' <summary>Raises Print; unless cancelled, prints the listing on the printer the user picks.</summary>

@@ -270,7 +270,8 @@ Namespace Telerik.Reporting.Processing
             Return t.IsPrimitive OrElse t.IsEnum OrElse t Is GetType(String) OrElse t Is GetType(Decimal) OrElse t Is GetType(Date) OrElse t Is GetType(TimeSpan) OrElse t Is GetType(Guid)
         End Function
 
-        Private Shared Function Texto(v As Object) As String
+        ''' <summary>A value as the listing shows it, in the program's culture; empty for Nothing and DBNull.</summary>
+        Friend Shared Function Texto(v As Object) As String
             If v Is Nothing OrElse TypeOf v Is DBNull Then Return ""
             Return Convert.ToString(v, Globalization.CultureInfo.CurrentCulture)
         End Function
