@@ -424,9 +424,9 @@ Public Class ClsCrearPreImpreso
             DestinoCompleto(Remito)
             If ultimaHoja Then
                 TelefonosYHorarios(Remito)
-                ' On the last sheet this branch ends one row break short of the other branch.
-                ' Observaciones sends no line break, so its text is closed by the first break
-                ' of SaltarRenglones(4) below, while other sheets emit two full rows here.
+                ' On the last sheet this branch emits two full rows, the same as the other
+                ' branch. Observaciones closes its own row with a line break, as other
+                ' sheets do here.
                 Observaciones(Remito)
             Else
                 TransporteHojaPosterior(numeroDeHoja)
@@ -523,6 +523,7 @@ Public Class ClsCrearPreImpreso
         Else
             cadena = "Sin Observaciones"
         End If
+        cadena += vbNewLine
         ClsCrearPreImpreso.RawPrinterHelper.SendStringToPrinter(Me.impresora, cadena)
     End Sub
     Private Sub TelefonosYHorarios(R As remito)
@@ -823,9 +824,9 @@ Public Class ClsCrearPreImpreso
             pBytes = Marshal.StringToCoTaskMemAnsi(szString)
             ' Send the converted ANSI string to the printer.
 
-            SendBytesToPrinter(szPrinterName, pBytes, dwCount)
+            Dim bSuccess As Boolean = SendBytesToPrinter(szPrinterName, pBytes, dwCount)
             Marshal.FreeCoTaskMem(pBytes)
-            Return True
+            Return bSuccess
         End Function
 
     End Class
