@@ -336,7 +336,7 @@ Public Class ClsCuenta
 	Public Sub PersistirFormaPago()
 		With Forma_pago
 			' Branch links are deleted and then rebuilt from lst_forma_pago_sucursal on every
-			' save, so that list must hold the full set. The rebuild runs after the insert, so
+			' save that does not delete the method, so that list must hold the full set. The rebuild runs after the insert, so
 			' new methods get their new id.
 			.DeleteFormaPagoSucursal(getConn, gettrn)
 			If .id = 0 Then
@@ -350,10 +350,12 @@ Public Class ClsCuenta
 					.Update(getConn, gettrn)
 				End If
 			End If
-			For Each fps As forma_pago_sucursal In .lst_forma_pago_sucursal
-				fps.forma_pago_id = .id
-				fps.Insert(getConn, gettrn)
-			Next
+			If .EstadoFila <> "D" Then
+				For Each fps As forma_pago_sucursal In .lst_forma_pago_sucursal
+					fps.forma_pago_id = .id
+					fps.Insert(getConn, gettrn)
+				Next
+			End If
 		End With
 	End Sub
 
@@ -510,6 +512,7 @@ Public Class ClsCuenta
 			Dim lstProd As List(Of producto) = producto.FillListConStock(ClsVariablesSesion.Instancia.getConn, Lista_Monedas_Id_ModfProd, "IMPORTE", "")
 			Dim msg = ""
 			Dim msgTot = ""
+			Dim conError As Boolean = False
 			If lstProd.Any Then
 				' The upload runs on a worker task. The loop below pumps UI messages with
 				' DoEvents so the progress form keeps repainting while it waits.
@@ -519,6 +522,7 @@ Public Class ClsCuenta
 											  msgTot = "Se enviaron correctamente todos los productos al sistema de Venta Web."
 										  Else
 											  msgTot = "No se pudieron subir al sistema de Venta Web los datos de uno o varios productos. Detalle: " & vbCrLf & vbCrLf & msg & vbCrLf & vbCrLf
+											  conError = True
 										  End If
 
 										  For Each objProd In lstProd
@@ -529,6 +533,7 @@ Public Class ClsCuenta
 												  modWebServices.api_zalritix.SendProduct(objProd.PadreProducto, msg)
 												  If Not String.IsNullOrWhiteSpace(msg) Then
 													  msgTot &= String.Format("No se pudieron subir al sistema de Venta Web los datos del Producto Padre {0}. Detalle: ", objProd.PadreProducto.descripcion) & vbCrLf & vbCrLf & msg
+													  conError = True
 												  End If
 											  End If
 										  Next
@@ -548,13 +553,14 @@ Public Class ClsCuenta
 					' A fault in the task is rethrown on the UI thread. The loop otherwise
 					' ends only when the task reaches RanToCompletion.
 					If xTask.IsFaulted Then
+						modFunciones.FuncUtiles.CerrarBarraDeProgreso(f)
 						Throw xTask.Exception
 					End If
 				Loop
 			End If
 			modFunciones.FuncUtiles.CerrarBarraDeProgreso(f)
 			If Not String.IsNullOrWhiteSpace(msgTot) Then
-				Dim Iconos = IIf(String.IsNullOrWhiteSpace(msg), Windows.Forms.MessageBoxIcon.Information, Windows.Forms.MessageBoxIcon.Exclamation)
+				Dim Iconos = IIf(Not conError, Windows.Forms.MessageBoxIcon.Information, Windows.Forms.MessageBoxIcon.Exclamation)
 				Windows.Forms.MessageBox.Show(String.Format("{0}.", msgTot), "Atención", Windows.Forms.MessageBoxButtons.OK, Iconos)
 			End If
 		End If
