@@ -59,8 +59,8 @@ Public Class ClsGrafico
         Dim lstRet As New List(Of Windows.Forms.DataVisualization.Charting.Chart)
         Dim lst As List(Of Telerik.Reporting.Charting.ChartSeries)
 
-        ' Pages and labels work as in ArmarGrafico, but each page becomes one chart bound to that
-        ' page's series.
+        ' Pages and labels work as in ArmarGrafico, but each page becomes one chart that holds a
+        ' series with the points of each of that page's series.
         CantidadHojas = lstChartSeries.Count \ GraficosXReporte
         Resto = lstChartSeries.Count Mod GraficosXReporte
         CantidadHojas += IIf(Resto > 0, 1, 0)
@@ -82,7 +82,16 @@ Public Class ClsGrafico
                 End With
             Next
             Grafico = New Windows.Forms.DataVisualization.Charting.Chart
-            Grafico.DataSource = lst
+            Grafico.ChartAreas.Add(New Windows.Forms.DataVisualization.Charting.ChartArea())
+            Grafico.Legends.Add(New Windows.Forms.DataVisualization.Charting.Legend())
+            For Each SerieOrigen In lst
+                Dim Serie As New Windows.Forms.DataVisualization.Charting.Series()
+                Serie.LegendText = SerieOrigen.Name
+                For Each Punto In SerieOrigen.Items
+                    Serie.Points.AddXY(Punto.XValue, Punto.YValue)
+                Next
+                Grafico.Series.Add(Serie)
+            Next
             lstRet.Add(Grafico)
         Next
 

@@ -1,7 +1,7 @@
 ' Stands in for the chart control of System.Windows.Forms.DataVisualization (namespace
 ' System.Windows.Forms.DataVisualization.Charting), which Mono leaves unimplemented: a WinForms control that
 ' keeps its chart areas, legends, series and data source as the code sets them and paints, as plain text, its
-' series' names and its data source's items. No axes, no plotting, no data binding.
+' series' names and points and its data source's items. No axes, no plotting, no data binding.
 Imports System.ComponentModel
 
 Namespace System.Windows.Forms.DataVisualization.Charting
@@ -19,6 +19,23 @@ Namespace System.Windows.Forms.DataVisualization.Charting
         Public Property Name As String = ""
         Public Property ChartArea As String = ""
         Public Property Legend As String = ""
+        Public Property LegendText As String = ""
+        Public ReadOnly Property Points As New DataPointCollection
+    End Class
+
+    ''' <summary>A point of a series: its X value and its Y values.</summary>
+    Public Class DataPoint
+        Public Property XValue As Double
+        Public Property YValues As Double()
+    End Class
+
+    Public Class DataPointCollection
+        Inherits List(Of DataPoint)
+
+        Public Function AddXY(xValue As Object, ParamArray yValue As Object()) As Integer
+            Add(New DataPoint With {.XValue = Convert.ToDouble(xValue), .YValues = yValue.Select(Function(y) Convert.ToDouble(y)).ToArray})
+            Return Count - 1
+        End Function
     End Class
 
     Public Class Chart
@@ -53,10 +70,11 @@ Namespace System.Windows.Forms.DataVisualization.Charting
             Invalidate()
         End Sub
 
-        ''' <summary>One line a series (its name), then one a data source item (its text).</summary>
+        ''' <summary>One line a series (its legend text, else its name, then its points), then one a data source item (its text).</summary>
         Protected Overrides Sub OnPaint(e As PaintEventArgs)
             MyBase.OnPaint(e)
-            Dim Lineas = Series.Select(Function(s) s.Name).ToList
+            Dim Lineas = Series.Select(Function(s) If(s.LegendText <> "", s.LegendText, s.Name) &
+                                           String.Concat(s.Points.Select(Function(p) $" {p.XValue}: {String.Join("; ", p.YValues)}"))).ToList
             If TypeOf mDataSource Is IEnumerable AndAlso TypeOf mDataSource IsNot String Then
                 Lineas.AddRange(CType(mDataSource, IEnumerable).Cast(Of Object).Select(Function(o) Convert.ToString(o)))
             End If

@@ -11,7 +11,7 @@ Public Class GraficosTests
         Dim Series = Enumerable.Range(1, 5).Select(Function(i) New ChartSeries With {.Name = "Vendedor " & i}).ToList
         Dim Charts = New ClsGrafico().getGraficos(Series)
         Assert.Equal(2, Charts.Count)
-        Assert.Equal({"Vendedor 5"}, CType(Charts(1).DataSource, List(Of ChartSeries)).Select(Function(s) s.Name))
+        Assert.Equal({"Vendedor 5"}, Charts(1).Series.Select(Function(s) s.LegendText))
 
         Dim Frm As New FrmGraficos("Ventas por vendedor", Charts, MessageBoxButtons.YesNo)
         Dim Vistos As New List(Of String)
