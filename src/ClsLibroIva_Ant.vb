@@ -148,17 +148,20 @@ Public Class ClsLibroIva_Ant
         table.Rows.Clear()
         Dim r As DataRow
         ' One row per proceso_id, taken from its first journal line and ordered by due date, then
-        ' by the last 8 characters of v_ivaComprob. The sort runs before CargarDatosFijos fills in
-        ' v_ivaComprob for this call.
-        For Each l As oLibroDiario In (From lin As oLibroDiario In lstDiarioIva
-                                       Group By lin.proceso_id Into Group
-                                       Order By Group.First.vencimiento, Right(Group.First.v_ivaComprob, 8)
-                                       Select Group.First).ToList
+        ' by the last 8 characters of v_ivaComprob. CargarDatosFijos fills in v_ivaComprob for
+        ' this call before the sort runs.
+        Dim primeros As List(Of oLibroDiario) = (From lin As oLibroDiario In lstDiarioIva
+                                                 Group By lin.proceso_id Into Group
+                                                 Select Group.First).ToList
+        primeros.ForEach(Sub(x) CargarDatosFijos(x))
+        For Each l As oLibroDiario In (From lin As oLibroDiario In primeros
+                                       Order By lin.vencimiento, Right(lin.v_ivaComprob, 8)
+                                       Select lin).ToList
             r = table.NewRow
 
             CargarDatosFijos(l)
 
-            r("cuitOdni") = l.Entidad.cuitOdni
+            r("cuitOdni") = If(l.Entidad Is Nothing, "", l.Entidad.cuitOdni)
             r("Fecha") = l.Fecha
             r("v_ivaComprob") = l.v_ivaComprob
             r("v_ivaNombre") = l.v_ivaNombre
