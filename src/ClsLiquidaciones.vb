@@ -53,8 +53,9 @@ Public Class ClsLiquidaciones
     End Sub
 
     Public Sub IdentificarColumnas()
-        ' Setting Nothing resets the list, because the getter recreates it empty on next access.
+        ' Setting Nothing resets the lists, because the getters recreate them empty on next access.
         lstPercepciones = Nothing
+        lstGastosEx = Nothing
         For Each l As tarjeta_liquidacion In lstLiquidaciones
             For Each l_l As tarjeta_liquidacion_linea In l.lst_TarjetaLiquidacionLinea
                 ' Each query is materialized by ToList before AddRange, so Exists only sees types
@@ -143,11 +144,11 @@ Public Class ClsLiquidaciones
         table.Columns.Add("v_TotalNeto", GetType(Decimal))
 
         ' A description of "Ret. IVA 3%" gives the column "v_totalP_RetIVA3". Descriptions that
-        ' differ only in spaces, dots or percent signs give the same name, and Columns.Add rejects
-        ' a duplicate.
+        ' differ only in spaces, dots or percent signs give the same name, so every type after the
+        ' first with that name gets its id appended.
         For Each gp In lstPercepciones
 
-            table.Columns.Add("v_totalP_" & gp.descripcion.Replace(" ", "").Replace(".", "").Replace("%", ""), GetType(Decimal))
+            table.Columns.Add(NombreColumnaPercepcion(gp), GetType(Decimal))
         Next
 
         For Each gp In lstGastosEx
@@ -160,8 +161,8 @@ Public Class ClsLiquidaciones
         Dim columnName As String
         For Each gp In lstPercepciones
             ' Must match the naming in CrearColumnasFijas exactly, or the column lookup fails.
-            columnName = gp.descripcion.Replace(" ", "").Replace(".", "").Replace("%", "")
-            r("v_totalP_" & columnName) = liquidacion.v_TotalPercepcion(gp.id)
+            columnName = NombreColumnaPercepcion(gp)
+            r(columnName) = liquidacion.v_TotalPercepcion(gp.id)
         Next
 
         For Each gp In lstGastosEx
@@ -171,9 +172,18 @@ Public Class ClsLiquidaciones
         Next
     End Sub
 
+    Private Function NombreColumnaPercepcion(gp As tarjeta_percepcion) As String
+        Dim nombre As String = gp.descripcion.Replace(" ", "").Replace(".", "").Replace("%", "")
+        Dim primero As tarjeta_percepcion = lstPercepciones.First(Function(x) String.Equals(x.descripcion.Replace(" ", "").Replace(".", "").Replace("%", ""), nombre, StringComparison.OrdinalIgnoreCase))
+        If primero.id <> gp.id Then nombre &= "_" & gp.id
+        Return "v_totalP_" & nombre
+    End Function
+
     Public Sub ActualizarTotalesGrilla()
         ' With no rows there is no last row to hold totals.
         If table.Rows.Count = 0 Then Return
+        ' Settlement rows carry their id; the totals row has none and is added on the first call.
+        If table.Rows(table.Rows.Count - 1)("id") IsNot DBNull.Value Then AgregarFilaTotales()
 
         ' Obtener la última fila (totales) de la grilla
         Dim totalRow As DataRow = table.Rows(table.Rows.Count - 1)
@@ -182,6 +192,7 @@ Public Class ClsLiquidaciones
 
         ' Recorrer todas las filas de la tabla
         For Each currentRow As DataRow In table.Rows
+            If currentRow Is totalRow Then Continue For
             ' Recorrer todas las columnas de la tabla
             For Each currentColumn As DataColumn In table.Columns
                 ' Verificar si la columna es relevante (por ejemplo, cantidad o importe)
