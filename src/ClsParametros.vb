@@ -30,11 +30,11 @@ Public Class ClsParametroOrdenamiento
     End Class
 
     ''' <summary>
-    ''' Shared, so all instances read the same entries, and each New empties it; register columns
-    ''' only after creating the instance that will call Ordenar.
+    ''' Held per instance, and each New empties it; register columns on the instance that will
+    ''' call Ordenar.
     ''' </summary>
-    Private Shared _lstParametroOrdenamiento As List(Of ParametroOrdenamiento)
-    Private Shared Property lstParametroOrdenamiento() As List(Of ParametroOrdenamiento)
+    Private _lstParametroOrdenamiento As List(Of ParametroOrdenamiento)
+    Private Property lstParametroOrdenamiento() As List(Of ParametroOrdenamiento)
         Get
             If _lstParametroOrdenamiento Is Nothing Then
                 _lstParametroOrdenamiento = New List(Of ParametroOrdenamiento)
@@ -345,10 +345,10 @@ Public Class ClsParametros
             If columna.valueParameter.Equals("idNinguna") = False Then
                 If columna.NivelPorDefecto > 0 Then
                     If i >= (NivelColumna - 1) Then
-                        ' Always takes the entry at NivelColumna-1, not the current one; the loop
-                        ' only decides whether anything is assigned.
-                        tbxColumna.Value = "= " & lstColumnasUsadas.Item(NivelColumna - 1).valueData
-                        tbxColumnaTitulo.Value = lstColumnasUsadas.Item(NivelColumna - 1).titleData
+                        ' Takes the first eligible entry at or after NivelColumna-1.
+                        tbxColumna.Value = "= " & columna.valueData
+                        tbxColumnaTitulo.Value = columna.titleData
+                        Exit For
                     End If
                 End If
             End If
@@ -370,6 +370,7 @@ Public Class ClsParametros
         ' Registered on every call with a level one past the current count, so it is offered and
         ' becomes the default for the level after the last grouping. For example, with three
         ' groupings already registered, Ninguna gets level 4.
+        lstAgrupacionParametros.RemoveAll(Function(x) x.valueParameter = "idNinguna")
         Dim Ninguna As New AgrupacionParametro("Ninguna", "idNinguna", "Ninguna", "", lstAgrupacionParametros.Count + 1)
 
         For Each Parameter As ReportParameter In Crosstab1.Report.ReportParameters
