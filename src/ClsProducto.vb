@@ -34,17 +34,17 @@ Public Class ClsProducto
         End Get
     End Property
 
+    Private _treeRubrosHojas As List(Of rubro)
     Public ReadOnly Property TreeRubrosHojas(Optional ByVal incluirItemTodos As Boolean = False) As List(Of rubro)
         Get
-            If IsNothing(_treeRubros) Then
-                _treeRubros = New List(Of rubro)
-                ' TreeRubrosHojas shares the _treeRubros cache with TreeRubros. Whichever property
-                ' is read first fixes the list both return, and incluirItemTodos only matters on
-                ' that first read.
-                _treeRubros = GetArbolRubros(0, "", incluirItemTodos).Where(Function(r) r.v_lst_Hijos.Count = 0).ToList
+            If IsNothing(_treeRubrosHojas) Then
+                _treeRubrosHojas = New List(Of rubro)
+                ' TreeRubrosHojas keeps its own cache, separate from TreeRubros, and incluirItemTodos
+                ' only matters on the first read.
+                _treeRubrosHojas = GetArbolRubros(0, "", incluirItemTodos).Where(Function(r) r.v_lst_Hijos.Count = 0).ToList
             End If
 
-            Return _treeRubros
+            Return _treeRubrosHojas
         End Get
     End Property
 
@@ -82,7 +82,7 @@ Public Class ClsProducto
                 arbol.Add(r)
             End If
             ' The walk recurses through non-leaf nodes too, so leaves at any depth are reached.
-            arbol.AddRange(GetArbolRubrosHojas(r.id, r.DescripcionModif & " -> ", False))
+            arbol.AddRange(GetArbolRubrosHojas(r.id, Separador & r.descripcion & " -> ", False))
         Next
         Return arbol
     End Function
