@@ -163,6 +163,7 @@ Public Class ClsReglas
         ' Other types keep the text unchanged.
         valor = ReglaCond.valor.Replace(",", ".")
         f.Value = IIf(ReglaCond.Regla_campo.tipo = "Numero" Or ReglaCond.Regla_campo.tipo = "Logico", "=" & valor, ReglaCond.valor)
+        If f.Operator = Telerik.Reporting.FilterOperator.Like Then f.Value = "%" & ReglaCond.valor & "%"
 
         Return f
 
