@@ -151,8 +151,8 @@ Public Class ClsRptVentasCambiosPromocion
                                       csVendidos.Items.Add(chartSeriesItemVenta)
                                       Dim chartSeriesItemCambio As ChartSeriesItem = New ChartSeriesItem
                                       chartSeriesItemCambio.Name = "Cambios (2da Columna)"
-                                      chartSeriesItemCambio.YValue = r.totalCambio
-                                      chartSeriesItemCambio.Label.TextBlock.Text = r.totalCambio
+                                      chartSeriesItemCambio.YValue = r.totalCambioPromocion
+                                      chartSeriesItemCambio.Label.TextBlock.Text = r.totalCambioPromocion
                                       csVendidos.Items.Add(chartSeriesItemCambio)
                                       Dim chartSeriesItemPromo As ChartSeriesItem = New ChartSeriesItem
                                       chartSeriesItemPromo.Name = "Promoción (3ra Columna)"
