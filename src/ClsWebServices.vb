@@ -71,6 +71,7 @@ Public Class ClsWebServices
                 repetir -= 1
             Loop
 
+            If result Is Nothing Then result = New List(Of VehiculoSiut)
             Return result
         Catch ex As Exception
             Return New List(Of VehiculoSiut)
@@ -105,17 +106,19 @@ Public Class ClsWebServices
         ' under it.
         myCredentials.Add(New Uri(urlApi), "basic", New NetworkCredential(usuarioApi, claveApi))
         Request.Credentials = myCredentials
-        Dim Response As HttpWebResponse
-        Dim Reader As StreamReader
+        Dim Response As HttpWebResponse = Nothing
+        Dim Reader As StreamReader = Nothing
         Dim html As String = ""
 
         Try
             Response = DirectCast(Request.GetResponse(), HttpWebResponse)
             Reader = New StreamReader(Response.GetResponseStream())
             html = Reader.ReadToEnd()
-            Reader.Close()
         Catch ex As Exception
             Console.WriteLine(ex.Message)
+        Finally
+            If Reader IsNot Nothing Then Reader.Close()
+            If Response IsNot Nothing Then Response.Close()
         End Try
 
         Return html
