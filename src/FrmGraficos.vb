@@ -12,6 +12,7 @@ Public NotInheritable Class FrmGraficos
     Public Sub New(ByVal titulo As String, ByVal lstChart As List(Of DataVisualization.Charting.Chart), Optional botones As MessageBoxButtons = MessageBoxButtons.YesNo,
                   Optional botonDefecto As MessageBoxDefaultButton = MessageBoxDefaultButton.Button1, Optional centarEnMouse As Boolean = True)
         InitializeComponent()
+        KeyPreview = True
         Me.lstChart = lstChart
         Me.botones = botones
         Me.botonDefecto = botonDefecto
@@ -25,7 +26,7 @@ Public NotInheritable Class FrmGraficos
     Private Sub AdecuarControles()
         ' lstChart must hold at least one chart: First throws on an empty list, and on Nothing as
         ' well. Index 0 here matches chartSeleccionado = 0 set in Load.
-        Chart1 = lstChart.First
+        MostrarChart(lstChart.First)
         lblResaltar.Text = "Probando"
         Select Case botones
             Case MessageBoxButtons.OK
@@ -107,15 +108,36 @@ Public NotInheritable Class FrmGraficos
                 ' Enter always answers with btn1, whatever botonDefecto says.
                 btn_Click(btn1, e)
             Case Keys.Escape
-                ' Escape picks the right-most visible button: btn3, then btn2, then btn1.
-                If btn3.Visible Then
+                ' Escape picks the right-most button whose column has width: btn3, then btn2, then btn1.
+                If tlpBotones.ColumnStyles(2).Width > 0 Then
                     btn_Click(btn3, e)
-                ElseIf btn2.Visible Then
+                ElseIf tlpBotones.ColumnStyles(1).Width > 0 Then
                     btn_Click(btn2, e)
                 Else
                     btn_Click(btn1, e)
                 End If
         End Select
+    End Sub
+
+    Private Sub MostrarChart(ByVal nuevo As DataVisualization.Charting.Chart)
+        If nuevo Is Chart1 Then Return
+        Dim contenedor As Control = Chart1.Parent
+        nuevo.Bounds = Chart1.Bounds
+        nuevo.Dock = Chart1.Dock
+        nuevo.Anchor = Chart1.Anchor
+        If contenedor IsNot Nothing Then
+            Dim indice As Integer = contenedor.Controls.GetChildIndex(Chart1)
+            Dim tabla As TableLayoutPanel = TryCast(contenedor, TableLayoutPanel)
+            If tabla IsNot Nothing Then
+                tabla.SetCellPosition(nuevo, tabla.GetPositionFromControl(Chart1))
+                tabla.SetColumnSpan(nuevo, tabla.GetColumnSpan(Chart1))
+                tabla.SetRowSpan(nuevo, tabla.GetRowSpan(Chart1))
+            End If
+            contenedor.Controls.Remove(Chart1)
+            contenedor.Controls.Add(nuevo)
+            contenedor.Controls.SetChildIndex(nuevo, indice)
+        End If
+        Chart1 = nuevo
     End Sub
 
     Private Sub btnRight_Click(sender As Object, e As EventArgs) Handles btnRight.Click
@@ -125,7 +147,7 @@ Public NotInheritable Class FrmGraficos
         Else
             Me.chartSeleccionado = 0
         End If
-        Me.Chart1.DataSource = Me.lstChart(Me.chartSeleccionado)
+        MostrarChart(Me.lstChart(Me.chartSeleccionado))
     End Sub
 
     Private Sub btnLeft_Click(sender As Object, e As EventArgs) Handles btnLeft.Click
@@ -135,6 +157,6 @@ Public NotInheritable Class FrmGraficos
         Else
             Me.chartSeleccionado = 0
         End If
-        Me.Chart1.DataSource = Me.lstChart(Me.chartSeleccionado)
+        MostrarChart(Me.lstChart(Me.chartSeleccionado))
     End Sub
 End Class

@@ -21,10 +21,10 @@ Public Class GraficosTests
                  Function(F)
                      If Vistos.Count > 0 Then Return True
                      Vistos.AddRange({"lblTitulo", "btn1", "btn2"}.Select(Function(n) Control(F, n).Text))
-                     ' The dialog's chart is the caller's first (Chart1 = lstChart.First); an arrow binds it to the one chosen.
+                     ' The dialog shows the caller's first chart; an arrow puts the one chosen in its place.
                      For i = 1 To 2
                          CType(Control(F, "btnRight"), Button).PerformClick()
-                         Flechas.Add(Charts(0).DataSource)
+                         Flechas.Add(Control(F, "gbx").Controls.OfType(Of DataVisualization.Charting.Chart).Single)
                      Next
                      ' Enter as the message loop hands it on: pre-processed on the focused button (Sí).
                      Dim Enter = Message.Create(F.ActiveControl.Handle, &H100, New IntPtr(Keys.Enter), IntPtr.Zero)
