@@ -143,9 +143,9 @@ Partial Public Class FrmReportes
     End Sub
 
     Public Sub ReporteVentasPorHorario()
-        ' This is a local variable, so its value from the setup call does not survive to the call
-        ' that runs the report.
-        Dim FechahoraFinal As UC_FechaAmigable.UcFechaAmigable
+        ' This is a static local, so its value from the setup call survives to the call that
+        ' runs the report.
+        Static FechahoraFinal As UC_FechaAmigable.UcFechaAmigable
         If inicializar Then
             FechahoraFinal = AgrFechaAmigable(1, "Seleccionar Fecha", DateTimePickerFormat.Custom)
             ComboConciliados("", "AMBAS")
