@@ -546,7 +546,7 @@ Partial Public Class FrmReportes
                 End If
                 ' The supplier filter is only sent when the supplier dropdown is visible.
                 ' Otherwise Nothing is passed.
-                rptStockMinimoPropiedades.CargarDatos(lstRubros, sucursal, getValorCombo("Propiedades"), IIf(cbxRadProveedores.Visible, cbxRadProveedores.SelectedItem.DataBoundItem, Nothing))
+                rptStockMinimoPropiedades.CargarDatos(lstRubros, sucursal, getValorCombo("Propiedades"), If(cbxRadProveedores.Visible, cbxRadProveedores.SelectedItem?.DataBoundItem, Nothing))
                 Me.ReportViewer1.Report = rptStockMinimoPropiedades
                 Me.ReportViewer1.RefreshReport()
             End If
