@@ -202,7 +202,7 @@ Partial Public Class FrmReportes
             cbxDeposito_SelectedValueChanged(Nothing, Nothing)
             ' txtTexto is assigned inside the handler, and only when a deposit is selected, so
             ' this line depends on the call above.
-            txtTexto.Height = 90
+            If txtTexto IsNot Nothing Then txtTexto.Height = 90
             inicializar = False
             Me.Text = "Remito Preimpreso"
         Else
@@ -312,7 +312,7 @@ Partial Public Class FrmReportes
             ' cleared.
             AddHandler cbxDepositos.SelectedValueChanged, AddressOf cbxDeposito_SelectedValueChanged
             cbxDeposito_SelectedValueChanged(Nothing, Nothing)
-            txtTexto.Height = 90
+            If txtTexto IsNot Nothing Then txtTexto.Height = 90
             Me.Text = "Remito Preimpreso Agrupado/Detallado"
             inicializar = False
         Else
@@ -332,6 +332,7 @@ Partial Public Class FrmReportes
                 frmConf.SetTextoBoton2("Detallado")
                 ClsEstilo.AplicarEstilo(frmConf, ClsVariablesSesion.Instancia)
                 Dim resp = frmConf.ShowDialog
+                frmConf.Dispose()
                 ' Yes is the "Agrupado" button and No is "Detallado"; Cancel or closing the dialog
                 ' leaves the current report on screen.
                 If resp = DialogResult.Yes Or resp = DialogResult.No Then
