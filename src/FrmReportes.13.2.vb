@@ -269,7 +269,7 @@ Partial Public Class FrmReportes
                     ' path.
                     FuncUtiles.CerrarBarraDeProgreso(frmBP)
                     MessageBox.Show("ha ocurrido un inconveniente." & Chr(13) & Chr(10) _
-                        & "Problema: " & ex.InnerException.Message, "Advertencia", MessageBoxButtons.OK, MessageBoxIcon.Information)
+                        & "Problema: " & If(ex.InnerException, ex).Message, "Advertencia", MessageBoxButtons.OK, MessageBoxIcon.Information)
                 Finally
                     'Liberación de recursos del DGV
                     dgvExportarExcel.DataSource = Nothing
