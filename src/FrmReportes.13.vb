@@ -30,7 +30,7 @@ Partial Public Class FrmReportes
 
 
             ' txtTexto exists only if the handler above found a selected depot.
-            txtTexto.Height = 90
+            If txtTexto IsNot Nothing Then txtTexto.Height = 90
             ' Cleared only after the handler has run, because the handler checks this flag to
             ' decide whether to create controls.
             inicializar = False
@@ -143,7 +143,7 @@ Partial Public Class FrmReportes
             cbxDeposito_SelectedValueChanged(Nothing, Nothing)
 
 
-            txtTexto.Height = 90
+            If txtTexto IsNot Nothing Then txtTexto.Height = 90
             Me.Text = "Remito Preimpreso Agrupado/Detallado"
             ' Unlike the other report, the flag is cleared after the caption; the order only
             ' matters relative to the handler call above.
