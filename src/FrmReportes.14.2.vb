@@ -591,15 +591,23 @@ Partial Public Class FrmReportes
             Me.ReportViewer1.Report = rpt
             Me.ReportViewer1.RefreshReport()
         End If
+        dlg.Dispose()
     End Sub
 
     ''' <summary>
-    ''' This method has no inicializar branch, so it runs the report on every call. It reads the
-    ''' pickers by name straight from the form's controls.
+    ''' On the inicializar call this method adds its date pickers; on the next call it reads the
+    ''' pickers by name from the filter panel's controls.
     ''' </summary>
     Public Sub ReporteCompras()
+        If inicializar Then
+            AgrFecha(1, "Desde:")
+            AgrFecha(2, "Hasta:")
+            Me.Text = "Compras"
+            inicializar = False
+            Exit Sub
+        End If
         Dim fIni As DateTime, fHast As DateTime
-        For Each c As Control In Me.Controls
+        For Each c As Control In spcIzq.Panel1.Controls
             ' With Option Compare Text these name matches ignore case. If a picker is missing, its
             ' date stays DateTime.MinValue. With both missing, the range check passes and the
             ' report runs from MinValue to MinValue.
