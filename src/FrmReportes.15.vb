@@ -446,6 +446,7 @@ Partial Public Class FrmReportes
                 ReportViewer1.Report = report
                 ReportViewer1.RefreshReport()
             End If
+            dlg.Dispose()
         End If
     End Sub
 
