@@ -36,6 +36,7 @@ Partial Public Class FrmReportes
     Protected WithEvents chkLogCategoria As System.Windows.Forms.CheckBox
     Private WithEvents btnSeleccionarCuentas As Button
     Private WithEvents btnBuscarCliente As Button
+    Private ReadOnly _barraLista As New ManualResetEvent(False)
     Private WithEvents btnBuscaProveedor As Button
 
     Private Sub FrmReportes_Load(sender As Object, e As EventArgs) Handles MyBase.Load
@@ -138,7 +139,7 @@ Partial Public Class FrmReportes
                 End If
 
                 ' Guardar archivo temporal
-                Dim tempFilePath As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), nombreArchivo)
+                Dim tempFilePath As String = System.IO.Path.Combine(System.IO.Path.GetTempPath(), System.IO.Path.GetFileName(nombreArchivo))
                 ' The user's file name is the temp file name, so exporting twice with the same
                 ' name overwrites the earlier file.
                 System.IO.File.WriteAllBytes(tempFilePath, result.DocumentBytes)
@@ -297,11 +298,13 @@ Partial Public Class FrmReportes
     ''' busy building the report.
     ''' </summary>
     Protected Sub IniciarBarraProgreso()
+        _barraLista.Reset()
         Trd = New Thread(AddressOf BarraProgreso)
         Trd.Start()
         ' Marking the thread as background keeps it from holding the process open, because
         ' BarraProgreso never returns.
         Trd.IsBackground = True
+        _barraLista.WaitOne()
     End Sub
 
     Private Sub BarraProgreso()
@@ -317,6 +320,7 @@ Partial Public Class FrmReportes
 
         frmBP.TopMost = True
         frmBP.Show()
+        _barraLista.Set()
         ' This loop pumps messages for the progress form on its own thread, and that form can only
         ' respond while the loop runs. Nothing inside the loop ever ends it.
         While True
@@ -329,7 +333,7 @@ Partial Public Class FrmReportes
 
     Private Sub CloseMe()
         If Not frmBP Is Nothing Then
-            frmBP.Close()
+            frmBP.Invoke(New MethodInvoker(AddressOf frmBP.Close))
         End If
     End Sub
 
