@@ -119,7 +119,7 @@ Partial Class FrmReportes
             With lblUsuarios
                 ' The label sits 25 below Y, then Y moves 25 and the combo sits 25 below that.
                 ' Starting at Y = 100, the label is at 125, the combo at 150, and the next control
-                ' at 150.
+                ' at 175.
                 .Location = New Point(X, Y + 25)
                 .Text = "Usuario:"
                 .Visible = True
@@ -151,7 +151,7 @@ Partial Class FrmReportes
                                Select u).ToList
 
                 .Visible = True
-                Y += 25
+                Y += 50
             End With
 
             spcIzq.Panel1.Controls.Add(cbxUsuarios)
@@ -252,8 +252,8 @@ Partial Class FrmReportes
 
             With cbxRadUsuarios
                 .FormattingEnabled = True
-                ' Layout matches the other user combo except that Y moves 50 at the end. Starting
-                ' at Y = 100, the label is at 125, the combo at 150, and the next control at 175.
+                ' Layout matches the other user combo. Starting at Y = 100, the label is at 125,
+                ' the combo at 150, and the next control at 175.
                 .Location = New System.Drawing.Point(X, Y + 25)
                 .Name = "cbxRadUsuarios"
 
