@@ -435,15 +435,16 @@ Partial Public Class FrmReportes
         If inicializar Then
             AgrTexto("Operacion Interna", 1, True)
 
-            Me.Text = "Libro Mayor"
+            Me.Text = "Operacion Interna"
             Me.inicializar = False
         Else
             Dim rpt As New rptOperacionInterna(ClsVariablesSesion.Instancia)
 
             ' The number must be numeric; otherwise a message is shown and no report is loaded.
             Dim txt = GetControl("txtNumero1", GetType(TextBox))
-            If IsNumeric(txt.text) Then
-                rpt.CargarDatos(CInt(txt.text))
+            Dim numero As Integer
+            If Integer.TryParse(CStr(txt.text), numero) Then
+                rpt.CargarDatos(numero)
 
                 Me.ReportViewer1.Report = rpt
                 Me.ReportViewer1.RefreshReport()
