@@ -355,6 +355,7 @@ Partial Public Class FrmReportes
                 .TabIndex = 10
                 .DisplayMember = "nombre"
                 .ValueMember = "id"
+                Me.spcIzq.Panel1.Controls.Add(Me.clbSucurales)
                 ' Only branches with login appear, ordered by nro. The branch of the current
                 ' session is pre-checked when it is among them; otherwise nothing starts checked.
                 .DataSource = ClsVariablesSesion.Instancia.Empresa.SucursalesConLogin.OrderBy(Function(x) x.nro).ToList
@@ -375,7 +376,6 @@ Partial Public Class FrmReportes
                 .Visible = True
 
                 Y += 25 + clbSucurales.Height
-                Me.spcIzq.Panel1.Controls.Add(Me.clbSucurales)
 
             End With
         End If

@@ -203,6 +203,10 @@ Public Class Reportes15Tests
     Public Sub OperacionesMonedasSuc_SinSucursalesTildadasLasPide()
         Monedas()
         Dim frm = Abrir("OperacionesMonedasSuc")
+        Dim Lista = Filtros(frm).OfType(Of CheckedListBox).Single
+        ' The session's branch starts ticked; untick it.
+        Assert.Equal({"CASA CENTRAL"}, Lista.CheckedItems.Cast(Of sucursal).Select(Function(s) s.nombre))
+        Lista.SetItemChecked(Lista.CheckedIndices(0), False)
         Assert.Equal({"Indique las sucursales"}, Aceptar(frm))
         frm.Close()
     End Sub
