@@ -42,6 +42,7 @@ Partial Public Class FrmReportes
             If dlgCta.ShowDialog() = DialogResult.OK Then
                 cta = CType(dlgCta.Tag, List(Of cuenta))
             End If
+            dlgCta.Dispose()
             rep.CargarDatos(fecha1, fecha2, cta, chk.Checked, getConciliado(), Nothing, getReal())
             Me.ReportViewer1.Report = rep
             Me.ReportViewer1.RefreshReport()
