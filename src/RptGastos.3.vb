@@ -60,14 +60,16 @@ Partial Public Class RptGastos
         If Rep.Parameters("parAgruparCuenta").Value Then
             Me.txtCuenta.Value = "=descripcion"
             Me.txtCentroCosto.Value = "=vCentroCosto"
-            Me.txtPorcCuenta.Value = String.Format("{0:P2}", "=sum(v_Importe)/ modReportes.RptGastos.getTotalSucursal(sucursal_id)")
-            Me.txtPorcCentroC.Value = String.Format("{0:P2}", "=sum(v_Importe)/ modReportes.RptGastos.getTotalCuenta(sucursal_id, cuenta_id)")
+            Me.txtPorcCuenta.Value = "=sum(v_Importe)/ modReportes.RptGastos.getTotalSucursal(sucursal_id)"
+            Me.txtPorcCentroC.Value = "=sum(v_Importe)/ modReportes.RptGastos.getTotalCuenta(sucursal_id, cuenta_id)"
         Else
             Me.txtCuenta.Value = "=vCentroCosto"
             Me.txtCentroCosto.Value = "=descripcion"
-            Me.txtPorcCuenta.Value = String.Format("{0:P2}", "=sum(v_Importe)/ modReportes.RptGastos.getTotalSucursal(sucursal_id)")
-            Me.txtPorcCentroC.Value = String.Format("{0:P2}", "=sum(v_Importe)/ modReportes.RptGastos.getTotalCentroCosto(sucursal_id, centro_costo_id)")
+            Me.txtPorcCuenta.Value = "=sum(v_Importe)/ modReportes.RptGastos.getTotalSucursal(sucursal_id)"
+            Me.txtPorcCentroC.Value = "=sum(v_Importe)/ modReportes.RptGastos.getTotalCentroCosto(sucursal_id, centro_costo_id)"
         End If
+        Me.txtPorcCuenta.Format = "{0:P2}"
+        Me.txtPorcCentroC.Format = "{0:P2}"
     End Sub
 
     ''' <summary>
@@ -117,23 +119,32 @@ Partial Public Class RptGastos
     ''' </summary>
     Public Shared Function getTotalCuenta(sucursal_id As Integer, cuenta_id As Integer) As Double 'parametro que agrupa
         Dim totalGasto = lstGastoLinea.FindAll(Function(x) x.sucursal_id = sucursal_id And x.Gasto_tipo.cuenta_id = cuenta_id).Sum(Function(x) x.vImporteSinIva * x.cantidad)
-        Dim totalVenta = lstFacturaLineas.FindAll(Function(x) x.sucursal_id = sucursal_id And x.Gasto_tipo.cuenta_id = cuenta_id).Sum(Function(x) x.v_PrecioSinIva * x.cantidad)
+        Dim totalVenta = lstFacturaLineas.FindAll(Function(x) If(x.sucursal_id > 0, x.sucursal_id = sucursal_id, lstFactura.Any(Function(f) f.id = x.factura_id AndAlso f.sucursal_id = sucursal_id)) And x.Gasto_tipo.cuenta_id = cuenta_id).Sum(Function(x) x.Moneda.Cotizar(x.v_PrecioSinIva) * x.cantidad)
         Return Convert.ToDouble(totalGasto + totalVenta)
     End Function
 
     ''' <summary>
-    ''' Only invoice lines count here, matched on the cost center of their Gasto_tipo.
+    ''' Expense lines count in cost center 0; invoice lines count once per row they give in the
+    ''' report, matched on the entidad_id of the cost center.
     ''' </summary>
     Public Shared Function getTotalCentroCosto(sucursal_id As Integer, centro_costo_id As Integer) As Double
         'listado de ventas x centro de costo para la sucursal
-        Return Convert.ToDouble(lstFacturaLineas.FindAll(Function(x) x.sucursal_id = sucursal_id And x.Gasto_tipo.centro_costo_id = centro_costo_id).
-        Sum(Function(x) x.v_PrecioSinIva * x.cantidad))
+        Dim totalGasto = If(centro_costo_id = 0, lstGastoLinea.FindAll(Function(x) x.sucursal_id = sucursal_id).Sum(Function(x) x.vImporteSinIva * x.cantidad), 0)
+        Dim totalVenta = lstFacturaLineas.FindAll(Function(x) If(x.sucursal_id > 0, x.sucursal_id = sucursal_id, lstFactura.Any(Function(f) f.id = x.factura_id AndAlso f.sucursal_id = sucursal_id))).
+        Sum(Function(x) x.Moneda.Cotizar(x.v_PrecioSinIva) * x.cantidad * FilasCentroCosto(x.entidad_id, centro_costo_id))
+        Return Convert.ToDouble(totalGasto + totalVenta)
+    End Function
+
+    Private Shared Function FilasCentroCosto(entidad_id As Integer, centro_costo_id As Integer) As Integer
+        Dim coincidencias = ClsEnumerados.Instancia.lstCentroCostos.Where(Function(c) c.entidad_id = entidad_id).Count()
+        If coincidencias = 0 Then Return If(centro_costo_id = 0, 1, 0)
+        Return If(entidad_id = centro_costo_id, coincidencias, 0)
     End Function
 
     Public Shared Function getTotalSucursal(sucursal_id As Integer) As Double
         'gastos y ventas para sucursal
         Dim totalGasto = lstGastoLinea.FindAll(Function(x) x.sucursal_id = sucursal_id).Sum(Function(x) x.vImporteSinIva * x.cantidad)
-        Dim totalVenta = lstFacturaLineas.FindAll(Function(x) x.sucursal_id = sucursal_id).Sum(Function(x) x.v_PrecioSinIva * x.cantidad)
+        Dim totalVenta = lstFacturaLineas.FindAll(Function(x) If(x.sucursal_id > 0, x.sucursal_id = sucursal_id, lstFactura.Any(Function(f) f.id = x.factura_id AndAlso f.sucursal_id = sucursal_id))).Sum(Function(x) x.Moneda.Cotizar(x.v_PrecioSinIva) * x.cantidad)
 
         Return Convert.ToDouble(totalGasto + totalVenta)
     End Function
@@ -143,7 +154,7 @@ Partial Public Class RptGastos
     ''' </summary>
     Public Shared Function getTotal() As Double 'Importe s/iva
         Dim GasRubros = lstGastoLinea.Sum(Function(x) x.vImporteSinIva * x.cantidad)
-        Dim FacturaLineas = lstFacturaLineas.Sum(Function(x) x.v_PrecioSinIva * x.cantidad)
+        Dim FacturaLineas = lstFacturaLineas.Sum(Function(x) x.Moneda.Cotizar(x.v_PrecioSinIva) * x.cantidad)
 
         Return Convert.ToDouble(GasRubros + FacturaLineas)
 
