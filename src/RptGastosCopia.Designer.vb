@@ -435,7 +435,7 @@ Partial Class RptGastosCopia
         '
         Me.Cuenta.GroupFooter = Me.GroupFooterSection1
         Me.Cuenta.GroupHeader = Me.GroupHeaderSection1
-        Me.Cuenta.Groupings.AddRange(New Telerik.Reporting.Grouping() {New Telerik.Reporting.Grouping("cuenta_id")})
+        Me.Cuenta.Groupings.AddRange(New Telerik.Reporting.Grouping() {New Telerik.Reporting.Grouping("=cuenta_id")})
         Me.Cuenta.Name = "Cuenta"
         '
         'GroupFooterSection1
@@ -585,7 +585,7 @@ Partial Class RptGastosCopia
         Me.PageSettings.Margins.Top = Telerik.Reporting.Drawing.Unit.Cm(1.0R)
         Me.PageSettings.PaperKind = System.Drawing.Printing.PaperKind.A4
         ReportParameter1.Name = "total"
-        ReportParameter1.Type = Telerik.Reporting.ReportParameterType.[Integer]
+        ReportParameter1.Type = Telerik.Reporting.ReportParameterType.[Float]
         ReportParameter2.AutoRefresh = True
         ReportParameter2.Name = "parDetalle"
         ReportParameter2.Text = "Mostrar Detalle"
