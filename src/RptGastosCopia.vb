@@ -57,7 +57,7 @@ Partial Public Class RptGastosCopia
             lstFacturaLineaPrecio = factura_linea_precio.FillListByFacturaLineaIDS(lstFacturasLinea.Select(Function(x) x.id).Distinct.ToList, ClsVariablesSesion.Instancia.getConn)
             lstProveedores = proveedor.FillListByIDS(lstGastoslLineas.Select(Function(gl As gasto_linea) gl.proveedor_id).Distinct.ToList, ClsVariablesSesion.Instancia.getConn)
             lstEntidades = entidad.FillListByEntidadIds(lstFacturas.Select(Function(x) x.entidad_id).Distinct.ToList, ClsVariablesSesion.Instancia.getConn)
-            lstEntidades.AddRange(entidad.FillListByEntidadIds(lstProveedores.Select(Function(x) x.entidad_id).Distinct.ToList, ClsVariablesSesion.Instancia.getConn))
+            lstEntidades.AddRange(entidad.FillListByEntidadIds(lstProveedores.Select(Function(x) x.entidad_id).Except(lstFacturas.Select(Function(x) x.entidad_id)).Distinct.ToList, ClsVariablesSesion.Instancia.getConn))
 
             For Each fl As factura_linea In lstFacturasLinea
                 fl.lst_Factura_Linea_Precio = lstFacturaLineaPrecio.FindAll(Function(x) x.factura_linea_id = fl.id).ToList
