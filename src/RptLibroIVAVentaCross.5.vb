@@ -25,17 +25,17 @@ Partial Public Class RptLibroIVAVentaCross
                 ' Each invoice appears on several cross table rows, one per data column, so the
                 ' first row of each invoice group is summed once. An invoice on 3 rows with neto
                 ' 100 adds 100, not 300.
-                txtTotalNeto.Value = $"{(From linea In x.Cast(Of Object) Group By agruparCFNroFac = linea.agruparCFNroFac Into Group Select Group.First.neto).ToList.Sum(Function(valor) CDec(valor)):C2}"
+                txtTotalNeto.Value = $"{(From linea In x.Cast(Of Object) Group By agruparCFNroFac = linea.agruparCFNroFac, nro_factura = linea.nro_factura Into Group Select Group.First.neto).ToList.Sum(Function(valor) CDec(valor)):C2}"
 
-                txtTotalExento.Value = $"{(From linea In x.Cast(Of Object) Group By agruparCFNroFac = linea.agruparCFNroFac Into Group Select Group.First.exento).ToList.Sum(Function(valor) CDec(valor)):C2}"
+                txtTotalExento.Value = $"{(From linea In x.Cast(Of Object) Group By agruparCFNroFac = linea.agruparCFNroFac, nro_factura = linea.nro_factura Into Group Select Group.First.exento).ToList.Sum(Function(valor) CDec(valor)):C2}"
 
-                txtTotalNoGravado.Value = $"{(From linea In x.Cast(Of Object) Group By agruparCFNroFac = linea.agruparCFNroFac Into Group Select Group.First.no_gravado).ToList.Sum(Function(valor) CDec(valor)):C2}"
+                txtTotalNoGravado.Value = $"{(From linea In x.Cast(Of Object) Group By agruparCFNroFac = linea.agruparCFNroFac, nro_factura = linea.nro_factura Into Group Select Group.First.no_gravado).ToList.Sum(Function(valor) CDec(valor)):C2}"
             Case "LF"
-                txtTotalNeto.Value = $"{(From linea In x.Cast(Of Object) Group By agruparLFNroFac = linea.agruparLFNroFac Into Group Select Group.First.neto).ToList.Sum(Function(valor) CDec(valor)):C2}"
+                txtTotalNeto.Value = $"{(From linea In x.Cast(Of Object) Group By agruparLFNroFac = linea.agruparLFNroFac, nro_factura = linea.nro_factura Into Group Select Group.First.neto).ToList.Sum(Function(valor) CDec(valor)):C2}"
 
-                txtTotalExento.Value = $"{(From linea In x.Cast(Of Object) Group By agruparLFNroFac = linea.agruparLFNroFac Into Group Select Group.First.exento).ToList.Sum(Function(valor) CDec(valor)):C2}"
+                txtTotalExento.Value = $"{(From linea In x.Cast(Of Object) Group By agruparLFNroFac = linea.agruparLFNroFac, nro_factura = linea.nro_factura Into Group Select Group.First.exento).ToList.Sum(Function(valor) CDec(valor)):C2}"
 
-                txtTotalNoGravado.Value = $"{(From linea In x.Cast(Of Object) Group By agruparLFNroFac = linea.agruparLFNroFac Into Group Select Group.First.no_gravado).ToList.Sum(Function(valor) CDec(valor)):C2}"
+                txtTotalNoGravado.Value = $"{(From linea In x.Cast(Of Object) Group By agruparLFNroFac = linea.agruparLFNroFac, nro_factura = linea.nro_factura Into Group Select Group.First.no_gravado).ToList.Sum(Function(valor) CDec(valor)):C2}"
             Case Else
                 txtTotalNeto.Value = $"{(From linea In x.Cast(Of Object) Group By nro_factura = linea.nro_factura Into Group Select Group.First.neto).ToList.Sum(Function(valor) CDec(valor)):C2}"
 
