@@ -310,7 +310,7 @@ Partial Class RptMayor
         '
         Me.TextBox2.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(8.2R), Telerik.Reporting.Drawing.Unit.Cm(0.0R))
         Me.TextBox2.Multiline = False
-        Me.TextBox2.Name = "txtFechahora"
+        Me.TextBox2.Name = "TextBox2"
         Me.TextBox2.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(5.0R), Telerik.Reporting.Drawing.Unit.Cm(0.4R))
         Me.TextBox2.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.TextBox2.Value = "=vEntidadAyN"
