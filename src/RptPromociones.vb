@@ -14,9 +14,9 @@ Public Class RptPromociones
     Private lstParPLids As New List(Of Integer)
     Private lstParUsuIds As New List(Of Integer)
 
-    Private Shared lstFfiltradas As New List(Of factura)
+    Private lstFfiltradas As New List(Of factura)
     Private lstF As New List(Of factura)
-    Private Shared lstFL As New List(Of factura_linea)
+    Private lstFL As New List(Of factura_linea)
 
     Private recargarDatos As Boolean = True
 
@@ -109,7 +109,9 @@ Public Class RptPromociones
             Me.txtFechas.Value += "Sucursal: " + String.Join(", ", Me.lstSuc.Select(Function(x) x.nombre)) + vbCrLf
         End If
 
-        Me.lstParUsuIds = CType(Me.ReportParameters("parUsuarios").Value, Integer()).Select(Function(pl) CObj(pl)).Select(Function(pl) CInt(Val(pl))).ToList
+        Me.lstParUsuIds = If(TypeOf Me.ReportParameters("parUsuarios").Value Is Integer,
+                             New List(Of Integer) From {CInt(Me.ReportParameters("parUsuarios").Value)},
+                             CType(Me.ReportParameters("parUsuarios").Value, Integer()).Select(Function(pl) CObj(pl)).Select(Function(pl) CInt(Val(pl))).ToList)
         Me.lstParPLids = CType(Me.ReportParameters("parPromoLin").Value, Integer()).Select(Function(pl) CObj(pl)).Select(Function(pl) CInt(Val(pl))).ToList
 
         If Me.lstParUsuIds IsNot Nothing AndAlso Me.lstParUsuIds.Count > 0 Then
@@ -297,6 +299,8 @@ Public Class RptPromociones
             If fM IsNot Nothing Then
                 CerrarBarraDeProgreso(fM)
             End If
+            Me.recargarDatos = True
+            Throw
         End Try
 
     End Sub
