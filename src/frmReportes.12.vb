@@ -444,10 +444,9 @@ Partial Public Class FrmReportes
                     ' selected, Nothing is passed on.
                     suc = cbxSucursal.SelectedItem
                 End If
-                ' IIf evaluates both of its arguments before choosing one, so
-                ' SelectedItem.DataBoundItem is read even when the supplier list is hidden;
-                ' SelectedItem must therefore be set whenever this line runs.
-                Reporte.CargarDatos(rubs, suc, CBool(Me.getValorCombo("Propiedades")), CType(IIf(Me.cbxRadProveedores.Visible, Me.cbxRadProveedores.SelectedItem.DataBoundItem, Nothing), proveedor))
+                ' The supplier is read only when the supplier list is visible and has a
+                ' selection; otherwise Nothing is passed on.
+                Reporte.CargarDatos(rubs, suc, CBool(Me.getValorCombo("Propiedades")), CType(If(Me.cbxRadProveedores.Visible AndAlso Me.cbxRadProveedores.SelectedItem IsNot Nothing, Me.cbxRadProveedores.SelectedItem.DataBoundItem, Nothing), proveedor))
                 ReportViewer1.Report = Reporte
                 ReportViewer1.RefreshReport()
             End If
