@@ -241,9 +241,12 @@ Partial Public Class FrmReportes
 
 #End Region
 
+    Private _barraFinalizada As Boolean
+
     Protected Sub IniciarBarraProgreso()
         ' The busy indicator gets its own thread and message loop, so the marquee keeps moving
         ' while this thread builds the report.
+        _barraFinalizada = False
         Trd = New System.Threading.Thread(AddressOf BarraProgreso)
         Trd.Start()
         ' As a background thread, it does not keep the process alive after the main form closes.
@@ -262,7 +265,8 @@ Partial Public Class FrmReportes
         Do
             Application.DoEvents()
             frmBP.StartPosition = FormStartPosition.CenterScreen
-        Loop
+        Loop Until _barraFinalizada
+        frmBP.Close()
     End Sub
 
 
@@ -271,6 +275,7 @@ Partial Public Class FrmReportes
     End Sub
 
     Protected Sub FinalizarBarraProgreso()
+        _barraFinalizada = True
         If Me.Visible Then
             Try
                 ' CloseMe is marshalled through this form, and it is skipped when the form is
@@ -325,14 +330,15 @@ Partial Public Class FrmReportes
 
     Protected Friend Sub btnBuscarCliente_Click(sender As Object, e As EventArgs)
         'Busca cliente
-        Dim frmD = New DlgCliente()
+        Using frmD = New DlgCliente()
 
-        If (frmD.ShowDialog() = DialogResult.OK) Then
-            Me.Cliente = Nothing
-            ' The dialog returns the chosen client in its Tag.
-            Me.Cliente = frmD.Tag
-            lblCliente.Text = Me.Cliente.ApeyNom
-        End If
+            If (frmD.ShowDialog() = DialogResult.OK) Then
+                Me.Cliente = Nothing
+                ' The dialog returns the chosen client in its Tag.
+                Me.Cliente = frmD.Tag
+                lblCliente.Text = Me.Cliente.ApeyNom
+            End If
+        End Using
     End Sub
 
     ''' <summary>
