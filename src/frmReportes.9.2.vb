@@ -428,7 +428,7 @@ Partial Public Class FrmReportes
     End Sub
 
     Public Sub ReporteVentasPorHorario()
-        Dim ucFecha As UC_FechaAmigable.UcFechaAmigable
+        Static ucFecha As UC_FechaAmigable.UcFechaAmigable
         If inicializar Then
             ucFecha = AgrFechaAmigable(1, "Seleccionar Fecha", DateTimePickerFormat.Custom, "")
             ComboConciliados("", "AMBAS")
@@ -444,8 +444,8 @@ Partial Public Class FrmReportes
             Dim cUsu As usuario = cbxRadUsuarios.SelectedItem.DataBoundItem
 
             Dim conHorario As Boolean = True
-            ' ucFecha is a local declared in this method and is assigned only in the setup branch.
-            ' This condition reads it on a later call to the same method.
+            ' ucFecha is a static local assigned only in the setup branch, so this later call
+            ' still reads the picker built then.
             If ucFecha IsNot Nothing AndAlso Not ucFecha.Combo.Text.ToLower.Contains("personalizar") Then conHorario = False
 
             Dim report As New rptVentasGarsania(ClsVariablesSesion.Instancia)
