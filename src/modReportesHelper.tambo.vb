@@ -123,7 +123,7 @@ Partial Public Class rptProductoServiciosTrabajos
         lstRub.AddRange(lstProductos.GroupBy(Function(p) p.rubro_id, Function(rubro_id, a) New With {.rubro_id = rubro_id, .Group = a}).Select(Function(a) a.Group.First().Rubro).ToList)
 
         '#Rubros Trabajos
-        lstRub.AddRange(_list.GroupBy(Function(l) l.TrabajoPrecio.Trabajo.rubro_id, Function(rubro_id, a) New With {.rubro_id = rubro_id, .Group = a}).Select(Function(a) a.Group.First().TrabajoPrecio.Trabajo.Rubro).ToList())
+        lstRub.AddRange(_list.Where(Function(l) l.TrabajoPrecio IsNot Nothing).GroupBy(Function(l) l.TrabajoPrecio.Trabajo.rubro_id, Function(rubro_id, a) New With {.rubro_id = rubro_id, .Group = a}).Select(Function(a) a.Group.First().TrabajoPrecio.Trabajo.Rubro).ToList())
 
         ' Category id 0 stands for "no category". Adding it keeps such rows selectable in the
         ' category filter.
