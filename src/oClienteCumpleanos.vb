@@ -342,6 +342,9 @@ Public Class oClienteCumpleanos
                     If _Fila.Item("mail") IsNot DBNull.Value Then
                         _item.mail = _Fila.Item("mail")
                     End If
+                    If _Fila.Item("domicilio") IsNot DBNull.Value Then
+                        _item.domicilio = _Fila.Item("domicilio")
+                    End If
                     If _Fila.Item("tipo") IsNot DBNull.Value Then
                         _item.tipo = _Fila.Item("tipo")
                     End If
