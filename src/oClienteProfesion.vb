@@ -102,9 +102,9 @@ Public Class oClienteProfesion
             ' Joins whichever of area code and number are present, for example "351" and "4567890"
             ' give "351-4567890".
             If Me.cod_area <> "" And Me.numero <> "" Then
-                ' cod_area is converted to a number here, so an area code of "0" or "00" is
+                ' An area code made only of zeros, such as "0" or "00", is
                 ' dropped and only the number is returned.
-                If Me.cod_area = 0 Then
+                If Me.cod_area.Trim("0"c) = "" Then
                     Return Me.numero
                 Else
                     Return Me.cod_area & "-" & Me.numero
@@ -159,7 +159,8 @@ Public Class oClienteProfesion
             _Command.CommandText = "select e.id, e.apellido, e.nombre, e.mail,
 t.tipo as tipo, t.cod_area as cod_area, t.numero as numero, t.horario_manana, t.horario_tarde, p.profesion, p.fecha_celebracion
 from profesion p join cliente c on c.profesion_id = p.id  LEFT join entidad e  on c.entidad_id = e.id left join telefono t on e.id = t.entidad_id 
-where DATE_FORMAT(fecha_celebracion, '%m %d') BETWEEN DATE_FORMAT(?fecha1, '%m %d') and DATE_FORMAT(?fecha2, '%m %d')
+where ((DATE_FORMAT(?fecha1, '%m %d') <= DATE_FORMAT(?fecha2, '%m %d') and DATE_FORMAT(fecha_celebracion, '%m %d') BETWEEN DATE_FORMAT(?fecha1, '%m %d') and DATE_FORMAT(?fecha2, '%m %d'))
+or (DATE_FORMAT(?fecha1, '%m %d') > DATE_FORMAT(?fecha2, '%m %d') and (DATE_FORMAT(fecha_celebracion, '%m %d') >= DATE_FORMAT(?fecha1, '%m %d') or DATE_FORMAT(fecha_celebracion, '%m %d') <= DATE_FORMAT(?fecha2, '%m %d'))))
 and profesion <> ' NO DEFINIDO'
 ORDER BY DATE_FORMAT(fecha_celebracion, '%m %d'), e.id
    "
