@@ -193,7 +193,7 @@ Public Class oComprobantes
             ' note dated by entregado. Total is quantity times the currency rate, further
             ' multiplied by the parent currency's rate when there is one. cantProd counts rows,
             ' not units.
-            Comm.CommandText = "SELECT '' as tipo_factura,r.anulado, if(r.sucursal_origen_id=?sucursal_id, r.fechahora, r.entregado) AS fecha,if(r.sucursal_origen_id=?sucursal_id,'REMITOS DE EGRESO','REMITOS DE INGRESO') AS tipo,r.num_remito AS comprobante,if(r.sucursal_origen_id=?sucursal_id,concat(ed.razonsocial,' ',sd.nombre),concat(eo.razonsocial,' ',so.nombre)) as entidad,SUM(cm.cantidad*(IFNULL(mo.cotizacion*mdep.cotizacion, mo.cotizacion))) as total,count(rl.id) as cantProd
+            Comm.CommandText = "SELECT '' as tipo_factura,r.anulado, if(r.sucursal_origen_id=?sucursal_id, r.fechahora, r.entregado) AS fecha,if(r.sucursal_origen_id=?sucursal_id,'REMITOS DE EGRESO','REMITOS DE INGRESO') AS tipo,r.num_remito AS comprobante,if(r.sucursal_origen_id=?sucursal_id,concat(ed.razonsocial,' ',sd.nombre),concat(eo.razonsocial,' ',so.nombre)) as entidad,SUM(cm.cantidad*(IFNULL(mo.cotizacion*mdep.cotizacion, mo.cotizacion))) as total,count(DISTINCT rl.id) as cantProd
  FROM remito r
  JOIN remito_linea as rl ON r.id = rl.remito_id
  JOIN sucursal so ON so.id = r.sucursal_origen_id
