@@ -21,6 +21,7 @@ Public Class oReciboLinea
  WHERE DATE(p.fechahora) BETWEEN ?desde AND ?hasta AND ISNULL(rb.anulado) "
                 ' With no branch list, every branch of the session's company is included.
                 If lstSucursales Is Nothing Then lstSucursales = ClsVariablesSesion.Instancia.Empresa.lstSucursal
+                If lstSucursales.Count = 0 Then Return lst
                 .CommandText = .CommandText & " AND rb.sucursal_id IN (" & String.Join(",", lstSucursales.Select(Function(x) x.id).ToArray()) & ")
 "
                 ' A Nothing value for conciliados matches neither branch, so both reconciled and
