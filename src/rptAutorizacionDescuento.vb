@@ -67,7 +67,7 @@ Partial Public Class rptAutorizacionDescuento
             r.Comprobante = .v_PrefijoTipoNro
             r.NroComprobante = String.Format("Comprobante: {0}", .v_PrefijoTipoNro)
             r.Fecha = String.Format("Fecha: {0:d}", .fecha)
-            r.Empresa = String.Format("{0}", .Sucursal.v_EmpresaNombre)
+            r.Empresa = String.Format("{0}", If(.Sucursal Is Nothing OrElse .Sucursal.id <= 0, ClsVariablesSesion.Instancia.Sucursal, .Sucursal).v_EmpresaNombre)
         End With
         With Factura.Cliente
             Dim APELLIDO_NOMBRE As String
