@@ -26,7 +26,7 @@ Public Class rptCargaControlDiario
         Dim fechaHoraImpresion As Date = ClsVariablesSesion.Instancia.FechaHora
         txtImpresion.Value = "Impresión: " & fechaHoraImpresion.ToShortDateString & " " & fechaHoraImpresion.ToShortTimeString
 
-        txtGrupo.Value = grupoDep.descripcion
+        If grupoDep IsNot Nothing Then txtGrupo.Value = grupoDep.descripcion
         Dim controlesDiarios As List(Of control_deposito) = CrearControlesDiarios(grupoDep, desde, hasta)
         Crosstab1.DataSource = controlesDiarios
     End Sub
@@ -38,6 +38,7 @@ Public Class rptCargaControlDiario
     ''' </summary>
     Private Function CrearControlesDiarios(grupo_dep As grupo_dep, desde As Date, hasta As Date) As List(Of control_deposito)
         Dim resultado As New List(Of control_deposito)
+        If grupo_dep Is Nothing Then Return resultado
         Dim fecha As Date = desde.Date
         While fecha.Date <= hasta.Date
             For Each depositoGrupo As grupo_dep_deposito In grupo_dep.lst_GrupoDepDeposito.Where(Function(gdd) gdd.activo).OrderBy(Function(gdd) gdd.orden).ToList
