@@ -171,7 +171,7 @@ Partial Public Class rptClienteAFIP
         End If
 
         ' Rows that tie on the chosen column are ordered by client.
-        Me.Crosstab1.Sortings.AddRange(New Sorting() {New Sorting("=cliente", SortDirection.Asc)})
+        Me.Crosstab1.Sortings.AddRange(New Sorting() {New Sorting("=nombre_razon_social", SortDirection.Asc)})
 
         ' ''agrupamiento de los datos
         Select Case Me.ReportParameters("Agrupacion1").Value
