@@ -310,7 +310,7 @@ Partial Public Class rptClienteAFIP
             .DisplayMember = "convenio"
             .ValueMember = "id"
             .DataSource = (From d As Deuda In lstDeudores
-                           Select New With {.convenio = d.convenio, .id = d.convenio}
+                           Select New With {Key .convenio = d.convenio, Key .id = d.convenio}
                                ).Distinct.OrderBy(Function(a) a.convenio).ToList
         End With
         ' Every agreement text found in the debts starts selected. Distinct on strings here is
@@ -322,7 +322,7 @@ Partial Public Class rptClienteAFIP
             .DisplayMember = "localidad"
             .ValueMember = "id"
             .DataSource = (From d As Deuda In lstDeudores
-                           Select New With {.localidad = d.Entidad.Localidad.nombre, .id = d.Entidad.localidad_id}
+                           Select New With {Key .localidad = d.Entidad.Localidad.nombre, Key .id = d.Entidad.localidad_id}
                                ).Distinct.OrderBy(Function(a) a.localidad).ToList
 
         End With
