@@ -47,79 +47,82 @@ Partial Public Class rptClienteAFIP
         Dim Hoy As Date = ClsMain.FechaHora
         txtImpresion.Value = "Impresión: " & Hoy.ToShortDateString & " " & Hoy.ToShortTimeString
         IniciarBarraDeProgresoProcesando(4)
-        IncrementarBarraDeProgresoProcesando(1)
-        lstDeudores = Deuda.FillList(desde, hasta, lstPtvta.Select(Function(x) x.id).ToList, ClsVariablesSesion.Instancia.getConn)
+        Try
+            IncrementarBarraDeProgresoProcesando(1)
+            lstDeudores = Deuda.FillList(desde, hasta, lstPtvta.Select(Function(x) x.id).ToList, ClsVariablesSesion.Instancia.getConn)
 
-        IncrementarBarraDeProgresoProcesando(2)
-        ' Each query is keyed on the ids from the previous result, so this order must hold. Debts
-        ' lead to entities and then phones. Debts also lead to processes, then invoices, then
-        ' lines, then prices. Extras and taxes are keyed on invoice ids.
-        lstEntidades = entidad.FillListByEntidadIds(lstDeudores.Select(Function(x) x.Entidad_id).Distinct.ToList, ClsVariablesSesion.Instancia.getConn)
+            IncrementarBarraDeProgresoProcesando(2)
+            ' Each query is keyed on the ids from the previous result, so this order must hold. Debts
+            ' lead to entities and then phones. Debts also lead to processes, then invoices, then
+            ' lines, then prices. Extras and taxes are keyed on invoice ids.
+            lstEntidades = entidad.FillListByEntidadIds(lstDeudores.Select(Function(x) x.Entidad_id).Distinct.ToList, ClsVariablesSesion.Instancia.getConn)
 
-        lstTelefonos = telefono.FillListByEntidadIds(lstEntidades.Select(Function(x) x.id).Distinct.ToList, ClsVariablesSesion.Instancia.getConn)
+            lstTelefonos = telefono.FillListByEntidadIds(lstEntidades.Select(Function(x) x.id).Distinct.ToList, ClsVariablesSesion.Instancia.getConn)
 
 
-        IncrementarBarraDeProgresoProcesando(3)
-        Dim lstProcesos = proceso.FillListByProcesoIds(lstDeudores.Select(Function(x) x.Proceso_id).Distinct.ToList, ClsVariablesSesion.Instancia.getConn)
-        IncrementarBarraDeProgresoProcesando(4)
-        lstFacturas = factura.FillListByProcesoIds(lstProcesos.Select(Function(x) x.id).Distinct.ToList, ClsVariablesSesion.Instancia.getConn)
-        lstFacturasLineas = factura_linea.FillListByFacturaIDS(lstFacturas.Select(Function(x) x.id).Distinct.ToList, ClsVariablesSesion.Instancia.getConn)
-        lstFacturasLineasPrecios = factura_linea_precio.FillListByFacturaLineaIDS(lstFacturasLineas.Select(Function(x) x.id).Distinct.ToList, ClsVariablesSesion.Instancia.getConn)
-        lstFacturasExtra = factura_extra.FillListByFacturaIDS(lstFacturas.Select(Function(x) x.id).Distinct.ToList, ClsVariablesSesion.Instancia.getConn)
-        lstFacturasImpuestos = factura_impuesto.FillListByFacturaIDS(lstFacturas.Select(Function(x) x.id).Distinct.ToList, ClsVariablesSesion.Instancia.getConn)
-        ' The bar switches from the four processing steps to one step per debt.
-        IniciarBarraDeProgresoCargando(lstDeudores.Count)
-        For Each deudor In lstDeudores
-            deudor.iva = iva
-            deudor.porcentaje = Convert.ToDecimal(interes)
-            deudor.Entidad = lstEntidades.Find(Function(x) deudor.Entidad_id = x.id)
-            ' Both branches leave the list non-null, so an entity without phones gets an empty
-            ' list. The lines, extras, taxes and prices below follow the same rule.
-            If lstTelefonos.FindAll(Function(x) deudor.Entidad_id = x.Entidad_id).Count > 0 Then
-                deudor.Entidad.lst_Telefono = lstTelefonos.FindAll(Function(x) deudor.Entidad_id = x.Entidad_id)
-            Else
-                deudor.Entidad.lst_Telefono = New List(Of telefono)
-            End If
-            deudor.ProcesoDeLaFactura = lstProcesos.Find(Function(x) deudor.Proceso_id = x.id)
-            ' The invoice is matched to the process by proceso_id, and Find keeps the first match.
-            deudor.ProcesoDeLaFactura.Factura = lstFacturas.Find(Function(x) deudor.ProcesoDeLaFactura.id = x.proceso_id)
-            ' The id is copied to a local so the lambdas below compare against one fixed invoice
-            ' id.
-            Dim IDFac = deudor.ProcesoDeLaFactura.Factura.id
-            If lstFacturasLineas.FindAll(Function(x) x.factura_id = IDFac).Count > 0 Then
-                deudor.ProcesoDeLaFactura.Factura.lst_FacturaLinea = lstFacturasLineas.FindAll(Function(x) x.factura_id = IDFac)
-            Else
-                deudor.ProcesoDeLaFactura.Factura.lst_FacturaLinea = New List(Of factura_linea)
-            End If
+            IncrementarBarraDeProgresoProcesando(3)
+            Dim lstProcesos = proceso.FillListByProcesoIds(lstDeudores.Select(Function(x) x.Proceso_id).Distinct.ToList, ClsVariablesSesion.Instancia.getConn)
+            IncrementarBarraDeProgresoProcesando(4)
+            lstFacturas = factura.FillListByProcesoIds(lstProcesos.Select(Function(x) x.id).Distinct.ToList, ClsVariablesSesion.Instancia.getConn)
+            lstFacturasLineas = factura_linea.FillListByFacturaIDS(lstFacturas.Select(Function(x) x.id).Distinct.ToList, ClsVariablesSesion.Instancia.getConn)
+            lstFacturasLineasPrecios = factura_linea_precio.FillListByFacturaLineaIDS(lstFacturasLineas.Select(Function(x) x.id).Distinct.ToList, ClsVariablesSesion.Instancia.getConn)
+            lstFacturasExtra = factura_extra.FillListByFacturaIDS(lstFacturas.Select(Function(x) x.id).Distinct.ToList, ClsVariablesSesion.Instancia.getConn)
+            lstFacturasImpuestos = factura_impuesto.FillListByFacturaIDS(lstFacturas.Select(Function(x) x.id).Distinct.ToList, ClsVariablesSesion.Instancia.getConn)
+            ' The bar switches from the four processing steps to one step per debt.
+            IniciarBarraDeProgresoCargando(lstDeudores.Count)
+            For Each deudor In lstDeudores
+                deudor.iva = iva
+                deudor.porcentaje = Convert.ToDecimal(interes)
+                deudor.Entidad = lstEntidades.Find(Function(x) deudor.Entidad_id = x.id)
+                ' Both branches leave the list non-null, so an entity without phones gets an empty
+                ' list. The lines, extras, taxes and prices below follow the same rule.
+                If lstTelefonos.FindAll(Function(x) deudor.Entidad_id = x.Entidad_id).Count > 0 Then
+                    deudor.Entidad.lst_Telefono = lstTelefonos.FindAll(Function(x) deudor.Entidad_id = x.Entidad_id)
+                Else
+                    deudor.Entidad.lst_Telefono = New List(Of telefono)
+                End If
+                deudor.ProcesoDeLaFactura = lstProcesos.Find(Function(x) deudor.Proceso_id = x.id)
+                ' The invoice is matched to the process by proceso_id, and Find keeps the first match.
+                deudor.ProcesoDeLaFactura.Factura = lstFacturas.Find(Function(x) deudor.ProcesoDeLaFactura.id = x.proceso_id)
+                ' The id is copied to a local so the lambdas below compare against one fixed invoice
+                ' id.
+                Dim IDFac = deudor.ProcesoDeLaFactura.Factura.id
+                If lstFacturasLineas.FindAll(Function(x) x.factura_id = IDFac).Count > 0 Then
+                    deudor.ProcesoDeLaFactura.Factura.lst_FacturaLinea = lstFacturasLineas.FindAll(Function(x) x.factura_id = IDFac)
+                Else
+                    deudor.ProcesoDeLaFactura.Factura.lst_FacturaLinea = New List(Of factura_linea)
+                End If
 
-            If lstFacturasExtra.FindAll(Function(x) x.factura_id = IDFac).Count > 0 Then
-                deudor.ProcesoDeLaFactura.Factura.lst_FacturaExtra = lstFacturasExtra.FindAll(Function(x) x.factura_id = IDFac)
-            Else
-                deudor.ProcesoDeLaFactura.Factura.lst_FacturaExtra = New List(Of factura_extra)
-            End If
-            If lstFacturasImpuestos.FindAll(Function(x) x.Factura_id = IDFac).Count > 0 Then
-                deudor.ProcesoDeLaFactura.Factura.lst_FacturaImpuesto = lstFacturasImpuestos.FindAll(Function(x) x.Factura_id = IDFac)
-
-            Else
-                deudor.ProcesoDeLaFactura.Factura.lst_FacturaImpuesto = New List(Of factura_impuesto)
-
-            End If
-            For Each lin In deudor.ProcesoDeLaFactura.Factura.lst_FacturaLinea
-
-                Dim IDLin = lin.id
-
-                If lstFacturasLineasPrecios.FindAll(Function(x) x.Factura_linea_id = IDLin).Count > 0 Then
-                    lin.lst_Factura_Linea_Precio = lstFacturasLineasPrecios.FindAll(Function(x) x.Factura_linea_id = IDLin)
+                If lstFacturasExtra.FindAll(Function(x) x.factura_id = IDFac).Count > 0 Then
+                    deudor.ProcesoDeLaFactura.Factura.lst_FacturaExtra = lstFacturasExtra.FindAll(Function(x) x.factura_id = IDFac)
+                Else
+                    deudor.ProcesoDeLaFactura.Factura.lst_FacturaExtra = New List(Of factura_extra)
+                End If
+                If lstFacturasImpuestos.FindAll(Function(x) x.Factura_id = IDFac).Count > 0 Then
+                    deudor.ProcesoDeLaFactura.Factura.lst_FacturaImpuesto = lstFacturasImpuestos.FindAll(Function(x) x.Factura_id = IDFac)
 
                 Else
-                    lin.lst_Factura_Linea_Precio = New List(Of factura_linea_precio)
-                End If
-            Next
-            IncrementarBarraDeProgresoProcesando()
-        Next
+                    deudor.ProcesoDeLaFactura.Factura.lst_FacturaImpuesto = New List(Of factura_impuesto)
 
-        ' The progress form is closed before binding, whether or not any debts were found.
-        Frm.Close()
+                End If
+                For Each lin In deudor.ProcesoDeLaFactura.Factura.lst_FacturaLinea
+
+                    Dim IDLin = lin.id
+
+                    If lstFacturasLineasPrecios.FindAll(Function(x) x.Factura_linea_id = IDLin).Count > 0 Then
+                        lin.lst_Factura_Linea_Precio = lstFacturasLineasPrecios.FindAll(Function(x) x.Factura_linea_id = IDLin)
+
+                    Else
+                        lin.lst_Factura_Linea_Precio = New List(Of factura_linea_precio)
+                    End If
+                Next
+                IncrementarBarraDeProgresoProcesando()
+            Next
+        Finally
+            ' The progress form is closed before binding, whether or not any debts were found, and
+            ' also when a query fails.
+            Frm.Close()
+        End Try
         ' When there are no debts, the crosstab is hidden instead of being bound to an empty list.
         If lstDeudores.Count > 0 Then
             CargarParametros()
