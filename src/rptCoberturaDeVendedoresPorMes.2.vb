@@ -31,7 +31,7 @@ Partial Public Class rptCoberturaDeVendedoresPorMes
 		' hold. Only vAdicPorcPromocion < 100 chooses between the subtotal and the negated bonus.
 		lst_Facturas_Lineas_Mes_Anterior = lst_Facturas_Lineas_Mes_Anterior.FindAll(Function(x) x.vEsCambio = False)
 
-		lst_Facturas_Mes_Anterio = lst_Facturas_Mes_Anterio.Where(Function(f) lst_Facturas_Lineas_Mes_Anterior.Exists(Function(fl) fl.Factura Is f)).ToList
+		lst_Facturas_Mes_Anterio = lst_Facturas_Mes_Anterio.Where(Function(f) lst_Facturas_Lineas_Mes_Anterior.Exists(Function(fl) fl.factura_id = f.id)).ToList
 
 		For Each f In lst_Facturas_Lineas_Mes_Anterior
 			' Relinks each line to its invoice object in the filtered list. The groupings below
@@ -87,8 +87,8 @@ Partial Public Class rptCoberturaDeVendedoresPorMes
 										.anio_num = Group.First.Factura.fecha.Year,
 										.mesMostrarD = fechaD.Month,
 										.mesMostrarH = fechaH.Month,
-										.anioMostrarD = fechaH.Year,
-										.anioMostrarH = fechaD.Year,
+										.anioMostrarD = fechaD.Year,
+										.anioMostrarH = fechaH.Year,
 										.diasMes = cantidadDiasRetroceso,
 										.mes_nomb = MonthName(Month(Group.First.Factura.fecha), False).ToUpper,
 										.cantPedidos = (From l In Group Select l.Factura.id).Distinct.Count,
