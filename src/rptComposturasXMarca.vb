@@ -293,6 +293,7 @@ Public Class rptComposturasXMarca
     End Sub
     Public Sub CargarDatos(ByVal desde As Date, ByVal hasta As Date, ByVal marca As String)
         Me.picLogoEmpresa.Value = modFunciones.FuncUtiles.Bytes2Image(modEntities.ClsVariablesSesion.Instancia.Sucursal.pic_header_reporte)
+        Me.TextBox16.Value = "Composturas " & marca
 
         ' The CR LF puts the branch name, appended below, on a second line.
         Me.txtFechas.Value = "Desde: " & desde.ToShortDateString() & " Hasta: " & hasta.ToShortDateString() & Chr(13) & Chr(10)
