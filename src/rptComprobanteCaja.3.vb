@@ -13,9 +13,9 @@ Partial Public Class rptComprobanteCaja
         ' The summary skips counts (ARQUEO) and non-cash transfers; only cash transfer lines count
         ' toward the totals.
         lstCajaFormaPagoResumen = cfp.CajaOperacion.lstCajaFormaPago.FindAll(Function(x) x.tipo <> "ARQUEO" AndAlso (x.tipo <> "TRANSFERENCIA" OrElse x.TransferenciaLinea.vEsEfectivo))
-        ' Only lines whose transfer is loaded are kept, because the grouping below reads
-        ' TransferenciaLinea.Transferencia.
-        lstCajaFormaPago = cfp.CajaOperacion.lstCajaFormaPago.FindAll(Function(tl) tl.TransferenciaLinea IsNot Nothing AndAlso tl.TransferenciaLinea.Transferencia IsNot Nothing)
+        ' Lines with no transfer are kept; lines with a transfer are kept only when it is loaded,
+        ' because the grouping below reads TransferenciaLinea.Transferencia.
+        lstCajaFormaPago = cfp.CajaOperacion.lstCajaFormaPago.FindAll(Function(tl) tl.transferencia_linea_id <= 0 OrElse (tl.TransferenciaLinea IsNot Nothing AndAlso tl.TransferenciaLinea.Transferencia IsNot Nothing))
         ' A closing that is not yet closed still has pending closing transfers, so they are added
         ' here to appear on the voucher.
         If cfp.tipo = "CIERRE" AndAlso Not cfp.CajaOperacion.vCerrada Then
