@@ -107,7 +107,7 @@ Partial Public Class rptComprobanteVenta
             Me.DataSource = (From l In preFactura.lst_PrefacturaLinea
                              Group l By l.descripcion, l.producto_id, l.precio, l.cod_bar, l.promocion_linea_id, l.bonificacion
                                  Into Group, cantidad = Sum(l.cantidad)
-                             Select New With {.cantidad = Math.Round(cantidad, 0), .descripcion = Group.First.descripcion, .v_CodigoBarra = Group.First.v_CodigoBarra, .v_PrecioBonificado = v_moneda.CotizarDePeso(Group.First.precio), .v_Subtotal = v_moneda.CotizarDePeso(Group.Sum(Function(x) x.v_Subtotal)), .cant_bultos = Group.First.Producto.vCantBultos(cantidad)}).ToList
+                             Select New With {.cantidad = Math.Round(cantidad, 0), .descripcion = Group.First.descripcion, .v_CodigoBarra = Group.First.v_CodigoBarra, .v_PrecioBonificado = v_moneda.CotizarDePeso(Group.First.v_PrecioBonificado), .v_Subtotal = v_moneda.CotizarDePeso(Group.Sum(Function(x) x.v_Subtotal)), .cant_bultos = Group.First.Producto.vCantBultos(cantidad)}).ToList
         Else
             Me.picLogoEmpresa.Value = modFunciones.FuncUtiles.Bytes2Image(ClsVariablesSesion.Instancia.Sucursal.pic_header_reporte)
             Me.txtFecha.Value = fc.fecha

@@ -49,6 +49,12 @@ Namespace Global.modEntities
             End Get
         End Property
 
+        Public ReadOnly Property v_PrecioBonificado As Decimal
+            Get
+                Return If(cantidad = 0, precio, v_Subtotal / cantidad)
+            End Get
+        End Property
+
         Public Shared Function FillListByPreFacturaIDS(ByVal ids As List(Of Integer), ByVal Conn As MySqlConnection) As List(Of prefactura_linea)
             Return Consultar(Of prefactura_linea)(Conn, "SELECT * FROM prefactura_linea WHERE prefactura_id IN (@p0) ORDER BY id", ids)
         End Function
