@@ -90,9 +90,9 @@ Partial Public Class rptComprobantesHojaDeRuta
                            .comprobante = hrc.Remito.num_remito,
                            .cliente = hrc.Remito.EntidadDestino.ApeyNom,
                            .destino = hrc.v_DestinoYObservaciones & " " & hrc.v_Telefonos,
-                           .factura_id = IIf(IsDBNull(hrc.factura_id), 0, hrc.factura_id),
-                           .nro_factura = IIf(IsDBNull(hrc.factura_id), "", hrc.Factura.nro_factura),
-                           .MontoACobrar = IIf(IsDBNull(hrc.factura_id), 0, getMontoACobrar(hrc.Factura))}
+                           .factura_id = If(hrc.factura_id > 0, hrc.factura_id, 0),
+                           .nro_factura = If(hrc.factura_id > 0, hrc.Factura.nro_factura, ""),
+                           .MontoACobrar = If(hrc.factura_id > 0, getMontoACobrar(hrc.Factura), 0)}
         ' Rows are ordered by zone name and then by document number, so documents of the same zone
         ' appear together.
         Crosstab1.DataSource = Datos.OrderBy(Function(a) a.zona).ThenBy(Function(a) a.comprobante)
