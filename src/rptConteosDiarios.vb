@@ -538,7 +538,7 @@ Public Class rptConteosDiarios
         TableGroup18.Groupings.AddRange(New Telerik.Reporting.Grouping() {New Telerik.Reporting.Grouping("=deposito_id")})
         TableGroup18.Name = "grpDeposito"
         TableGroup18.ReportItem = Me.TextBox23
-        TableGroup18.Sortings.AddRange(New Telerik.Reporting.Sorting() {New Telerik.Reporting.Sorting("orden", Telerik.Reporting.SortDirection.Asc)})
+        TableGroup18.Sortings.AddRange(New Telerik.Reporting.Sorting() {New Telerik.Reporting.Sorting("=orden", Telerik.Reporting.SortDirection.Asc)})
         Me.Crosstab1.RowGroups.Add(TableGroup18)
         Me.Crosstab1.RowHeadersPrintOnEveryPage = True
         Me.Crosstab1.Size = New Telerik.Reporting.Drawing.SizeU(New Telerik.Reporting.Drawing.Unit(10.772075653076172R, Telerik.Reporting.Drawing.UnitType.Cm), New Telerik.Reporting.Drawing.Unit(2.2347919940948486R, Telerik.Reporting.Drawing.UnitType.Cm))
@@ -877,19 +877,19 @@ Public Class rptConteosDiarios
         Dim lstFaltantesSist As New List(Of movimiento)
         Dim lstReubicaciones As New List(Of movimiento)
 
-        lstControles = control_deposito.FillListByFecha(ClsVariablesSesion.Instancia.getConn, desde, hasta, grupoDep.id, 0)
+        lstControles = control_deposito.FillListByFecha(ClsVariablesSesion.Instancia.getConn, desde, hasta, If(grupoDep IsNot Nothing, grupoDep.id, 0), 0)
         ' Only confirmed controls appear in the report. Their confirmado times also bound the
         ' movement windows.
         lstControles = lstControles.FindAll(Function(x) x.vConfirmado)
-        lstControles.OrderBy(Function(x) x.fecha)
+        lstControles = lstControles.OrderBy(Function(x) x.fecha).ToList
 
-        lstMovimientos = movimiento.FillMovimientosByFechasSucursal(ClsVariablesSesion.Instancia.getConn, desde, hasta, 0, 0, 0, grupoDep.id, True, 0)
+        lstMovimientos = movimiento.FillMovimientosByFechasSucursal(ClsVariablesSesion.Instancia.getConn, desde, hasta, 0, 0, 0, If(grupoDep IsNot Nothing, grupoDep.id, 0), True, 0)
 
         ' These are INGRESO movements with neither remito nor factura. They feed v_reubicacionS.
         lstFaltantesSist = lstMovimientos.FindAll(Function(x) x.remito_id = 0 And x.factura_id = 0 And x.Movimiento_estado.efecto = "INGRESO").ToList
 
         ' This list comes from a separate query and feeds v_reubicacionE.
-        lstReubicaciones = movimiento.FillEgresosPorReubicacion(ClsVariablesSesion.Instancia.getConn, desde, hasta, 0, 0, 0, grupoDep.id, True)
+        lstReubicaciones = movimiento.FillEgresosPorReubicacion(ClsVariablesSesion.Instancia.getConn, desde, hasta, 0, 0, 0, If(grupoDep IsNot Nothing, grupoDep.id, 0), True)
 
         ' This list feeds v_remitosS. Non-INGRESO remito movements, gathered in the next list,
         ' feed v_remitosE.
