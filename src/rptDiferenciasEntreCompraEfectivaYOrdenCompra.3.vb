@@ -12,7 +12,7 @@ Partial Class rptDiferenciasEntreCompraEfectivaYOrdenCompra
         Me.lstF = modEntities.factura.CargarRelaciones(Me.lstF, Nothing, True)
 
         Dim lstEntidadIds As List(Of Integer) = Me.lstOCL.Select(Function(x) x.entidad_id).ToList
-        lstEntidadIds = lstEntidadIds.Union(Me.lstFL.Select(Function(x) x.entidad_id).ToList).Distinct.ToList
+        lstEntidadIds = lstEntidadIds.Union(Me.lstF.SelectMany(Function(f) f.lst_FacturaLinea).Select(Function(x) x.entidad_id).ToList).Distinct.ToList
         Dim lstEntidad As List(Of modEntities.entidad) = modEntities.entidad.FillListByEntidadIds(lstEntidadIds, modEntities.ClsVariablesSesion.Instancia.getConn)
         Dim lstProveedor As List(Of modEntities.proveedor) = modEntities.proveedor.FillListByIDS(Me.lstOC.Select(Function(x) x.proveedor_id).Distinct.ToList, modEntities.ClsVariablesSesion.Instancia.getConn)
 
