@@ -25,7 +25,7 @@ Partial Public Class rptDiferenciasEntreCompraEfectivaYOrdenCompra
 
         ' Lines are sorted first, so the same set of lines yields the same key whatever order they
         ' arrive in.
-        For Each l As Linea In lstLineas.OrderBy(Function(x) x.cantidad).ThenBy(Function(x) x.descripcion).ThenBy(Function(x) x.gasto_tipo_id).ThenBy(Function(x) x.entidad_id).ThenBy(Function(x) x.sucursal_id).ThenBy(Function(x) x.vencimiento).ThenBy(Function(x) x.impuesto_id).ThenBy(Function(x) x.servicio_id)
+        For Each l As Linea In lstLineas.OrderBy(Function(x) x.cantidad).ThenBy(Function(x) If(x.descripcion, "").ToLower.Trim).ThenBy(Function(x) x.gasto_tipo_id).ThenBy(Function(x) x.entidad_id).ThenBy(Function(x) x.sucursal_id).ThenBy(Function(x) x.vencimiento).ThenBy(Function(x) x.impuesto_id).ThenBy(Function(x) x.servicio_id)
             ' Example with TOTAL, CANTIDAD and DESCRIPCION chosen, total 10.456 and one line (2, "
             ' Tornillo "): the key is "10.46|2;tornillo".
             Dim str As String =
