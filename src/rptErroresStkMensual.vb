@@ -123,7 +123,7 @@ Public Class rptErroresStkMensual
 
                 Dim nuevoCtrl3 As New Telerik.Reporting.TextBox
                 With nuevoCtrl3
-                    .Name = "txtE_Sum_" & es.descripcion.Replace(" ", "").Replace(".", "").Replace("(", "").Replace(")", "").Replace("/", "").Replace("-", "")
+                    .Name = "txtE_Sum_" & es.id.ToString.Trim & es.descripcion.Replace(" ", "").Replace(".", "").Replace("(", "").Replace(")", "").Replace("/", "").Replace("-", "")
                     .Value = "=Sum(v_total_" & es.id.ToString.Trim & es.descripcion.Replace(" ", "").Replace(".", "").Replace("(", "").Replace(")", "").Replace("/", "").Replace("-", "") & ")"
                     .Style.TextAlign = txtTotal.Style.TextAlign
                     .Style.BorderStyle.Default = txtTotal.Style.BorderStyle.Default
