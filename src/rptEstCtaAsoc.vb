@@ -125,7 +125,7 @@ Partial Public Class rptEstCtaAsoc
                                           .vencimiento = ld.vencimiento,
                                           ld.cuota,
                                           ld.cuota_cuotas,
-                                          .comprobante = If(ld.proceso_id = 0, "Saldo al " & hasta.ToShortDateString, If(f.id > 0, f.v_PrefijoTipoNro, If(r.id > 0, r.v_PrefijoTipoNro, If(a.id > 0, a.fecha & " " & a.v_PrefijoNro, p.v_CategoriaNombre & " " & ld.comprobante)))),
+                                          .comprobante = If(ld.proceso_id = 0, "Saldo al " & desde.ToShortDateString, If(f.id > 0, f.v_PrefijoTipoNro, If(r.id > 0, r.v_PrefijoTipoNro, If(a.id > 0, a.fecha & " " & a.v_PrefijoNro, p.v_CategoriaNombre & " " & ld.comprobante)))),
                                           .anulado = If(f.anulado > 0 Or r.anulado > 0 Or a.proceso_anula_id > 0, "A", "")
                                       }).ToList
 
