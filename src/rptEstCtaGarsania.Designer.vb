@@ -450,7 +450,7 @@ Partial Class rptEstCtaGarsania
         TableGroup1.Sortings.Add(New Telerik.Reporting.Sorting("=vencimiento", Telerik.Reporting.SortDirection.Asc))
         TableGroup1.Sortings.Add(New Telerik.Reporting.Sorting("=cuota", Telerik.Reporting.SortDirection.Asc))
         TableGroup1.Visible = False
-        toggleVisibilityAction1.Targets.AddRange(New Telerik.Reporting.IActionTarget() {TableGroup1})
+        toggleVisibilityAction1.Targets.AddRange(New Telerik.Reporting.IActionTarget() {TableGroup43})
         Me.TextBox158.Action = toggleVisibilityAction1
         Me.TextBox158.Name = "TextBox158"
         Me.TextBox158.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.611R), Telerik.Reporting.Drawing.Unit.Cm(0.9R))
@@ -1422,7 +1422,7 @@ Partial Class rptEstCtaGarsania
         TableGroup65.Sortings.Add(New Telerik.Reporting.Sorting("=cuota", Telerik.Reporting.SortDirection.Asc))
         TableGroup65.Sortings.Add(New Telerik.Reporting.Sorting("=comprobante", Telerik.Reporting.SortDirection.Asc))
         TableGroup65.Visible = False
-        toggleVisibilityAction2.Targets.AddRange(New Telerik.Reporting.IActionTarget() {TableGroup65})
+        toggleVisibilityAction2.Targets.AddRange(New Telerik.Reporting.IActionTarget() {TableGroup43})
         Me.TextBox148.Action = toggleVisibilityAction2
         Me.TextBox148.Name = "TextBox148"
         Me.TextBox148.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.939R), Telerik.Reporting.Drawing.Unit.Cm(1.0R))
