@@ -22,7 +22,7 @@ Partial Public Class rptEstCtaGarsania_Resguardo
     Private cliente As cliente
     ''' <summary>
     ''' The three running totals are Shared, so every instance of this report uses the same values.
-    ''' MostrarDatos resets only _acumulado to 0.
+    ''' MostrarDatos resets all three to 0.
     ''' </summary>
     Private Shared _acumulado As Decimal
     Private Shared _acumuladoCF As Decimal
@@ -108,6 +108,8 @@ Partial Public Class rptEstCtaGarsania_Resguardo
         Dim lstCuotas = libro_diario.FillListByCuotasCliente(ClsVariablesSesion.Instancia.getConn, cliente.entidad_id, Nothing, False, "", sucur, conciliado, Nothing, Nothing, 0, False, True)
         Me.ctbMeses.DataSource = lstCuotas
         _acumulado = 0
+        _acumuladoCF = 0
+        _acumuladoSenia = 0
         ' Credit in favour covers the accounts of payment forms of type ANTICIPO whose
         ' applicability includes CLIENTE. Both checks ignore case.
         Me.lstCuentaCFIds = ClsEnumerados.Instancia.Formas_Pago.FindAll(Function(x) x.tipo.ToUpper = "ANTICIPO" And x.aplicable.ToUpper.Contains("CLIENTE")).Select(Function(X) X.cuenta_id).ToList
@@ -177,7 +179,7 @@ Partial Public Class rptEstCtaGarsania_Resguardo
                       Select ld.id, ld.proceso_id, ld.debe, ld.haber, ld.vDebePeso, ld.vHaberPeso, moneda = ld.Moneda.v_Base_o_Moneda.id, moneda_nombre = ld.Moneda.v_Base_o_Moneda.nombre _
                       , ld.vencimiento, ld.cuota, ld.cuotas, ld.cuota_cuotas _
                       , ld.comprobante, ld.sucursal_id _
-                      , detalle = If(ld.proceso_id = 0, "Saldo al " & hasta.ToShortDateString _
+                      , detalle = If(ld.proceso_id = 0, "Saldo al " & If(ld.vencimiento.Date() > hasta.Date, hasta, ld.vencimiento).ToShortDateString _
                                     , If(f.id > 0, f.v_PrefijoTipoNro, If(r.id > 0, r.v_PrefijoTipoNro, p.v_CategoriaNombre & " " & ld.comprobante))) _
                       , fecha = If(ld.proceso_id = 0, ld.vencimiento, If(f.id > 0, f.fecha, If(r.id > 0, r.fechahora, p.fechahora))) _
                       , anulado = If(f.anulado > 0 Or r.anulado > 0, "A", "") _
@@ -209,8 +211,8 @@ Partial Public Class rptEstCtaGarsania_Resguardo
             lstProcesos.Add(New proceso)
         End If
         ' This adds one saldo row per base currency, and its branch is taken from the group's
-        ' first row. A positive sum goes to debe. A zero or negative sum goes to haber unchanged,
-        ' so a sum of -150 gives haber -150 and debe 0.
+        ' first row. A positive sum goes to debe. A zero or negative sum goes to haber as a
+        ' positive amount, so a sum of -150 gives haber 150 and debe 0.
         For Each s In (From la In lstSaldo Group By al = la.Moneda.v_Base_o_Moneda.id Into g = Group).ToList
             Dim ldSaldo As New libro_diario
             With ldSaldo
@@ -223,7 +225,7 @@ Partial Public Class rptEstCtaGarsania_Resguardo
                     .debe = sumImporte
                     .haber = 0.0
                 Else
-                    .haber = sumImporte
+                    .haber = -sumImporte
                     .debe = 0.0
                 End If
                 If posterior Then
@@ -249,14 +251,14 @@ Partial Public Class rptEstCtaGarsania_Resguardo
     End Function
 
     ''' <summary>
-    ''' This total is never reset here, so it keeps growing across renders.
+    ''' This total is not reset here; MostrarDatos resets it to 0 before each render.
     ''' </summary>
     Public Overloads Shared Function getSaldoAcumuladoCF(ByVal saldo As Double) As Decimal
         _acumuladoCF += saldo
         Return _acumuladoCF
     End Function
     ''' <summary>
-    ''' This total is never reset here, so it keeps growing across renders.
+    ''' This total is not reset here; MostrarDatos resets it to 0 before each render.
     ''' </summary>
     Public Overloads Shared Function getSaldoAcumuladoSenia(ByVal saldo As Double) As Decimal
         _acumuladoSenia += saldo
