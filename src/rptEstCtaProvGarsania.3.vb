@@ -147,6 +147,8 @@ Partial Public Class rptEstCtaProvGarsania
                 Dim ppAnt = Me.lstPagProv.Find(Function(x) x.proceso_id = ppAux.LibroDiario.proceso_id)
                 If Not ppAnt Is Nothing Then
                     Me.opAux = Me.lstOrdPag.Find(Function(x) x.id = ppAnt.orden_pago_id)
+                Else
+                    Me.opAux = Nothing
                 End If
             Else
                 Me.opAux = Me.lstOrdPag.Find(Function(x) x.id = ppAux.orden_pago_id)
