@@ -130,6 +130,7 @@ Partial Public Class rptEstCtaProveedor
         p.comprobante = "Saldo inicial al " & desde.ToShortDateString
         lstProcAntic.Add(p)
         lstMonedas = lstAntic.GroupBy(Function(l) l.moneda_id, Function(moneda_id, a) New With {moneda_id, .Group = a}).Select(Function(a) a.Group.First.Moneda).ToList
+        Dim lstSaldosA As New List(Of libro_diario)
 
         For Each g In lstAntic.GroupBy(Function(ld) ld.proceso_id, Function(proceso_id, a) New With {proceso_id, .Group = a}).OrderBy(Function(a) a.Group.First.vencimiento).ThenBy(Function(a) a.Group.First.comprobante).ThenBy(Function(a) a.Group.First.proceso_id).ToList
             For Each m In lstMonedas
@@ -171,7 +172,7 @@ Partial Public Class rptEstCtaProveedor
                     lstSaldoFinal.Add(ldcc)
                 End If
                 ' sumar el saldo al saldo del proveedor
-                Dim sa As libro_diario = lstSalAnticIni.FindLast(Function(x) x.moneda_id = m.id)
+                Dim sa As libro_diario = lstSaldosA.FindLast(Function(x) x.moneda_id = m.id)
                 If Not sa Is Nothing Then
                     ld.saldo += sa.saldo
 
@@ -179,7 +180,7 @@ Partial Public Class rptEstCtaProveedor
                 End If
 
                 ' Appended rows act as the previous balance for later groups.
-                lstSalAnticIni.Add(ld)
+                lstSaldosA.Add(ld)
 
 
             Next
