@@ -185,15 +185,16 @@ Partial Public Class rptEstCtaZentanix
         ' replaces a missing one, so the id > 0 tests choose the description and date.
         Dim lstCrossTab = (From ld In lstLibroDiarioCC
                            Join p In lstProcesos On ld.proceso_id Equals p.id
+                           Where ld.proceso_id = 0 OrElse lstSucIds.Contains(ld.sucursal_id)
                            Select ld, p,
-                               f = lstFacturas.Find(Function(x) x.proceso_id = ld.proceso_id Or x.anulado = ld.proceso_id),
-                               r = lstRecibos.Find(Function(x) x.proceso_id = ld.proceso_id Or x.anulado = ld.proceso_id)
+                               f = lstFacturas.Find(Function(x) ld.proceso_id <> 0 AndAlso (x.proceso_id = ld.proceso_id Or x.anulado = ld.proceso_id)),
+                               r = lstRecibos.Find(Function(x) ld.proceso_id <> 0 AndAlso (x.proceso_id = ld.proceso_id Or x.anulado = ld.proceso_id))
                            Select ld, p, f = If(f, New factura), r = If(r, New recibo),
                                marcado = r Is Nothing And lstDeudaCC.Exists(Function(x) x.comprobante = ld.comprobante And x.cuota = ld.cuota And x.cuenta_id = ld.cuenta_id And x.sucursal_id = ld.sucursal_id)
                            Select ld.id, ld.proceso_id, ld.debe, ld.haber, ld.vDebePeso, ld.vHaberPeso, moneda_id = ld.Moneda.v_Base_o_Moneda.id,
                                moneda_nombre = ld.Moneda.v_Base_o_Moneda.nombre, moneda_orden = ld.Moneda.v_Base_o_Moneda.orden, ld.vencimiento, ld.cuota, ld.cuotas,
                                ld.cuota_cuotas, ld.comprobante, ld.sucursal_id,
-                               descripcion = If(ld.proceso_id = 0, "Saldo al " & desde.ToShortDateString,
+                               descripcion = If(ld.proceso_id = 0, If(ld.vencimiento.Date > hasta.Date, "Saldo posterior al " & hasta.ToShortDateString, "Saldo al " & desde.ToShortDateString),
                                              If(f.id > 0, f.v_PrefijoTipoNro,
                                              If(r.id > 0, r.v_PrefijoTipoNro, p.v_CategoriaNombre & " " & ld.comprobante))),
                                fecha = If(ld.proceso_id = 0, ld.vencimiento,
