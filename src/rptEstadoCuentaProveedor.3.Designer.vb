@@ -53,7 +53,7 @@ Partial Public Class rptEstadoCuentaProveedor
                 End If
                 'aca pasamos el saldo del periodo anterior a la linea del periodo de este reporte anual.
                 Dim faux = lstSalAnticIni.FindLast(Function(x) x.moneda_id = mn.id) 'aunque este filtrado por moneda... siempre saldo es solo uno.
-                If faux IsNot Nothing Then
+                If faux IsNot Nothing AndAlso pc.proceso_id <> 0 Then 'el renglon de saldo inicial ya incluye el saldo anterior.
                     lx.saldo += faux.saldo
                 End If
                 lstSalAnticIni.Add(lx)
