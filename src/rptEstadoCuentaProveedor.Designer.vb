@@ -572,7 +572,7 @@ Partial Class rptEstadoCuentaProveedor
         Me.TextBox103.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         Me.TextBox103.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox103.StyleName = ""
-        Me.TextBox103.Value = "=vencimiento"
+        Me.TextBox103.Value = "=fecha"
         '
         'TextBox32
         '
