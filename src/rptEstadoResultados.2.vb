@@ -55,7 +55,7 @@ Partial Public Class rptEstadoResultados
         If sucursalId <> 0 Then
             Dim s = ClsEnumerados.Instancia.lst_Sucursal.Find(Function(x) x.id = sucursalId)
 
-            If s IsNot Nothing Then Me.txtFechas.Value = "Sucursal: " & s.nombre
+            If s IsNot Nothing Then Me.txtFechas.Value &= "Sucursal: " & s.nombre & vbCrLf
 
             Me.sucursalId = sucursalId
         End If
