@@ -165,6 +165,7 @@ Public Class rptEtiquetaCodBar
             Me.txtDescripcion2.Style.Font.Size = Me.txtDescripcion1.Style.Font.Size
             Me.txtCodebar1.Size = CmSize(4.7, 1.9)
             Me.txtCodebar2.Size = Me.txtCodebar1.Size
+            Me.txtCodebar2.Location = New Telerik.Reporting.Drawing.PointU(Me.txtDescripcion2.Location.X, Me.txtCodebar2.Location.Y)
             Me.txtPrecio1.Visible = False
             Me.txtPrecio2.Visible = Me.txtPrecio1.Visible
         End If
