@@ -165,7 +165,6 @@ Partial Public Class rptFEPadre
             'Domicilio comercial
             If .Factura.vIdClienteSucAdic > 0 Then
                 Me.txtFacDomicilioComercial.Value = .Factura.ClienteSucursal.direccion
-                Me.txtFacDomicilioComercial.Value = .Factura.Cliente.domicilio
 
                 If parametro.GetValor("LOCALIDAD EN FACTURA ELECTRONICA", "0", "1=Se agrega la localidad y provincia en el domicilio del cliente en el comprobante de Factura Electr�nica. 0=No se agrega la localidad.", ClsEnumerados.Acceso.SoloSistema, "VENTA") = "1" Then
                     Me.txtFacDomicilioComercial.Value &= " " & Factura.ClienteSucursal.Localidad.vLocalidadProvincia
@@ -184,6 +183,7 @@ Partial Public Class rptFEPadre
                 ' Falls back to "DNI:" when the document type has no description.
                 Me.lblDocTipo.Value = "DNI:"
             End If
+            Me.txtCliCondIva.Value = .Factura.Entidad.iva.ToUpper
             'Se muestra consumidor final si corresponde
             If Factura.vConsumidorFinal Then
                 Me.txtCliApeYNom.Value = "CONSUMIDOR FINAL"
@@ -191,7 +191,6 @@ Partial Public Class rptFEPadre
                 Me.txtFacDomicilioComercial.Value = ""
             End If
             Me.txtCliCuit.Value = .fe_NumeroDocumento
-            Me.txtCliCondIva.Value = .Factura.Entidad.iva.ToUpper
 
             'Las observaciones se imprimen sólo si la factura lo indica
             If .Factura.hasAdicional("imprimir_observaciones", "1") Then
