@@ -66,13 +66,9 @@ Partial Public Class rptFacturaCompra
             ' is shown as "0" and the line is dropped.
             Me.ctbLineasPresup.DataSource = fuente.Where(Function(lin) lin.cantidad > 0).ToList
 
-            If Not param_ValoresBonifEnFactPrueba Then
-                ' The total still uses every line in lst_FacturaLinea, including those filtered
-                ' out of the table.
-                txtTotal.Value = String.Format("{0:C2}", .lst_FacturaLinea.Sum(Function(x) x.v_Subtotal) / .lst_FacturaLinea.Sum(Function(x) x.cantidad))
-            Else
-                txtTotal.Value = String.Format("{0:C2}", .lst_FacturaLinea.Sum(Function(x) x.v_Subtotal))
-            End If
+            ' The total still uses every line in lst_FacturaLinea, including those filtered
+            ' out of the table.
+            txtTotal.Value = String.Format("{0:C2}", .lst_FacturaLinea.Sum(Function(x) x.v_Subtotal))
 
 
             ' Braces are removed so the text is not read as a Telerik embedded expression.
