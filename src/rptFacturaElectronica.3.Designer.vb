@@ -130,14 +130,14 @@ Partial Class rptFacturaElectronica
         TableGroup7.Name = "group5"
         TableGroup7.ReportItem = Me.TextBox73
         TableGroup4.ChildGroups.Add(TableGroup5)
-        TableGroup4.ChildGroups.Add(TableGroup6)
-        TableGroup4.ChildGroups.Add(TableGroup7)
         TableGroup4.Filters.Add(New Telerik.Reporting.Filter("=mostrarBonificacion", Telerik.Reporting.FilterOperator.Equal, "=True"))
         TableGroup4.Groupings.Add(New Telerik.Reporting.Grouping("=mostrarBonificacion"))
         TableGroup4.Name = "mostrarBonificacion"
         TableGroup4.Sortings.Add(New Telerik.Reporting.Sorting("=mostrarBonificacion", Telerik.Reporting.SortDirection.Asc))
         Me.crtLineasFacA.ColumnGroups.Add(TableGroup1)
         Me.crtLineasFacA.ColumnGroups.Add(TableGroup4)
+        Me.crtLineasFacA.ColumnGroups.Add(TableGroup6)
+        Me.crtLineasFacA.ColumnGroups.Add(TableGroup7)
         Me.crtLineasFacA.Corner.SetCellContent(0, 0, Me.TextBox13)
         Me.crtLineasFacA.Corner.SetCellContent(0, 2, Me.TextBox23)
         Me.crtLineasFacA.Corner.SetCellContent(0, 1, Me.txtTitDescripcionFacA)
