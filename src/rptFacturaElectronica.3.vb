@@ -169,7 +169,6 @@ Partial Public Class rptFacturaElectronica
             If .Factura.vIdClienteSucAdic > 0 Then
                 txtFacDomicilioComercial.Value = .Factura.ClienteSucursal.direccion
 
-                txtFacDomicilioComercial.Value = .Factura.Cliente.domicilio
                 If "1" = parametro.GetValor("LOCALIDAD EN FACTURA ELECTRONICA", "0", "1=Se agrega la localidad y provincia en el domicilio del cliente en el comprobante de Factura Electrónica. 0=No se agrega la localidad.", ClsEnumerados.Acceso.Composicion_Comprobante, "VENTA") Then
                     txtFacDomicilioComercial.Value += " " & Factura.ClienteSucursal.Localidad.vLocalidadProvincia
                 End If
@@ -192,7 +191,7 @@ Partial Public Class rptFacturaElectronica
                 txtFacDomicilioComercial.Value = ""
             End If
             txtCliCuit.Value = .fe_NumeroDocumento
-            txtCliCondIva.Value = .Factura.Entidad.iva.ToUpper
+            If Not Factura.vConsumidorFinal Then txtCliCondIva.Value = .Factura.Entidad.iva.ToUpper
 
             Dim lstFacturaLinea As List(Of factura_electronica_linea) = LineasFactura(phm, strTitulo)
             Dim tieneBonificacion As Boolean = "1" = parametro.GetValor("BONIFICACION EN FACTURA ELECTRONICA", "1", "1=Se muestra la bonificación en el comprobante de Factura Electrónica. 0=No sale la columna bonificación, y el precio unitario es igual al subtotal dividido la cantidad.", ClsEnumerados.Acceso.Composicion_Comprobante, "VENTA")
@@ -202,7 +201,7 @@ Partial Public Class rptFacturaElectronica
 
             Dim tieneBultos As Boolean = False
             If Not String.IsNullOrWhiteSpace(propiedadBulto) Then
-                If ClsEnumerados.Instancia.lst_Propiedad.Exists(Function(p) p.v_Nombre = propiedadBulto) Then tieneBultos = True
+                If ClsEnumerados.Instancia.lst_Propiedad.Exists(Function(p) propiedadBulto.Split(","c).Any(Function(n) n.Trim = p.v_Nombre)) Then tieneBultos = True
             End If
 
             '--> Si no tiene bultos, modifico el ancho de Descripcion y el lugar de Tit. Bonif.
@@ -305,7 +304,7 @@ Partial Public Class rptFacturaElectronica
 
             ' Each group is passed to phm.cargarIvaLinea, and the results become the rows of the
             ' VAT breakdown table.
-            crtTotalesFacADiscr.DataSource = lstFacturaLinea.GroupBy(Function(l) (New With {l.iva, l.tipo_iva}), Function(k, a) (New With {k.iva, k.tipo_iva, a})).Select(AddressOf phm.cargarIvaLinea)
+            crtTotalesFacADiscr.DataSource = lstFacturaLinea.GroupBy(Function(l) (New With {Key l.iva, Key l.tipo_iva}), Function(k, a) (New With {k.iva, k.tipo_iva, a})).Select(AddressOf phm.cargarIvaLinea)
 
             crtLineasFacA.DataSource = ltrLineas
             crtLineasFac.DataSource = ltrLineas
