@@ -49,7 +49,7 @@ Partial Public Class rptFacturaElectronica
                     ' instead, which avoids dividing by zero. Example: price 200, quantity 3,
                     ' discount 60 gives 10%.
                     If bonifAux <> 0 Then
-                        linea.bonificacion = Math.Round((CDbl(linea.bonificacion) * 100) / bonifAux, 2) & "%"
+                        linea.bonificacion = Math.Round((CDbl(bonif) * 100) / bonifAux, 2) & "%"
                     Else
                         linea.bonificacion = facLin.vAdicPorcPromocion & "%"
                     End If
@@ -76,7 +76,7 @@ Partial Public Class rptFacturaElectronica
 
                     Dim bonifAux As Double = CDbl(Redondear(facLin.precio)) * CDbl(linea.cantidad)
                     If bonifAux <> 0 Then
-                        linea.bonificacion = Math.Round((CDbl(linea.bonificacion) * 100) / bonifAux, 2) & "%"
+                        linea.bonificacion = Math.Round((CDbl(facLin.bonificacion) * 100) / bonifAux, 2) & "%"
                     Else
                         linea.bonificacion = facLin.vAdicPorcPromocion & "%"
                     End If
