@@ -171,14 +171,14 @@ Partial Public Class rptFacturaElectronicaConTalonRetiro
             End If
             txtCliCuit.Value = .fe_NumeroDocumento
 
-            txtCliCondIva.Value = .Factura.Entidad.iva.ToUpper
+            If Not Factura.vConsumidorFinal Then txtCliCondIva.Value = .Factura.Entidad.iva.ToUpper
 
             Dim lineasFac As List(Of factura_electronica_linea) = LineasFactura(facElec, letraFacElec)
             Dim mostrarBonificacion As Boolean = "1" = modEntities.parametro.GetValor("BONIFICACION EN FACTURA ELECTRONICA", "1", "1=Se muestra la bonificaci�n en el comprobante de Factura Electr�nica. 0=No sale la columna bonificaci�n, y el precio unitario es igual al subtotal dividido la cantidad.", modEntities.ClsEnumerados.Acceso.VENTA, "VENTA")
             Dim propiedadBulto As String = modEntities.parametro.GetValor("PROPIEDAD BULTO", "m2 por CAJA,UNIDAD POR CAJA", "Indicar, separadas por coma, los nombres de las propiedades que permiten indicar la cantidad unitaria por cada bulto. Ej: m2 por CAJA,Metros por Rollo, etc.")
             Dim tieneBultos As Boolean = False
             If Not String.IsNullOrWhiteSpace(propiedadBulto) Then
-                If modEntities.ClsEnumerados.Instancia.lst_Propiedad.Exists(Function(x) propiedadBulto.Split(",").Contains(x.nombre.ToUpper)) Then
+                If modEntities.ClsEnumerados.Instancia.lst_Propiedad.Exists(Function(x) propiedadBulto.Split(","c).Any(Function(p) p.Trim.ToUpper = x.nombre.Trim.ToUpper)) Then
                     tieneBultos = True
                 End If
             End If
@@ -228,7 +228,7 @@ Partial Public Class rptFacturaElectronicaConTalonRetiro
             '****************************************************
             txtLeyendaArca.Visible = True
             txtLeyendaArca.Value = "Régimen de Transparencia Fiscal al Consumidor (Ley 27.743)" & vbCrLf &
-                $"IVA Contenido: {Format(facElec.fe_TotalIva(21), "$#,##0.00")}" & vbCrLf &
+                $"IVA Contenido: {Format(facElec.Factura.lst_FacturaLinea.Sum(Function(x) x.TotIvaPeso), "$#,##0.00")}" & vbCrLf &
                 $"Otros Impuestos Nacionales Indirectos: {Format(facElec.fe_ImporteOtrosTributos, "$#,##0.00")}"
 
             Dim leyendaMonotrib As String = modEntities.cfg_Configuracion.Param_LEYENDA_FACTURA_A_MONOTRIBUTISTA
@@ -259,7 +259,7 @@ Partial Public Class rptFacturaElectronicaConTalonRetiro
                                                      Return CDec(x.pagSubTotal)
                                                  End Function),
                                              .grav_descuento = lineas.Sum(Function(x) x.bonificacion),
-                                             .grav_descripcion = lineas.Sum(Function(x) FuncUtiles.SoloNumeros(x.iva)) & "%",
+                                             .grav_descripcion = FuncUtiles.SoloNumeros(iva) & "%",
                                              .monotrib_descripcion = iva
                                          })
 
