@@ -38,7 +38,7 @@ Partial Public Class rptFacturaElectronicaConTalonRetiro
                     If precioPorCantidad <> 0 Then
                         ' The percentage is discount over price times quantity, e.g. 10 on 2 units
                         ' of 50 gives 10%.
-                        fel.bonificacion = Math.Round((CDbl(fel.bonificacion) * 100) / precioPorCantidad, 2) & "%"
+                        fel.bonificacion = Math.Round((Double.Parse(fel.bonificacion, NumberStyles.Currency, CultureInfo.GetCultureInfo("es-AR")) * 100) / precioPorCantidad, 2) & "%"
                     Else
                         fel.bonificacion = l.vAdicPorcPromocion & "%"
                     End If
@@ -59,11 +59,11 @@ Partial Public Class rptFacturaElectronicaConTalonRetiro
                 fel.cantidad = l.cantidad
                 fel.unidad_medida = fel.GetUnidadMedida("07")
                 fel.precio = Redondear(CType(l.precio, Decimal)) * factor
-                fel.bonificacion = CDbl(l.bonificacion).ToString("C", CultureInfo.GetCultureInfo("es-AR"))
+                fel.bonificacion = (CDbl(l.bonificacion) * factor).ToString("C", CultureInfo.GetCultureInfo("es-AR"))
                 If cfg_Configuracion.Param_MOSTRAR_BONIFICACION_EN_PORCENTAJE Then
                     Dim pxc As Double = Redondear(CType(l.precio, Decimal)) * fel.cantidad
                     If pxc <> 0 Then
-                        fel.bonificacion = Math.Round((CDbl(fel.bonificacion) * 100) / pxc, 2) & "%"
+                        fel.bonificacion = Math.Round((CDbl(l.bonificacion) * 100) / pxc, 2) & "%"
                     Else
                         fel.bonificacion = l.vAdicPorcPromocion & "%"
                     End If
