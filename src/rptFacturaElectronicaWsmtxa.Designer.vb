@@ -869,7 +869,7 @@ Partial Class rptFacturaElectronicaWsmtxa
         TableGroup7.Name = "Group2"
         TableGroup7.ReportItem = Me.txtDescripcionFacA
         TableGroup6.ChildGroups.Add(TableGroup7)
-        TableGroup6.Groupings.AddRange(New Telerik.Reporting.Grouping() {New Telerik.Reporting.Grouping("=codigo"), New Telerik.Reporting.Grouping("=precio"), New Telerik.Reporting.Grouping("=bonificacion")})
+        TableGroup6.Groupings.AddRange(New Telerik.Reporting.Grouping() {New Telerik.Reporting.Grouping(Nothing)})
         TableGroup6.Name = "RowGroup"
         TableGroup6.ReportItem = Me.txtCodigoFacA
         Me.crtLineasFacA.RowGroups.Add(TableGroup6)
@@ -1292,7 +1292,7 @@ Partial Class rptFacturaElectronicaWsmtxa
         TableGroup30.Name = "Group2"
         TableGroup30.ReportItem = Me.txtDescripcionFac
         TableGroup29.ChildGroups.Add(TableGroup30)
-        TableGroup29.Groupings.AddRange(New Telerik.Reporting.Grouping() {New Telerik.Reporting.Grouping("=codigo"), New Telerik.Reporting.Grouping("=precio"), New Telerik.Reporting.Grouping("=bonificacion")})
+        TableGroup29.Groupings.AddRange(New Telerik.Reporting.Grouping() {New Telerik.Reporting.Grouping(Nothing)})
         TableGroup29.Name = "RowGroup"
         TableGroup29.ReportItem = Me.txtCodigoFac
         Me.crtLineasFac.RowGroups.Add(TableGroup29)
