@@ -420,7 +420,7 @@ Partial Class rptFacturaNoConciliadaSrJalravio
         Me.PageFooterSection1.Height = New Telerik.Reporting.Drawing.Unit(1.6999002695083618R, Telerik.Reporting.Drawing.UnitType.Cm)
         Me.PageFooterSection1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.tbxTotal, Me.tbxLabelTotal, Me.tbxCampo1, Me.tbxCampo2, Me.tbxCampo3, Me.tbxCampo4})
         Me.PageFooterSection1.Name = "PageFooterSection1"
-        Me.PageFooterSection1.PrintOnFirstPage = False
+        Me.PageFooterSection1.PrintOnFirstPage = True
         '
         'tbxTotal
         '
