@@ -100,7 +100,7 @@ Partial Public Class rptFacturaPreImpreso
                 ' empty lines.
                 For j As Integer = 1 To vCantidadLineas - vCantLineasUltimaPagina
                     Dim vLineaVacia As New modEntities.factura_linea
-                    If vCantPaginasCompletas > 1 Then
+                    If vCantPaginasCompletas > 0 Then
                         Dim vFc As New modEntities.factura
                         vFc = F.Clone
                         vFc.nro_factura = vNroOriginalFc & " Hoja " & vCantPaginasCompletas
