@@ -170,7 +170,7 @@ Partial Public Class rptFacturaPreImpresoBelvitix
         ' payment methods leave uncovered goes to the current account, e.g. total 1000 minus
         ' payments 600 gives CTA CTE 400.00.
         If Math.Abs(SumaFP) < Math.Abs(MonedaImpresion.CotizarDePeso(Fc.v_TotalFactura)) Then
-            txtFormaPago.Value &= "CTA CTE " & String.Format("{0:N2}", MonedaImpresion.CotizarDePeso(Math.Round(Fc.v_TotalFactura - SumaFP, 2))) & vbNewLine
+            txtFormaPago.Value &= "CTA CTE " & String.Format("{0:N2}", Math.Round(MonedaImpresion.CotizarDePeso(Fc.v_TotalFactura) - SumaFP, 2)) & vbNewLine
         End If
         If Fc.tipo = "A" Then
             ' Line nets are already in the print currency, so no further conversion is done here.
