@@ -415,7 +415,7 @@ Public Class rptFacturaPreImpresoGarsania
 
     Private Class linea
         Public Property codigo As String = ""
-        Public Property cantidad As Int32 = 0
+        Public Property cantidad As Double = 0
         Public ReadOnly Property vCantidad As String
             Get
                 ' A zero quantity marks a padding line and prints blank.
