@@ -137,11 +137,7 @@ Public Class rptFacturaPrueba
 
             MostrarSeccionContratos(Factura) 'task_id=3159
 
-            If MostarBonificacion = False Then
-                Me.txtTotal.Value = String.Format("{0:C2}", .lst_FacturaLinea.Sum(Function(x) x.v_Subtotal) / .lst_FacturaLinea.Sum(Function(x) x.cantidad))
-            Else
-                Me.txtTotal.Value = String.Format("{0:C2}", .lst_FacturaLinea.Sum(Function(x) x.v_Subtotal))
-            End If
+            Me.txtTotal.Value = String.Format("{0:C2}", .lst_FacturaLinea.Sum(Function(x) x.v_Subtotal))
 
             Dim lPrecios = .vListaPrecio
             Me.tbxListaPrecios.Value = lPrecios.nombre & " - " & lPrecios.descripcion
