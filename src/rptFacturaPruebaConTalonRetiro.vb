@@ -138,13 +138,9 @@ Public Class rptFacturaPruebaConTalonRetiro
             MostrarSeccionContratos(Factura)
 
             'TOTAL
-            If Not ab Then
-                Me.txtTotal.Value = String.Format("{0:C2}", (.lst_FacturaLinea.Sum(Function(x) x.v_Subtotal) / .lst_FacturaLinea.Sum(Function(x) x.cantidad)))
-            Else
-                ' The total sums every line in lst_FacturaLinea, including lines with zero
-                ' quantity that the table leaves out.
-                Me.txtTotal.Value = String.Format("{0:C2}", (.lst_FacturaLinea.Sum(Function(x) x.v_Subtotal)))
-            End If
+            ' The total sums every line in lst_FacturaLinea, including lines with zero
+            ' quantity that the table leaves out.
+            Me.txtTotal.Value = String.Format("{0:C2}", (.lst_FacturaLinea.Sum(Function(x) x.v_Subtotal)))
 
             'LISTA DE PRECIOS
             Dim listaPrecio = .vListaPrecio
