@@ -128,8 +128,8 @@ Partial Public Class rptFacturaRemito
                 txtImpTotal.Value = String.Format("{0:C2}", .lst_FacturaLinea.Select(Function(x) x.v_Subtotal).Sum)
 
                 ' Packaging text and the comp flag are only filled when factCompleta is True.
-                Dim dsB = .lst_FacturaLinea.Select(Function(fl) New With {.factura_id = fl.factura_id, .comp = If(factCompleta, 1, 0), .rubro_id = fl.Producto.Rubro.vRaiz.id,
-                 .rubro_desc = fl.Producto.Rubro.vRaiz.descripcion, .servicio_id = fl.servicio_id, .rubro_orden = fl.Producto.Rubro.vRaiz.orden, .sub_rubro_orden = fl.Producto.Rubro.orden, .producto_id = fl.producto_id,
+                Dim dsB = .lst_FacturaLinea.Select(Function(fl) New With {.factura_id = fl.factura_id, .comp = If(factCompleta, 1, 0), .rubro_id = If(fl.Producto Is Nothing, Nothing, fl.Producto.Rubro.vRaiz.id),
+                 .rubro_desc = If(fl.Producto Is Nothing, Nothing, fl.Producto.Rubro.vRaiz.descripcion), .servicio_id = fl.servicio_id, .rubro_orden = If(fl.Producto Is Nothing, Nothing, fl.Producto.Rubro.vRaiz.orden), .sub_rubro_orden = If(fl.Producto Is Nothing, Nothing, fl.Producto.Rubro.orden), .producto_id = fl.producto_id,
                  .producto_desc = fl.descripcion, .cantidad = fl.cantidad, .Empaque = If(factCompleta, fl.vStrEmpaque, ""), .subtotal = fl.v_Subtotal})
                 ctbDetalleFactura.DataSource = dsB
             End With
