@@ -2272,7 +2272,7 @@ Partial Class rptFacturaRemito
         Me.Style.Font.Size = Telerik.Reporting.Drawing.Unit.Point(8.0R)
         Me.Style.Padding.Right = Telerik.Reporting.Drawing.Unit.Cm(0.1R)
         Me.Style.Padding.Top = Telerik.Reporting.Drawing.Unit.Cm(0.0R)
-        Me.Width = Telerik.Reporting.Drawing.Unit.Cm(20.1R)
+        Me.Width = Telerik.Reporting.Drawing.Unit.Cm(20.0R)
         CType(Me, System.ComponentModel.ISupportInitialize).EndInit()
 
     End Sub
