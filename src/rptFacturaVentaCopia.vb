@@ -14,7 +14,7 @@ Partial Public Class rptFacturaVentaCopia
 
     Private Class linea
         Public Property codigo() As String = ""
-        Public Property cantidad() As Integer = 0
+        Public Property cantidad() As Double = 0
         Public Property descripcion() As String = ""
         Public Property neto() As Decimal = 0
         Public Property subtotal() As Decimal = 0
@@ -111,11 +111,13 @@ Partial Public Class rptFacturaVentaCopia
             If lista_refinanciaciones.Count > 0 Then
                 Dim rl As New linea
                 ' The first refinancing line itself becomes the merged line, so it keeps that
-                ' line's code, quantity, IVA and luxury tax; only neto is summed. With neto 100
-                ' and 50, the merged line has neto 150.
+                ' line's code, IVA and luxury tax; its quantity becomes one and neto is the sum of
+                ' each line's quantity times neto. With neto 100 and 50 at quantity one, the merged
+                ' line has neto 150.
                 rl = lista_refinanciaciones.First
                 rl.descripcion = "REFINANCIACION"
-                rl.neto = lista_refinanciaciones.Sum(Function(x) x.neto)
+                rl.neto = lista_refinanciaciones.Sum(Function(x) x.cantidad * x.neto)
+                rl.cantidad = 1
                 lista.Add(rl)
             End If
 
