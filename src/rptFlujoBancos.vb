@@ -49,6 +49,7 @@ Public Class rptFlujoBancos
     ''' </summary>
     Private Shared lstLD As List(Of libro_diario) = New List(Of libro_diario)
     Private Shared lstSalIni As List(Of libro_diario) = New List(Of libro_diario)
+    Private Shared lstCuentasFecha As List(Of KeyValuePair(Of Integer, Date)) = New List(Of KeyValuePair(Of Integer, Date))
 
     Private Sub InitializeComponent()
         Dim TableGroup1 As Telerik.Reporting.TableGroup = New Telerik.Reporting.TableGroup()
@@ -187,7 +188,7 @@ Public Class rptFlujoBancos
         Me.TextBox13.Style.Padding.Top = New Unit(0.05000000074505806R, UnitType.Cm)
         Me.TextBox13.Style.TextAlign = HorizontalAlign.Right
         Me.TextBox13.StyleName = ""
-        Me.TextBox13.Value = "= getSaldoInicial(banco_cuenta_id, Min(fechahora))"
+        Me.TextBox13.Value = "= getSaldoInicialTotal(Min(fechahora))"
         '
         'TextBox17
         '
@@ -391,7 +392,7 @@ Public Class rptFlujoBancos
         Me.TextBox15.Style.Padding.Top = New Unit(0.05000000074505806R, UnitType.Cm)
         Me.TextBox15.Style.TextAlign = HorizontalAlign.Right
         Me.TextBox15.StyleName = ""
-        Me.TextBox15.Value = "= Acumular(debe-haber) + getSaldoInicial(banco_cuenta_id, Min(fechahora))"
+        Me.TextBox15.Value = "= Acumular(debe-haber) + getSaldoInicialTotal(Min(fechahora))"
         '
         'TextBox2
         '
@@ -552,7 +553,7 @@ Public Class rptFlujoBancos
         'Son procesos que por alguna razon tiene asentados dinero directamente en la cuenta Puente en lugar de asentarlo en el Gasto
         ' lo que se hace es que los muestra como un gasto
 
-        Me.ctbBancos.DataSource = (From ld In lstLD
+        Dim datos = (From ld In lstLD
                                    Join p In lstProc On ld.proceso_id Equals p.id
                                    Let esGasto = lstProcGBIds.Contains(ld.proceso_id),
                                        esLineaBanco = lstCuentasIds.Contains(ld.cuenta_id)
@@ -566,6 +567,8 @@ Public Class rptFlujoBancos
                                     .debe = If(esGasto, ld.debe * -1, ld.debe), .haber = If(esGasto, ld.haber * -1, ld.haber),
                                     .debeFC = 0, .haberFC = 0, .detalle = ld.Cuenta_Descripcion, .vGrupo = p.Proceso_cat.descripcion
                                    }).ToList()
+        lstCuentasFecha = datos.Select(Function(d) New KeyValuePair(Of Integer, Date)(d.banco_cuenta_id, CDate(d.fechahora))).ToList()
+        Me.ctbBancos.DataSource = datos
     End Sub
 
     ''' <summary>
@@ -624,6 +627,11 @@ Public Class rptFlujoBancos
                                                           And x.vencimiento < desdeFec).Sum(Function(y) (y.debe - y.haber))
 
         Return SaldoIni
+    End Function
+
+    Public Shared Function getSaldoInicialTotal(ByVal aFecha As Date) As Decimal
+        Return lstCuentasFecha.Where(Function(x) x.Value.Year = aFecha.Year And x.Value.Month = aFecha.Month) _
+                              .Select(Function(x) x.Key).Distinct.Sum(Function(id) getSaldoInicial(id, aFecha))
     End Function
 
 End Class
