@@ -26,7 +26,7 @@ Partial Public Class rptFlujoFondos
         If sucursal_id <> 0 Then
             Dim sucu As sucursal = ClsEnumerados.Instancia.lst_Sucursal.Find(Function(x) x.id = sucursal_id)
             If sucu IsNot Nothing Then
-                txtFechas.Value = "Sucursal: " & sucu.nombre
+                txtFechas.Value &= "Sucursal: " & sucu.nombre & vbCrLf
             End If
         End If
 
@@ -46,7 +46,7 @@ Partial Public Class rptFlujoFondos
         AdecuarParametros()
 
         Dim lstLibroDiario As New List(Of libro_diario)
-        lstLibroDiario = libro_diario.FillListFlujoFondos(desde, hasta, 0, conciliados, Real)
+        lstLibroDiario = libro_diario.FillListFlujoFondos(desde, hasta, sucursal_id, conciliados, Real)
 
         ' With no entries, neither crosstab gets a DataSource and lstAcumular keeps its previous
         ' contents.
@@ -134,13 +134,14 @@ Partial Public Class rptFlujoFondos
 
     ''' <summary>
     ''' Sums debe minus haber over lstAcumular, converting through Cotizar when moneda_id isn't 1.
-    ''' Both filters apply separately, not as a date-then-comprobante order. With (1/3, "A-2", debe
-    ''' 100) and (2/3, "A-1", haber 40), a call for (2/3, "A-1") returns -40, because "A-2" &gt;
-    ''' "A-1". Comprobante comparison is textual and case-insensitive under Option Compare Text.
+    ''' Entries count in date-then-comprobante order: every earlier date, and on the same date only
+    ''' comprobantes up to the given one. With (1/3, "A-2", debe 100) and (2/3, "A-1", haber 40), a
+    ''' call for (2/3, "A-1") returns 60. Comprobante comparison is textual and case-insensitive
+    ''' under Option Compare Text.
     ''' </summary>
     Public Shared Function getAcumulado(hastaInclusive As Date, comprobante As String, obj As Object) As Decimal
         Dim acumulados = (From l In lstAcumular
-                          Where l.vencimiento <= hastaInclusive And l.comprobante <= comprobante
+                          Where l.vencimiento < hastaInclusive Or (l.vencimiento = hastaInclusive And l.comprobante <= comprobante)
                           Order By l.vencimiento, l.comprobante)
 
         If acumulados.Count > 0 Then
