@@ -104,7 +104,7 @@ Partial Public Class rptGeneralVentas
             ld_sin_conciliados.RemoveAll(Function(x) x.moneda_id <> 1)
 
             'lista de procesos_ids
-            Dim procesosCliente = ld_sin_conciliados.FindAll(Function(x) strcuentasCliente.Contains(x.cuenta_id)).Select(Function(x) x.proceso_id).ToList
+            Dim procesosCliente = ld_sin_conciliados.FindAll(Function(x) cuentasCliente.Exists(Function(c) c.id = x.cuenta_id)).Select(Function(x) x.proceso_id).ToList
             Dim idsProcesos = (From x In ld_sin_conciliados Select x.proceso_id).Distinct.ToList
             ' Invoices of the processes plus annulled invoices. The loop below merges them by id,
             ' so an invoice returned by both queries is listed once.
@@ -129,11 +129,11 @@ Partial Public Class rptGeneralVentas
             ' Distinct process ids that have a line on a customer counterpart account. The four
             ' sales lists below join on this set, so a process without such a line appears in none
             ' of the totals.
-            Dim l_factura = (From l In ld_sin_conciliados Where strcuentasClienteHaber.Contains(l.cuenta_id) Group By l.proceso_id Into Group Select Group.First.proceso_id).ToList
-            Dim l_ventas_contado = (From l In ld_sin_conciliados Join f In l_facturas On l.proceso_id Equals (f.proceso_id Or f.anulado) Join v In l_factura On l.proceso_id Equals v Where f.tipo_factura = "VENTA" And strcuentasIngresoVentas.Contains(l.cuenta_id) And Not procesosCliente.Contains(l.proceso_id) Select l).ToList
-            Dim l_ventas_credito = (From l In ld_sin_conciliados Join f In l_facturas On l.proceso_id Equals f.proceso_id Join v In l_factura On l.proceso_id Equals v Where f.tipo_factura = "VENTA" And strcuentasIngresoVentas.Contains(l.cuenta_id) And procesosCliente.Contains(l.proceso_id) Select l).ToList
-            Dim l_notas_credito = (From l In ld_sin_conciliados Join f In l_facturas On l.proceso_id Equals f.proceso_id Join v In l_factura On l.proceso_id Equals v Where f.tipo_factura = "NOTA DE CREDITO" And strcuentasIngresoVentas.Contains(l.cuenta_id) Select l).ToList
-            Dim l_notas_debito = (From l In ld_sin_conciliados Join f In l_facturas On l.proceso_id Equals f.proceso_id Join v In l_factura On l.proceso_id Equals v Where f.tipo_factura = "NOTA DE DEBITO" And strcuentasIngresoVentas.Contains(l.cuenta_id) Select l).ToList
+            Dim l_factura = (From l In ld_sin_conciliados Where cuentasClienteHaber.Exists(Function(c) c.id = l.cuenta_id) Group By l.proceso_id Into Group Select Group.First.proceso_id).ToList
+            Dim l_ventas_contado = (From l In ld_sin_conciliados Join f In l_facturas On l.proceso_id Equals (f.proceso_id Or f.anulado) Join v In l_factura On l.proceso_id Equals v Where f.tipo_factura = "VENTA" And cuentasIngresoVentas.Exists(Function(c) c.id = l.cuenta_id) And Not procesosCliente.Contains(l.proceso_id) Select l).ToList
+            Dim l_ventas_credito = (From l In ld_sin_conciliados Join f In l_facturas On l.proceso_id Equals f.proceso_id Join v In l_factura On l.proceso_id Equals v Where f.tipo_factura = "VENTA" And cuentasIngresoVentas.Exists(Function(c) c.id = l.cuenta_id) And procesosCliente.Contains(l.proceso_id) Select l).ToList
+            Dim l_notas_credito = (From l In ld_sin_conciliados Join f In l_facturas On l.proceso_id Equals f.proceso_id Join v In l_factura On l.proceso_id Equals v Where f.tipo_factura = "NOTA DE CREDITO" And cuentasIngresoVentas.Exists(Function(c) c.id = l.cuenta_id) Select l).ToList
+            Dim l_notas_debito = (From l In ld_sin_conciliados Join f In l_facturas On l.proceso_id Equals f.proceso_id Join v In l_factura On l.proceso_id Equals v Where f.tipo_factura = "NOTA DE DEBITO" And cuentasIngresoVentas.Exists(Function(c) c.id = l.cuenta_id) Select l).ToList
             Dim l_facturacion = l_ventas_contado.Union(l_ventas_credito).Union(l_notas_credito).Union(l_notas_debito).ToList
 
             Dim idServicioSena As String = parametro.GetValor("SERVICIO SENA", False)
@@ -167,14 +167,14 @@ Partial Public Class rptGeneralVentas
                 For Each g In (From l1 In ld_sin_conciliados Where l1.conciliado Group By l1.proceso_id Into Group Select Group).ToList
                     Dim lfl = f_l_sin_conciliados.FindAll(Function(x) x.proceso_id = g.First.proceso_id)
                     If lfl IsNot Nothing AndAlso lfl.Count > 0 Then
-                        For Each ld_sin_conciliado_servicio In g.ToList.Where(Function(x) x.cuenta_id = servicioSena.cuenta_id Or strcuentasIngresoVentas.Contains(x.cuenta_id)).ToList
+                        For Each ld_sin_conciliado_servicio In g.ToList.Where(Function(x) x.cuenta_id = servicioSena.cuenta_id Or cuentasIngresoVentas.Exists(Function(c) c.id = x.cuenta_id)).ToList
                             If ld_sin_conciliado_servicio.cuenta_id = servicioSena.cuenta_id Then
                                 Dim fl = lfl.Find(Function(x) x.servicio_id = servicioSena.id)
-                                Dim fln = g.ToList.Find(Function(x) strcuentasIngresoVentas.Contains(x.cuenta_id))
+                                Dim fln = g.ToList.Find(Function(x) cuentasIngresoVentas.Exists(Function(c) c.id = x.cuenta_id))
                                 If ld_sin_conciliado_servicio.debe > 0 And fl IsNot Nothing Then
                                     ld_sin_conciliado_servicio.debe += (fl.v_montoIva + fl.v_montoSuntuario) * -1
                                     If fln IsNot Nothing AndAlso fln.haber > 0 Then
-                                        fln.haber += ld_sin_conciliado_servicio.haber
+                                        fln.haber += fl.v_montoIva + fl.v_montoSuntuario
                                     End If
                                 End If
                                 If ld_sin_conciliado_servicio.haber > 0 And fl IsNot Nothing Then
@@ -195,7 +195,7 @@ Partial Public Class rptGeneralVentas
                                         ald_sin_conciliados_servicio.Add(cli)
                                     End If
                                 End If
-                                If fl.precio > 0 And fl.bonificacion > 0 Or fl.precio < 0 And fl.bonificacion < 0 Then
+                                If fl IsNot Nothing AndAlso (fl.precio > 0 And fl.bonificacion > 0 Or fl.precio < 0 And fl.bonificacion < 0) Then
 
                                     If g.ToList.Find(Function(x) x.cuenta_id = cuentaBonificacion_id) IsNot Nothing Then 'cuenta de haber
                                         If ld_sin_conciliado_servicio.debe > 0 Then
@@ -205,10 +205,10 @@ Partial Public Class rptGeneralVentas
                                             ld_sin_conciliado_servicio.haber += (fl.v_iva_bonificacion + fl.v_suntuario_bonificacion) * -1
                                         End If
                                     End If
-                                ElseIf fl.precio > 0 And fl.bonificacion < 0 Or fl.precio < 0 And fl.bonificacion > 0 Then
+                                ElseIf fl IsNot Nothing AndAlso (fl.precio > 0 And fl.bonificacion < 0 Or fl.precio < 0 And fl.bonificacion > 0) Then
                                     If g.ToList.Find(Function(x) x.cuenta_id = cuentaRecargo_id) IsNot Nothing Then
                                         If ld_sin_conciliado_servicio.debe > 0 Then
-                                            ld_sin_conciliado_servicio.debe += fl.v_iva_bonificacion + fl.v_suntuario_bonificacion * -1
+                                            ld_sin_conciliado_servicio.debe += (fl.v_iva_bonificacion + fl.v_suntuario_bonificacion) * -1
                                         End If
                                         If ld_sin_conciliado_servicio.haber > 0 Then
                                             ld_sin_conciliado_servicio.haber += fl.v_iva_bonificacion + fl.v_suntuario_bonificacion
@@ -217,7 +217,7 @@ Partial Public Class rptGeneralVentas
 
                                 End If
 
-                            ElseIf strcuentasIngresoVentas.Contains(ld_sin_conciliado_servicio.cuenta_id) Then
+                            ElseIf cuentasIngresoVentas.Exists(Function(c) c.id = ld_sin_conciliado_servicio.cuenta_id) Then
                                 ' Takes the first stock-product line still left for the process.
                                 ' The line is removed at the end of this block, so each further
                                 ' income line of the same process pairs with the next product
@@ -313,7 +313,7 @@ Partial Public Class rptGeneralVentas
 #End Region 'CROSSTABS
 
             ' Cost is taken from journal lines on the cost account tree, using v_Importe.
-            Dim l_facturas_costos = (From l In ld_sin_conciliados Where strcuentasCostos.Contains(l.cuenta_id)).ToList
+            Dim l_facturas_costos = (From l In ld_sin_conciliados Where cuentasCostos.Exists(Function(c) c.id = l.cuenta_id)).ToList
             Dim costo_total = l_facturas_costos.Sum(Function(x) x.v_Importe)
             txtCosto.Value = Math.Round(costo_total, 2)
 
@@ -370,19 +370,19 @@ Partial Public Class rptGeneralVentas
             txtCobr.Value = Math.Round(total_cobranzas, 2)
             txtRecTotal.Value = Math.Round(total_recibido, 2)
 
-            CargarCrosstab(ctbRecCont, ld_sin_conciliados.FindAll(Function(x) strcuentasHaber.Contains(x.cuenta_id) And Not procesosCliente.Contains(x.proceso_id)).ToList, CDec(total_rec_contado), l_facturas, "", strcuentasHaber, False, procesosCliente)
+            CargarCrosstab(ctbRecCont, ld_sin_conciliados.FindAll(Function(x) cuentasHaber.Exists(Function(c) c.id = x.cuenta_id) And Not procesosCliente.Contains(x.proceso_id)).ToList, CDec(total_rec_contado), l_facturas, "", strcuentasHaber, False, procesosCliente)
             CargarCrosstab(ctbRecEntr, ld_sin_conciliados.FindAll(Function(x) x.cuenta_id = servicioSena.cuenta_id).ToList, total_entregas, l_facturas, "", strcuentasHaber, True, procesosCliente)
             CargarCrosstab(ctbCobranzas, l_cd, total_cobranzas, Nothing, "", strcuentasHaber, Nothing, Nothing)
-            CargarCrosstab(ctbRecTotal, ld_sin_conciliados.FindAll(Function(x) strcuentasHaber.Contains(x.cuenta_id)).ToList, CDec(total_recibido), l_facturas, "", strcuentasHaber, Nothing, Nothing)
+            CargarCrosstab(ctbRecTotal, ld_sin_conciliados.FindAll(Function(x) cuentasHaber.Exists(Function(c) c.id = x.cuenta_id)).ToList, CDec(total_recibido), l_facturas, "", strcuentasHaber, Nothing, Nothing)
 
             ' The amount still to collect is credit sales minus deposits. For example, 5000 - 1200
             ' = 3800.
             txtRecACobrar.Value = Math.Round(total_credito - total_entregas, 2)
-
-            ClsEnumerados.Instancia.Formas_Pago = Nothing 'para los reportes sin ahorro
         Catch ex As Exception
             ' Only the message is shown. Controls filled before the error keep their values.
             MessageBox.Show(ex.Message)
+        Finally
+            ClsEnumerados.Instancia.Formas_Pago = Nothing 'para los reportes sin ahorro
         End Try
     End Sub
 #End Region 'FUNCIONES
