@@ -291,7 +291,7 @@ Partial Class rptGralVentas
 
     ''' <summary>
     ''' Must run before rendering. It stores the filters, defaults the branch to the session branch
-    ''' and calls Inicializar, which adds entries to the shared Formas_Pago list on every call.
+    ''' and calls Inicializar, which adds entries to the shared Formas_Pago list when they are missing.
     ''' </summary>
     Sub CargarDatos(desde As Date, hasta As Date, Optional vendedor As usuario = Nothing, Optional conciliados As Boolean? = Nothing)
         'LOGO
@@ -410,10 +410,13 @@ Partial Class rptGralVentas
                     r.incluir = Incluir(ld, fac)
                     r.factura_original_id = idFacOri
 
-                    ' AgregarImpuestosYBonif changes ld.debe and ld.haber in place, so it must run
-                    ' before cargarRegistro copies those amounts into r. It also removes the
-                    ' invoice line it used from lstFL, so the next journal line of the same kind
-                    ' takes the next invoice line. The pairing follows list order only.
+                    ' cargarRegistro runs first so that a bonus or surcharge row cloned from r in
+                    ' AgregarImpuestosYBonif carries the voucher's data. AgregarImpuestosYBonif
+                    ' changes ld.debe and ld.haber in place, so cargarRegistro runs again after it
+                    ' to copy those amounts into r. It also removes the invoice line it used from
+                    ' lstFL, so the next journal line of the same kind takes the next invoice line.
+                    ' The pairing follows list order only.
+                    cargarRegistro(ld, fac, r)
                     If r.imputa = "PRODUCTO" Or r.imputa = "COMPOSTURA" Or r.imputa = "CONCEPTO" Then AgregarImpuestosYBonif(ld, lstFL, r)
 
                     cargarRegistro(ld, fac, r)
@@ -545,7 +548,8 @@ Partial Class rptGralVentas
     ''' <summary>
     ''' Builds the account sets from customer payment methods, each with all its descendant
     ''' accounts. It then appends synthetic payment methods to the shared ClsEnumerados Formas_Pago
-    ''' list, with ids above the current maximum. If the maximum is 12, they get 13 CONCEPTOS/SEÑAS,
+    ''' list when no entry with the same name and account is there yet, with ids above the current
+    ''' maximum. If the maximum is 12, they get 13 CONCEPTOS/SEÑAS,
     ''' 14 ANTICIPO and 15 ADICIONAL.
     ''' </summary>
     Private Sub Inicializar()
@@ -632,13 +636,13 @@ Partial Class rptGralVentas
         fpSen.id = ClsEnumerados.Instancia.Formas_Pago.Select(Function(x) x.id).Max + 1
         ' Each Add gets a clone because fpSen is reused. ANTICIPO shares the cuenta_id of
         ' CONCEPTOS/SEÑAS, so a Find by account returns CONCEPTOS/SEÑAS first.
-        ClsEnumerados.Instancia.Formas_Pago.Add(fpSen.Clone)
+        AgregarFormaPago(fpSen)
         lstCtasPagos.Add(servSenia.Cuenta)
 
         'ANTICIPO EFECTIVO
         fpSen.nombre = "ANTICIPO"
         fpSen.id += 1
-        ClsEnumerados.Instancia.Formas_Pago.Add(fpSen.Clone)
+        AgregarFormaPago(fpSen)
         lstCtasPagos.Add(servSenia.Cuenta)
 
         'PAGOS ADICIONALES: TARJETA, CHEQUE, EMISION EFECTIVO
@@ -646,10 +650,16 @@ Partial Class rptGralVentas
             fpSen.nombre = "ADICIONAL"
             fpSen.id += 1
             fpSen.cuenta_id = lstCtasInteres.First.id
-            ClsEnumerados.Instancia.Formas_Pago.Add(fpSen.Clone)
+            AgregarFormaPago(fpSen)
             lstCtasPagos.Add(lstCtasInteres.First)
         End If
 
+    End Sub
+
+    Private Sub AgregarFormaPago(fp As forma_pago)
+        If Not ClsEnumerados.Instancia.Formas_Pago.Exists(Function(x) x.nombre = fp.nombre AndAlso x.cuenta_id = fp.cuenta_id) Then
+            ClsEnumerados.Instancia.Formas_Pago.Add(fp.Clone)
+        End If
     End Sub
 
     Private Sub ObtenerDatos()
@@ -701,8 +711,8 @@ Partial Class rptGralVentas
 
         ' Sales processes with a positive amount on a child of the credit-sale parent account are
         ' classified as credit sales.
-        Me.lstVentasACredito = (From ld In lstLDVentas Join f In lstFacturas On ld.proceso_id Equals (f.proceso_id Or f.anulado)
-                                Where f.tipo_factura = "VENTA" AndAlso ld.Cuenta.madre_id = ctaMadreVtaCredito AndAlso ld.v_Importe > 0
+        Me.lstVentasACredito = (From ld In lstLDVentas From f In lstFacturas
+                                Where (ld.proceso_id = f.proceso_id OrElse (f.anulado <> 0 AndAlso ld.proceso_id = f.anulado)) AndAlso f.tipo_factura = "VENTA" AndAlso ld.Cuenta.madre_id = ctaMadreVtaCredito AndAlso ld.v_Importe > 0
                                 Select ld.proceso_id).Distinct.ToList
     End Sub
 
