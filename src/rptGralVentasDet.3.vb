@@ -70,6 +70,7 @@ Partial Public Class rptGralVentasDet
         ' An empty parameter yields a blank service, so the id checks below and the concept filter
         ' have an object to compare against.
         servSenia = If(nomserSenia = "", New servicio, ClsEnumerados.Instancia.lstServicio.Find(Function(x) x.nombre = nomserSenia))
+        If servSenia Is Nothing Then servSenia = New servicio
         If servSenia.cuenta_id > 0 Then
             Dim c = ClsEnumerados.Instancia.Cuentas.Find(Function(x) x.id = servSenia.Cuenta.ingreso)
             If c IsNot Nothing Then lstCtasVtas.Add(c)
