@@ -28,7 +28,7 @@ Partial Public Class rptGralVentasDet
         Next
         lstFacturasLineas = factura_linea.FillListByFacturaIDS(lstFacturas.Select(Function(x) x.id).ToList, ClsVariablesSesion.Instancia.getConn)
 
-        lstVentasACredito = (From ld In lstLDVentas, f In lstFacturas Where (ld.proceso_id = f.proceso_id Or f.anulado) AndAlso f.tipo_factura = "VENTA" AndAlso lstCtasCtaCte.Exists(Function(x) x.id = ld.v_CuentaContableId) AndAlso ld.v_Importe <> 0 Select ld.proceso_id).Distinct.ToList
+        lstVentasACredito = (From ld In lstLDVentas, f In lstFacturas Where (ld.proceso_id = f.proceso_id Or ld.proceso_id = f.anulado) AndAlso f.tipo_factura = "VENTA" AndAlso lstCtasCtaCte.Exists(Function(x) x.id = ld.v_CuentaContableId) AndAlso ld.v_Importe <> 0 Select ld.proceso_id).Distinct.ToList
         Dim factsLineConOT = lstFacturasLineas.FindAll(Function(x) x.orden_id > 0)
         Dim ordenesIds = (From l In factsLineConOT
                           Select l.orden_id).Distinct.ToList
