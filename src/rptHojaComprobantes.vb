@@ -16,6 +16,7 @@ Partial Public Class rptHojaComprobantes
     ''' </summary>
     Public Sub CargarDatos(ByVal HojadeRuta As hoja_ruta)
         Dim mForm = FuncUtiles.CargarBarraDeProgreso("Armando la Hoja de Comprobantes...")
+        Try
 
         picLogoEmpresa.Value = Bytes2Image(ClsVariablesSesion.Instancia.Sucursal.pic_header_reporte)
 
@@ -124,7 +125,7 @@ Partial Public Class rptHojaComprobantes
 
             ' Purchase-type invoices and entries without an invoice are left out of the sheet, the
             ' balances and the commissions.
-            Dim lst_Comprobantes = HojadeRuta.v_ComprobantesHojaRuta.FindAll(Function(x) (Not x.Factura.tipo_factura.Contains("COMPRA")) AndAlso (x.factura_id > 0))
+            Dim lst_Comprobantes = HojadeRuta.v_ComprobantesHojaRuta.FindAll(Function(x) (x.factura_id > 0) AndAlso (Not x.Factura.tipo_factura.Contains("COMPRA")))
 
             Dim blnConSaldoCliente As Boolean = cfg_Configuracion.Param_HR_IMPRIME_SALDO_CLIENTE
             ' inicializar los diccionarios de saldos por cliente
@@ -266,7 +267,7 @@ Partial Public Class rptHojaComprobantes
 
             End If
 
-            If result IsNot Nothing Then
+            If result.Count > 0 Then
                 txtLabelComisiones.Visible = True
                 ctbComisiones.DataSource = result
             Else
@@ -281,6 +282,10 @@ Partial Public Class rptHojaComprobantes
             ' The report is left unbound when the route has no documents.
             MessageBox.Show("No existen comprobantes en la hoja de ruta", "Aviso", MessageBoxButtons.OK, MessageBoxIcon.Warning)
         End If
+        Catch
+            FuncUtiles.CerrarBarraDeProgreso(mForm)
+            Throw
+        End Try
     End Sub
 
 End Class
