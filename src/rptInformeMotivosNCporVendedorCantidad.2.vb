@@ -67,10 +67,10 @@ Partial Public Class rptInformeMotivosNCporVendedorCantidad
                 CantAEntregar = 0
             End If
         Else
-            ' With no driver or no zone, this sums every pair whose driver appears in some return
-            ' and whose zone appears in some return, checked separately. For returns (driver 1,
-            ' zone 5) and (driver 2, zone 7), the pair (1, 7) is also counted.
-            CantAEntregar = lstCZ.FindAll(Function(x) lstDevoluciones.Exists(Function(y) y.chofer_id = x.chofer_id) AndAlso lstDevoluciones.Exists(Function(y) y.zona_id = x.zona_id)).Sum(Function(x) x.a_entregar)
+            ' With no driver or no zone, this sums every pair whose driver and zone appear together
+            ' in some return. For returns (driver 1, zone 5) and (driver 2, zone 7), only those two
+            ' pairs are counted.
+            CantAEntregar = lstCZ.FindAll(Function(x) lstDevoluciones.Exists(Function(y) y.chofer_id = x.chofer_id AndAlso y.zona_id = x.zona_id)).Sum(Function(x) x.a_entregar)
         End If
         Return CantAEntregar
     End Function
