@@ -93,8 +93,8 @@ Partial Public Class rptListadoComisiones
                                   Dim lstIdproceso = lstCds.Select(Function(c) c.proceso_id).Distinct.ToList()
 
                                   ' From here on, every section (rubro, service and point of sale)
-                                  ' sees only reconciled invoices.
-                                  lstFcActivo = lstFcActivo.Where(Function(f) f.conciliado).ToList
+                                  ' sees only invoices matching the reconciliation filter, when one is given.
+                                  lstFcActivo = lstFcActivo.Where(Function(f) Not conciliado.HasValue OrElse f.conciliado = conciliado.Value).ToList
 
                                   ' A line qualifies when its product, or its stock product when
                                   ' producto_stk_id > 0, has a rubro or a rubro list. The invoice
@@ -108,9 +108,9 @@ Partial Public Class rptListadoComisiones
                                                  (f.punto_venta.factura_electronica_tipo_id<>3)
                                                  select New With{.fc=f, .cd=lstCds.Find(function(cd) cd.proceso_id=f.proceso_facturacion and cd.usuario_id=f.usuario_id) , .fl=fl}
 
-                                  ' Every selected line needs a matching accrued commission. A row
-                                  ' whose Find returned Nothing makes cd.Comision throw here.
-                                  Dim lstRubroConComision = lstRubro.ToList.GroupBy(Function(x) x.cd.Comision.id).ToDictionary(Function(x) x.Key, Function(x) x.ToList)
+                                  ' Only lines with a matching accrued commission are grouped; lines
+                                  ' whose Find returned Nothing are left out.
+                                  Dim lstRubroConComision = lstRubro.Where(Function(x) x.cd IsNot Nothing).ToList.GroupBy(Function(x) x.cd.Comision.id).ToDictionary(Function(x) x.Key, Function(x) x.ToList)
 
 
                                   Dim ListaRenglones As New List(Of ClsComisiones)
@@ -123,10 +123,10 @@ Partial Public Class rptListadoComisiones
                                       For Each x In dicPorCd
                                           For Each y In x.Value
                                               If y.fc.v_condicion_iva.id = modEntities.condicion_iva.ConsumidorFinal.id Then
-                                                  ' Lines from final-consumer invoices are added once
-                                                  ' per distinct commission id in lstIdcomision. With
-                                                  ' three ids, the same line gives three rows.
+                                                  ' Lines from final-consumer invoices are added once,
+                                                  ' for the commission id of their accrued commission.
                                                   For Each l In lstIdcomision
+                                                      If l <> y.cd.comision_id Then Continue For
                                                       obj = New ClsComisiones
                                                       rub = getRubro(y.fl).GetRubroPadre
 
@@ -143,12 +143,11 @@ Partial Public Class rptListadoComisiones
                                                       obj.LstLibroDiario = y.fc.lstLibroDiario
 
                                                       ListaRenglones.Add(obj)
-                                                      ' IIf evaluates both branches, so the lookup for the
-                                                      ' first rubro named like "Sum*" runs on every pass,
-                                                      ' not only when the parent list has one entry. First
-                                                      ' throws if no such rubro exists. Option Compare
+                                                      ' The lookup for the first rubro named like "Sum*"
+                                                      ' runs only when the parent list has one entry, and
+                                                      ' gives 0 if no such rubro exists. Option Compare
                                                       ' Text makes Like case-insensitive.
-                                                      idRubroSum = CInt(IIf(rub.lst_rubro_padre.Count = 1, modEntities.ClsEnumerados.Instancia.lst_rubro.Where(Function(r) r.nombre Like "Sum*").First.id, 0))
+                                                      idRubroSum = CInt(If(rub.lst_rubro_padre.Count = 1, modEntities.ClsEnumerados.Instancia.lst_rubro.Where(Function(r) r.nombre Like "Sum*").Select(Function(r) r.id).FirstOrDefault(), 0))
                                                       If idRubroSum <> 0 Then
                                                           Ajuste_Rubro_Suministro(y.fc, y.fl, y.cd, y.fc.v_Vendedor, idRubroSum, ListaRenglones)
                                                       End If
@@ -223,6 +222,9 @@ Partial Public Class rptListadoComisiones
                                               linea.Servicio = ClsEnumerados.Instancia.lstServicio.Find(Function(sv) sv.id = s.id)
                                               linea.Factura = f.fc
                                               linea.ComisionDev = c
+                                              linea.ComisionTipo = "SERVICIO"
+                                              linea.FacturaLinea = New factura_linea
+                                              linea.LstLibroDiario = f.fc.lstLibroDiario
 
                                               linea.ComisionServicio = getComisionServDev(f.fc, f.fc.v_Vendedor, linea.Servicio)
 
@@ -248,7 +250,7 @@ Partial Public Class rptListadoComisiones
 
                                       For Each ComisionPorLinea In lstfcRubrosTodos
 
-                                          Dim lst = (From l In lstRubroConComision From dato In l.Value Where dato.cd.Comision.id = ComisionPorLinea.idcdATratar).Select(Function(il) il.dato).ToList
+                                          Dim lst = (From l In lstRubroConComision From dato In l.Value Where dato.cd.id = ComisionPorLinea.idcdATratar).Select(Function(il) il.dato).ToList
 
                                           ' This iterates over a copy so that lines can be removed
                                           ' from lst. A line is dropped when its product, or its
@@ -296,7 +298,7 @@ Partial Public Class rptListadoComisiones
 
                                           linea.LstLibroDiario = lstLibro.ToList
 
-                                          linea.Rubro = renglon.FacturaLinea.Producto.Rubro.GetRubroPadre
+                                          linea.Rubro = rubro
                                           linea.ComisionTipo = "RUBRO"
                                           linea.ComisionDev = renglon.ComisionDev
 
@@ -316,7 +318,7 @@ Partial Public Class rptListadoComisiones
                                                            Join u In modEntities.usuario.GetAll() On u.id Equals f.usuario_id
                                                            Join pv In puntoVenta On pv.id Equals u.punto_venta_id
                                                            Where pv.producto_comision_id <> 0 And
-                                                           f.conciliado = conciliado
+                                                           (Not conciliado.HasValue OrElse f.conciliado = conciliado.Value)
                                                            Select f
 
                                   For Each f In lstFCporpuntoVenta
@@ -331,7 +333,8 @@ Partial Public Class rptListadoComisiones
                                       linea.ComisionTipo = "RUBRO"
                                       linea.Servicio = Nothing
 
-                                      punto_venta_comision_id = puntoVenta.Find(Function(pv) pv.id = f.punto_venta_id).producto_comision_id
+                                      Dim pvUsuarioId = modEntities.usuario.GetAll().First(Function(u) u.id = f.usuario_id).punto_venta_id
+                                      punto_venta_comision_id = puntoVenta.Find(Function(pv) pv.id = pvUsuarioId).producto_comision_id
                                       linea.ComisionRubro = getComisionRubroDev(f, f.v_Vendedor, punto_venta_comision_id)
                                       linea.Rubro = punto_venta_comision_id
 
