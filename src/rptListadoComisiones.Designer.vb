@@ -422,7 +422,7 @@ Partial Class rptListadoComisiones
         Me.TextBox157.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.TextBox157.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox157.StyleName = ""
-        Me.TextBox157.Value = ""
+        Me.TextBox157.Value = "=SUM(vVenta)"
         '
         'TextBox156
         '
