@@ -50,6 +50,7 @@ Partial Public Class rptListadoComisiones_Contable
         frmPregessBar.TopMost = True
         frmPregessBar.Show()
         Windows.Forms.Application.DoEvents()
+        Try
 
 
         ' SucursalID = 0 passes True here, meaning no branch filter. UsuarioID 0 likewise means
@@ -215,7 +216,7 @@ Partial Public Class rptListadoComisiones_Contable
         For Each libroOA In lstRubrosComiOA
 
             For Each gbd In (From l In lstLibroDiarios
-                             Where l.vAdiFacturaLineaID > 0 And l.vAdiOrdenProdStkID = libroOA.vAdiOrdenProdStkID
+                             Where l.vAdiFacturaLineaID = libroOA.vAdiFacturaLineaID And l.vAdiOrdenProdStkID = libroOA.vAdiOrdenProdStkID
                              Group l By l.vAdiFacturaLineaID, l.vAdiOrdenProdStkID Into Group).ToList
 
                 Dim nuevaCompi As New ClsComisiones
@@ -288,6 +289,12 @@ Partial Public Class rptListadoComisiones_Contable
             ' Clearing the action removes the drill-down toggle.
             Me.txtExpandir.Action = Nothing
         End If
+        Catch
+            If Not frmPregessBar Is Nothing AndAlso Not frmPregessBar.IsDisposed Then
+                frmPregessBar.Close()
+            End If
+            Throw
+        End Try
 
 
     End Sub
