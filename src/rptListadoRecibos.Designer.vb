@@ -24,7 +24,7 @@ Partial Class rptListadoRecibos
         With CType(Me.ReportParameters("parEmpresa").AvailableValues, Telerik.Reporting.ReportParameterAvailableValues)
             .DisplayMember = "marca"
             .ValueMember = "id"
-            .DataSource = lstRecibos.Select(Function(r) New With {.id = r.Sucursal.empresa_id, .marca = r.Sucursal.Empresa.marca}).OrderBy(Function(a) a.marca).ToList
+            .DataSource = lstRecibos.Select(Function(r) New With {Key .id = r.Sucursal.empresa_id, Key .marca = r.Sucursal.Empresa.marca}).Distinct.OrderBy(Function(a) a.marca).ToList
         End With
         Me.ReportParameters("parEmpresa").Value = lst.Select(Function(f) f.Sucursal.empresa_id).Distinct.ToArray
 
@@ -32,7 +32,7 @@ Partial Class rptListadoRecibos
         With CType(Me.ReportParameters("parCobrador").AvailableValues, Telerik.Reporting.ReportParameterAvailableValues)
             .DisplayMember = "nombre"
             .ValueMember = "cobradorId"
-            .DataSource = lstRecibos.Select(Function(r) New With {.cobradorId = r.usuario_id, .nombre = r.vUsuarioNombre}).OrderBy(Function(a) a.nombre).ToList
+            .DataSource = lstRecibos.Select(Function(r) New With {Key .cobradorId = r.usuario_id, Key .nombre = r.vUsuarioNombre}).Distinct.OrderBy(Function(a) a.nombre).ToList
         End With
         Me.ReportParameters("parCobrador").Value = lstRecibos.Select(Function(f) f.usuario_id).Distinct.ToArray
 
