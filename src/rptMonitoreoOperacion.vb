@@ -321,7 +321,7 @@ Public Class rptMonitoreoOperacion
         Dim txtPrimerColumna = crearTxtAfuera("txtTitMes", "Mes", niveles, ANCHO_TITULO, False, True, FORM_STRING_CENTER)
         ' The corner spans one row per category level so it lines up with the nested column
         ' headers.
-        ctbLog.Corner.SetCellContent(0, 0, txtPrimerColumna, niveles, 1)
+        ctbLog.Corner.SetCellContent(0, 0, txtPrimerColumna, Math.Max(niveles, 1), 1)
         Dim txtTiulosFilas = crearTxt("txtValMes", "=mes", 0, ANCHO_TITULO, ALTO_DATO)
         ctbLog.Items.AddRange(New ReportItemBase() {txtPrimerColumna, txtTiulosFilas})
         ctbLog.Body.Rows.Add(New TableBodyRow() With {.Height = Telerik.Reporting.Drawing.Unit.Cm(ALTO_DATO)})
@@ -497,7 +497,7 @@ Public Class rptMonitoreoOperacion
             ' The other cells of a total row are blank. Cells left of the diagonal take the
             ' diagonal's colour, and cells right of it take their own column's colour. For row 2,
             ' column 1 is PeachPuff, column 3 is Bisque, and column 4 onward has no colour.
-            For col = indColorFondoIni To ixColTotal
+            For col = indColorFondoIni To ixColTotal - 1
                 If col <> ixRowTotal Then
                     Dim txtTotal As TextBox = crearTxt(String.Format("txtPie{0}{1}", nomElem, indFil), "", col, rptMonitoreoOperacion.ANCHO_DATO, rptMonitoreoOperacion.ALTO_DATO, False, rptMonitoreoOperacion.FORM_STRING_CENTER)
                     ctbLog.Items.AddRange(New ReportItemBase() {txtTotal})
