@@ -91,7 +91,7 @@ Partial Public Class rptMorososDistribuidoraBelvitix
             .ValueMember = "id"
             ' The convenio text serves as both label and value. A null convenio was loaded as "",
             ' so it can appear as an empty option.
-            .DataSource = (From d In lstDeudores Select New With {.convenio = d.convenio, .id = d.convenio}).Distinct.OrderBy(Function(a) a.convenio).ToList
+            .DataSource = (From d In lstDeudores Select New With {Key .convenio = d.convenio, Key .id = d.convenio}).Distinct.OrderBy(Function(a) a.convenio).ToList
         End With
         ReportParameters("Convenio").Value = lstDeudores.Select(Function(d) d.convenio).Distinct.ToArray
 
@@ -99,7 +99,7 @@ Partial Public Class rptMorososDistribuidoraBelvitix
         With ReportParameters("Localidad").AvailableValues
             .DisplayMember = "localidad"
             .ValueMember = "id"
-            .DataSource = (From d In lstDeudores Select New With {.localidad = d.Entidad.Localidad.nombre, .id = d.Entidad.localidad_id}).Distinct.OrderBy(Function(a) a.localidad).ToList
+            .DataSource = (From d In lstDeudores Select New With {Key .localidad = d.Entidad.Localidad.nombre, Key .id = d.Entidad.localidad_id}).Distinct.OrderBy(Function(a) a.localidad).ToList
         End With
         ReportParameters("Localidad").Value = lstDeudores.Select(Function(d) d.Entidad.localidad_id).Distinct.ToArray
 
