@@ -105,7 +105,7 @@ Partial Public Class rptMorososDistribuidoraBelvitix
         End With
 
         Dim parPtoVtasDisponibles = (From r In lstFilas
-                                     Select New With {.id = r.pto_vta_id, .vDescripcionNro = r.ptoVtaDescripcion}).Distinct.ToList
+                                     Select New With {Key .id = r.pto_vta_id, Key .vDescripcionNro = r.ptoVtaDescripcion}).Distinct.ToList
         With Me.ReportParameters("parPtoVta").AvailableValues
             .DisplayMember = "vDescripcionNro"
             .ValueMember = "id"
@@ -165,7 +165,7 @@ Partial Public Class rptMorososDistribuidoraBelvitix
             .DisplayMember = "ApeyNom"
             .ValueMember = "id"
             .DataSource = (From a In (From r In lstFilas
-                                      Select New With {.ApeyNom = r.usuarioApeyNom, .id = r.idVendedor}).Distinct
+                                      Select New With {Key .ApeyNom = r.usuarioApeyNom, Key .id = r.idVendedor}).Distinct
                            Order By a.ApeyNom).ToList
             ' All sellers present in the rows are selected by default.
             Me.ReportParameters("Vendedor").Value = (From r In lstFilas
@@ -178,7 +178,7 @@ Partial Public Class rptMorososDistribuidoraBelvitix
             ' Agreement values are the agreement names themselves, not idConvenio, so any
             ' filtering on this parameter has to compare against convenio.
             .DataSource = (From a In (From r In lstFilas
-                                      Select New With {.convenio = r.convenio, .id = r.convenio}).Distinct
+                                      Select New With {Key .convenio = r.convenio, Key .id = r.convenio}).Distinct
                            Order By a.convenio).ToList
             Me.ReportParameters("Convenio").Value = (From r In lstFilas
                                                     Select r.convenio).Distinct.ToArray
@@ -191,7 +191,7 @@ Partial Public Class rptMorososDistribuidoraBelvitix
                 .DisplayMember = "localidad"
                 .ValueMember = "id"
                 .DataSource = (From a In (From r In lstFilas
-                                          Select New With {.localidad = r.localidadNombre, .id = r.idLocalidad}).Distinct
+                                          Select New With {Key .localidad = r.localidadNombre, Key .id = r.idLocalidad}).Distinct
                                Order By a.localidad).ToList
                 ' Localities are identified by idLocalidad but listed by name, and all are
                 ' selected by default.
