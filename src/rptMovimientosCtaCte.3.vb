@@ -62,29 +62,6 @@ Partial Public Class rptMovimientosCtaCte
         'Cuenta Corriente
         lstLibroDiarioCC = libro_diario.FillEstCtaCliFechaOperacion(cliente.id, desde, hasta, False, False, Nothing, Nothing, conciliado)
 
-        'Procesos de la Cuenta Corriente
-        Dim lstProcesoId As List(Of Integer) = (From x In lstLibroDiarioCC.Union(lstLibroDiarioCF).Union(lstLibroDiarioSenia)
-                                                Select x.proceso_id).Distinct.ToList
-        lstProcesos = proceso.FillListByProcesoIds(lstProcesoId, modEntities.ClsVariablesSesion.Instancia.getConn)
-
-        'Facturas de los procesos visibles y Notas de Crédito de los procesos anulados sin migrar
-        lstFacturas = factura.FillListByProcesoIds(lstProcesoId, modEntities.ClsVariablesSesion.Instancia.getConn)
-        'Facturas que por casualidad se quedaron anuladas sin anular el proceso
-        lstFacturas = lstFacturas.Union(factura.FillListByProcesoAnuladoIds(lstProcesoId, modEntities.ClsVariablesSesion.Instancia.getConn)).ToList
-        'En caso de que se presenten más de una factura para un mismo proceso nos quedamos con una sola para que pueda ser vinculada al libro_diario por medio del proceso
-        lstFacturas = (From f In lstFacturas
-            Group By id = f.id Into Group _
-            Select Group.First).ToList()
-
-        'Recibos de los procesos visibles
-        lstRecibos = recibo.FillListByProcesoIds(lstProcesoId, modEntities.ClsVariablesSesion.Instancia.getConn)
-        'Recibos que se quedaron anulados sin anular el proceso
-        lstRecibos = lstRecibos.Union(recibo.FillListByProcesoAnuladoIds(lstProcesoId, modEntities.ClsVariablesSesion.Instancia.getConn)).ToList
-        'En caso de que se presenten más de un recibo para un mismo proceso nos quedamos con uno solo para que pueda ser vinculado al libro_diario por medio del proceso
-        lstRecibos = (From r In lstRecibos
-            Group By id = r.id Into Group _
-            Select Group.First).ToList()
-
         ' An id above zero selects one branch; zero or less selects every branch of the session's
         ' company.
         If Sucursal.id > 0 Then
@@ -168,6 +145,29 @@ Partial Public Class rptMovimientosCtaCte
 
             End If
         End If
+
+        'Procesos de la Cuenta Corriente
+        Dim lstProcesoId As List(Of Integer) = (From x In lstLibroDiarioCC.Union(lstLibroDiarioCF).Union(lstLibroDiarioSenia)
+                                                Select x.proceso_id).Distinct.ToList
+        lstProcesos = proceso.FillListByProcesoIds(lstProcesoId, modEntities.ClsVariablesSesion.Instancia.getConn)
+
+        'Facturas de los procesos visibles y Notas de Crédito de los procesos anulados sin migrar
+        lstFacturas = factura.FillListByProcesoIds(lstProcesoId, modEntities.ClsVariablesSesion.Instancia.getConn)
+        'Facturas que por casualidad se quedaron anuladas sin anular el proceso
+        lstFacturas = lstFacturas.Union(factura.FillListByProcesoAnuladoIds(lstProcesoId, modEntities.ClsVariablesSesion.Instancia.getConn)).ToList
+        'En caso de que se presenten más de una factura para un mismo proceso nos quedamos con una sola para que pueda ser vinculada al libro_diario por medio del proceso
+        lstFacturas = (From f In lstFacturas
+            Group By proceso_id = f.proceso_id Into Group _
+            Select Group.First).ToList()
+
+        'Recibos de los procesos visibles
+        lstRecibos = recibo.FillListByProcesoIds(lstProcesoId, modEntities.ClsVariablesSesion.Instancia.getConn)
+        'Recibos que se quedaron anulados sin anular el proceso
+        lstRecibos = lstRecibos.Union(recibo.FillListByProcesoAnuladoIds(lstProcesoId, modEntities.ClsVariablesSesion.Instancia.getConn)).ToList
+        'En caso de que se presenten más de un recibo para un mismo proceso nos quedamos con uno solo para que pueda ser vinculado al libro_diario por medio del proceso
+        lstRecibos = (From r In lstRecibos
+            Group By proceso_id = r.proceso_id Into Group _
+            Select Group.First).ToList()
 
         ' Runs after the advance and deposit lists are loaded and the totals are reset.
         CargarCrossTab()
