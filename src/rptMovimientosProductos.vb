@@ -401,9 +401,9 @@ Partial Public Class rptMovimientosProductos
 
         Dim lstMovEstOT As New List(Of ordenamiento)
         With LstMPs
-            ' This yields one entry per movement, not per state. Only the entries merged in
-            ' from lstMovEstOP are checked for duplicates.
-            lstMovEstOT = (From mv In .OrderBy(Function(om) om.Movimiento_estado.nombre)
+            ' This yields one entry per state. The entries merged in from lstMovEstOP are
+            ' checked for duplicates.
+            lstMovEstOT = (From mv In .OrderBy(Function(om) om.Movimiento_estado.nombre).GroupBy(Function(om) om.Movimiento_estado.id).Select(Function(gr) gr.First)
                     Select New ordenamiento With {.valor = mv.Movimiento_estado.id, .nombre = mv.Movimiento_estado.nombre}).ToList
         End With
 
