@@ -130,8 +130,8 @@ Partial Public Class rptNuevoEstadoCuentaCliente
         If lstLibroDiario.Count > 0 Then procesoIds = (From x In lstLibroDiario Select x.proceso_id).Distinct.ToList
         lstProcesos = proceso.FillListByProcesoIds(procesoIds, ClsVariablesSesion.Instancia.getConn)
         Dim lstAEs = ayuda_economica.FillListByProcesoIds(procesoIds, ClsVariablesSesion.Instancia.getConn)
-        Dim saldoAnt As Integer = 0
-        Dim saldoAct As Integer = 0
+        Dim saldoAnt As Decimal = 0
+        Dim saldoAct As Decimal = 0
         ' The opening and closing balances add up every account under the parent accounts of the
         ' "CTA CTE" payment forms for clients, plus those parent accounts themselves.
         For Each cta As cuenta In (From f In ClsEnumerados.Instancia.Formas_Pago Where f.tipo = "CTA CTE" And f.aplicable = "CLIENTE" Select f.Cuenta.CuentaMadre).ToList

@@ -127,7 +127,7 @@ Public Class Documentos25aTests
         Dim Rpt As New rptNuevoEstadoCuentaCliente(ClsVariablesSesion.Instancia)
         Rpt.CargarDatos(#2019-05-01#, #2019-05-31#, Cli)
         Dim Listado = ReportProcessor.Listar(Rpt)
-        Assert.Contains("| Saldo al " & #2019-05-01#.ToShortDateString & " | 0 | " & #2019-05-01#.ToString & " | 300 | 0 | ", Listado)
+        Assert.Contains("| Saldo al " & #2019-05-01#.ToShortDateString & " | 0 | " & #2019-05-01#.ToString & " | 300,0000 | 0 | ", Listado)
         Assert.Contains("| RE 77 | 1 | " & #2019-05-20#.ToString & " | 0 | 400,0000 | " & #2019-05-20#.ToString & " | " & #2019-05-20#.ToShortDateString & " | Rec 77", Listado)
         Assert.Contains("tbxSaldoFacturadoResultado: " & String.Format("{0:c}", -100D), Listado)
         Assert.Contains("tbxAnticipoResultado: " & String.Format("{0:c}", 300D), Listado)
