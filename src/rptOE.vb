@@ -48,7 +48,7 @@ Partial Public Class rptOE
             ' Only lines with cantidad above zero are listed; a missing unit shows as "u".
             Me.crtLineasPresup.DataSource = lstLineas
             'ingresamos datos del total
-            Me.txtTotal.Value = String.Format("{0:C2}", oe.lstOrdenEntregaLinea.Sum(Function(l) l.v_PrecioVenta * l.cantidad))
+            Me.txtTotal.Value = String.Format("{0:C2}", lstLineas.Sum(Function(l) l.subTotalLinea))
         End With
     End Sub
 End Class
