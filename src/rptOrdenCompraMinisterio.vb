@@ -73,7 +73,7 @@ Partial Public Class rptOrdenCompraMinisterio
             crtLineas.DataSource = lst_items
             ' Rounded once so the spelled-out total and the sellado lines use the same two-decimal
             ' figure.
-            Dim importeTotal As Decimal = Math.Round(lst_items.Sum(Function(x) x.v_totallinea), 2)
+            Dim importeTotal As Decimal = Math.Round(lst_items.Sum(Function(x) x.v_totallinea), 2, MidpointRounding.AwayFromZero)
 
             txtTotalLetras.Value = ($"Son pesos: {ImporteEnLetras(importeTotal).ToUpper()}")
 
