@@ -43,7 +43,7 @@ Partial Public Class rptOrdenEntrega
                    Into Group
                    Select deposito_id = Group.First.deposito_id, sucursal_id = Group.First.Deposito.Sector.sucursal_id,
                     orden = Group.First.Orden_entrega.nro_orden,
-                    fecha_entrega = Group.First.Orden_entrega.fecha_entrega.Date,
+                    fecha_entrega = Group.First.fecha_entrega.Date,
                     fecha = Group.First.Orden_entrega.fechahora.Date,
                         clientesuc = IIf(Group.First.Orden_entrega.Cliente_sucursal.v_NombreDireccion.Length > 0, Group.First.Orden_entrega.Cliente_sucursal.v_NombreDireccion & " (" & Group.First.Orden_entrega.Cliente_sucursal.observaciones & ")", Group.First.Orden_entrega.Entidad.domicilio),
                         observaciones = Group.First.Orden_entrega.observacion,
