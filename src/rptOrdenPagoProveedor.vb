@@ -100,6 +100,9 @@ Partial Public Class rptOrdenPagoProveedor
             Return unidades(numero)
         ElseIf numero < 20 Then
             Return decenas(numero - 10)
+        ElseIf numero < 30 Then
+            Dim veintes() As String = {"veinte", "veintiuno", "veintidós", "veintitrés", "veinticuatro", "veinticinco", "veintiséis", "veintisiete", "veintiocho", "veintinueve"}
+            Return veintes(numero - 20)
         ElseIf numero < 100 Then
             Return decenasConDecena(numero \ 10) & If(numero Mod 10 > 0, " y " & unidades(numero Mod 10), "")
         ElseIf numero < 1000 Then
@@ -128,7 +131,7 @@ Partial Public Class rptOrdenPagoProveedor
         If numero < 2000 Then
             Return "mil " & If(numero Mod 1000 > 0, ConvertirNumero(numero Mod 1000), "")
         Else
-            Return ConvertirNumero(numero \ 1000) & " mil " & If(numero Mod 1000 > 0, ConvertirNumero(numero Mod 1000), "")
+            Return Apocopar(ConvertirNumero(numero \ 1000)) & " mil " & If(numero Mod 1000 > 0, ConvertirNumero(numero Mod 1000), "")
         End If
     End Function
 
@@ -140,8 +143,14 @@ Partial Public Class rptOrdenPagoProveedor
         If numero < 2000000 Then
             Return "un millón " & If(numero Mod 1000000 > 0, ConvertirNumero(numero Mod 1000000), "")
         Else
-            Return ConvertirNumero(numero \ 1000000) & " millones " & If(numero Mod 1000000 > 0, ConvertirNumero(numero Mod 1000000), "")
+            Return Apocopar(ConvertirNumero(numero \ 1000000)) & " millones " & If(numero Mod 1000000 > 0, ConvertirNumero(numero Mod 1000000), "")
         End If
+    End Function
+
+    Private Function Apocopar(ByVal texto As String) As String
+        If texto.EndsWith("veintiuno") Then Return texto.Substring(0, texto.Length - 3) & "ún"
+        If texto.EndsWith("uno") Then Return texto.Substring(0, texto.Length - 1)
+        Return texto
     End Function
 
 End Class
