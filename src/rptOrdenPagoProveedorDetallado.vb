@@ -138,9 +138,9 @@ Partial Public Class rptOrdenPagoProveedorDetallado
         If numero < 2000000 Then
             ' Values from 1,000,000 to 1,999,999 read as "un millón" plus the remainder, with no
             ' count word before it.
-            resultado = "un millón " & If(numero Mod 1000000 > 0, ConvertirMiles(numero Mod 1000000), "")
+            resultado = "un millón " & If(numero Mod 1000000 > 0, ConvertirNumero(numero Mod 1000000), "")
         Else
-            resultado = ConvertirNumero(numero \ 1000000) & " millones " & If(numero Mod 1000000 > 0, ConvertirMiles(numero Mod 1000000), "")
+            resultado = ConvertirNumero(numero \ 1000000) & " millones " & If(numero Mod 1000000 > 0, ConvertirNumero(numero Mod 1000000), "")
         End If
         Return resultado
     End Function
