@@ -110,7 +110,7 @@ Partial Class rptPagareAsociado
         'TextBox12
         '
         Me.TextBox12.Location = New Telerik.Reporting.Drawing.PointU(New Telerik.Reporting.Drawing.Unit(0.39989978075027466R, Telerik.Reporting.Drawing.UnitType.Cm), New Telerik.Reporting.Drawing.Unit(3.4325051307678223R, Telerik.Reporting.Drawing.UnitType.Cm))
-        Me.TextBox12.Name = "TextBox9"
+        Me.TextBox12.Name = "TextBox12"
         Me.TextBox12.Size = New Telerik.Reporting.Drawing.SizeU(New Telerik.Reporting.Drawing.Unit(18.19959831237793R, Telerik.Reporting.Drawing.UnitType.Cm), New Telerik.Reporting.Drawing.Unit(2.1999988555908203R, Telerik.Reporting.Drawing.UnitType.Cm))
         Me.TextBox12.Style.Font.Size = New Telerik.Reporting.Drawing.Unit(10.0R, Telerik.Reporting.Drawing.UnitType.Point)
         Me.TextBox12.Style.Padding.Right = New Telerik.Reporting.Drawing.Unit(0.0R, Telerik.Reporting.Drawing.UnitType.Cm)
