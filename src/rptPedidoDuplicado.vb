@@ -25,9 +25,9 @@ Public Class rptPedidoDuplicado
         If PorDuplicado Then
             tbxSeparador.Visible = True
             ' The separator spans every document. With A4 the paper width is 21 cm, the height of
-            ' a landscape page, so 3 documents give (21 - 0.8 - 0.8) * 3 = 58.2 cm. The invoice
-            ' count wins here whenever lstFact is not Nothing.
-            tbxSeparador.Height = (Me.PageSettings.PaperSize.Width - Me.PageHeaderSection1.Height - Me.PageFooterSection1.Height) * If(lstFact IsNot Nothing, lstFact.Count, lstPed.Count)
+            ' a landscape page, so 3 documents give (21 - 0.8 - 0.8) * 3 = 58.2 cm. It counts the
+            ' orders when there are any, as only they are printed then, else the invoices.
+            tbxSeparador.Height = (Me.PageSettings.PaperSize.Width - Me.PageHeaderSection1.Height - Me.PageFooterSection1.Height) * If(lstPed IsNot Nothing AndAlso lstPed.Any, lstPed.Count, If(lstFact IsNot Nothing, lstFact.Count, 0))
             Me.PageSettings.Landscape = True
             Me.Width = New Telerik.Reporting.Drawing.Unit(29.7, Telerik.Reporting.Drawing.UnitType.Cm)
         Else
