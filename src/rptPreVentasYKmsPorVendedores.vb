@@ -101,17 +101,15 @@ Partial Public Class rptPreVentasYKmsPorVendedores
                                          ' Groups per salesperson and presale, so each presale
                                          ' counts once. The total comes from the presale header
                                          ' (v_Total) and is not summed over lines. Only
-                                         ' REFINANCIACION lines add to the refinancing sum, and
-                                         ' CInt rounds each subtotal to an integer first: with
-                                         ' 300.4 and 200.6 that gives 300 + 201 = 501, so a 1500
-                                         ' presale nets 999.
+                                         ' REFINANCIACION lines add to the refinancing sum, each
+                                         ' subtotal kept with its decimals.
                                          Dim listDetalles = (From fl In lstNewPrefacturaLinea
                                                              Group By usuario_id = fl.Prefactura.usuario_id, prefactura_id = fl.prefactura_id Into Group
                                                              Select usuario_id,
                                                                     Usuario = Group.First.Prefactura.Usuario,
                                                                     cant_prefacturas = 1,
                                                                     total = Group.First.Prefactura.v_Total,
-                                                                    totalRefinanciacion = Group.Sum(Function(x) CInt(IIf(x.Servicio.tipo.Equals("REFINANCIACION"), x.v_Subtotal, 0)))) _
+                                                                    totalRefinanciacion = Group.Sum(Function(x) CDec(IIf(x.Servicio.tipo.Equals("REFINANCIACION"), x.v_Subtotal, 0)))) _
                                                                                               .Where(Function(x) x.total - x.totalRefinanciacion <> 0 AndAlso x.Usuario.lstDepositoEntidad.Count > 0).ToList
 
                                          'Muestra por vendedor. Considera Cta Cte consolidada
@@ -134,10 +132,12 @@ Partial Public Class rptPreVentasYKmsPorVendedores
         aTask.Start()
 
         ' The worker task does the loading while this loop pumps window messages, so the progress
-        ' form keeps repainting. The method returns only once the task reports RanToCompletion.
-        While aTask.Status <> TaskStatus.RanToCompletion
+        ' form keeps repainting. The method returns once the task completes, and rethrows its
+        ' error if it failed.
+        While Not aTask.IsCompleted
             Application.DoEvents()
         End While
+        If aTask.IsFaulted Then Throw aTask.Exception.InnerException
     End Sub
 
     ''' <summary>
