@@ -46,10 +46,10 @@ Partial Public Class rptPrecioProductos
             txtRazonSocial.Visible = False
             txtDireccion.Visible = False
             txtTelefono.Visible = False
-            txtRazonSocial.Value = String.Format("Empresa: {0}", ClsVariablesSesion.Instancia.Sucursal.v_EmpresaNombre)
-            txtDireccion.Value = String.Format("Dirección: {0}", ClsVariablesSesion.Instancia.Sucursal.direccion)
-            txtTelefono.Value = String.Format("Teléfono: {0}", ClsVariablesSesion.Instancia.Sucursal.telefono)
         End If
+        txtRazonSocial.Value = String.Format("Empresa: {0}", ClsVariablesSesion.Instancia.Sucursal.v_EmpresaNombre)
+        txtDireccion.Value = String.Format("Dirección: {0}", ClsVariablesSesion.Instancia.Sucursal.direccion)
+        txtTelefono.Value = String.Format("Teléfono: {0}", ClsVariablesSesion.Instancia.Sucursal.telefono)
 
         ' The logo and print date are set for every layout, even when hidden.
         picLogoEmpresa.Value = modFunciones.FuncUtiles.Bytes2Image(ClsVariablesSesion.Instancia.Sucursal.pic_header_reporte)
