@@ -144,7 +144,7 @@ Public Class rptPresupuestoSimpleClima
     Private Sub rptPresupuesto_ItemDataBinding(sender As Object, e As System.EventArgs) Handles Me.ItemDataBinding
         ' The parameter alone is not enough: without a recorded unit state the right panel is
         ' never shown, whatever the parameter holds.
-        If Me.ReportParameters("parEquipoEstado").Value AndAlso Presup.EquipoEstadoPresupuesto.presupuesto_id > 0 Then
+        If DirectCast(sender, Telerik.Reporting.Processing.Report).Parameters("parEquipoEstado").Value AndAlso Presup.EquipoEstadoPresupuesto.presupuesto_id > 0 Then
             Dim rep As New rptEstadoEquipo
             rep.CargarDatos(Presup.EquipoEstadoPresupuesto.Equipo_estado)
             Me.srDer.ReportSource = rep
