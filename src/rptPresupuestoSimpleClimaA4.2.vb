@@ -56,9 +56,9 @@ Partial Public Class rptPresupuestoSimpleClimaA4
             ' A count of 1 takes the singular unit, and a count above 1 takes the plural. Zero or
             ' negative counts get no unit text.
             If diasnum > 1 Then
-                textoLeyendaPresupuesto = "días."
+                textoLeyendaPresupuesto = " días."
             ElseIf diasnum = 1 Then
-                textoLeyendaPresupuesto = "día."
+                textoLeyendaPresupuesto = " día."
             End If
             Me.ReportParameters("ValidezPresupuesto").Value = dias & textoLeyendaPresupuesto
         End If
