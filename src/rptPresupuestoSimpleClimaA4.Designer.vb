@@ -1397,7 +1397,7 @@ Partial Class rptPresupuestoSimpleClimaA4
         'TextBox9
         '
         Me.TextBox9.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(1.398R), Telerik.Reporting.Drawing.Unit.Cm(5.741R))
-        Me.TextBox9.Name = "tbxLocalidad"
+        Me.TextBox9.Name = "TextBox9"
         Me.TextBox9.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(18.234R), Telerik.Reporting.Drawing.Unit.Cm(0.132R))
         Me.TextBox9.Style.BorderColor.Bottom = System.Drawing.Color.Silver
         Me.TextBox9.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
@@ -1532,7 +1532,7 @@ Partial Class rptPresupuestoSimpleClimaA4
         'HtmlTextBox2
         '
         Me.HtmlTextBox2.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(11.0R), Telerik.Reporting.Drawing.Unit.Cm(0.25R))
-        Me.HtmlTextBox2.Name = "txtPresupuestoValido"
+        Me.HtmlTextBox2.Name = "HtmlTextBox2"
         Me.HtmlTextBox2.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(8.6R), Telerik.Reporting.Drawing.Unit.Cm(0.7R))
         Me.HtmlTextBox2.Style.BackgroundColor = System.Drawing.Color.WhiteSmoke
         Me.HtmlTextBox2.Style.Font.Name = "Ebrima"
