@@ -130,6 +130,19 @@ Partial Public Class rptPresupuestoSimpleClimaA4OLD
             End Select
             ' If tipo_iva is not one of the three cases, lstItems stays Nothing and the totals
             ' stay empty.
+            If Not MostrarImportes Then
+                lblPrecio.Visible = False
+                lblUnitario.Visible = False
+                lblSubtotal.Visible = False
+                txtPrecio.Visible = False
+                txtSubtotal.Visible = False
+                lblNeto.Visible = False
+                txtNeto.Visible = False
+                lblTotalIva.Visible = False
+                txtTotalIva.Visible = False
+                lblTotalFinal.Visible = False
+                txtTotalFinal.Visible = False
+            End If
             Me.DataSource = lstItems
 
 
