@@ -108,7 +108,7 @@ Public Class rptPresupuestoSimpleClimaNuevo
                     strDia = "día."
                 End If
 
-                Dim cad As String = leyendaVigencia & strDia
+                Dim cad As String = leyendaVigencia & " " & strDia
 
                 ReportParameters("ValidezPresupuesto").Value = cad
                 txtPresupuestoValido.Value = String.Format("Presupuesto válido por {0} {1}", leyendaVigencia, strDia)
@@ -352,6 +352,7 @@ Public Class rptPresupuestoSimpleClimaNuevo
                 OcultarTotalNetoIva()
 
                 Me.txtPrecioFac.Value = "=vPrecioSinIva"
+                Me.txtBonificacion.Value = "=vDescuentoSinIva"
                 ' Only SIN IVA replaces the designer text of txtObsIVA. All other types keep
                 ' "I.V.A. incluido".
                 Me.txtObsIVA.Value = "Precios Netos - No Incluyen IVA"
