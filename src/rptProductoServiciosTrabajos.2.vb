@@ -111,14 +111,15 @@ Partial Public Class rptProductoServiciosTrabajos
             End If
 
             ' Option Compare Text makes this match case-insensitive. On a credit note that is a
-            ' return, quantity and price are negated so the report subtracts the sale. For
-            ' example, 3 units at 100 become -3 at -100, and cantidad * v_PrecioBonificado turns
-            ' negative too. A credit note that is not a return counts 0 units. This must run
-            ' before the report rows are built, because they read cantidad and precio.
+            ' return, quantity and discount are negated so the report subtracts the sale. For
+            ' example, 3 units at 100 with 20 off become -3 at 100 with -20 off, and cantidad *
+            ' v_PrecioBonificado turns -280. A credit note that is not a return counts 0 units.
+            ' This must run before the report rows are built, because they read cantidad and
+            ' precio.
             If x.Factura.tipo_factura = "NOTA DE CREDITO" Then
                 If x.Factura.vEsDevolucion Then
                     x.cantidad *= -1
-                    x.precio *= -1
+                    x.bonificacion *= -1
                     x.npCantidad = x.cantidad
                 Else
                     x.npCantidad = 0
@@ -247,7 +248,7 @@ Partial Public Class rptProductoServiciosTrabajos
 
         Dim lstExp_Servicio = (From l In lstFacturaLinea
                               Where l.producto_id = 0 And l.producto_stk_id = 0 And l.servicio_id > 0
-                              Select New wl(Of String, Integer, String, Integer, String, String, String, Decimal, Decimal, Decimal, Decimal, Integer, Integer)("Conceptos", l.Factura.sucursal_id, l.Factura.Sucursal.nombre, l.Factura.usuario_id, "S" & l.id, l.cod_bar, l.descripcion, l.npCantidad, l.precio, l.cantidad * l.v_PrecioBonificado, l.vSubtotalMenosPromocionFactura, idConceptos, l.Factura.usuario_id)).ToList
+                              Select New wl(Of String, Integer, String, Integer, String, String, String, Decimal, Decimal, Decimal, Decimal, Integer, Integer)("Conceptos", l.Factura.sucursal_id, l.Factura.Sucursal.nombre, 0, "S" & l.id, l.cod_bar, l.descripcion, l.npCantidad, l.precio, l.cantidad * l.v_PrecioBonificado, l.vSubtotalMenosPromocionFactura, idConceptos, l.Factura.usuario_id)).ToList
 
         ' lstExp is the product list itself, so the AddRange calls below extend that same list.
         Dim lstExp = lstExp_Producto
