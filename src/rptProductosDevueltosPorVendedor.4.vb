@@ -51,7 +51,7 @@ Partial Public Class rptProductosDevueltosPorVendedor
         ' criteria would pile up ahead of the new ones.
         Crosstab1.RowGroups.First.Sortings.Clear()
         Crosstab2.RowGroups.First.Sortings.Clear()
-        If Report.ReportParameters("Criterio").Value = "DESC" Then
+        If Rep.Parameters("Criterio").Value = "DESC" Then
             ' The sort expression is " = " plus SortColumn, so SortColumn must name a field of the
             ' row data, such as cantidad.
             Crosstab1.RowGroups.First.Sortings.AddRange({New Sorting(" = " & Rep.Parameters("SortColumn").Value, SortDirection.Desc)})
