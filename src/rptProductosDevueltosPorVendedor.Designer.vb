@@ -140,7 +140,7 @@ Partial Class rptProductosDevueltosPorVendedor
         '
         'TextBox26
         '
-        formattingRule11.Filters.Add(New Telerik.Reporting.Filter("=productoId", Telerik.Reporting.FilterOperator.Equal, "=Parameters.Producto.Value"))
+        formattingRule11.Filters.Add(New Telerik.Reporting.Filter("=productoId", Telerik.Reporting.FilterOperator.In, "=Parameters.Producto.Value"))
         formattingRule11.Style.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
         formattingRule11.Style.BackgroundImage.MimeType = ""
         formattingRule11.Style.BackgroundImage.Repeat = Telerik.Reporting.Drawing.BackgroundRepeat.Repeat
@@ -998,7 +998,7 @@ Partial Class rptProductosDevueltosPorVendedor
         '
         'TextBox3
         '
-        formattingRule19.Filters.Add(New Telerik.Reporting.Filter("=productoId", Telerik.Reporting.FilterOperator.Equal, "=Parameters.Producto.Value"))
+        formattingRule19.Filters.Add(New Telerik.Reporting.Filter("=productoId", Telerik.Reporting.FilterOperator.In, "=Parameters.Producto.Value"))
         formattingRule19.Style.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
         formattingRule19.Style.BackgroundImage.MimeType = ""
         formattingRule19.Style.BackgroundImage.Repeat = Telerik.Reporting.Drawing.BackgroundRepeat.Repeat
@@ -1047,7 +1047,7 @@ Partial Class rptProductosDevueltosPorVendedor
         '
         'TextBox6
         '
-        formattingRule20.Filters.Add(New Telerik.Reporting.Filter("=productoId", Telerik.Reporting.FilterOperator.Equal, "=Parameters.Producto.Value"))
+        formattingRule20.Filters.Add(New Telerik.Reporting.Filter("=productoId", Telerik.Reporting.FilterOperator.In, "=Parameters.Producto.Value"))
         formattingRule20.Style.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
         formattingRule20.Style.Font.Size = New Telerik.Reporting.Drawing.Unit(8.0R, Telerik.Reporting.Drawing.UnitType.Point)
         formattingRule20.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
@@ -1080,7 +1080,7 @@ Partial Class rptProductosDevueltosPorVendedor
         '
         'TextBox13
         '
-        formattingRule21.Filters.Add(New Telerik.Reporting.Filter("=productoId", Telerik.Reporting.FilterOperator.Equal, "=Parameters.Producto.Value"))
+        formattingRule21.Filters.Add(New Telerik.Reporting.Filter("=productoId", Telerik.Reporting.FilterOperator.In, "=Parameters.Producto.Value"))
         formattingRule21.Style.BackgroundColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(128, Byte), Integer), CType(CType(0, Byte), Integer))
         formattingRule21.Style.Font.Bold = True
         formattingRule21.Style.Font.Size = New Telerik.Reporting.Drawing.Unit(8.0R, Telerik.Reporting.Drawing.UnitType.Point)
@@ -1173,7 +1173,7 @@ Partial Class rptProductosDevueltosPorVendedor
         Me.TextBox39.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.TextBox39.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox39.StyleName = ""
-        Me.TextBox39.Value = "= (devuelto * 1)/vendido"
+        Me.TextBox39.Value = "=(SUM(devuelto) *1) / SUM(vendido)"
         '
         'TextBox40
         '
@@ -1264,7 +1264,7 @@ Partial Class rptProductosDevueltosPorVendedor
         Me.TextBox56.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.TextBox56.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         Me.TextBox56.StyleName = ""
-        Me.TextBox56.Value = "= (devuelto * 1)/vendido"
+        Me.TextBox56.Value = "=(SUM(devuelto) *1) / SUM(vendido)"
         '
         'TextBox57
         '
