@@ -500,7 +500,7 @@ Partial Class rptPrueba2
         TableGroup1.Sortings.Add(New Telerik.Reporting.Sorting("=vencimiento", Telerik.Reporting.SortDirection.Asc))
         TableGroup1.Sortings.Add(New Telerik.Reporting.Sorting("=cuota", Telerik.Reporting.SortDirection.Asc))
         TableGroup1.Visible = False
-        ToggleVisibilityAction2.Targets.AddRange(New Telerik.Reporting.IActionTarget() {TableGroup1})
+        ToggleVisibilityAction2.Targets.AddRange(New Telerik.Reporting.IActionTarget() {TableGroup48})
         Me.TextBox158.Action = ToggleVisibilityAction2
         Me.TextBox158.Name = "TextBox158"
         Me.TextBox158.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.611R), Telerik.Reporting.Drawing.Unit.Cm(0.9R))
@@ -1706,7 +1706,7 @@ Partial Class rptPrueba2
         TableGroup82.Sortings.Add(New Telerik.Reporting.Sorting("=cuota", Telerik.Reporting.SortDirection.Asc))
         TableGroup82.Sortings.Add(New Telerik.Reporting.Sorting("=comprobante", Telerik.Reporting.SortDirection.Asc))
         TableGroup82.Visible = False
-        ToggleVisibilityAction7.Targets.AddRange(New Telerik.Reporting.IActionTarget() {TableGroup82})
+        ToggleVisibilityAction7.Targets.AddRange(New Telerik.Reporting.IActionTarget() {TableGroup48})
         Me.TextBox148.Action = ToggleVisibilityAction7
         Me.TextBox148.Name = "TextBox148"
         Me.TextBox148.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.947R), Telerik.Reporting.Drawing.Unit.Cm(1.0R))
