@@ -157,11 +157,11 @@ Partial Public Class rptRankingIncobrablesPorVendedor
         Private Shared Function getConsulta(ByVal FiltrarMayorista As Boolean, ByVal Cmd As MySql.Data.MySqlClient.MySqlCommand) As String
             Dim strSql = ""
             ' The cutoff goes back the number of months read from the parameter
-            ' MESES_CONSIDERA_MOROSO. The next line then moves it back by today's day number minus
+            ' MESES_CONSIDERA_MOROSO. The next line then moves it back by its own day number minus
             ' one. Run on day 17 with 3 months, it goes back three months to day 17, then 16 days
             ' to day 1. Only dues before the start of that month count.
             Dim Fecha As Date = Date.Now.AddMonths(CInt(-CDbl(modEntities.parametro.GetValor("MESES_CONSIDERA_MOROSO", 3, "Cantidad de meses que se considera un cliente como moroso en el estado de la factura"))))
-            Fecha = Fecha.AddDays(-Date.Now.Day + 1)
+            Fecha = Fecha.AddDays(-Fecha.Day + 1)
             Dim strFecha = Format(Fecha, "yyyy/MM/dd")
 
             Dim strQueryCuentas = "SELECT DISTINCT cuenta_id from forma_pago where tipo In ('CTA CTE')"
@@ -344,7 +344,7 @@ Partial Public Class rptRankingIncobrablesPorVendedor
                     Case <> "GRUPO"
                         'por campo seleccionado en el pv
                         Dim sortExpression As String
-                        ' SortColumn values are aggregate expressions such as SUM(importeCuota),
+                        ' SortColumn values are aggregate expressions such as SUM(Fields.Deuda),
                         ' used as they are after "=".
                         sortExpression = String.Format("={0}", Me.ReportParameters("SortColumn").Value)
                         firstRowGroup.Sortings.AddRange(New Telerik.Reporting.Sorting() {
@@ -446,16 +446,16 @@ Partial Public Class rptRankingIncobrablesPorVendedor
         Me.Crosstab1.Report.ReportParameters("Agrupacion2").Value = "idLocalidad"
 
         Dim lstSort As New List(Of Orden)
-        lstSort.Add(New Orden("SUM(importeCuota)", "Importe Deuda"))
-        lstSort.Add(New Orden("COUNT(idProceso)", "Ventas"))
-        lstSort.Add(New Orden("COUNTDISTINCT(id_entidad)", "Clientes"))
+        lstSort.Add(New Orden("SUM(Fields.Deuda)", "Importe Deuda"))
+        lstSort.Add(New Orden("COUNT(Fields.FacturaId)", "Ventas"))
+        lstSort.Add(New Orden("COUNTDISTINCT(Fields.ClienteId)", "Clientes"))
         lstSort.Add(New Orden("Grupo", "Grupo"))
         With Me.Crosstab1.Report.ReportParameters("SortColumn").AvailableValues
             .DisplayMember = "valor"
             .ValueMember = "id"
             .DataSource = lstSort
         End With
-        Me.Crosstab1.Report.ReportParameters("SortColumn").Value = "SUM(importeCuota)"
+        Me.Crosstab1.Report.ReportParameters("SortColumn").Value = "SUM(Fields.Deuda)"
 
         Dim lstCriterio As New List(Of Orden)
         lstCriterio.Add(New Orden("1", "Ascendente"))
