@@ -424,9 +424,9 @@ Partial Public Class rptRankingIncobrablesPorVendedor
         With Crosstab1.Report.ReportParameters("Vendedor").AvailableValues
             .DisplayMember = "ApeyNom"
             .ValueMember = "id"
-            ' Rows with the same vendor id share one object from lstVendedores, which lets
-            ' Distinct collapse them.
-            .DataSource = (From d As Deuda In lstDeudores Select d.Vendedor Distinct).OrderBy(Function(Vendedor) Vendedor.ApeyNom).ToList
+            ' Rows are collapsed by vendor id, so each vendor is listed once even when rows
+            ' hold separate objects for the same id.
+            .DataSource = (From d As Deuda In lstDeudores Select d.Vendedor).GroupBy(Function(v) v.id).Select(Function(g) g.First()).OrderBy(Function(Vendedor) Vendedor.ApeyNom).ToList
         End With
 
         With Crosstab1.Report.ReportParameters("Vendedor")
@@ -439,7 +439,7 @@ Partial Public Class rptRankingIncobrablesPorVendedor
         With Crosstab1.Report.ReportParameters("Convenio").AvailableValues
             .DisplayMember = "convenio"
             .ValueMember = "id"
-            .DataSource = (From d As Deuda In lstDeudores Select New With {.convenio = d.convenio, .id = d.convenio} Distinct).OrderBy(Function(a) a.convenio).ToList
+            .DataSource = (From d As Deuda In lstDeudores Select New With {Key .convenio = d.convenio, Key .id = d.convenio} Distinct).OrderBy(Function(a) a.convenio).ToList
         End With
 
         With Crosstab1.Report.ReportParameters("Convenio")
@@ -454,7 +454,7 @@ Partial Public Class rptRankingIncobrablesPorVendedor
             .ValueMember = "id"
             ' The display shows the town name only, while the crosstab groups on name plus
             ' province.
-            .DataSource = (From d As Deuda In lstDeudores Select New With {.localidad = d.Entidad.Localidad.nombre, .id = d.Entidad.localidad_id} Distinct).OrderBy(Function(a) a.localidad).ToList
+            .DataSource = (From d As Deuda In lstDeudores Select New With {Key .localidad = d.Entidad.Localidad.nombre, Key .id = d.Entidad.localidad_id} Distinct).OrderBy(Function(a) a.localidad).ToList
         End With
 
         With Crosstab1.Report.ReportParameters("Localidad")
@@ -600,7 +600,7 @@ Partial Public Class rptRankingIncobrablesPorVendedor
             ' Steps back N months and then to day 1 of that month. With N = 3 on the 17th, the
             ' cutoff is the 1st of the month three months back, so every entry due in that month
             ' or later is excluded.
-            fechaLimite = fechaLimite.AddDays(-DateTime.Now.Day + 1)
+            fechaLimite = New DateTime(fechaLimite.Year, fechaLimite.Month, 1)
             Dim f_ = Format(fechaLimite, "yyyy/MM/dd")
 
             ' Only ledger accounts that appear as a 'CTA CTE' payment form count as debt. This
