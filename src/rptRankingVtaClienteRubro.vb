@@ -863,7 +863,7 @@ Partial Public Class rptRankingVtaClienteRubro
             Case ORDENAR_POR_UTILIDAD
                 sortExpression = "=SUM(vUtilidad)"
             Case ORDENAR_POR_AYN
-                sortExpression = "=SUM(vFilaApeyNom)"
+                sortExpression = "=First(Fields.vFilaApeyNom)"
             Case Else
                 sortExpression = "=SUM(vImporte)"
         End Select
@@ -899,12 +899,12 @@ Partial Public Class rptRankingVtaClienteRubro
         End Property
 
         ''' <summary>
-        ''' The checks run in order, so a line with a producto_stk_id is RUBRO even if it also has a
+        ''' The checks run in order, so a line with a producto_id or producto_stk_id is RUBRO even if it also has a
         ''' servicio_id or orden_id. A line with none of them is "".
         ''' </summary>
         Public ReadOnly Property tipo As String
             Get
-                If FacturaLinea.producto_stk_id > 0 Then Return constRubro
+                If FacturaLinea.producto_stk_id > 0 OrElse FacturaLinea.producto_id > 0 Then Return constRubro
                 If FacturaLinea.servicio_id > 0 Then Return constConcepto
                 If FacturaLinea.orden_id > 0 Then Return constServicio
                 Return ""
