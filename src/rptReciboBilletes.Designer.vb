@@ -594,7 +594,7 @@ Partial Class rptReciboBilletes
         Me.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.pageHeaderSection1, Me.detail, Me.pageFooterSection1, Me.ReportFooterSection1})
         Me.PageSettings.Landscape = False
         Me.PageSettings.Margins.Bottom = New Unit(10.0R, UnitType.Mm)
-        Me.PageSettings.Margins.Left = New Unit(20.0R, UnitType.Mm)
+        Me.PageSettings.Margins.Left = New Unit(19.9R, UnitType.Mm)
         Me.PageSettings.Margins.Right = New Unit(10.0R, UnitType.Mm)
         Me.PageSettings.Margins.Top = New Unit(10.0R, UnitType.Mm)
         Me.PageSettings.PaperKind = System.Drawing.Printing.PaperKind.A4
