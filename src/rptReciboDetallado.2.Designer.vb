@@ -1098,7 +1098,7 @@ Partial Class rptReciboDetallado
         tableGroup36.Name = "grpFacturaLinea"
         tableGroup36.Sortings.Add(New Telerik.Reporting.Sorting("=factura_linea_descripcion", Telerik.Reporting.SortDirection.Asc))
         tableGroup33.ChildGroups.Add(tableGroup34)
-        tableGroup33.ChildGroups.Add(tableGroup36)
+        tableGroup33.ChildGroups.Add(tableGroup1)
         tableGroup33.Name = "Group19"
         tableGroup33.ReportItem = Me.TextBox82
         tableGroup32.ChildGroups.Add(tableGroup33)
