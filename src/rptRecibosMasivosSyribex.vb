@@ -81,9 +81,10 @@ Partial Public Class rptRecibosMasivosSyribex
 
             'Datos para imprimir recibo
             Dim ApeYNomStr As String = String.Format("{0}", CType(recStd.Cliente, entidad).ApeyNomDireccLocalidadTel)
-            ' Requires at least one line with factura_id > 0, whose client branch gives the zone.
-            ' A zona_id of 0 or less prints "-".
-            Dim ZonaStr As String = String.Format("{0}", If(recStd.lst_ReciboLinea.Find(Function(x) x.factura_id > 0).Factura.ClienteSucursal.zona_id <= 0, "-", recStd.lst_ReciboLinea.Find(Function(x) x.factura_id > 0).Factura.ClienteSucursal.vZonaNombre))
+            ' The first line with factura_id > 0 gives the zone through its client branch.
+            ' No such line, or a zona_id of 0 or less, prints "-".
+            Dim lineaFactura = recStd.lst_ReciboLinea.Find(Function(x) x.factura_id > 0)
+            Dim ZonaStr As String = String.Format("{0}", If(lineaFactura Is Nothing OrElse lineaFactura.Factura.ClienteSucursal.zona_id <= 0, "-", lineaFactura.Factura.ClienteSucursal.vZonaNombre))
             Dim NroAfiliadoStr As String = String.Format("{0}", recStd.Cliente.legajo)
             Dim NroReciboStr As String = String.Format("{0}", recStd.nro_recibo)
 
