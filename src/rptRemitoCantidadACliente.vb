@@ -47,7 +47,7 @@ Public Class rptRemitoCantidadACliente
                       Group By rl.remito_id, id = IIf(rl.producto_id > 0, rl.producto_id, rl.servicio_id) Into Group
                       Select r = Group.First.Remito, l = Group.First, cant = Group.Sum(Function(x) x.cantidad)
 
-        ' These field names must match the designer's expressions (=cant, =nroRemito, idRemito
+        ' These field names must match the designer's expressions (=cant, =nroRemito, =idRemito
         ' grouping); renaming one blanks that box.
         Dim resultado = (From q In Detalle
                          Select idRemito = q.r.id, nroRemito = q.r.num_remito, fecha = q.r.v_fecha, nroOrdenEntrega = q.r.v_NroOrdenEntrega, nroFactura = q.r.v_FacturaNro,
