@@ -44,7 +44,7 @@ Public Class rptRemitoCantidadACliente
         ' positive. Quantities are summed, so lines of cantidad 2 and 3 for one product print as
         ' 5, with text from the first line.
         Dim Detalle = From rl In lstRemitoLineas
-                      Group By rl.remito_id, id = IIf(rl.producto_id > 0, rl.producto_id, rl.servicio_id) Into Group
+                      Group By rl.remito_id, esProducto = rl.producto_id > 0, id = IIf(rl.producto_id > 0, rl.producto_id, rl.servicio_id) Into Group
                       Select r = Group.First.Remito, l = Group.First, cant = Group.Sum(Function(x) x.cantidad)
 
         ' These field names must match the designer's expressions (=cant, =nroRemito, =idRemito
