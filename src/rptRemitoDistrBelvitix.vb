@@ -348,7 +348,7 @@ Public Class rptRemitoDistrBelvitix
                                   ' An unsaved delivery note is built from the session branch and
                                   ' user and the current time. Its declared value is the explicit
                                   ' one if above 0; otherwise the pre-invoice total when Factura
-                                  ' is Nothing, else the invoice total. This runs before Factura
+                                  ' is Nothing or unsaved, else the invoice total. This runs before Factura
                                   ' and PreFactura are replaced below.
                                   If Remito Is Nothing OrElse Remito.id = 0 Then
                                       Remito = New remito
@@ -360,7 +360,7 @@ Public Class rptRemitoDistrBelvitix
                                       Remito.vTransporteAdic = transp
                                       If valorDeclarado > 0 Then
                                           Remito.vValorDeclaradoAdic = valorDeclarado
-                                      ElseIf Factura Is Nothing Then
+                                      ElseIf Factura Is Nothing OrElse Factura.id = 0 Then
                                           Remito.vValorDeclaradoAdic = PreFactura.v_Total
                                       Else
                                           Remito.vValorDeclaradoAdic = Factura.v_TotalFactura
@@ -486,6 +486,8 @@ Public Class rptRemitoDistrBelvitix
                                   ' linked to its kit through vNpComboPadre and appended as its
                                   ' own line. This is skipped when grouping by category, where
                                   ' detalle_id is always 0 and parts would add to the totals.
+                                  ' The parts that an earlier load appended to the shared lstPS are taken out first.
+                                  lstPS.RemoveAll(Function(x) lstPSCDetalleCombo.Exists(Function(psc) psc.Producto_stk_baja Is x))
                                   lstPSCDetalleCombo = New List(Of producto_stk_conversion)
                                   If Not agruparRubro Then
                                       Dim lstIds = (From ps In lstPS
