@@ -15,9 +15,9 @@ Partial Public Class rptRemitoRecepcion
 
     Public Sub CargarDatos(ByVal Remito As remito, variableSesion As ClsVariablesSesion)
 
-        ' Replaces the shared session, while the logo set in New came from the session current at
-        ' construction.
+        ' Replaces the shared session and reloads the logo from it.
         ClsVariablesSesion.Instancia = variableSesion
+        picLogoEmpresa.Value = FuncUtiles.Bytes2Image(ClsVariablesSesion.Instancia.Sucursal.pic_header_reporte)
 
         'Labels para impresion de remito
         If cfg_Configuracion.Param_LOGO_REPORTES_SIN_BORDE Then
