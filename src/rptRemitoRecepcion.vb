@@ -46,7 +46,7 @@ Partial Public Class rptRemitoRecepcion
         ' Lines merge only when the resolved product id and the description both match. The id
         ' comes from the stock product, else producto_id, else gasto_tipo_id.
         Dim consolidado = Remito.lst_RemitoLinea _
-                                    .GroupBy(Function(rl) New With {Key .prodId = If(rl.producto_stk_id > 0, rl.Producto_Stk.producto_id, If(rl.producto_id > 0, rl.producto_id, rl.gasto_tipo_id)), .descripcion = rl.descripcion},
+                                    .GroupBy(Function(rl) New With {Key .prodId = If(rl.producto_stk_id > 0, rl.Producto_Stk.producto_id, If(rl.producto_id > 0, rl.producto_id, rl.gasto_tipo_id)), Key .descripcion = rl.descripcion},
                                              Function(prod, _group) New With {
                                                  prod.prodId,
                                                  .descripcion = prod.descripcion,
