@@ -29,7 +29,7 @@ Partial Public Class rptRemitoReposicion
         If Remito.entidad_destino_id > 0 Then
             txtEntidad.Visible = True
             txtTitulo.Value = "Remito Egreso"
-            If Remito.EntidadDestino.lst_Proveedor.Count = 1 Then
+            If Remito.EntidadDestino.lst_Proveedor.Count > 0 Then
                 txtEntidad.Value = "Proveedor: " & Remito.EntidadDestino.lst_Proveedor.First.razon_social
             Else
                 txtEntidad.Value = "Apellido y Nombre: " & Remito.EntidadDestino.ApeyNom
@@ -98,10 +98,10 @@ Partial Public Class rptRemitoReposicion
         ' These fixed texts replace the designer expressions for the totals.
         tbxTotalProductos.Value = "Total de productos  " & Remito.lst_RemitoLinea.Sum(Function(l) l.cantidad)
         ' Midpoints round away from zero, so 0.125 becomes 0.13.
-        txtTotal.Value = "Total $" & Math.Round(Remito.lst_RemitoLinea.Sum(Function(l) l.cantidad * l.Producto_Stk.vPrecioVta), 2, MidpointRounding.AwayFromZero)
+        txtTotal.Value = "Total $" & Math.Round(Remito.lst_RemitoLinea.Sum(Function(l) l.cantidad * If(l.producto_stk_id > 0, l.Producto_Stk.vPrecioVta, l.vPrecioVta)), 2, MidpointRounding.AwayFromZero)
         ' Incoming remitos total at cost, which matches the cost column set for them above.
         If Remito.entidad_origen_id > 0 Then
-            txtTotal.Value = "Total $" & Math.Round(Remito.lst_RemitoLinea.Sum(Function(l) l.cantidad * l.Producto_Stk.costo), 2, MidpointRounding.AwayFromZero)
+            txtTotal.Value = "Total $" & Math.Round(Remito.lst_RemitoLinea.Sum(Function(l) l.cantidad * l.v_costo), 2, MidpointRounding.AwayFromZero)
         End If
     End Sub
 
@@ -199,7 +199,6 @@ Partial Public Class rptRemitoReposicion
         If Not mostrarPrecioMayorista Then
             txtDescripcionProd1.Width += txtPrecioMayorista1.Width
             txtDescripcionProd2.Width += txtPrecioMayorista2.Width
-            Return
         End If
         If Not mostrarPrecioUnitario Then
             txtDescripcionProd1.Width += txtProdPrecio.Width
