@@ -60,9 +60,9 @@ Public Class rptRemitoReposicionComanda
         Dim monto As Decimal
         ' A note with an origin entity is valued at cost; otherwise at sale price.
         If Remito.entidad_origen_id > 0 Then
-            monto = Remito.lst_RemitoLinea.Sum(Function(l) l.cantidad * l.Producto_Stk.costo)
+            monto = Remito.lst_RemitoLinea.Sum(Function(l) l.cantidad * If(l.producto_stk_id > 0, l.Producto_Stk.costo, l.v_costo))
         Else
-            monto = Remito.lst_RemitoLinea.Sum(Function(l) l.cantidad * l.Producto_Stk.vPrecioVta)
+            monto = Remito.lst_RemitoLinea.Sum(Function(l) l.cantidad * If(l.producto_stk_id > 0, l.Producto_Stk.vPrecioVta, l.vPrecioVta))
         End If
         ' AwayFromZero turns 12.345 into 12.35, where default rounding would give 12.34.
         monto = Math.Round(monto, 2, MidpointRounding.AwayFromZero)
