@@ -71,8 +71,8 @@ Partial Public Class rptRemitosRemitirProveedores
                           Join fl In Me.lstFactLinea On f.id Equals fl.factura_id
                           Join p In Me.lstProveedores On f.entidad_id Equals p.entidad_id
                           Join u In Me.lstUsuario On f.usuario_id Equals u.entidad_id
-                          Select f.Entidad.ApeyNom, proveedor_id = p.entidad_id, vendedor_id = u.entidad_id, fl.factura_id, nroYTipoFactura = f.tipo & " " & f.nro_factura, fecha = f.fecha.ToShortDateString, fl.id, vSubTotal = fl.v_Subtotal, vSubTotalP = fl.v_SubtotalParcial, vCantPendiente = fl.v_CantidadPendienteRemitoLinea, vCantTotal = fl.cantidad, vUsuario = f.Usuario.ApeyNom
-                          Order By fecha).ToList
+                          Order By f.fecha
+                          Select f.Entidad.ApeyNom, proveedor_id = p.entidad_id, vendedor_id = u.entidad_id, fl.factura_id, nroYTipoFactura = f.tipo & " " & f.nro_factura, fecha = f.fecha.ToShortDateString, fl.id, vSubTotal = fl.v_Subtotal, vSubTotalP = fl.v_SubtotalParcial, vCantPendiente = fl.v_CantidadPendienteRemitoLinea, vCantTotal = fl.cantidad, vUsuario = f.Usuario.ApeyNom).ToList
 
         Else
             ctbFacturas.DataSource = Nothing
