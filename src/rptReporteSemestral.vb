@@ -56,7 +56,7 @@ Partial Public Class rptReporteSemestral
         If sucursalId <> Nothing Then
             Dim Sucs = ClsEnumerados.Instancia.lst_Sucursal.Find(Function(x) x.id = sucursalId)
             If Sucs IsNot Nothing Then
-                txtFechas.Value = "Sucursal: " & Sucs.nombre
+                txtFechas.Value &= "Sucursal: " & Sucs.nombre & vbNewLine
             End If
             Me.sucursalId = sucursalId
         End If
