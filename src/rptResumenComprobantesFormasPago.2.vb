@@ -53,7 +53,8 @@ Partial Public Class rptResumenComprobantesFormasPago
             vConci = If(Conci, "SI", "NO")
         End If
 
-        picLogoEmpresa.Value = FuncUtiles.Bytes2Image(ClsVariablesSesion.Instancia.Sucursal.pic_header_reporte)
+        ' "(TODAS)" (id 0) has no logo of its own, so it keeps the session branch's.
+        picLogoEmpresa.Value = FuncUtiles.Bytes2Image(If(SucursalSeleccionada.id > 0, SucursalSeleccionada, ClsVariablesSesion.Instancia.Sucursal).pic_header_reporte)
 
         ' A form is assigned up front so the Catch block always passes a non-null form to
         ' CerrarBarraDeProgreso, even when CargarBarraDeProgreso itself throws.
