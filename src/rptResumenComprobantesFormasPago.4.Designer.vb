@@ -11,7 +11,7 @@ Partial Class rptResumenComprobantesFormasPago
         '
         'formattingRule3
         '
-        formattingRule3.Filters.AddRange(New Telerik.Reporting.Filter() {New Telerik.Reporting.Filter("=anulado", Telerik.Reporting.FilterOperator.Equal, "=0")})
+        formattingRule3.Filters.AddRange(New Telerik.Reporting.Filter() {New Telerik.Reporting.Filter("=anulado", Telerik.Reporting.FilterOperator.NotEqual, "=0")})
         formattingRule3.Style.BackgroundColor = System.Drawing.Color.Coral
         formattingRule3.Style.BackgroundImage.MimeType = ""
         formattingRule3.Style.BackgroundImage.Repeat = Telerik.Reporting.Drawing.BackgroundRepeat.Repeat
