@@ -168,6 +168,7 @@ Partial Public Class FrmReportes
                 f.SetTextoBoton2("Detallado")
                 ClsEstilo.AplicarEstilo(f, ClsVariablesSesion.Instancia)
                 Dim result = f.ShowDialog()
+                f.Dispose()
                 ' Yes maps to the "Agrupado" button and No to "Detallado". Cancel produces no
                 ' report.
                 If result = DialogResult.Yes Or result = DialogResult.No Then
