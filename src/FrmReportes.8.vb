@@ -52,15 +52,14 @@ Partial Public Class FrmReportes
     Public Sub OperacionInterna()
         If inicializar Then
             AgrTexto("Operacion Interna", 1, True)
-            Text = "Libro Mayor"
+            Text = "Operacion Interna"
             inicializar = False
         Else
             Dim rep As New rptOperacionInterna(ClsVariablesSesion.Instancia)
             Dim txtInt = GetControl("txtNumero1")
-            If IsNumeric(txtInt.text) Then
-                ' IsNumeric accepts decimal text. CInt then uses banker's rounding, so "12.5"
-                ' gives 12 and "13.5" gives 14.
-                rep.CargarDatos(CInt(CDbl(txtInt.text)))
+            Dim numero As Integer
+            If Integer.TryParse(CStr(txtInt.text), numero) Then
+                rep.CargarDatos(numero)
                 ReportViewer1.Report = rep
                 ReportViewer1.RefreshReport()
             Else
