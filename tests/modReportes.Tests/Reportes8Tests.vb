@@ -108,6 +108,8 @@ Public Class Reportes8Tests
         Assert.Equal({"CAJA 100", "VENTAS -100"}, Filas(Frm).Cast(Of Object).Select(Function(f) f.Cuenta & " " & CDec(f.Debe - f.Haber).ToString("0")).ToArray)
         Control(Frm, "txtNumero1").Text = "x"
         Assert.Equal({"El numero no es valido"}, Pulsar(Frm))
+        Control(Frm, "txtNumero1").Text = "20123456789"
+        Assert.Equal({"El numero no es valido"}, Pulsar(Frm))
         Frm.Close()
     End Sub
 
