@@ -198,6 +198,7 @@ Partial Public Class FrmReportes
                 .TabIndex = 10
                 .DisplayMember = "nombre"
                 .ValueMember = "id"
+                spcIzq.Panel1.Controls.Add(clbSucurales)
                 .DataSource = ClsVariablesSesion.Instancia.Empresa.SucursalesConLogin.OrderBy(Function(x) x.nro).ToList
                 ' The session's branch is pre-checked. If it is not among SucursalesConLogin, pos
                 ' stays -1 and nothing is checked.
@@ -216,7 +217,6 @@ Partial Public Class FrmReportes
             ' Advancing by the list height keeps the next control below the whole list rather than
             ' overlapping it.
             Y += 25 + clbSucurales.Height
-            spcIzq.Panel1.Controls.Add(clbSucurales)
         End If
     End Sub
 
