@@ -420,6 +420,7 @@ Partial Public Class FrmReportes
                 If rslt = Windows.Forms.DialogResult.OK Then
                     lstCta = dlg.Tag
                 End If
+                dlg.Dispose()
 
                 ' lstCta is assigned only on OK, so Cancel leaves it Nothing, which the dialog
                 ' caption presents as listing all accounts.
