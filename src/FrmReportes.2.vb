@@ -403,6 +403,7 @@ Partial Public Class FrmReportes
             Cliente = CType(frm.Tag, cliente)
             lblCliente.Text = Cliente.ApeyNom
         End If
+        frm.Dispose()
 
     End Sub
 
