@@ -112,7 +112,7 @@ Partial Class FrmReportes
                                Where u.activo
                                Select u).ToList
                 .Visible = True
-                Y += 25
+                Y += 50
             End With
             spcIzq.Panel1.Controls.Add(cbxUsuarios)
         End If
