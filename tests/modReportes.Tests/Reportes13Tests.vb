@@ -278,6 +278,16 @@ Public Class Reportes13Tests
         Frm.Close()
     End Sub
 
+    ' With no deposit the form still opens, and Aceptar loads no remito.
+    <Fact>
+    Public Sub RemitoDistrBelvitix_SinDepositosAbreSinRemito()
+        Datos()
+        Dim Frm = Abrir("RemitoDistrBelvitix")
+        Assert.Empty(Pulsar(Frm))
+        Assert.Null(Reporte(Frm))
+        Frm.Close()
+    End Sub
+
     ' Asked for grouped or detailed, Detallado lists each unit in stock, Agrupado their sum by product; Cancel gives no report.
     <Fact>
     Public Sub RemitoDepositoAgrupadoDetallado_PreguntaComoImprimir()
