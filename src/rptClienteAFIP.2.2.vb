@@ -34,73 +34,77 @@ Partial Public Class rptClienteAFIP
         txtImpresion.Value = "Impresión: " & fecha.ToShortDateString & " " & fecha.ToShortTimeString()
 
         IniciarBarraDeProgresoProcesando(4)
-        IncrementarBarraDeProgresoProcesando(1)
-        ' lstPtvta is required here even though it is optional: its ids filter the debts, and
-        ' Select on Nothing throws.
-        lstDeudores = Deuda.FillList(desde, hasta, lstPtvta.Select(Function(p) p.id).ToList, modEntities.ClsVariablesSesion.Instancia.getConn)
-        IncrementarBarraDeProgresoProcesando(2)
-        lstEntidades = entidad.FillListByEntidadIds(lstDeudores.Select(Function(p) p.Entidad_id).Distinct.ToList, ClsVariablesSesion.Instancia.getConn)
-        lstTelefonos = telefono.FillListByEntidadIds(lstEntidades.Select(Function(p) p.id).Distinct.ToList, ClsVariablesSesion.Instancia.getConn)
-        IncrementarBarraDeProgresoProcesando(3)
-        Dim lstProcesos = New List(Of proceso)
-        lstProcesos = proceso.FillListByProcesoIds(lstDeudores.Select(Function(p) p.idProceso).Distinct.ToList, ClsVariablesSesion.Instancia.getConn)
-        IncrementarBarraDeProgresoProcesando(4)
-        lstFacturas = factura.FillListByProcesoIds(lstProcesos.Select(Function(p) p.id).Distinct.ToList, ClsVariablesSesion.Instancia.getConn)
-        lstFacturasLineas = factura_linea.FillListByFacturaIDS(lstFacturas.Select(Function(p) p.id).Distinct.ToList, ClsVariablesSesion.Instancia.getConn)
-        lstFacturasLineasPrecios = factura_linea_precio.FillListByFacturaLineaIDS(lstFacturasLineas.Select(Function(p) p.id).Distinct.ToList, ClsVariablesSesion.Instancia.getConn)
-        lstFacturasExtra = factura_extra.FillListByFacturaIDS(lstFacturas.Select(Function(p) p.id).Distinct.ToList, ClsVariablesSesion.Instancia.getConn)
-        lstFacturasImpuestos = factura_impuesto.FillListByFacturaIDS(lstFacturas.Select(Function(p) p.id).Distinct.ToList, ClsVariablesSesion.Instancia.getConn)
+        Try
+            IncrementarBarraDeProgresoProcesando(1)
+            ' lstPtvta is required here even though it is optional: its ids filter the debts, and
+            ' Select on Nothing throws.
+            lstDeudores = Deuda.FillList(desde, hasta, lstPtvta.Select(Function(p) p.id).ToList, modEntities.ClsVariablesSesion.Instancia.getConn)
+            IncrementarBarraDeProgresoProcesando(2)
+            lstEntidades = entidad.FillListByEntidadIds(lstDeudores.Select(Function(p) p.Entidad_id).Distinct.ToList, ClsVariablesSesion.Instancia.getConn)
+            lstTelefonos = telefono.FillListByEntidadIds(lstEntidades.Select(Function(p) p.id).Distinct.ToList, ClsVariablesSesion.Instancia.getConn)
+            IncrementarBarraDeProgresoProcesando(3)
+            Dim lstProcesos = New List(Of proceso)
+            lstProcesos = proceso.FillListByProcesoIds(lstDeudores.Select(Function(p) p.idProceso).Distinct.ToList, ClsVariablesSesion.Instancia.getConn)
+            IncrementarBarraDeProgresoProcesando(4)
+            lstFacturas = factura.FillListByProcesoIds(lstProcesos.Select(Function(p) p.id).Distinct.ToList, ClsVariablesSesion.Instancia.getConn)
+            lstFacturasLineas = factura_linea.FillListByFacturaIDS(lstFacturas.Select(Function(p) p.id).Distinct.ToList, ClsVariablesSesion.Instancia.getConn)
+            lstFacturasLineasPrecios = factura_linea_precio.FillListByFacturaLineaIDS(lstFacturasLineas.Select(Function(p) p.id).Distinct.ToList, ClsVariablesSesion.Instancia.getConn)
+            lstFacturasExtra = factura_extra.FillListByFacturaIDS(lstFacturas.Select(Function(p) p.id).Distinct.ToList, ClsVariablesSesion.Instancia.getConn)
+            lstFacturasImpuestos = factura_impuesto.FillListByFacturaIDS(lstFacturas.Select(Function(p) p.id).Distinct.ToList, ClsVariablesSesion.Instancia.getConn)
 
-        IniciarBarraDeProgresoCargando(lstDeudores.Count)
-        For Each l In lstDeudores
-            l.iva = iva
-            l.porcentaje = interes
-            ' Find returns Nothing when no loaded entity has this id, and the next lines then
-            ' throw, so every debt's Entidad_id must exist in lstEntidades.
-            l.Entidad = lstEntidades.Find(Function(u) u.id = l.Entidad_id)
-            ' An empty list rather than Nothing lets later code walk the phones without a null
-            ' check.
-            If lstTelefonos.FindAll(Function(m) m.entidad_id = l.Entidad_id).Count > 0 Then
-                l.Entidad.lst_Telefono = lstTelefonos.FindAll(Function(m) m.entidad_id = l.Entidad_id)
-            Else
-                l.Entidad.lst_Telefono = New List(Of telefono)
-            End If
-            '!Esto esta mal, no hay relacione entre las Deudas y mas cosas
-            l.ProcesoDeLaFactura = lstProcesos.Find(Function(p) p.id = l.idProceso)
-            ' The invoice is found by idFactura among invoices loaded by process id, so it must
-            ' belong to one of the loaded processes; otherwise Factura is Nothing and the next
-            ' line throws.
-            l.ProcesoDeLaFactura.Factura = lstFacturas.Find(Function(p) p.id = l.idFactura)
-            'Facturas
-            Dim id_factura = l.ProcesoDeLaFactura.Factura.id
-            If lstFacturasLineas.FindAll(Function(m) m.factura_id = id_factura).Count > 0 Then
-                l.ProcesoDeLaFactura.Factura.lst_FacturaLinea = lstFacturasLineas.FindAll(Function(m) m.factura_id = id_factura)
-            Else
-                l.ProcesoDeLaFactura.Factura.lst_FacturaLinea = New List(Of factura_linea)
-            End If
-            If lstFacturasExtra.FindAll(Function(m) m.factura_id = id_factura).Count > 0 Then
-                l.ProcesoDeLaFactura.Factura.lst_FacturaExtra = lstFacturasExtra.FindAll(Function(m) m.factura_id = id_factura)
-            Else
-                l.ProcesoDeLaFactura.Factura.lst_FacturaExtra = New List(Of factura_extra)
-            End If
-            If lstFacturasImpuestos.FindAll(Function(m) m.factura_id = id_factura).Count > 0 Then
-                l.ProcesoDeLaFactura.Factura.lst_FacturaImpuesto = lstFacturasImpuestos.FindAll(Function(m) m.factura_id = id_factura)
-            Else
-                l.ProcesoDeLaFactura.Factura.lst_FacturaImpuesto = New List(Of factura_impuesto)
-            End If
-            'Factura-Linea
-            For Each item_Fac_linea In l.ProcesoDeLaFactura.Factura.lst_FacturaLinea
-                If lstFacturasLineasPrecios.FindAll(Function(m) m.factura_linea_id = item_Fac_linea.id).Count > 0 Then
-                    item_Fac_linea.lst_Factura_Linea_Precio = lstFacturasLineasPrecios.FindAll(Function(m) m.factura_linea_id = item_Fac_linea.id)
+            IniciarBarraDeProgresoCargando(lstDeudores.Count)
+            For Each l In lstDeudores
+                l.iva = iva
+                l.porcentaje = interes
+                ' Find returns Nothing when no loaded entity has this id, and the next lines then
+                ' throw, so every debt's Entidad_id must exist in lstEntidades.
+                l.Entidad = lstEntidades.Find(Function(u) u.id = l.Entidad_id)
+                ' An empty list rather than Nothing lets later code walk the phones without a null
+                ' check.
+                If lstTelefonos.FindAll(Function(m) m.entidad_id = l.Entidad_id).Count > 0 Then
+                    l.Entidad.lst_Telefono = lstTelefonos.FindAll(Function(m) m.entidad_id = l.Entidad_id)
                 Else
-                    item_Fac_linea.lst_Factura_Linea_Precio = New List(Of factura_linea_precio)
+                    l.Entidad.lst_Telefono = New List(Of telefono)
                 End If
+                '!Esto esta mal, no hay relacione entre las Deudas y mas cosas
+                l.ProcesoDeLaFactura = lstProcesos.Find(Function(p) p.id = l.idProceso)
+                ' The invoice is found by idFactura among invoices loaded by process id, so it must
+                ' belong to one of the loaded processes; otherwise Factura is Nothing and the next
+                ' line throws.
+                l.ProcesoDeLaFactura.Factura = lstFacturas.Find(Function(p) p.id = l.idFactura)
+                'Facturas
+                Dim id_factura = l.ProcesoDeLaFactura.Factura.id
+                If lstFacturasLineas.FindAll(Function(m) m.factura_id = id_factura).Count > 0 Then
+                    l.ProcesoDeLaFactura.Factura.lst_FacturaLinea = lstFacturasLineas.FindAll(Function(m) m.factura_id = id_factura)
+                Else
+                    l.ProcesoDeLaFactura.Factura.lst_FacturaLinea = New List(Of factura_linea)
+                End If
+                If lstFacturasExtra.FindAll(Function(m) m.factura_id = id_factura).Count > 0 Then
+                    l.ProcesoDeLaFactura.Factura.lst_FacturaExtra = lstFacturasExtra.FindAll(Function(m) m.factura_id = id_factura)
+                Else
+                    l.ProcesoDeLaFactura.Factura.lst_FacturaExtra = New List(Of factura_extra)
+                End If
+                If lstFacturasImpuestos.FindAll(Function(m) m.factura_id = id_factura).Count > 0 Then
+                    l.ProcesoDeLaFactura.Factura.lst_FacturaImpuesto = lstFacturasImpuestos.FindAll(Function(m) m.factura_id = id_factura)
+                Else
+                    l.ProcesoDeLaFactura.Factura.lst_FacturaImpuesto = New List(Of factura_impuesto)
+                End If
+                'Factura-Linea
+                For Each item_Fac_linea In l.ProcesoDeLaFactura.Factura.lst_FacturaLinea
+                    If lstFacturasLineasPrecios.FindAll(Function(m) m.factura_linea_id = item_Fac_linea.id).Count > 0 Then
+                        item_Fac_linea.lst_Factura_Linea_Precio = lstFacturasLineasPrecios.FindAll(Function(m) m.factura_linea_id = item_Fac_linea.id)
+                    Else
+                        item_Fac_linea.lst_Factura_Linea_Precio = New List(Of factura_linea_precio)
+                    End If
+                Next
+                ' One step per debt, so the bar reaches Maximum, the debt count, when the loop ends.
+                IncrementarBarraDeProgresoProcesando()
             Next
-            ' One step per debt, so the bar reaches Maximum, the debt count, when the loop ends.
-            IncrementarBarraDeProgresoProcesando()
-        Next
-        ' The window closes before the crosstab is bound, whether or not any debts were found.
-        Frm.Close()
+        Finally
+            ' The window closes before the crosstab is bound, whether or not any debts were found,
+            ' and also when a query fails.
+            Frm.Close()
+        End Try
 
         If lstDeudores.Count > 0 Then
             CargarParametros()
