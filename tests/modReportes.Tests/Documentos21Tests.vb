@@ -193,6 +193,17 @@ Public Class Documentos21Tests
         Assert.Contains("2,0000 | 2 | SILLA | 779001 | 121 | 242 | 0", Listado)
     End Sub
 
+    ' A pre-invoice's voucher: a discounted line prints its discounted price, the one its subtotal is made of.
+    <Fact>
+    Public Sub ComprobanteVentaPrefacturaConBonificacion()
+        Factura("B")
+        Dim Pf = Sql("INSERT INTO prefactura (nro_prefactura, tipo_factura, entidad_id, usuario_id, sucursal_id, fecha) VALUES ('0007-00000055', 'VENTA', @p0, 1, 1, '2017-03-10')", Cliente)
+        Sql("INSERT INTO prefactura_linea (prefactura_id, descripcion, cod_bar, cantidad, precio, bonificacion, iva) VALUES (@p0, 'SILLA', '779001', 2, 121, 42, 21)", Pf)
+        Dim r As New rptComprobanteVenta(ClsVariablesSesion.Instancia)
+        r.CargarDatos(Nothing, False, Mapeo.PorId(Of prefactura)(ClsVariablesSesion.Instancia.getConn, "prefactura", Pf))
+        Assert.Contains("| SILLA | 779001 | 100 | 200 |", ReportProcessor.Listar(r))
+    End Sub
+
     ' The lines are sorted by description, the total includes every line.
     <Fact>
     Public Sub FacturaNoConciliada()
