@@ -45,7 +45,8 @@ Public Class Documentos25aTests
         ClsEnumerados.Instancia = New ClsEnumerados
     End Sub
 
-    ' The statements of a client's account (rptMovimientosCtaCte at the session's branch): the balance before May, the invoice and the receipt of May.
+    ' The statements of a client's account (rptMovimientosCtaCte at the session's branch): the balance before May, the invoice and the receipt of May;
+    ' no balance row shows the remarks of the invoice (MESA).
     <Fact>
     Public Sub EstCtaGarsania_SaldoAnteriorFacturaYRecibo()
         Dim Cli = Cliente()
@@ -65,6 +66,8 @@ Public Class Documentos25aTests
             If TypeOf Rpt IsNot rptEstCtaZentanix Then Assert.Equal(New Object() {"PESOS", "FC B 0001-00000010", #2019-05-10#}, {Campo(Rpt, "ctbTodo", "vMonedaBase")(0), Campo(Rpt, "ctbTodo", "vDetalle")(0), Campo(Rpt, "ctbTodo", "fecha_operacion")(0)})
             If TypeOf Rpt IsNot rptEstCtaZentanix Then Assert.Equal(New Object() {True, True}, {Campo(Rpt, "ctbTodo", "marca1")(0), Campo(Rpt, "ctbTodo", "marca2")(0)})
             If TypeOf Rpt Is rptEstCtaGarsania_AntesDeT2019 OrElse TypeOf Rpt Is rptMovimientosCtaCte Then Assert.Equal(New Object() {True, True, True, True}, Campo(Rpt, "ctbTodo", "filaTotal"))
+            If TypeOf Rpt Is rptEstCtaGarsania Then Assert.Equal(New Object() {"MESA", "", ""}, Campo(Rpt, "ctbTodo", "vObservaciones"))
+            If TypeOf Rpt Is rptEstCtaZentanix Then Assert.Equal(New Object() {"MESA", "DEUDORES POR VENTAS", "", ""}, Campo(Rpt, "ctbTodo", "observacion"))
         Next
     End Sub
 
