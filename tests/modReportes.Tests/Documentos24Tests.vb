@@ -131,6 +131,7 @@ Public Class Documentos24Tests
         Rpt.CargarDatos(#5/1/2024#, #5/31/2024#, "BOSCH")
         Dim Listado = Listar(Rpt)
         Assert.Contains(" | OT-55 | GSB 13 | CJ-4 | NO ENCIENDE", Listado)
+        Assert.Contains("TextBox16: Composturas BOSCH", Listado)
     End Sub
 
     <Fact>
