@@ -9,7 +9,7 @@ Partial Public Class rptFacturaPreImpreso
     End Sub
 
     Private Class linea
-        Property cantidad As Integer = 0
+        Property cantidad As Double = 0
         Property descripcion As String = ""
         Property neto As Decimal = 0
         Property subtotal As Decimal = 0
