@@ -7,7 +7,7 @@ Partial Public Class rptFacturaPreImpresoBelvitix
     Private Class linea
         Public CantLineasFc As Integer = parametro.GetValor("Cantidad_Lineas_Preimpreso_Conciliado", "10", "Cantidad de lineas de la factura que nos permite colocar en el papel preimpreso")
         Property codigo As String = ""
-        Property cantidad As Integer = 0
+        Property cantidad As Double = 0
         Property descripcion As String = ""
         Property neto As Decimal = 0
         Property subtotal As Decimal = 0
@@ -93,13 +93,15 @@ Partial Public Class rptFacturaPreImpresoBelvitix
                     lres.Add(lin)
                 End If
             Next
-            ' All refinancing lines print as one line. It reuses the first line's code, quantity
-            ' and tax rates, and its net is the sum, e.g. 100 + 50 = 150.
+            ' All refinancing lines print as one line. It reuses the first line's code and tax
+            ' rates; its quantity is one and its net the sum of each line's quantity times net,
+            ' e.g. 100 + 50 = 150.
             If lRefinanc.Count > 0 Then
                 Dim lineaR As New linea
                 lineaR = lRefinanc.First
                 lineaR.descripcion = "REFINANCIACION"
-                lineaR.neto = lRefinanc.Sum(Function(x) x.neto)
+                lineaR.neto = lRefinanc.Sum(Function(x) x.cantidad * x.neto)
+                lineaR.cantidad = 1
                 lres.Add(lineaR)
             End If
             Dim cantLin As Integer = lres.Count
