@@ -285,11 +285,11 @@ Partial Public Class rptFacturaElectronica
             txtLeyendaArca.Visible = True
 
             Dim vLeyendaImp As String = ""
-            ' The VAT content shown is only the value of fe_TotalIva(21). Under "$#,##0.00", an
+            ' The VAT content shown is the VAT of the lines at every rate. Under "$#,##0.00", an
             ' amount of 1234.5 prints as $1,234.50 where the culture groups with commas and uses a
             ' dot for decimals.
             vLeyendaImp &= String.Format("Régimen de Transparencia Fiscal al Consumidor (Ley 27.743)" & vbNewLine &
-                            "IVA Contenido: {0}", Format(phm.fe_TotalIva(21), "$#,##0.00")) & vbNewLine &
+                            "IVA Contenido: {0}", Format(phm.Factura.lst_FacturaLinea.Sum(Function(l) l.TotIvaPeso), "$#,##0.00")) & vbNewLine &
                             String.Format("Otros Impuestos Nacionales Indirectos: {0}", Format(phm.fe_ImporteOtrosTributos, "$#,##0.00"))
 
             txtLeyendaArca.Value = vLeyendaImp
