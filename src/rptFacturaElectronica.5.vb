@@ -71,7 +71,7 @@ Partial Public Class rptFacturaElectronica
                 linea.unidad_medida = linea.GetUnidadMedida("07")
                 linea.precio = (Redondear(facLin.precio) * TipoNC)
                 Dim bonifSin As Decimal = (Redondear(facLin.bonificacion)) * TipoNC
-                linea.bonificacion = CDbl(facLin.bonificacion).ToString("C", Globalization.CultureInfo.GetCultureInfo("es-AR"))
+                linea.bonificacion = CDbl(bonifSin).ToString("C", Globalization.CultureInfo.GetCultureInfo("es-AR"))
                 If cfg_Configuracion.Param_MOSTRAR_BONIFICACION_EN_PORCENTAJE Then
 
                     Dim bonifAux As Double = CDbl(Redondear(facLin.precio)) * CDbl(linea.cantidad)
