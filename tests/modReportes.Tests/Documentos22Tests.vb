@@ -216,6 +216,11 @@ Public Class Documentos22Tests
         Assert.Contains("txtNroPresupuesto: 0003-00000456", Listado)
         Assert.Contains("TORNILLOS X 100", Listado)
         Assert.Contains("txtTotal: " & String.Format("{0:C2}", 150D), Listado)
+        ' Without the discount column the total is still the sum of the lines.
+        Sql("UPDATE parametro SET valor = '0' WHERE nombre = 'BONIFICACION EN FACTURA PRUEBA'")
+        Rpt = New rptFacturaCompra
+        Rpt.CargarDatos(Cargar(Of factura)("factura", Fc))
+        Assert.Contains("txtTotal: " & String.Format("{0:C2}", 150D), Listar(Rpt))
     End Sub
 
     ' The supplier payment prints the payment order twice: values, withholdings, the banknote and the total.
