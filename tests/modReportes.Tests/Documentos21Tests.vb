@@ -72,6 +72,11 @@ Public Class Documentos21Tests
         Dim Qr = Text.Encoding.ASCII.GetString(Convert.FromBase64String(Codigo.Value.Substring(Codigo.Value.IndexOf("?p=") + 3)))
         Assert.Contains("""cuit"":30712345678", Qr)
         Assert.Contains("""codAut"":69123456789012", Qr)
+        ' A second line at 21 % joins the first in one row of the VAT breakdown.
+        Sql("INSERT INTO factura_linea (factura_id, descripcion, cod_bar, cantidad, precio, iva) VALUES (@p0, 'BANCO', '779003', 1, 121, 21)", F.id)
+        r = New rptFacturaElectronica
+        r.CargarDatos(Mapeo.PorId(Of factura)(ClsVariablesSesion.Instancia.getConn, "factura", F.id))
+        Assert.Contains("21,00% | 63,00 | 300,00", ReportProcessor.Listar(r))
     End Sub
 
     ' The B invoice with its pick-up stub: gross lines and the stub with the voucher's number and the client.
