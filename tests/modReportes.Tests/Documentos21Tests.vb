@@ -83,6 +83,7 @@ Public Class Documentos21Tests
     <Fact>
     Public Sub FacturaElectronicaConTalonRetiro()
         Dim F = Factura("B") : Electronica(F, 6)
+        Sql("INSERT INTO factura_linea (factura_id, descripcion, cod_bar, cantidad, precio, iva) VALUES (@p0, 'LIBRO', '779003', 1, 221, 10.5)", F.id)
         Dim r As New rptFacturaElectronicaConTalonRetiro
         r.CargarDatos(F)
         Dim Listado = ReportProcessor.Listar(r)
@@ -90,6 +91,8 @@ Public Class Documentos21Tests
         Assert.Contains("1 | 0 | False | 779001 | SILLA | 2,0000 | 121,00 |", Listado)
         Assert.Contains("txtNroComprobante: 7-123", Listado)
         Assert.Contains("txtNombreClienteTalon: PEREZ, JUAN", Listado)
+        ' The contained VAT is that of every rate: 42 at 21 % and 21 at 10.5 %.
+        Assert.Contains("IVA Contenido: $63,00", Listado)
     End Sub
 
     ' The A invoice's two lines net of VAT (2 SILLA at 121 with 21%: 100 each, 200, 242 with VAT; 1 MESA exempt at 50) and the service period.
