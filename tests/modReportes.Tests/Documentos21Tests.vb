@@ -266,6 +266,12 @@ Public Class Documentos21Tests
         Dim Listado = ReportProcessor.Listar(r)
         Assert.Contains("779001 | 2 | 2 | SILLA | 100 | 242 |", Listado)
         Assert.Contains("txtFormaPago: EFECTIVO PRUEBA 292,00", Listado)
+        ' A weighed line prints its fractional quantity and that quantity's subtotal.
+        Dim F = Factura("B")
+        Sql("INSERT INTO factura_linea (factura_id, descripcion, cod_bar, cantidad, precio, iva) VALUES (@p0, 'QUESO', '779003', 1.5, 100, 0)", F.id)
+        r = New rptFacturaPreImpresoGarsania
+        r.CargarDatos(F)
+        Assert.Contains("779003 | 1,5 | 1,5 | QUESO | 100 | 150 |", ReportProcessor.Listar(r))
     End Sub
 
     ' The book holds the Belvitix pre-printed invoice; its line shows the net price 100 of 121 with 21% VAT.
