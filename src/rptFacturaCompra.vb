@@ -39,7 +39,7 @@ Partial Public Class rptFacturaCompra
             If Not String.IsNullOrWhiteSpace(param_PropiedadCantintidadPorBulto) Then
                 ' Case-insensitive match of each property name against the comma-separated list,
                 ' e.g. "m2 por CAJA,UNIDAD POR CAJA".
-                Dim exists As Boolean = modEntities.ClsEnumerados.Instancia.lst_Propiedad.Exists(Function(x) param_PropiedadCantintidadPorBulto.ToLower.Split(","c).Contains(x.nombre.ToLower))
+                Dim exists As Boolean = modEntities.ClsEnumerados.Instancia.lst_Propiedad.Exists(Function(x) param_PropiedadCantintidadPorBulto.ToLower.Split(","c).Any(Function(n) n.Trim = x.nombre.ToLower))
                 If exists Then hayBultosPeroSinCantidad = True
             End If
 
