@@ -103,9 +103,9 @@ Public Class rptFacturaPrueba
             'task_id=938
             Dim propiedadesBulto As String = parametro.GetValor("PROPIEDAD BULTO", "m2 por CAJA,UNIDAD POR CAJA", "Indicar, separadas por coma, los nombres de las propiedades que permiten indicar la cantidad unitaria por cada bulto. Ej: m2 por CAJA,Metros por Rollo, etc.")
             Dim mostrarCantBultos As Boolean = False
-            ' Names are lowercased and split on commas without trimming, so a space after a comma
-            ' becomes part of the next name and that entry never matches.
-            If (Not String.IsNullOrWhiteSpace(propiedadesBulto)) AndAlso ClsEnumerados.Instancia.lst_Propiedad.Exists(Function(x) (propiedadesBulto.ToLower).Split(",").Contains(x.nombre.ToLower)) Then
+            ' Names are lowercased, split on commas and trimmed, so a space after a comma is
+            ' ignored.
+            If (Not String.IsNullOrWhiteSpace(propiedadesBulto)) AndAlso ClsEnumerados.Instancia.lst_Propiedad.Exists(Function(x) (propiedadesBulto.ToLower).Split(",").Any(Function(n) n.Trim = x.nombre.ToLower)) Then
                 mostrarCantBultos = True
             End If
 
