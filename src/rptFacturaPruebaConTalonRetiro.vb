@@ -103,9 +103,9 @@ Public Class rptFacturaPruebaConTalonRetiro
             Dim mostrarBulto As Boolean = False
             Dim strPropiedadBulto As String = parametro.GetValor("PROPIEDAD BULTO", "m2 por CAJA,UNIDAD POR CAJA", "Indicar, separadas por coma, los nombres de las propiedades que permiten indicar la cantidad unitaria por cada bulto. Ej: m2 por CAJA,Metros por Rollo, etc.")
             ' Names are compared case-insensitively after splitting on commas. Spaces around a
-            ' comma become part of the name.
+            ' comma are trimmed.
             If Not String.IsNullOrWhiteSpace(strPropiedadBulto) AndAlso
-                ClsEnumerados.Instancia.lst_Propiedad.Exists(Function(x) strPropiedadBulto.ToLower().Split(",").Contains(x.nombre.ToLower)) Then
+                ClsEnumerados.Instancia.lst_Propiedad.Exists(Function(x) strPropiedadBulto.ToLower().Split(",").Any(Function(n) n.Trim = x.nombre.ToLower)) Then
                 mostrarBulto = True
             End If
             'Si no tiene propiedad a mostrar, tomo el espacio de Contrato.
