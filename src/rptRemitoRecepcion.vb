@@ -13,6 +13,7 @@ Partial Public Class rptRemitoRecepcion
     Public Sub CargarDatos(Remito As remito _
          , variableSesion As ClsVariablesSesion)
         ClsVariablesSesion.Instancia = variableSesion
+        Me.picLogoEmpresa.Value = FuncUtiles.Bytes2Image(ClsVariablesSesion.Instancia.Sucursal.pic_header_reporte)
         If cfg_Configuracion.Param_LOGO_REPORTES_SIN_BORDE Then
             Me.picLogoEmpresa.Style.BorderStyle.Default = Telerik.Reporting.Drawing.BorderType.None
         End If
