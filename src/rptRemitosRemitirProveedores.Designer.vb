@@ -344,8 +344,8 @@ Partial Class rptRemitosRemitirProveedores
         Me.ctbFacturas.ColumnGroups.Add(TableGroup10)
         Me.ctbFacturas.ColumnGroups.Add(TableGroup11)
         Me.ctbFacturas.ColumnHeadersPrintOnEveryPage = True
-        Me.ctbFacturas.Filters.Add(New Telerik.Reporting.Filter("proveedor_id", Telerik.Reporting.FilterOperator.[In], "= Parameters.parProveedores.Value"))
-        Me.ctbFacturas.Filters.Add(New Telerik.Reporting.Filter("vendedor_id", Telerik.Reporting.FilterOperator.[In], "= Parameters.parUsuarios.Value"))
+        Me.ctbFacturas.Filters.Add(New Telerik.Reporting.Filter("=proveedor_id", Telerik.Reporting.FilterOperator.[In], "= Parameters.parProveedores.Value"))
+        Me.ctbFacturas.Filters.Add(New Telerik.Reporting.Filter("=vendedor_id", Telerik.Reporting.FilterOperator.[In], "= Parameters.parUsuarios.Value"))
         Me.ctbFacturas.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox1, Me.TextBox2, Me.TextBox23, Me.TextBox47, Me.TextBox14, Me.TextBox3, Me.TextBox24, Me.TextBox31, Me.TextBox15, Me.TextBox4, Me.TextBox25, Me.TextBox56, Me.TextBox17, Me.TextBox6, Me.TextBox26, Me.TextBox42, Me.TextBox18, Me.TextBox73, Me.TextBox79, Me.TextBox82, Me.TextBox53, Me.TextBox83, Me.TextBox86, Me.TextBox62, Me.TextBox87, Me.TextBox94, Me.TextBox95, Me.TextBox113, Me.TextBox10})
         Me.ctbFacturas.Location = New Telerik.Reporting.Drawing.PointU(Telerik.Reporting.Drawing.Unit.Cm(0.103), Telerik.Reporting.Drawing.Unit.Cm(0.476))
         Me.ctbFacturas.Name = "ctbFacturas"
