@@ -367,7 +367,7 @@ Partial Class rptResumenComprobantesFormasPago
         '
         'TextBox49
         '
-        FormattingRule4.Filters.AddRange(New Telerik.Reporting.Filter() {New Telerik.Reporting.Filter("=anulado", Telerik.Reporting.FilterOperator.Equal, "=0")})
+        FormattingRule4.Filters.AddRange(New Telerik.Reporting.Filter() {New Telerik.Reporting.Filter("=anulado", Telerik.Reporting.FilterOperator.NotEqual, "=0")})
         FormattingRule4.Style.BackgroundColor = System.Drawing.Color.Coral
         FormattingRule4.Style.BackgroundImage.MimeType = ""
         FormattingRule4.Style.BackgroundImage.Repeat = Telerik.Reporting.Drawing.BackgroundRepeat.Repeat
@@ -422,7 +422,7 @@ Partial Class rptResumenComprobantesFormasPago
         '
         'TextBox144
         '
-        FormattingRule5.Filters.AddRange(New Telerik.Reporting.Filter() {New Telerik.Reporting.Filter("=anulado", Telerik.Reporting.FilterOperator.Equal, "=0")})
+        FormattingRule5.Filters.AddRange(New Telerik.Reporting.Filter() {New Telerik.Reporting.Filter("=anulado", Telerik.Reporting.FilterOperator.NotEqual, "=0")})
         FormattingRule5.Style.BackgroundColor = System.Drawing.Color.Coral
         FormattingRule5.Style.Font.Size = New Telerik.Reporting.Drawing.Unit(8.0R, Telerik.Reporting.Drawing.UnitType.Point)
         FormattingRule5.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
