@@ -146,7 +146,7 @@ Partial Class rptResumenComprobantesFormasPago
         Me.picLogoEmpresa.Style.Padding.Left = New Telerik.Reporting.Drawing.Unit(0.20000000298023224R, Telerik.Reporting.Drawing.UnitType.Cm)
         Me.picLogoEmpresa.Style.Padding.Right = New Telerik.Reporting.Drawing.Unit(0.20000000298023224R, Telerik.Reporting.Drawing.UnitType.Cm)
         Me.picLogoEmpresa.Style.Padding.Top = New Telerik.Reporting.Drawing.Unit(0.20000000298023224R, Telerik.Reporting.Drawing.UnitType.Cm)
-        formattingRule7.Filters.AddRange(New Telerik.Reporting.Filter() {New Telerik.Reporting.Filter("=anulado", Telerik.Reporting.FilterOperator.Like, "0")})
+        formattingRule7.Filters.AddRange(New Telerik.Reporting.Filter() {New Telerik.Reporting.Filter("=anulado", Telerik.Reporting.FilterOperator.NotLike, "0")})
         formattingRule7.Style.BackgroundColor = System.Drawing.Color.Coral
         Me.DetailSection1.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule7})
         Me.DetailSection1.Height = New Telerik.Reporting.Drawing.Unit(5.499798774719238R, Telerik.Reporting.Drawing.UnitType.Cm)
