@@ -472,7 +472,7 @@ Partial Public Class rptRankingIncobrablesPorVendedor
             .ValueMember = "id"
             .DataSource = (From d In Me.lstDeudores
                            Select d.Vendedor
-                      ).Distinct.OrderBy(Function(Vendedor) Vendedor.ApeyNom).ToList
+                      ).GroupBy(Function(v) v.id).Select(Function(g) g.First()).OrderBy(Function(Vendedor) Vendedor.ApeyNom).ToList
         End With
         ' Starts with every seller selected, so the filter hides nothing until the user narrows
         ' it.
