@@ -336,6 +336,14 @@ Public Class Documentos22Tests
         Assert.Equal(2, Listado.Split({vbLf}, StringSplitOptions.None).Count(Function(l) l.Trim.StartsWith("|  |  |")))
     End Sub
 
+    ' A receipt that pays no invoice has no zone to print: "-".
+    <Fact>
+    Public Sub RecibosMasivosSyribex_ReciboSinFactura()
+        Dim Rpt As New rptRecibosMasivosSyribex
+        Rpt.CargarDatos(New List(Of recibo) From {Recibo()}, 0)
+        Assert.Contains("| - | C-9 | 31 | ", Listar(Rpt))
+    End Sub
+
     ''' <summary>Purchase order 0042 to INSUMOS DEL PLATA SRL asked by the session's user and authorised by ROJAS, PEDRO: 3 TORNILLOS at 50 and 2 CLAVOS at 12.5; adicional holds the contracting data.</summary>
     Private Shared Function OrdenCompra(Optional Adicional As String = "") As ordencompra
         Sesion()
