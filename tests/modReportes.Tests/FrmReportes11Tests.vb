@@ -246,6 +246,22 @@ Public Class FrmReportes11Tests
         frm.Close()
     End Sub
 
+    ' A pre-sale paid in two parts: its line's amount is shared among the payments by their amounts, not repeated in full for each.
+    <Fact>
+    Public Sub PreVentasProductosSinRefinanciacionEnDosPagos()
+        Preparar()
+        Dim P = Sql("INSERT INTO prefactura (nro_prefactura, tipo_factura, entidad_id, usuario_id, sucursal_id, fecha) VALUES ('0001-00000072', 'VENTA', @p0, 1, 1, '2018-03-05')", Cliente)
+        Sql("INSERT INTO prefactura_linea (prefactura_id, descripcion, cantidad, precio) VALUES (@p0, 'MESA', 2, 30)", P)
+        Dim Tarjeta = Sql("INSERT INTO forma_pago (nombre, tipo) VALUES ('TARJETA PRUEBA', 'TARJETA')")
+        Sql("INSERT INTO prefactura_pago (prefactura_id, forma_pago_id, importe) VALUES (@p0, 1, 40), (@p0, @p1, 20)", P, Tarjeta)
+        Dim frm = Abrir("ReportePreVentasProductosSinRefinanciacion")
+        Assert.Empty(Pulsar(frm))
+        Dim Texto = Listado(frm)
+        Assert.Contains("| GOMEZ, ANA (, TARJETA PRUEBA) |  |  | 40,00000000 | admin | 72", Texto)
+        Assert.Contains("| GOMEZ, ANA (, TARJETA PRUEBA) |  | TARJETA PRUEBA | 20,00000000 | admin | 72", Texto)
+        frm.Close()
+    End Sub
+
     ' The stock errors charged to the chosen user, counted per day and kind; with no user chosen, none.
     <Fact>
     Public Sub ErroresPorVendedorCuentaPorDiaYTipo()
