@@ -91,13 +91,13 @@ Partial Public Class rptProductoServiciosTrabajos
 
             fln.lst_Factura_Linea_Precio = lst_Factura_Linea_Precio.FindAll(Function(x) x.factura_linea_id = fln.id)
 
-            ' A credit note that is a return flips quantity and price, so a return of 2 units at
-            ' 100 becomes -2 at -100 and subtracts from the totals. A credit note that is not a
+            ' A credit note that is a return flips quantity and discount, so a return of 2 units at
+            ' 100 becomes -2 at 100 and subtracts from the totals. A credit note that is not a
             ' return keeps its values but counts 0 units.
             If fln.Factura.tipo_factura = "NOTA DE CREDITO" Then
                 If fln.Factura.vEsDevolucion Then
                     fln.cantidad = fln.cantidad * -1
-                    fln.precio = fln.precio * -1
+                    fln.bonificacion = fln.bonificacion * -1
                     fln.npCantidad = fln.cantidad
                 Else
                     fln.npCantidad = 0
