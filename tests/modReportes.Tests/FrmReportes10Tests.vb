@@ -282,6 +282,18 @@ Public Class FrmReportes10Tests
         Assert.DoesNotContain("| SILLA |", Listar("VentasProductoTrabajosUsu", #2019-05-01#, #2019-05-31#))
     End Sub
 
+    ' A returned table subtracts its discounted amount, in the original calculation and in the optimized one.
+    <Fact>
+    Public Sub VentasProductoTrabajosDevolucionResta()
+        Productos()
+        Sql("UPDATE factura_linea SET producto_id = 1, bonificacion = 10 WHERE factura_id = @p0", Factura(#2019-05-12 10:00:00#, "NOTA DE CREDITO", "MESA", 1, 100))
+        For Each Modo In {"0", "1"}
+            Sql("DELETE FROM parametro WHERE nombre = 'REPORTE VENTAS PRODUCTOS TRABAJOS OPTIMIZADO'")
+            Sql("INSERT INTO parametro (nombre, valor) VALUES ('REPORTE VENTAS PRODUCTOS TRABAJOS OPTIMIZADO', @p0)", Modo)
+            Assert.Contains("| P1 |  | MESA | -1,0000 | 100,0000 | -90,0000 | -90,00 |", Listar("VentasProductoTrabajos", #2019-05-01#, #2019-05-31#))
+        Next
+    End Sub
+
     ' A manufactured product's sale lists its recipe's ingredients; a product without a recipe adds nothing.
     <Fact>
     Public Sub VentasProductosFabricadosListaLosIngredientes()
