@@ -302,6 +302,19 @@ Public Class Documentos25Tests
         Assert.Contains("1 | admin | 1 | 120,00 | 0 | 120,00 | * Sin conexión al SIUT | 0 | 0", Listado)
     End Sub
 
+    ' Pre-sales and km by salesperson: the refinancing lines are taken off the total with their cents.
+    <Fact>
+    Public Sub PreVentasYKmsPorVendedores_RefinanciacionConCentavos()
+        Dim Ana = Cliente(Sesion())
+        VendedorSinFlota()
+        Dim Refinanciacion = Sql("INSERT INTO servicio (descripcion, tipo) VALUES ('REFINANCIACION', 'REFINANCIACION')")
+        Dim Pf = Sql("INSERT INTO prefactura (entidad_id, usuario_id, sucursal_id, fecha, tipo_factura) VALUES (@p0, 1, 1, '2024-03-05', 'VENTA')", Ana.id)
+        Sql("INSERT INTO prefactura_linea (prefactura_id, cantidad, precio, servicio_id) VALUES (@p0, 3, 40, 0), (@p0, 1, 20.4, @p1)", Pf, Refinanciacion)
+        Dim Rpt As New rptPreVentasYKmsPorVendedores
+        Rpt.CargarDatos(#3/1/2024#, #3/31/2024#, Nothing, 1)
+        Assert.Contains("1 | admin | 1 | 140,40 | 20,40 | 120,00 | * Sin conexión al SIUT", ReportProcessor.Listar(Rpt))
+    End Sub
+
     ' The characteristics by entity: the two entities' characteristics of the chosen types, one row each, with the session's stamp.
     <Fact>
     Public Sub EntidadCaracteristica_CaracteristicasDeLasEntidades()
