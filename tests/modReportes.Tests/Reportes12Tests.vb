@@ -378,7 +378,7 @@ Public Class Reportes12Tests
 
     ''' <summary>
     ''' Retail, and retail with the wholesale column for the brand list: the first listing has no prices; with the list OTRA
-    ''' chosen in the viewer's parameter area, Vista previa lists every product of the categories with its stock, OTRA's
+    ''' chosen in the viewer's parameter area, Vista previa lists under the company's name every product of the categories with its stock, OTRA's
     ''' sale and wholesale prices, brand and bar code. A text that is no number in a parameter of the promotions' report gives a message.
     ''' </summary>
     <Fact>
@@ -390,6 +390,7 @@ Public Class Reportes12Tests
             CType(Formulario.Control(Frm, "ListaDePrecio"), ComboBox).SelectedItem = "OTRA"
             Assert.Empty(Formulario.Pulsar(Frm, "btnVistaPrevia"))
             Dim Texto = Formulario.Listado(Frm)
+            Assert.Contains("txtRazonSocial: Empresa: EMPRESA", Texto)
             Assert.Contains("0 | 12,000 | 9700 | 9700 | 0 | 120,00 | 0,000 | GASEOSA |  | 7790 |  | 0 | 0,0000 | False | False | 0 | 120,00 | 7790 | COLA | 110,00", Texto)
             Assert.Contains("0 | 3,000 | 9701 | 0 | 0 | 10,00 | 0,000 | AGUA |  |  |  | 0 | 0,0000 | False | False | 0 | 10,00 |  |  | 10,00", Texto)
             Frm.Close()
