@@ -130,7 +130,7 @@ Partial Public Class rptGeneralVentas
             ' sales lists below join on this set, so a process without such a line appears in none
             ' of the totals.
             Dim l_factura = (From l In ld_sin_conciliados Where cuentasClienteHaber.Exists(Function(c) c.id = l.cuenta_id) Group By l.proceso_id Into Group Select Group.First.proceso_id).ToList
-            Dim l_ventas_contado = (From l In ld_sin_conciliados Join f In l_facturas On l.proceso_id Equals (f.proceso_id Or f.anulado) Join v In l_factura On l.proceso_id Equals v Where f.tipo_factura = "VENTA" And cuentasIngresoVentas.Exists(Function(c) c.id = l.cuenta_id) And Not procesosCliente.Contains(l.proceso_id) Select l).ToList
+            Dim l_ventas_contado = (From l In ld_sin_conciliados From f In l_facturas Join v In l_factura On l.proceso_id Equals v Where (l.proceso_id = f.proceso_id OrElse (f.anulado <> 0 AndAlso l.proceso_id = f.anulado)) And f.tipo_factura = "VENTA" And cuentasIngresoVentas.Exists(Function(c) c.id = l.cuenta_id) And Not procesosCliente.Contains(l.proceso_id) Select l).ToList
             Dim l_ventas_credito = (From l In ld_sin_conciliados Join f In l_facturas On l.proceso_id Equals f.proceso_id Join v In l_factura On l.proceso_id Equals v Where f.tipo_factura = "VENTA" And cuentasIngresoVentas.Exists(Function(c) c.id = l.cuenta_id) And procesosCliente.Contains(l.proceso_id) Select l).ToList
             Dim l_notas_credito = (From l In ld_sin_conciliados Join f In l_facturas On l.proceso_id Equals f.proceso_id Join v In l_factura On l.proceso_id Equals v Where f.tipo_factura = "NOTA DE CREDITO" And cuentasIngresoVentas.Exists(Function(c) c.id = l.cuenta_id) Select l).ToList
             Dim l_notas_debito = (From l In ld_sin_conciliados Join f In l_facturas On l.proceso_id Equals f.proceso_id Join v In l_factura On l.proceso_id Equals v Where f.tipo_factura = "NOTA DE DEBITO" And cuentasIngresoVentas.Exists(Function(c) c.id = l.cuenta_id) Select l).ToList
@@ -356,7 +356,7 @@ Partial Public Class rptGeneralVentas
 
             ' Deposits are the lines on the deposit service account that belong to invoiced
             ' processes.
-            Dim l_entregas = (From l In ld_sin_conciliados Join f In l_facturas On l.proceso_id Equals (f.proceso_id Or f.anulado) Where l.cuenta_id = servicioSena.cuenta_id Select l).ToList
+            Dim l_entregas = (From l In ld_sin_conciliados From f In l_facturas Where (l.proceso_id = f.proceso_id OrElse (f.anulado <> 0 AndAlso l.proceso_id = f.anulado)) And l.cuenta_id = servicioSena.cuenta_id Select l).ToList
             Dim total_entregas = l_entregas.Sum(Function(x) x.v_Importe)
 
             txtRecContado.Value = Math.Round(total_rec_contado, 2)
