@@ -98,6 +98,9 @@ Partial Public Class rptOrdenPagoProveedorDetallado
             resultado = unidades(numero)
         ElseIf numero < 20 Then
             resultado = especiales(numero - 10)
+        ElseIf numero < 30 Then
+            Dim veintes() As String = {"veinte", "veintiuno", "veintidós", "veintitrés", "veinticuatro", "veinticinco", "veintiséis", "veintisiete", "veintiocho", "veintinueve"}
+            resultado = veintes(numero - 20)
         ElseIf numero < 100 Then
             ' Tens and units are joined with "y", e.g. 45 is "cuarenta y cinco".
             resultado = decenas(numero \ 10) & If(numero Mod 10 > 0, " y " & unidades(numero Mod 10), "")
@@ -128,7 +131,7 @@ Partial Public Class rptOrdenPagoProveedorDetallado
         If numero < 2000 Then
             resultado = "mil " & If(numero Mod 1000 > 0, ConvertirNumero(numero Mod 1000), "")
         Else
-            resultado = ConvertirNumero(numero \ 1000) & " mil " & If(numero Mod 1000 > 0, ConvertirNumero(numero Mod 1000), "")
+            resultado = Apocopar(ConvertirNumero(numero \ 1000)) & " mil " & If(numero Mod 1000 > 0, ConvertirNumero(numero Mod 1000), "")
         End If
         Return resultado
     End Function
@@ -140,9 +143,15 @@ Partial Public Class rptOrdenPagoProveedorDetallado
             ' count word before it.
             resultado = "un millón " & If(numero Mod 1000000 > 0, ConvertirNumero(numero Mod 1000000), "")
         Else
-            resultado = ConvertirNumero(numero \ 1000000) & " millones " & If(numero Mod 1000000 > 0, ConvertirNumero(numero Mod 1000000), "")
+            resultado = Apocopar(ConvertirNumero(numero \ 1000000)) & " millones " & If(numero Mod 1000000 > 0, ConvertirNumero(numero Mod 1000000), "")
         End If
         Return resultado
+    End Function
+
+    Private Function Apocopar(ByVal texto As String) As String
+        If texto.EndsWith("veintiuno") Then Return texto.Substring(0, texto.Length - 3) & "ún"
+        If texto.EndsWith("uno") Then Return texto.Substring(0, texto.Length - 1)
+        Return texto
     End Function
 
 End Class
