@@ -69,7 +69,7 @@ Partial Public Class rptOrdenCompraMinisterio
             crtLineas.DataSource = lstLineasImpresion
 
             ' === Pie de la orden: total en letras ===
-            Dim decImporteTotal As Decimal = Math.Round(lstLineasImpresion.Sum(Function(x) x.v_totallinea), 2)
+            Dim decImporteTotal As Decimal = Math.Round(lstLineasImpresion.Sum(Function(x) x.v_totallinea), 2, MidpointRounding.AwayFromZero)
             ' The same rounded total feeds both the words and the stamp-duty lines, so the two
             ' always agree.
             txtTotalLetras.Value = "Son pesos: " & ImporteEnLetras(decImporteTotal).ToUpper()
