@@ -358,8 +358,8 @@ Public Class FrmReportes11Tests
     End Sub
 
     ' A conciliated sale of a stock unit of a product of a rubro with an accrued commission: the rubro's row sums the
-    ' sale's entries under the rubro's income account and the commission accrued. The chosen seller's sale of February
-    ' and another seller's sale of March are left out.
+    ' sale's entries under the rubro's income account and the commission accrued. The chosen seller's sale of February,
+    ' another seller's sale of March and a sale of March with no commission accrued are left out.
     <Fact>
     Public Sub ListadoDeComisionesPorRubro()
         Preparar()
@@ -377,7 +377,7 @@ Public Class FrmReportes11Tests
         Sql("INSERT INTO entidad (id, apellido) VALUES (2, 'CAJERO')")
         Sql("INSERT INTO usuario (id, entidad_id, usuario) VALUES (2, 2, 'cajero')")
         Dim Lista = Sql("INSERT INTO lista_precio (nombre) VALUES ('MINORISTA')")
-        For Each Venta In {(#2018-03-05#, 1, 99110, 200), (#2018-02-20#, 1, 99111, 300), (#2018-03-06#, 2, 99112, 400)}
+        For Each Venta In {(#2018-03-05#, 1, 99110, 200), (#2018-02-20#, 1, 99111, 300), (#2018-03-06#, 2, 99112, 400), (#2018-03-07#, 1, 99113, 500)}
             Dim F = Factura(Venta.Item1, "VENTA", "MESA", 1, Venta.Item4)
             Sql("UPDATE factura SET condicion_iva_id = @p0, tipo_comprobante_id = @p1, pto_vta_id = @p2, proceso_id = @p3, usuario_id = @p4, lista_precio_id = @p6 WHERE id = @p5", Iva, Tipo, Pv, Venta.Item3, Venta.Item2, F, Lista)
             Sql("UPDATE factura_linea SET producto_id = @p0 WHERE factura_id = @p1", Prod, F)
@@ -385,7 +385,7 @@ Public Class FrmReportes11Tests
             If Venta.Item3 = 99110 Then Sql("UPDATE factura_linea SET producto_stk_id = @p0 WHERE factura_id = @p1", Sql("INSERT INTO producto_stk (producto_id, cantidad) VALUES (@p0, 1)", Prod), F)
             Sql("INSERT IGNORE INTO proceso (id, sucursal_id, usuario_id, fechahora) VALUES (@p0, 1, @p1, @p2)", Venta.Item3, Venta.Item2, Venta.Item1)
             Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, haber) VALUES (@p0, 99111000, @p1)", Venta.Item3, Venta.Item4)
-            Sql("INSERT INTO comision_devengada (comision_id, factura_id, usuario_id, proceso_id, importe, total_calculo) VALUES (@p0, @p1, @p2, @p3, @p4, @p4 / 20)", Comision, F, Venta.Item2, Venta.Item3, Venta.Item4)
+            If Venta.Item3 <> 99113 Then Sql("INSERT INTO comision_devengada (comision_id, factura_id, usuario_id, proceso_id, importe, total_calculo) VALUES (@p0, @p1, @p2, @p3, @p4, @p4 / 20)", Comision, F, Venta.Item2, Venta.Item3, Venta.Item4)
         Next
         Dim frm = Abrir("ListadoDeComisiones")
         Assert.Empty(Pulsar(frm))
@@ -393,6 +393,7 @@ Public Class FrmReportes11Tests
         Assert.Contains("| MUEBLES 11 | 5,00 | 5/3/2018 12:00:00 a. m. |  | 1 | admin | " & Lista & " | MINORISTA | 200 | 10,0000", Texto)
         Assert.DoesNotContain("| 20/2/2018 ", Texto)
         Assert.DoesNotContain("| 6/3/2018 ", Texto)
+        Assert.DoesNotContain("| 7/3/2018 ", Texto)
         frm.Close()
     End Sub
 
