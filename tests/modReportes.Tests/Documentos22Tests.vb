@@ -85,28 +85,40 @@ Public Class Documentos22Tests
         Return Fc
     End Function
 
-    ' The payment order: number, supplier, the lines it pays, payments and withholdings, and the total in words.
+    ' The payment order: number, supplier, the lines it pays, payments and withholdings, and the total in words; with a
+    ' second withholding of 20025, the total of 21525 in words.
     <Fact>
     Public Sub OrdenPagoProveedor()
         Dim Rpt As New rptOrdenPagoProveedor(ClsVariablesSesion.Instancia)
-        Rpt.CargarDatos(OrdenPago())
+        Dim Orden = OrdenPago()
+        Rpt.CargarDatos(Orden)
         Dim Listado = Listar(Rpt)
         Assert.Contains("txtComprobante: Número: 00000015", Listado)
         Assert.Contains("Proveedor: GOMEZ, LUIS (DISTRIBUIDORA SUR SA)", Listado)
         Assert.Contains("FC A 0001-00000123", Listado)
         Assert.Contains("RETENCION GANANCIAS R-1 | 200", Listado)
         Assert.Contains("(mil quinientos)", Listado)
+        Sql("INSERT INTO orden_pago_retencion (orden_pago_id, retencion_id, nro_retencion, importe_retenido) SELECT orden_pago_id, retencion_id, 'R-2', 20025 FROM orden_pago_retencion WHERE orden_pago_id = @p0", Orden.id)
+        Rpt = New rptOrdenPagoProveedor(ClsVariablesSesion.Instancia)
+        Rpt.CargarDatos(Cargar(Of orden_pago)("orden_pago", Orden.id))
+        Assert.Contains("(veintiún mil quinientos veinticinco)", Listar(Rpt))
     End Sub
 
-    ' The detailed order also shows what stays on the current account when the payments fall short of the order's total.
+    ' The detailed order also shows what stays on the current account when the payments fall short of the order's total;
+    ' with a second withholding of 999025, the total of 1000525 in words.
     <Fact>
     Public Sub OrdenPagoProveedorDetallado()
         Dim Rpt As New rptOrdenPagoProveedorDetallado(ClsVariablesSesion.Instancia)
-        Rpt.CargarDatos(OrdenPago(2000))
+        Dim Orden = OrdenPago(2000)
+        Rpt.CargarDatos(Orden)
         Dim Listado = Listar(Rpt)
         Assert.Contains("txtCtaCte: En Cta. Cte.  " & String.Format("{0:C2}", 500D), Listado)
         Assert.Contains("EFECTIVO | 1000", Listado)
         Assert.Contains("(mil quinientos)", Listado)
+        Sql("INSERT INTO orden_pago_retencion (orden_pago_id, retencion_id, nro_retencion, importe_retenido) SELECT orden_pago_id, retencion_id, 'R-2', 999025 FROM orden_pago_retencion WHERE orden_pago_id = @p0", Orden.id)
+        Rpt = New rptOrdenPagoProveedorDetallado(ClsVariablesSesion.Instancia)
+        Rpt.CargarDatos(Cargar(Of orden_pago)("orden_pago", Orden.id))
+        Assert.Contains("(un millón quinientos veinticinco)", Listar(Rpt))
     End Sub
 
     ' The supplier payment embeds its subreports: lines, payments, the cheque, the banknote and the withholding.
