@@ -322,6 +322,12 @@ Public Class Reportes9Tests
         Assert.Equal({"CONTADO EFECTIVO 121", "COBRANZA EFECTIVO 50"}, Filas(Frm, "Crosstab3").Where(Function(r) r.imputa = "PAGO").Select(Function(r) r.registro_tipo & " " & r.forma_pago_nombre & " " & CDec(r.v_Importe).ToString("0")).ToArray)
         Assert.EndsWith("150,00", Texto(Frm, "txtACobrar"))
         Frm.Close()
+        ' Voided by another process, the sale on the current account is still a credit sale.
+        Sql("UPDATE factura SET anulado = 9709 WHERE id = 9701")
+        Frm = Abrir("ReporteGeneralVentas")
+        Assert.Empty(Pulsar(Frm))
+        Assert.Equal({"VENTA CONTADO 121", "VENTA CREDITO 200"}, Filas(Frm, "ctbFacturacion").Where(Function(r) r.imputa = "PRODUCTO").Select(Function(r) r.registro_tipo & " " & CDec(r.v_ImporteAcreedor).ToString("0")).ToArray)
+        Frm.Close()
     End Sub
 
     ''' <summary>Every user's sales, then (Vendedor) those of the session's user, the credit sale being user 2's.</summary>
