@@ -249,6 +249,27 @@ Public Class PublicasTests
         Assert.Equal({1000D, 30D, 20D, 950D, 30D, 20D}, {"v_Total", "v_TotalDesc", "v_TotalGastos", "v_TotalNeto", "v_totalP_RetIVA3", "v_totalG_COMISIONBANCO"}.Select(Function(c) CDec(Fila(c))))
     End Sub
 
+    ' Two withholdings whose names differ only in a dot get a column each, and the grid's totals go to a row of
+    ' their own below the settlement, which keeps its amounts.
+    <Fact>
+    Public Sub LiquidacionesRetencionesDeNombreParecidoYFilaDeTotales()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Dim Tarjeta = Sql("INSERT INTO tarjeta (nombre) VALUES ('MASTER PUB26')")
+        Dim Liq = Sql("INSERT INTO tarjeta_liquidacion (tarjeta_id, nro_liquidacion, fecha, fechapago) VALUES (@p0, 'L-27', '2016-07-05', '2016-07-10')", Tarjeta)
+        Dim Cupon = Sql("INSERT INTO pago_tarjeta (pago_id, importe) VALUES (0, 1000)")
+        Sql("INSERT INTO tarjeta_liquidacion_linea (tarjeta_liquidacion_id, pago_tarjeta_id, importe) VALUES (@p0, @p1, 1000)", Liq, Cupon)
+        Dim Ret1 = Sql("INSERT INTO tarjeta_percepcion (descripcion) VALUES ('Ret. IIBB')")
+        Dim Ret2 = Sql("INSERT INTO tarjeta_percepcion (descripcion) VALUES ('Ret IIBB')")
+        Sql("INSERT INTO tarjeta_liquidacion_gasto (pago_tarjeta_id, tarjeta_percepcion_id, importe) VALUES (@p0, @p1, 30), (@p0, @p2, 10)", Cupon, Ret1, Ret2)
+        Dim Cls As New ClsLiquidaciones
+        Dim Tabla = Cls.LiquidcionesSource(#2016-07-01#, #2016-07-31#, Mapeo.PorId(Of tarjeta)(ClsVariablesSesion.Instancia.getConn, "tarjeta", Tarjeta))
+        Cls.ActualizarTotalesGrilla()
+        Assert.Equal({"MASTER PUB26", "---- TOTALES ----"}, Tabla.Rows.Cast(Of DataRow).Select(Function(r) CStr(r("v_Tarjeta"))))
+        For Each Fila As DataRow In Tabla.Rows
+            Assert.Equal({1000D, 30D, 10D}, {"v_Total", "v_totalP_RetIIBB", "v_totalP_RetIIBB_" & Ret2}.Select(Function(c) CDec(Fila(c))))
+        Next
+    End Sub
+
     ' ClsCrearPreImpreso sends raw text to a Windows printer through winspool, a device not on this machine: an invoice
     ' and a delivery note each reach that call with their first row, the number right-aligned to column 80, for the
     ' default printer when no installed one has the configured name.
