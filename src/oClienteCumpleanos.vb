@@ -168,7 +168,7 @@ Public Class oClienteCumpleanos
     Public Property CodyNro() As String
         Get
             If cod_area <> "" And numero <> "" Then
-                If cod_area = 0 Then
+                If cod_area.Trim("0"c) = "" Then
                     Return numero
                 Else
                     Return cod_area & "-" & numero
@@ -274,8 +274,8 @@ Public Class oClienteCumpleanos
 
     ''' <summary>
     ''' Matches birthdays by month and day only, ignoring the year, because 'MM DD' strings are
-    ''' compared. fecha1 must fall no later in the year than fecha2. A range from late December to
-    ''' early January compares "12 .." to "01 .." and matches nothing.
+    ''' compared. A range from late December to early January, where fecha1's "12 .." comes after
+    ''' fecha2's "01 ..", matches the days from fecha1 to the year's end and from its start to fecha2.
     ''' </summary>
     Public Shared Function FillListByCumpleanos(ByRef _Conexion As MySqlConnection, _
                               ByVal fecha1 As Date, _
@@ -298,7 +298,8 @@ Public Class oClienteCumpleanos
                                           " from  cliente c left join entidad e on  c.entidad_id = e.id lefT join localidad l on e.localidad_id = l.id " & _
                                           "lefT join telefono t on e.id = t.entidad_id " & vbCrLf & _
                                           " left join relacion r on r.entidad_id_Origen = e.id AND relacion='PAREJA' left join entidad e2 on r.entidad_id_Destino = e2.id " & vbCrLf & _
-                                          " WHERE DATE_FORMAT(e.fecha_nacimiento, '%m %d') BETWEEN DATE_FORMAT(?fecha1, '%m %d') and DATE_FORMAT(?fecha2, '%m %d') " & vbCrLf & _
+                                          " WHERE ((DATE_FORMAT(?fecha1, '%m %d') <= DATE_FORMAT(?fecha2, '%m %d') AND DATE_FORMAT(e.fecha_nacimiento, '%m %d') BETWEEN DATE_FORMAT(?fecha1, '%m %d') and DATE_FORMAT(?fecha2, '%m %d')) " & vbCrLf & _
+                                          " OR (DATE_FORMAT(?fecha1, '%m %d') > DATE_FORMAT(?fecha2, '%m %d') AND (DATE_FORMAT(e.fecha_nacimiento, '%m %d') >= DATE_FORMAT(?fecha1, '%m %d') OR DATE_FORMAT(e.fecha_nacimiento, '%m %d') <= DATE_FORMAT(?fecha2, '%m %d')))) " & vbCrLf & _
                                           " ORDER BY DATE_FORMAT(e.fecha_nacimiento, '%m %d'), e.id  "
 
             ' objComand2 refers to the same command object, so these parameters apply to _Comando.
