@@ -226,6 +226,18 @@ Public Class Reportes14Tests
         Frm.Close()
     End Sub
 
+    ''' <summary>A period across the year's end holds the professions celebrated in its December days.</summary>
+    <Fact>
+    Public Sub ReporteProfesion_PeriodoQueCruzaElFinDeAnio()
+        Clientes()
+        Sql("INSERT INTO profesion (id, profesion, fecha_celebracion) VALUES (9700, 'CONTADOR', '2000-03-20'), (9701, 'MEDICO', '2000-12-03')")
+        Sql("UPDATE cliente SET profesion_id = entidad_id")
+        Dim Frm = Abrir("ReporteProfesion", #2024-11-30#, #2025-01-05#)
+        Aceptar(Frm)
+        Assert.Equal({"MEDICO GOMEZ, LUIS"}, Columna(Frm, "Profesion").Zip(Columna(Frm, "Cliente"), Function(p, c) p & " " & c))
+        Frm.Close()
+    End Sub
+
     ''' <summary>A period whose start comes after its end is refused before any report is built.</summary>
     <Fact>
     Public Sub FechaDesdePosteriorAHasta_AvisaYNoCargaReporte()
