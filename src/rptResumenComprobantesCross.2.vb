@@ -52,8 +52,8 @@ Partial Public Class rptResumenComprobantesCross
                 Con = "NO"
             End If
         End If
-        ' The logo always comes from the session branch, even when another branch was passed in.
-        picLogoEmpresa.Value = Bytes2Image(ClsVariablesSesion.Instancia.Sucursal.pic_header_reporte)
+        ' "(TODAS)" (id 0) has no logo of its own, so it keeps the session branch's.
+        picLogoEmpresa.Value = Bytes2Image(If(SucursalSeleccionada.id > 0, SucursalSeleccionada, ClsVariablesSesion.Instancia.Sucursal).pic_header_reporte)
 
         Dim frm As New Form
         Try
