@@ -104,11 +104,10 @@ Public Class oRptClienteProfesion
     Private _CodyNro As String
     Property CodyNro As String
         Get
-            ' Unlike the birthday row, the area code must parse as a number when both parts are
-            ' present. A code of "0" counts as absent, e.g. "0" and "4123456" give "4123456". A
-            ' non-numeric code makes CDbl throw.
+            ' When both parts are present, an area code made only of zeros counts as absent, e.g.
+            ' "0" and "4123456" give "4123456".
             If cod_area <> vbNullString And numero <> vbNullString Then
-                If CDbl(cod_area) = 0 Then
+                If cod_area.Trim("0"c) = "" Then
                     Return numero
                 Else
                     Return cod_area & "-" & numero
