@@ -313,6 +313,7 @@ Partial Public Class FrmReportes
                 lblSeleccionarCuentas.ForeColor = System.Drawing.Color.Gray
             End If
         End If
+        dlg.Dispose()
     End Sub
 
     Public Sub CheckLogCategoria(ByVal checkeado As Boolean)
