@@ -202,6 +202,7 @@ Partial Public Class FrmReportes
                 lblSeleccionarCuentas.ForeColor = Color.Gray
             End If
         End If
+        dc.Dispose()
     End Sub
 #End Region
 
