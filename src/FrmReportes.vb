@@ -276,6 +276,7 @@ Partial Public Class FrmReportes
             ' Assignments may have changed in the dialog, so the print/export buttons are
             ' recomputed after it closes.
             MostrarAutorizacion()
+            .Dispose()
         End With
     End Sub
 
