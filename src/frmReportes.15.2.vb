@@ -320,6 +320,7 @@ Partial Public Class FrmReportes
         Dim f2 As Form = New modPermisos.FrmUsuariosAutorizados(vNombreAutorizacionReporte)
         f2.MdiParent = Nothing
         f2.ShowDialog()
+        f2.Dispose()
         ' Refreshed after the dialog closes, because assignments may have changed there.
         MostrarAutorizacion()
     End Sub
