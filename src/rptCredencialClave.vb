@@ -105,6 +105,7 @@ Public Class rptCredencialClave
             If frmTipo.ShowDialog() = System.Windows.Forms.DialogResult.OK Then
                 modulo = CDec(frmTipo.Tag)
             End If
+            frmTipo.Dispose()
             ' On cancel or a value of zero or less, both barcodes keep their default module size.
             If modulo > 0 Then
                 ' The entered value is in points, so 0.7 gives a 0.7 pt module.
@@ -121,6 +122,7 @@ Public Class rptCredencialClave
                 Dim dato = CType(frm.Tag, datoCadena)
                 sEncoder = dato.valor
             End If
+            frm.Dispose()
             ' One encoder instance is shared by both barcodes, so both cards always use the same
             ' symbology.
             Me._objEncoder = CrearEncoderPorNombre(sEncoder)
