@@ -120,9 +120,9 @@ Public Class rptFacturaEComanda
 
         txtTotalFactura.Value = FacElect.fe_ImporteTotal
 
-        ' Only the value that fe_TotalIva returns for 21 is printed as the contained VAT.
+        ' The contained VAT is the VAT of the lines at every rate.
         txtLeyendaArca.Value = "Régimen de Transparencia Fiscal al Consumidor (Ley 27.743)" & vbNewLine &
-            $"IVA Contenido: {Format(FacElect.fe_TotalIva(21), "$#,##0.00")}" & vbNewLine &
+            $"IVA Contenido: {Format(FacElect.Factura.lst_FacturaLinea.Sum(Function(l) l.TotIvaPeso), "$#,##0.00")}" & vbNewLine &
             $"Otros Impuestos Nacionales Indirectos: {Format(FacElect.fe_ImporteOtrosTributos, "$#,##0.00")}"
 
         Dim leyendaMonotributista = cfg_Configuracion.Param_LEYENDA_FACTURA_A_MONOTRIBUTISTA
