@@ -119,14 +119,14 @@ Partial Class rptFacturaElectronicaConTalonRetiro
         tableGroup7.Name = "group5"
         tableGroup7.ReportItem = Me.TextBox73
         tableGroup4.ChildGroups.Add(tableGroup5)
-        tableGroup4.ChildGroups.Add(tableGroup6)
-        tableGroup4.ChildGroups.Add(tableGroup7)
         tableGroup4.Filters.Add(New Telerik.Reporting.Filter("=mostrarBonificacion", Telerik.Reporting.FilterOperator.Equal, "=True"))
         tableGroup4.Groupings.Add(New Telerik.Reporting.Grouping("=mostrarBonificacion"))
         tableGroup4.Name = "mostrarBonificacion"
         tableGroup4.Sortings.Add(New Telerik.Reporting.Sorting("=mostrarBonificacion", Telerik.Reporting.SortDirection.Asc))
         Me.crtLineasFacA.ColumnGroups.Add(tableGroup1)
         Me.crtLineasFacA.ColumnGroups.Add(tableGroup4)
+        Me.crtLineasFacA.ColumnGroups.Add(tableGroup6)
+        Me.crtLineasFacA.ColumnGroups.Add(tableGroup7)
         Me.crtLineasFacA.Corner.SetCellContent(0, 0, Me.TextBox13)
         Me.crtLineasFacA.Corner.SetCellContent(0, 2, Me.TextBox23)
         Me.crtLineasFacA.Corner.SetCellContent(0, 1, Me.txtTitDescripcionFacA)
