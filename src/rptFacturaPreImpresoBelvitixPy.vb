@@ -111,7 +111,7 @@ Public Class rptFacturaPreImpresoBelvitixPy
         Public Const porcentaje_iva2 As Decimal = 10
 
         Public Property codigo As String
-        Public Property cantidad As Integer
+        Public Property cantidad As Double
         Public Property descripcion As String
         Public Property unitario As Decimal
         Public Property subtotalExento As Decimal
