@@ -67,9 +67,8 @@ Partial Public Class rptComprobanteExpediciones
 
             Dim parProps As String = parametro.GetValor("PROPIEDAD BULTO", "m2 por CAJA,UNIDAD POR CAJA", "Indicar, separadas por coma, los nombres de las propiedades que permiten indicar la cantidad unitaria por cada bulto. Ej: m2 por CAJA,Metros por Rollo, etc.")
             Dim mostrarCantBultoComp As Boolean = False
-            ' Names match case-insensitively but are not trimmed, so a space after a comma becomes
-            ' part of the name.
-            If Not String.IsNullOrWhiteSpace(parProps) AndAlso ClsEnumerados.Instancia.lst_Propiedad.Exists(Function(x) parProps.ToLower.Split(","c).Contains(x.nombre.ToLower())) Then : mostrarCantBultoComp = True : End If
+            ' Names match case-insensitively and are trimmed, so a space after a comma is ignored.
+            If Not String.IsNullOrWhiteSpace(parProps) AndAlso ClsEnumerados.Instancia.lst_Propiedad.Exists(Function(x) parProps.ToLower.Split(","c).Any(Function(n) n.Trim = x.nombre.ToLower())) Then : mostrarCantBultoComp = True : End If
             If Not mostrarCantBultoComp Then
                 ' With no bulk property, the description header takes the width of the bulk
                 ' column.
