@@ -45,8 +45,8 @@ Partial Public Class rptComprobanteVenta
         Dim vExistePropBulto As Boolean = False
         If Not String.IsNullOrWhiteSpace(vPropiedadBulto) Then
             ' Property names are matched case-insensitively against the comma-split parameter.
-            ' Spaces next to the commas are kept, so they must match the name exactly.
-            If ClsEnumerados.Instancia.lst_Propiedad.Exists(Function(x) vPropiedadBulto.ToLower.Split(","c).Contains(x.nombre.ToLower)) Then
+            ' Spaces next to the commas are trimmed.
+            If ClsEnumerados.Instancia.lst_Propiedad.Exists(Function(x) vPropiedadBulto.ToLower.Split(","c).Any(Function(n) n.Trim = x.nombre.ToLower)) Then
                 vExistePropBulto = True
             End If
         End If
