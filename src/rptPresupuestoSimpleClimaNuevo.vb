@@ -166,9 +166,8 @@ Public Class rptPresupuestoSimpleClimaNuevo
 
             Dim mostrar_Bultos As Boolean = False
             ' A property name matches if it equals one entry of the comma-separated list, ignoring
-            ' case. Entries are not trimmed, so a space after a comma becomes part of the next
-            ' name.
-            If Not String.IsNullOrWhiteSpace(propiedadesBulto) AndAlso ClsEnumerados.Instancia.lst_Propiedad.Exists(Function(x) propiedadesBulto.ToLower.Split(","c).Contains(x.nombre.ToLower)) Then
+            ' case. Entries are trimmed, so a space after a comma is ignored.
+            If Not String.IsNullOrWhiteSpace(propiedadesBulto) AndAlso ClsEnumerados.Instancia.lst_Propiedad.Exists(Function(x) propiedadesBulto.ToLower.Split(","c).Any(Function(n) n.Trim = x.nombre.ToLower)) Then
                 mostrar_Bultos = True
             End If
 
