@@ -95,12 +95,12 @@ Partial Public Class rptPresupuestoTORVAVEL : Inherits Telerik.Reporting.Report
                     tbxVendedor.Value = .Usuario.ApeyNom
 
 
-                    ' Property names are split on bare commas with no trimming, so a space after a
-                    ' comma prevents a match.
+                    ' Property names are split on commas and trimmed, so a space after a comma is
+                    ' ignored.
                     Dim acal = parametro.GetValor("PROPIEDAD BULTO", "m2 por CAJA,UNIDAD POR CAJA", "Indicar, separadas por coma, los nombres de las propiedades que permiten indicar la cantidad unitaria por cada bulto. Ej: m2 por CAJA,Metros por Rollo, etc.")
                 Dim mostrarBultos = False
                     If Not String.IsNullOrWhiteSpace(acal) AndAlso
-                ClsEnumerados.Instancia.lst_Propiedad.Exists(Function(x) acal.ToLower.Split(",").Contains(x.nombre.ToLower)) Then
+                ClsEnumerados.Instancia.lst_Propiedad.Exists(Function(x) acal.ToLower.Split(",").Any(Function(n) n.Trim = x.nombre.ToLower)) Then
                         mostrarBultos = True
                     End If
                     ' The description widens by each hidden column's width so the table keeps its
