@@ -63,9 +63,9 @@ Partial Public Class rptPresupuestoTORVAVEL_Logos
             Dim flagMostrarBultos As Boolean = False
 
             If Not String.IsNullOrWhiteSpace(propiedadesBulto) Then
-                ' Each listed name must match a whole property name, ignoring case. The column
-                ' depends on the property catalogue, not on this quote's lines.
-                If modEntities.ClsEnumerados.Instancia.lst_Propiedad.Exists(Function(x) propiedadesBulto.ToLower.Split(","c).Contains(x.nombre.ToLower)) Then
+                ' Each listed name, trimmed, must match a whole property name, ignoring case. The
+                ' column depends on the property catalogue, not on this quote's lines.
+                If modEntities.ClsEnumerados.Instancia.lst_Propiedad.Exists(Function(x) propiedadesBulto.ToLower.Split(","c).Any(Function(n) n.Trim = x.nombre.ToLower)) Then
                     flagMostrarBultos = True
                 End If
             End If
