@@ -742,11 +742,10 @@ Public Class rptRemitoProveedorBrivilix
 
         Dim propiedad_bulto As String = parametro.GetValor("PROPIEDAD BULTO", "m2 por CAJA,UNIDAD POR CAJA",
                                                            "Indicar, separadas por coma, los nombres de las propiedades que permiten indicar la cantidad unitaria por cada bulto. Ej: m2 por CAJA,Metros por Rollo, etc.")
-        ' Names are compared case-insensitively but are not trimmed, so "a, b" never matches a
-        ' property named "b". The packages column stays only if some configured name matches an
-        ' existing property.
+        ' Names are compared case-insensitively and trimmed, so "a, b" matches a property named
+        ' "b". The packages column stays only if some configured name matches an existing property.
         If Not String.IsNullOrWhiteSpace(propiedad_bulto) AndAlso
-           ClsEnumerados.Instancia.lst_Propiedad.Exists(Function(x) propiedad_bulto.ToLower.Split(","c).Contains(x.nombre.ToLower)) Then
+           ClsEnumerados.Instancia.lst_Propiedad.Exists(Function(x) propiedad_bulto.ToLower.Split(","c).Any(Function(n) n.Trim = x.nombre.ToLower)) Then
 
         Else
             ' Sin propiedades de bulto: oculto la columna de bultos
