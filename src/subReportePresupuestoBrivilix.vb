@@ -98,9 +98,9 @@ Partial Public Class subReportePresupuestoBrivilix
 
             propBultos = parametro.GetValor("PROPIEDAD BULTO", "m2 por CAJA,UNIDAD POR CAJA", "Indicar, separadas por coma, los nombres de las propiedades que permiten indicar la cantidad unitaria por cada bulto. Ej: m2 por CAJA,Metros por Rollo, etc.")
             conBultos = False
-            ' Property names are lowercased but not trimmed, so each entry in the comma list must
-            ' match a name exactly apart from case.
-            If Not String.IsNullOrWhiteSpace(propBultos) AndAlso ClsEnumerados.Instancia.lst_Propiedad.Exists(Function(x) propBultos.ToLower.Split(","c).Contains(x.nombre.ToLower)) Then
+            ' Property names are lowercased and trimmed, so each entry in the comma list must
+            ' match a name apart from case and surrounding spaces.
+            If Not String.IsNullOrWhiteSpace(propBultos) AndAlso ClsEnumerados.Instancia.lst_Propiedad.Exists(Function(x) propBultos.ToLower.Split(","c).Any(Function(n) n.Trim = x.nombre.ToLower)) Then
                 conBultos = True
             End If
 
