@@ -407,7 +407,7 @@ Partial Class rptEstCtaGarsania_AntesDeT2019
         TableGroup1.Sortings.Add(New Telerik.Reporting.Sorting("=vencimiento", Telerik.Reporting.SortDirection.Asc))
         TableGroup1.Sortings.Add(New Telerik.Reporting.Sorting("=cuota", Telerik.Reporting.SortDirection.Asc))
         TableGroup1.Visible = False
-        ToggleVisibilityAction1.Targets.AddRange(New Telerik.Reporting.IActionTarget() {TableGroup1})
+        ToggleVisibilityAction1.Targets.AddRange(New Telerik.Reporting.IActionTarget() {TableGroup33})
         Me.TextBox158.Action = ToggleVisibilityAction1
         Me.TextBox158.Name = "TextBox158"
         Me.TextBox158.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(0.611R), Telerik.Reporting.Drawing.Unit.Cm(0.9R))
@@ -1352,7 +1352,7 @@ Partial Class rptEstCtaGarsania_AntesDeT2019
         TableGroup67.Sortings.Add(New Telerik.Reporting.Sorting("=cuota", Telerik.Reporting.SortDirection.Asc))
         TableGroup67.Sortings.Add(New Telerik.Reporting.Sorting("=comprobante", Telerik.Reporting.SortDirection.Asc))
         TableGroup67.Visible = False
-        ToggleVisibilityAction2.Targets.AddRange(New Telerik.Reporting.IActionTarget() {TableGroup67})
+        ToggleVisibilityAction2.Targets.AddRange(New Telerik.Reporting.IActionTarget() {TableGroup33})
         Me.TextBox148.Action = ToggleVisibilityAction2
         Me.TextBox148.Name = "TextBox148"
         Me.TextBox148.Size = New Telerik.Reporting.Drawing.SizeU(Telerik.Reporting.Drawing.Unit.Cm(2.947R), Telerik.Reporting.Drawing.Unit.Cm(1.0R))
