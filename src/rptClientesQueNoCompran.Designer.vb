@@ -242,7 +242,7 @@ Partial Class rptClientesQueNoCompran
         TableGroup1.Groupings.AddRange(New Telerik.Reporting.Grouping() {New Telerik.Reporting.Grouping("='ColumnGroup'")})
         TableGroup1.Name = "ColumnGroup"
         Me.Crosstab1.ColumnGroups.Add(TableGroup1)
-        Me.Crosstab1.Filters.AddRange(New Telerik.Reporting.Filter() {New Telerik.Reporting.Filter("vendedor_id", Telerik.Reporting.FilterOperator.In, "=Parameters.Vendedor.Value"), New Telerik.Reporting.Filter("zona_id", Telerik.Reporting.FilterOperator.In, "=Parameters.Zona.Value")})
+        Me.Crosstab1.Filters.AddRange(New Telerik.Reporting.Filter() {New Telerik.Reporting.Filter("=vendedor_id", Telerik.Reporting.FilterOperator.In, "=Parameters.Vendedor.Value"), New Telerik.Reporting.Filter("=zona_id", Telerik.Reporting.FilterOperator.In, "=Parameters.Zona.Value")})
         Me.Crosstab1.Items.AddRange(New Telerik.Reporting.ReportItemBase() {Me.TextBox9, Me.TextBox11, Me.TextBox14, Me.TextBox13, Me.TextBox1, Me.TextBox5, Me.TextBox2, Me.TextBox7, Me.TextBox4, Me.TextBox6, Me.TextBox12, Me.TextBox3, Me.TextBox8, Me.TextBox10})
         Me.Crosstab1.Location = New PointU(New Unit(0.03237811103463173, UnitType.Cm), New Unit(0.800000011920929, UnitType.Cm))
         Me.Crosstab1.Name = "Crosstab1"
