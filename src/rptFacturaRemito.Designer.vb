@@ -1606,7 +1606,7 @@ Partial Class rptFacturaRemito
         tableGroup5.Name = "Group5"
         tableGroup5.ReportItem = Me.TextBox57
         tableGroup7.ChildGroups.Add(tableGroup5)
-        tableGroup7.Filters.Add(New Telerik.Reporting.Filter("factura_id", Telerik.Reporting.FilterOperator.Equal, "=0"))
+        tableGroup7.Filters.Add(New Telerik.Reporting.Filter("=factura_id", Telerik.Reporting.FilterOperator.Equal, "=0"))
         tableGroup7.Groupings.Add(New Telerik.Reporting.Grouping("=factura_id"))
         tableGroup7.Name = "grpImporte"
         Me.ctbDetalleFactura.ColumnGroups.Add(tableGroup4)
@@ -1634,8 +1634,8 @@ Partial Class rptFacturaRemito
         tableGroup14.Name = "Group1"
         tableGroup14.ReportItem = Me.TextBox63
         tableGroup15.ChildGroups.Add(tableGroup14)
-        tableGroup15.Groupings.Add(New Telerik.Reporting.Grouping("producto_id"))
-        tableGroup15.Groupings.Add(New Telerik.Reporting.Grouping("servicio_id"))
+        tableGroup15.Groupings.Add(New Telerik.Reporting.Grouping("=producto_id"))
+        tableGroup15.Groupings.Add(New Telerik.Reporting.Grouping("=servicio_id"))
         tableGroup15.Name = "grpClientes"
         tableGroup15.Sortings.Add(New Telerik.Reporting.Sorting("=orden_rubro_prod", Telerik.Reporting.SortDirection.Asc))
         tableGroup15.Sortings.Add(New Telerik.Reporting.Sorting("=descripcion", Telerik.Reporting.SortDirection.Asc))
@@ -1784,7 +1784,7 @@ Partial Class rptFacturaRemito
         tableGroup21.Name = "Group5"
         tableGroup21.ReportItem = Me.TextBox53
         tableGroup23.ChildGroups.Add(tableGroup21)
-        tableGroup23.Filters.Add(New Telerik.Reporting.Filter("factura_id", Telerik.Reporting.FilterOperator.Equal, "=0"))
+        tableGroup23.Filters.Add(New Telerik.Reporting.Filter("=factura_id", Telerik.Reporting.FilterOperator.Equal, "=0"))
         tableGroup23.Groupings.Add(New Telerik.Reporting.Grouping("=factura_id"))
         tableGroup23.Name = "grpImporte"
         Me.ctbDetalleRemito.ColumnGroups.Add(tableGroup23)
@@ -1811,8 +1811,8 @@ Partial Class rptFacturaRemito
         tableGroup30.Name = "Group1"
         tableGroup30.ReportItem = Me.TextBox67
         tableGroup31.ChildGroups.Add(tableGroup30)
-        tableGroup31.Groupings.Add(New Telerik.Reporting.Grouping("producto_id"))
-        tableGroup31.Groupings.Add(New Telerik.Reporting.Grouping("servicio_id"))
+        tableGroup31.Groupings.Add(New Telerik.Reporting.Grouping("=producto_id"))
+        tableGroup31.Groupings.Add(New Telerik.Reporting.Grouping("=servicio_id"))
         tableGroup31.Name = "grpProductos"
         tableGroup31.Sortings.Add(New Telerik.Reporting.Sorting("=descripcion", Telerik.Reporting.SortDirection.Asc))
         tableGroup32.ChildGroups.Add(tableGroup26)
