@@ -69,7 +69,7 @@ Public Class rptPagosPendientes
         Me.txtFechas = New Telerik.Reporting.TextBox()
         Me.TextBox16 = New Telerik.Reporting.TextBox()
         CType(Me, System.ComponentModel.ISupportInitialize).BeginInit()
-        formattingRule1.Filters.AddRange(New Telerik.Reporting.Filter() {New Telerik.Reporting.Filter("reg_real", Telerik.Reporting.FilterOperator.Equal, "false")})
+        formattingRule1.Filters.AddRange(New Telerik.Reporting.Filter() {New Telerik.Reporting.Filter("=reg_real", Telerik.Reporting.FilterOperator.Equal, "false")})
         formattingRule1.Style.BackgroundColor = System.Drawing.Color.DarkGray
         formattingRule1.Style.BackgroundImage.MimeType = ""
         formattingRule1.Style.BackgroundImage.Repeat = Telerik.Reporting.Drawing.BackgroundRepeat.Repeat
@@ -104,7 +104,7 @@ Public Class rptPagosPendientes
         formattingRule1.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         formattingRule1.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         formattingRule1.Style.Visible = True
-        formattingRule2.Filters.AddRange(New Telerik.Reporting.Filter() {New Telerik.Reporting.Filter("reg_real", Telerik.Reporting.FilterOperator.Equal, "true"), New Telerik.Reporting.Filter("conciliado", Telerik.Reporting.FilterOperator.Equal, "true")})
+        formattingRule2.Filters.AddRange(New Telerik.Reporting.Filter() {New Telerik.Reporting.Filter("=reg_real", Telerik.Reporting.FilterOperator.Equal, "true"), New Telerik.Reporting.Filter("=conciliado", Telerik.Reporting.FilterOperator.Equal, "true")})
         formattingRule2.Style.BackgroundColor = System.Drawing.Color.DarkGray
         formattingRule2.Style.BackgroundImage.MimeType = ""
         formattingRule2.Style.BackgroundImage.Repeat = Telerik.Reporting.Drawing.BackgroundRepeat.Repeat
@@ -139,7 +139,7 @@ Public Class rptPagosPendientes
         formattingRule2.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Center
         formattingRule2.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Middle
         formattingRule2.Style.Visible = True
-        formattingRule3.Filters.AddRange(New Telerik.Reporting.Filter() {New Telerik.Reporting.Filter("reg_real", Telerik.Reporting.FilterOperator.Equal, "true"), New Telerik.Reporting.Filter("conciliado", Telerik.Reporting.FilterOperator.Equal, "false")})
+        formattingRule3.Filters.AddRange(New Telerik.Reporting.Filter() {New Telerik.Reporting.Filter("=reg_real", Telerik.Reporting.FilterOperator.Equal, "true"), New Telerik.Reporting.Filter("=conciliado", Telerik.Reporting.FilterOperator.Equal, "false")})
         formattingRule3.Style.BackgroundColor = System.Drawing.Color.DarkGray
         formattingRule3.Style.BackgroundImage.MimeType = ""
         formattingRule3.Style.BackgroundImage.Repeat = Telerik.Reporting.Drawing.BackgroundRepeat.Repeat
@@ -320,7 +320,7 @@ Public Class rptPagosPendientes
         Me.ctbPagos.RowGroups.Add(tableGroup5)
         Me.ctbPagos.RowGroups.Add(tableGroup13)
         Me.ctbPagos.Size = New Telerik.Reporting.Drawing.SizeU(New Telerik.Reporting.Drawing.Unit(15.920627593994141R, Telerik.Reporting.Drawing.UnitType.Cm), New Telerik.Reporting.Drawing.Unit(3.3962504863739014R, Telerik.Reporting.Drawing.UnitType.Cm))
-        formattingRule4.Filters.AddRange(New Telerik.Reporting.Filter() {New Telerik.Reporting.Filter("reg_real", Telerik.Reporting.FilterOperator.Equal, "false")})
+        formattingRule4.Filters.AddRange(New Telerik.Reporting.Filter() {New Telerik.Reporting.Filter("=reg_real", Telerik.Reporting.FilterOperator.Equal, "false")})
         formattingRule4.Style.BackgroundColor = System.Drawing.Color.White
         formattingRule4.Style.BackgroundImage.MimeType = ""
         formattingRule4.Style.BackgroundImage.Repeat = Telerik.Reporting.Drawing.BackgroundRepeat.Repeat
@@ -355,7 +355,7 @@ Public Class rptPagosPendientes
         formattingRule4.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         formattingRule4.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Top
         formattingRule4.Style.Visible = True
-        formattingRule5.Filters.AddRange(New Telerik.Reporting.Filter() {New Telerik.Reporting.Filter("reg_real", Telerik.Reporting.FilterOperator.Equal, "true"), New Telerik.Reporting.Filter("conciliado", Telerik.Reporting.FilterOperator.Equal, "true")})
+        formattingRule5.Filters.AddRange(New Telerik.Reporting.Filter() {New Telerik.Reporting.Filter("=reg_real", Telerik.Reporting.FilterOperator.Equal, "true"), New Telerik.Reporting.Filter("=conciliado", Telerik.Reporting.FilterOperator.Equal, "true")})
         formattingRule5.Style.BackgroundColor = System.Drawing.Color.Empty
         formattingRule5.Style.BackgroundImage.MimeType = ""
         formattingRule5.Style.BackgroundImage.Repeat = Telerik.Reporting.Drawing.BackgroundRepeat.Repeat
@@ -390,7 +390,7 @@ Public Class rptPagosPendientes
         formattingRule5.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         formattingRule5.Style.VerticalAlign = Telerik.Reporting.Drawing.VerticalAlign.Top
         formattingRule5.Style.Visible = True
-        formattingRule6.Filters.AddRange(New Telerik.Reporting.Filter() {New Telerik.Reporting.Filter("reg_real", Telerik.Reporting.FilterOperator.Equal, "true"), New Telerik.Reporting.Filter("conciliado", Telerik.Reporting.FilterOperator.Equal, "false")})
+        formattingRule6.Filters.AddRange(New Telerik.Reporting.Filter() {New Telerik.Reporting.Filter("=reg_real", Telerik.Reporting.FilterOperator.Equal, "true"), New Telerik.Reporting.Filter("=conciliado", Telerik.Reporting.FilterOperator.Equal, "false")})
         formattingRule6.Style.Color = System.Drawing.Color.Firebrick
         formattingRule6.Style.TextAlign = Telerik.Reporting.Drawing.HorizontalAlign.Right
         Me.TextBox24.ConditionalFormatting.AddRange(New Telerik.Reporting.Drawing.FormattingRule() {formattingRule4, formattingRule5, formattingRule6})
