@@ -69,7 +69,7 @@ Partial Class rptResumenLiquidaciones
         '
         'TextBox4
         '
-        OpCon.Filters.Add(New Telerik.Reporting.Filter("Cuenta_Descripcion.Length", Telerik.Reporting.FilterOperator.GreaterThan, "=26"))
+        OpCon.Filters.Add(New Telerik.Reporting.Filter("=Cuenta_Descripcion.Length", Telerik.Reporting.FilterOperator.GreaterThan, "=26"))
         OpCon.Style.BackgroundColor = System.Drawing.Color.Gray
         OpCon.Style.BackgroundImage.MimeType = ""
         OpCon.Style.BackgroundImage.Repeat = Telerik.Reporting.Drawing.BackgroundRepeat.NoRepeat
