@@ -226,9 +226,9 @@ Partial Class rptCuponesPendientesLiq
         '
         Me.grpTarjeta.GroupFooter = Me.GroupFooterSection1
         Me.grpTarjeta.GroupHeader = Me.GroupHeaderSection1
-        Me.grpTarjeta.Groupings.AddRange(New Telerik.Reporting.Grouping() {New Telerik.Reporting.Grouping("v_TarjetaNombre")})
+        Me.grpTarjeta.Groupings.AddRange(New Telerik.Reporting.Grouping() {New Telerik.Reporting.Grouping("=v_TarjetaNombre")})
         Me.grpTarjeta.Name = "grpTarjeta"
-        Me.grpTarjeta.Sortings.AddRange(New Telerik.Reporting.Sorting() {New Telerik.Reporting.Sorting("v_TarjetaNombre", Telerik.Reporting.SortDirection.Asc)})
+        Me.grpTarjeta.Sortings.AddRange(New Telerik.Reporting.Sorting() {New Telerik.Reporting.Sorting("=v_TarjetaNombre", Telerik.Reporting.SortDirection.Asc)})
         '
         'GroupFooterSection1
         '
