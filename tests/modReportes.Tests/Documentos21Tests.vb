@@ -133,6 +133,12 @@ Public Class Documentos21Tests
         Dim Listado = ReportProcessor.Listar(r)
         Assert.Contains("txtNroTicket: 123", Listado)
         Assert.Contains("txtTotalFactura: 292,00", Listado)
+        ' The contained VAT is that of every rate: 42 at 21 % and 21 at 10.5 %.
+        F = Factura("B") : Electronica(F, 6)
+        Sql("INSERT INTO factura_linea (factura_id, descripcion, cod_bar, cantidad, precio, iva) VALUES (@p0, 'LIBRO', '779003', 1, 221, 10.5)", F.id)
+        r = New rptFacturaEComanda
+        r.CargarDatos(F)
+        Assert.Contains("IVA Contenido: $63,00", ReportProcessor.Listar(r))
     End Sub
 
     ' The point of sale attaches the discount authorization after the invoice, in one book.
