@@ -261,8 +261,13 @@ Public Class Documentos21Tests
     <Fact>
     Public Sub FacturaPreImpresoBelvitixPy()
         Dim r As New rptFacturaPreImpresoBelvitixPy
-        r.CargarDatos(Factura("B"))
-        Assert.Contains("779001 | 2 | SILLA | 121 |", ReportProcessor.Listar(r))
+        Dim F = Factura("B")
+        Sql("INSERT INTO factura_linea (factura_id, descripcion, cod_bar, cantidad, precio, iva) VALUES (@p0, 'QUESO', '779003', 1.5, 100, 0)", F.id)
+        r.CargarDatos(F)
+        Dim Listado = ReportProcessor.Listar(r)
+        Assert.Contains("779001 | 2 | SILLA | 121 |", Listado)
+        ' A weighed line prints its fractional quantity and that quantity's subtotal.
+        Assert.Contains("779003 | 1,5 | QUESO | 100 | 0 | 0 | 0 | 0 | 0 | 0,00 | 1,5 | 150 |", Listado)
     End Sub
 
     <Fact>
