@@ -554,7 +554,7 @@ Partial Class rptResumenReposiciones
         TableGroup12.ReportItem = Me.TextBox6
         TableGroup25.Name = "Group1"
         TableGroup24.ChildGroups.Add(TableGroup25)
-        TableGroup24.Groupings.AddRange(New Telerik.Reporting.Grouping() {New Telerik.Reporting.Grouping("TipoMovimiento")})
+        TableGroup24.Groupings.AddRange(New Telerik.Reporting.Grouping() {New Telerik.Reporting.Grouping("=TipoMovimiento")})
         TableGroup24.Name = "RowGroup"
         TableGroup23.ChildGroups.Add(TableGroup24)
         TableGroup23.Name = "Group2"
