@@ -41,8 +41,6 @@ Partial Public Class rptGeneralVentas
             Next
             Dim strcuentasHaber = StringFromLista(cuentasHaber)
             Dim strcuentasDebe = StringFromLista(cuentasDebe)
-            Dim strcuentasCliente = StringFromLista(cuentasCliente) 'por sus hijos
-            Dim strcuentasClienteHaber = StringFromLista(cuentasClienteHaber) 'por sus hijos
 
 #Region "INGRESOS"
             'cuentas de ingresos
@@ -50,7 +48,6 @@ Partial Public Class rptGeneralVentas
             ' Only the descendants of the income account are listed here, not the parameter
             ' account itself. The cost list below adds its root account explicitly.
             Dim cuentasIngresoVentas = cuenta.getHijosRecursive(c1)
-            Dim strcuentasIngresoVentas = StringFromLista(cuentasIngresoVentas)
 
             'cuenta de bonificaciones
             Dim cuentaParametro As String = parametro.GetValor("CUENTA BONIFICACION VENTA", False)
@@ -83,7 +80,6 @@ Partial Public Class rptGeneralVentas
             Dim cuentasCostos As New List(Of cuenta)
             cuentasCostos.Add(c2)
             cuentasCostos.AddRange(cuenta.getHijosRecursive(c2))
-            Dim strcuentasCostos = StringFromLista(cuentasCostos)
 
             'cuentas de servicio
             Dim cuentasServicios = (From x In ClsEnumerados.Instancia.lstServicio Select x.Cuenta).ToList
