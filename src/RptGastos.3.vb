@@ -119,7 +119,7 @@ Partial Public Class RptGastos
     ''' </summary>
     Public Shared Function getTotalCuenta(sucursal_id As Integer, cuenta_id As Integer) As Double 'parametro que agrupa
         Dim totalGasto = lstGastoLinea.FindAll(Function(x) x.sucursal_id = sucursal_id And x.Gasto_tipo.cuenta_id = cuenta_id).Sum(Function(x) x.vImporteSinIva * x.cantidad)
-        Dim totalVenta = lstFacturaLineas.FindAll(Function(x) If(x.sucursal_id > 0, x.sucursal_id = sucursal_id, lstFactura.Any(Function(f) f.id = x.factura_id AndAlso f.sucursal_id = sucursal_id)) And x.Gasto_tipo.cuenta_id = cuenta_id).Sum(Function(x) x.Moneda.Cotizar(x.v_PrecioSinIva) * x.cantidad)
+        Dim totalVenta = lstFacturaLineas.FindAll(Function(x) DeSucursal(x, sucursal_id) And x.Gasto_tipo.cuenta_id = cuenta_id).Sum(Function(x) x.Moneda.Cotizar(x.v_PrecioSinIva) * x.cantidad)
         Return Convert.ToDouble(totalGasto + totalVenta)
     End Function
 
@@ -130,9 +130,17 @@ Partial Public Class RptGastos
     Public Shared Function getTotalCentroCosto(sucursal_id As Integer, centro_costo_id As Integer) As Double
         'listado de ventas x centro de costo para la sucursal
         Dim totalGasto = If(centro_costo_id = 0, lstGastoLinea.FindAll(Function(x) x.sucursal_id = sucursal_id).Sum(Function(x) x.vImporteSinIva * x.cantidad), 0)
-        Dim totalVenta = lstFacturaLineas.FindAll(Function(x) If(x.sucursal_id > 0, x.sucursal_id = sucursal_id, lstFactura.Any(Function(f) f.id = x.factura_id AndAlso f.sucursal_id = sucursal_id))).
+        Dim totalVenta = lstFacturaLineas.FindAll(Function(x) DeSucursal(x, sucursal_id)).
         Sum(Function(x) x.Moneda.Cotizar(x.v_PrecioSinIva) * x.cantidad * FilasCentroCosto(x.entidad_id, centro_costo_id))
         Return Convert.ToDouble(totalGasto + totalVenta)
+    End Function
+
+    ''' <summary>
+    ''' An invoice line belongs to the branch of its own sucursal_id, or, when it has none, to the
+    ''' branch of its invoice.
+    ''' </summary>
+    Private Shared Function DeSucursal(x As factura_linea, sucursal_id As Integer) As Boolean
+        Return If(x.sucursal_id > 0, x.sucursal_id = sucursal_id, lstFactura.Any(Function(f) f.id = x.factura_id AndAlso f.sucursal_id = sucursal_id))
     End Function
 
     Private Shared Function FilasCentroCosto(entidad_id As Integer, centro_costo_id As Integer) As Integer
@@ -144,7 +152,7 @@ Partial Public Class RptGastos
     Public Shared Function getTotalSucursal(sucursal_id As Integer) As Double
         'gastos y ventas para sucursal
         Dim totalGasto = lstGastoLinea.FindAll(Function(x) x.sucursal_id = sucursal_id).Sum(Function(x) x.vImporteSinIva * x.cantidad)
-        Dim totalVenta = lstFacturaLineas.FindAll(Function(x) If(x.sucursal_id > 0, x.sucursal_id = sucursal_id, lstFactura.Any(Function(f) f.id = x.factura_id AndAlso f.sucursal_id = sucursal_id))).Sum(Function(x) x.Moneda.Cotizar(x.v_PrecioSinIva) * x.cantidad)
+        Dim totalVenta = lstFacturaLineas.FindAll(Function(x) DeSucursal(x, sucursal_id)).Sum(Function(x) x.Moneda.Cotizar(x.v_PrecioSinIva) * x.cantidad)
 
         Return Convert.ToDouble(totalGasto + totalVenta)
     End Function
