@@ -313,9 +313,10 @@ Partial Public Class rptListadoComisiones
                                   'Busco las facturas que tengan punto de venta asignado a comisión
                                   Dim puntoVenta As List(Of punto_venta) = modEntities.punto_venta.GetAll.Where(Function(pv) pv.factura_electronica_tipo_id = 3).ToList
                                   Dim punto_venta_comision_id
+                                  Dim usuarios = modEntities.usuario.GetAll()
 
                                   Dim lstFCporpuntoVenta = From f In lstFcActivo
-                                                           Join u In modEntities.usuario.GetAll() On u.id Equals f.usuario_id
+                                                           Join u In usuarios On u.id Equals f.usuario_id
                                                            Join pv In puntoVenta On pv.id Equals u.punto_venta_id
                                                            Where pv.producto_comision_id <> 0 And
                                                            (Not conciliado.HasValue OrElse f.conciliado = conciliado.Value)
@@ -333,7 +334,7 @@ Partial Public Class rptListadoComisiones
                                       linea.ComisionTipo = "RUBRO"
                                       linea.Servicio = Nothing
 
-                                      Dim pvUsuarioId = modEntities.usuario.GetAll().First(Function(u) u.id = f.usuario_id).punto_venta_id
+                                      Dim pvUsuarioId = usuarios.First(Function(u) u.id = f.usuario_id).punto_venta_id
                                       punto_venta_comision_id = puntoVenta.Find(Function(pv) pv.id = pvUsuarioId).producto_comision_id
                                       linea.ComisionRubro = getComisionRubroDev(f, f.v_Vendedor, punto_venta_comision_id)
                                       linea.Rubro = punto_venta_comision_id
