@@ -136,6 +136,13 @@ Partial Public Class rptPreVentasYProductosSinRefinanciacion
 
             If lstPrefac.Count > 0 Then
 
+                ' The part of a line's amount that falls on one payment of its pre-sale.
+                Dim Parte = Function(importe As Decimal, pa As ModEntities.prefactura_pago)
+                                Dim pagos = lstPrePagos.FindAll(Function(x) x.prefactura_id = pa.prefactura_id)
+                                Dim totalPagos = pagos.Sum(Function(x) x.importe)
+                                Return importe * If(totalPagos = 0, 1, pa.importe) / If(totalPagos = 0, pagos.Count, totalPagos)
+                            End Function
+
                 If visualizarImporte Then
                     ' One row per payment and line pair, so a pre-sale with two payments lists
                     ' each line twice. Importe is quantity times price minus discount, e.g. 3 *
@@ -144,9 +151,9 @@ Partial Public Class rptPreVentasYProductosSinRefinanciacion
                     ' Nro drops the first five characters and converts the rest, so
                     ' "0001-00000042" gives 42. Text that is not numeric throws and ends up in the
                     ' message box.
-                    Crosstab1.DataSource = (From p In lstPrefac Join e In lstEnti On p.entidad_id Equals e.id Join pa In lstPrePagos On p.id Equals pa.prefactura_id Join pl In lstPreFacturaLineas On p.id Equals pl.prefactura_id Let pagos = lstPrePagos.FindAll(Function(x) x.prefactura_id = p.id), totalPagos = pagos.Sum(Function(x) x.importe) Select p.id, p.usuario_id, pa.prefactura_id, pa.forma_pago_id, p.fecha, marca = "X", e.Cliente.vPrimerCliCategoria.cliente_categoria_id, p.nro_prefactura, p.v_TareaEstado, AyN = e.AyN & " (" & p.v_MostrarUnPagoReducido & ")", e.cuitOdni, pa.v_FormaPagoNombre, importe = ((pl.cantidad * pl.precio) - pl.bonificacion) * If(totalPagos = 0, 1, pa.importe) / If(totalPagos = 0, pagos.Count, totalPagos), p.v_Usuario, nro = CInt(p.nro_prefactura.Substring(5))).ToList()
+                    Crosstab1.DataSource = (From p In lstPrefac Join e In lstEnti On p.entidad_id Equals e.id Join pa In lstPrePagos On p.id Equals pa.prefactura_id Join pl In lstPreFacturaLineas On p.id Equals pl.prefactura_id Select p.id, p.usuario_id, pa.prefactura_id, pa.forma_pago_id, p.fecha, marca = "X", e.Cliente.vPrimerCliCategoria.cliente_categoria_id, p.nro_prefactura, p.v_TareaEstado, AyN = e.AyN & " (" & p.v_MostrarUnPagoReducido & ")", e.cuitOdni, pa.v_FormaPagoNombre, importe = Parte((pl.cantidad * pl.precio) - pl.bonificacion, pa), p.v_Usuario, nro = CInt(p.nro_prefactura.Substring(5))).ToList()
                 Else
-                    Crosstab1.DataSource = (From p In lstPrefac Join e In lstEnti On p.entidad_id Equals e.id Join pa In lstPrePagos On p.id Equals pa.prefactura_id Join pl In lstPreFacturaLineas On p.id Equals pl.prefactura_id Let pagos = lstPrePagos.FindAll(Function(x) x.prefactura_id = p.id), totalPagos = pagos.Sum(Function(x) x.importe) Select p.id, p.usuario_id, pa.prefactura_id, pa.forma_pago_id, p.fecha, marca = "X", e.Cliente.vPrimerCliCategoria.cliente_categoria_id, p.nro_prefactura, p.v_TareaEstado, e.AyN, e.cuitOdni, pa.v_FormaPagoNombre, importe = ((pl.cantidad * pl.precio) - pl.bonificacion) * If(totalPagos = 0, 1, pa.importe) / If(totalPagos = 0, pagos.Count, totalPagos), p.v_Usuario, nro = CInt(p.nro_prefactura.Substring(5))).ToList()
+                    Crosstab1.DataSource = (From p In lstPrefac Join e In lstEnti On p.entidad_id Equals e.id Join pa In lstPrePagos On p.id Equals pa.prefactura_id Join pl In lstPreFacturaLineas On p.id Equals pl.prefactura_id Select p.id, p.usuario_id, pa.prefactura_id, pa.forma_pago_id, p.fecha, marca = "X", e.Cliente.vPrimerCliCategoria.cliente_categoria_id, p.nro_prefactura, p.v_TareaEstado, e.AyN, e.cuitOdni, pa.v_FormaPagoNombre, importe = Parte((pl.cantidad * pl.precio) - pl.bonificacion, pa), p.v_Usuario, nro = CInt(p.nro_prefactura.Substring(5))).ToList()
                 End If
                 ' Both crosstabs share the same row list.
                 Me.Crosstab2.DataSource = Me.Crosstab1.DataSource
