@@ -62,7 +62,7 @@ Partial Public Class rptResumenReposiciones
         Me.Report.ReportParameters("parSector").Value = lstSector.Select(Function(s) s.id).ToList
         Dim lstRemitoIds = lstR.Select(Function(x) x.id).Distinct.ToList
         Dim lstRl = modEntities.remito_linea.FillListByRemitoIds(lstRemitoIds, modEntities.ClsVariablesSesion.Instancia.getConn)
-        Dim lstP = modEntities.producto.FillListByIds(lstRl.Select(Function(x) x.producto_id).Distinct.ToList, modEntities.ClsVariablesSesion.Instancia.getConn, Nothing)
+        Dim lstP = modEntities.producto.FillListByIds(lstRl.Select(Function(x) If(x.producto_id > 0, x.producto_id, x.Producto_Stk.producto_id)).Distinct.ToList, modEntities.ClsVariablesSesion.Instancia.getConn, Nothing)
 
         Dim lstDepositos As New List(Of Integer)
         If DepositoId > 0 Then
@@ -81,7 +81,7 @@ Partial Public Class rptResumenReposiciones
         ' come from the destination.
         Dim dstEgr = From rl In lstRl
                      Join r In lstR On rl.remito_id Equals r.id
-                     Join p In lstP On rl.producto_id Equals p.id
+                     Join p In lstP On If(rl.producto_id > 0, rl.producto_id, rl.Producto_Stk.producto_id) Equals p.id
                      Join d In lstDepositos On rl.deposito_origen_id Equals d
                      Select depositoRef_id = d, TipoMovimiento = "EGRESO", remito_linea_id = rl.id, remito_id = rl.remito_id,
                             producto_id = If(rl.producto_id > 0, rl.producto_id, rl.Producto_Stk.producto_id),
@@ -100,7 +100,7 @@ Partial Public Class rptResumenReposiciones
         ' the counterpart comes from the origin.
         Dim dstIng = From rl In lstRl
                      Join r In lstR On rl.remito_id Equals r.id
-                     Join p In lstP On rl.producto_id Equals p.id
+                     Join p In lstP On If(rl.producto_id > 0, rl.producto_id, rl.Producto_Stk.producto_id) Equals p.id
                      Join d In lstDepositos On rl.deposito_destino_id Equals d
                      Select depositoRef_id = d, TipoMovimiento = "INGRESO", remito_linea_id = rl.id, remito_id = rl.remito_id,
                             producto_id = If(rl.producto_id > 0, rl.producto_id, rl.Producto_Stk.producto_id),

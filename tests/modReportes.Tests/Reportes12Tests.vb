@@ -291,15 +291,21 @@ Public Class Reportes12Tests
         Assert.Contains("6/3/2024 12:00:00 a. m. |  | 1", DeAna)
     End Sub
 
-    ''' <summary>The delivery notes of the period that moved goods out of or into the first deposit (D1).</summary>
+    ''' <summary>
+    ''' The delivery notes of the period that moved goods out of or into the first deposit (D1); a line given only by its
+    ''' stock unit shows the unit's product.
+    ''' </summary>
     <Fact>
     Public Sub ResumenMovimientoReposicion_EgresosEIngresosDelDeposito()
         Datos()
+        Unidades()
         Sql("INSERT INTO remito (id, num_remito, fechahora) VALUES (1, 'R-1', '2024-03-05'), (2, 'R-2', '2024-03-06'), (3, 'R-3', '2024-04-06')")
         Sql("INSERT INTO remito_linea (id, remito_id, producto_id, deposito_origen_id, deposito_destino_id, cantidad) VALUES (1, 1, 9700, 9700, 9701, 3), (2, 2, 9700, 9701, 9700, 2), (3, 3, 9700, 9700, 9701, 7)")
+        Sql("INSERT INTO remito_linea (id, remito_id, producto_stk_id, deposito_origen_id, deposito_destino_id, cantidad) VALUES (4, 1, 9700, 9700, 9701, 1)")
         Dim Texto = Listar("ResumenMovimientoReposicion")
         Assert.Contains("9700 | EGRESO | 1 | 1 | 9700 | 9700 | 9701 | D2 | D1 | R-1 | G1 | GASEOSA | 0 | 3,000", Texto)
         Assert.Contains("9700 | INGRESO | 2 | 2 | 9700 |", Texto)
+        Assert.Contains("9700 | EGRESO | 4 | 1 | 9701 | 9700 | 9701 | D2 | D1 | R-1 | A1 | AGUA | 0 | 1,000", Texto)
         Assert.DoesNotContain("R-3", Texto)
     End Sub
 
