@@ -52,7 +52,7 @@ Partial Public Class rptRetirosPersonales
                     If [lib].saldo > 0 Then
                         [lib].debe = [lib].saldo
                     Else
-                        [lib].haber = [lib].saldo
+                        [lib].haber = -[lib].saldo
                     End If
                 Else
                     ' Later rows carry the balance forward, e.g. previous 100 plus debe 50 minus
