@@ -80,10 +80,10 @@ Partial Public Class rptSalutacion
         End If
     End Sub
 
-    Private Function getVendedor() As String
+    Private Function getVendedor(rptProc As Telerik.Reporting.Processing.Report) As String
         Dim res As String = ""
 
-        For Each IntVend In Me.ReportParameters("vendedor").Value
+        For Each IntVend In rptProc.Parameters("vendedor").Value
             ' Selected ids with no matching user are skipped.
             Dim UsuarioEncontrado As usuario = ClsEnumerados.Instancia.lst_Usuario.Find(Function(x) x.id = IntVend)
             If UsuarioEncontrado IsNot Nothing Then
@@ -103,27 +103,28 @@ Partial Public Class rptSalutacion
     Private Sub rptSalutacion_ItemDataBinding(sender As Object, e As EventArgs) Handles Me.ItemDataBinding
         Dim lstSuc As New List(Of Integer)
         Dim lstVen As New List(Of Integer)
+        Dim rptProc As Telerik.Reporting.Processing.Report = CType(sender, Telerik.Reporting.Processing.Report)
 
         'CUANDO LAS SUCURSALES O LOS VENDEDORES NO TIENEN UN REGISTRO SELECCIONADO 
         'LANZA UNO POR DEFECTO, LO RESTRINGO EN ESTE EVENTO DE TODAS MANERAS
-        For Each IntSuc In Me.ReportParameters("sucursal").Value
+        For Each IntSuc In rptProc.Parameters("sucursal").Value
             ' CInt throws if a parameter value is not numeric.
             lstSuc.Add(CInt(IntSuc))
         Next
 
-        For Each IntVend In Me.ReportParameters("vendedor").Value
+        For Each IntVend In rptProc.Parameters("vendedor").Value
             lstVen.Add(CInt(IntVend))
         Next
 
         ' This runs on each binding, so the rows follow the current parameter selection. Grouping
         ' by client shows a client linked to several matching salesperson and branch pairs only
         ' once, with the fields of the first match.
-        Me.DataSource = (From sl In ClsSalutaciones.Salutacion.lst_SalutacionLinea
+        rptProc.DataSource = (From sl In ClsSalutaciones.Salutacion.lst_SalutacionLinea
                          Join cus In ClsSalutaciones.lstClienteUsuarioSucursal On sl.cliente_id Equals cus.cliente_id
                         Where lstSuc.Contains(cus.sucursal_id) _
                                 And lstVen.Contains(cus.usuario_id)
                         Group By cus.cliente_id Into Grupo = Group
-                        Select vendedor = getVendedor(),
+                        Select vendedor = getVendedor(rptProc),
                         cliente_id = Grupo.First.sl.cliente_id,
                         fecha_salutacion = Grupo.First.sl.fecha_salutacion,
                         v_edad = Grupo.First.sl.v_edad,

@@ -170,23 +170,31 @@ Public Class Reportes14Tests
         Frm.Close()
     End Sub
 
-    ''' <summary>Birthdays and wedding anniversaries of the period, of the clients assigned to the session's branch.</summary>
+    ''' <summary>
+    ''' Birthdays and wedding anniversaries of the period, of the clients assigned to the session's branch, as the viewer
+    ''' lists them; with no salesperson checked in its parameter area, Vista previa lists none.
+    ''' </summary>
     <Fact>
     Public Sub Salutaciones_CumpleanosYAniversariosDelPeriodo()
         Clientes()
         Sql("INSERT INTO entidad (id, apellido, nombre) VALUES (9702, 'LOPEZ', 'JUAN')")
         Sql("INSERT INTO relacion (entidad_id_Origen, entidad_id_Destino, relacion) VALUES (9700, 9702, 'PAREJA')")
         Sql("INSERT INTO cliente_usuario_sucursal (cliente_id, usuario_id, sucursal_id, empresa_id) VALUES (9700, 1, 1, 1), (9701, 1, 1, 1)")
+        ' The rows that the listing shows under the header of the report's own data source.
+        Dim Filas = Function(F As Form) Viewer(F).Listado.Split(CChar(vbLf)).Select(Function(l) l.Trim).SkipWhile(Function(l) Not l.StartsWith("vendedor | ")).Skip(1).TakeWhile(Function(l) l.Contains(" | ")).ToList
         Dim Frm = Abrir("ReporteCumpleanos")
         Aceptar(Frm)
-        Assert.Equal({"PEREZ, ANA 44 LOPEZ, JUAN CORDOBA"}, {String.Join(" ", {"ApeyNom", "v_edad", "v_Pareja", "v_localidad"}.Select(Function(c) Columna(Frm, c, Nothing).Single))})
+        Assert.Equal({"ADMINISTRADOR | 9700 | 10/3/2024 12:00:00 a. m. | 44 | PEREZ, ANA | SAN MARTIN 10 | CORDOBA | LOPEZ, JUAN |  | 1 | 1"}, Filas(Frm))
+        CType(Frm.Controls.Find("vendedor", True).Single, CheckedListBox).SetItemChecked(0, False)
+        Assert.Empty(Mensajes(AddressOf CType(Frm.Controls.Find("btnVistaPrevia", True).Single, Button).PerformClick))
+        Assert.Empty(Filas(Frm))
         Frm.Close()
         Frm = Abrir("ReporteAniversarios", #2024-06-01#, #2024-06-30#)
         Assert.Equal({"No se han encontrado cumpleaños de clientes en este período de tiempo."}, Aceptar(Frm))
         Frm.Close()
         Frm = Abrir("ReporteAniversarios")
         Aceptar(Frm)
-        Assert.Equal({"03/15/2024 00:00:00"}, Columna(Frm, "fecha_salutacion", Nothing))
+        Assert.Equal({"15/3/2024 12:00:00 a. m."}, Filas(Frm).Select(Function(f) f.Split({" | "}, StringSplitOptions.None)(2)))
         Frm.Close()
     End Sub
 
