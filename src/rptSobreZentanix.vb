@@ -23,7 +23,7 @@ Partial Public Class rptSobreZentanix
     Private Sub rptSobreZentanix_ItemDataBinding(sender As Object, e As EventArgs) Handles MyBase.ItemDataBinding
         ' Copied at binding time so the printed note follows the "nota" parameter; the designer
         ' leaves txtNota empty.
-        txtNota.Value = CStr(Me.ReportParameters("nota").Value)
+        txtNota.Value = CStr(DirectCast(sender, Telerik.Reporting.Processing.Report).Parameters("nota").Value)
     End Sub
 
 End Class
