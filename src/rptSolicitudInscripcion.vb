@@ -32,22 +32,15 @@ Partial Public Class rptSolicitudInscripcion
     Private Sub CargarDatos()
         If lstCliente.Count > 0 Then
             Dim ImporteCuotaSocial = modEntities.parametro.GetValor("CUOTA SOCIAL", "9.8", "Importe que se cobra de cuota Social")
-            ' Stays a blank entity when no partner relation exists, so the spouse cells read from
-            ' an empty object instead of Nothing.
-            Dim Conyuge As New entidad
-            ' Case-insensitive substring match, so any relation name containing "HIJO" counts as a
-            ' child.
-            Dim Hijos As List(Of relacion) = lstCliente.First.lst_Relacion.FindAll(Function(x) x.relacion.ToUpper.Contains("HIJO")).ToList
-            ' Find returns only the first matching relation, or Nothing.
-            Dim Mirela = lstCliente.First.lst_Relacion.Find(Function(x) x.relacion.ToUpper.Contains("PAREJA"))
-            If Mirela IsNot Nothing Then
-                Conyuge.FillByEntidad(Mirela.entidad_id_Destino, ClsVariablesSesion.Instancia.getConn)
-            End If
             ' Each property name must match a "=Name" value expression on the Table1 cells, such
             ' as TipoNroDoc or observaciones; renaming one leaves its cell blank. In ciudadFecha,
             ' "\de" prints a literal "de" around the day and month name, and the month name
-            ' follows the current culture.
+            ' follows the current culture. Each member's children and spouse come from that
+            ' member's own relations. Case-insensitive substring match, so any relation name
+            ' containing "HIJO" counts as a child.
             Table1.DataSource = (From c In lstCliente
+                            Let Hijos = c.lst_Relacion.FindAll(Function(x) x.relacion.ToUpper.Contains("HIJO"))
+                            Let Conyuge = ObtenerConyuge(c)
                             Select
                            c.vPrimerCliCategoria.Cliente_categoria.vImporteCuota,
                            vImporteCuotaLetras=modFunciones.FuncUtiles.Numero2Letras(CStr(c.vPrimerCliCategoria.Cliente_categoria.vImporteCuota)),
@@ -82,6 +75,18 @@ Partial Public Class rptSolicitudInscripcion
             Table1.DataSource = Nothing
         End If
     End Sub
+
+    Private Function ObtenerConyuge(c As cliente) As entidad
+        ' Stays a blank entity when no partner relation exists, so the spouse cells read from
+        ' an empty object instead of Nothing.
+        Dim Conyuge As New entidad
+        ' Find returns only the first matching relation, or Nothing.
+        Dim Mirela = c.lst_Relacion.Find(Function(x) x.relacion.ToUpper.Contains("PAREJA"))
+        If Mirela IsNot Nothing Then
+            Conyuge.FillByEntidad(Mirela.entidad_id_Destino, ClsVariablesSesion.Instancia.getConn)
+        End If
+        Return Conyuge
+    End Function
 
 
 End Class

@@ -55,6 +55,24 @@ Public Class Documentos25Tests
         Assert.Contains("ORAN, 01 de ", Listado)
     End Sub
 
+    ' Several members on one form: each row counts its own member's children and shows its own spouse.
+    <Fact>
+    Public Sub SolicitudInscripcion_HijosYConyugeDeCadaSocio()
+        Dim Loc = Sesion()
+        Dim Ana = Cliente(Loc)
+        Dim Luis = Sql("INSERT INTO entidad (apellido, nombre, nro_documento, localidad_id) VALUES ('GOMEZ', 'LUIS', 25333444, @p0)", Loc)
+        Sql("INSERT INTO cliente (entidad_id, fecha_alta, sucursal_id) VALUES (@p0, '2024-03-02', 1)", Luis)
+        Dim Eva = Sql("INSERT INTO entidad (apellido, nombre, nro_documento) VALUES ('ROJAS', 'EVA', 28999111)")
+        Dim Hijo = Sql("INSERT INTO entidad (apellido, nombre) VALUES ('GOMEZ', 'JUAN')")
+        Sql("INSERT INTO relacion (entidad_id_Origen, entidad_id_Destino, relacion) VALUES (@p0, @p1, 'PAREJA'), (@p0, @p2, 'HIJO')", Luis, Eva, Hijo)
+        Dim Rpt As New rptSolicitudInscripcion(ClsVariablesSesion.Instancia)
+        Rpt.CargarDatos(Ana)
+        Rpt.CargarDatos(modEntities.cliente.FillListByClienteIds(New List(Of Integer) From {Luis}, ClsVariablesSesion.Instancia.getConn).Single)
+        Dim Filas = ReportProcessor.Listar(Rpt).Split({vbLf}, StringSplitOptions.None)
+        Assert.Contains("| 1 | 28999111 | ROJAS, EVA |", Filas.Single(Function(l) l.Contains("| GOMEZ, LUIS |")))
+        Assert.Contains("| 0 | 0 |  |", Filas.Single(Function(l) l.Contains("| PEREZ, ANA |")))
+    End Sub
+
     ' The clients of a zone that are not withdrawn, in their pre-sale order.
     <Fact>
     Public Sub ClientesPorZona_ClientesActivosEnOrdenDePreventa()
