@@ -30,7 +30,7 @@ Public Class rptSubReciboCopia
 
         ' Rnd() makes each instance's name different. Commas are replaced by dots, so a decimal
         ' comma from the culture never enters the name.
-        Name = String.Format("{0}{1} {2} {3}", Recibo.tipo, Recibo.nro_recibo, Recibo.Cliente.ApeyNom, Rnd()).Replace(",", ".")
+        Name = String.Format("{0}{1} {2} {3}", Recibo?.tipo, Recibo?.nro_recibo, Recibo?.Cliente.ApeyNom, Rnd()).Replace(",", ".")
 
         txtCUIT.Value = nombreCampoCUIT & ":" & ClsVariablesSesion.Instancia.Empresa.cuit & vbCrLf
         txtCUIT.Value &= ClsVariablesSesion.Instancia.Empresa.condicion_iva
@@ -49,7 +49,8 @@ Public Class rptSubReciboCopia
         monedaImpresion = New moneda
         clienteCat = New cliente_cliente_cat
 
-        clienteCat = Recibo.Cliente.lst_ClienteClienteCat.Find(Function(x) x.Cliente_categoria.vEsMayoristaAdic OrElse x.Cliente_categoria.vLstPadres.Exists(Function(y) y.vEsMayoristaAdic))
+        ' With no receipt this is Nothing, and the first currency is used.
+        clienteCat = Recibo?.Cliente.lst_ClienteClienteCat.Find(Function(x) x.Cliente_categoria.vEsMayoristaAdic OrElse x.Cliente_categoria.vLstPadres.Exists(Function(y) y.vEsMayoristaAdic))
 
         ' A non-zero Length counts as True. Find leaves Nothing when no currency matches, which
         ' the next check handles.

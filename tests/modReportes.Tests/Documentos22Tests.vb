@@ -295,6 +295,14 @@ Public Class Documentos22Tests
         Assert.Contains("PAZ, JUAN", Listado)
     End Sub
 
+    ' A copy asked for with no receipt says that none was found.
+    <Fact>
+    Public Sub SubReciboCopia_SinRecibo()
+        Sesion()
+        Dim Rpt As New rptSubReciboCopia
+        Assert.Equal({"No se encontró el Recibo."}, Mensajes(Sub() Rpt.CargarDatos(Nothing)))
+    End Sub
+
     ' The detailed receipt: the text, the lines, the payments and the contract as the holder's or an adherent's.
     <Fact>
     Public Sub ReciboDetallado()
