@@ -105,7 +105,12 @@ Partial Public Class rptVentasPorRubros
 		End With
 	End Sub
 	Private Sub rptVentasPorRubros_ItemDataBinding(sender As Object, e As EventArgs) Handles Me.ItemDataBinding
-		' Filter text is built from the parameter values in effect when the report binds.
+		' The processing report holds the values chosen in the viewer; they are copied onto the
+		' definition's parameters, which the filter text reads.
+		Dim rptProc = DirectCast(sender, Processing.Report)
+		For Each par As ReportParameter In ReportParameters
+			par.Value = rptProc.Parameters(par.Name).Value
+		Next
 		txtPropiedades.Value = ClsReportes.getFiltrosSeleccionados(Me.Report)
 		ctbVentasRub.DataSource = lstVtasProd
 	End Sub
