@@ -40,7 +40,7 @@ Partial Public Class rptVentasPorRubros
 
         Dim lstFl As List(Of factura_linea) = factura_linea.FillListVentasByFechasRubros(ClsVariablesSesion.Instancia.getConn, desde, hasta, lstRubro, sucursal_id, conciliados)
         Dim lstF As List(Of factura) = factura_linea.CargarRelaciones(lstFl)
-        Dim lstProdStk As List(Of producto_stk) = lstFl.FindAll(Function(x) x.producto_stk_id > 0).Select(Function(x) x.Producto_stk).ToList
+        Dim lstProdStk As List(Of producto_stk) = lstFl.FindAll(Function(x) x.producto_stk_id > 0).Select(Function(x) x.Producto_stk).GroupBy(Function(x) x.id).Select(Function(g) g.First()).ToList
         ' Distinct ids let each process load once, however many invoices share it.
         Dim lstProcId As List(Of Integer) = (From x As factura In lstF Select x.proceso_id).Distinct.ToList
         Dim lstProc As List(Of proceso) = proceso.FillListByProcesoIds(lstProcId, ClsVariablesSesion.Instancia.getConn)
@@ -166,12 +166,13 @@ Partial Public Class rptVentasPorRubros
 
                 ' Each row carries the fields of the order's invoice line. The component stock
                 ' items and their calculo rows only decide which lines appear and how many times,
-                ' since no Where narrows the calculo rows here.
+                ' and the calculo rows are narrowed as in the direct sales query.
                 Dim lstOrdenesFor = (From fl In lstFlOrd
                                      Join f In lstFO On fl.factura_id Equals f.id
                                      Join ops In lstOPS On fl.orden_id Equals ops.orden_id
                                      Join ps In lstPSFor On ops.producto_stk_id Equals ps.id
                                      Join pc In lstPcOrd On ps.producto_id Equals pc.producto_id
+                                     Where pc.empresa_id = ClsVariablesSesion.Instancia.Empresa.id And pc.proveedor_id = 0 And pc.Tipo_producto_calculo.tipo.ToUpper = "COSTO BRUTO" And pc.Tipo_producto_calculo.formacalculo.ToUpper = "IMPORTE"
                                      Select factura_linea_id = fl.id,
                                             fl.producto_stk_id,
                                             fl.vOrden,

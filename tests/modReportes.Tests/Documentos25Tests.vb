@@ -423,6 +423,29 @@ Public Class Documentos25Tests
         Assert.Contains("Todas las Operaciones", Listado)
     End Sub
 
+    ' Each sold line is one row: two lines of the same stock unit, and a work order's line whose component's product
+    ' also has a gross cost for another company.
+    <Fact>
+    Public Sub VentasPorRubros_CadaLineaUnaVez()
+        Sesion()
+        Dim Costo = Sql("INSERT INTO tipo_producto_calculo (tipo, formacalculo) VALUES ('COSTO BRUTO', 'IMPORTE')")
+        Dim Agua = Sql("INSERT INTO producto (descripcion, cod_bar) VALUES ('AGUA', '779001')")
+        Dim Stk = Sql("INSERT INTO producto_stk (producto_id, cod_bar) VALUES (@p0, 'PRV-1')", Agua)
+        Sql("INSERT INTO producto_calculo (producto_id, tipo_producto_calculo_id, importe, empresa_id) VALUES (@p0, @p1, 80, 1), (@p0, @p1, 90, 2)", Agua, Costo)
+        Sql("INSERT INTO fornitura (nombre) VALUES ('FORNITURA')")
+        Dim Orden = Sql("INSERT INTO orden (fecha_hora) VALUES ('2024-03-30 10:00:00')")
+        Sql("INSERT INTO orden_producto_stk (orden_id, producto_stk_id, tipo) VALUES (@p0, @p1, 'FORNITURA')", Orden, Stk)
+        Dim Fc = Sql("INSERT INTO factura (entidad_id, usuario_id, sucursal_id, fecha, tipo_factura, tipo) VALUES (900000, 1, 1, '2024-03-31 18:00:00', 'VENTA', 'B')")
+        Sql("INSERT INTO factura_linea (factura_id, producto_stk_id, producto_id, descripcion, cantidad, precio, iva, costo) VALUES (@p0, @p1, @p2, 'AGUA', 2, 121, 21, 80), (@p0, @p1, @p2, 'AGUA', 3, 121, 21, 80)", Fc, Stk, Agua)
+        Sql("INSERT INTO factura_linea (factura_id, orden_id, descripcion, cantidad, precio, iva) VALUES (@p0, @p1, 'ARMADO', 1, 242, 21)", Fc, Orden)
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Rpt As New rptVentasPorRubros
+        Rpt.CargarDatos(#3/1/2024#, #3/31/2024#)
+        Dim Filas = ReportProcessor.Listar(Rpt).Split({vbLf}, StringSplitOptions.None)
+        Assert.Equal(2, Filas.Count(Function(l) l.Contains("| AGUA |")))
+        Assert.Single(Filas, Function(l) l.Contains("| ARMADO |"))
+    End Sub
+
     ' The accounting commissions: the ledger entries of each invoice line, priced by the seller's plan for the line's category or its parent, on the profit of sale, cost and tax;
     ' a line of a stock unit takes its product's category.
     <Fact>
