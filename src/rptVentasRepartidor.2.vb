@@ -110,10 +110,10 @@ Partial Public Class rptVentasRepartidor
         Dim nulo As New usuario : nulo.entidad_id = 0 : nulo.usuario = "Venta Directa"
         lstUsuarios.Add(nulo)
 
-        ' This adds one entry per invoice, so the same driver can appear several times. Every
+        ' This adds one entry per driver of the invoices' zones. Every
         ' invoice needs a non-null ClienteSucursal.Zona here and in the data sources below, or
         ' this throws.
-        lstUsuarios.AddRange(lstFactura.Select(Function(f) f.ClienteSucursal.Zona.UsuarioChofer).ToList)
+        lstUsuarios.AddRange(lstFactura.GroupBy(Function(f) f.ClienteSucursal.Zona.usuario_chofer_id).Select(Function(g) g.First().ClienteSucursal.Zona.UsuarioChofer).ToList)
 
         Me.ReportParameters("parRepartidor").AvailableValues.DisplayMember = "usuario"
         Me.ReportParameters("parRepartidor").AvailableValues.ValueMember = "entidad_id"
