@@ -71,8 +71,11 @@ Partial Public Class rptVentasVendedorRubro_UnVendedor
                                       ' Ids are collected without repeats so all missing products
                                       ' load in one query.
                                       For Each fl As factura_linea In .FindAll(Function(x) x.producto_id = 0)
-                                          Dim prod_id As Integer = fl.getAdicional("producto_id")
-                                          If IsNumeric(prod_id) AndAlso Not lst_ids_prods.Exists(Function(x) x = prod_id) Then lst_ids_prods.Add(prod_id)
+                                          Dim prod_adic As Object = fl.getAdicional("producto_id")
+                                          If IsNumeric(prod_adic) Then
+                                              Dim prod_id As Integer = CInt(prod_adic)
+                                              If Not lst_ids_prods.Exists(Function(x) x = prod_id) Then lst_ids_prods.Add(prod_id)
+                                          End If
                                       Next
                                   End With
                                   '***Cargo los productos para relacionar con aquellas que no los tengan porque no se guarda al generar la factura.***
@@ -80,8 +83,9 @@ Partial Public Class rptVentasVendedorRubro_UnVendedor
                                   ' This pass links each line to its product from the extra field,
                                   ' so the grouping below can reach the product and its category.
                                   For Each fl As factura_linea In vFacturaLineasProd.FindAll(Function(x) x.producto_id = 0)
-                                      Dim prod_id As Integer = fl.getAdicional("producto_id")
-                                      If IsNumeric(prod_id) Then
+                                      Dim prod_adic As Object = fl.getAdicional("producto_id")
+                                      If IsNumeric(prod_adic) Then
+                                          Dim prod_id As Integer = CInt(prod_adic)
                                           fl.producto_id = prod_id
                                           fl.Producto = vProductos.Find(Function(x) x.id = prod_id)
                                       End If
