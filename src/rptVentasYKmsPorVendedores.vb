@@ -279,7 +279,7 @@ Public Class rptVentasYKmsPorVendedores
         lstOrdenarPor.Add(New Orden("totalRef", "Refinanciado"))
         lstOrdenarPor.Add(New Orden("vehiculo", "Vehículo"))
         lstOrdenarPor.Add(New Orden("kms", "Kms"))
-        lstOrdenarPor.Add(New Orden("Indice", "indice"))
+        lstOrdenarPor.Add(New Orden("indice", "Indice"))
 
         With ReportParameters("OrdenarPor").AvailableValues
             .DisplayMember = "valor"

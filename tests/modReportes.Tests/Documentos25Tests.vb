@@ -296,6 +296,11 @@ Public Class Documentos25Tests
         Sql("INSERT INTO parametro (nombre, valor) VALUES ('URL_API', 'http://127.0.0.1:9/ws')")
     End Sub
 
+    ''' <summary>The value of the report's sort option (parameter OrdenarPor) shown as Texto.</summary>
+    Private Shared Function Orden(Rpt As Telerik.Reporting.Report, Texto As String) As String
+        Return CType(Rpt.ReportParameters("OrdenarPor").AvailableValues.DataSource, IEnumerable).Cast(Of Object).Single(Function(o) o.valor = Texto).id
+    End Function
+
     ' Sales and km by salesperson: sales count and total of each one with a depot, and no vehicle when the service is down.
     <Fact>
     Public Sub VentasYKmsPorVendedores_VentasSinConexionAlServicio()
@@ -305,6 +310,8 @@ Public Class Documentos25Tests
         Rpt.CargarDatos(#3/1/2024#, #3/31/2024#, Nothing)
         Dim Listado = ReportProcessor.Listar(Rpt)
         Assert.Contains("1 | admin | 1 | 120,00 | 0 | 120,00 | * Sin conexión al SIUT | 0 | 0", Listado)
+        ' The sort option shown as Indice sorts by the rows' field indice.
+        Assert.Equal(Campo(Rpt, "Crosstab1", "indice"), Campo(Rpt, "Crosstab1", Orden(Rpt, "Indice")))
     End Sub
 
     ' Pre-sales and km by salesperson: the pre-invoices of the branch of each one with a depot.
