@@ -231,6 +231,24 @@ Public Class FrmReportes11Tests
         frm.Close()
     End Sub
 
+    ' A load that fails (the wholesale category setting is no number) still closes the progress window it opened.
+    <Fact>
+    Public Sub VentasProductosSinRefinanciacionMayCierraElProgresoSiFalla()
+        Preparar()
+        Sql("INSERT INTO pago (factura_id, forma_pago_id, importe) VALUES (@p0, 1, 70)", Factura(#2018-03-05#, "VENTA", "MESA", 1, 70))
+        Sql("INSERT INTO cliente_categoria (categoria) VALUES ('MAYORISTA PRUEBA')")
+        Sql("INSERT INTO parametro (nombre, valor) VALUES ('ID CATEGORIA MAYORISTA', 'X')")
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim frm = Abrir("ReporteVentasProductosSinRefinanciacionMay")
+        Try
+            Assert.ThrowsAny(Of Exception)(Sub() Pulsar(frm))
+            Assert.DoesNotContain(Application.OpenForms.Cast(Of Form), Function(f) f.Controls.OfType(Of ProgressBar).Any)
+        Finally
+            frm.Close()
+            Sql("DELETE FROM parametro WHERE nombre = 'ID CATEGORIA MAYORISTA'")
+        End Try
+    End Sub
+
     ' A pre-sale of the session's branch with its line and payment.
     <Fact>
     Public Sub PreVentasProductosSinRefinanciacion()
