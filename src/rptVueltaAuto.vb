@@ -29,11 +29,11 @@ Public Class rptVueltaAuto
             txtKmPromedio.Value = .km_promedio
             txtDimension.Value = .getAdicional("dimension_neumatico")
             txtLimiteUtilizacion.Value = .getAdicional("")
-            Dim lim_legal As Decimal = modEntities.parametro.GetValor("LIMITE LEGAL PROFUNDIDAD", "1,6", "Límite de utilización legal a imprimir en la Vuelta al Auto.")
+            Dim lim_legal As Object = modEntities.parametro.GetValor("LIMITE LEGAL PROFUNDIDAD", "1,6", "Límite de utilización legal a imprimir en la Vuelta al Auto.")
             If IsNumeric(lim_legal) Then
                 ' The value is rounded to two places and uses the current culture's decimal
                 ' separator, e.g. 1.6 prints as "1,6 mm" or "1.6 mm".
-                txtLimiteUtilizacion.Value = Math.Round(lim_legal, 2) & " mm"
+                txtLimiteUtilizacion.Value = Math.Round(CDec(lim_legal), 2) & " mm"
             Else
                 txtLimiteUtilizacion.Value = ""
             End If

@@ -140,6 +140,7 @@ Public Class Documentos24Tests
         Dim Estado = VueltaAuto(Vehiculo)
         Dim O = Orden(Vehiculo:=Vehiculo)
         Sql("UPDATE vehiculo_estado SET orden_id = @p0 WHERE id = @p1", O.id, Estado)
+        Sql("INSERT INTO parametro (nombre, valor) VALUES ('LIMITE LEGAL PROFUNDIDAD', 'N/D')")
         Dim Rpt As New rptOrdenTrabajoNORTARIO(ClsVariablesSesion.Instancia)
         Rpt.CargarDatos(O, True)
         Dim Listado = Listar(Rpt)
@@ -149,6 +150,7 @@ Public Class Documentos24Tests
         Assert.Contains("[rptVueltaAuto]", Listado)
         Assert.Contains("txtDIPresionActual: 28", Listado)
         Assert.Contains("chkDIReemplazar: True", Listado)
+        Assert.Contains("txtLimiteUtilizacion: " & Environment.NewLine, Listado)
     End Sub
 
     <Fact>
@@ -219,6 +221,7 @@ Public Class Documentos24Tests
         Assert.Contains("| TERMICA | 89,59276018099547511312217195 | 99,000000 | 89,59 | 10,50 | 9,41 | 99,00 |", Listado)
         Assert.Contains("[rptVueltaAuto]", Listado)
         Assert.Contains("txtKmActual: 85000,0", Listado)
+        Assert.Contains("txtLimiteUtilizacion: 1,6 mm", Listado)
     End Sub
 
     <Fact>
