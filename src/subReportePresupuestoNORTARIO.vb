@@ -902,10 +902,10 @@ Public Class subReportePresupuestoNORTARIO
             txtPresupuestoValido.Value = ""
         End If
 
-        ' The CUIT comes from the session branch's company, while Ingresos Brutos comes from the
-        ' quote's company. Both labels stay hidden unless their value is non-empty.
-        If ClsVariablesSesion.Instancia.Sucursal.Empresa.cuit.Length > 0 Then
-            txtCUIT.Value = ClsVariablesSesion.Instancia.Sucursal.Empresa.cuit
+        ' The CUIT and Ingresos Brutos both come from the quote's company. Both labels stay
+        ' hidden unless their value is non-empty.
+        If Presup.Sucursal.Empresa.cuit.Length > 0 Then
+            txtCUIT.Value = Presup.Sucursal.Empresa.cuit
             txtLabelCUIT.Visible = True
             txtCUIT.Visible = True
         End If

@@ -66,6 +66,14 @@ Public Class Documentos24Tests
         Return Mapeo.PorId(Of presupuesto)(ClsVariablesSesion.Instancia.getConn, "presupuesto", P)
     End Function
 
+    ''' <summary>Moves the quote to branch OBERA of the company SUR SRL (CUIT 30799999990, IIBB 21-555), not the session's; returns it reloaded.</summary>
+    Private Shared Function DeOtraEmpresa(P As presupuesto) As presupuesto
+        Dim Empresa = Sql("INSERT INTO empresa (razonsocial, cuit, ingreso_bruto) VALUES ('SUR SRL', '30799999990', '21-555')")
+        Dim Sucursal = Sql("INSERT INTO sucursal (empresa_id, nombre) VALUES (@p0, 'OBERA')", Empresa)
+        Sql("UPDATE presupuesto SET sucursal_id = @p0 WHERE id = @p1", Sucursal, P.id)
+        Return Mapeo.PorId(Of presupuesto)(ClsVariablesSesion.Instancia.getConn, "presupuesto", P.id)
+    End Function
+
     ''' <summary>The air unit AA-9 (SURREY 3000 FRIGORIAS) with its state of 2024-06-01: sector LIVING, serial SN-123, PRESION 120 to 140; returns the state's id.</summary>
     Private Shared Function EstadoEquipo(ByRef Equipo As Integer) As Integer
         Equipo = Sql("INSERT INTO equipo (codigo, marca, modelo, capacidad) VALUES ('AA-9', 'SURREY', 'PRIME', '3000 FRIGORIAS')")
@@ -212,7 +220,7 @@ Public Class Documentos24Tests
     Public Sub PresupuestoNORTARIO()
         Dim Vehiculo As Integer
         Dim Estado = VueltaAuto(Vehiculo)
-        Dim P = Presupuesto(Vehiculo:=Vehiculo)
+        Dim P = DeOtraEmpresa(Presupuesto(Vehiculo:=Vehiculo))
         Sql("INSERT INTO vehiculo_estado_presupuesto (vehiculo_estado_id, presupuesto_id) VALUES (@p0, @p1)", Estado, P.id)
         Dim Rpt As New rptPresupuestoNORTARIO(ClsVariablesSesion.Instancia)
         Rpt.CargarDatos(P, True, "IVA DISCRIMINADO")
@@ -222,6 +230,8 @@ Public Class Documentos24Tests
         Assert.Contains("[rptVueltaAuto]", Listado)
         Assert.Contains("txtKmActual: 85000,0", Listado)
         Assert.Contains("txtLimiteUtilizacion: 1,6 mm", Listado)
+        Assert.Contains("tbxRazonSocial: SUR SRL", Listado)
+        Assert.Contains("txtCUIT: 30799999990", Listado)
     End Sub
 
     <Fact>
