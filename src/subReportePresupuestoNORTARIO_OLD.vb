@@ -732,11 +732,10 @@ Public Class subReportePresupuestoNORTARIO_OLD
         Else
             txtPresupuestoValido.Value = ""
         End If
-        ' The CUIT comes from the session branch's company, while gross income comes from the
-        ' quote's branch. Both label and value start hidden and appear only when the value is
-        ' non-empty.
-        If ClsVariablesSesion.Instancia.Sucursal.Empresa.cuit.Length > 0 Then
-            txtCUIT.Value = ClsVariablesSesion.Instancia.Sucursal.Empresa.cuit
+        ' The CUIT and gross income both come from the company of the quote's branch. Both
+        ' label and value start hidden and appear only when the value is non-empty.
+        If Presup.Sucursal.Empresa.cuit.Length > 0 Then
+            txtCUIT.Value = Presup.Sucursal.Empresa.cuit
             txtLabelCUIT.Visible = True
             txtCUIT.Visible = True
         End If

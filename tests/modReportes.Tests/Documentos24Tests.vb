@@ -238,10 +238,12 @@ Public Class Documentos24Tests
     Public Sub PresupuestoNORTARIO_OLD()
         Dim Vehiculo As Integer
         VueltaAuto(Vehiculo)
+        Dim P = DeOtraEmpresa(Presupuesto(Vehiculo:=Vehiculo))
         Dim Rpt As New subReportePresupuestoNORTARIO_OLD(ClsVariablesSesion.Instancia)
-        Rpt.CargarDatos(Presupuesto(Vehiculo:=Vehiculo))
+        Rpt.CargarDatos(P)
         Dim Listado = Listar(Rpt)
         Assert.Contains("txtMarca: FORD KA", Listado)
+        Assert.Contains("txtCUIT: 30799999990", Listado)
         Assert.Contains("2,0000 | CABLE 2MM | 121,000000 | 242,00 | ", Listado)
     End Sub
 
