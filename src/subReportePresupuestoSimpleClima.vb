@@ -72,10 +72,11 @@ Public Class subReportePresupuestoSimpleClima
             Dim Observaciones = ""
             ' A one-character note is ignored.
             If Presupuesto.observaciones.Length > 1 Then
-                Observaciones = Presupuesto.observaciones.Replace("{", "").Replace("}", "") & " / "
+                Observaciones = Presupuesto.observaciones.Replace("{", "").Replace("}", "")
             End If
 
             If Presupuesto.cliente_sucursal_id > 0 Then
+                If Observaciones.Length <> 0 Then Observaciones = Observaciones & " / "
                 Observaciones = Observaciones & Presupuesto.vClienteSucursal
             End If
             If Observaciones.Length <> 0 Then

@@ -259,6 +259,12 @@ Public Class Documentos24Tests
         Assert.Contains("txtMarca: SURREY PRIME", Listado)
         Assert.Contains("1,0000 | TERMICA | 99,000000 | 99,00", Listado)
         Assert.Contains("txtNroSerie: SN-123", Listado)
+        Assert.Contains("txtObservaciones: Obs.: INSTALACION EN OBRA" & Environment.NewLine, Listado)
+        Dim ClienteSucursal = Sql("INSERT INTO cliente_sucursal (cliente_id, nombre) VALUES (@p0, 'OBRA NORTE')", P.entidad_id)
+        Sql("UPDATE presupuesto SET cliente_sucursal_id = @p0 WHERE id = @p1", ClienteSucursal, P.id)
+        Dim ConSucursal As New rptPresupuestoSimpleClima(ClsVariablesSesion.Instancia)
+        ConSucursal.CargarDatos(Mapeo.PorId(Of presupuesto)(ClsVariablesSesion.Instancia.getConn, "presupuesto", P.id), True)
+        Assert.Contains("txtObservaciones: Obs.: INSTALACION EN OBRA / OBRA NORTE" & Environment.NewLine, Listar(ConSucursal))
     End Sub
 
     <Fact>
