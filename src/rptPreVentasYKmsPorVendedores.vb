@@ -293,7 +293,7 @@ Partial Public Class rptPreVentasYKmsPorVendedores
         lstOrdenarPor.Add(New Orden("totalSinRef", "Total S/Ref"))
         lstOrdenarPor.Add(New Orden("vehiculo", "Vehículo"))
         lstOrdenarPor.Add(New Orden("kms", "Kms"))
-        lstOrdenarPor.Add(New Orden("Indice", "indice"))
+        lstOrdenarPor.Add(New Orden("indice", "Indice"))
 
         With ReportParameters("OrdenarPor").AvailableValues
             .DisplayMember = "valor"

@@ -325,6 +325,7 @@ Public Class Documentos25Tests
         Rpt.CargarDatos(#3/1/2024#, #3/31/2024#, Nothing, 1)
         Dim Listado = ReportProcessor.Listar(Rpt)
         Assert.Contains("1 | admin | 1 | 120,00 | 0 | 120,00 | * Sin conexión al SIUT | 0 | 0", Listado)
+        Assert.Equal(Campo(Rpt, "ctbPreventas", "indice"), Campo(Rpt, "ctbPreventas", Orden(Rpt, "Indice")))
     End Sub
 
     ' Pre-sales and km by salesperson: the refinancing lines are taken off the total with their cents.
