@@ -59,11 +59,11 @@ Partial Public Class subReporteOrdenTrabajoSimpleClima
             Dim vObservaciones As String = ""
             If .observaciones.Length > 1 Then
                 ' Telerik text boxes read text inside braces as embedded expressions, so braces
-                ' are removed before display. Observations of one character or none are skipped,
-                ' and " / " is appended even when no branch follows.
-                vObservaciones = .observaciones.Replace("{", "").Replace("}", "") & " / "
+                ' are removed before display. Observations of one character or none are skipped.
+                vObservaciones = .observaciones.Replace("{", "").Replace("}", "")
             End If
             If .cliente_sucursal_id > 0 Then
+                If vObservaciones.Length <> 0 Then vObservaciones = vObservaciones & " / "
                 vObservaciones = vObservaciones & .vClienteSucursal
             End If
 

@@ -177,6 +177,7 @@ Public Class Documentos24Tests
         Assert.Contains("[rptEstadoEquipo]", Listado)
         Assert.Contains("txtSector: LIVING", Listado)
         Assert.Contains("txtPresionFinal: 140", Listado)
+        Assert.Contains("txtObservaciones: Obs.: NO ENCIENDE" & Environment.NewLine, Listado)
     End Sub
 
     <Fact>
