@@ -81,6 +81,7 @@ Partial Public Class RptLibroIVACompraDetallado
     End Sub
 
     Private Sub RptLibroIVACompra_ItemDataBinding(sender As Object, e As EventArgs) Handles Me.ItemDataBinding
+        Dim processingReport = CType(sender, Telerik.Reporting.Processing.Report)
         Dim lst_banco_suc_ids As List(Of Integer) = ClsEnumerados.Instancia.lst_banco_sucursal.Select(Function(x) x.banco_sucursal_id).ToList
         Dim lst_tarjeta_ids As List(Of Integer) = ClsEnumerados.Instancia.lst_tarjeta.Select(Function(x) x.cuenta_id).ToList
         Dim lst_impuestos = ClsEnumerados.Instancia.lst_impuesto.Select(Function(x) x.cuenta_id).Distinct.ToList
@@ -92,8 +93,8 @@ Partial Public Class RptLibroIVACompraDetallado
         ctbLibroIva.DataSource = lst.Cast(Of Object).Select(Function(l) New With {
                                         .totNeto = TotalNeto,
                                         l,
-                                        .agruparBanco = Me.ReportParameters("parAgrupar").Value AndAlso l.tarjeta_id > 0,
-                                        .agruparTarjeta = Me.ReportParameters("parAgrupar").Value AndAlso lst_banco_suc_ids.Contains(l.entidad_id),
+                                        .agruparBanco = processingReport.Parameters("parAgrupar").Value AndAlso l.tarjeta_id > 0,
+                                        .agruparTarjeta = processingReport.Parameters("parAgrupar").Value AndAlso lst_banco_suc_ids.Contains(l.entidad_id),
                                         .esNeto = cls.esNeto(l.cuenta_id),
                                         .esExento = cls.esExento(l.entidad_id),
                                         .esImpuesto = lst_impuestos.Contains(l.cuenta_id)
