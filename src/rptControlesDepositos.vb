@@ -83,14 +83,15 @@ Partial Public Class rptControlesDepositos
     End Sub
 
     Private Sub rptControlesDepositos_ItemDataBinding(sender As Object, e As EventArgs) Handles Me.ItemDataBinding
-        Dim lstGrupos As List(Of Integer) = CType(ReportParameters("parGrupo").Value, Object()).Select(Of Integer)(Function(i) CInt(i)).ToList
-        Dim lstUsuarios As List(Of Integer) = CType(ReportParameters("parUsuario").Value, Object()).Select(Of Integer)(Function(i) CInt(i)).ToList
+        Dim processingReport = CType(sender, Telerik.Reporting.Processing.Report)
+        Dim lstGrupos As List(Of Integer) = CType(processingReport.Parameters("parGrupo").Value, Object()).Select(Of Integer)(Function(i) CInt(i)).ToList
+        Dim lstUsuarios As List(Of Integer) = CType(processingReport.Parameters("parUsuario").Value, Object()).Select(Of Integer)(Function(i) CInt(i)).ToList
 
         ' A check passes if either its user or its responsible is selected.
         Dim lstCDConfirmados = lstCDTodos.Where(Function(cd) lstGrupos.Contains(cd.grupo_dep_id) And (lstUsuarios.Contains(cd.usuario_id) Or lstUsuarios.Contains(cd.responsable_id))).ToList
         Dim lstCDConfirmados2 = New List(Of control_deposito)
         For Each cd In lstCDConfirmados
-            If CBool(ReportParameters("parAgruparPorGrupo").Value) Then
+            If CBool(processingReport.Parameters("parAgruparPorGrupo").Value) Then
                 ' Grouping by group replaces the grouping user with a new, empty usuario.
                 cd.vUsuarioAgrupa = New usuario
             Else
@@ -111,15 +112,15 @@ Partial Public Class rptControlesDepositos
         ' Clones are added only after the loop, because the list cannot change while it is being
         ' enumerated.
         lstCDConfirmados.AddRange(lstCDConfirmados2)
-        If usuId > 0 And Not ReportParameters("parAgruparPorGrupo").Value Then
+        If usuId > 0 And Not processingReport.Parameters("parAgruparPorGrupo").Value Then
             ' When opened for one user, this drops the copy grouped under the other person, so
             ' only rows grouped under selected users remain.
             lstCDConfirmados = lstCDConfirmados.Where(Function(cd) lstUsuarios.Contains(cd.vUsuarioAgrupa.id)).ToList
         End If
         ' Visibility and the toggle action are rebuilt only when parDetalle differs from the last
         ' applied value.
-        If mostrarDetalle <> ReportParameters("parDetalle").Value Then
-            mostrarDetalle = CBool(ReportParameters("parDetalle").Value)
+        If mostrarDetalle <> processingReport.Parameters("parDetalle").Value Then
+            mostrarDetalle = CBool(processingReport.Parameters("parDetalle").Value)
             Dim grupoDeposito = ctbConteos.RowGroups(0).ChildGroups(1).ChildGroups(1)
             grupoDeposito.Visible = mostrarDetalle
             txtColapsarDeposito.Action = New Telerik.Reporting.ToggleVisibilityAction(grupoDeposito, mostrarDetalle)
