@@ -41,7 +41,7 @@ Partial Public Class rptOrdenTrabajoNORTARIO
         End If
     End Sub
     Private Sub rptPresupuesto_ItemDataBinding(sender As Object, e As EventArgs) Handles Me.ItemDataBinding
-        If CBool(Me.ReportParameters("parVueltaAuto").Value) AndAlso O.vVehiculoEstado.id > 0 Then
+        If CBool(DirectCast(sender, Telerik.Reporting.Processing.Report).Parameters("parVueltaAuto").Value) AndAlso O.vVehiculoEstado.id > 0 Then
             tbxSeparador.Visible = True
 
             PageSettings.Landscape = True
