@@ -51,7 +51,7 @@ Partial Public Class rptOrdenTrabajoSimpleClima
     Private Sub rptPresupuesto_ItemDataBinding(sender As Object, e As EventArgs) Handles Me.ItemDataBinding
         ' The side panel needs both the parameter and a recorded state. Otherwise a single
         ' portrait page is printed.
-        If ReportParameters("parEstadoEquipo").Value AndAlso O.vEquipoEstado IsNot Nothing Then
+        If DirectCast(sender, Telerik.Reporting.Processing.Report).Parameters("parEstadoEquipo").Value AndAlso O.vEquipoEstado IsNot Nothing Then
             tbxSeparador.Visible = True
 
             PageSettings.Landscape = True
