@@ -90,7 +90,7 @@ Partial Public Class rptPresupuestoNORTARIO
 
         ' The check sheet prints only when the parameter is true and a check exists; a true value
         ' without a check still gives the portrait layout.
-        If CType(ReportParameters("parVueltaAuto").Value, Boolean) AndAlso Presup.VehiculoEstadoPresupuesto.presupuesto_id > 0 Then
+        If CType(DirectCast(sender, Telerik.Reporting.Processing.Report).Parameters("parVueltaAuto").Value, Boolean) AndAlso Presup.VehiculoEstadoPresupuesto.presupuesto_id > 0 Then
             Dim rDer As New rptVueltaAuto()
             rDer.CargarDatos(Presup.VehiculoEstadoPresupuesto.Vehiculo_estado)
             srDer.ReportSource = rDer
