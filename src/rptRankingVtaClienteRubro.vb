@@ -849,15 +849,16 @@ Partial Public Class rptRankingVtaClienteRubro
     ''' Without the clear, renders after a parameter change would stack sortings.
     ''' </summary>
     Private Sub rptRankingVtaClienteRubro_Ant_ItemDataBinding(sender As Object, e As EventArgs) Handles Me.ItemDataBinding
+        Dim processingReport = CType(sender, Telerik.Reporting.Processing.Report)
 
         txtFechas.Value = strFiltros &
-        vbNewLine & "Ordenado por: " & Me.ReportParameters("parOrdenarPor").Value & " " & IIf(Me.ReportParameters("parSentido").Value = 0, "Ascendente", "Descendente")
+        vbNewLine & "Ordenado por: " & processingReport.Parameters("parOrdenarPor").Value & " " & IIf(processingReport.Parameters("parSentido").Value = 0, "Ascendente", "Descendente")
 
         'quita el SortExpressions anterior
         grpFila.Sortings.Clear()
 
         Dim sortExpression As String = ""
-        Select Case Me.ReportParameters("parOrdenarPor").Value
+        Select Case processingReport.Parameters("parOrdenarPor").Value
             Case ORDENAR_POR_CANTIDAD
                 sortExpression = "=SUM(cantidad)"
             Case ORDENAR_POR_UTILIDAD
@@ -868,7 +869,7 @@ Partial Public Class rptRankingVtaClienteRubro
                 sortExpression = "=SUM(vImporte)"
         End Select
         ' The ids 0 and 1 from lstSentido are passed straight on as the sort direction.
-        Dim sentido As Integer = Me.ReportParameters("parSentido").Value
+        Dim sentido As Integer = processingReport.Parameters("parSentido").Value
         grpFila.Sortings.AddRange(New Telerik.Reporting.Sorting() _
             {
                 New Telerik.Reporting.Sorting(sortExpression, sentido)
