@@ -93,10 +93,9 @@ Partial Public Class rptPresupuestoSimpleClimaA4
 
             '------ Observaciones ----------------------
             Dim Observaciones As String = ""
-            ' Notes of one character or less are ignored. Braces are stripped, and " / " separates
-            ' the notes from the text that follows.
+            ' Notes of one character or less are ignored. Braces are stripped.
             If Presupuesto.observaciones.Length > 1 Then
-                Observaciones = Presupuesto.observaciones.Replace("{", "").Replace("}", "") + " / "
+                Observaciones = Presupuesto.observaciones.Replace("{", "").Replace("}", "")
             End If
             Me.ReportParameters("Observaciones").Value = Observaciones
 

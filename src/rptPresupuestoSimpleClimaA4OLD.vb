@@ -85,9 +85,9 @@ Partial Public Class rptPresupuestoSimpleClimaA4OLD
 
 
             Dim observaciones As String = ""
-            ' Braces are removed before the text goes into the HTML box's parameter, and " / " is
-            ' appended. Text of one character or less is dropped.
-            If Presupuesto.observaciones.Length > 1 Then observaciones = Presupuesto.observaciones.Replace("{", "").Replace("}", "") & " / "
+            ' Braces are removed before the text goes into the HTML box's parameter. Text of one
+            ' character or less is dropped.
+            If Presupuesto.observaciones.Length > 1 Then observaciones = Presupuesto.observaciones.Replace("{", "").Replace("}", "")
 
             ReportParameters("Observaciones").Value = observaciones
 

@@ -157,7 +157,7 @@ Public Class rptPresupuestoSimpleClimaNuevo
             If Presupuesto.observaciones.Length > 1 Then
                 ' Braces are stripped because HtmlTextBox1 reads {...} as an embedded expression.
                 ' Text of one character or less is dropped entirely.
-                observacionesConSaltodeLinea = Presupuesto.observaciones.Replace("{", "").Replace("}", "") & " / "
+                observacionesConSaltodeLinea = Presupuesto.observaciones.Replace("{", "").Replace("}", "")
             End If
 
             ReportParameters("Observaciones").Value = observacionesConSaltodeLinea

@@ -278,6 +278,7 @@ Public Class Documentos24Tests
         Assert.Contains("| CABLE 2MM | 100,0000 | 121,000000 | 200,00 | 21,00 | 42,00 | 242,00 | 341,00 | 289,59 | 51,41 | True", Listado)
         Assert.Equal(New Object() {21D, 10.5D}, Campo(Rpt, "ctPresupuesto", "ivaTipo"))
         Assert.Equal(New Object() {341D, 341D}, Campo(Rpt, "ctPresupuesto", "TotalPresupuesto"))
+        Assert.Equal("INSTALACION EN OBRA", Rpt.ReportParameters("Observaciones").Value)
     End Sub
 
     <Fact>
@@ -290,6 +291,7 @@ Public Class Documentos24Tests
         Assert.Equal(New Object() {21D, 10.5D}, Campo(Rpt, Nothing, "iva"))
         Assert.Contains("txtNeto: " & String.Format("{0:C2}", 289.59D), Listado)
         Assert.Contains("txtTotalIva: " & String.Format("{0:C2}", 51.41D), Listado)
+        Assert.Equal("INSTALACION EN OBRA", Rpt.ReportParameters("Observaciones").Value)
     End Sub
 
     <Fact>
@@ -303,6 +305,7 @@ Public Class Documentos24Tests
         Assert.Contains("txtTotal: " & String.Format("{0:C2}", 0.341D).Replace("$", "U$S"), Listado)
         Assert.Contains("txtTotalNeto: " & String.Format("{0:C2}", 0.29D).Replace("$", "U$S"), Listado)
         Assert.Contains("| 2,0000 | CABLE 2MM | " & String.Format("{0:C2}", 0.121D).Replace("$", "U$S") & " |", Listado)
+        Assert.Equal("INSTALACION EN OBRA", Rpt.ReportParameters("Observaciones").Value)
     End Sub
 
     <Fact>
