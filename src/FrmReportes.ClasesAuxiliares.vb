@@ -21,7 +21,7 @@ Partial Public Class FrmReportes
 
     Partial Friend NotInheritable Class FuncionesConsulta
         Friend Function IdUsuarioDeposito(v As modEntities.deposito_entidad) As Integer
-            Return CType(v.Entidad.Usuario, modEntities.entidad).id
+            Return v.Entidad.Usuario.id
         End Function
         Friend Function IdUsuarioSucursal(us As modEntities.usuario_sucursal) As Integer
             Return us.usuario_id
@@ -62,7 +62,7 @@ Partial Public Class FrmReportes
     Friend NotInheritable Class FiltroUsuarioCombo
         Public usuarioId As Integer
         Friend Function EsUsuarioActivo(u As modEntities.usuario) As Boolean
-            Return u.activo AndAlso CType(u, modEntities.entidad).id = usuarioId
+            Return u.activo AndAlso u.id = usuarioId
         End Function
         Friend Function EsUsuarioSucursalActivo(u As modEntities.usuario_sucursal) As Boolean
             Return u.Usuario.activo AndAlso u.usuario_id = usuarioId
@@ -71,7 +71,7 @@ Partial Public Class FrmReportes
     Friend NotInheritable Class FiltroUsuarioRadCheck
         Public usuarioId As Integer
         Friend Function EsUsuarioActivo(u As modEntities.usuario) As Boolean
-            Return u.activo AndAlso CType(u, modEntities.entidad).id = usuarioId
+            Return u.activo AndAlso u.id = usuarioId
         End Function
         Friend Function EsUsuarioSucursalActivo(u As modEntities.usuario_sucursal) As Boolean
             Return u.Usuario.activo AndAlso u.usuario_id = usuarioId
@@ -81,7 +81,7 @@ Partial Public Class FrmReportes
         Public usuarioId As Integer
         Friend Function EsVendedorActivo(u As modEntities.usuario) As Boolean
             ' The role check ignores case and accepts any role text that contains VENDEDOR.
-            Return u.activo AndAlso CType(u, modEntities.entidad).id = usuarioId AndAlso u.vRoles.ToUpper.Contains("VENDEDOR")
+            Return u.activo AndAlso u.id = usuarioId AndAlso u.vRoles.ToUpper.Contains("VENDEDOR")
         End Function
         Friend Function EsVendedorSucursalActivo(u As modEntities.usuario_sucursal) As Boolean
             Return u.Usuario.activo AndAlso u.usuario_id = usuarioId AndAlso u.Usuario.vRoles.ToUpper.Contains("VENDEDOR")
@@ -136,9 +136,8 @@ Partial Public Class FrmReportes
             ' rows from an earlier run.
             listado = New List(Of rptRankingCliente.FacturaAuxiliar)
             Try
-                Dim fd = formulario.fecha1, fh = formulario.fecha2
                 listado = rptRankingCliente.FacturaAuxiliar.FillListByDesdeHasta(
-                    fd, fh, Instancia.getConn
+                    formulario.fecha1, formulario.fecha2, Instancia.getConn
                )
             Catch ex As System.Exception
                 Throw ex

@@ -235,7 +235,6 @@ Partial Class FrmReportes
 
         ' With usuarioId > 0, users are kept by id >= usuarioId, and the activo filter is not
         ' applied. Inactive users then appear too.
-        Dim pvv = usuarioId
         If cbxRadUsuarios Is Nothing Then
 
             lblUsuarios = New Label
@@ -270,9 +269,9 @@ Partial Class FrmReportes
                 If incluyeNinguno Then Dim u As New usuario With {.apellido = "(Todas)"} : lstUsuario.Add(u)
 
                 If TodaLaEmpresa Then
-                    If pvv > 0 Then
+                    If usuarioId > 0 Then
                         lstUsuario.AddRange((From us In ClsEnumerados.Instancia.lst_Usuario
-                        Where us.id >= pvv
+                        Where us.id >= usuarioId
                         Order By us.ApeyNom
                         Select us).ToList)
 
@@ -283,11 +282,11 @@ Partial Class FrmReportes
                         Select us).ToList)
                     End If
                 Else
-                    If pvv > 0 Then
+                    If usuarioId > 0 Then
                         ' Without TodaLaEmpresa, only the current branch's users are listed, each
                         ' taken from its link in that branch.
                         lstUsuario.AddRange((From us In ClsVariablesSesion.Instancia.Sucursal.lst_UsuarioSucursal
-                                                      Where us.usuario_id >= pvv
+                                                      Where us.usuario_id >= usuarioId
                                                       Order By us.Usuario.ApeyNom
                                                       Select us.Usuario).ToList)
                     Else
