@@ -115,7 +115,7 @@ Partial Public Class FrmReportes
 
     Private chkTotalSinPromo As CheckBox
 
-    '#5327: Se agrega un checkbox para sacar el reporte de cheques no cobrados pq el cheque cambió de fecha de cobro.
+    'Se agrega un checkbox para sacar el reporte de cheques no cobrados pq el cheque cambió de fecha de cobro.
 
     ''' <summary>
     ''' Starts as Nothing and is only filled once accounts are chosen, so readers must handle
@@ -146,9 +146,9 @@ Partial Public Class FrmReportes
 
     Private Const ANCHO_PANEL_FILTROS_BELVITIX As Integer = 320
     Private _siempreVisibleConciliado As Boolean = False  '#TablaAcumulada
-    Private _siempreVisibleFactNoPagas As Boolean = False  '#18404
-    Private _siempreVisibleReal As Boolean = False  '#18404
-    Private _valorDefecto As String = "" '#18404
+    Private _siempreVisibleFactNoPagas As Boolean = False
+    Private _siempreVisibleReal As Boolean = False
+    Private _valorDefecto As String = ""
 
     ''' <summary>
     ''' Starts True so the first load runs the initialization path.
