@@ -3,10 +3,10 @@ Imports modEntities
 Imports modReportes
 
 ''' <summary>
-''' The reports of FrmReportes.14 as the start runs them: the form opened with the report's name (its setup
+''' The reports of FrmReportes.Clientes as the start runs them: the form opened with the report's name (its setup
 ''' phase), its filters set, Aceptar, then the rows the report holds. Clients PEREZ ANA (9700) and GOMEZ LUIS (9701).
 ''' </summary>
-Public Class Reportes14Tests
+Public Class FrmReportesClientesTests
 
     Private Shared Sub Sql(ByVal Texto As String, ByVal ParamArray Valores() As Object)
         Mapeo.Ejecutar(ClsVariablesSesion.Instancia.getConn, Texto, Valores)

@@ -3,10 +3,10 @@ Imports modEntities
 Imports modReportes
 
 ''' <summary>
-''' The reports of FrmReportes.11 as the start runs them: the form opened with the report's name (its setup
+''' The reports of FrmReportes.ComisionesYVentas as the start runs them: the form opened with the report's name (its setup
 ''' phase), its filters set, Aceptar, then the listing its viewer shows. Rows of March 2018 for the client 990011.
 ''' </summary>
-Public Class FrmReportes11Tests
+Public Class FrmReportesComisionesYVentasTests
 
     Private Const Cliente As Integer = 990011
 

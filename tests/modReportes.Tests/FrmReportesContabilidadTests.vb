@@ -3,8 +3,8 @@ Imports System.Windows.Forms
 Imports modEntities
 Imports modReportes
 
-''' <summary>The reports of FrmReportes.8 through the form as the start opens it, on rows in MariaDB.</summary>
-Public Class Reportes8Tests
+''' <summary>The reports of FrmReportes.Contabilidad through the form as the start opens it, on rows in MariaDB.</summary>
+Public Class FrmReportesContabilidadTests
 
     Private Shared ReadOnly Property Conn As MySql.Data.MySqlClient.MySqlConnection
         Get

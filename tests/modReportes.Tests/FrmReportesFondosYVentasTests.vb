@@ -3,11 +3,11 @@ Imports modEntities
 Imports modReportes
 
 ''' <summary>
-''' The reports of FrmReportes.10 as the start runs them: the form opened with the report's name (its
+''' The reports of FrmReportes.FondosYVentas as the start runs them: the form opened with the report's name (its
 ''' setup phase), the period and filters set, Aceptar, then the listing its viewer shows. Sales are of
 ''' the client 990010 in May 2019.
 ''' </summary>
-Public Class FrmReportes10Tests
+Public Class FrmReportesFondosYVentasTests
 
     Private Const Cliente As Integer = 990010
 

@@ -2,8 +2,8 @@ Imports System.Windows.Forms
 Imports modEntities
 Imports modReportes
 
-''' <summary>The reports of FrmReportes.9 through the form as the start opens it, on rows in MariaDB.</summary>
-Public Class Reportes9Tests
+''' <summary>The reports of FrmReportes.LibrosYPlanillas through the form as the start opens it, on rows in MariaDB.</summary>
+Public Class FrmReportesLibrosYPlanillasTests
 
     Private Shared Sub Sql(ByVal Texto As String, ByVal ParamArray Valores() As Object)
         Mapeo.Ejecutar(ClsVariablesSesion.Instancia.getConn, Texto, Valores)

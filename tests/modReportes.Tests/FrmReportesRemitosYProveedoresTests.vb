@@ -3,10 +3,10 @@ Imports modEntities
 Imports modReportes
 
 ''' <summary>
-''' The reports of FrmReportes.13 as the start runs them: the form opened with the report's name (its setup
+''' The reports of FrmReportes.RemitosYProveedores as the start runs them: the form opened with the report's name (its setup
 ''' phase), the filters set, Aceptar, then the data and listing its viewer shows. Rows in March 2024.
 ''' </summary>
-Public Class Reportes13Tests
+Public Class FrmReportesRemitosYProveedoresTests
 
     Private Shared Function Sql(Texto As String, ParamArray Valores() As Object) As Integer
         Return CInt(Mapeo.Ejecutar(ClsVariablesSesion.Instancia.getConn, Texto, Valores))

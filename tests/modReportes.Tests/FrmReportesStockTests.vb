@@ -2,8 +2,8 @@ Imports System.Windows.Forms
 Imports modEntities
 Imports modReportes
 
-''' <summary>The stock, control, price-list and category reports of frmReportes.12 through the form as the start opens it, on rows in MariaDB.</summary>
-Public Class Reportes12Tests
+''' <summary>The stock, control, price-list and category reports of FrmReportes.Stock through the form as the start opens it, on rows in MariaDB.</summary>
+Public Class FrmReportesStockTests
 
     Private Shared Sub Sql(ByVal Texto As String, ByVal ParamArray Valores() As Object)
         Mapeo.Ejecutar(ClsVariablesSesion.Instancia.getConn, Texto, Valores)

@@ -3,10 +3,10 @@ Imports modEntities
 Imports modReportes
 
 ''' <summary>
-''' The reports of FrmReportes.15 as the start runs them: the form opened with the report's name (its setup
+''' The reports of FrmReportes.TrabajosYGastos as the start runs them: the form opened with the report's name (its setup
 ''' phase), its filters set, Aceptar, then the listing its viewer shows. Rows of March 2024.
 ''' </summary>
-Public Class Reportes15Tests
+Public Class FrmReportesTrabajosYGastosTests
 
     Private Shared Sub Sql(Texto As String, ParamArray Valores() As Object)
         Mapeo.Ejecutar(ClsVariablesSesion.Instancia.getConn, Texto, Valores)

@@ -2,8 +2,8 @@ Imports System.Windows.Forms
 Imports modEntities
 Imports modReportes
 
-''' <summary>The reports of FrmReportes.16 through the form as the start opens it, on rows in MariaDB.</summary>
-Public Class Reportes16Tests
+''' <summary>The reports of FrmReportes.Varios through the form as the start opens it, on rows in MariaDB.</summary>
+Public Class FrmReportesVariosTests
 
     Private Shared Sub Sql(ByVal Texto As String, ByVal ParamArray Valores() As Object)
         Mapeo.Ejecutar(ClsVariablesSesion.Instancia.getConn, Texto, Valores)
