@@ -165,7 +165,7 @@ Public Class PublicasTests
         Assert.False(AplicarTituloNota(New factura With {.tipo_factura = "VENTA"}, New Telerik.Reporting.TextBox))
     End Sub
 
-    ' The book of FrmReportes.15's ReporteTrabajosMecanicos: the branch's jobs under a guarantee in the period, one row
+    ' The book of FrmReportes.ReporteTrabajosMecanicos: the branch's jobs under a guarantee in the period, one row
     ' a job with its mechanic, and the pie counting them and those of the sales guarantee.
     <Fact>
     Public Sub ReportBookTrabajosGarantiaPorMecanico()
