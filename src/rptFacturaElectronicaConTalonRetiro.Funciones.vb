@@ -27,8 +27,8 @@ Partial Public Class rptFacturaElectronicaConTalonRetiro
                 fel.codigo = l.cod_bar
                 fel.descripcion = l.descripcion
                 fel.cantidad = l.cantidad
-                fel.precio = Redondear(CType(l.v_PrecioSinIva, Decimal)) * factor
-                fel.bonificacion = Redondear(CType(l.bonificacion - l.TotIvaBonif, Decimal)) * factor
+                fel.precio = Redondear(l.v_PrecioSinIva) * factor
+                fel.bonificacion = Redondear(l.bonificacion - l.TotIvaBonif) * factor
                 fel.bonificacion = CDbl(fel.bonificacion).ToString("C", CultureInfo.GetCultureInfo("es-AR"))
                 If cfg_Configuracion.Param_MOSTRAR_BONIFICACION_EN_PORCENTAJE Then
 
@@ -44,24 +44,24 @@ Partial Public Class rptFacturaElectronicaConTalonRetiro
                     End If
 
                 End If
-                fel.interes = Redondear(CType(l.interes - l.TotIvaInteres, Decimal)) * factor
-                fel.iva = Redondear(CType(l.iva, Decimal))
+                fel.interes = Redondear(l.interes - l.TotIvaInteres) * factor
+                fel.iva = Redondear(l.iva)
                 fel.tipo_iva = l.vTipoIvaAdic
                 fel.unidad_medida = fel.GetUnidadMedida("07")
                 ' For A and M lines v_Subtotal includes IVA, so it is brought back to net, e.g.
                 ' 121 at a 21 rate gives 121 * 100 / 121 = 100.
-                fel.subtotal = Redondear(CType(l.v_Subtotal * 100 / (100 + l.iva), Decimal)) * factor
-                fel.subtotal_con_iva = Redondear(CType(l.v_Subtotal, Decimal)) * factor
+                fel.subtotal = Redondear(l.v_Subtotal * 100 / (100 + l.iva)) * factor
+                fel.subtotal_con_iva = Redondear(l.v_Subtotal) * factor
                 fel.cant_bultos = l.cant_bultos
             Else
                 fel.codigo = l.cod_bar
                 fel.descripcion = l.descripcion
                 fel.cantidad = l.cantidad
                 fel.unidad_medida = fel.GetUnidadMedida("07")
-                fel.precio = Redondear(CType(l.precio, Decimal)) * factor
+                fel.precio = Redondear(l.precio) * factor
                 fel.bonificacion = (CDbl(l.bonificacion) * factor).ToString("C", CultureInfo.GetCultureInfo("es-AR"))
                 If cfg_Configuracion.Param_MOSTRAR_BONIFICACION_EN_PORCENTAJE Then
-                    Dim pxc As Double = Redondear(CType(l.precio, Decimal)) * fel.cantidad
+                    Dim pxc As Double = Redondear(l.precio) * fel.cantidad
                     If pxc <> 0 Then
                         fel.bonificacion = Math.Round((CDbl(l.bonificacion) * 100) / pxc, 2) & "%"
                     Else
@@ -69,12 +69,12 @@ Partial Public Class rptFacturaElectronicaConTalonRetiro
                     End If
 
                 End If
-                fel.interes = Redondear(CType(l.interes, Decimal)) * factor
+                fel.interes = Redondear(l.interes) * factor
                 ' For other types, iva holds the IVA amount in pesos, so it takes the credit-note
                 ' sign like the other amounts.
-                fel.iva = Redondear(CType(l.TotIvaPeso, Decimal)) * factor
+                fel.iva = Redondear(l.TotIvaPeso) * factor
                 fel.tipo_iva = l.vTipoIvaAdic
-                fel.subtotal = Redondear(CType(l.v_Subtotal, Decimal)) * factor
+                fel.subtotal = Redondear(l.v_Subtotal) * factor
                 fel.subtotal_con_iva = fel.subtotal
                 fel.cant_bultos = l.cant_bultos
             End If
