@@ -27,14 +27,14 @@ Partial Public Class rptFacturaElectronica
         ' As a subreport, only the first copy is used.
         Me.DataSource = lstCopias.Select(Function(c) New With {Key .tipoCopia = c.valor, Key .idCopia = c.id}).Take(copiasACrear).ToList
 
-        Dim phm As factura_electronica = New factura_electronica(Factura)
+        Dim facElec As factura_electronica = New factura_electronica(Factura)
         Dim Sucursal As sucursal = Factura.Pto_vta.Sucursal
 
         ' Rnd() adds a random fraction so repeated runs for the same invoice get different names.
         ' Replace turns a decimal comma from the current culture into a dot.
         Me.Name = String.Format("{0}{1} {2} {3}", Factura.tipo, Factura.nro_factura, Factura.Entidad.ApeyNom, Rnd()).Replace(",", ".")
 
-        Dim strTitulo As String = FeTablas.GetLetraTipoComprobante(phm.Factura, CInt(phm.fe_CodigoTipoComprobante))
+        Dim strTitulo As String = FeTablas.GetLetraTipoComprobante(facElec.Factura, CInt(facElec.fe_CodigoTipoComprobante))
         ' When the lookup gives no letter, a tipo containing "A" is still treated as an A invoice.
         If String.IsNullOrWhiteSpace(strTitulo) AndAlso Factura.tipo.ToUpper.Contains("A") Then
             strTitulo = "A"
@@ -62,7 +62,7 @@ Partial Public Class rptFacturaElectronica
             crtTotalesFacADiscr.Visible = False
         End If
 
-        With phm
+        With facElec
             ' A non-empty logo array converts to True and is shown. A missing or empty array shows
             ' the brand name instead, or the company name when the brand is blank.
             If Not Sucursal.pic_header_reporte Is Nothing AndAlso Sucursal.pic_header_reporte.Length() Then
@@ -193,7 +193,7 @@ Partial Public Class rptFacturaElectronica
             txtCliCuit.Value = .fe_NumeroDocumento
             If Not Factura.vConsumidorFinal Then txtCliCondIva.Value = .Factura.Entidad.iva.ToUpper
 
-            Dim lstFacturaLinea As List(Of factura_electronica_linea) = LineasFactura(phm, strTitulo)
+            Dim lstFacturaLinea As List(Of factura_electronica_linea) = LineasFactura(facElec, strTitulo)
             Dim tieneBonificacion As Boolean = "1" = parametro.GetValor("BONIFICACION EN FACTURA ELECTRONICA", "1", "1=Se muestra la bonificación en el comprobante de Factura Electrónica. 0=No sale la columna bonificación, y el precio unitario es igual al subtotal dividido la cantidad.", ClsEnumerados.Acceso.Composicion_Comprobante, "VENTA")
 
 
@@ -277,10 +277,10 @@ Partial Public Class rptFacturaElectronica
 
             End If
             If FacturaTipo = "A" Or FacturaTipo = "M" Then
-                crtTotalesFacA.DataSource = phm
+                crtTotalesFacA.DataSource = facElec
                 crtTotalesFacA.Visible = False
             Else
-                crtTotalesFac.DataSource = phm
+                crtTotalesFac.DataSource = facElec
             End If
             txtLeyendaArca.Visible = True
 
@@ -289,8 +289,8 @@ Partial Public Class rptFacturaElectronica
             ' amount of 1234.5 prints as $1,234.50 where the culture groups with commas and uses a
             ' dot for decimals.
             vLeyendaImp &= String.Format("Régimen de Transparencia Fiscal al Consumidor (Ley 27.743)" & vbNewLine &
-                            "IVA Contenido: {0}", Format(phm.Factura.lst_FacturaLinea.Sum(Function(l) l.TotIvaPeso), "$#,##0.00")) & vbNewLine &
-                            String.Format("Otros Impuestos Nacionales Indirectos: {0}", Format(phm.fe_ImporteOtrosTributos, "$#,##0.00"))
+                            "IVA Contenido: {0}", Format(facElec.Factura.lst_FacturaLinea.Sum(Function(l) l.TotIvaPeso), "$#,##0.00")) & vbNewLine &
+                            String.Format("Otros Impuestos Nacionales Indirectos: {0}", Format(facElec.fe_ImporteOtrosTributos, "$#,##0.00"))
 
             txtLeyendaArca.Value = vLeyendaImp
 
@@ -302,9 +302,9 @@ Partial Public Class rptFacturaElectronica
                 txtLeyendaFacAMonotributo.Visible = False
             End If
 
-            ' Each group is passed to phm.cargarIvaLinea, and the results become the rows of the
+            ' Each group is passed to facElec.cargarIvaLinea, and the results become the rows of the
             ' VAT breakdown table.
-            crtTotalesFacADiscr.DataSource = lstFacturaLinea.GroupBy(Function(l) (New With {Key l.iva, Key l.tipo_iva}), Function(k, a) (New With {k.iva, k.tipo_iva, a})).Select(AddressOf phm.cargarIvaLinea)
+            crtTotalesFacADiscr.DataSource = lstFacturaLinea.GroupBy(Function(l) (New With {Key l.iva, Key l.tipo_iva}), Function(k, a) (New With {k.iva, k.tipo_iva, a})).Select(AddressOf facElec.cargarIvaLinea)
 
             crtLineasFacA.DataSource = ltrLineas
             crtLineasFac.DataSource = ltrLineas
@@ -390,15 +390,15 @@ Partial Public Class rptFacturaElectronica
                                                                               .fecha = Factura.fecha.ToString("yyyy-MM-dd"),
                                                                               .cuit = ClsVariablesSesion.Instancia.Empresa.cuit.Replace("-", ""),
                                                                               .ptoVta = Factura.Pto_vta.nro,
-                                                                              .tipoCmp = phm.fe_CodigoTipoComprobante,
-                                                                              .nroCmp = phm.fe_NumeroComprobante,
-                                                                              .importe = phm.fe_ImporteTotal,
-                                                                              .moneda = phm.fe_Mon,
-                                                                              .ctz = phm.fe_MonCtz,
-                                                                              .tipoDocRec = phm.DocTipoCodigo,
-                                                                              .nroDocRec = phm.fe_NumeroDocumento,
+                                                                              .tipoCmp = facElec.fe_CodigoTipoComprobante,
+                                                                              .nroCmp = facElec.fe_NumeroComprobante,
+                                                                              .importe = facElec.fe_ImporteTotal,
+                                                                              .moneda = facElec.fe_Mon,
+                                                                              .ctz = facElec.fe_MonCtz,
+                                                                              .tipoDocRec = facElec.DocTipoCodigo,
+                                                                              .nroDocRec = facElec.fe_NumeroDocumento,
                                                                               .tipoCodAut = "E",
-                                                                              .codAut = phm.fe_CAE})
+                                                                              .codAut = facElec.fe_CAE})
             ' Encoding.ASCII replaces any non-ASCII character with "?", and Base64 turns every 3
             ' bytes into 4 characters. A 300-byte JSON therefore adds 400 characters to the URL.
             Dim plainTextBytes As Byte() = System.Text.Encoding.ASCII.GetBytes(datos)
