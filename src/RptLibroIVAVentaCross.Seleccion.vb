@@ -8,32 +8,31 @@ Partial Public Class RptLibroIVAVentaCross
     Private consulta As Object
 
     Private Sub rptLibroIVAVentaCross_ItemDataBinding(sender As Object, e As EventArgs) Handles Me.ItemDataBinding
-        Dim pco = New List(Of Integer)()
-        pco = lstIdsProvSelecionadas
-        Dim pcp = New List(Of Integer)()
+        Dim lstIdsProv = lstIdsProvSelecionadas
+        Dim lstIdsPtoVta = New List(Of Integer)()
         Dim processingReport = CType(sender, Telerik.Reporting.Processing.Report)
         ' When the province parameter is hidden, the stored province selection is kept and only
         ' point-of-sale changes can trigger a reload.
         If Me.ReportParameters("parProvincia").Visible Then
-            pco = New List(Of Integer)()
+            lstIdsProv = New List(Of Integer)()
             For Each val As Object In processingReport.Parameters("parProvincia").Value
-                pco.Add(CInt(val))
+                lstIdsProv.Add(CInt(val))
             Next
         End If
 
         For Each val As Object In processingReport.Parameters("parPtoVta").Value
-            pcp.Add(CInt(val))
+            lstIdsPtoVta.Add(CInt(val))
         Next
 
         ' Rebuilds the data only when the province or point-of-sale selection differs from the
         ' stored one as a set, so repeated bindings with the same choice keep the current data
         ' source.
-        If pco.Count() <> lstIdsProvSelecionadas.Count() OrElse
-            lstIdsProvSelecionadas.Except(pco).ToList().Count > 0 OrElse
-            pcp.Count <> lstIdsPtoVtaSelecionados.Count OrElse
-            lstIdsPtoVtaSelecionados.Except(pcp).ToList().Count > 0 Then
-            lstIdsProvSelecionadas = pco
-            lstIdsPtoVtaSelecionados = pcp
+        If lstIdsProv.Count() <> lstIdsProvSelecionadas.Count() OrElse
+            lstIdsProvSelecionadas.Except(lstIdsProv).ToList().Count > 0 OrElse
+            lstIdsPtoVta.Count <> lstIdsPtoVtaSelecionados.Count OrElse
+            lstIdsPtoVtaSelecionados.Except(lstIdsPtoVta).ToList().Count > 0 Then
+            lstIdsProvSelecionadas = lstIdsProv
+            lstIdsPtoVtaSelecionados = lstIdsPtoVta
 
             ' Each step narrows the next: customers by province, then their invoices at the chosen
             ' points of sale, then those invoices' batch lines, then the batches.
