@@ -3,7 +3,7 @@ Imports modReportes
 Imports Telerik.Reporting.Processing
 
 ''' <summary>The documents of receipts, payments, cash and purchases, as other modules print them: entities from rows in MariaDB, CargarDatos, the listing.</summary>
-Public Class Documentos22Tests
+Public Class DocumentosPagosYComprasTests
 
     Private Shared Function Sql(Texto As String, ParamArray Valores() As Object) As Integer
         Return CInt(Mapeo.Ejecutar(ClsVariablesSesion.Instancia.getConn, Texto, Valores))

@@ -3,7 +3,7 @@ Imports modReportes
 Imports Telerik.Reporting.Processing
 
 ''' <summary>The delivery notes, delivery orders and labels that other modules print: entities from rows in MariaDB, CargarDatos, the listing.</summary>
-Public Class Documentos23Tests
+Public Class DocumentosRemitosTests
 
     Private Shared Function Sql(Texto As String, ParamArray Valores() As Object) As Integer
         Return CInt(Mapeo.Ejecutar(ClsVariablesSesion.Instancia.getConn, Texto, Valores))

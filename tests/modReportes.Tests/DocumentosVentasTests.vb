@@ -3,7 +3,7 @@ Imports modReportes
 Imports Telerik.Reporting.Processing
 
 ''' <summary>The invoices and sales vouchers that other modules of the ERP print, on rows inserted in MariaDB for the client 992101.</summary>
-Public Class Documentos21Tests
+Public Class DocumentosVentasTests
 
     Private Const Cliente As Integer = 992101
 
