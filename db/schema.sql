@@ -612,7 +612,7 @@ CREATE TABLE salutacion_linea (
   fecha_salutacion DATE NULL
 );
 
--- contab: accounting, cash and payments (issue 19).
+-- contab: accounting, cash and payments.
 CREATE TABLE cuenta (
   id INT NOT NULL AUTO_INCREMENT PRIMARY KEY,
   madre_id INT NOT NULL DEFAULT 0,
@@ -1156,7 +1156,7 @@ CREATE TABLE relacion (
   entidad_id_Destino INT NOT NULL,
   relacion VARCHAR(30) NOT NULL DEFAULT ''
 );
--- stock: products, stock units, deposits, movements (issue 18)
+-- stock: products, stock units, deposits, movements
 CREATE TABLE IF NOT EXISTS producto (
   id INT AUTO_INCREMENT PRIMARY KEY, cod_bar VARCHAR(60) NOT NULL DEFAULT '', descripcion VARCHAR(200) NOT NULL DEFAULT '',
   marca VARCHAR(100) NOT NULL DEFAULT '', marca_id INT NOT NULL DEFAULT 0, rubro_id INT NOT NULL DEFAULT 0,
@@ -1377,7 +1377,7 @@ CREATE TABLE hoja_ruta (
   descarga_validada TINYINT(1) NOT NULL DEFAULT 0,
   liquidada TINYINT(1) NOT NULL DEFAULT 0
 );
--- rep10: the properties of products (ClsPropiedadProducto), their values and a product's value of each.
+-- The properties of products (ClsPropiedadProducto), their values and a product's value of each.
 CREATE TABLE propiedad (
   id INT AUTO_INCREMENT PRIMARY KEY,
   nombre VARCHAR(100) NOT NULL DEFAULT '',
@@ -1420,7 +1420,6 @@ CREATE TABLE propiedad_producto_stk (
   fecha_hora DATETIME NULL,
   KEY (producto_stk_id, propiedad_id)
 );
--- rep10: cash transfers between branches (oLibroDiario, oPlanillaCaja).
 -- An amount of a currency in pesos, as the ledger queries sum amounts of several currencies.
 CREATE FUNCTION spCotizar(p_moneda_id INT, p_importe DECIMAL(18,4)) RETURNS DECIMAL(18,4) READS SQL DATA
   RETURN p_importe * COALESCE((SELECT cotizacion FROM moneda WHERE id = p_moneda_id), 1);
@@ -1573,7 +1572,7 @@ CREATE TABLE fiscal_lote_linea (
   fiscal_lote_id INT NOT NULL DEFAULT 0,
   factura_id INT NOT NULL DEFAULT 0
 );
--- rep16: the marks of the time clock (ANVIZ), which the clock's own software writes: one row a mark of a user.
+-- The marks of the time clock (ANVIZ), which the clock's own software writes: one row a mark of a user.
 CREATE TABLE asistencia (id INT AUTO_INCREMENT PRIMARY KEY, usuario_id INT NOT NULL DEFAULT 0, fechahora DATETIME NOT NULL, KEY (usuario_id, fechahora));
 INSERT INTO empresa (id, razonsocial, marca) VALUES (1, 'EMPRESA', 'EMPRESA');
 INSERT INTO sucursal (id, empresa_id, entidad_id, nombre, nro, sucursal_sub_id) VALUES (1, 1, 900000, 'CASA CENTRAL', 1, 1);
