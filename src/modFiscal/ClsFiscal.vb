@@ -29,35 +29,32 @@ Namespace Global.modFiscal
             Return factura IsNot Nothing
         End Function
 
-        Private ReadOnly Property Cliente As Object
+        Private ReadOnly Property Cliente As cliente
             Get
-                Dim f As Object = _factura
-                Return f.Cliente
+                Return _factura.Cliente
             End Get
         End Property
 
         Public Function getRazonSocial() As String
-            Return CStr(Cliente.ApeyNom)
+            Return Cliente.ApeyNom
         End Function
 
         Public Function getDomicilio() As String
-            Return CStr(Cliente.domicilio)
+            Return Cliente.domicilio
         End Function
 
         Public Function getLocProv() As String
             Dim loc = Cliente.Localidad
-            Return If(loc Is Nothing, "", CStr(loc.vLocalidadProvincia))
+            Return If(loc Is Nothing, "", loc.vLocalidadProvincia)
         End Function
 
         Public Function getDocumento() As String
-            Return CStr(Cliente.cuitOdni)
+            Return Cliente.cuitOdni
         End Function
 
         ''' <summary>The invoice's lines; those with a zero subtotal only when incluirLineasCero.</summary>
         Public Function lstLineasFactura(Optional incluirLineasCero As Boolean = False) As List(Of factura_linea)
-            Dim f As Object = _factura
-            Dim lineas = CType(f.lst_FacturaLinea, IEnumerable).Cast(Of factura_linea)
-            Return lineas.Where(Function(l) incluirLineasCero OrElse CDec(CType(l, Object).v_Subtotal) <> 0).ToList
+            Return _factura.lst_FacturaLinea.Where(Function(l) incluirLineasCero OrElse l.v_Subtotal <> 0).ToList
         End Function
 
         ''' <summary>The payments of the invoice, one row per payment method.</summary>
@@ -67,13 +64,12 @@ Namespace Global.modFiscal
 
         ''' <summary>The payments, one row per payment method, in the given currency (pesos when Nothing), with their instalments.</summary>
         Public Function lstFormaPagoInfoCuotas(moneda As moneda) As List(Of FormaPagoFactura)
-            Dim f As Object = _factura
             Dim lista As New List(Of FormaPagoFactura)
-            For Each grupo In CType(f.lst_Pago, IEnumerable).Cast(Of Object).GroupBy(Function(p) CStr(p.Forma_pago.nombre))
-                Dim total = grupo.Sum(Function(p) CDec(p.importe))
-                Dim fp As New FormaPagoFactura With {.descripcion = grupo.Key, .total = If(moneda Is Nothing, total, CDec(CType(moneda, Object).CotizarDePeso(total)))}
+            For Each grupo In _factura.lst_Pago.GroupBy(Function(p) p.Forma_pago.nombre)
+                Dim total = grupo.Sum(Function(p) p.importe)
+                Dim fp As New FormaPagoFactura With {.descripcion = grupo.Key, .total = If(moneda Is Nothing, total, moneda.CotizarDePeso(total))}
                 For Each p In grupo
-                    If p.PagoCtaCte IsNot Nothing AndAlso CInt(p.PagoCtaCte.cuotas) > 0 Then fp.pago_cuotas = CInt(p.PagoCtaCte.cuotas) & " cuotas"
+                    If p.PagoCtaCte IsNot Nothing AndAlso p.PagoCtaCte.cuotas > 0 Then fp.pago_cuotas = p.PagoCtaCte.cuotas & " cuotas"
                 Next
                 lista.Add(fp)
             Next

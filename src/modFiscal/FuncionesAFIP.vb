@@ -5,8 +5,7 @@ Namespace Global.modFiscal
 
         ''' <summary>The invoice's total without its VAT.</summary>
         Public Function getSubtotalNeto(factura As modEntities.factura) As Decimal
-            Dim f As Object = factura
-            Return CDec(f.v_TotalFactura) - CDec(f.v_TotalIva)
+            Return factura.v_TotalFactura - factura.v_TotalIva
         End Function
 
     End Module
