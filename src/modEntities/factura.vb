@@ -957,8 +957,7 @@ Namespace Global.modEntities
 
         ''' <summary>The id of the session's branch.</summary>
         Friend Shared Function SucursalSesion() As Integer
-            Dim Sesion As Object = ClsVariablesSesion.Instancia
-            Return CInt(Sesion.Sucursal.id)
+            Return ClsVariablesSesion.Instancia.Sucursal.id
         End Function
 
         ''' <summary>The condition of sale printed on the voucher (adicional condicion_venta).</summary>
