@@ -227,7 +227,7 @@ Namespace Global.modEntities
 
         Public ReadOnly Property v_ClienteAyN As String
             Get
-                Return CStr(CObj(Cliente).ApeyNom)
+                Return Cliente.ApeyNom
             End Get
         End Property
 

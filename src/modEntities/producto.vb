@@ -304,7 +304,7 @@ Namespace Global.modEntities
         End Function
 
         Public Function ObtenerPrecioVtaCliente(ByVal lstCalculo As List(Of producto_calculo), ByVal Cliente As cliente) As Decimal
-            Return ObtenerPrecioVta(lstCalculo, False, 0, If(Cliente Is Nothing, 0, CInt(CObj(Cliente).lista_precio_id)))
+            Return ObtenerPrecioVta(lstCalculo, False, 0, If(Cliente Is Nothing, 0, Cliente.lista_precio_id))
         End Function
 
         Public Function ObtenerPrecioVtaByCategoriaCliente(ByVal CategoriaClienteId As Integer) As Decimal

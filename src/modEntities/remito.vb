@@ -120,7 +120,7 @@ Namespace Global.modEntities
 
         Public ReadOnly Property v_Usuario As String
             Get
-                Return CStr(CObj(Usuario).ApeyNom)
+                Return Usuario.ApeyNom
             End Get
         End Property
 
@@ -138,7 +138,7 @@ Namespace Global.modEntities
 
         Public ReadOnly Property v_EmpresaSucursalOrigen As String
             Get
-                Return CStr(CObj(Sucursal_origen).v_EmpresaSucursal)
+                Return Sucursal_origen.v_EmpresaSucursal
             End Get
         End Property
 
@@ -158,7 +158,7 @@ Namespace Global.modEntities
         Public ReadOnly Property v_FacturaNro As String
             Get
                 If factura_id = 0 Then Return ""
-                Return CStr(CObj(PorId(Of factura)(ClsVariablesSesion.Instancia.getConn, "factura", factura_id)).v_PrefijoTipoNro)
+                Return PorId(Of factura)(ClsVariablesSesion.Instancia.getConn, "factura", factura_id).v_PrefijoTipoNro
             End Get
         End Property
 

@@ -49,13 +49,13 @@ Namespace Global.modEntities
 
         Public ReadOnly Property vUsuarioOrigenAyN As String
             Get
-                Return CStr(CObj(UsuarioOrigen).ApeyNom)
+                Return UsuarioOrigen.ApeyNom
             End Get
         End Property
 
         Public ReadOnly Property v_SucursalOrigen As String
             Get
-                Return CStr(CObj(SucursalOrigen).nombre)
+                Return SucursalOrigen.nombre
             End Get
         End Property
 
