@@ -459,7 +459,7 @@ Namespace Global.modEntities
             End If
             If entidad_id > 0 Then F.Donde("l.entidad_id=" & F.P(entidad_id))
             If lstEntidadIds IsNot Nothing AndAlso lstEntidadIds.Count > 0 Then F.Donde("l.entidad_id IN (" & F.P(lstEntidadIds) & ")")
-            If lstSucursales IsNot Nothing AndAlso lstSucursales.Count > 0 Then F.Donde("l.sucursal_id IN (" & F.P(lstSucursales.Select(Function(s) CInt(CallByName(s, "id", CallType.Get))).ToList) & ")")
+            If lstSucursales IsNot Nothing AndAlso lstSucursales.Count > 0 Then F.Donde("l.sucursal_id IN (" & F.P(lstSucursales.Select(Function(s) s.id).ToList) & ")")
             If conciliados IsNot Nothing Then F.Donde("l.conciliado=" & F.P(conciliados.Value))
             If Not String.IsNullOrWhiteSpace(comprobante) Then F.Donde("l.comprobante=" & F.P(comprobante))
             Fechas(F, "l.vencimiento", desde, If(vencimiento, Date.MinValue))
