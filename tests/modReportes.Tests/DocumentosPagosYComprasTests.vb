@@ -14,8 +14,7 @@ Public Class DocumentosPagosYComprasTests
     End Function
 
     Private Shared Function Listar(Rpt As Telerik.Reporting.Report) As String
-        Dim L = ReportProcessor.Listar(Rpt)
-        Return L
+        Return ReportProcessor.Listar(Rpt)
     End Function
 
     ''' <summary>The session on branch 1, whose entity and town are set, with the peso (currency 1).</summary>
