@@ -391,7 +391,7 @@ Namespace Global.modEntities
         ''' </summary>
         Public ReadOnly Property vCantBultos(Cantidad As Decimal) As Decimal
             Get
-                Dim Nombres = CStr(parametro.GetValor("PROPIEDAD BULTO", "m2 por CAJA,UNIDAD POR CAJA", "Indicar, separadas por coma, los nombres de las propiedades que permiten indicar la cantidad unitaria por cada bulto. Ej: m2 por CAJA,Metros por Rollo, etc.")).ToUpper.Split(","c).Select(Function(x) x.Trim).ToList
+                Dim Nombres = parametro.GetValor("PROPIEDAD BULTO", "m2 por CAJA,UNIDAD POR CAJA", "Indicar, separadas por coma, los nombres de las propiedades que permiten indicar la cantidad unitaria por cada bulto. Ej: m2 por CAJA,Metros por Rollo, etc.").ToUpper.Split(","c).Select(Function(x) x.Trim).ToList
                 Dim Prop = lst_PropiedadProducto.Find(Function(p) Nombres.Contains(p.vNombreProp.ToUpper.Trim))
                 Dim PorBulto = If(Prop Is Nothing, 0D, CDec(Val(Prop.valor)))
                 Return If(PorBulto = 0, 0D, Cantidad / PorBulto)
