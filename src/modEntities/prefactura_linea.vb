@@ -63,8 +63,7 @@ Namespace Global.modEntities
         Public Shared Function CargarRelaciones(ByVal lstLineas As List(Of prefactura_linea), Optional ByVal lstPrefactura As List(Of prefactura) = Nothing, Optional ByVal cargarPrefacturas As Boolean = True) As List(Of prefactura_linea)
             If lstPrefactura Is Nothing AndAlso cargarPrefacturas Then lstPrefactura = Consultar(Of prefactura)(ClsVariablesSesion.Instancia.getConn, "SELECT * FROM prefactura WHERE id IN (@p0)", lstLineas.Select(Function(l) l.prefactura_id).Distinct.ToList)
             If lstPrefactura Is Nothing Then Return lstLineas
-            For Each p In lstPrefactura
-                Dim pf = p
+            For Each pf In lstPrefactura
                 pf.lst_PrefacturaLinea = lstLineas.FindAll(Function(l) l.prefactura_id = pf.id)
                 pf.lst_PrefacturaLinea.ForEach(Sub(l) l.Prefactura = pf)
             Next
