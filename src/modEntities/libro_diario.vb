@@ -363,8 +363,8 @@ Namespace Global.modEntities
 
         ''' <summary>The accounts of the payment forms of a type that apply to CLIENTE or PROVEEDOR, and their children.</summary>
         Private Shared Sub CuentasFormaPago(ByVal F As Filtro, ByVal tipo As String, ByVal aplicable As String)
-            Dim Sub1 = "SELECT cuenta_id FROM forma_pago WHERE tipo=" & F.P(tipo) & " AND aplicable LIKE " & F.P("%" & aplicable & "%")
-            F.Donde("(l.cuenta_id IN (" & Sub1 & ") OR c.madre_id IN (" & Sub1 & "))")
+            Dim SqlCuentas = "SELECT cuenta_id FROM forma_pago WHERE tipo=" & F.P(tipo) & " AND aplicable LIKE " & F.P("%" & aplicable & "%")
+            F.Donde("(l.cuenta_id IN (" & SqlCuentas & ") OR c.madre_id IN (" & SqlCuentas & "))")
         End Sub
 #End Region
 
@@ -634,8 +634,8 @@ Namespace Global.modEntities
         ''' <summary>The lines of the cash and bank payment forms (all but CTA CTE and VALE) due within desde..hasta, of a branch.</summary>
         Public Shared Function FillListFlujoFondos(ByVal desde As Date, ByVal hasta As Date, Optional ByVal sucursal_id As Integer = 0, Optional ByVal conciliados As Boolean? = Nothing, Optional ByVal reg_real As Boolean? = Nothing) As List(Of libro_diario)
             Dim F As New Filtro
-            Dim Sub1 = "SELECT cuenta_id FROM forma_pago WHERE tipo NOT IN ('CTA CTE','VALE')"
-            F.Donde("(l.cuenta_id IN (" & Sub1 & ") OR c.madre_id IN (" & Sub1 & "))")
+            Dim SqlCuentas = "SELECT cuenta_id FROM forma_pago WHERE tipo NOT IN ('CTA CTE','VALE')"
+            F.Donde("(l.cuenta_id IN (" & SqlCuentas & ") OR c.madre_id IN (" & SqlCuentas & "))")
             Fechas(F, "l.vencimiento", desde, hasta)
             Comunes(F, 0, sucursal_id, conciliados, reg_real)
             Return F.Consultar(Of libro_diario)(SELECT_LD, "ORDER BY l.vencimiento, l.id")
