@@ -95,7 +95,7 @@ Partial Public Class rptAnalisisDeStock
         Dim lstDatosBooleanos As New List(Of datoBooleano)
         lstDatosBooleanos.Add(New datoBooleano(False, "SIN STOCK MIN"))
         lstDatosBooleanos.Add(New datoBooleano(True, "CON STOCK MIN"))
-        With CType(Me.ReportParameters("parStockMin").AvailableValues, Telerik.Reporting.ReportParameterAvailableValues)
+        With Me.ReportParameters("parStockMin").AvailableValues
             .DisplayMember = "valor"
             .ValueMember = "id"
             .DataSource = lstDatosBooleanos
@@ -103,40 +103,40 @@ Partial Public Class rptAnalisisDeStock
 
         ' Both ids are set as the value so both options start selected and the report first
         ' shows every product. The same pattern follows for the other three filters.
-        CType(Me.ReportParameters("parStockMin"), Telerik.Reporting.ReportParameter).Value = lstDatosBooleanos.Select(Function(c) c.id).Distinct.ToArray
+        Me.ReportParameters("parStockMin").Value = lstDatosBooleanos.Select(Function(c) c.id).Distinct.ToArray
 
         lstDatosBooleanos = New List(Of datoBooleano)
         lstDatosBooleanos.Add(New datoBooleano(False, "SIN STOCK MAX"))
         lstDatosBooleanos.Add(New datoBooleano(True, "CON STOCK MAX"))
-        With CType(Me.ReportParameters("parStockMax").AvailableValues, Telerik.Reporting.ReportParameterAvailableValues)
+        With Me.ReportParameters("parStockMax").AvailableValues
             .DisplayMember = "valor"
             .ValueMember = "id"
             .DataSource = lstDatosBooleanos
         End With
 
-        CType(Me.ReportParameters("parStockMax"), Telerik.Reporting.ReportParameter).Value = lstDatosBooleanos.Select(Function(c) c.id).Distinct.ToArray
+        Me.ReportParameters("parStockMax").Value = lstDatosBooleanos.Select(Function(c) c.id).Distinct.ToArray
 
         lstDatosBooleanos = New List(Of datoBooleano)
         lstDatosBooleanos.Add(New datoBooleano(True, "Productos CON FALTANTES"))
         lstDatosBooleanos.Add(New datoBooleano(False, "Productos SIN FALTANTES"))
-        With CType(Me.ReportParameters("parMostrarFaltantes").AvailableValues, Telerik.Reporting.ReportParameterAvailableValues)
+        With Me.ReportParameters("parMostrarFaltantes").AvailableValues
             .DisplayMember = "valor"
             .ValueMember = "id"
             .DataSource = lstDatosBooleanos
         End With
 
-        CType(Me.ReportParameters("parMostrarFaltantes"), Telerik.Reporting.ReportParameter).Value = lstDatosBooleanos.Select(Function(c) c.id).Distinct.ToArray
+        Me.ReportParameters("parMostrarFaltantes").Value = lstDatosBooleanos.Select(Function(c) c.id).Distinct.ToArray
 
         lstDatosBooleanos = New List(Of datoBooleano)
         lstDatosBooleanos.Add(New datoBooleano(True, "Productos CON EXCEDENTES"))
         lstDatosBooleanos.Add(New datoBooleano(False, "Productos SIN EXCEDENTES"))
-        With CType(Me.ReportParameters("parMostrarExcedentes").AvailableValues, Telerik.Reporting.ReportParameterAvailableValues)
+        With Me.ReportParameters("parMostrarExcedentes").AvailableValues
             .DisplayMember = "valor"
             .ValueMember = "id"
             .DataSource = lstDatosBooleanos
         End With
 
-        CType(Me.ReportParameters("parMostrarExcedentes"), Telerik.Reporting.ReportParameter).Value = lstDatosBooleanos.Select(Function(c) c.id).Distinct.ToArray
+        Me.ReportParameters("parMostrarExcedentes").Value = lstDatosBooleanos.Select(Function(c) c.id).Distinct.ToArray
 
         'POR ÚLTIMO COMPLETAMOS EL PARÁMETRO MÚLTIPLE PROVEEDOR. AL SER MÚLTIPLE CONVIENE SIEMPRE QUE ESTÉ SELECCIONADO TODOS LOS DEL CONJUNTO
         Dim lstProveedor As New List(Of proveedor)
@@ -156,21 +156,21 @@ Partial Public Class rptAnalisisDeStock
         pr.razon_social = "Sin Proveedor"
         lstProveedor.Add(pr)
 
-        With CType(Me.ReportParameters("parProveedor").AvailableValues, Telerik.Reporting.ReportParameterAvailableValues)
+        With Me.ReportParameters("parProveedor").AvailableValues
             .DisplayMember = fconf.GetPrimerPropiedad("Ver Proveedor", "v_ProveedorAyN")
             .ValueMember = "id"
             .DataSource = lstProveedor
         End With
 
         ' Every supplier id starts selected, following the note above.
-        CType(Me.ReportParameters("parProveedor"), Telerik.Reporting.ReportParameter).Value = lstProveedor.Select(Function(p) p.id).Distinct.ToArray
-        lstProvSelec.AddRange(CType(CType(Me.ReportParameters("parProveedor"), Telerik.Reporting.ReportParameter).Value, IEnumerable(Of Integer)))
+        Me.ReportParameters("parProveedor").Value = lstProveedor.Select(Function(p) p.id).Distinct.ToArray
+        lstProvSelec.AddRange(CType(Me.ReportParameters("parProveedor").Value, IEnumerable(Of Integer)))
 
         ' The filter is hidden when no entry has a positive id, so a list holding only the
         ' added "Sin Proveedor" entry does not show it, as long as that entry's id is not
         ' positive.
         If Not lstProveedor.Exists(Function(x) x.id > 0) Then
-            CType(Me.ReportParameters("parProveedor"), Telerik.Reporting.ReportParameter).Visible = False
+            Me.ReportParameters("parProveedor").Visible = False
         End If
 
     End Sub
