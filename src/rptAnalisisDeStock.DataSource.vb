@@ -51,12 +51,11 @@ Partial Public Class rptAnalisisDeStock
         If Me.ReportParameters("parProveedor").Visible Then
             Dim processingReport = DirectCast(sender, Telerik.Reporting.Processing.Report)
             lstProvSelecNuevas = New List(Of Integer)
-            Dim sof = processingReport.Parameters("parProveedor").Value
+            Dim proveedoresElegidos = processingReport.Parameters("parProveedor").Value
             ' The parameter value is enumerated as a multi-value list, and each entry must convert
             ' with CInt.
-            For Each e1 In sof
-                Dim e11 = e1
-                lstProvSelecNuevas.Add(CInt(e11))
+            For Each proveedorId In proveedoresElegidos
+                lstProvSelecNuevas.Add(CInt(proveedorId))
             Next
 
             Dim lstProvSinSelec As New List(Of Integer)
