@@ -228,13 +228,13 @@ Partial Public Class rptClienteAFIP
         lstAgrupacion1.Add(New Orden("idConvenio", "Convenio"))
         lstAgrupacion1.Add(New Orden("idLocalidad", "Localidad"))
         lstAgrupacion1.Add(New Orden("idVendedor", "Vendedor"))
-        With DirectCast(Me.Crosstab1, Telerik.Reporting.ReportItemBase).Report.ReportParameters("Agrupacion1").AvailableValues
+        With Me.Crosstab1.Report.ReportParameters("Agrupacion1").AvailableValues
             .DisplayMember = "valor"
             .ValueMember = "id"
             .DataSource = lstAgrupacion1
         End With
         ' The default must be one of the ids in lstAgrupacion1.
-        DirectCast(Me.Crosstab1, Telerik.Reporting.ReportItemBase).Report.ReportParameters("Agrupacion1").Value = "idVendedor"
+        Me.Crosstab1.Report.ReportParameters("Agrupacion1").Value = "idVendedor"
 
         'pto vta
         Dim lstPtos_Vta = (From d In lstDeudores
@@ -255,13 +255,13 @@ Partial Public Class rptClienteAFIP
         lstAgrupacion2.Add(New Orden("idConvenio", "Convenio"))
         lstAgrupacion2.Add(New Orden("idLocalidad", "Localidad"))
         lstAgrupacion2.Add(New Orden("idVendedor", "Vendedor"))
-        With DirectCast(Me.Crosstab1, Telerik.Reporting.ReportItemBase).Report.ReportParameters("Agrupacion2").AvailableValues
+        With Me.Crosstab1.Report.ReportParameters("Agrupacion2").AvailableValues
             .DisplayMember = "valor"
             .ValueMember = "id"
             .DataSource = lstAgrupacion2
         End With
         ' With the Vendedor default for Agrupacion1, this gives the Convenio-only pivot.
-        DirectCast(Me.Crosstab1, Telerik.Reporting.ReportItemBase).Report.ReportParameters("Agrupacion2").Value = "idLocalidad"
+        Me.Crosstab1.Report.ReportParameters("Agrupacion2").Value = "idLocalidad"
 
 
         'Ordenado
@@ -274,13 +274,13 @@ Partial Public Class rptClienteAFIP
         lstCriterio1.Add(New Orden("folio", "Folio"))
         lstCriterio1.Add(New Orden("cliente", "Cliente"))
 
-        With DirectCast(Me.Crosstab1, Telerik.Reporting.ReportItemBase).Report.ReportParameters("SortColumn").AvailableValues
+        With Me.Crosstab1.Report.ReportParameters("SortColumn").AvailableValues
             .DisplayMember = "valor"
             .ValueMember = "id"
             .DataSource = lstCriterio1
         End With
         ' The default must be one of the lstCriterio1 ids.
-        DirectCast(Me.Crosstab1, Telerik.Reporting.ReportItemBase).Report.ReportParameters("SortColumn").Value = "fechaVencimiento"
+        Me.Crosstab1.Report.ReportParameters("SortColumn").Value = "fechaVencimiento"
 
 
         Dim lstCriterio2 As New List(Of Orden)
@@ -288,14 +288,14 @@ Partial Public Class rptClienteAFIP
         lstCriterio2.Add(New Orden("1", "Ascendente"))
         lstCriterio2.Add(New Orden("2", "Descendente"))
 
-        With DirectCast(Me.Crosstab1, Telerik.Reporting.ReportItemBase).Report.ReportParameters("Criterio").AvailableValues
+        With Me.Crosstab1.Report.ReportParameters("Criterio").AvailableValues
             .DisplayMember = "valor"
             .ValueMember = "id"
             .DataSource = lstCriterio2
         End With
-        DirectCast(Me.Crosstab1, Telerik.Reporting.ReportItemBase).Report.ReportParameters("Criterio").Value = "1"
+        Me.Crosstab1.Report.ReportParameters("Criterio").Value = "1"
 
-        With DirectCast(Me.Crosstab1, Telerik.Reporting.ReportItemBase).Report.ReportParameters("Vendedor").AvailableValues
+        With Me.Crosstab1.Report.ReportParameters("Vendedor").AvailableValues
             .DisplayMember = "ApeyNom"
             .ValueMember = "id"
             .DataSource = (From d As Deuda In lstDeudores
@@ -303,10 +303,10 @@ Partial Public Class rptClienteAFIP
         End With
         ' Every salesperson found in the debts starts selected, so no debt is filtered out by
         ' default.
-        DirectCast(Me.Crosstab1, Telerik.Reporting.ReportItemBase).Report.ReportParameters("Vendedor").Value = (From d As Deuda In lstDeudores
+        Me.Crosstab1.Report.ReportParameters("Vendedor").Value = (From d As Deuda In lstDeudores
                                                                                                                 Select d.ProcesoDeLaFactura.Factura.Usuario.id).Distinct.ToArray
 
-        With DirectCast(Me.Crosstab1, Telerik.Reporting.ReportItemBase).Report.ReportParameters("Convenio").AvailableValues
+        With Me.Crosstab1.Report.ReportParameters("Convenio").AvailableValues
             .DisplayMember = "convenio"
             .ValueMember = "id"
             .DataSource = (From d As Deuda In lstDeudores
@@ -315,10 +315,10 @@ Partial Public Class rptClienteAFIP
         End With
         ' Every agreement text found in the debts starts selected. Distinct on strings here is
         ' case-sensitive, because Option Compare Text does not apply to it.
-        DirectCast(Me.Crosstab1, Telerik.Reporting.ReportItemBase).Report.ReportParameters("Convenio").Value = (From d As Deuda In lstDeudores
+        Me.Crosstab1.Report.ReportParameters("Convenio").Value = (From d As Deuda In lstDeudores
                                                                                                                 Select d.convenio).Distinct.ToArray
 
-        With DirectCast(Me.Crosstab1, Telerik.Reporting.ReportItemBase).Report.ReportParameters("Localidad").AvailableValues
+        With Me.Crosstab1.Report.ReportParameters("Localidad").AvailableValues
             .DisplayMember = "localidad"
             .ValueMember = "id"
             .DataSource = (From d As Deuda In lstDeudores
@@ -328,7 +328,7 @@ Partial Public Class rptClienteAFIP
         End With
         ' Every town id found in the debts starts selected. This includes the id held by the empty
         ' entidad given to debts without an entidad_id.
-        DirectCast(Me.Crosstab1, Telerik.Reporting.ReportItemBase).Report.ReportParameters("Localidad").Value = (From d As Deuda In lstDeudores
+        Me.Crosstab1.Report.ReportParameters("Localidad").Value = (From d As Deuda In lstDeudores
                                                                                                                 Select d.Entidad.localidad_id).Distinct.ToArray
 
     End Sub
