@@ -46,7 +46,7 @@ Partial Public Class rptClienteAFIP
         picLogoEmpresa.Value = FuncUtiles.Bytes2Image(ClsVariablesSesion.Instancia.Sucursal.pic_header_reporte)
         Dim Hoy As Date = ClsMain.FechaHora
         txtImpresion.Value = "Impresión: " & Hoy.ToShortDateString & " " & Hoy.ToShortTimeString
-        IniciarBarraDeProgresoProcesando(4)
+        IniciarBarraDeProgresoProcesando(PASOS)
         Try
             IncrementarBarraDeProgresoProcesando(1)
             lstDeudores = Deuda.FillList(desde, hasta, lstPtvta.Select(Function(x) x.id).ToList, ClsVariablesSesion.Instancia.getConn)
@@ -170,8 +170,8 @@ Partial Public Class rptClienteAFIP
     Private Sub IniciarBarraDeProgresoProcesando(ByVal maximoValor As Integer)
         Frm = FuncUtiles.FormularioProgreso(Pro, lbl)
         Pro.Value = 0
-        Pro.Maximum = 4
-        lbl.Text = "Procesando (Paso " & 1 & " de " & 4 & " )... " & Math.Round(Pro.Value * 100 / Pro.Maximum).ToString & "%"
+        Pro.Maximum = PASOS
+        lbl.Text = "Procesando (Paso " & 1 & " de " & PASOS & " )... " & Math.Round(Pro.Value * 100 / Pro.Maximum).ToString & "%"
         Frm.Show()
         Frm.Refresh()
     End Sub
@@ -182,16 +182,16 @@ Partial Public Class rptClienteAFIP
         Frm.Refresh()
     End Sub
     Private Sub IncrementarBarraDeProgresoProcesando(ByVal paso As Integer)
-        ' The value is held at 4 because a ProgressBar throws when Value exceeds Maximum, which is
-        ' always 4 in processing mode.
-        If paso >= 4 Then
-            Pro.Value = 4
+        ' The value is held at PASOS because a ProgressBar throws when Value exceeds Maximum, which is
+        ' always PASOS in processing mode.
+        If paso >= PASOS Then
+            Pro.Value = PASOS
         Else
             Pro.Value = paso
         End If
         Pro.Refresh()
 
-        lbl.Text = "Procesando(Paso " & paso & " de " & 4 & " ).. "
+        lbl.Text = "Procesando(Paso " & paso & " de " & PASOS & " ).. "
         Frm.Refresh()
     End Sub
     Private Sub IncrementarBarraDeProgresoProcesando()
