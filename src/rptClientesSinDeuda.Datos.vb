@@ -25,7 +25,7 @@ Partial Public Class rptClientesSinDeuda
         Dim conn = ClsVariablesSesion.Instancia.getConn
         Dim sw = Stopwatch.StartNew()
 
-        IniciarBarraDeProgresoProcesando(4)
+        IniciarBarraDeProgresoProcesando(PASOS)
         Try
             '1) Consulta principal.
             IncrementarBarraDeProgresoProcesando(1)

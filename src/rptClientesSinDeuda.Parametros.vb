@@ -108,8 +108,8 @@ Partial Public Class rptClientesSinDeuda
         ' Value is reset before Maximum changes, because ProgressBar throws when Value lies
         ' outside Minimum..Maximum.
         Pro.Value = 0
-        Pro.Maximum = 4
-        lbl.Text = "Procesando (Paso " & 1 & " de " & 4 & " )... " & _
+        Pro.Maximum = PASOS
+        lbl.Text = "Procesando (Paso " & 1 & " de " & PASOS & " )... " & _
                                     Math.Round((Pro.Value * 100) / Pro.Maximum).ToString & "%"
         Frm.Show()
         Frm.Refresh()
@@ -122,14 +122,14 @@ Partial Public Class rptClientesSinDeuda
         Frm.Refresh()
     End Sub
     Private Sub IncrementarBarraDeProgresoProcesando(paso As Integer)
-        ' Steps above 4 are clamped to Maximum, but the label still shows the step as passed.
-        If paso >= 4 Then
-            Pro.Value = 4
+        ' Steps above PASOS are clamped to Maximum, but the label still shows the step as passed.
+        If paso >= PASOS Then
+            Pro.Value = PASOS
         Else
             Pro.Value = paso
         End If
         Pro.Refresh()
-        lbl.Text = "Procesando(Paso " & paso & " de " & 4 & " ).. "
+        lbl.Text = "Procesando(Paso " & paso & " de " & PASOS & " ).. "
         Frm.Refresh()
     End Sub
     Private Sub IncrementarBarraDeProgresoCargando(cantidad As Integer)
