@@ -82,16 +82,16 @@ Partial Public Class rptCoberturaDeVendedoresPorMes
         ' none of the four gets a data source.
         If Not consulta1 Is Nothing And Not consulta2 Is Nothing And Not consulta3 Is Nothing And Not consulta4 Is Nothing Then
 
-            DirectCast(ctbFacturacion, Telerik.Reporting.DataItem).DataSource = consulta1
+            ctbFacturacion.DataSource = consulta1
             ' More than four column groups switch the page to landscape for the wider table.
-            If DirectCast(ctbFacturacion, Telerik.Reporting.Table).ColumnGroups.Count > 4 Then
+            If ctbFacturacion.ColumnGroups.Count > 4 Then
                 PageSettings.Landscape = True
             End If
 
-            DirectCast(ctbCompradores, Telerik.Reporting.DataItem).DataSource = consulta2
+            ctbCompradores.DataSource = consulta2
 
-            DirectCast(ctbPedidosXDia, Telerik.Reporting.DataItem).DataSource = consulta3
-            DirectCast(ctbTickeds, Telerik.Reporting.DataItem).DataSource = consulta4
+            ctbPedidosXDia.DataSource = consulta3
+            ctbTickeds.DataSource = consulta4
         End If
 
 
