@@ -20,7 +20,7 @@ Partial Public Class rptEstCtaProvGarsania
 
         ' Entries due before the start date are shown as due the day before it. For example, with
         ' desde = 10/03 an entry due 02/03 shows 09/03, so older items sort ahead of the period.
-        DirectCast(Me.ctbEstadoCuenta, Telerik.Reporting.DataItem).DataSource =
+        Me.ctbEstadoCuenta.DataSource =
             (From l In lstLD
              Select New With {
                                 .id = l.id,
@@ -45,7 +45,7 @@ Partial Public Class rptEstCtaProvGarsania
         If modoAvanzado Then
             BuscarDatosPend()
 
-            DirectCast(Me.ctbPendientes, Telerik.Reporting.DataItem).DataSource =
+            Me.ctbPendientes.DataSource =
             (From p In lstPend
              Select New With {
                  .nro_orden = getOrdenPago(p).nro_orden,
@@ -62,7 +62,7 @@ Partial Public Class rptEstCtaProvGarsania
 
             ' Inner join: an advance whose proceso_id has no match in lstProcAntic is left out of
             ' the crosstab.
-            DirectCast(Me.ctbAnticipos, Telerik.Reporting.DataItem).DataSource =
+            Me.ctbAnticipos.DataSource =
             (From l In lstAntic
              Join p In lstProcAntic
              On l.proceso_id Equals p.id
@@ -76,7 +76,7 @@ Partial Public Class rptEstCtaProvGarsania
                 .saldo = l.saldo
                          }).ToList
 
-            DirectCast(Me.ctbSaldo, Telerik.Reporting.DataItem).DataSource =
+            Me.ctbSaldo.DataSource =
             (From l In lstSaldoFinal
              Select New With {
                  .v_comprobante = "SALDO FINAL ESTIMADO al " & hasta.Date,
@@ -92,7 +92,7 @@ Partial Public Class rptEstCtaProvGarsania
 
             ' A subreport with no data source hides both its title and itself. The empty-result
             ' check below reads that visibility.
-            If DirectCast(srp.ctbRemitos, Telerik.Reporting.DataItem).DataSource Is Nothing Then
+            If srp.ctbRemitos.DataSource Is Nothing Then
                 Me.txtRemitos.Visible = False
                 Me.srpRemitos.Visible = False
             End If
