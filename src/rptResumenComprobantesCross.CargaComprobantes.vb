@@ -5,16 +5,16 @@ Imports modEntities
 Partial Public Class rptResumenComprobantesCross
     Inherits Telerik.Reporting.Report
 
-    Partial Friend NotInheritable Class blu
-        Public ydn As Date
-        Public ydo As Date
-        Public ydp As String
-        Public ydq As sucursal
-        Public ydr As Boolean?
-        Public yds As Boolean
-        Public ydt As Integer
-        Public ydu As Boolean
-        Public ydv As rptResumenComprobantesCross
+    Partial Friend NotInheritable Class CargaComprobantes
+        Public desde As Date
+        Public hasta As Date
+        Public conciliados As String
+        Public sucursalSeleccionada As sucursal
+        Public regReal As Boolean?
+        Public filtrarPorHora As Boolean
+        Public cajaId As Integer
+        Public mostrarCostosRemitos As Boolean
+        Public reporte As rptResumenComprobantesCross
         Public ydw As Func(Of wt(Of remito, String), wu(Of String, remito, Decimal, Decimal, String))
         Public ydx As Func(Of wu(Of String, remito, Decimal, Decimal, String), wr(Of String, Date, String, String, Decimal, Decimal, Decimal, Decimal, String, Integer, String, String, Decimal, Integer, String, Boolean, String, String, String, String))
 
@@ -23,19 +23,19 @@ Partial Public Class rptResumenComprobantesCross
         ''' feeds the cross-tab. It then fills the tipofc and tipoComp parameters with only the
         ''' groupings and document codes that actually occur.
         ''' </summary>
-        Friend Sub ydy()
-            With ydv
-                Dim lstFc = factura.FillListByParameters(ClsVariablesSesion.Instancia.getConn, "", ydn, ydo, , , , , ydp, , ydq.id, , ydr, , , yds, , , , ydt)
+        Friend Sub Cargar()
+            With reporte
+                Dim lstFc = factura.FillListByParameters(ClsVariablesSesion.Instancia.getConn, "", desde, hasta, , , , , conciliados, , sucursalSeleccionada.id, , regReal, , , filtrarPorHora, , , , cajaId)
                 factura.CargarRelaciones(lstFc)
 
                 Dim lstRc As New List(Of recibo)
                 Dim lstRm As New List(Of remito)
 
-                ' ydr is tri-state. Nothing or True also loads receipts and delivery notes, while
+                ' regReal is tri-state. Nothing or True also loads receipts and delivery notes, while
                 ' False keeps both lists empty, so only invoices reach the report.
-                If ydr Is Nothing OrElse ydr Then
-                    lstRc = recibo.FillListByFilter(ClsVariablesSesion.Instancia.getConn, ydn, ydo, , , , ydp, , ydq.id, yds, ydt)
-                    lstRm = remito.FillListByParameters(True, ClsVariablesSesion.Instancia.Sucursal.id, ydq.id, , "ambos", ydn, ydo, , , , , , , , yds)
+                If regReal Is Nothing OrElse regReal Then
+                    lstRc = recibo.FillListByFilter(ClsVariablesSesion.Instancia.getConn, desde, hasta, , , , conciliados, , sucursalSeleccionada.id, filtrarPorHora, cajaId)
+                    lstRm = remito.FillListByParameters(True, ClsVariablesSesion.Instancia.Sucursal.id, sucursalSeleccionada.id, , "ambos", desde, hasta, , , , , , , , filtrarPorHora)
                     remito.CargarRelaciones(lstRm)
                     For Each r In lstRm
                         ' Each delivery note gets the report's form configuration before the
@@ -48,12 +48,12 @@ Partial Public Class rptResumenComprobantesCross
                 ' followed by the document letter. Receipts use 30 and delivery notes 40, so
                 ' sorting by code groups each document kind in that order.
                 Dim lstFcDatos = (From f In lstFc
-                                  Select vTipoComprobante = ydv.getTipoComprobante(f.tipo_factura), f, total = f.v_TotalFactura, descuento = f.lst_FacturaLinea.Sum(Function(x) x.bonificacion)).
+                                  Select vTipoComprobante = reporte.getTipoComprobante(f.tipo_factura), f, total = f.v_TotalFactura, descuento = f.lst_FacturaLinea.Sum(Function(x) x.bonificacion)).
                                   Select(Function(a) New With {
                         .Comprobante = $"{a.vTipoComprobante} {a.f.tipo}",
                         .Fecha = a.f.fecha,
                         .Numero = a.f.nro_factura,
-                        .Nombre = ydv.GetNombre(a.f),
+                        .Nombre = reporte.GetNombre(a.f),
                         .cantProd = a.f.lst_FacturaLinea.Sum(Function(x) x.cantidad),
                         .descuento = a.descuento,
                         .Total = a.total,
@@ -64,7 +64,7 @@ Partial Public Class rptResumenComprobantesCross
                         .vTipoComprobante_prefijo = a.f.v_Prefijo,
                         .vDescuento = If(a.total = 0, 0, a.descuento / a.total),
                         .pto_vta_id = a.f.pto_vta_id,
-                        .pto_vta_nombre = ydv.getPtoVtaNro(a.f.pto_vta_id),
+                        .pto_vta_nombre = reporte.getPtoVtaNro(a.f.pto_vta_id),
                         .esFactura = True,
                         .v_Comprobante = If({"NOTA DE CREDITO", "NC COMPRA"}.Contains(a.f.tipo_factura.ToUpper), "20", "10") & a.f.tipo,
                         .Servicios = If(a.f.lst_FacturaLinea.Exists(Function(x) x.orden_id > 0), "orden_id", ""),
@@ -92,7 +92,7 @@ Partial Public Class rptResumenComprobantesCross
                         .vTipoComprobante_prefijo = "",
                         .vDescuento = 0@,
                         .pto_vta_id = a.r.pto_vta_id,
-                        .pto_vta_nombre = ydv.getPtoVtaNro(a.r.pto_vta_id),
+                        .pto_vta_nombre = reporte.getPtoVtaNro(a.r.pto_vta_id),
                         .esFactura = False,
                         .v_Comprobante = $"30{a.r.tipo}",
                         .Servicios = "",
@@ -105,7 +105,7 @@ Partial Public Class rptResumenComprobantesCross
                                   Select(Function(a) New With {
                         .v_TipoComprobante = $"REMITO {a.pertenece}",
                         .r = a.r,
-                        .importe = If(ydu, a.r.v_totalCosto, 0@),
+                        .importe = If(mostrarCostosRemitos, a.r.v_totalCosto, 0@),
                         .total_pagos = 0@,
                         .pertenece = a.pertenece
                     }).
@@ -124,7 +124,7 @@ Partial Public Class rptResumenComprobantesCross
                         .vTipoComprobante_prefijo = "",
                         .vDescuento = a.r.v_descuento,
                         .pto_vta_id = a.r.pto_vta_id,
-                        .pto_vta_nombre = ydv.getPtoVtaNro(a.r.pto_vta_id),
+                        .pto_vta_nombre = reporte.getPtoVtaNro(a.r.pto_vta_id),
                         .esFactura = False,
                         .v_Comprobante = $"40{a.r.tipo}",
                         .Servicios = "",

@@ -59,8 +59,8 @@ Partial Public Class rptResumenComprobantesCross
         Try
             frm = CargarBarraDeProgreso()
             Dim tarea As New Task(Sub()
-                                      Dim Carga As New blu With {.ydn = desde, .ydo = hasta, .ydp = Con, .ydq = SucursalSeleccionada, .ydr = regReal, .yds = filtrarPorHora, .ydt = cajaId, .ydu = mostrarCostosRemitos, .ydv = Me}
-                                      Carga.ydy()
+                                      Dim Carga As New CargaComprobantes With {.desde = desde, .hasta = hasta, .conciliados = Con, .sucursalSeleccionada = SucursalSeleccionada, .regReal = regReal, .filtrarPorHora = filtrarPorHora, .cajaId = cajaId, .mostrarCostosRemitos = mostrarCostosRemitos, .reporte = Me}
+                                      Carga.Cargar()
                                   End Sub)
             tarea.Start()
             ' Polls while pumping UI messages so the progress bar keeps painting. A faulted task
