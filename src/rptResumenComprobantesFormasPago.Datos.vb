@@ -241,9 +241,8 @@ Partial Public Class rptResumenComprobantesFormasPago
         Dim pags = From p In lstPago Where p.Forma_pago IsNot Nothing
                    Group By p.Forma_pago.nombre, ordenFp = p.Forma_pago.orden Into Group
 
-        Dim gru = (From p In pags
-                   Select New PagoFila(p.nombre, p.ordenFp, p.Group.Sum(Function(x) x.ImportePesos))).ToList
-        Return gru
+        Return (From p In pags
+                Select New PagoFila(p.nombre, p.ordenFp, p.Group.Sum(Function(x) x.ImportePesos))).ToList
     End Function
 
     ''' <summary>

@@ -36,7 +36,7 @@ Partial Public Class rptVentasPorRubros
 
 	Private lstVtasProd As Object
 	Private Sub CrearParametros(mostrarSuc As Boolean)
-		With DirectCast(ReportParameters.Item("parSucursales"), ReportParameter)
+		With ReportParameters.Item("parSucursales")
 			.AvailableValues.ValueMember = "id"
 			.AvailableValues.DisplayMember = "nombre"
 			.AvailableValues.DataSource = ClsVariablesSesion.Instancia.Empresa.SucursalesConLogin
@@ -50,7 +50,7 @@ Partial Public Class rptVentasPorRubros
 				.Value = ClsVariablesSesion.Instancia.Sucursal.id
 			End If
 		End With
-		With DirectCast(ReportParameters.Item("parProveedor"), ReportParameter)
+		With ReportParameters.Item("parProveedor")
 			.AvailableValues.ValueMember = "id"
 			.AvailableValues.DisplayMember = "legajo"
 			' One entry per distinct supplier in lstPS, taken from its first stock row, so lstPS
@@ -61,7 +61,7 @@ Partial Public Class rptVentasPorRubros
 			.AvailableValues.DataSource = lstProveedor
 			.Value = lstProveedor.Select(Function(x) x.id).ToList
 		End With
-		With DirectCast(ReportParameters.Item("parMarca"), ReportParameter)
+		With ReportParameters.Item("parMarca")
 			.AvailableValues.ValueMember = "id"
 			.AvailableValues.DisplayMember = "descripcion"
 			Dim lstMarcas = (From ps As producto_stk In lstPS
@@ -69,7 +69,7 @@ Partial Public Class rptVentasPorRubros
 			.AvailableValues.DataSource = lstMarcas
 			.Value = lstMarcas.Select(Function(x) x.id).ToList
 		End With
-		With DirectCast(ReportParameters.Item("parMostrar"), ReportParameter)
+		With ReportParameters.Item("parMostrar")
 			.AvailableValues.ValueMember = "id"
 			.AvailableValues.DisplayMember = "valor"
 			Dim lista As New List(Of Cadena)
@@ -81,7 +81,7 @@ Partial Public Class rptVentasPorRubros
 			' All four amounts start selected.
 			.Value = lista.Select(Function(x) x.id).ToList
 		End With
-		With DirectCast(ReportParameters.Item("parOrden"), ReportParameter)
+		With ReportParameters.Item("parOrden")
 			.AvailableValues.ValueMember = "id"
 			.AvailableValues.DisplayMember = "valor"
 			Dim lista As New List(Of Cadena)
@@ -93,7 +93,7 @@ Partial Public Class rptVentasPorRubros
 			' Single value, not a list; it must equal one of the ids above.
 			.Value = "CODIGO"
 		End With
-		With DirectCast(ReportParameters.Item("parImpuesto"), ReportParameter)
+		With ReportParameters.Item("parImpuesto")
 			.AvailableValues.ValueMember = "id"
 			.AvailableValues.DisplayMember = "valor"
 			Dim lista As New List(Of Booleano)
