@@ -124,9 +124,9 @@ Partial Public Class rptResumenComprobantesFormasPago
                                                      .ptoVtaNro = getPtoVtaNro(t.f.pto_vta_id),
                                                      .esFactura = True,
                                                      .orden = If({"NOTA DE CREDITO", "NC COMPRA"}.Contains(t.f.tipo_factura.ToUpper), "20", "10") & t.f.tipo,
-                                                     .Conceptos = CStr(If(t.f.lst_FacturaLinea.Exists(Function(x) x.orden_id > 0), "orden_id", "")),
-                                                     .Productos = CStr(If(t.f.lst_FacturaLinea.Exists(Function(x) x.producto_stk_id > 0 Or x.producto_id > 0), "producto_stk_id", "")),
-                                                     .Servicios = CStr(If(t.f.lst_FacturaLinea.Exists(Function(x) x.servicio_id > 0 Or (x.producto_stk_id = 0 And x.producto_id = 0 And x.orden_id = 0)), "servicio_id", "")),
+                                                     .Conceptos = If(t.f.lst_FacturaLinea.Exists(Function(x) x.orden_id > 0), "orden_id", ""),
+                                                     .Productos = If(t.f.lst_FacturaLinea.Exists(Function(x) x.producto_stk_id > 0 Or x.producto_id > 0), "producto_stk_id", ""),
+                                                     .Servicios = If(t.f.lst_FacturaLinea.Exists(Function(x) x.servicio_id > 0 Or (x.producto_stk_id = 0 And x.producto_id = 0 And x.orden_id = 0)), "servicio_id", ""),
                                                      .ordenFormaPago = idFP,
                                                      .formaPago = nombreFP,
                                                      .importePago = pagos.Sum(Function(x) x.Importe)
