@@ -1,5 +1,5 @@
 ''' <summary>A coupon of rptChequeraFacturaVta (one instalment), named as its detail binds it.</summary>
-Friend NotInheritable Class vp(Of T0, T1, T2, T3, T4, T5, T6, T7, T8, T9)
+Friend NotInheritable Class FilaCuponChequera(Of T0, T1, T2, T3, T4, T5, T6, T7, T8, T9)
     Public Property cuota As T0
     Public Property cliente As T1
     Public Property comprobante As T2

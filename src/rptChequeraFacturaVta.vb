@@ -68,7 +68,7 @@ Partial Public Class rptChequeraFacturaVta
         LibroDiarioLst = fc.v_LstLibroDiarioComprobanteEntidad.FindAll(Function(x) x.debe > 0 And x.Cuenta.madre_id = parametro.GetValor("CUENTA_CREDITOS_X_VTA", "11410000", "Cuenta madre de las formas de pago a credito")).ToList
 
         Me.DataSource = (From l As libro_diario In LibroDiarioLst Select
-                             New vp(Of String, String, String, Decimal, String, DateTime, String, Decimal, Decimal, String)(CStr(l.cuota) & " de " & CStr(l.cuotas), fc.Cliente.AyN, fc.nro_factura, l.debe, txtEncabezadoEmpresa, l.vencimiento, "", fc.v_TotalFactura - l.cuota * l.debe, fc.v_TotalFactura, txtMensajePie)).ToList
+                             New FilaCuponChequera(Of String, String, String, Decimal, String, DateTime, String, Decimal, Decimal, String)(CStr(l.cuota) & " de " & CStr(l.cuotas), fc.Cliente.AyN, fc.nro_factura, l.debe, txtEncabezadoEmpresa, l.vencimiento, "", fc.v_TotalFactura - l.cuota * l.debe, fc.v_TotalFactura, txtMensajePie)).ToList
 
 
     End Sub
