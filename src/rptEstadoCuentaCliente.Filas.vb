@@ -1,5 +1,5 @@
 ''' <summary>A line of rptEstadoCuentaCliente, named as its detail binds it.</summary>
-Friend NotInheritable Class ha(Of T0, T1, T2, T3, T4, T5, T6, T7)
+Friend NotInheritable Class FilaMovimientoCliente(Of T0, T1, T2, T3, T4, T5, T6, T7)
     Public Property id As T0
     Public Property Fecha As T1
     Public Property detalle As T2

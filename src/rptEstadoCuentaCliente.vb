@@ -60,7 +60,7 @@ Partial Public Class rptEstadoCuentaCliente
             ' Acá obtenemos las facturas y los recibos
             Dim linesfacts = (From l In estado
                               Join f In facturas On l.proceso_id Equals f.proceso_id
-                              Select New ha(Of Integer, Date, String, String, String, Decimal, Date, String)(
+                              Select New FilaMovimientoCliente(Of Integer, Date, String, String, String, Decimal, Date, String)(
                                     l.id, l.Fecha,
                                     f.vAbreviacionTipoFac & "-" & f.tipo,
                                     f.nro_factura,
@@ -71,7 +71,7 @@ Partial Public Class rptEstadoCuentaCliente
                                     )).Union(
                               (From l In estado
                                Join r In recibos On l.proceso_id Equals r.proceso_id
-                               Select New ha(Of Integer, Date, String, String, String, Decimal, Date, String)(
+                               Select New FilaMovimientoCliente(Of Integer, Date, String, String, String, Decimal, Date, String)(
                                     l.id, l.Fecha,
                                     "Re-" & r.tipo,
                                     r.nro_recibo,
@@ -91,7 +91,7 @@ Partial Public Class rptEstadoCuentaCliente
                                     Return x.id = l.id
                                 End Function)
                              Join p In procesos On l.proceso_id Equals p.id
-                             Select New ha(Of Integer, Date, String, String, String, Decimal, Date, String)(
+                             Select New FilaMovimientoCliente(Of Integer, Date, String, String, String, Decimal, Date, String)(
                                     l.id, l.Fecha,
                                     p.v_CategoriaNombre,
                                     "",
