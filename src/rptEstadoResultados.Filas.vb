@@ -4,7 +4,7 @@
 ''' branch, the branch's totals of sales, profit and concepts, and the row's kind (VENTA, COSTO, the
 ''' expense type or CUENTA).
 ''' </summary>
-Friend NotInheritable Class fx(Of T0, T1, T2, T3, T4, T5, T6, T7, T8, T9, T10, T11, T12, T13, T14, T15)
+Friend NotInheritable Class FilaEstadoResultados(Of T0, T1, T2, T3, T4, T5, T6, T7, T8, T9, T10, T11, T12, T13, T14, T15)
     Public Property Grupo As T0
     Public Property Orden As T1
     Public Property id As T2
