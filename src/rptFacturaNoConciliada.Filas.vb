@@ -1,5 +1,5 @@
 ''' <summary>A line of rptFacturaNoConciliada, named as its detail binds it.</summary>
-Friend NotInheritable Class yo(Of T0, T1, T2, T3, T4, T5)
+Friend NotInheritable Class FilaLineaNoConciliada(Of T0, T1, T2, T3, T4, T5)
     Public Property orden As T0
     Public Property id As T1
     Public Property cantidad As T2

@@ -27,7 +27,7 @@ Partial Public Class rptFacturaNoConciliada
 
         ' The detail text boxes bind =cantidad, =descripcion, =precioUnitario and
         ' =precioTotalLinea against each element of this list.
-        Dim lst = From fl In Factura.lst_FacturaLinea Select New yo(Of Integer, Integer, Decimal, String, Decimal, Decimal)(1, fl.id, fl.cantidad, fl.descripcion,
+        Dim lst = From fl In Factura.lst_FacturaLinea Select New FilaLineaNoConciliada(Of Integer, Integer, Decimal, String, Decimal, Decimal)(1, fl.id, fl.cantidad, fl.descripcion,
                                                                                                                             getPrecioUnitarioDeImpresion(fl),
                                                                                                                             getPrecioTotalLineaDeImpresion(fl))
 
