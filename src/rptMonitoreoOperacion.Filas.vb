@@ -1,5 +1,5 @@
 ''' <summary>A log of rptMonitoreoOperacion, named as its crosstab binds it.</summary>
-Friend NotInheritable Class qp(Of T0, T1, T2, T3, T4, T5)
+Friend NotInheritable Class FilaLogOperacion(Of T0, T1, T2, T3, T4, T5)
     Public Property id As T0
     Public Property log_categoria_id As T1
     Public Property Log_categoria As T2

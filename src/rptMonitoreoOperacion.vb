@@ -179,7 +179,7 @@ Public Class rptMonitoreoOperacion
         ' The crosstab expressions bind to id, Log_categoria, puntos and mes by name, so the
         ' projected items must expose fields under those names. The "Y" pattern keeps the year
         ' with the month, so the same month in different years makes separate rows.
-        ctbLog.DataSource = lstLog.Select(Function(l) New qp(Of Integer, Integer, log_categoria, String, Decimal, String)(
+        ctbLog.DataSource = lstLog.Select(Function(l) New FilaLogOperacion(Of Integer, Integer, log_categoria, String, Decimal, String)(
                 l.id, l.log_categoria_id,
                 l.Log_categoria, l.vCategoria, l.Log_categoria.puntos, String.Format("{0}", l.fechahora.ToString("Y")))).ToList
 
