@@ -2,7 +2,7 @@
 ''' A row of the pending supplier payments of rptPagosPendientes, built from its values in order, under the
 ''' names that the crosstab's expressions read.
 ''' </summary>
-Friend NotInheritable Class si(Of T1, T2, T3, T4, T5, T6, T7, T8, T9, T10, T11, T12, T13, T14, T15, T16, T17, T18, T19, T20)
+Friend NotInheritable Class FilaPagoPendiente(Of T1, T2, T3, T4, T5, T6, T7, T8, T9, T10, T11, T12, T13, T14, T15, T16, T17, T18, T19, T20)
 
     Public ReadOnly Property proveedor_id As T1
     Public ReadOnly Property v_ProveedorAyN As T2

@@ -839,7 +839,7 @@ Public Class rptPagosPendientes
             ' Decimal division by zero would throw. When a payment has no forma_pago (id 0 or
             ' less), the "$" symbol and moneda 1 are used.
             Me.ctbPagos.DataSource = (From p In lPagos
-                                      Select New si(Of Integer, String, Date, Integer, Integer, Integer, Integer, Integer, Object, String, String, Decimal, Decimal, Boolean, Boolean, String, Integer, String, Integer, String)(
+                                      Select New FilaPagoPendiente(Of Integer, String, Date, Integer, Integer, Integer, Integer, Integer, Object, String, String, Decimal, Decimal, Boolean, Boolean, String, Integer, String, Integer, String)(
                                         p.v_Proveedor.id,
                                         fconf.GetString(p.v_Proveedor, "Ver Proveedor", p.v_Proveedor.v_ProveedorAyN),
                                         p.v_fecha,
