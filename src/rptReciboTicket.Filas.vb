@@ -1,5 +1,5 @@
 ''' <summary>A payment row of rptReciboTicket's ctbPagos, named as its cells read it: the payment's id, its label and its amount in pesos.</summary>
-Friend NotInheritable Class hw(Of TId, TDescripcion, TImporte)
+Friend NotInheritable Class FilaPagoRecibo(Of TId, TDescripcion, TImporte)
     Public Property id As TId
     Public Property vDescripcionPago As TDescripcion
     Public Property vImportePago As TImporte

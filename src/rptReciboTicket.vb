@@ -64,7 +64,7 @@ Public Class rptReciboTicket
         ' The crosstab groups by id, so each payment is its own row, labelled "TOTAL" plus the
         ' payment method name.
         Me.ctbPagos.DataSource = From p In Recibo.lst_Pago
-                                 Select New hw(Of Integer, String, Decimal)(
+                                 Select New FilaPagoRecibo(Of Integer, String, Decimal)(
                                      p.id,
                                      String.Format("TOTAL {0}", p.Forma_pago.nombre),
                                      p.ImportePesos)
