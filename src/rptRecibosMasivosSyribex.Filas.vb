@@ -1,5 +1,5 @@
 ''' <summary>A receipt row of rptRecibosMasivosSyribex (or a blank one), named as its text boxes read it.</summary>
-Friend NotInheritable Class ado(Of T0, T1, T2, T3, T4, T5, T6, T7, T8, T9, T10, T11, T12, T13)
+Friend NotInheritable Class FilaReciboMasivo(Of T0, T1, T2, T3, T4, T5, T6, T7, T8, T9, T10, T11, T12, T13)
     Public Property ApeYNom As T0
     Public Property Zona As T1
     Public Property NroAfiliado As T2

@@ -57,7 +57,7 @@ Partial Public Class rptRecibosMasivosSyribex
             For index = 1 To espaciosBlanco
                 ' Empty rows carry the same fourteen fields as real rows, so every bound
                 ' expression resolves.
-                Dim objLinea = New ado(Of String, String, String, String, String, String, String, String, String, String, String, String, String, String)("", "", "", "", "", "", "", "", "", "", "", "", "", "")
+                Dim objLinea = New FilaReciboMasivo(Of String, String, String, String, String, String, String, String, String, String, String, String, String, String)("", "", "", "", "", "", "", "", "", "", "", "", "", "")
                 coleccionList.Add(objLinea)
             Next
         End If
@@ -99,7 +99,7 @@ Partial Public Class rptRecibosMasivosSyribex
             Dim ObservaionesStr As String = String.Format("Observaciones: {0}", recStd.observaciones)
             Dim FechaPagoStr As String = String.Format("{0}", Format(recStd.fechahora, "dd/MM/yyyy"))
 
-            Dim objLinea = New ado(Of String, String, String, String, String, String, String, String, String, String, String, String, String, String)(ApeYNomStr, ZonaStr, NroAfiliadoStr, NroReciboStr,
+            Dim objLinea = New FilaReciboMasivo(Of String, String, String, String, String, String, String, String, String, String, String, String, String, String)(ApeYNomStr, ZonaStr, NroAfiliadoStr, NroReciboStr,
                                                             TipoServicioStr, NroContratoStr, PrecioStr, MesPagoStr, CobradorStr, AdherentesStr, NroReciboStr, ObservaionesStr, FechaPagoStr, vMsjCarencia)
             coleccionList.Add(objLinea)
         Next
