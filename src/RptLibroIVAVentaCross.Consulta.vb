@@ -30,7 +30,7 @@ Partial Public Class RptLibroIVAVentaCross
                 From ll In tmpll.DefaultIfEmpty(New fiscal_lote_linea)
                 Group Join auxfl In lstFl On ll.fiscal_lote_id Equals auxfl.id Into tmpfl = Group
                 From fl In tmpfl.DefaultIfEmpty(New fiscal_lote)
-                Select New hs(Of String, String, String, String, Integer, Boolean, String, String,
+                Select New FilaLibroIVAVenta(Of String, String, String, String, Integer, Boolean, String, String,
                               String, Integer, Date, Decimal, Decimal, Decimal, Integer, Integer, Decimal, Decimal, Decimal, String, String, Integer, Integer, Integer, String, Date, String, String, Integer,
                               String, Date, String, String)(
                                   f.vAbreviacionTipoFac, f.tipo,

@@ -2,7 +2,7 @@
 ''' A row of RptLibroIVAVentaCross's cross table (getSource): the voucher and its client, its totals, one journal
 ''' line's amount under its column (dato), and the keys and titles it groups by per fiscal batch (LF) or final consumer (CF).
 ''' </summary>
-Friend NotInheritable Class hs(Of T0, T1, T2, T3, T4, T5, T6, T7, T8, T9, T10, T11, T12, T13, T14, T15, T16, T17, T18, T19, T20, T21, T22, T23, T24, T25, T26, T27, T28, T29, T30, T31, T32)
+Friend NotInheritable Class FilaLibroIVAVenta(Of T0, T1, T2, T3, T4, T5, T6, T7, T8, T9, T10, T11, T12, T13, T14, T15, T16, T17, T18, T19, T20, T21, T22, T23, T24, T25, T26, T27, T28, T29, T30, T31, T32)
     Public Property abreviacion As T0
     Public Property tipo As T1
     Public Property cliente As T2
