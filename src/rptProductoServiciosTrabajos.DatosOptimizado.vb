@@ -241,14 +241,14 @@ Partial Public Class rptProductoServiciosTrabajos
         ' separate when parConceptos groups by id.
         Dim lstExp_Producto = (From p As producto In lstProductoServicios
                                Join l As factura_linea In lstFacturaLinea On p.id Equals l.producto_id
-                               Select New wl(Of String, Integer, String, Integer, String, String, String, Decimal, Decimal, Decimal, Decimal, Integer, Integer)("Productos", l.Factura.sucursal_id, l.Factura.Sucursal.nombre, p.rubro_id, "P" & l.producto_id, l.cod_bar, p.descripcion, If(l.producto_id = 0 AndAlso l.producto_stk_id = 0 AndAlso l.servicio_id > 0, 0, l.npCantidad), l.precio, l.cantidad * l.v_PrecioBonificado, l.vSubtotalMenosPromocionFactura, p.marca_id, l.Factura.usuario_id)).ToList
+                               Select New FilaProductoVenta(Of String, Integer, String, Integer, String, String, String, Decimal, Decimal, Decimal, Decimal, Integer, Integer)("Productos", l.Factura.sucursal_id, l.Factura.Sucursal.nombre, p.rubro_id, "P" & l.producto_id, l.cod_bar, p.descripcion, If(l.producto_id = 0 AndAlso l.producto_stk_id = 0 AndAlso l.servicio_id > 0, 0, l.npCantidad), l.precio, l.cantidad * l.v_PrecioBonificado, l.vSubtotalMenosPromocionFactura, p.marca_id, l.Factura.usuario_id)).ToList
         Dim lstExp_Tarbajo = (From tr As trabajo_precio In lstTrabajosPrecios
                               Join l As factura_linea In lstFacturaLinea On tr.id Equals l.trabajo_precio_id
-                              Select New wl(Of String, Integer, String, Integer, String, String, String, Decimal, Decimal, Decimal, Decimal, Integer, Integer)("Trabajos", l.Factura.sucursal_id, l.Factura.Sucursal.nombre, tr.Trabajo.rubro_id, "T" & l.trabajo_precio_id, l.cod_bar, tr.observacion, l.npCantidad, l.precio, l.cantidad * l.v_PrecioBonificado, l.vSubtotalMenosPromocionFactura, 0, l.Factura.usuario_id)).ToList
+                              Select New FilaProductoVenta(Of String, Integer, String, Integer, String, String, String, Decimal, Decimal, Decimal, Decimal, Integer, Integer)("Trabajos", l.Factura.sucursal_id, l.Factura.Sucursal.nombre, tr.Trabajo.rubro_id, "T" & l.trabajo_precio_id, l.cod_bar, tr.observacion, l.npCantidad, l.precio, l.cantidad * l.v_PrecioBonificado, l.vSubtotalMenosPromocionFactura, 0, l.Factura.usuario_id)).ToList
 
         Dim lstExp_Servicio = (From l In lstFacturaLinea
                               Where l.producto_id = 0 And l.producto_stk_id = 0 And l.servicio_id > 0
-                              Select New wl(Of String, Integer, String, Integer, String, String, String, Decimal, Decimal, Decimal, Decimal, Integer, Integer)("Conceptos", l.Factura.sucursal_id, l.Factura.Sucursal.nombre, 0, "S" & l.id, l.cod_bar, l.descripcion, l.npCantidad, l.precio, l.cantidad * l.v_PrecioBonificado, l.vSubtotalMenosPromocionFactura, idConceptos, l.Factura.usuario_id)).ToList
+                              Select New FilaProductoVenta(Of String, Integer, String, Integer, String, String, String, Decimal, Decimal, Decimal, Decimal, Integer, Integer)("Conceptos", l.Factura.sucursal_id, l.Factura.Sucursal.nombre, 0, "S" & l.id, l.cod_bar, l.descripcion, l.npCantidad, l.precio, l.cantidad * l.v_PrecioBonificado, l.vSubtotalMenosPromocionFactura, idConceptos, l.Factura.usuario_id)).ToList
 
         ' lstExp is the product list itself, so the AddRange calls below extend that same list.
         Dim lstExp = lstExp_Producto
@@ -260,7 +260,7 @@ Partial Public Class rptProductoServiciosTrabajos
             .AvailableValues.DisplayMember = "desc"
             .AvailableValues.DataSource = (From l In lstExp
                                                   Group By l.id Into Group
-                                                  Select New wm(Of String, String)(Group.First.tipo & "-" & Group.First.descripcion, Group.First.id)
+                                                  Select New FilaOpcionConcepto(Of String, String)(Group.First.tipo & "-" & Group.First.descripcion, Group.First.id)
                                                    ).OrderBy(Function(a) a.desc).ToList
             ' Every row id starts selected.
             .Value = (From l In lstExp

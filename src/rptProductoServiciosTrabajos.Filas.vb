@@ -1,9 +1,9 @@
 ''' <summary>
-''' The rows of rptProductoServiciosTrabajos, named: wl is a sold product, job or concept with its branch,
+''' The rows of rptProductoServiciosTrabajos, named: FilaProductoVenta is a sold product, job or concept with its branch,
 ''' category, code, quantity, price, amount (before the invoice's promotions) and net amount, brand and
-''' seller; wm is an option of the concepts filter.
+''' seller; FilaOpcionConcepto is an option of the concepts filter.
 ''' </summary>
-Friend NotInheritable Class wl(Of T0, T1, T2, T3, T4, T5, T6, T7, T8, T9, T10, T11, T12)
+Friend NotInheritable Class FilaProductoVenta(Of T0, T1, T2, T3, T4, T5, T6, T7, T8, T9, T10, T11, T12)
     Public Property tipo As T0
     Public Property sucursal_id As T1
     Public Property sucursal As T2
@@ -26,7 +26,7 @@ Friend NotInheritable Class wl(Of T0, T1, T2, T3, T4, T5, T6, T7, T8, T9, T10, T
     End Sub
 End Class
 
-Friend NotInheritable Class wm(Of TDesc, TId)
+Friend NotInheritable Class FilaOpcionConcepto(Of TDesc, TId)
     Public Property desc As TDesc
     Public Property id As TId
 

@@ -91,7 +91,7 @@ Partial Public Class rptProductoServiciosTrabajos
         Dim marcas = ValoresParametro(par("parMarca").Value)
         Dim vendedores = ValoresParametro(par("parVendedor").Value)
         Dim conceptos = ValoresParametro(par("parConceptos").Value)
-        ctb.DataSource = CType(ctbProductoVenta.DataSource, IEnumerable(Of wl(Of String, Integer, String, Integer, String, String, String, Decimal, Decimal, Decimal, Decimal, Integer, Integer))).Where(
+        ctb.DataSource = CType(ctbProductoVenta.DataSource, IEnumerable(Of FilaProductoVenta(Of String, Integer, String, Integer, String, String, String, Decimal, Decimal, Decimal, Decimal, Integer, Integer))).Where(
             Function(f) rubros.Contains(ClaveParametro(f.rubro_id)) AndAlso marcas.Contains(ClaveParametro(f.marca_id)) AndAlso
                         vendedores.Contains(ClaveParametro(f.usuario_id)) AndAlso conceptos.Contains(f.id)).ToList
     End Sub
