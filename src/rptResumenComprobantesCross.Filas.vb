@@ -1,14 +1,14 @@
 ''' <summary>
-''' The rows of rptResumenComprobantesCross's delivery-note projection, named: wt is a note with its
-''' pertenece, wu the note with its document title and amounts, wr the cross-tab row built from it
-''' (the same columns, in the same order, as the invoice and receipt rows).
+''' The rows of rptResumenComprobantesCross's delivery-note projection, named: FilaRemito is a note with its
+''' pertenece, FilaRemitoImporte the note with its document title and amounts, FilaResumenComprobante the cross-tab
+''' row built from it (the same columns, in the same order, as the invoice and receipt rows).
 ''' </summary>
-Friend NotInheritable Class wt(Of TR, TPertenece)
+Friend NotInheritable Class FilaRemito(Of TR, TPertenece)
     Public Property r As TR
     Public Property pertenece As TPertenece
 End Class
 
-Friend NotInheritable Class wu(Of TTipo, TR, TDescuento, TTotal, TPertenece)
+Friend NotInheritable Class FilaRemitoImporte(Of TTipo, TR, TDescuento, TTotal, TPertenece)
     Public Property vTipoComprobante As TTipo
     Public Property r As TR
     Public Property descuento As TDescuento
@@ -16,7 +16,7 @@ Friend NotInheritable Class wu(Of TTipo, TR, TDescuento, TTotal, TPertenece)
     Public Property pertenece As TPertenece
 End Class
 
-Friend NotInheritable Class wr(Of T0, T1, T2, T3, T4, T5, T6, T7, T8, T9, T10, T11, T12, T13, T14, T15, T16, T17, T18, T19)
+Friend NotInheritable Class FilaResumenComprobante(Of T0, T1, T2, T3, T4, T5, T6, T7, T8, T9, T10, T11, T12, T13, T14, T15, T16, T17, T18, T19)
     Public Property Comprobante As T0
     Public Property Fecha As T1
     Public Property Numero As T2
