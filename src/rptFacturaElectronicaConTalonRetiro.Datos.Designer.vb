@@ -196,7 +196,7 @@ Partial Public Class rptFacturaElectronicaConTalonRetiro
                 txtTitDescripcionFacANueva.Width += txtSubtotIvaNueva.Width
             End If
             Dim lstLineas = (From l In lineasFac
-                    Select New HashPair(Of Integer, Integer, Boolean, String, String,
+                    Select New FilaLineaFacturaElectronica(Of Integer, Integer, Boolean, String, String,
                                         String, String, String, String, String, String, Decimal, String, String, String, String, Boolean, Decimal, Boolean)(l)).ToList
 
             Dim codigoBarraPrimeraLinea = Factura.lst_FacturaLinea.First.v_CodigoBarra

@@ -1,7 +1,7 @@
 ''' <summary>
 ''' A line of rptFacturaElectronicaConTalonRetiro's tables, made from a voucher line and named as the tables bind it.
 ''' </summary>
-Friend NotInheritable Class HashPair(Of T0, T1, T2, T3, T4, T5, T6, T7, T8, T9, T10, T11, T12, T13, T14, T15, T16, T17, T18)
+Friend NotInheritable Class FilaLineaFacturaElectronica(Of T0, T1, T2, T3, T4, T5, T6, T7, T8, T9, T10, T11, T12, T13, T14, T15, T16, T17, T18)
     Public Property ix As T0
     Public Property cant_bultos As T1
     Public Property mostrarCantBultos As T2
