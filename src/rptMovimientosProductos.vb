@@ -23,7 +23,7 @@ Partial Public Class rptMovimientosProductos
         Property valor As String
     End Class
     ''' <summary>A movement as read: a stock unit's or a quantity's, with the movement before it.</summary>
-    Private Class rc(Of T1, T2, T3, T4, T5, T6, T7, T8, T9, T10, T11, T12, T13, T14, T15, T16, T17)
+    Private Class FilaMovimientoConAnterior(Of T1, T2, T3, T4, T5, T6, T7, T8, T9, T10, T11, T12, T13, T14, T15, T16, T17)
         Property cantidad As T1
         Property movimiento_id As T2
         Property v_Usuario As T3
@@ -62,7 +62,7 @@ Partial Public Class rptMovimientosProductos
         End Sub
     End Class
     ''' <summary>A row of the crosstab.</summary>
-    Private Class rd(Of T1, T2, T3, T4, T5, T6, T7, T8, T9, T10, T11, T12, T13, T14, T15, T16, T17)
+    Private Class FilaMovimiento(Of T1, T2, T3, T4, T5, T6, T7, T8, T9, T10, T11, T12, T13, T14, T15, T16, T17)
         Property cantidad As T1
         Property efecto As T2
         Property movimiento_id As T3
@@ -278,7 +278,7 @@ Partial Public Class rptMovimientosProductos
         If Dep Is Nothing Then
             AgregarParametrosYFiltros()
         End If
-        Dim ListaFinal As List(Of rd(Of Decimal, String, Integer, String, String, String, DateTime, String, String, String,
+        Dim ListaFinal As List(Of FilaMovimiento(Of Decimal, String, Integer, String, String, String, DateTime, String, String, String,
                                      String, Integer, Integer, String, String, String, Integer))
 
         With LstMPs
@@ -287,12 +287,12 @@ Partial Public Class rptMovimientosProductos
             ' shown with "-".
             Dim ListaA = (From m In LstMPs
                     Join ps In c On m.producto_stk_id Equals ps.id
-                    Select New rc(Of Decimal, Integer, String, String, String, DateTime, String, String, String, String, Integer,
+                    Select New FilaMovimientoConAnterior(Of Decimal, Integer, String, String, String, DateTime, String, String, String, String, Integer,
                                        Integer, String, modEntities.movimiento, String, String, Integer)(
                                        Decimal.One, m.id, m.v_Usuario, m.vOrigen, m.vDestino, m.fechahora, m.Movimiento_estado.nombre,
                                        ps.cod_bar, ps.descripcion, m.v_Deposito, m.movimiento_estado_id, m.producto_stk_id, m.vComprobante,
                                        m.vMovimientoAnterior, m.Movimiento_estado.efecto, getTipoComprobanteMS(m), ps.producto_id) _
-                                       ).Select(Function(a) New rd(Of Decimal, String, Integer, String, String, String, DateTime, String, String, String, String, Integer,
+                                       ).Select(Function(a) New FilaMovimiento(Of Decimal, String, Integer, String, String, String, DateTime, String, String, String, String, Integer,
                                    Integer, String, String, String, Integer)(
                                            a.cantidad, a.efecto, a.movimiento_id,
                                        a.v_Usuario, a.origen, a.destino, a.fechahora, a.mov_estado,
@@ -308,13 +308,13 @@ Partial Public Class rptMovimientosProductos
             ' INGRESO.
             Dim ListaB = (From m In lstMPc
                     Join p In Prods On m.producto_id Equals p.id
-                    Select New rc(Of Decimal, Integer, String, String, String, DateTime, String, String, String, String, Integer,
+                    Select New FilaMovimientoConAnterior(Of Decimal, Integer, String, String, String, DateTime, String, String, String, String, Integer,
                                        Integer, String, modEntities.movimiento_cantidad, String, String, Integer)(
                                            m.cantidad, m.id, m.v_Usuario, m.vOrigen, m.vDestino, m.fechahora,
                                            m.Movimiento_estado.nombre, p.cod_bar, p.descripcion, m.v_Deposito, m.movimiento_estado_id,
                                            0, m.vComprobante, If(m.v_EstadoEfecto = "EGRESO", m, New movimiento_cantidad),
                                            m.Movimiento_estado.efecto, getTipoComprobanteMC(m), m.producto_id) _
-                                           ).Select(Function(a) New rd(Of Decimal, String,
+                                           ).Select(Function(a) New FilaMovimiento(Of Decimal, String,
                                    Integer, String, String, String, DateTime, String, String, String,
                                    String, Integer, Integer, String, String, String, Integer)(
                                            a.cantidad, a.efecto, a.movimiento_id,
