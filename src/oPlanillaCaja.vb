@@ -100,11 +100,11 @@ Public Class oPlanillaCaja
                 Dim result As List(Of oPlanillaCaja) = New List(Of oPlanillaCaja)
                 If dts.Rows.Count > 0 Then
                     For Each row As DataRow In dts.Rows
-                        Dim kpc As New oPlanillaCaja
-                        kpc.cuenta_id = row("cuenta_id")
-                        kpc.SaldoAnte = row("saldo")
-                        kpc.madre_id = row("madre_id")
-                        result.Add(kpc)
+                        Dim saldoCuenta As New oPlanillaCaja
+                        saldoCuenta.cuenta_id = row("cuenta_id")
+                        saldoCuenta.SaldoAnte = row("saldo")
+                        saldoCuenta.madre_id = row("madre_id")
+                        result.Add(saldoCuenta)
                     Next
                 End If
                 Return result
@@ -146,29 +146,29 @@ Public Class oPlanillaCaja
         Dim result As List(Of oPlanillaCaja) = New List(Of oPlanillaCaja)
         If dts.Rows.Count > 0 Then
             For Each row As DataRow In dts.Rows
-                Dim ksu As New oPlanillaCaja
-                ksu.vencimiento = Date.Parse(row("vencimiento").ToString())
-                ksu.Fecha = Date.Parse(row("fechahora").ToString())
-                ksu.entidad_id = row("entidad_id")
-                ksu.cuenta_id = row("cuenta_id")
-                ksu.debe = row("debe")
-                ksu.haber = row("haber")
-                ksu.madre_id = row("madre_id")
+                Dim lineaPlanilla As New oPlanillaCaja
+                lineaPlanilla.vencimiento = Date.Parse(row("vencimiento").ToString())
+                lineaPlanilla.Fecha = Date.Parse(row("fechahora").ToString())
+                lineaPlanilla.entidad_id = row("entidad_id")
+                lineaPlanilla.cuenta_id = row("cuenta_id")
+                lineaPlanilla.debe = row("debe")
+                lineaPlanilla.haber = row("haber")
+                lineaPlanilla.madre_id = row("madre_id")
                 ' When proceso_id is null, the property keeps its default value.
                 If row("proceso_id") IsNot DBNull.Value Then
-                    ksu.proceso_id = row("proceso_id")
+                    lineaPlanilla.proceso_id = row("proceso_id")
                 End If
                 ' A balance is attached only to the first row found for its account and then
                 ' removed, so later rows of the same account keep SaldoAnte at zero and the
                 ' balance is not counted twice.
                 If saldos.Count > 0 Then
-                    Dim query = saldos.Where(Function(tmp As oPlanillaCaja) tmp.cuenta_id = ksu.cuenta_id)
+                    Dim query = saldos.Where(Function(tmp As oPlanillaCaja) tmp.cuenta_id = lineaPlanilla.cuenta_id)
                     If query.Count > 0 Then
-                        ksu.SaldoAnte = query.First().SaldoAnte
+                        lineaPlanilla.SaldoAnte = query.First().SaldoAnte
                         saldos.Remove(query.First)
                     End If
                 End If
-                result.Add(ksu)
+                result.Add(lineaPlanilla)
             Next
         End If
         ' Leftover balances belong to accounts with no movement in the range; they carry only
