@@ -61,9 +61,9 @@ Partial Public Class rptRemitoReposicion
         ' Both tables sit in the same place because only one of them is ever visible.
         ctbProductoStk.Location = ctbProductos.Location
 
-        Dim vwm = PuedeVerPreciosMayoristas()
-        CargarParameters(vwm)
-        If Not vwm Then
+        Dim verPreciosMayoristas = PuedeVerPreciosMayoristas()
+        CargarParameters(verPreciosMayoristas)
+        If Not verPreciosMayoristas Then
             txtPrecioMayorista1.Visible = False
             txtPrecioMayorista2.Visible = False
             txtTituloPrMayorista1.Visible = False
@@ -84,7 +84,7 @@ Partial Public Class rptRemitoReposicion
                                 cod_bar = If(rl.producto_stk_id > 0, rl.Producto_Stk.Producto.cod_bar, rl.Producto.cod_bar),
                                 Precio = If(rl.producto_stk_id > 0, CDbl(rl.Producto_Stk.vPrecioVta), rl.vPrecioVta),
                                 costo = rl.v_costo,
-                                PrecioMayorista = If(vwm, If(rl.producto_stk_id > 0, rl.Producto_Stk.VPrecioMayoristaPc, rl.Producto.vPrecioMayoristaPc(0)), 0D)).ToList
+                                PrecioMayorista = If(verPreciosMayoristas, If(rl.producto_stk_id > 0, rl.Producto_Stk.VPrecioMayoristaPc, rl.Producto.vPrecioMayoristaPc(0)), 0D)).ToList
         ' The grouped table makes one row per producto_id with summed quantities. The ungrouped
         ' table makes one row per ps_id.
         If agrupado Then
