@@ -15,8 +15,8 @@ Partial Public Class rptResumenComprobantesCross
         Public cajaId As Integer
         Public mostrarCostosRemitos As Boolean
         Public reporte As rptResumenComprobantesCross
-        Public ydw As Func(Of FilaRemito(Of remito, String), FilaRemitoImporte(Of String, remito, Decimal, Decimal, String))
-        Public ydx As Func(Of FilaRemitoImporte(Of String, remito, Decimal, Decimal, String), FilaResumenComprobante(Of String, Date, String, String, Decimal, Decimal, Decimal, Decimal, String, Integer, String, String, Decimal, Integer, String, Boolean, String, String, String, String))
+        Public proyectarRemito As Func(Of FilaRemito(Of remito, String), FilaRemitoImporte(Of String, remito, Decimal, Decimal, String))
+        Public armarFilaRemito As Func(Of FilaRemitoImporte(Of String, remito, Decimal, Decimal, String), FilaResumenComprobante(Of String, Date, String, String, Decimal, Decimal, Decimal, Decimal, String, Integer, String, String, Decimal, Integer, String, Boolean, String, String, String, String))
 
         ''' <summary>
         ''' This loads the branch's documents for the date range and merges them into one list that
