@@ -8,7 +8,7 @@ Imports Telerik.Reporting
 Partial Public Class rptProductosDevueltosPorVendedor
     Inherits Telerik.Reporting.Report
 
-    Dim p As Integer = 7
+    Dim dias As Integer = 7
     ''' <summary>
     ''' Created together with the instance, so this list is empty rather than Nothing for each new
     ''' report, and code that reads it before it is filled gets no rows instead of a null reference.

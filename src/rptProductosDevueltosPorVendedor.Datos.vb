@@ -355,13 +355,13 @@ Partial Public Class rptProductosDevueltosPorVendedor
         ' Lines with producto_id 0 or less never reach the crosstab.
         Dim lstFiltro = lstFacturaLinea.Where(Function(fl) fl.producto_id > 0).
                                     GroupBy(Function(fl) New With {Key .producto_id = fl.producto_id,
-                                                                   Key .colId = DateDiff(DateInterval.Day, desde, fl.Factura.fecha) \ Me.p},
+                                                                   Key .colId = DateDiff(DateInterval.Day, desde, fl.Factura.fecha) \ Me.dias},
                                             Function(a, b) New With {.producto_id = a.producto_id, .colId = a.colId, .ItemDetalle = b}).
                                     Select(Function(x) New With {.productoId = x.producto_id,
                                                                  .producto = x.ItemDetalle.First.Producto.cod_bar + " - " + x.ItemDetalle.First.Producto.DescMarc,
                                                                  .vendido = x.ItemDetalle.Sum(Function(z) IIf(z.Factura.tipo_factura.Equals("VENTA"), z.cantidad, 0)),
                                                                  .devuelto = x.ItemDetalle.Sum(Function(z) IIf(z.Factura.tipo_factura.Equals("NOTA DE CREDITO"), z.cantidad, 0)),
-                                                                 .colId = x.colId, .rangoCol = String.Format("{0} - {1}", desde.AddDays(x.colId * p).ToShortDateString, desde.AddDays(p + (x.colId * p)).ToShortDateString)}).ToList
+                                                                 .colId = x.colId, .rangoCol = String.Format("{0} - {1}", desde.AddDays(x.colId * dias).ToShortDateString, desde.AddDays(dias + (x.colId * dias)).ToShortDateString)}).ToList
 
 
         Me.Crosstab1.DataSource = lstFiltro

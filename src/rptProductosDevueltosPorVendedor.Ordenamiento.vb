@@ -15,13 +15,13 @@ Partial Public Class rptProductosDevueltosPorVendedor
     Private Sub CargarCrosstab2()
         If (Rep.Parameters("Detalle").Value = "SI") Then
 
-            ' colId is the whole-day offset from desde divided by p, so each column covers p days;
-            ' with p = 7, an invoice 10 days after desde falls in column 1. Lines whose branch id
+            ' colId is the whole-day offset from desde divided by dias, so each column covers dias days;
+            ' with dias = 7, an invoice 10 days after desde falls in column 1. Lines whose branch id
             ' matches no cliente_sucursal are dropped by the join.
             Dim ranges = From fl In lstFacturaLinea Join cs In lstClienteSucursal _
                          On fl.Factura.getAdicional("cliente_sucursal_id") Equals cs.id _
                          Select fl, cs _
-                         Group By cs.zona_id, cs.id, fl.producto_id, colId = DateDiff(DateInterval.Day, desde, fl.Factura.fecha) \ p _
+                         Group By cs.zona_id, cs.id, fl.producto_id, colId = DateDiff(DateInterval.Day, desde, fl.Factura.fecha) \ dias _
                          Into Group _
                          Select zona_id, id, producto_id, colId,
                              producto = Group.First.fl.Producto.cod_bar & " - " & Group.First.fl.Producto.DescMarc,
@@ -72,9 +72,9 @@ Partial Public Class rptProductosDevueltosPorVendedor
 
         CargarCriteriosDeOrdenamientoParaLasCrosstab()
 
-        ' Crosstab1 is reloaded only when Dias differs from the stored p; p starts at 0.
-        If CInt(Rep.Parameters("Dias").Value) <> p Then
-            p = Rep.Parameters("Dias").Value
+        ' Crosstab1 is reloaded only when Dias differs from the stored dias; dias starts at 7.
+        If CInt(Rep.Parameters("Dias").Value) <> dias Then
+            dias = Rep.Parameters("Dias").Value
 
             CargarCrosstab1()
         End If

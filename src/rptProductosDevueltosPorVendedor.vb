@@ -82,7 +82,7 @@ Partial Public Class rptProductosDevueltosPorVendedor
     Friend WithEvents TextBox60 As Telerik.Reporting.TextBox
     Friend WithEvents TextBox61 As Telerik.Reporting.TextBox
     ''' <summary>
-    ''' Vendedor is Nothing and p is 0 until they are assigned.
+    ''' Vendedor is Nothing until it is assigned.
     ''' </summary>
     Dim Vendedor As usuario
     ''' <summary>
