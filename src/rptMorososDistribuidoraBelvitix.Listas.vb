@@ -8,12 +8,6 @@ Partial Public Class rptMorososDistribuidoraBelvitix
     Inherits Telerik.Reporting.Report
 
     ''' <summary>
-    ''' Replaces the shared ClsVariablesSesion.Instancia, so every other reader of Instancia sees
-    ''' this session afterwards, and passing Nothing clears it. InitializeComponent runs before the
-    ''' assignment, so it still sees the previous Instancia.
-    ''' </summary>
-
-    ''' <summary>
     ''' The field initializers run before the body of Sub New. That means every list exists, empty
     ''' and never Nothing, before InitializeComponent and any later loading.
     ''' </summary>
