@@ -58,7 +58,7 @@ Partial Public Class rptMorososDistribuidoraBelvitix
         Frm.Refresh()
     End Sub
 
-    Private Sub rptClientesQueNoCompran_ItemDataBinding(sender As Object, e As System.EventArgs) Handles Crosstab1.ItemDataBinding
+    Private Sub Crosstab1_ItemDataBinding(sender As Object, e As System.EventArgs) Handles Crosstab1.ItemDataBinding
 
         ' This handler can run on every binding, so the sortings are cleared first to keep them
         ' from piling up.

@@ -112,7 +112,7 @@ Partial Public Class rptRemitosRemitirClientes
 
     End Sub
 
-    Private Sub ctbComisiones2_ItemDataBinding(sender As Object, e As EventArgs) Handles ctbFacturas.ItemDataBinding
+    Private Sub ctbFacturas_ItemDataBinding(sender As Object, e As EventArgs) Handles ctbFacturas.ItemDataBinding
 
     End Sub
 

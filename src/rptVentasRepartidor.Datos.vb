@@ -237,7 +237,7 @@ Partial Public Class rptVentasRepartidor
         End If
     End Function
 
-    Private Sub Crosstab1_ItemDataBinding(sender As System.Object, e As System.EventArgs) Handles ctbReimpresionFacturas.ItemDataBinding
+    Private Sub ctbReimpresionFacturas_ItemDataBinding(sender As System.Object, e As System.EventArgs) Handles ctbReimpresionFacturas.ItemDataBinding
 
     End Sub
 
