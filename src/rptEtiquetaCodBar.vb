@@ -212,9 +212,9 @@ Public Class rptEtiquetaCodBar
                 Me.txtDescripcion1.Value = Lst.First.Producto.descripcion & "(" & Lst.First.Producto.cod_bar & ")"
                 ' The barcode carries the stock item id, while the product's own barcode goes into
                 ' the description in parentheses.
-                Me.txtCodebar1.Value = "*" & CStr(Lst.First.id) & "*"
+                Me.txtCodebar1.Value = CStr(Lst.First.id)
                 Me.txtDescripcion2.Value = Lst.Last.Producto.descripcion & "(" & Lst.Last.Producto.cod_bar & ")"
-                Me.txtCodebar2.Value = "*" & CStr(Lst.Last.id) & "*"
+                Me.txtCodebar2.Value = CStr(Lst.Last.id)
             End If
 
         Catch ex As Exception

@@ -263,7 +263,7 @@ Public Class DocumentosRemitosTests
         Listado = ReportProcessor.Listar(Stock)
         Assert.Contains("txtDescripcion1: MESA(M-1)", Listado)
         Assert.DoesNotContain("txtPrecio1", Listado)
-        Assert.Equal("*" & U2 & "*", CodigoBarras(Stock, "txtCodebar2"))
+        Assert.Equal(CStr(U2), CodigoBarras(Stock, "txtCodebar2"))
     End Sub
 
     ' The labels of a purchase: the supplier's code, the warranty and the invoice's last 8 digits as a Code 39 bar code.
