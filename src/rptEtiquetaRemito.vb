@@ -30,10 +30,11 @@ Partial Public Class rptEtiquetaRemito
                     Me.txtGarantia.Visible = False
                 End If
                 ' Asterisks are the Code 39 start and stop characters that the "3 of 9 Barcode"
-                ' font needs to print a scannable code.
+                ' font of the two text boxes needs to print a scannable code; the barcode item
+                ' draws its own and takes the bare number.
                 Me.txtCodebar.Value = "*" & Numero & "*"
                 Me.txtCodebar2.Value = Me.txtCodebar.Value
-                Me.txtCodebar3.Value = Me.txtCodebar.Value
+                Me.txtCodebar3.Value = Numero
             End If
         Catch ex As Exception
             Throw ex

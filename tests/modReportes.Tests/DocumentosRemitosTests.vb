@@ -266,7 +266,8 @@ Public Class DocumentosRemitosTests
         Assert.Equal(CStr(U2), CodigoBarras(Stock, "txtCodebar2"))
     End Sub
 
-    ' The labels of a purchase: the supplier's code, the warranty and the invoice's last 8 digits as a Code 39 bar code.
+    ' The labels of a purchase: the supplier's code, the warranty and the invoice's last 8 digits as a Code 39 bar code;
+    ' the note's barcode item takes the bare digits.
     <Fact>
     Public Sub EtiquetasCompra()
         Sesion()
@@ -279,6 +280,7 @@ Public Class DocumentosRemitosTests
             Assert.Contains("txtNroFactura: 0003-00012345", Listado)
             Assert.Contains("txtCodigoProveedor: P-7", Listado)
             Assert.Contains("txtGarantia: 30 días.", Listado)
+            If TypeOf Rpt Is rptEtiquetaRemito Then Assert.Equal("00012345", CodigoBarras(Rpt, "txtCodebar3"))
         Next
     End Sub
 
