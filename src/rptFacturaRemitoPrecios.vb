@@ -190,10 +190,9 @@ Public Class rptFacturaRemitoPrecios
         Me.ctbLineasPresup.DataSource = srcFactLin
 
         If Not bln_MostrarBonificacionEnComprobante Then
-            ' With the discount column off, the "total" box shows the sum of line subtotals
-            ' divided by the sum of quantities, taken over every line including those dropped by
-            ' the quantity filter. Subtotals 100 and 50 with quantities 2 and 3 print 30.00.
-            precioPromedio = fact.lst_FacturaLinea.Sum(Function(x) x.v_Subtotal) / fact.lst_FacturaLinea.Sum(Function(x) x.cantidad)
+            ' With the discount column off, the total box still shows the sum of line subtotals,
+            ' taken over every line including those dropped by the quantity filter.
+            precioPromedio = fact.lst_FacturaLinea.Sum(Function(x) x.v_Subtotal)
             Me.txtTotal.Value = String.Format("{0:C2}", precioPromedio)
         Else
             Me.txtTotal.Value = String.Format("{0:C2}", fact.lst_FacturaLinea.Sum(Function(x) x.v_Subtotal))
@@ -381,9 +380,8 @@ Public Class rptFacturaRemitoPrecios
         Me.ctbLineasPresup.DataSource = srcFactLin
 
         If Not bln_MostrarBonificacionEnComprobante Then
-            ' Same average as the invoice overload, over the delivery note lines: vSubTotal sum
-            ' divided by cantidad sum.
-            precioPromedio = [rem].lst_RemitoLinea.Sum(Function(x) x.vSubTotal) / [rem].lst_RemitoLinea.Sum(Function(x) x.cantidad)
+            ' Same total as the invoice overload, over the delivery note lines: the vSubTotal sum.
+            precioPromedio = [rem].lst_RemitoLinea.Sum(Function(x) x.vSubTotal)
             Me.txtTotal.Value = String.Format("{0:C2}", precioPromedio)
         Else
             Me.txtTotal.Value = String.Format("{0:C2}", [rem].lst_RemitoLinea.Sum(Function(x) x.vSubTotal))

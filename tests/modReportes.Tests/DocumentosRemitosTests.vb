@@ -175,7 +175,8 @@ Public Class DocumentosRemitosTests
     End Sub
 
     ' A note of an invoice to a client: the picking's note with the client's invoice count and the bags of its lines,
-    ' and the note with prices, one row a line at the invoice line's price; the invoice with prices, its line's quantity.
+    ' and the note with prices, one row a line at the invoice line's price; the invoice with prices, its line's quantity;
+    ' without the discount column both still total the lines.
     <Fact>
     Public Sub RemitosDeFactura()
         Sesion()
@@ -204,6 +205,14 @@ Public Class DocumentosRemitosTests
         Precios = New rptFacturaRemitoPrecios(ClsVariablesSesion.Instancia)
         Precios.CargarDatos(Cargar(Of factura)("factura", Fc))
         Assert.Contains(Linea & " | MESA | 5 | 150", ReportProcessor.Listar(Precios))
+        ' Without the discount column the total is still the sum of the lines: 5 MESA at 150.
+        Sql("UPDATE parametro SET valor = '0' WHERE nombre = 'BONIFICACION EN FACTURA PRUEBA'")
+        Precios = New rptFacturaRemitoPrecios(ClsVariablesSesion.Instancia)
+        Precios.CargarDatos(Cargar(Of factura)("factura", Fc))
+        Assert.Contains("txtTotal: " & String.Format("{0:C2}", 750D), ReportProcessor.Listar(Precios))
+        Precios = New rptFacturaRemitoPrecios(ClsVariablesSesion.Instancia)
+        Precios.CargarDatos(Nota)
+        Assert.Contains("txtTotal: " & String.Format("{0:C2}", 750D), ReportProcessor.Listar(Precios))
     End Sub
 
     ' The bag ticket of a note's line: the client, the bag's type and number, and its code in the barcode.
