@@ -100,8 +100,9 @@ Partial Public Class rptResumenComprobantesFormasPago
     ''' </summary>
     Public Sub CargarDatos(desde As Date, hasta As Date, mostrarCostosRemitos As Boolean, Optional conciliados As String = "AMBOS", Optional regReal As Boolean? = Nothing, Optional ByVal SucursalSeleccionada As sucursal = Nothing)
         ' The date range, the cost flag, the real-record filter and the branch pass through
-        ' unchanged. Only conciliados is converted, with CBool.
-        CargarDatos(desde, hasta, mostrarCostosRemitos, CBool(conciliados), regReal, SucursalSeleccionada, False, 0)
+        ' unchanged. Only conciliados is converted: "SI" to True, "NO" to False, any other value
+        ' such as "AMBOS" to Nothing.
+        CargarDatos(desde, hasta, mostrarCostosRemitos, If(conciliados = "SI", True, If(conciliados = "NO", False, New Boolean?)), regReal, SucursalSeleccionada, False, 0)
     End Sub
 
 End Class

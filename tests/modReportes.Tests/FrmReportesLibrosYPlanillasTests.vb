@@ -230,7 +230,8 @@ Public Class FrmReportesLibrosYPlanillasTests
         Next
     End Sub
 
-    ''' <summary>A purchase without payments of its own gets the order 0 and no payment method; "(TODAS)" takes branch 2's invoice and receipt.</summary>
+    ''' <summary>A purchase without payments of its own gets the order 0 and no payment method; "(TODAS)" takes branch 2's invoice and receipt; the short
+    ''' CargarDatos, with its default "AMBOS", loads the session branch's.</summary>
     <Fact>
     Public Sub ResumenComprobantesFormasPago_ComprobantesConSuFormaDePago()
         Comprobantes()
@@ -244,6 +245,10 @@ Public Class FrmReportesLibrosYPlanillasTests
                          CType(Reporte(Frm).DataSource, IEnumerable).Cast(Of Object).Select(Function(f) f.v_Comprobante & " " & f.formaPago & " " & f.ordenFormaPago & " " & CDec(f.importePago).ToString("0")).ToArray)
             Frm.Close()
         Next
+        Dim Rep As New rptResumenComprobantesFormasPago
+        Rep.CargarDatos(#2024-03-01#, #2024-03-31#, False)
+        Assert.Equal({"VENTA/DEBITO B EFECTIVO 1 100", "COMPRA/DEBITO A  0 0", "RECIBO X EFECTIVO 1 40"},
+                     CType(Rep.DataSource, IEnumerable).Cast(Of Object).Select(Function(f) f.v_Comprobante & " " & f.formaPago & " " & f.ordenFormaPago & " " & CDec(f.importePago).ToString("0")).ToArray)
     End Sub
 
     ''' <summary>The branches the report keeps in parSucursales reach the journal query as ids.</summary>
