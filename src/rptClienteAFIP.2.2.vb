@@ -36,9 +36,8 @@ Partial Public Class rptClienteAFIP
         IniciarBarraDeProgresoProcesando(4)
         Try
             IncrementarBarraDeProgresoProcesando(1)
-            ' lstPtvta is required here even though it is optional: its ids filter the debts, and
-            ' Select on Nothing throws.
-            lstDeudores = Deuda.FillList(desde, hasta, lstPtvta.Select(Function(p) p.id).ToList, modEntities.ClsVariablesSesion.Instancia.getConn)
+            ' The ids of lstPtvta filter the debts; without a list, the debts of every point of sale.
+            lstDeudores = Deuda.FillList(desde, hasta, If(lstPtvta, ClsEnumerados.Instancia.lstPtoVta).Select(Function(p) p.id).ToList, modEntities.ClsVariablesSesion.Instancia.getConn)
             IncrementarBarraDeProgresoProcesando(2)
             lstEntidades = entidad.FillListByEntidadIds(lstDeudores.Select(Function(p) p.Entidad_id).Distinct.ToList, ClsVariablesSesion.Instancia.getConn)
             lstTelefonos = telefono.FillListByEntidadIds(lstEntidades.Select(Function(p) p.id).Distinct.ToList, ClsVariablesSesion.Instancia.getConn)

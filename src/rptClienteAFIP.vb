@@ -49,7 +49,8 @@ Partial Public Class rptClienteAFIP
         IniciarBarraDeProgresoProcesando(PASOS)
         Try
             IncrementarBarraDeProgresoProcesando(1)
-            lstDeudores = Deuda.FillList(desde, hasta, lstPtvta.Select(Function(x) x.id).ToList, ClsVariablesSesion.Instancia.getConn)
+            ' Without a list of points of sale, the debts of every point of sale.
+            lstDeudores = Deuda.FillList(desde, hasta, If(lstPtvta, ClsEnumerados.Instancia.lstPtoVta).Select(Function(x) x.id).ToList, ClsVariablesSesion.Instancia.getConn)
 
             IncrementarBarraDeProgresoProcesando(2)
             ' Each query is keyed on the ids from the previous result, so this order must hold. Debts

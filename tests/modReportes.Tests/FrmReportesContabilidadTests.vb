@@ -183,6 +183,10 @@ Public Class FrmReportesContabilidadTests
         Dim Fila = Filas(Frm, "Crosstab1").Cast(Of Object).Single
         Assert.Equal({"PEREZ, ANA", "0005-00000030", "300", "90", "CUENTA CORRIENTE", "ADMINISTRADOR", "ORAN", "01/01/1900"}, {Fila.cliente, Fila.Nro_Factura, CDec(Fila.total_deuda).ToString("0"), CDec(Fila.interes).ToString("0"), Fila.convenio, Fila.vendedor, Fila.localidad, CDate(Fila.fechaVencimiento).ToString("dd/MM/yyyy")})
         Frm.Close()
+        ' Another module may load it without a list of points of sale: the debts of every point of sale.
+        Dim Rpt As New rptClienteAFIP(ClsVariablesSesion.Instancia)
+        Rpt.CargarDatos(#2024-03-01#, #2024-03-31#, 21)
+        Assert.Equal({"PEREZ, ANA 300"}, Campo(Rpt, "Crosstab1", "cliente").Zip(Campo(Rpt, "Crosstab1", "total_deuda"), Function(c, t) c & " " & CDec(t).ToString("0")))
     End Sub
 
 End Class
