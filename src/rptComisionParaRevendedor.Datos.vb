@@ -40,6 +40,9 @@ Partial Public Class rptComisionParaRevendedor
 
             tbxRangoFecha.Value = FuncUtiles.DesdeHastaToLongDateString(desde, hasta)
 
+            ' The parameter is a percentage; the commission takes it as a fraction, 30 gives 0.30.
+            coeficienteGanancia = CDec(parametro.GetValor("PORCENTAJE_GANANCIA_MAXIMA_MAYORISTA", "30", "Porcentaje del 1 al 100 para la ganancia máxima que puede obtener el Revendedor como comisión.")) / 100
+
             ' Must run before CargarParametros, which reads lstFactura.
             ProcesarConsulta(desde, hasta, conciliados)
 

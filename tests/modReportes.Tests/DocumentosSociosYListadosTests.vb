@@ -401,7 +401,9 @@ Public Class DocumentosSociosYListadosTests
         Assert.Single(Filas)
         Assert.Contains("| ANA | ", Filas(0))
         Assert.Contains("| PEREZ, X | ", Filas(0))
-        Assert.EndsWith("| 779050 | YERBA | 120,00 | 150,00 | -30,00 | -0,25 | 150,00", Filas(0).TrimEnd)
+        ' The commission: the sale price less the wholesale price times the parameter's 30%, 150 - 120 * 0,30.
+        Assert.EndsWith("| 779050 | YERBA | 120,00 | 150,00 | -30,00 | -0,25 | 114,000", Filas(0).TrimEnd)
+        Assert.Equal(0.3D, CDec(Rpt.ReportParameters("ComisionMinima").Value))
         Assert.Equal({Vera}, CType(Rpt.ReportParameters("Revendedores").Value, IEnumerable).Cast(Of Integer))
         Assert.Equal({"avera"}, CType(Rpt.ReportParameters("Revendedores").AvailableValues.DataSource, IEnumerable).Cast(Of usuario).Select(Function(u) u.usuario))
     End Sub
