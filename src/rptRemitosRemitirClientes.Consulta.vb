@@ -39,7 +39,7 @@ Partial Public Class rptRemitosRemitirClientes
 
             ' Inner joins, so an invoice line is dropped if its invoice has no matching entity,
             ' client or salesperson. The salesperson is matched on usuario_id against the user's
-            ' entidad_id. f.Entidad, f.Usuario and lst_OrdenEntregaLinea come from the
+            ' id. f.Entidad, f.Usuario and lst_OrdenEntregaLinea come from the
             ' CargarRelaciones call above. Delivered and pending values add up all delivery-order
             ' lines and give 0 when there are none. For example, pending quantities of 3 and 2
             ' give vCantPendiente = 5.
@@ -47,7 +47,7 @@ Partial Public Class rptRemitosRemitirClientes
                 Join fl In lstFactLinea On f.id Equals fl.factura_id
                 Join en In lstEntidad On f.entidad_id Equals en.id
                 Join cl In lstClientes On en.id Equals cl.entidad_id
-                Join v In lstVendedores On f.usuario_id Equals v.entidad_id
+                Join v In lstVendedores On f.usuario_id Equals v.id
                 Select entidad_id = f.entidad_id,
                        ApeyNom = f.Entidad.ApeyNom,
                        cliente_id = cl.entidad_id,

@@ -256,7 +256,10 @@ Public Class FrmReportesClientesTests
         Frm.Close()
     End Sub
 
-    ''' <summary>A sale line of 3 units, 2 of them in a delivery order of which 1 was picked up: 1 left to deliver.</summary>
+    ''' <summary>
+    ''' A sale line of 3 units, 2 of them in a delivery order of which 1 was picked up: 1 left to deliver; and a sale
+    ''' of 1 unit, with no delivery order yet, by the seller 2, whose entity is 9705.
+    ''' </summary>
     <Fact>
     Public Sub RemitosPendientesARemitirCliente_LineasConUnidadesPorEntregar()
         Clientes()
@@ -265,11 +268,16 @@ Public Class FrmReportesClientesTests
         Sql("INSERT INTO orden_entrega (id, nro_orden, fechahora, entidad_id) VALUES (9700, '1', '2024-03-06', 9700)")
         Sql("INSERT INTO orden_entrega_linea (id, orden_entrega_id, factura_linea_id, cantidad) VALUES (9700, 9700, 9700, 2)")
         Sql("INSERT INTO orden_entrega_retiro_linea (orden_entrega_linea_id, cantidad) VALUES (9700, 1)")
+        Sql("INSERT INTO entidad (id, apellido, nombre) VALUES (9705, 'SOSA', 'LUIS')")
+        Sql("INSERT INTO usuario (id, entidad_id, usuario) VALUES (2, 9705, 'lsosa')")
+        Factura(9701, 9701, #2024-03-06#, "VENTA", 50, 9701)
+        Sql("UPDATE factura SET usuario_id = 2 WHERE id = 9701")
         Dim Frm = Abrir("RemitosPendientesARemitirCliente")
         Aceptar(Frm)
-        Assert.Equal({"PEREZ, ANA"}, Columna(Frm, "ApeyNom", "ctbFacturas"))
-        Assert.Equal({1D}, Importes(Columna(Frm, "vCantPendiente", "ctbFacturas")))
-        Assert.Equal({100D}, Importes(Columna(Frm, "vSubTotalP", "ctbFacturas")))
+        Assert.Equal({"PEREZ, ANA", "GOMEZ, LUIS"}, Columna(Frm, "ApeyNom", "ctbFacturas"))
+        Assert.Equal({"ADMINISTRADOR", "SOSA, LUIS"}, Columna(Frm, "vVendedor", "ctbFacturas"))
+        Assert.Equal({1D, 0D}, Importes(Columna(Frm, "vCantPendiente", "ctbFacturas")))
+        Assert.Equal({100D, 0D}, Importes(Columna(Frm, "vSubTotalP", "ctbFacturas")))
         Frm.Close()
     End Sub
 
