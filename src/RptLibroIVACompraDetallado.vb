@@ -93,8 +93,8 @@ Partial Public Class RptLibroIVACompraDetallado
         ctbLibroIva.DataSource = lst.Cast(Of Object).Select(Function(l) New With {
                                         .totNeto = TotalNeto,
                                         l,
-                                        .agruparBanco = processingReport.Parameters("parAgrupar").Value AndAlso l.tarjeta_id > 0,
-                                        .agruparTarjeta = processingReport.Parameters("parAgrupar").Value AndAlso lst_banco_suc_ids.Contains(l.entidad_id),
+                                        .agruparBanco = processingReport.Parameters("parAgrupar").Value AndAlso lst_banco_suc_ids.Contains(l.entidad_id),
+                                        .agruparTarjeta = processingReport.Parameters("parAgrupar").Value AndAlso l.tarjeta_id > 0,
                                         .esNeto = cls.esNeto(l.cuenta_id),
                                         .esExento = cls.esExento(l.entidad_id),
                                         .esImpuesto = lst_impuestos.Contains(l.cuenta_id)

@@ -579,6 +579,37 @@ Public Class PublicasTests
         Frm.Close()
     End Sub
 
+    ' Grouped, a bank's expense goes under its branch, dated at the period's end and with its voucher; the supplier's
+    ' entries name his cost centre.
+    <Fact>
+    Public Sub LibroIvaCompraDetalladoAgrupaElGastoBancarioPorSuBanco()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Sql("INSERT INTO entidad (id, apellido, cuil) VALUES (992605, 'MADERERA', '30-1'), (992610, 'BANCO SUR', '30-9')")
+        Sql("INSERT INTO proveedor (entidad_id, razon_social, condicioniva) VALUES (992605, 'MADERERA SA', 'RESPONSABLE INSCRIPTO')")
+        Sql("INSERT INTO centro_costo (nombre, entidad_id) VALUES ('ASERRADERO', 992605)")
+        Dim Iva = Sql("INSERT INTO cuenta (descripcion) VALUES ('IVA CREDITO FISCAL 21%')")
+        Sql("INSERT INTO impuesto (nombre, tipo, grupo, valor, cuenta_id, orden) VALUES ('IVA 21', 'CREDITO', 'IVA', 21, @p0, 1)", Iva)
+        Sql("INSERT INTO banco_sucursal (id, nombre) VALUES (992610, 'BANCO SUR CENTRO')")
+        Dim CuentaBanco = Sql("INSERT INTO banco_sucursal_cuenta (banco_sucursal_id, descripcion) VALUES (992610, 'CTA CTE')")
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Compra = Sql("INSERT INTO proceso (sucursal_id, fechahora) VALUES (1, '2016-03-10')")
+        Sql("INSERT INTO factura (proceso_id, entidad_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura) VALUES (@p0, 992605, 1, '2016-03-10', 'COMPRA', 'A', '0002-00000311')", Compra)
+        Dim Gasto = Sql("INSERT INTO proceso (proceso_cat_id, sucursal_id, fechahora) VALUES (@p0, 1, '2016-03-15')", Sql("INSERT INTO proceso_cat (descripcion) VALUES ('GASTO BANCARIO')"))
+        Sql("INSERT INTO banco_gasto (proceso_id, banco_sucursal_cuenta_id, fecha) VALUES (@p0, @p1, '2016-03-15')", Gasto, CuentaBanco)
+        Dim Libro = Sql("INSERT INTO libro_iva (periodo, tipo, sucursal_id) VALUES ('2016-03-01', 'COMPRA', 1)")
+        For Each Asiento In {(Compra, 992605, 210), (Gasto, 0, 21)}
+            Dim Id = Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, entidad_id, debe, vencimiento) SELECT id, @p1, @p2, @p3, fechahora FROM proceso WHERE id = @p0", Asiento.Item1, Iva, Asiento.Item2, Asiento.Item3)
+            Sql("INSERT INTO libro_iva_linea (libro_iva_id, libro_diario_id) VALUES (@p0, @p1)", Libro, Id)
+        Next
+        Dim Frm = Abrir("LibroComprasDetallado", #2016-03-01#, #2016-03-31#)
+        Assert.Empty(Pulsar(Frm))
+        Dim Texto = Listado(Frm)
+        Assert.Contains("| IVA   21% | ASERRADERO | 10/3/2016 12:00:00 a. m. | FCC A 0002-00000311 | MADERERA SA | 30-1 | 0 | 0 | 210,0000 | 1", Texto)
+        Assert.Contains("| IVA   21% |  | 31/3/2016 12:00:00 a. m. | GASTO BANCARIO | BANCO SUR CENTRO CTA CTE | 30-9 | 0 | 0 | 21,0000 | 1", Texto)
+        Assert.Equal({"992610"}, Campo(Reporte(Frm), "ctbLibroIva", "proceso_id").Where(Function(p) CStr(p) <> CStr(Compra)).Select(Function(p) CStr(p)))
+        Frm.Close()
+    End Sub
+
     ' The clients' current accounts in the journal (the sub-accounts of the CTA CTE form's parent): debtors of a period
     ' with the balance before it, balances by account, the total before a date, the period by kind of operation, and a
     ' client's statement, by due date or by the date of the receipt that paid it.
