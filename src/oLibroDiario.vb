@@ -891,7 +891,7 @@ Public Class oLibroDiario
                 For Each Fila As DataRow In fill.Rows
                     Dim [Lib] = New oLibroDiario
                     CargarFila(Fila, [Lib])
-                    If Fila("fechahora") IsNot DBNull.Value Then [Lib].Fecha = Date.Parse(Fila("fechahora").ToString)
+                    If Fila("fecha") IsNot DBNull.Value Then [Lib].Fecha = Date.Parse(Fila("fecha").ToString)
                     If Fila("total") IsNot DBNull.Value Then [Lib].total = CDec(Fila("total"))
                     If Fila("iva") IsNot DBNull.Value Then [Lib].iva = CDec(Fila("iva"))
                     If Fila("suntuario") IsNot DBNull.Value Then [Lib].suntuario = CDec(Fila("suntuario"))

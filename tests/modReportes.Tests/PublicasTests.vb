@@ -661,4 +661,20 @@ Public Class PublicasTests
         Assert.Empty(oLibroDiario.FillCuponesPendientesLiq(#2016-04-01#, #2016-04-30#))
     End Sub
 
+    ' The sales VAT book of a month: an invoice's payment and its VAT debit make one row, dated by the invoice.
+    <Fact>
+    Public Sub LibroDiarioLibroDeVentasDelMes()
+        Preparar()
+        Dim Caja = Sql("INSERT INTO cuenta (descripcion) VALUES ('CAJA')")
+        Sql("INSERT INTO forma_pago (nombre, tipo, aplicable, cuenta_id) VALUES ('EFECTIVO', 'EFECTIVO', 'CLIENTE', @p0)", Caja)
+        Dim Iva = Sql("INSERT INTO cuenta (descripcion) VALUES ('IVA DEBITO FISCAL')")
+        Sql("INSERT INTO impuesto (nombre, tipo, valor, cuenta_id) VALUES ('IVA', 'DEBITO', 21, @p0)", Iva)
+        Dim Venta = Sql("INSERT INTO proceso (sucursal_id, fechahora) VALUES (1, '2016-06-08 10:00')")
+        Sql("INSERT INTO factura (proceso_id, entidad_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura) VALUES (@p0, @p1, 1, '2016-06-07', 'VENTA', 'B', '0001-00000031')", Venta, Cliente)
+        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, entidad_id, sucursal_id, debe, haber, vencimiento) VALUES (@p0, @p1, @p3, 1, 121, 0, '2016-06-08'), (@p0, @p2, @p3, 1, 0, 21, '2016-06-08')", Venta, Caja, Iva, Cliente)
+        Dim Fila = oLibroDiario.FillLibroVenta(#2016-06-01#, #2016-06-30#).Single
+        Assert.Equal({121D, 21D}, {Fila.total, Fila.iva})
+        Assert.Equal(#2016-06-07#, Fila.Fecha)
+    End Sub
+
 End Class
