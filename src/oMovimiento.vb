@@ -304,9 +304,7 @@ Public Class oMovimiento
                     ' The subquery repeats the same vWhere, and ?fechahora is bound once for both
                     ' uses. The latest time is therefore taken over the same filtered rows as the
                     ' outer query.
-                    .CommandText &= " GROUP BY producto_stk_id 
-"
-                    .CommandText &= " HAVING CONCAT(producto_stk_id, ' ', fechahora) IN (SELECT CONCAT(producto_stk_id, ' ', max(fechahora)) 
+                    .CommandText &= " AND CONCAT(producto_stk_id, ' ', fechahora) IN (SELECT CONCAT(producto_stk_id, ' ', max(fechahora)) 
 "
                     .CommandText &= " FROM movimiento m " & vWhere & " GROUP BY producto_stk_id)"
                     .Connection = _Conexion

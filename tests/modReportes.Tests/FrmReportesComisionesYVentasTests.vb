@@ -218,6 +218,24 @@ Public Class FrmReportesComisionesYVentasTests
         frm.Close()
     End Sub
 
+    ' A unit moved twice before the period: the deposit it was in before its move of the period is the one of its last move.
+    <Fact>
+    Public Sub MovimientosDepositoAnteriorEsElDelUltimoMovimiento()
+        Preparar()
+        Dim D = Deposito((#2018-02-01#, "INGRESO"))
+        Dim Otro = Sql("INSERT INTO deposito (nombre, sector_id) SELECT 'DEP OTRO 11', sector_id FROM deposito WHERE id = @p0", D.Dep)
+        For Each Mov In {("2018-02-15 10:00", Otro), ("2018-03-07 10:00", D.Dep)}
+            Sql("INSERT INTO movimiento (fechahora, producto_stk_id, deposito_id, usuario_id, movimiento_estado_id) SELECT @p0, producto_stk_id, @p1, 1, movimiento_estado_id FROM movimiento WHERE deposito_id = @p2 AND fechahora = '2018-02-01'", Mov.Item1, Mov.Item2, D.Dep)
+        Next
+        Dim frm = Abrir("MovimientosDeposito")
+        Dim Combo = Filtro(Of ComboBox)(frm)
+        Combo.SelectedIndex = Combo.FindStringExact("DEP PRUEBA 11")
+        Assert.Empty(Pulsar(frm))
+        Dim Texto = Listado(frm)
+        Assert.Matches("\| 7/3/2018 10:00:00 a. m. \| INGRESO \| M11 \| MESA \| DEP PRUEBA 11 \| \d+ \| \d+ \|  \| DEP OTRO 11 \| Ninguno", Texto)
+        frm.Close()
+    End Sub
+
     ' Each payment of a sale is a row of the sales crosstab, counting its amount.
     <Fact>
     Public Sub VentasProductosSinRefinanciacionUnaFilaPorPago()
