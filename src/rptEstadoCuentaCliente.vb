@@ -49,8 +49,23 @@ Partial Public Class rptEstadoCuentaCliente
         ' Para un cliente seleccionado, obtenemos el estado de cuenta incluyendo cuando el saldo a la fecha de "Desde"
         Dim estado = oLibroDiario.FillByEstadoCuentaCliente(desde, hasta, cliente.id, Nothing)
 
-        ' Everything below needs at least one ledger line. With none, no data source is set and
-        ' the prior balance and its parameter stay unset.
+        Dim saldo_anterior_list As New List(Of oLibroDiario)
+        saldo_anterior_list = oLibroDiario.FillSaldoEstadoCuentaCliente(desde, cliente.id, Nothing).ToList
+
+        If saldo_anterior_list.Count > 0 Then
+            Me.txtSaldo.Value = String.Format("{0:C2}", saldo_anterior_list.First.v_Importe)
+            ' The footer TOTAL adds this parameter to sum(importe), so it must be set before
+            ' rendering. With a prior balance of 100 and amounts 50 and -30 (debe minus
+            ' haber), the total is 120.
+            Me.ReportParameters("saldoAnterior").Value = saldo_anterior_list.First.v_Importe
+        Else
+            Me.txtSaldo.Value = String.Format("{0:C2}", 0)
+            ' With no prior balance row, zero keeps the footer total equal to the sum of the
+            ' listed amounts.
+            Me.ReportParameters("saldoAnterior").Value = 0
+        End If
+
+        ' Everything below needs at least one ledger line. With none, no data source is set.
         If estado.Count > 0 Then
             Dim proceso_ids = estado.Select(Function(l) l.proceso_id).ToList
             Dim facturas = factura.FillListByProcesoIds(proceso_ids, modEntities.ClsVariablesSesion.Instancia.getConn)
@@ -100,22 +115,6 @@ Partial Public Class rptEstadoCuentaCliente
                                     l.vencimiento,
                                     ""
                                     )).ToList
-
-            Dim saldo_anterior_list As New List(Of oLibroDiario)
-            saldo_anterior_list = oLibroDiario.FillSaldoEstadoCuentaCliente(desde, cliente.id, Nothing).ToList
-
-            If saldo_anterior_list.Count > 0 Then
-                Me.txtSaldo.Value = String.Format("{0:C2}", saldo_anterior_list.First.v_Importe)
-                ' The footer TOTAL adds this parameter to sum(importe), so it must be set before
-                ' rendering. With a prior balance of 100 and amounts 50 and -30 (debe minus
-                ' haber), the total is 120.
-                Me.ReportParameters("saldoAnterior").Value = saldo_anterior_list.First.v_Importe
-            Else
-                Me.txtSaldo.Value = String.Format("{0:C2}", 0)
-                ' With no prior balance row, zero keeps the footer total equal to the sum of the
-                ' listed amounts.
-                Me.ReportParameters("saldoAnterior").Value = 0
-            End If
 
             Dim lin_ordenada = linesproc.Union(linesfacts)
 

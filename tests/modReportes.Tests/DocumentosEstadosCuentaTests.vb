@@ -72,6 +72,7 @@ Public Class DocumentosEstadosCuentaTests
     End Sub
 
     ' The plain statement: the balance before May, then the lines of May (the invoice falls due in June); the total adds the balance.
+    ' July, with no lines, still shows the balance before it.
     <Fact>
     Public Sub EstadoCuentaCliente_SaldoAnteriorYMovimientosPorFecha()
         Dim Cli = Cliente()
@@ -83,6 +84,10 @@ Public Class DocumentosEstadosCuentaTests
         Assert.Equal(300D, CDec(Rpt.ReportParameters("saldoAnterior").Value))
         Assert.Contains("| Re-X | 77 |  | -400,0000 | ", Listado)
         Assert.DoesNotContain("0001-00000009", Listado)
+        Rpt = New rptEstadoCuentaCliente(ClsVariablesSesion.Instancia)
+        Rpt.CargarDatos(#2019-07-01#, #2019-07-31#, Cli)
+        Assert.Contains("txtSaldo: " & String.Format("{0:C2}", 900D), ReportProcessor.Listar(Rpt))
+        Assert.Equal(900D, CDec(Rpt.ReportParameters("saldoAnterior").Value))
     End Sub
 
     ' The member's statement: the lines falling due in May (the invoice falls due in June).
