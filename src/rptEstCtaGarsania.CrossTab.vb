@@ -13,7 +13,8 @@ Partial Public Class rptEstCtaGarsania
 
         ' Inner join: entries whose proceso is not in lstProcesos are dropped, so the
         ' opening-balance rows survive only through the proceso that AgregarSaldo adds for id 0.
-        Dim items = (From ld In lstLibroDiarioCC
+        ' Entries are kept to the chosen branches, or all with none chosen, as the balance query does.
+        Dim items = (From ld In lstLibroDiarioCC Where lstSucIds.Count = 0 OrElse lstSucIds.Contains(ld.sucursal_id)
                 Join p In lstProcesos On ld.proceso_id Equals p.id
                 Select ld, p, f = lstFacturas.Find(Function(x) ld.proceso_id <> 0 AndAlso (x.proceso_id = ld.proceso_id Or x.anulado = ld.proceso_id)), r = lstRecibos.Find(Function(x) ld.proceso_id <> 0 AndAlso (x.proceso_id = ld.proceso_id Or x.anulado = ld.proceso_id))
                 ).Select(Function(a) New With {a.ld, a.p, .f = If(a.f Is Nothing, New factura, a.f), .r = If(a.r Is Nothing, New recibo, a.r), .vObservaciones = If(a.f Is Nothing, If(a.r Is Nothing, "", a.r.observaciones), a.f.observacion), .marcado = a.r Is Nothing And lstDeudaCC.Exists(Function(x) x.comprobante = a.ld.comprobante And x.cuota = a.ld.cuota And x.cuenta_id = a.ld.cuenta_id And x.sucursal_id = a.ld.sucursal_id)}

@@ -126,7 +126,7 @@ Partial Public Class rptEstCtaGarsania_Resguardo
         CargarCrossTab(Me.lstLibroDiario, Me.ctbTodo, SucursalIds, Nothing, lstCuotas)
         ' This runs after CargarCrossTab, so the totals include the Saldo Anterior and Posterior
         ' rows it added to lstLibroDiario.
-        Dim lstTotal = Me.lstLibroDiario.Union(lstLibroDiarioCF).Union(lstLibroDiarioSenia).ToList
+        Dim lstTotal = Me.lstLibroDiario.Where(Function(x) SucursalIds.Count = 0 OrElse SucursalIds.Contains(x.sucursal_id)).Union(lstLibroDiarioCF).Union(lstLibroDiarioSenia).ToList
         CargarCrossTabTotales(lstTotal, Me.ctbTotal)
 
         If Me.ctbEstadoCuenta.ColumnGroups.Count > 1 Or Me.ctbCreditoFavor.ColumnGroups.Count > 1 Or Me.ctbSenias.ColumnGroups.Count > 1 Then
@@ -171,7 +171,7 @@ Partial Public Class rptEstCtaGarsania_Resguardo
         ' receipt, then the process category plus comprobante. A row is marked only when it has no
         ' receipt and matches an instalment on comprobante, cuota, cuenta and sucursal. It counts
         ' as overdue when it is also due before today.
-        Dim lstTodo = (From ld In lstLibroDiario
+        Dim lstTodo = (From ld In lstLibroDiario Where lstSucIds.Count = 0 OrElse lstSucIds.Contains(ld.sucursal_id)
                       Join p In lstProcesos On ld.proceso_id Equals p.id
                       Let fac = lstFacturas.Find(Function(x) x.proceso_id = ld.proceso_id Or x.anulado = ld.proceso_id), rec = lstRecibos.Find(Function(x) x.proceso_id = ld.proceso_id Or x.anulado = ld.proceso_id)
                       Select ld, p, f = If(fac Is Nothing, New factura, fac), r = If(rec Is Nothing, New recibo, rec) _
