@@ -84,12 +84,12 @@ Partial Public Class rptComprobCompostura
 
         ' A reduced copy gets its customer data from AdecuarReducida instead.
         If Not comprobanteReducido Then
-            Dim ctbCliProp2 = (From gn In lstGeneral Where (gn.tipo = "PRODUCTO_STK" And (gn.visibilidad = "C" Or gn.visibilidad = "T"))).ToList
+            Dim ctbCliProp2 = (From gn In lstGeneral Where (gn.visibilidad = "C" Or gn.visibilidad = "T")).ToList
             Dim lstFinal = (From x In ctbCliProp2 Select New With {.tipo = x.tipo, .producto_stk_prop_id = x.producto_stk_prop_id, .producto_stk_id = x.producto_stk_id, .producto_prop_id = x.producto_prop_id, .propiedad = Trim(x.propiedad), .descripcion = x.descripcion, .valor = x.valor, .responsable = x.responsable, .producto = x.producto, .stk_prop_id = x.stk_prop_id, .orden = x.orden}).ToList
             ctbCliProp.DataSource = lstFinal
         End If
 
-        Dim ctbProvProp2 = (From gn In lstGeneral Where (gn.tipo = "PRODUCTO_STK" And (gn.visibilidad = "P" Or gn.visibilidad = "T"))).ToList
+        Dim ctbProvProp2 = (From gn In lstGeneral Where (gn.visibilidad = "P" Or gn.visibilidad = "T")).ToList
         Dim lstFinal2 = (From x In ctbProvProp2 Select New With {.tipo = x.tipo, .producto_stk_prop_id = x.producto_stk_prop_id, .producto_stk_id = x.producto_stk_id, .producto_prop_id = x.producto_prop_id, .propiedad = Trim(x.propiedad), .descripcion = x.descripcion, .valor = x.valor, .responsable = x.responsable, .producto = x.producto, .stk_prop_id = x.stk_prop_id, .orden = x.orden}).ToList
         ctbProvProp.DataSource = lstFinal2
     End Sub

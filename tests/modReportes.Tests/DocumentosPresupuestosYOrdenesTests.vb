@@ -93,8 +93,13 @@ Public Class DocumentosPresupuestosYOrdenesTests
         Dim Rpt As New rptComprobCompostura(ClsVariablesSesion.Instancia)
         Dim Ot = Orden()
         Ot.anticipo = 500
+        Dim Herramientas = Sql("INSERT INTO rubro (descripcion) VALUES ('HERRAMIENTAS')")
+        Sql("UPDATE producto SET rubro_id = @p0 WHERE id = @p1", Herramientas, Ot.lst_OrdenProducto_stk(0).Producto_stk.producto_id)
+        Dim Modelo = Sql("INSERT INTO propiedad (nombre, titulo, pertenece, visibilidad, rubro_id) VALUES ('MODELO', 'MODELO', 'PRODUCTO', 'T', @p0)", Herramientas)
+        Sql("INSERT INTO propiedad_producto (producto_id, propiedad_id, valor) VALUES (@p0, @p1, 'GSB 13')", Ot.lst_OrdenProducto_stk(0).Producto_stk.producto_id, Modelo)
         Rpt.CargarDatos(Ot, True, True)
         Dim Listado = Listar(Rpt)
+        Assert.Equal({"MODELO GSB 13", "MODELO GSB 13"}, {Campo(Rpt, "ctbCliProp", "propiedad").Single & " " & Campo(Rpt, "ctbCliProp", "valor").Single, Campo(Rpt, "ctbProvProp", "propiedad").Single & " " & Campo(Rpt, "ctbProvProp", "valor").Single})
         Assert.Contains("OT-55 |", Listado)
         Assert.Contains("CAMBIO DE CARBONES | COMPLETO | 1500,00", Listado)
         Assert.Contains("EMPRESA | GRASA | 2,000 | 200,00000", Listado)
