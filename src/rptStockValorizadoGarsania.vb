@@ -85,9 +85,8 @@ Partial Public Class rptStockValorizadoGarsania
                 ss += r.id & ","
             Next
             ' Drops the trailing comma, e.g. ids 3 and 7 give "3,7," and then "3,7". An empty
-            ' category list leaves ss as "", and Remove(-1) then throws
-            ' ArgumentOutOfRangeException.
-            ss = ss.Remove(ss.Length - 1)
+            ' category list leaves ss as "", which filters no category.
+            ss = ss.TrimEnd(","c)
             ' Unlike the call without categories, the first argument also follows IncluirSinStock
             ' here.
             lstProdStk = producto_stk.FillListByParameters(IncluirSinStock, "", "", "", ss, "", ClsVariablesSesion.Instancia.Sucursal.id, 0, 0, True, 0, "", IncluirSinStock, False, Nothing, "", 0, 0, Nothing, False, Nothing, False, Nothing, Date.MinValue, Date.MinValue, False, 0, False, 0D, Nothing, Nothing)

@@ -195,7 +195,7 @@ Public Class DocumentosSociosYListadosTests
         Return Mapeo.PorId(Of rubro)(ClsVariablesSesion.Instancia.getConn, "rubro", Rubro)
     End Function
 
-    ' The valued stock of a category: each unit with its material's cost; the stock by category before, its cost and public price by depot.
+    ' The valued stock of a category (of every category when none is given): each unit with its material's cost; the stock by category before, its cost and public price by depot.
     <Fact>
     Public Sub StockValorizadoYProductosPorRubro_CostoDeLosMateriales()
         Dim Bebidas = Stock()
@@ -206,6 +206,9 @@ Public Class DocumentosSociosYListadosTests
         Assert.Contains("PESOS | ", Listado)
         Assert.Contains("| 2,000 | 80,0000000 | ", Listado)
         Assert.Contains("| BEBIDAS | AGUA | 0 | 30,00 | 779001 | 1,000", Listado)
+        Dim SinRubros As New rptStockValorizadoGarsania(ClsVariablesSesion.Instancia)
+        SinRubros.CargarDatos(New List(Of rubro))
+        Assert.Contains("| BEBIDAS | AGUA | 0 | 30,00 | 779001 | 1,000", ReportProcessor.Listar(SinRubros))
         Dim Anterior As New rptProductosXRubroGarsania_Anterior(ClsVariablesSesion.Instancia)
         Anterior.CargarDatos(New List(Of rubro) From {Bebidas})
         Listado = ReportProcessor.Listar(Anterior)
