@@ -64,16 +64,16 @@ Partial Public Class rptAnalisisDeStock
             If lstProvSelec.Count <> lstProvSelecNuevas.Count OrElse lstProvSelec.Except(lstProvSelecNuevas).ToList.Count > 0 Then
                 lstProvSelec = lstProvSelecNuevas
 
-                ' A row is kept if any of its product's suppliers is selected. An empty selection
-                ' empties the report.
+                ' A row is kept if any of its product's suppliers is selected; a product without
+                ' supplier counts as "Sin Proveedor" (id 0). An empty selection empties the report.
                 Dim lstPCAUX = (From p1 In lstPC
-                                Where p1.Producto.vLstProvedores.Exists(Function(x) lstProvSelec.Exists(Function(y) y = x.id))
+                                Where p1.Producto.vLstProvedores.DefaultIfEmpty(New proveedor).Any(Function(x) lstProvSelec.Exists(Function(y) y = x.id))
                                 ).ToList
                 Dim lstProdStkAUX = (From p1 In lstProdStk
-                                     Where p1.Producto.vLstProvedores.Exists(Function(x) lstProvSelec.Exists(Function(y) y = x.id))
+                                     Where p1.Producto.vLstProvedores.DefaultIfEmpty(New proveedor).Any(Function(x) lstProvSelec.Exists(Function(y) y = x.id))
                                      ).ToList
                 Dim lstProdSinStockAUX = (From p1 In lstProdSinStock
-                                          Where p1.vLstProvedores.Exists(Function(x) lstProvSelec.Exists(Function(y) y = x.id))
+                                          Where p1.vLstProvedores.DefaultIfEmpty(New proveedor).Any(Function(x) lstProvSelec.Exists(Function(y) y = x.id))
                                           ).ToList
                 CargarDataSource(lstProdStkAUX, lstPCAUX, lstProdSinStockAUX)
 

@@ -184,7 +184,7 @@ Public Class FrmReportesStockTests
         Frm.Close()
     End Sub
 
-    ''' <summary>Stock analysis of the categories ticked: a product counted once, its stock against its minimum.</summary>
+    ''' <summary>Stock analysis of the categories ticked: a product counted once, its stock against its minimum; "Sin Proveedor" alone keeps the products without a supplier.</summary>
     <Fact>
     Public Sub AnalisisDeStock_ProductoUnaVezConSuFaltante()
         Datos()
@@ -194,6 +194,16 @@ Public Class FrmReportesStockTests
         Aceptar(Frm)
         Dim Fila = Datos(Frm, "Crosstab1").Single
         Assert.Equal({"GASEOSA", "4", "10", "6"}, {Fila.descripcion, CDec(Fila.TotCantidad).ToString("0"), CDec(Fila.stockminimo).ToString("0"), CDec(Fila.cantidadFaltante).ToString("0")})
+        Sql("INSERT INTO entidad (id, apellido) VALUES (9700, 'SODERIA SA')")
+        Sql("INSERT INTO proveedor (id, entidad_id, razon_social) VALUES (9700, 9700, 'SODERIA SA')")
+        Sql("INSERT INTO producto (id, cod_bar, descripcion, rubro_id) VALUES (9702, 'S1', 'SODA', 9701)")
+        Sql("INSERT INTO tipo_producto_calculo (id, tipo) VALUES (9700, 'CODIGO')")
+        Sql("INSERT INTO producto_calculo (producto_id, tipo_producto_calculo_id, proveedor_id) VALUES (9702, 9700, 9700)")
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Aceptar(Frm)
+        Reporte(Frm).ReportParameters("parProveedor").Value = New Integer() {0}
+        Telerik.Reporting.Processing.ReportProcessor.Listar(Reporte(Frm))
+        Assert.Equal({"GASEOSA"}, Datos(Frm, "Crosstab1").Select(Function(f) CStr(f.descripcion)))
         Frm.Close()
     End Sub
 
