@@ -76,6 +76,9 @@ Partial Public Class rptStockMinimoPropiedades
                 If tskCargarData.IsFaulted Then Throw tskCargarData.Exception
             Loop
         Catch ex As Exception
+            clsLay.CerrarBarraProgreso()
+            ' A faulted task arrives as an AggregateException, so its inner error is shown.
+            System.Windows.Forms.MessageBox.Show("ha ocurrido un inconveniente." & vbNewLine & "Problema: " & If(ex.InnerException IsNot Nothing, ex.InnerException.Message, ex.Message), "Advertencia", System.Windows.Forms.MessageBoxButtons.OK, System.Windows.Forms.MessageBoxIcon.Information)
         End Try
         ' This is outside the Try, so the progress bar closes whether loading succeeded or failed.
         clsLay.CerrarBarraProgreso()
