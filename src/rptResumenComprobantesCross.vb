@@ -101,7 +101,8 @@ Partial Public Class rptResumenComprobantesCross
     Public Sub CargarDatos(desde As Date, hasta As Date, mostrarCostosRemitos As Boolean, Optional conciliados As String = "AMBOS", Optional regReal As Boolean? = Nothing, Optional SucursalSeleccionada As sucursal = Nothing)
         ' The last two arguments are always False and 0 through this overload. Callers that need
         ' other values must call the full overload directly. Arguments are passed by position, so
-        ' a reordering of the full overload's parameters must be matched here.
-        CargarDatos(desde, hasta, mostrarCostosRemitos, conciliados, regReal, SucursalSeleccionada, False, 0)
+        ' a reordering of the full overload's parameters must be matched here. conciliados "SI" is
+        ' True, "NO" False, any other value such as "AMBOS" Nothing.
+        CargarDatos(desde, hasta, mostrarCostosRemitos, If(conciliados = "SI", True, If(conciliados = "NO", False, New Boolean?)), regReal, SucursalSeleccionada, False, 0)
     End Sub
 End Class

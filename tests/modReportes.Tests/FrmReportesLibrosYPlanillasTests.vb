@@ -215,7 +215,8 @@ Public Class FrmReportesLibrosYPlanillasTests
         ClsEnumerados.Instancia = New ClsEnumerados
     End Sub
 
-    ''' <summary>The summaries of the session's branch or of the chosen one ("(TODAS)": every branch), with the delivery notes' costs or not.</summary>
+    ''' <summary>The summaries of the session's branch or of the chosen one ("(TODAS)": every branch), with the delivery notes' costs or not; the short
+    ''' CargarDatos, with its default "AMBOS", loads the session branch's.</summary>
     <Fact>
     Public Sub ResumenComprobantes_FacturasRecibosYRemitosDelPeriodo()
         Comprobantes()
@@ -228,6 +229,10 @@ Public Class FrmReportesLibrosYPlanillasTests
                          Filas(Frm, "ctbComprobantes").Select(Function(f) f.Comprobante & " " & f.Numero & " " & f.Nombre & " " & CDec(f.recaudado).ToString("0")).ToArray)
             Frm.Close()
         Next
+        Dim Rep As New rptResumenComprobantesCross
+        Rep.CargarDatos(#2024-03-01#, #2024-03-31#, False)
+        Assert.Equal({"VENTA/DEBITO B 0001-00000010 PEREZ, ANA 100", "RECIBO X 15  40", "REMITO CLIENTE R-7 GOMEZ, LUIS 30"},
+                     CType(CType(Rep.Items.Find("ctbComprobantes", True)(0), Telerik.Reporting.DataItem).DataSource, IEnumerable).Cast(Of Object).Select(Function(f) f.Comprobante & " " & f.Numero & " " & f.Nombre & " " & CDec(f.recaudado).ToString("0")).ToArray)
     End Sub
 
     ''' <summary>A purchase without payments of its own gets the order 0 and no payment method; "(TODAS)" takes branch 2's invoice and receipt; the short
