@@ -30,8 +30,9 @@ Partial Public Class rptEstCtaGarsania_AntesDeT2019
 
         ' The inner join drops any entry whose proceso_id has no matching proceso. Find also
         ' matches on anulado, so an annulling process is linked to the document it annulled, and
-        ' only the first match is kept.
-        Dim detalleCC = From ld In lstLibroDiarioCC
+        ' only the first match is kept. Entries are kept to the chosen branches, or all with none
+        ' chosen, as the balance query does.
+        Dim detalleCC = From ld In lstLibroDiarioCC Where lstSucIds.Count = 0 OrElse lstSucIds.Contains(ld.sucursal_id)
                         Join p In lstProcesos On ld.proceso_id Equals p.id
                         Select ld,
                             p,

@@ -71,7 +71,7 @@ Public Class DocumentosEstadosCuentaTests
         Next
     End Sub
 
-    ' With only branch 1 chosen, the statement leaves out the invoice of branch 2, as its balance and debts do.
+    ' With only branch 1 chosen, both statements leave out the invoice of branch 2, as their balance and debts do.
     <Fact>
     Public Sub EstCtaGarsania_SoloLasSucursalesElegidas()
         Dim Cli = Cliente()
@@ -79,12 +79,13 @@ Public Class DocumentosEstadosCuentaTests
         Dim Otra = Proceso("VENTA", #2019-05-15#)
         Sql("INSERT INTO factura (proceso_id, entidad_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura) VALUES (@p0, @p1, 2, '2019-05-15', 'VENTA', 'B', '0002-00000011')", Otra, Cli.id)
         Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, entidad_id, sucursal_id, debe, haber, vencimiento, comprobante) VALUES (@p0, 11410000, @p1, 2, 700, 0, '2019-05-15', 'FC 11')", Otra, Cli.id)
-        Dim Rpt As New rptEstCtaGarsania(ClsVariablesSesion.Instancia)
-        Rpt.CargarDatos(#2019-05-01#, #2019-05-31#, Cli)
-        Rpt.ReportParameters("parSucursales").Value = New List(Of Integer) From {1}
-        Dim Listado = ReportProcessor.Listar(Rpt)
-        Assert.Contains("| FC B 0001-00000010 | ", Listado)
-        Assert.DoesNotContain("0002-00000011", Listado)
+        For Each Rpt As Object In {New rptEstCtaGarsania(ClsVariablesSesion.Instancia), New rptEstCtaGarsania_AntesDeT2019(ClsVariablesSesion.Instancia)}
+            Rpt.CargarDatos(#2019-05-01#, #2019-05-31#, Cli)
+            Rpt.ReportParameters("parSucursales").Value = New List(Of Integer) From {1}
+            Dim Listado = ReportProcessor.Listar(Rpt)
+            Assert.Contains("| FC B 0001-00000010 | ", Listado)
+            Assert.DoesNotContain("0002-00000011", Listado)
+        Next
     End Sub
 
     ' The plain statement: the balance before May, then the lines of May (the invoice falls due in June); the total adds the balance.
