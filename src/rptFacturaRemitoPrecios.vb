@@ -185,18 +185,11 @@ Public Class rptFacturaRemitoPrecios
         'Cargo Totales y Formas de Pago
         '*******************************
 
-        Dim precioPromedio As Decimal
-
         Me.ctbLineasPresup.DataSource = srcFactLin
 
-        If Not bln_MostrarBonificacionEnComprobante Then
-            ' With the discount column off, the total box still shows the sum of line subtotals,
-            ' taken over every line including those dropped by the quantity filter.
-            precioPromedio = fact.lst_FacturaLinea.Sum(Function(x) x.v_Subtotal)
-            Me.txtTotal.Value = String.Format("{0:C2}", precioPromedio)
-        Else
-            Me.txtTotal.Value = String.Format("{0:C2}", fact.lst_FacturaLinea.Sum(Function(x) x.v_Subtotal))
-        End If
+        ' With the discount column on or off, the total box shows the sum of line subtotals,
+        ' taken over every line including those dropped by the quantity filter.
+        Me.txtTotal.Value = String.Format("{0:C2}", fact.lst_FacturaLinea.Sum(Function(x) x.v_Subtotal))
 
         Dim vListaPrecios As lista_precio = fact.vListaPrecio
         Me.tbxListaPrecios.Value = $"{vListaPrecios.nombre} - {vListaPrecios.descripcion}"
@@ -375,17 +368,10 @@ Public Class rptFacturaRemitoPrecios
         '*Cargo Totales y Formas de Pago
         '************************************************************************
 
-        Dim precioPromedio As Decimal
-
         Me.ctbLineasPresup.DataSource = srcFactLin
 
-        If Not bln_MostrarBonificacionEnComprobante Then
-            ' Same total as the invoice overload, over the delivery note lines: the vSubTotal sum.
-            precioPromedio = [rem].lst_RemitoLinea.Sum(Function(x) x.vSubTotal)
-            Me.txtTotal.Value = String.Format("{0:C2}", precioPromedio)
-        Else
-            Me.txtTotal.Value = String.Format("{0:C2}", [rem].lst_RemitoLinea.Sum(Function(x) x.vSubTotal))
-        End If
+        ' Same total as the invoice overload, over the delivery note lines: the vSubTotal sum.
+        Me.txtTotal.Value = String.Format("{0:C2}", [rem].lst_RemitoLinea.Sum(Function(x) x.vSubTotal))
 
         ' Delivery notes never show a price list.
         Me.tbxListaPrecios.Visible = False
