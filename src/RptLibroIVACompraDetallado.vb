@@ -69,9 +69,8 @@ Partial Public Class RptLibroIVACompraDetallado
         lst = cls.getSource(Nothing)
 
         ' Only the first row of each proceso_id counts, so a process split over several rows adds
-        ' its net once. CInt rounds each value to a whole number: rows (5, 100.4), (5, 100.4), (7,
-        ' 50) give 100 + 50 = 150.
-        TotalNeto = lst.Cast(Of Object).GroupBy(Function(l) l.proceso_id, Function(proceso_id, a) New With {proceso_id, .Group = a}).Select(Function(a) a.Group.First()).Sum(Function(x) CInt(x.neto))
+        ' its net once: rows (5, 100.4), (5, 100.4), (7, 50) give 100.4 + 50 = 150.4.
+        TotalNeto = lst.Cast(Of Object).GroupBy(Function(l) l.proceso_id, Function(proceso_id, a) New With {proceso_id, .Group = a}).Select(Function(a) a.Group.First()).Sum(Function(x) CDec(x.neto))
 
         ' An empty period only shows a warning; the report still renders with no rows.
         If lst.Count = 0 Then

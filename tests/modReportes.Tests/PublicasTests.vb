@@ -610,6 +610,25 @@ Public Class PublicasTests
         Frm.Close()
     End Sub
 
+    ' The book's net total keeps the cents of an operation's net expense.
+    <Fact>
+    Public Sub LibroIvaCompraDetalladoTotalNetoConCentavos()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Dim Gasto = Sql("INSERT INTO cuenta (descripcion) VALUES ('MERCADERIA')")
+        Sql("INSERT INTO gasto_tipo (descripcion, cuenta_id) VALUES ('MERCADERIA', @p0)", Gasto)
+        Dim Iva = Sql("INSERT INTO cuenta (descripcion) VALUES ('IVA CREDITO FISCAL 21%')")
+        Sql("INSERT INTO impuesto (nombre, tipo, grupo, valor, cuenta_id, orden) VALUES ('IVA 21', 'CREDITO', 'IVA', 21, @p0, 1)", Iva)
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Proceso = Sql("INSERT INTO proceso (sucursal_id, fechahora) VALUES (1, '2016-03-10')")
+        Dim Asiento = Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, debe, vencimiento) VALUES (@p0, @p1, 21.13, '2016-03-10')", Proceso, Iva)
+        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, debe, vencimiento) VALUES (@p0, @p1, 100.60, '2016-03-10')", Proceso, Gasto)
+        Sql("INSERT INTO libro_iva_linea (libro_iva_id, libro_diario_id) VALUES (@p0, @p1)", Sql("INSERT INTO libro_iva (periodo, tipo, sucursal_id) VALUES ('2016-03-01', 'COMPRA', 1)"), Asiento)
+        Dim Frm = Abrir("LibroComprasDetallado", #2016-03-01#, #2016-03-31#)
+        Assert.Empty(Pulsar(Frm))
+        Assert.Equal({100.6D, 100.6D}, Campo(Reporte(Frm), "ctbLibroIva", "totNeto").Select(Function(t) CDec(t)))
+        Frm.Close()
+    End Sub
+
     ' The clients' current accounts in the journal (the sub-accounts of the CTA CTE form's parent): debtors of a period
     ' with the balance before it, balances by account, the total before a date, the period by kind of operation, and a
     ' client's statement, by due date or by the date of the receipt that paid it.
