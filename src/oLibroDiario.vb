@@ -187,6 +187,7 @@ Public Class oLibroDiario
                     Dim g = Me.Proceso.Proceso.lstGasto.First
                     Return "G " & g.tipo & " " & g.comprobante
                 End If
+                Return Me.Proceso.comprobante
             Else
                 Return Me.Proceso.comprobante
             End If

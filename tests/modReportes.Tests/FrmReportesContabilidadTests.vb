@@ -72,6 +72,18 @@ Public Class FrmReportesContabilidadTests
         Next
     End Sub
 
+    ' An operation with no document of its own, under a parent operation without expenses, shows its own voucher.
+    <Fact>
+    Public Sub LibroMayor_OperacionHijaSinGastosMuestraSuComprobante()
+        Datos()
+        Sql("UPDATE proceso SET proceso_id = 9801, comprobante = 'AJ 0001-00000007' WHERE id = 9800")
+        Dim Frm = Abrir("LibroMayorOPInt", #2024-03-10#)
+        Pulsar(Frm, "btnSeleccionarCuentas", Function(F) ElegirCuenta(F, 9800))
+        Assert.Empty(Pulsar(Frm))
+        Assert.Equal("Op:9800 AJ 0001-00000007 VENTA CONTADO", CType(Reporte(Frm).DataSource, IList).Cast(Of Object).Single.v_observacion)
+        Frm.Close()
+    End Sub
+
     <Fact>
     Public Sub LibroMayor_SinCuentasElegidasSenalaElBotonYNoArmaReporte()
         Datos()
