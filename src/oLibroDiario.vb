@@ -666,7 +666,7 @@ Public Class oLibroDiario
         End Using
 
         Dim saldos As New List(Of oLibroDiario)
-        saldos = saldosFormasPago(modEntities.ClsVariablesSesion.Instancia.Sucursal.id, fdesde.Date, _Conexion)
+        saldos = saldosFormasPago(If(SucursalSel Is Nothing, modEntities.ClsVariablesSesion.Instancia.Sucursal.id, SucursalSel.id), fdesde.Date, _Conexion)
 
         Dim l As New List(Of oLibroDiario)
         If fill.Rows.Count > 0 Then

@@ -338,6 +338,20 @@ Public Class PublicasTests
         End Try
     End Sub
 
+    ' The journal's cash sheet of another branch than the session's carries that branch's balance from before the period.
+    <Fact>
+    Public Sub LibroDiarioCajaDeOtraSucursalConSuSaldoAnterior()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Dim Moneda = Sql("INSERT INTO moneda (nombre) VALUES ('PESOS')")
+        Dim Cuenta = Sql("INSERT INTO cuenta (descripcion, moneda_id) VALUES ('CAJA PUB43', @p0)", Moneda)
+        Sql("INSERT INTO forma_pago (nombre, tipo, cuenta_id) VALUES ('EFECTIVO PUB43', 'EFECTIVO', @p0)", Cuenta)
+        Dim Antes = Sql("INSERT INTO proceso (sucursal_id, fechahora) VALUES (1, '2015-08-20 10:00')")
+        Dim Venta = Sql("INSERT INTO proceso (sucursal_id, fechahora) VALUES (2, '2015-09-05 10:00')")
+        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, moneda_id, sucursal_id, debe, vencimiento) VALUES (@p0, @p2, @p3, 1, 100, '2015-08-20'), (@p0, @p2, @p3, 2, 40, '2015-08-20'), (@p1, @p2, @p3, 2, 500, '2015-09-05')", Antes, Venta, Cuenta, Moneda)
+        Dim Fila = oLibroDiario.FillList(#2015-09-01#, #2015-09-30#, ClsVariablesSesion.Instancia.getConn, , New sucursal With {.id = 2}).Single
+        Assert.Equal({CDec(Venta), 500D, 40D}, {CDec(Fila.proceso_id), Fila.Ingresos, Fila.SaldoAnte})
+    End Sub
+
     ' The sorting a report's user picks: the first column registered until one is chosen, then the choice with the
     ' others after it, ascending, as a tiebreaker; the parameters are added once.
     <Fact>
