@@ -1446,6 +1446,8 @@ Public Class oLibroDiario
                 Else
                     .CommandText &= " AND l.sucursal_id=?sucursal_id"
                     .Parameters.AddWithValue("?sucursal_id", ClsVariablesSesion.Instancia.Sucursal.id)
+                    ' The opening and future balances below take the same branch.
+                    lstSucIds = New List(Of Integer) From {ClsVariablesSesion.Instancia.Sucursal.id}
                 End If
                 If ExcluirEntidadID > 0 Then
                     .CommandText &= " AND l.entidad_id<>?entidad_id"
@@ -1563,9 +1565,9 @@ Public Class oLibroDiario
                         End If
                     End If
                 Next
-                ' Balance rows are appended after all instalment rows; the dates set above decide
-                ' their place once the list is sorted.
-                l.AddRange(saldos)
+                ' Balance rows, but the excluded entity's, are appended after all instalment rows;
+                ' the dates set above decide their place once the list is sorted.
+                l.AddRange(saldos.Where(Function(s) ExcluirEntidadID = 0 OrElse s.entidad_id <> ExcluirEntidadID))
 
                 For Each entlib In saldosfuturos
                     If ExcluirEntidadID <> entlib.entidad_id Then
@@ -1584,7 +1586,7 @@ Public Class oLibroDiario
                         End If
                     End If
                 Next
-                l.AddRange(saldosfuturos)
+                l.AddRange(saldosfuturos.Where(Function(s) ExcluirEntidadID = 0 OrElse s.entidad_id <> ExcluirEntidadID))
 
                 Return l
             End With

@@ -671,6 +671,23 @@ Public Class PublicasTests
         Assert.Equal(100D, oLibroDiario.FillSaldoEstadoCuentaCliente(#2016-02-01#, Cliente).Single.debe)
     End Sub
 
+    ' Debts by due date with no branch list keep the balances before and after the period to the session's branch,
+    ' as the debts themselves; an excluded client has no rows at all.
+    <Fact>
+    Public Sub LibroDiarioDeudoresPorVencimientoConSaldosDeLaSucursal()
+        Preparar()
+        Sql("INSERT INTO sucursal (id, empresa_id, nombre, nro) VALUES (2, 1, 'NORTE', 2)")
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Sql("INSERT INTO moneda (id, nombre) VALUES (1, 'PESOS')")
+        Dim Cuenta = Sql("INSERT INTO cuenta (descripcion, madre_id) VALUES ('DEUDORES POR VENTAS', @p0)", Sql("INSERT INTO cuenta (descripcion) VALUES ('DEUDORES')"))
+        Sql("INSERT INTO forma_pago (nombre, tipo, aplicable, cuenta_id) VALUES ('CTA CTE', 'CTA CTE', 'CLIENTE', @p0)", Cuenta)
+        ClsEnumerados.Instancia = New ClsEnumerados
+        Dim Venta = Sql("INSERT INTO proceso (sucursal_id, fechahora) VALUES (1, '2016-02-10')")
+        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, entidad_id, sucursal_id, debe, vencimiento, comprobante) VALUES (@p0, @p1, @p2, 1, 100, '2016-01-10', 'FC 1'), (@p0, @p1, @p2, 2, 200, '2016-01-10', 'FC 2'), (@p0, @p1, @p2, 1, 700, '2016-02-10', 'FC 3'), (@p0, @p1, @p2, 2, 300, '2016-03-10', 'FC 4')", Venta, Cuenta, Cliente)
+        Assert.Equal({"0 100", Venta & " 700"}, oLibroDiario.FillDeudoresGroupVencimiento(#2016-02-01#, #2016-02-29#).Select(Function(x) x.proceso_id & " " & x.debe.ToString("0")).OrderBy(Function(x) x))
+        Assert.Empty(oLibroDiario.FillDeudoresGroupVencimiento(#2016-02-01#, #2016-02-29#, ExcluirEntidadID:=Cliente))
+    End Sub
+
     ' A client's card coupon in the journal: to collect while it is due and unreconciled, pending settlement until a
     ' settlement line takes it, and among the card's entries of the period.
     <Fact>
