@@ -274,8 +274,8 @@ Public Class oLibroDiario
     ''' leaves the field as it was.
     ''' </summary>
     Public Shared Sub CargarFila(Fila As DataRow, o As oLibroDiario)
-        ' Any failure is caught here and shown in a message box. Fields assigned before the
-        ' failing column stay set, and the caller still adds the partly filled object to its list.
+        ' A failure is shown in a message box and thrown on, so the caller adds no partly filled
+        ' object to its list.
         Try
             ' Dates are read back through their string form with Date.Parse, which uses the
             ' current culture.
@@ -335,7 +335,8 @@ Public Class oLibroDiario
                 End If
             End If
         Catch ex As Exception
-            MsgBox(Fila("fechahora").ToString)
+            MsgBox(ex.Message)
+            Throw
         End Try
     End Sub
     ''' <summary>
