@@ -395,7 +395,7 @@ Public Class FrmReportesLibrosYPlanillasTests
         Assert.Empty(Pulsar(Frm))
         Assert.Equal({"FCC A 0003-00000077 DISTRIBUIDORA SUR SA IVA 0 21", "FCC A 0003-00000077 DISTRIBUIDORA SUR SA MERCADERIA COMPRAS 100 0"},
                      Filas(Frm, "ctbLibroIva").Select(Function(r) r.comprobante & " " & r.vEntidad & " " & CStr(r.Cuenta_Descripcion).Trim & " " & CDec(r.neto).ToString("0") & " " & CDec(r.impuesto).ToString("0")).ToArray)
-        Assert.Equal(100, Filas(Frm, "ctbLibroIva").First.totNeto)
+        Assert.Equal(100D, CDec(Filas(Frm, "ctbLibroIva").First.totNeto))
         Frm.Close()
         Frm = Abrir("LibroComprasDetallado", #2024-04-01#, #2024-04-30#)
         Assert.Equal({"No se han encontrado datos en este período de tiempo"}, Pulsar(Frm))
