@@ -2103,7 +2103,7 @@ Public Class oLibroDiario
                 Dim fill As New DataTable
                 adapter.Fill(fill)
                 Dim saldos As New List(Of oLibroDiario) 'saldo de la fecha desde
-                saldos = getSaldosCuentasEntidades(desde, strIdsCuentas, 0)
+                saldos = getSaldosCuentasEntidades(desde, strIdsCuentas, 0, , , entidad_id)
                 For Each Fila As DataRow In fill.Rows
                     Dim [Lib] = New oLibroDiario
                     CargarFila(Fila, [Lib])

@@ -688,6 +688,22 @@ Public Class PublicasTests
         Assert.Empty(oLibroDiario.FillDeudoresGroupVencimiento(#2016-02-01#, #2016-02-29#, ExcluirEntidadID:=Cliente))
     End Sub
 
+    ' One person's withdrawals carry his balance from before the period, and no other person's.
+    <Fact>
+    Public Sub RetirosPersonalesDeUnaPersonaConSuSaldoAnterior()
+        ClsVariablesSesion.Instancia.Iniciar(1, 1)
+        Sql("INSERT INTO moneda (id, nombre) VALUES (1, 'PESOS')")
+        Sql("INSERT INTO entidad (id, apellido, nombre) VALUES (992620, 'PEREZ', 'ANA'), (992621, 'GOMEZ', 'LUIS')")
+        Dim Cuenta = Sql("INSERT INTO cuenta (descripcion) VALUES ('ANTICIPOS PERSONAL')")
+        Sql("INSERT INTO parametro (nombre, valor) VALUES ('CUENTA_ANTICIPO_PERSONAL', @p0)", CStr(Cuenta))
+        Dim Antes = Sql("INSERT INTO proceso (sucursal_id, fechahora) VALUES (1, '2024-02-20')")
+        Dim Retiro = Sql("INSERT INTO proceso (sucursal_id, fechahora) VALUES (1, '2024-03-05')")
+        Sql("INSERT INTO libro_diario (proceso_id, cuenta_id, entidad_id, sucursal_id, debe, haber, vencimiento) VALUES (@p0, @p2, 992620, 1, 20, 0, '2024-02-20'), (@p0, @p2, 992621, 1, 0, 30, '2024-02-20'), (@p1, @p2, 992620, 1, 80, 0, '2024-03-05')", Antes, Retiro, Cuenta)
+        Dim Rpt As New rptRetirosPersonales
+        Rpt.CargarDatos(#2024-03-01#, #2024-03-31#, entidad.FillListByEntidadIds({992620}.ToList, ClsVariablesSesion.Instancia.getConn).Single)
+        Assert.Equal({"992620 20", "992620 100"}, Campo(Rpt, Nothing, "entidad_id").Zip(Campo(Rpt, Nothing, "saldo"), Function(e, s) e & " " & CDec(s).ToString("0")))
+    End Sub
+
     ' A client's card coupon in the journal: to collect while it is due and unreconciled, pending settlement until a
     ' settlement line takes it, and among the card's entries of the period.
     <Fact>
