@@ -53,15 +53,14 @@ Partial Public Class rptRemitoRecepcion
         End If
 
         ' Lines merge when both key and description match, with the key falling back from the
-        ' stock item's product to producto_id to gasto_tipo_id. Price is the first line's first
-        ' order-link final price times the group's summed quantity, or 0 when that line has no
-        ' link.
+        ' stock item's product to producto_id to gasto_tipo_id. Price adds each line's quantity
+        ' times its first order-link final price, 0 for a line with no link.
         Dim fuente = (From rl In Remito.lst_RemitoLinea
                       Group By prodId = If(rl.producto_stk_id > 0, rl.Producto_Stk.producto_id, If(rl.producto_id > 0, rl.producto_id, rl.gasto_tipo_id)), descripcion = rl.descripcion Into grp = Group
                       Select cantidad = grp.Sum(Function(x) x.cantidad),
                       codBarra = grp.First.cod_bar,
                       descripcion = grp.First.descripcion,
-                      precio = If(Not grp.First.lst_ordencompra_linea_comprobante_linea.Any, 0, grp.First.lst_ordencompra_linea_comprobante_linea.First.Ordencompra_linea.v_PrecioFinal * grp.Sum(Function(x) x.cantidad)),
+                      precio = grp.Sum(Function(x) x.lst_ordencompra_linea_comprobante_linea.Select(Function(oclcl) oclcl.Ordencompra_linea.v_PrecioFinal).FirstOrDefault * x.cantidad),
                       mostrarImporte = hayImportes,
                       prodId).ToList
 
@@ -69,7 +68,7 @@ Partial Public Class rptRemitoRecepcion
 
         txtTotalProductos.Value = "Total de productos:  " & fuente.Sum(Function(x) x.cantidad)
 
-        txtTotal.Value = "Total:  $" & Math.Round(Remito.lst_RemitoLinea.Sum(Function(rl) rl.lst_ordencompra_linea_comprobante_linea.Sum(Function(oclcl) oclcl.Ordencompra_linea.v_PrecioFinal) * rl.cantidad), 2).ToString("N2")
+        txtTotal.Value = "Total:  $" & Math.Round(Remito.lst_RemitoLinea.Sum(Function(rl) rl.lst_ordencompra_linea_comprobante_linea.Select(Function(oclcl) oclcl.Ordencompra_linea.v_PrecioFinal).FirstOrDefault * rl.cantidad), 2).ToString("N2")
 
     End Sub
 

@@ -54,13 +54,13 @@ Partial Public Class rptRemitoRecepcion
                                                  .Group = _group
                                             })
 
-        ' Price uses only the first line's first order link, times the group's total quantity: 10
-        ' × (2 + 3) = 50. It is 0 when unlinked.
+        ' Price adds each line's quantity times its first order link's final price, 0 when the line
+        ' is unlinked: 2 × 10 + 3 × 12 = 56.
         Dim listado = consolidado.Select(Function(x) New With {
                                                         .cantidad = x.Group.Sum(Function(y) y.cantidad),
                                                         .codBarra = x.Group.First.cod_bar,
                                                         .descripcion = x.Group.First.descripcion,
-                                                        .precio = If(x.Group.First.lst_ordencompra_linea_comprobante_linea.Any, x.Group.First.lst_ordencompra_linea_comprobante_linea.First.Ordencompra_linea.v_PrecioFinal * x.Group.Sum(Function(y) y.cantidad), 0D),
+                                                        .precio = x.Group.Sum(Function(y) y.lst_ordencompra_linea_comprobante_linea.Select(Function(oclcl) oclcl.Ordencompra_linea.v_PrecioFinal).FirstOrDefault * y.cantidad),
                                                         .mostrarImporte = tieneImporte,
                                                         .prodId = x.prodId
                                                     }).ToList
@@ -69,8 +69,9 @@ Partial Public Class rptRemitoRecepcion
         Me.crtLineas.DataSource = listado
 
         Me.txtTotalProductos.Value = "Total de productos:  " + CStr(listado.Sum(Function(x) x.cantidad))
-        ' Adds every order link of each line times that line's quantity, rounded to 2 decimals.
-        Me.txtTotal.Value = "Total:  $" + Math.Round(Remito.lst_RemitoLinea.Sum(Function(rl) rl.lst_ordencompra_linea_comprobante_linea.Sum(Function(oclcl) oclcl.Ordencompra_linea.v_PrecioFinal) * rl.cantidad), 2).ToString("N2")
+        ' Adds each line's first order link price times that line's quantity, as the rows do, rounded
+        ' to 2 decimals.
+        Me.txtTotal.Value = "Total:  $" + Math.Round(Remito.lst_RemitoLinea.Sum(Function(rl) rl.lst_ordencompra_linea_comprobante_linea.Select(Function(oclcl) oclcl.Ordencompra_linea.v_PrecioFinal).FirstOrDefault * rl.cantidad), 2).ToString("N2")
 
 
     End Sub

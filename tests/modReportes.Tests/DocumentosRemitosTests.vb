@@ -95,7 +95,7 @@ Public Class DocumentosRemitosTests
         Assert.Contains("tbxTotalProductos: Total de productos  5,000", Listado)
     End Sub
 
-    ' A note received from a supplier: the supplier, the person who loaded it and the total of products.
+    ' A note received from a supplier: the supplier, the person who loaded it, the total of products and its prices from the order lines.
     <Fact>
     Public Sub RemitoRecepcion()
         Sesion()
@@ -110,6 +110,14 @@ Public Class DocumentosRemitosTests
         Assert.Contains("txtLegajo: C-31", Listado)
         Assert.Contains("txtUsuarioCarga: ADMINISTRADOR", Listado)
         Assert.Contains("txtTotalProductos: Total de productos:  5,000", Listado)
+        ' The 2 MESA are linked to order lines at 10 and 12 (in that order), the 3 MESA to the one at 12: row and total are 2 × 10 + 3 × 12.
+        Dim A = Sql("INSERT INTO ordencompra_linea (producto_id, cantidad, importe) VALUES (@p0, 2, 10)", Nota.lst_RemitoLinea(0).producto_id)
+        Dim B = Sql("INSERT INTO ordencompra_linea (producto_id, cantidad, importe) VALUES (@p0, 3, 12)", Nota.lst_RemitoLinea(0).producto_id)
+        Sql("INSERT INTO ordencompra_linea_comprobante_linea (ordencompra_linea_id, remito_linea_id) VALUES (@p0, @p2), (@p1, @p2), (@p1, @p3)", A, B, Nota.lst_RemitoLinea(0).id, Nota.lst_RemitoLinea(1).id)
+        Rpt = New rptRemitoRecepcion
+        Rpt.CargarDatos(Cargar(Of remito)("remito", Nota.id), ClsVariablesSesion.Instancia)
+        Assert.Equal(New Object() {56D}, Campo(Rpt, "crtLineas", "precio"))
+        Assert.Contains("txtTotal: Total:  $56,00", ReportProcessor.Listar(Rpt))
     End Sub
 
     ' Notes to a client: the client's note with its quantities, the supplier's copy with its unit, and the summary of the client's
