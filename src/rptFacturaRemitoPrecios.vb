@@ -356,7 +356,7 @@ Public Class rptFacturaRemitoPrecios
                                cantidad = cantConSinDecimales(linea.v_cantidad),
                                codigo = linea.cod_bar,
                                vPrecioVta = linea.vPrecioVta,
-                               v_subtotal = linea.RemitoLinea.Factura_Linea.v_Subtotal,
+                               v_subtotal = linea.RemitoLinea.vSubTotal,
                                bonificacion = getImporteOrPorcentaje(linea.RemitoLinea.Factura_Linea),
                                mostrarBonificacion = bln_MostrarBonificacionEnComprobante,
                                mostrarPrecios = Not ocultarPrecios

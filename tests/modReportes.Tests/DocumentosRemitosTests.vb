@@ -183,7 +183,7 @@ Public Class DocumentosRemitosTests
     End Sub
 
     ' A note of an invoice to a client: the picking's note with the client's invoice count and the bags of its lines,
-    ' and the note with prices, one row a line at the invoice line's price; the invoice with prices, its line's quantity;
+    ' and the note with prices, one row a line at the invoice line's price with its own subtotal; the invoice with prices, its line's quantity;
     ' without the discount column both still total the lines.
     <Fact>
     Public Sub RemitosDeFactura()
@@ -207,7 +207,7 @@ Public Class DocumentosRemitosTests
         Listado = ReportProcessor.Listar(Precios)
         Assert.Contains("txtNroPresupuesto: 0001-00000045", Listado)
         Assert.Contains("txtCliente: SOSA, ANA", Listado)
-        Assert.Contains(Linea & " | MESA | 2 | M-1 | 150", Listado)
+        Assert.Contains(Linea & " | MESA | 2 | M-1 | 150,0000 | 300,00 | ", Listado)
         Sql("UPDATE factura SET pto_vta_id = @p0, lista_precio_id = @p1", Sql("INSERT INTO pto_vta (sucursal_id, nro, descripcion) VALUES (1, 1, 'MOSTRADOR')"), Sql("INSERT INTO lista_precio (nombre) VALUES ('MINORISTA')"))
         Sql("INSERT INTO cliente (entidad_id) VALUES (@p0)", Cli)
         Precios = New rptFacturaRemitoPrecios(ClsVariablesSesion.Instancia)
