@@ -99,7 +99,7 @@ Partial Public Class rptComprobCompostura
             txtCliProducto.Style.BorderStyle.Bottom = Telerik.Reporting.Drawing.BorderType.Solid
             ' One summary row per stocked product, with code, description and brand under
             ' "CARACTERÍSTICAS".
-            ctbCliProp.DataSource = (From op In Orden.lst_OrdenProducto_stk Where op.tipo.ToUpper = "PRODUCTO_STK" Select New With {.producto_stk_id = op.producto_stk_id, .producto_prop_id = "", .vTipoProp = "CARACTERÍSTICAS", .vProducto = CType(op.Producto_stk, producto).vCodDesc & " " & CType(op.Producto_stk, producto).v_Marca, .responsable = "", .stk_prop_id = 0}).ToList
+            ctbCliProp.DataSource = (From op In Orden.lst_OrdenProducto_stk Where op.tipo.ToUpper = "PRODUCTO_STK" Select New With {.producto_stk_id = op.producto_stk_id, .producto_prop_id = "", .vTipoProp = "CARACTERÍSTICAS", .vProducto = op.Producto_stk.Producto.vCodDesc & " " & op.Producto_stk.Producto.v_Marca, .responsable = "", .stk_prop_id = 0}).ToList
         End If
     End Sub
 

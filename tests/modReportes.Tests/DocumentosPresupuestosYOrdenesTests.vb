@@ -94,7 +94,7 @@ Public Class DocumentosPresupuestosYOrdenesTests
         Dim Ot = Orden()
         Ot.anticipo = 500
         Dim Herramientas = Sql("INSERT INTO rubro (descripcion) VALUES ('HERRAMIENTAS')")
-        Sql("UPDATE producto SET rubro_id = @p0 WHERE id = @p1", Herramientas, Ot.lst_OrdenProducto_stk(0).Producto_stk.producto_id)
+        Sql("UPDATE producto SET rubro_id = @p0, cod_bar = 'TAL-1', marca_id = @p1 WHERE id = @p2", Herramientas, Sql("INSERT INTO marca (descripcion) VALUES ('BOSCH')"), Ot.lst_OrdenProducto_stk(0).Producto_stk.producto_id)
         Dim Modelo = Sql("INSERT INTO propiedad (nombre, titulo, pertenece, visibilidad, rubro_id) VALUES ('MODELO', 'MODELO', 'PRODUCTO', 'T', @p0)", Herramientas)
         Sql("INSERT INTO propiedad_producto (producto_id, propiedad_id, valor) VALUES (@p0, @p1, 'GSB 13')", Ot.lst_OrdenProducto_stk(0).Producto_stk.producto_id, Modelo)
         Rpt.CargarDatos(Ot, True, True)
@@ -113,7 +113,7 @@ Public Class DocumentosPresupuestosYOrdenesTests
         Dim Reducido As New rptComprobCompostura(ClsVariablesSesion.Instancia)
         Reducido.CargarDatos(Ot, True, True)
         Assert.Equal(New Object() {77, "CARACTERÍSTICAS"}, {Campo(Reducido, "ctbCliProp", "producto_stk_id")(0), Campo(Reducido, "ctbCliProp", "vTipoProp")(0)})
-        Assert.StartsWith("TB-77", CStr(Campo(Reducido, "ctbCliProp", "vProducto")(0)))
+        Assert.Equal("TAL-1 - TALADRO BOSCH", CStr(Campo(Reducido, "ctbCliProp", "vProducto")(0)))
     End Sub
 
     <Fact>
