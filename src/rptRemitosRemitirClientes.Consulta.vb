@@ -48,6 +48,7 @@ Partial Public Class rptRemitosRemitirClientes
                 Join en In lstEntidad On f.entidad_id Equals en.id
                 Join cl In lstClientes On en.id Equals cl.entidad_id
                 Join v In lstVendedores On f.usuario_id Equals v.id
+                Order By f.fecha
                 Select entidad_id = f.entidad_id,
                        ApeyNom = f.Entidad.ApeyNom,
                        cliente_id = cl.entidad_id,
@@ -64,7 +65,7 @@ Partial Public Class rptRemitosRemitirClientes
                        vCantPendiente = fl.lst_OrdenEntregaLinea.Sum(Function(x) x.v_CantidadPendienteEntrega),
                        vSubTotalP = fl.lst_OrdenEntregaLinea.Sum(Function(x) Math.Round(x.v_CantidadPendienteEntrega * x.v_PrecioVenta, 2)),
                        vCantTotal = fl.cantidad,
-                       vVendedor = f.Usuario.ApeyNom).OrderBy(Function(a) a.fecha).ToList
+                       vVendedor = f.Usuario.ApeyNom).ToList
         Else
             ctbFacturas.DataSource = Nothing
             MessageBox.Show("No se encontró resultados con los criterios de búsqueda seleccionados.", "Atencion", MessageBoxButtons.OK, MessageBoxIcon.Information)

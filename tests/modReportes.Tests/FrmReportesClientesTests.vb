@@ -281,6 +281,19 @@ Public Class FrmReportesClientesTests
         Frm.Close()
     End Sub
 
+    ''' <summary>Sales of 15 March and 20 February: February first, though "15/03/2024" sorts before "20/02/2024" as text.</summary>
+    <Fact>
+    Public Sub RemitosPendientesARemitirCliente_FacturasEnOrdenDeFecha()
+        Clientes()
+        Productos()
+        Factura(9700, 9700, #2024-03-15#, "VENTA", 300, 9700, 3)
+        Factura(9701, 9701, #2024-02-20#, "VENTA", 50, 9701)
+        Dim Frm = Abrir("RemitosPendientesARemitirCliente", #2024-02-01#)
+        Aceptar(Frm)
+        Assert.Equal({"GOMEZ, LUIS", "PEREZ, ANA"}, Columna(Frm, "ApeyNom", "ctbFacturas"))
+        Frm.Close()
+    End Sub
+
     ''' <summary>A purchase invoice line of 5 units that no supplier's delivery note has received yet.</summary>
     <Fact>
     Public Sub RemitosPendientesARemitirProveedores_ComprasConUnidadesPorRecibir()
