@@ -215,8 +215,8 @@ Public Class FrmReportesLibrosYPlanillasTests
         ClsEnumerados.Instancia = New ClsEnumerados
     End Sub
 
-    ''' <summary>The summaries of the session's branch or of the chosen one ("(TODAS)": every branch), with the delivery notes' costs or not; the short
-    ''' CargarDatos, with its default "AMBOS", loads the session branch's.</summary>
+    ''' <summary>The summaries of the session's branch or of the chosen one ("(TODAS)": every branch), with the delivery notes' costs or not (the note's
+    ''' total is its cost, 3 x 4, or 0; nothing collected); the short CargarDatos, with its default "AMBOS", loads the session branch's.</summary>
     <Fact>
     Public Sub ResumenComprobantes_FacturasRecibosYRemitosDelPeriodo()
         Comprobantes()
@@ -224,14 +224,15 @@ Public Class FrmReportesLibrosYPlanillasTests
             Dim Frm = Abrir(Nombre)
             If Nombre.Contains("Suc") Then Todas(Frm)
             Assert.Empty(Pulsar(Frm))
-            Assert.Equal(If(Nombre.Contains("Suc"), {"VENTA/DEBITO B 0001-00000010 PEREZ, ANA 100", "VENTA/DEBITO B 0002-00000011 GOMEZ, LUIS 50", "RECIBO X 15  40", "RECIBO X 16  20", "REMITO CLIENTE R-7 GOMEZ, LUIS 30"},
-                                                     {"VENTA/DEBITO B 0001-00000010 PEREZ, ANA 100", "RECIBO X 15  40", "REMITO CLIENTE R-7 GOMEZ, LUIS 30"}),
+            Assert.Equal(If(Nombre.Contains("Suc"), {"VENTA/DEBITO B 0001-00000010 PEREZ, ANA 100", "VENTA/DEBITO B 0002-00000011 GOMEZ, LUIS 50", "RECIBO X 15  40", "RECIBO X 16  20", "REMITO CLIENTE R-7 GOMEZ, LUIS 0"},
+                                                     {"VENTA/DEBITO B 0001-00000010 PEREZ, ANA 100", "RECIBO X 15  40", "REMITO CLIENTE R-7 GOMEZ, LUIS 0"}),
                          Filas(Frm, "ctbComprobantes").Select(Function(f) f.Comprobante & " " & f.Numero & " " & f.Nombre & " " & CDec(f.recaudado).ToString("0")).ToArray)
+            Assert.Equal(If(Nombre = "ResumenComprobantes" OrElse Nombre = "ResumenComprobantesSuc", 0D, 12D), CDec(Filas(Frm, "ctbComprobantes").Last.Total))
             Frm.Close()
         Next
         Dim Rep As New rptResumenComprobantesCross
         Rep.CargarDatos(#2024-03-01#, #2024-03-31#, False)
-        Assert.Equal({"VENTA/DEBITO B 0001-00000010 PEREZ, ANA 100", "RECIBO X 15  40", "REMITO CLIENTE R-7 GOMEZ, LUIS 30"},
+        Assert.Equal({"VENTA/DEBITO B 0001-00000010 PEREZ, ANA 100", "RECIBO X 15  40", "REMITO CLIENTE R-7 GOMEZ, LUIS 0"},
                      CType(CType(Rep.Items.Find("ctbComprobantes", True)(0), Telerik.Reporting.DataItem).DataSource, IEnumerable).Cast(Of Object).Select(Function(f) f.Comprobante & " " & f.Numero & " " & f.Nombre & " " & CDec(f.recaudado).ToString("0")).ToArray)
     End Sub
 
