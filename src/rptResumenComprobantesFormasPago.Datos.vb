@@ -66,7 +66,7 @@ Partial Public Class rptResumenComprobantesFormasPago
             ' are lazy and are evaluated while the query builds its rows.
             Dim tarea = New Task(Sub()
 
-                                     Dim _sql = mcVentaGlobal(SucursalSeleccionada.id, desde, hasta, filtrarPorHora, cajaId)
+                                     Dim _sql = mcVentaGlobal(SucursalSeleccionada.id, desde, hasta, filtrarPorHora, cajaId, vConci, regReal)
 
                                      Dim lstfc As List(Of factura) = getList(Of factura)(_sql)
 
@@ -74,12 +74,12 @@ Partial Public Class rptResumenComprobantesFormasPago
                                      ' the total is taken as the invoice reports it.
                                      Dim lstfc2 = lstfc.Select(Function(f) New With {.vTipoComprobante = getTipoComprobante(f.tipo_factura), .f = f, .total = f.v_TotalFactura, .descuento = f.lst_FacturaLinea.Sum(Function(x) x.bonificacion)})
 
-                                     Dim lstrec As List(Of recibo) = getList(Of recibo)(mcPagosACuenta(SucursalSeleccionada.id, desde, hasta, filtrarPorHora, cajaId))
+                                     Dim lstrec As List(Of recibo) = getList(Of recibo)(mcPagosACuenta(SucursalSeleccionada.id, desde, hasta, filtrarPorHora, cajaId, vConci, regReal))
 
                                      ' Receipts always carry a zero discount.
                                      Dim lstRec2 = lstrec.Select(Function(r) New With {.vTipoComprobante = "RECIBO", .r = r, .total = r.v_total, .descuento = 0D})
 
-                                     Dim lstrem As List(Of remito) = getList(Of remito)(mcRemitosFacturados(SucursalSeleccionada, desde, hasta, mostrarCostosRemitos, filtrarPorHora, cajaId))
+                                     Dim lstrem As List(Of remito) = getList(Of remito)(mcRemitosFacturados(SucursalSeleccionada, desde, hasta, mostrarCostosRemitos, filtrarPorHora, cajaId, regReal))
                                      ' When pertenece is blank or whitespace, vPertenece is used
                                      ' instead. The result becomes both the type label and
                                      ' vTipoComprobante for the delivery note.

@@ -236,12 +236,14 @@ Public Class FrmReportesLibrosYPlanillasTests
                      CType(CType(Rep.Items.Find("ctbComprobantes", True)(0), Telerik.Reporting.DataItem).DataSource, IEnumerable).Cast(Of Object).Select(Function(f) f.Comprobante & " " & f.Numero & " " & f.Nombre & " " & CDec(f.recaudado).ToString("0")).ToArray)
     End Sub
 
-    ''' <summary>A purchase without payments of its own gets the order 0 and no payment method; "(TODAS)" takes branch 2's invoice and receipt; the short
-    ''' CargarDatos, with its default "AMBOS", loads the session branch's.</summary>
+    ''' <summary>A purchase without payments of its own gets the order 0 and no payment method; "(TODAS)" takes branch 2's invoice and receipt; the
+    ''' form's default (conciliated) leaves out a sale not conciliated, which the short CargarDatos lists with its default "AMBOS" and alone with
+    ''' "NO"; not real (regReal False) leaves no document, every one being real.</summary>
     <Fact>
     Public Sub ResumenComprobantesFormasPago_ComprobantesConSuFormaDePago()
         Comprobantes()
         Sql("INSERT INTO factura (id, entidad_id, usuario_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura, conciliado, anulado) VALUES (9611, 9600, 1, 1, '2024-03-05 12:00', 'COMPRA', 'A', '0005-00000099', 1, 0)")
+        Sql("INSERT INTO factura (id, entidad_id, usuario_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura, conciliado, anulado) VALUES (9613, 9601, 1, 1, '2024-03-08', 'VENTA', 'C', '0001-00000012', 0, 0)")
         For Each Nombre In {"ResumenComprobantesFormasPago", "ResumenComprobantesFormasPagoSuc"}
             Dim Frm = Abrir(Nombre)
             If Nombre.EndsWith("Suc") Then Todas(Frm)
@@ -253,8 +255,12 @@ Public Class FrmReportesLibrosYPlanillasTests
         Next
         Dim Rep As New rptResumenComprobantesFormasPago
         Rep.CargarDatos(#2024-03-01#, #2024-03-31#, False)
-        Assert.Equal({"VENTA/DEBITO B EFECTIVO 1 100", "COMPRA/DEBITO A  0 0", "RECIBO X EFECTIVO 1 40"},
+        Assert.Equal({"VENTA/DEBITO B EFECTIVO 1 100", "COMPRA/DEBITO A  0 0", "VENTA/DEBITO C  0 0", "RECIBO X EFECTIVO 1 40"},
                      CType(Rep.DataSource, IEnumerable).Cast(Of Object).Select(Function(f) f.v_Comprobante & " " & f.formaPago & " " & f.ordenFormaPago & " " & CDec(f.importePago).ToString("0")).ToArray)
+        Rep.CargarDatos(#2024-03-01#, #2024-03-31#, False, "NO")
+        Assert.Equal({"VENTA/DEBITO C"}, CType(Rep.DataSource, IEnumerable).Cast(Of Object).Select(Function(f) CStr(f.v_Comprobante)).ToArray)
+        Rep.CargarDatos(#2024-03-01#, #2024-03-31#, False, "AMBOS", False)
+        Assert.Empty(CType(Rep.DataSource, IEnumerable))
     End Sub
 
     ''' <summary>The branches the report keeps in parSucursales reach the journal query as ids.</summary>
