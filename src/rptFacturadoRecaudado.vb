@@ -103,7 +103,8 @@ Partial Public Class rptFacturadoRecaudado
         Dim lstProdStk = producto_stk.FillListByIds(lstProds, ClsVariablesSesion.Instancia.getConn)
         Dim lstCostosMateriales = costo_material.FillListByIds(lstProds, ClsVariablesSesion.Instancia.getConn)
 
-        Dim motCosto = lstCostosMateriales.Sum(Function(x) x.v_costo)
+        ' Each line costs its quantity times the materials of its stock unit.
+        Dim motCosto = lstFactLineas.Sum(Function(l) l.cantidad * lstCostosMateriales.Where(Function(x) x.producto_stk_id = l.producto_stk_id).Sum(Function(x) x.v_costo))
         txtCosto.Value = motCosto
         ' Profit subtracts cost from a total that includes note payments. For example, 10000 -
         ' 6500 = 3500.

@@ -266,6 +266,10 @@ Public Class DocumentosSociosYListadosTests
         Dim Contado = Sql("INSERT INTO factura (entidad_id, usuario_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura, conciliado) VALUES (@p0, 1, 1, '2024-03-05', 'VENTA', 'B', '0001-1', 1)", Ana.id)
         Dim Credito = Sql("INSERT INTO factura (entidad_id, usuario_id, sucursal_id, fecha, tipo_factura, tipo, nro_factura, conciliado) VALUES (@p0, 1, 1, '2024-03-06', 'VENTA', 'B', '0001-2', 1)", Ana.id)
         Sql("INSERT INTO pago (factura_id, forma_pago_id, importe) VALUES (@p0, @p2, 100), (@p1, @p2, 100), (@p1, @p3, 200)", Contado, Credito, Efectivo, CtaCte)
+        ' The product, whose materials cost 2 x 10, sold 3 on the first invoice and 1 on the second: cost 4 x 20.
+        Dim Stk = Sql("INSERT INTO producto_stk (producto_id, cantidad) VALUES (0, 1)")
+        Sql("INSERT INTO costo_material (producto_stk_id, material_id, cantidad) VALUES (@p0, @p1, 2)", Stk, Sql("INSERT INTO material (descripcion, costo, moneda_id) VALUES ('MADERA', 10, 1)"))
+        Sql("INSERT INTO factura_linea (factura_id, producto_stk_id, cantidad, precio) VALUES (@p0, @p2, 3, 0), (@p1, @p2, 1, 0)", Contado, Credito, Stk)
         Dim Rpt As New rptFacturadoRecaudado(ClsVariablesSesion.Instancia)
         Rpt.CargarDatos(#3/1/2024#, #3/31/2024#)
         Dim Listado = ReportProcessor.Listar(Rpt)
@@ -274,6 +278,8 @@ Public Class DocumentosSociosYListadosTests
         Assert.Contains("txtRecTotal: 200,0000000000", Listado)
         Assert.Contains("txtRecACobrar: 200,0000000000", Listado)
         Assert.Contains("| CUENTA CORRIENTE | PESOS | 200,0000 | 200,0000000000 | 50", Listado)
+        Assert.Contains("txtCosto: 80,0000000", Listado)
+        Assert.Contains("txtUtilidad: 320,0000000", Listado)
     End Sub
 
     ' Coverage by month: a salesperson's two sales of the month, its two clients, orders a day and units.
