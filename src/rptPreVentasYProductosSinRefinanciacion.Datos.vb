@@ -165,14 +165,14 @@ Partial Public Class rptPreVentasYProductosSinRefinanciacion
                 End If
 
                 ' Each stock item counts as 1 unit. The join with payments repeats it once per
-                ' payment of its pre-sale.
-                Dim lstProductos = (From p In lstProductoStk Join pfl In lstPreFacturaLineas On p.id Equals pfl.producto_stk_id Join pf In lstPrefac On pfl.prefactura_id Equals pf.id Join pp In lstPrePagos On pf.id Equals pp.prefactura_id Select deposito_id = p.vUltimoMovimiento.Deposito.id, producto_id = p.producto_id, cod_bar = p.cod_bar, cliente_categoria_id = pf.Entidad.Cliente.vPrimerCliCategoria.cliente_categoria_id, producto_descripcion = p.descripcion, deposito_nombre = p.v_Deposito, usuario_id = pf.Usuario.entidad_id, forma_pago_id = pp.forma_pago_id, cantidad = 1D).ToList()
+                ' payment of its pre-sale, each row with the payment's share of it, as the amounts.
+                Dim lstProductos = (From p In lstProductoStk Join pfl In lstPreFacturaLineas On p.id Equals pfl.producto_stk_id Join pf In lstPrefac On pfl.prefactura_id Equals pf.id Join pp In lstPrePagos On pf.id Equals pp.prefactura_id Select deposito_id = p.vUltimoMovimiento.Deposito.id, producto_id = p.producto_id, cod_bar = p.cod_bar, cliente_categoria_id = pf.Entidad.Cliente.vPrimerCliCategoria.cliente_categoria_id, producto_descripcion = p.descripcion, deposito_nombre = p.v_Deposito, usuario_id = pf.Usuario.entidad_id, forma_pago_id = pp.forma_pago_id, cantidad = Parte(1D, pp)).ToList()
 
 
                 If cfg_Configuracion.Param_USA_PRODUCTO_CANTIDAD = "1" Then
                     ' When this setting is "1", lines with a product but no stock item are added
-                    ' with their own quantity.
-                    lstProductos.AddRange((From pfl In lstPreFacturaLineas Join pf In lstPrefac On pfl.prefactura_id Equals pf.id Join pp In lstPrePagos On pf.id Equals pp.prefactura_id Where pfl.producto_id > 0 AndAlso pfl.producto_stk_id = 0 Select deposito_id = pfl.deposito_id, producto_id = pfl.producto_id, cod_bar = pfl.cod_bar, cliente_categoria_id = pf.Entidad.Cliente.vPrimerCliCategoria.cliente_categoria_id, producto_descripcion = pfl.descripcion, deposito_nombre = NombreDeposito(pfl.deposito_id), usuario_id = pf.Usuario.entidad_id, forma_pago_id = pp.forma_pago_id, cantidad = pfl.cantidad).ToList())
+                    ' with their own quantity, shared among the payments in the same way.
+                    lstProductos.AddRange((From pfl In lstPreFacturaLineas Join pf In lstPrefac On pfl.prefactura_id Equals pf.id Join pp In lstPrePagos On pf.id Equals pp.prefactura_id Where pfl.producto_id > 0 AndAlso pfl.producto_stk_id = 0 Select deposito_id = pfl.deposito_id, producto_id = pfl.producto_id, cod_bar = pfl.cod_bar, cliente_categoria_id = pf.Entidad.Cliente.vPrimerCliCategoria.cliente_categoria_id, producto_descripcion = pfl.descripcion, deposito_nombre = NombreDeposito(pfl.deposito_id), usuario_id = pf.Usuario.entidad_id, forma_pago_id = pp.forma_pago_id, cantidad = Parte(pfl.cantidad, pp)).ToList())
                 End If
 
                 CrosstabProductos.DataSource = lstProductos.OrderBy(Function(x) x.cod_bar).ToList()

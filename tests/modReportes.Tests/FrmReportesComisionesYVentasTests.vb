@@ -287,7 +287,9 @@ Public Class FrmReportesComisionesYVentasTests
     Public Sub PreVentasProductosSinRefinanciacionEnDosPagos()
         Preparar()
         Dim P = Sql("INSERT INTO prefactura (nro_prefactura, tipo_factura, entidad_id, usuario_id, sucursal_id, fecha) VALUES ('0001-00000072', 'VENTA', @p0, 1, 1, '2018-03-05')", Cliente)
-        Sql("INSERT INTO prefactura_linea (prefactura_id, descripcion, cantidad, precio) VALUES (@p0, 'MESA', 2, 30)", P)
+        ' The line sells a stock unit: it counts once among the payments too, two thirds and one third.
+        Dim Stk = Sql("INSERT INTO producto_stk (producto_id, cantidad) VALUES (0, 1)")
+        Sql("INSERT INTO prefactura_linea (prefactura_id, producto_stk_id, descripcion, cantidad, precio) VALUES (@p0, @p1, 'MESA', 2, 30)", P, Stk)
         Dim Tarjeta = Sql("INSERT INTO forma_pago (nombre, tipo) VALUES ('TARJETA PRUEBA', 'TARJETA')")
         Sql("INSERT INTO prefactura_pago (prefactura_id, forma_pago_id, importe) VALUES (@p0, 1, 40), (@p0, @p1, 20)", P, Tarjeta)
         Dim frm = Abrir("ReportePreVentasProductosSinRefinanciacion")
@@ -295,6 +297,8 @@ Public Class FrmReportesComisionesYVentasTests
         Dim Texto = Listado(frm)
         Assert.Contains("| GOMEZ, ANA (, TARJETA PRUEBA) |  |  | 40,00000000 | admin | 72", Texto)
         Assert.Contains("| GOMEZ, ANA (, TARJETA PRUEBA) |  | TARJETA PRUEBA | 20,00000000 | admin | 72", Texto)
+        Assert.Contains("| 1 | 1 | 0,6666666666666666666666666667" & vbCr, Texto)
+        Assert.Contains("| 1 | " & Tarjeta & " | 0,3333333333333333333333333333" & vbCr, Texto)
         frm.Close()
     End Sub
 
