@@ -336,8 +336,10 @@ Partial Public Class rptListadoComisiones
 
                                       Dim pvUsuarioId = usuarios.First(Function(u) u.id = f.usuario_id).punto_venta_id
                                       punto_venta_comision_id = puntoVenta.Find(Function(pv) pv.id = pvUsuarioId).producto_comision_id
-                                      linea.ComisionRubro = getComisionRubroDev(f, f.v_Vendedor, punto_venta_comision_id)
-                                      linea.Rubro = punto_venta_comision_id
+                                      ' The point of sale names a product: the commission is that of its rubro, as for a line selling it.
+                                      Dim rubroComision = getRubro(New factura_linea With {.producto_id = punto_venta_comision_id}).GetRubroPadre
+                                      linea.ComisionRubro = getComisionRubroDev(f, f.v_Vendedor, rubroComision)
+                                      linea.Rubro = rubroComision
 
                                       ListaRenglones.Add(linea)
                                   Next
@@ -568,9 +570,9 @@ Partial Public Class rptListadoComisiones
                         _vVenta = LstLibroDiario.Sum(Function(x) IIf(x.Cuenta.getRoot.id = Me.Servicio.Cuenta.vCuentaIngreso.getRoot.id And Not _lstCuentasRec.Contains(x.cuenta_id), x.v_ImporteAcreedor, 0))
                     End If
                     ' VAT and luxury tax are added on top of the net amount. Example: net 1000,
-                    ' iva 21 and suntuario 10 give 1000 + 210 + 100 = 1310. This needs
-                    ' FacturaLinea to be set.
-                    If FacturaLinea.iva > 0 Then
+                    ' iva 21 and suntuario 10 give 1000 + 210 + 100 = 1310. A point-of-sale
+                    ' invoice's row has no FacturaLinea and adds none.
+                    If FacturaLinea IsNot Nothing AndAlso FacturaLinea.iva > 0 Then
                         Dim vIva As Decimal = _vVenta * (FacturaLinea.iva / 100)
                         Dim vSuntuario As Decimal = 0
                         If FacturaLinea.suntuario > 0 Then

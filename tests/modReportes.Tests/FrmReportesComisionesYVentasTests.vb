@@ -435,6 +435,16 @@ Public Class FrmReportesComisionesYVentasTests
         Assert.DoesNotContain("| 6/3/2018 ", Texto)
         Assert.DoesNotContain("| 7/3/2018 ", Texto)
         frm.Close()
+        ' The seller's point of sale commissions its sales on the product MESA: its sale of the 5th, under MESA's rubro.
+        Sql("UPDATE usuario SET punto_venta_id = @p0 WHERE id = 1", Sql("INSERT INTO pto_vta (sucursal_id, nro, factura_electronica_tipo_id, producto_comision_id) VALUES (1, 12, 3, @p0)", Prod))
+        Try
+            frm = Abrir("ListadoDeComisiones")
+            Assert.Empty(Pulsar(frm))
+            Assert.Contains("| MUEBLES 11 | 5,00 | 5/3/2018 12:00:00 a. m. |  | 1 | admin | " & Lista & " | MINORISTA | 200 | 0" & vbCr, Listado(frm))
+            frm.Close()
+        Finally
+            Sql("UPDATE usuario SET punto_venta_id = 0 WHERE id = 1")
+        End Try
     End Sub
 
 End Class
