@@ -31,8 +31,8 @@ Partial Public Class rptRankingVtaClienteRubro
 
     ''' <summary>
     ''' Shared so that the Shared total functions called from report expressions can read it. Each
-    ''' CargarDatos call replaces the list, so every instance of this report sees the rows of the
-    ''' last load.
+    ''' CargarDatos call replaces the list, and each rendering points it back at the rows of the
+    ''' report being rendered.
     ''' </summary>
     Private Shared lstClsVentas As List(Of clsVentas)
     Friend WithEvents txtFechas As Telerik.Reporting.TextBox
@@ -60,10 +60,10 @@ Partial Public Class rptRankingVtaClienteRubro
     Friend WithEvents ctbVentas As Telerik.Reporting.Crosstab
 
     ''' <summary>
-    ''' Also Shared. fila_id and vFilaApeyNom read it while the report renders, so it must match the
-    ''' mode of the data in lstClsVentas.
+    ''' This report's mode. Each row takes it when it is built, and fila_id and vFilaApeyNom read
+    ''' the row's own.
     ''' </summary>
-    Private Shared agruparCliente As Boolean = True
+    Private agruparCliente As Boolean = True
 
     Private Sub InitializeComponent()
         Me.pageFooterSection1 = New Telerik.Reporting.PageFooterSection()
@@ -173,8 +173,8 @@ Partial Public Class rptRankingVtaClienteRubro
     Public Sub CargarDatosClientes(Desde As DateTime, Hasta As DateTime, Conciliado As Boolean?,
                                    Sucursal As sucursal, Valores As List(Of FuncUtiles.datoCadena),
                                    Optional Vendedor As usuario = Nothing, Optional lstCat As List(Of cliente_categoria) = Nothing, Optional importeDesde As Decimal = 0, Optional importeHasta As Decimal = 0)
-        ' Must be set before CargarDatos, which takes the title and name from it; fila_id later
-        ' uses it to key rows by client.
+        ' Must be set before CargarDatos, which takes the title and name from it and gives it to
+        ' each row, whose fila_id then keys it by client.
         agruparCliente = True
         CargarDatos(Desde, Hasta, Conciliado, Sucursal, Valores, Vendedor, lstCat, importeDesde, importeHasta)
     End Sub
@@ -386,6 +386,7 @@ Partial Public Class rptRankingVtaClienteRubro
                 .Cliente = r.cli
                 .Usuario = r.fac.Usuario
                 .FacturaLinea = r.faclin
+                .agruparCliente = agruparCliente
 
 
                 ' Journal entries are matched on both the invoice's process and the line id, so
@@ -850,6 +851,8 @@ Partial Public Class rptRankingVtaClienteRubro
     ''' </summary>
     Private Sub rptRankingVtaClienteRubro_Ant_ItemDataBinding(sender As Object, e As EventArgs) Handles Me.ItemDataBinding
         Dim processingReport = CType(sender, Telerik.Reporting.Processing.Report)
+        ' The total functions read the rows of this report, whatever report was loaded last.
+        lstClsVentas = ctbVentas.DataSource
 
         txtFechas.Value = strFiltros &
         vbNewLine & "Ordenado por: " & processingReport.Parameters("parOrdenarPor").Value & " " & IIf(processingReport.Parameters("parSentido").Value = 0, "Ascendente", "Descendente")
@@ -888,6 +891,8 @@ Partial Public Class rptRankingVtaClienteRubro
         Public Property FacturaLinea As factura_linea
         Public Property Cliente As cliente
         Public Property Usuario As usuario
+        ''' <summary>The mode of the report that built the row: rows keyed by client, else by seller.</summary>
+        Friend Property agruparCliente As Boolean
 
         Public ReadOnly Property GrupoId As String
             Get
@@ -992,8 +997,7 @@ Partial Public Class rptRankingVtaClienteRubro
         End Property
 
         ''' <summary>
-        ''' Keyed by client or by seller, according to the Shared agruparCliente at the moment it is
-        ''' read.
+        ''' Keyed by client or by seller, according to the row's agruparCliente.
         ''' </summary>
         Public ReadOnly Property fila_id As Integer
             Get

@@ -236,16 +236,29 @@ Public Class FrmReportesRemitosYProveedoresTests
             Sql("INSERT INTO factura_linea (factura_id, producto_id, producto_stk_id, cantidad, precio) VALUES (@p0, @p1, @p2, @p3, @p4)", id, L(0), L(1), L(2), L(3))
         Next
         ClsEnumerados.Instancia = New ClsEnumerados
-        Dim Texto = Listar("RankingVentasRubroCliente",
-                           Sub(c)
-                               CType(c("txtNUMERO1"), TextBox).Text = "0"
-                               Dim Rubros = CType(c("clbCheckedListBox1"), CheckedListBox)
-                               For i = 0 To Rubros.Items.Count - 1
-                                   Rubros.SetItemChecked(i, CType(Rubros.Items(i), modFunciones.FuncUtiles.datoCadena).valor = "ALMACEN")
-                               Next
-                           End Sub)
+        Dim Filtros = Sub(c As Control.ControlCollection)
+                          CType(c("txtNUMERO1"), TextBox).Text = "0"
+                          Dim Rubros = CType(c("clbCheckedListBox1"), CheckedListBox)
+                          For i = 0 To Rubros.Items.Count - 1
+                              Rubros.SetItemChecked(i, CType(Rubros.Items(i), modFunciones.FuncUtiles.datoCadena).valor = "ALMACEN")
+                          Next
+                      End Sub
+        Dim Clientes = Abrir("RankingVentasRubroCliente")
+        Filtros(Panel(Clientes))
+        Pulsar(Clientes)
+        Dim Texto = Listado(Clientes)
         Assert.Contains("9701 | RUBRO | 300,00", Texto)
         Assert.DoesNotContain("BAZAR", Texto)
+        ' The sellers' ranking run meanwhile: the clients' one, shown again, still keys its rows by client.
+        Dim Vendedores = Abrir("RankingVentasRubroVendedor")
+        Filtros(Panel(Vendedores))
+        Pulsar(Vendedores)
+        Vendedores.Close()
+        Pulsar(Clientes, "btnVistaPrevia")
+        Assert.Contains("| ADMINISTRADOR | 9702 | PEREZ, ANA |", Listado(Clientes))
+        ' Its share cells divide by the client's total.
+        Assert.Equal(300D, rptRankingVtaClienteRubro.TotalImporteFila(9702))
+        Clientes.Close()
     End Sub
 
     ''' <summary>Deposit 9701 of branch 1 in charge of the user 1, its owner, with two units in stock and one sold; deposit 9702 with one unit.</summary>
