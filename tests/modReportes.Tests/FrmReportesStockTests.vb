@@ -131,6 +131,20 @@ Public Class FrmReportesStockTests
         Frm.Close()
     End Sub
 
+    ''' <summary>Each deposit's count takes the entries since its own previous count: D1 confirmed at 10:00 does not cut D2's window.</summary>
+    <Fact>
+    Public Sub ControlesDiarios_IngresosDesdeElConteoAnteriorDelDeposito()
+        Datos()
+        Sql("INSERT INTO producto_stk (id, producto_id, cantidad) VALUES (9700, 9700, 1), (9701, 9700, 1), (9702, 9700, 1)")
+        Sql("INSERT INTO movimiento_estado (id, nombre, efecto) VALUES (9700, 'COMPRA', 'INGRESO')")
+        Sql("INSERT INTO control_deposito (fecha, confirmado, deposito_id, grupo_dep_id) VALUES ('2024-03-05 08:00', '2024-03-05 10:00', 9700, 9700), ('2024-03-05 08:00', '2024-03-05 12:00', 9701, 9700)")
+        Sql("INSERT INTO movimiento (fechahora, producto_stk_id, deposito_id, movimiento_estado_id, remito_id) VALUES ('2024-03-05 09:00', 9700, 9700, 9700, 1), ('2024-03-05 09:00', 9701, 9701, 9700, 1), ('2024-03-05 11:00', 9702, 9701, 9700, 1)")
+        Dim Frm = Abrir("ControlesDiarios", #2024-03-05#, #2024-03-05#)
+        Aceptar(Frm)
+        Assert.Equal({"D1 1", "D2 2"}, Datos(Frm, "Crosstab1").Select(Function(f) f.v_deposito_nombre & " " & f.v_remitosS))
+        Frm.Close()
+    End Sub
+
     ''' <summary>The stock write-offs of the period; with the reconciled filter hidden, the reconciled ones.</summary>
     <Fact>
     Public Sub BajaStock_LineasDeLasBajasDelPeriodo()
