@@ -394,8 +394,8 @@ Partial Public Class FrmReportes
     End Sub
 
     ''' <summary>
-    ''' mostrarSucursales is forwarded to CargarDatos. The rubro selector and the SI/NO combo are
-    ''' built only during the first call.
+    ''' mostrarSucursales and mostrarCosto are forwarded to CargarDatos. The rubro selector and the
+    ''' SI/NO combo are built only during the first call.
     ''' </summary>
     Protected Overridable Sub rptStockProductosRubro(mostrarSucursales As Boolean, mostrarCosto As Boolean)
         If Me.inicializar Then
@@ -417,9 +417,9 @@ Partial Public Class FrmReportes
             Dim rptProductosXRubro As New rptProductosXRubro(ClsVariablesSesion.Instancia)
             ' An empty rubro selection is passed as Nothing rather than as an empty list.
             If lstRubro.Count > 0 Then
-                rptProductosXRubro.CargarDatos(lstRubro, False, mostrarSucursales, getValorCombo("Propiedades"), False)
+                rptProductosXRubro.CargarDatos(lstRubro, False, mostrarSucursales, getValorCombo("Propiedades"), mostrarCosto)
             Else
-                rptProductosXRubro.CargarDatos(Nothing, False, mostrarSucursales, getValorCombo("Propiedades"), False)
+                rptProductosXRubro.CargarDatos(Nothing, False, mostrarSucursales, getValorCombo("Propiedades"), mostrarCosto)
             End If
             Me.ReportViewer1.Report = rptProductosXRubro
             Me.ReportViewer1.RefreshReport()
