@@ -226,10 +226,16 @@ Public Class FrmReportesStockTests
     Public Sub StockMinimo_UnidadesYProductosSinStock()
         Datos()
         Unidades()
+        Sql("INSERT INTO propiedad (id, nombre, pertenece, tipo) VALUES (9700, 'Color', 'PRODUCTO', 'SELECCION')")
+        Sql("INSERT INTO propiedad_producto (producto_id, propiedad_id, valor) VALUES (9701, 9700, 'AZUL')")
         Dim Frm = Abrir("StockMinimo")
         TildarRubro(Frm, "BEBIDAS")
         Aceptar(Frm)
         Assert.Equal({"AGUA 7 3", "GASEOSA 0 10"}, Datos(Frm, "ctbStock").Select(Function(f) f.descripcion & " " & CDec(f.cantidad).ToString("0") & " " & CDec(f.faltante).ToString("0")).OrderBy(Function(x) x))
+        ' The properties to show are chosen by name, as the viewer passes them.
+        Reporte(Frm).ReportParameters("parPropiedadesMostrar").Value = New String() {"COLOR"}
+        Telerik.Reporting.Processing.ReportProcessor.Listar(Reporte(Frm))
+        Assert.Equal({"AGUA AZUL", "GASEOSA "}, Datos(Frm, "ctbStock").Select(Function(f) f.descripcion & " " & f.vPropiedadValor).OrderBy(Function(x) x))
         Frm.Close()
     End Sub
 
