@@ -68,7 +68,7 @@ Partial Public Class rptRemitoRecepcion
 
         txtTotalProductos.Value = "Total de productos:  " & fuente.Sum(Function(x) x.cantidad)
 
-        txtTotal.Value = "Total:  $" & Math.Round(Remito.lst_RemitoLinea.Sum(Function(rl) rl.lst_ordencompra_linea_comprobante_linea.Select(Function(oclcl) oclcl.Ordencompra_linea.v_PrecioFinal).FirstOrDefault * rl.cantidad), 2).ToString("N2")
+        txtTotal.Value = "Total:  $" & Math.Round(fuente.Sum(Function(x) x.precio), 2).ToString("N2")
 
     End Sub
 

@@ -69,9 +69,8 @@ Partial Public Class rptRemitoRecepcion
         Me.crtLineas.DataSource = listado
 
         Me.txtTotalProductos.Value = "Total de productos:  " + CStr(listado.Sum(Function(x) x.cantidad))
-        ' Adds each line's first order link price times that line's quantity, as the rows do, rounded
-        ' to 2 decimals.
-        Me.txtTotal.Value = "Total:  $" + Math.Round(Remito.lst_RemitoLinea.Sum(Function(rl) rl.lst_ordencompra_linea_comprobante_linea.Select(Function(oclcl) oclcl.Ordencompra_linea.v_PrecioFinal).FirstOrDefault * rl.cantidad), 2).ToString("N2")
+        ' Adds the rows' prices, rounded to 2 decimals.
+        Me.txtTotal.Value = "Total:  $" + Math.Round(listado.Sum(Function(x) x.precio), 2).ToString("N2")
 
 
     End Sub

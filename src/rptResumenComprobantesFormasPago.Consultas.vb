@@ -4,8 +4,7 @@ Imports modEntities
 ''' <summary>
 ''' The queries of rptResumenComprobantesFormasPago's CargarDatos: the branch's ("(TODAS)", id 0: every branch's) invoices and notes, receipts and
 ''' delivery notes of the period (by the hour when filtrarPorHora, else by whole days), of one cash register
-''' when cajaId is not 0, conciliated "SI" / "NO" / "AMBOS"; real (Nothing: both) invoices, and receipts and notes
-''' only when regReal is not False, as rptResumenComprobantesCross loads them.
+''' when cajaId is not 0, conciliated "SI" / "NO" / "AMBOS", invoices real or not (Nothing: both).
 ''' </summary>
 Partial Public Class rptResumenComprobantesFormasPago
 
@@ -24,21 +23,19 @@ Partial Public Class rptResumenComprobantesFormasPago
                              {sucursal_id, P(0), P(1), cajaId})
     End Function
 
-    Private Shared Function mcPagosACuenta(ByVal sucursal_id As Integer, ByVal desde As Date, ByVal hasta As Date, ByVal filtrarPorHora As Boolean, ByVal cajaId As Integer, ByVal conciliados As String, ByVal regReal As Boolean?) As MySqlCommand
+    Private Shared Function mcPagosACuenta(ByVal sucursal_id As Integer, ByVal desde As Date, ByVal hasta As Date, ByVal filtrarPorHora As Boolean, ByVal cajaId As Integer, ByVal conciliados As String) As MySqlCommand
         Dim P = Periodo(desde, hasta, filtrarPorHora)
         Return Mapeo.Comando(ClsVariablesSesion.Instancia.getConn,
                              "SELECT r.* FROM recibo r LEFT JOIN proceso p ON p.id = r.proceso_id LEFT JOIN caja_operacion co ON co.id = p.caja_operacion_id" &
-                             " WHERE (@p0 = 0 OR r.sucursal_id = @p0) AND r.fechahora BETWEEN @p1 AND @p2 AND (@p3 = 0 OR co.caja_id = @p3)" & factura.FiltroConciliado(conciliados, "r") &
-                             If(regReal.HasValue AndAlso Not regReal.Value, " AND FALSE", "") & " ORDER BY r.fechahora, r.id",
+                             " WHERE (@p0 = 0 OR r.sucursal_id = @p0) AND r.fechahora BETWEEN @p1 AND @p2 AND (@p3 = 0 OR co.caja_id = @p3)" & factura.FiltroConciliado(conciliados, "r") & " ORDER BY r.fechahora, r.id",
                              {sucursal_id, P(0), P(1), cajaId})
     End Function
 
     ''' <summary>The notes leaving the branch (by fechahora) or received by it (by entregado), when delivery notes are shown.</summary>
-    Private Shared Function mcRemitosFacturados(ByVal sucursal As sucursal, ByVal desde As Date, ByVal hasta As Date, ByVal mostrarCostosRemitos As Boolean, ByVal filtrarPorHora As Boolean, ByVal cajaId As Integer, ByVal regReal As Boolean?) As MySqlCommand
+    Private Shared Function mcRemitosFacturados(ByVal sucursal As sucursal, ByVal desde As Date, ByVal hasta As Date, ByVal mostrarCostosRemitos As Boolean, ByVal filtrarPorHora As Boolean, ByVal cajaId As Integer) As MySqlCommand
         Dim P = Periodo(desde, hasta, filtrarPorHora)
         Return Mapeo.Comando(ClsVariablesSesion.Instancia.getConn,
-                             "SELECT r.* FROM remito r WHERE @p3 AND ((r.sucursal_origen_id = @p0 AND r.fechahora BETWEEN @p1 AND @p2) OR (r.sucursal_destino_id = @p0 AND r.entregado BETWEEN @p1 AND @p2))" &
-                             If(regReal.HasValue AndAlso Not regReal.Value, " AND FALSE", "") & " ORDER BY r.fechahora, r.id",
+                             "SELECT r.* FROM remito r WHERE @p3 AND ((r.sucursal_origen_id = @p0 AND r.fechahora BETWEEN @p1 AND @p2) OR (r.sucursal_destino_id = @p0 AND r.entregado BETWEEN @p1 AND @p2)) ORDER BY r.fechahora, r.id",
                              {sucursal.id, P(0), P(1), mostrarCostosRemitos})
     End Function
 

@@ -74,12 +74,13 @@ Partial Public Class rptResumenComprobantesFormasPago
                                      ' the total is taken as the invoice reports it.
                                      Dim lstfc2 = lstfc.Select(Function(f) New With {.vTipoComprobante = getTipoComprobante(f.tipo_factura), .f = f, .total = f.v_TotalFactura, .descuento = f.lst_FacturaLinea.Sum(Function(x) x.bonificacion)})
 
-                                     Dim lstrec As List(Of recibo) = getList(Of recibo)(mcPagosACuenta(SucursalSeleccionada.id, desde, hasta, filtrarPorHora, cajaId, vConci, regReal))
+                                     ' With only not-real documents asked for, no receipts or delivery notes, as rptResumenComprobantesCross loads them.
+                                     Dim lstrec As List(Of recibo) = If(regReal Is Nothing OrElse regReal, getList(Of recibo)(mcPagosACuenta(SucursalSeleccionada.id, desde, hasta, filtrarPorHora, cajaId, vConci)), New List(Of recibo))
 
                                      ' Receipts always carry a zero discount.
                                      Dim lstRec2 = lstrec.Select(Function(r) New With {.vTipoComprobante = "RECIBO", .r = r, .total = r.v_total, .descuento = 0D})
 
-                                     Dim lstrem As List(Of remito) = getList(Of remito)(mcRemitosFacturados(SucursalSeleccionada, desde, hasta, mostrarCostosRemitos, filtrarPorHora, cajaId, regReal))
+                                     Dim lstrem As List(Of remito) = If(regReal Is Nothing OrElse regReal, getList(Of remito)(mcRemitosFacturados(SucursalSeleccionada, desde, hasta, mostrarCostosRemitos, filtrarPorHora, cajaId)), New List(Of remito))
                                      ' When pertenece is blank or whitespace, vPertenece is used
                                      ' instead. The result becomes both the type label and
                                      ' vTipoComprobante for the delivery note.
