@@ -290,7 +290,9 @@ Public Class FrmReportesComisionesYVentasTests
         ' The line sells a stock unit: it counts once among the payments too, two thirds and one third.
         Dim Stk = Sql("INSERT INTO producto_stk (producto_id, cantidad) VALUES (0, 1)")
         Sql("INSERT INTO prefactura_linea (prefactura_id, producto_stk_id, descripcion, cantidad, precio) VALUES (@p0, @p1, 'MESA', 2, 30)", P, Stk)
-        Dim Tarjeta = Sql("INSERT INTO forma_pago (nombre, tipo) VALUES ('TARJETA PRUEBA', 'TARJETA')")
+        ' The first payment's form 1 has no row; the card is 2, whatever id the table would give next.
+        Const Tarjeta As Integer = 2
+        Sql("INSERT INTO forma_pago (id, nombre, tipo) VALUES (@p0, 'TARJETA PRUEBA', 'TARJETA')", Tarjeta)
         Sql("INSERT INTO prefactura_pago (prefactura_id, forma_pago_id, importe) VALUES (@p0, 1, 40), (@p0, @p1, 20)", P, Tarjeta)
         Dim frm = Abrir("ReportePreVentasProductosSinRefinanciacion")
         Assert.Empty(Pulsar(frm))
